@@ -1,0 +1,24 @@
+Imports System.Windows.Forms
+
+Public Class ErrorMessage
+
+    Public Shared Sub Show(ByVal ex As Exception)
+        ' Logging failures are ignored so the dialog still shows.
+        Try
+            Dim log As New XlsErrorLog(ex)
+            log.Save()
+        Catch
+        End Try
+
+
+        Dim UIThreadId As Integer = AdminMisc.UIThreadId
+
+        ' Off the UI thread the error is only logged.
+        If UIThreadId = Threading.Thread.CurrentThread.ManagedThreadId Then
+            Dim form As New ErrorMessageForm(ex)
+            form.ShowDialog()
+        End If
+
+    End Sub
+
+End Class

@@ -1,0 +1,3 @@
+Friend Class AutorizControl
+
+End Class

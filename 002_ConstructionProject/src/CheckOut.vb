@@ -1,0 +1,3 @@
+Public Class CheckOUT
+
+End Class

@@ -1,0 +1,16 @@
+Public Class CreatedLinks
+
+    ''' <summary>
+    ''' Setting DialogResult makes ShowDialog return OK to the caller.
+    ''' </summary>
+    Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
+        Me.DialogResult = DialogResult.OK
+        Me.Close()
+    End Sub
+
+    Private Sub Cancel_Button_Click(sender As Object, e As EventArgs) Handles Cancel_Button.Click
+        Me.DialogResult = DialogResult.Cancel
+        Me.Close()
+    End Sub
+
+End Class

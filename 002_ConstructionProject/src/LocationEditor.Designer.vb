@@ -1,0 +1,121 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class LocationEditor
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(LocationEditor))
+        Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.tbCode = New System.Windows.Forms.TextBox()
+        Me.tbName = New System.Windows.Forms.TextBox()
+        Me.bSave = New System.Windows.Forms.Button()
+        Me.bCancel = New System.Windows.Forms.Button()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.tbPrio = New System.Windows.Forms.TextBox()
+        Me.TableLayoutPanel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'TableLayoutPanel1
+        '
+        resources.ApplyResources(Me.TableLayoutPanel1, "TableLayoutPanel1")
+        Me.TableLayoutPanel1.Controls.Add(Me.Label1, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label2, 0, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.tbCode, 1, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.tbName, 1, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.bSave, 2, 4)
+        Me.TableLayoutPanel1.Controls.Add(Me.bCancel, 3, 4)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label3, 0, 2)
+        Me.TableLayoutPanel1.Controls.Add(Me.tbPrio, 1, 2)
+        Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
+        '
+        'Label1
+        '
+        resources.ApplyResources(Me.Label1, "Label1")
+        Me.Label1.Name = "Label1"
+        '
+        'Label2
+        '
+        resources.ApplyResources(Me.Label2, "Label2")
+        Me.Label2.Name = "Label2"
+        '
+        'tbCode
+        '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.tbCode, 3)
+        resources.ApplyResources(Me.tbCode, "tbCode")
+        Me.tbCode.Name = "tbCode"
+        '
+        'tbName
+        '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.tbName, 3)
+        resources.ApplyResources(Me.tbName, "tbName")
+        Me.tbName.Name = "tbName"
+        '
+        'bSave
+        '
+        resources.ApplyResources(Me.bSave, "bSave")
+        Me.bSave.Name = "bSave"
+        Me.bSave.UseVisualStyleBackColor = True
+        '
+        'bCancel
+        '
+        Me.bCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        resources.ApplyResources(Me.bCancel, "bCancel")
+        Me.bCancel.Name = "bCancel"
+        Me.bCancel.UseVisualStyleBackColor = True
+        '
+        'Label3
+        '
+        resources.ApplyResources(Me.Label3, "Label3")
+        Me.Label3.Name = "Label3"
+        '
+        'tbPrio
+        '
+        Me.TableLayoutPanel1.SetColumnSpan(Me.tbPrio, 3)
+        resources.ApplyResources(Me.tbPrio, "tbPrio")
+        Me.tbPrio.Name = "tbPrio"
+        '
+        'LocationEditor
+        '
+        resources.ApplyResources(Me, "$this")
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.CancelButton = Me.bCancel
+        Me.Controls.Add(Me.TableLayoutPanel1)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "LocationEditor"
+        Me.TableLayoutPanel1.ResumeLayout(False)
+        Me.TableLayoutPanel1.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents TableLayoutPanel1 As Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label1 As Windows.Forms.Label
+    Friend WithEvents Label2 As Windows.Forms.Label
+    Friend WithEvents tbCode As Windows.Forms.TextBox
+    Friend WithEvents tbName As Windows.Forms.TextBox
+    Friend WithEvents bSave As Windows.Forms.Button
+    Friend WithEvents bCancel As Windows.Forms.Button
+    Friend WithEvents Label3 As Windows.Forms.Label
+    Friend WithEvents tbPrio As Windows.Forms.TextBox
+End Class

@@ -1,0 +1,506 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class MSP_TASKS
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class MSP_TASKSRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE8_BUDGET_WORK() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE8_BUDGET_WORKColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE8_BUDGET_WORK' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE8_BUDGET_WORKColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE9_BUDGET_WORK() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE9_BUDGET_WORKColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE9_BUDGET_WORK' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE9_BUDGET_WORKColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE10_BUDGET_WORK() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE10_BUDGET_WORKColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE10_BUDGET_WORK' в таблице 'MSP_TASKS' равно " &
+                            "DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE10_BUDGET_WORKColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE_FIXED_COST() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE_FIXED_COSTColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE_FIXED_COST' в таблице 'MSP_TASKS' равно DBNu" &
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE_FIXED_COSTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE1_FIXED_COST() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE1_FIXED_COSTColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE1_FIXED_COST' в таблице 'MSP_TASKS' равно DBNu" &
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE1_FIXED_COSTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE2_FIXED_COST() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE2_FIXED_COSTColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE2_FIXED_COST' в таблице 'MSP_TASKS' равно DBNu" &
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE2_FIXED_COSTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE3_FIXED_COST() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE3_FIXED_COSTColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE3_FIXED_COST' в таблице 'MSP_TASKS' равно DBNu" &
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE3_FIXED_COSTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE4_FIXED_COST() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE4_FIXED_COSTColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE4_FIXED_COST' в таблице 'MSP_TASKS' равно DBNu" &
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE4_FIXED_COSTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE5_FIXED_COST() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE5_FIXED_COSTColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE5_FIXED_COST' в таблице 'MSP_TASKS' равно DBNu" &
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE5_FIXED_COSTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE6_FIXED_COST() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE6_FIXED_COSTColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE6_FIXED_COST' в таблице 'MSP_TASKS' равно DBNu" &
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE6_FIXED_COSTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE7_FIXED_COST() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE7_FIXED_COSTColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE7_FIXED_COST' в таблице 'MSP_TASKS' равно DBNu" &
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE7_FIXED_COSTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE8_FIXED_COST() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE8_FIXED_COSTColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE8_FIXED_COST' в таблице 'MSP_TASKS' равно DBNu" &
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE8_FIXED_COSTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE9_FIXED_COST() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE9_FIXED_COSTColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE9_FIXED_COST' в таблице 'MSP_TASKS' равно DBNu" &
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE9_FIXED_COSTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE10_FIXED_COST() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE10_FIXED_COSTColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE10_FIXED_COST' в таблице 'MSP_TASKS' равно DBN" &
+                            "ull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE10_FIXED_COSTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE_FIXED_COST_ACCRUAL() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE_FIXED_COST_ACCRUALColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE_FIXED_COST_ACCRUAL' в таблице 'MSP_TASKS' рав" &
+                            "но DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE_FIXED_COST_ACCRUALColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE1_FIXED_COST_ACCRUAL() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE1_FIXED_COST_ACCRUALColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE1_FIXED_COST_ACCRUAL' в таблице 'MSP_TASKS' рав" &
+                            "но DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE1_FIXED_COST_ACCRUALColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE2_FIXED_COST_ACCRUAL() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE2_FIXED_COST_ACCRUALColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE2_FIXED_COST_ACCRUAL' в таблице 'MSP_TASKS' рав" &
+                            "но DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE2_FIXED_COST_ACCRUALColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE3_FIXED_COST_ACCRUAL() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE3_FIXED_COST_ACCRUALColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE3_FIXED_COST_ACCRUAL' в таблице 'MSP_TASKS' рав" &
+                            "но DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE3_FIXED_COST_ACCRUALColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE4_FIXED_COST_ACCRUAL() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE4_FIXED_COST_ACCRUALColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE4_FIXED_COST_ACCRUAL' в таблице 'MSP_TASKS' рав" &
+                            "но DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE4_FIXED_COST_ACCRUALColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE5_FIXED_COST_ACCRUAL() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE5_FIXED_COST_ACCRUALColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE5_FIXED_COST_ACCRUAL' в таблице 'MSP_TASKS' рав" &
+                            "но DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE5_FIXED_COST_ACCRUALColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE6_FIXED_COST_ACCRUAL() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE6_FIXED_COST_ACCRUALColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE6_FIXED_COST_ACCRUAL' в таблице 'MSP_TASKS' рав" &
+                            "но DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE6_FIXED_COST_ACCRUALColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE7_FIXED_COST_ACCRUAL() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE7_FIXED_COST_ACCRUALColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE7_FIXED_COST_ACCRUAL' в таблице 'MSP_TASKS' рав" &
+                            "но DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE7_FIXED_COST_ACCRUALColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE8_FIXED_COST_ACCRUAL() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE8_FIXED_COST_ACCRUALColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE8_FIXED_COST_ACCRUAL' в таблице 'MSP_TASKS' рав" &
+                            "но DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE8_FIXED_COST_ACCRUALColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE9_FIXED_COST_ACCRUAL() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE9_FIXED_COST_ACCRUALColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE9_FIXED_COST_ACCRUAL' в таблице 'MSP_TASKS' рав" &
+                            "но DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE9_FIXED_COST_ACCRUALColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE10_FIXED_COST_ACCRUAL() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE10_FIXED_COST_ACCRUALColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE10_FIXED_COST_ACCRUAL' в таблице 'MSP_TASKS' ра" &
+                            "вно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE10_FIXED_COST_ACCRUALColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE_DELIVERABLE_START() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE_DELIVERABLE_STARTColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE_DELIVERABLE_START' в таблице 'MSP_TASKS' равно" &
+                            " DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE_DELIVERABLE_STARTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE1_DELIVERABLE_START() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE1_DELIVERABLE_STARTColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE1_DELIVERABLE_START' в таблице 'MSP_TASKS' равно" &
+                            " DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE1_DELIVERABLE_STARTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE2_DELIVERABLE_START() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE2_DELIVERABLE_STARTColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE2_DELIVERABLE_START' в таблице 'MSP_TASKS' равно" &
+                            " DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE2_DELIVERABLE_STARTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE3_DELIVERABLE_START() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE3_DELIVERABLE_STARTColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE3_DELIVERABLE_START' в таблице 'MSP_TASKS' равно" &
+                            " DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE3_DELIVERABLE_STARTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE4_DELIVERABLE_START() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE4_DELIVERABLE_STARTColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE4_DELIVERABLE_START' в таблице 'MSP_TASKS' равно" &
+                            " DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE4_DELIVERABLE_STARTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_BASE5_DELIVERABLE_START() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_BASE5_DELIVERABLE_STARTColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_BASE5_DELIVERABLE_START' в таблице 'MSP_TASKS' равно" &
+                            " DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_BASE5_DELIVERABLE_STARTColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class

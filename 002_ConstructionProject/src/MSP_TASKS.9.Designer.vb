@@ -1,0 +1,538 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class MSP_TASKS
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class MSP_TASKSDataTable
+        Inherits Global.System.Data.TypedTableBase(Of MSP_TASKSRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewMSP_TASKSRow() As MSP_TASKSRow
+            Return CType(Me.NewRow,MSP_TASKSRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New MSP_TASKSRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(MSP_TASKSRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.MSP_TASKSRowChangedEvent) Is Nothing) Then
+                RaiseEvent MSP_TASKSRowChanged(Me, New MSP_TASKSRowChangeEvent(CType(e.Row,MSP_TASKSRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.MSP_TASKSRowChangingEvent) Is Nothing) Then
+                RaiseEvent MSP_TASKSRowChanging(Me, New MSP_TASKSRowChangeEvent(CType(e.Row,MSP_TASKSRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.MSP_TASKSRowDeletedEvent) Is Nothing) Then
+                RaiseEvent MSP_TASKSRowDeleted(Me, New MSP_TASKSRowChangeEvent(CType(e.Row,MSP_TASKSRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.MSP_TASKSRowDeletingEvent) Is Nothing) Then
+                RaiseEvent MSP_TASKSRowDeleting(Me, New MSP_TASKSRowChangeEvent(CType(e.Row,MSP_TASKSRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemoveMSP_TASKSRow(ByVal row As MSP_TASKSRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As MSP_TASKS = New MSP_TASKS()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "MSP_TASKSDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class MSP_TASKSRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableMSP_TASKS = CType(Me.Table,MSP_TASKSDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PROJ_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.PROJ_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'PROJ_ID' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.PROJ_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_UID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_UIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_UID' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_UIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_ID' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_PARENT_UID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_PARENT_UIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_PARENT_UID' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_PARENT_UIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_GUID() As String
+            Get
+                Return CType(Me(Me.tableMSP_TASKS.TASK_GUIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_GUIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_PARENT_GUID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_PARENT_GUIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_PARENT_GUID' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_PARENT_GUIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_START_DATE() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_START_DATEColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_START_DATE' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_START_DATEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_FINISH_DATE() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_FINISH_DATEColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_FINISH_DATE' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_FINISH_DATEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_WBS() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_WBSColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_WBS' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_WBSColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_NAME() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_NAMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_NAME' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_NAMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_RES_NAME() As String
+            Get
+                If Me.IsTASK_RES_NAMENull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_RES_NAMEColumn),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_RES_NAMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_OUTLINE_LEVEL() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_OUTLINE_LEVELColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_OUTLINE_LEVEL' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_OUTLINE_LEVELColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_OUTLINE_NUM() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_OUTLINE_NUMColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_OUTLINE_NUM' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_OUTLINE_NUMColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_PCT_COMP() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_PCT_COMPColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_PCT_COMP' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_PCT_COMPColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_PCT_WORK_COMP() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_PCT_WORK_COMPColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_PCT_WORK_COMP' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_PCT_WORK_COMPColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_PHY_PCT_COMP() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_PHY_PCT_COMPColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_PHY_PCT_COMP' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_PHY_PCT_COMPColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_ACT_START() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_ACT_STARTColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_ACT_START' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_ACT_STARTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_ACT_FINISH() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_ACT_FINISHColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_ACT_FINISH' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_ACT_FINISHColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_WORK() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_WORKColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_WORK' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_WORKColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_ACT_WORK() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_ACT_WORKColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_ACT_WORK' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_ACT_WORKColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_REM_WORK() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_REM_WORKColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_REM_WORK' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_REM_WORKColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_ACT_DUR() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_ACT_DURColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_ACT_DUR' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_ACT_DURColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_REM_DUR() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_REM_DURColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_REM_DUR' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_REM_DURColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_FIXED_COST() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_FIXED_COSTColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_FIXED_COST' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_FIXED_COSTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_DUR() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_DURColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_DUR' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_DURColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TASK_DUR1() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableMSP_TASKS.TASK_DUR1Column),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TASK_DUR1' в таблице 'MSP_TASKS' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableMSP_TASKS.TASK_DUR1Column) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class

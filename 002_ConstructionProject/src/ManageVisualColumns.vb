@@ -1,0 +1,599 @@
+Imports System.Windows.Forms
+Imports System.Text.RegularExpressions
+Imports System.Drawing
+Imports System.IO
+Imports PPInterop.PSLibrary
+Imports PPInterop.PSLibrary.PSDataSet
+
+''' <summary>
+''' Settings window for the field-to-column mappings. Every save and delete works on the table
+''' chosen by the Global/Local toggle, so the toggle must be set before the grid is reloaded.
+''' </summary>
+Public Class ManageVisualColumns
+
+    Dim pjSgsNotDefined As String = My.Resources.ObjectDependentStrings.notDefined
+    Dim isNeedValidate As Boolean = False
+    Private WithEvents fieldNameSelectForm As PjTaskFieldsSelect = Nothing
+
+    ''' <summary>
+    ''' Follows tsbModeLocal. FS, FSPath and WSConfName must always agree, because SaveChange and
+    ''' the Delete handler read all three at the same moment.
+    ''' </summary>
+    Private ReadOnly Property FS() As SettingsTable
+        Get
+            If tsbModeLocal.Checked Then
+                Return SM.LocalFieldSettings
+            Else
+                Return SM.GlobalFieldSettings
+            End If
+        End Get
+    End Property
+
+    Private ReadOnly Property FSPath() As String
+        Get
+            If tsbModeLocal.Checked Then
+                ' The local file is the settings folder plus the name shown in the label, so the
+                ' label text is part of the save path.
+                Return SM.LocalFieldSettingsPath & IO.Path.DirectorySeparatorChar & tsbProjSettingsFile.Text
+            Else
+                Return SM.GlobalFieldSettingsFile
+            End If
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Each table is saved under its own configuration name: "VisualColumns" for the project file
+    ''' and "CustomFieldSet" for global. GlobalEdit, ProjEdit and tsbCreate use the same pairs.
+    ''' </summary>
+    Private ReadOnly Property WSConfName As String
+        Get
+            If tsbModeLocal.Checked Then
+                Return "VisualColumns"
+            Else
+                Return "CustomFieldSet"
+            End If
+        End Get
+    End Property
+
+    Public Sub New()
+        InitializeComponent()
+        fieldNameSelectForm = New PjTaskFieldsSelect(SettingsGridView, FieldName, selectFieldButton)
+
+        'Назначаем источники данных столбцам
+        FieldName.DataPropertyName = "FieldName"
+        FieldAlias.DataPropertyName = "FieldAlias"
+        ReservedBy.DataPropertyName = "ReservedBy"
+        LinkWithAssn.DataPropertyName = "LinkWithAssn"
+        LinkMethod.DataPropertyName = "LinkMethod"
+        LinkParam.DataPropertyName = "LinkParam"
+        OnPeriod.DataPropertyName = "OnPeriod"
+        DataType.DataPropertyName = "DataType"
+        PrimaveraExport.DataPropertyName = "PrimaveraExport"
+
+        DataType.DataSource = New DataView(TP_VisualColumns.DataTypeTable)
+
+        ' The list shows a localized name but always stores the "Name" column, so saved values are
+        ' the same in every language.
+        DataType.DisplayMember = CStr(IIf(SM.Language = "EN", "Name", "LocalName"))
+        DataType.ValueMember = "Name"
+
+        SM.InitCFSettings(True, True, AddressOf SM.handleSettingsLoadEx, False)
+
+        If SM.GlobalFieldSettings Is Nothing Then GlobalEdit.Enabled = False
+
+        tsbProjSettingsFile.Text = SM.ActiveProjectFieldSettings
+
+        Dim FSTableActive As SettingsTable
+
+        ' Local mode is used only when a file name is bound and its table has loaded. Otherwise
+        ' the form starts in global mode and the label is cleared.
+        If SM.ActiveProjectFieldSettings <> "" And SM.LocalFieldSettings IsNot Nothing Then
+            tsbModeLocal.Checked = True
+            tsbModeGlobal.Checked = False
+            Dim FilePath As String = SM.LocalFieldSettingsPath & IO.Path.DirectorySeparatorChar & tsbProjSettingsFile.Text
+            FSTableActive = SM.LocalFieldSettings
+        Else
+            tsbModeLocal.Checked = False
+            tsbModeGlobal.Checked = True
+            Dim FilePath As String = SM.GlobalFieldSettingsFile
+            FSTableActive = SM.GlobalFieldSettings
+            tsbProjSettingsFile.Text = ""
+        End If
+
+        'Заполняем таблицу Display name
+        dvFieldName.Table = PPInterop.PjTaskFields.Copy()
+        Dim nameColumn As String = CStr(IIf(SM.Language = "EN", "Name", "LocalName"))
+        dvFieldName.Table.Columns.Add("DisplayName", Type.GetType("System.String"))
+
+        For Each dr As DataRow In dvFieldName.Table.Rows
+            Dim drSet As DataRow = FSTableActive.Rows.Find(dr("Name").ToString())
+            If drSet IsNot Nothing Then
+                ' This looks up the table column by the grid column's Name. Renaming the
+                ' FieldAlias grid column breaks the lookup. The same applies to FieldName and
+                ' ReservedBy in the Delete handler.
+                Dim editingFieldAlias As String = CStr(drSet(FieldAlias.Name))
+                If editingFieldAlias <> String.Empty Then
+                    ' Example: alias "Cost A" on field "Number1" gives "Cost A (Number1)". Fields
+                    ' with no settings row keep a null DisplayName, and the filter below leaves
+                    ' them out.
+                    dr("DisplayName") = editingFieldAlias + " (" + dr(nameColumn) + ")"
+                Else
+                    'Column is not set
+                    dr("DisplayName") = dr(nameColumn)
+                End If
+            End If
+        Next
+        ' Only writable Number, Cost and Text fields that have a display name can be chosen.
+        dvFieldName.RowFilter = "(Type='Number' or Type='Cost' or Type='Text') and Access='R/W' and DisplayName <>''"
+        selectFieldButton.Text = "..."
+        selectFieldButton.UseColumnTextForButtonValue = True
+
+        UpdateFieldSettings(FSTableActive)
+
+
+    End Sub
+
+    Public Sub applyRowFilter()
+        ' Deleted entries have an empty LinkWithAssn, so this filter hides them.
+        SettingsView.RowFilter = "LinkWithAssn<>''"
+    End Sub
+
+    Private Sub ProjSettingsFile_TextChanged(sender As Object, e As EventArgs) _
+        Handles tsbProjSettingsFile.TextChanged
+        ' Setting the placeholder raises this handler again, which sets Regular. The Italic line
+        ' runs after that call returns, so italic is what remains.
+        If tsbProjSettingsFile.Text = "" Then
+            tsbProjSettingsFile.Text = pjSgsNotDefined
+            tsbProjSettingsFile.Font = New Font(tsbProjSettingsFile.Font, FontStyle.Italic)
+        Else
+            tsbProjSettingsFile.Font = New Font(tsbProjSettingsFile.Font, FontStyle.Regular)
+        End If
+    End Sub
+
+    Private Sub Quit_Click(sender As System.Object, e As System.EventArgs) Handles Quit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub GlobalEdit_Click(sender As System.Object, e As EventArgs) Handles GlobalEdit.Click
+        'редактирование глобальных настроек
+        Dim manoptFS As New EditVisualColumns(SM.GlobalFieldSettings, SM.GlobalFieldSettingsFile, "CustomFieldSet")
+        manoptFS.ShowDialog(Me)
+        SM.InitCFSettings(False, False, Nothing, False)
+    End Sub
+
+    Private Sub ProjEdit_Click(sender As System.Object, e As EventArgs) Handles ProjEdit.Click
+        Dim projSettingsFilePath As String =
+                SM.LocalFieldSettingsPath & IO.Path.DirectorySeparatorChar & tsbProjSettingsFile.Text
+        'редактирование локальных настроек
+        Dim manoptFS As New EditVisualColumns(
+                SM.LocalFieldSettings, projSettingsFilePath, "VisualColumns")
+        manoptFS.ShowDialog(Me)
+        SM.InitCFSettings(False, False, Nothing, False)
+    End Sub
+
+
+    Private Sub SettingsGridView_CellDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) _
+        Handles SettingsGridView.CellDoubleClick
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' editSelectedSetting reads SelectedRows(0), so it needs a selection.
+        If SettingsGridView.SelectedRows.Count = 0 Then Exit Sub 'не выбрана строка в списке
+        editSelectedSetting()
+    End Sub
+
+    Private Sub editSelectedSetting()
+        Dim path As String = FSPath
+        Dim wConfName As String = WSConfName
+        Dim FSt As SettingsTable = FS
+        Dim setNameSelected As String = CStr(CType(SettingsGridView.SelectedRows(0).DataBoundItem, DataRowView)("FieldName"))
+
+        Try
+            Dim customFS As New EditVisualColumns(FSt, path, wConfName)
+            customFS.fieldBox.SelectedValue = setNameSelected
+            customFS.ShowDialog(Me)
+            SM.InitCFSettings(False, False, Nothing, False)
+        Catch ex As FieldSettingsNotDefinedException
+            If tsbModeLocal.Checked Then
+                ' In local mode the message differs: a bound file that cannot be read, or no file
+                ' bound at all.
+                If SM.ActiveProjectFieldSettings <> "" Then MsgBox(String.Format(My.Resources.strings.ERR_CANT_READ_CUSTOMFIELDS_LOCAL, path)) _
+                    Else MsgBox(My.Resources.strings.ERR_NOT_DEFINED_FIELDSTABLE_LOCAL)
+            ElseIf tsbModeGlobal.Checked Then
+                SM.CustomFieldSetExeption(path)
+            End If
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Escape goes through the Quit button, so the form closes by only one path.
+    ''' </summary>
+    Protected Overloads Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, keyData As System.Windows.Forms.Keys) As Boolean
+        If keyData = Keys.Escape Then
+            Quit.PerformClick()
+            Return True
+        Else
+            Return MyBase.ProcessCmdKey(msg, keyData)
+        End If
+    End Function
+
+    Private Sub SaveChange(rowFromSave As DataRow)
+        Dim rowSave As DataRow
+        Dim FSTbl As SettingsTable = FS 'сохраняемая таблица
+        Dim path As String = FSPath
+        Dim wConfName As String = WSConfName
+
+        Try
+            ' Rows are keyed by FieldName. A match is updated in place and anything else is
+            ' appended.
+            rowSave = FSTbl.Rows.Find(rowFromSave("FieldName"))
+
+            If rowSave IsNot Nothing Then
+                rowSave.BeginEdit()
+                ' Every column is copied by index, so the two rows must share the table's column
+                ' order.
+                For Icol As Integer = 0 To FSTbl.Columns.Count - 1
+                    rowSave(Icol) = rowFromSave(Icol)
+                Next
+                FSTbl.ValidateRow(rowSave)
+                rowSave.EndEdit()
+            Else
+                'Строка добавляется в конец таблицы custom field settings
+                FSTbl.ValidateRow(rowFromSave)
+                FSTbl.Rows.Add(rowFromSave)
+            End If
+
+            ' A failed save throws, and RejectChanges in the Catch undoes both the update and the
+            ' add.
+            If Not FSTbl.SaveToXml(path, wConfName) Then Throw New Exception("Не удалось прочитать файл настроек пользовательских полей:" + vbNewLine + path) 'сохраняем в Web или в соотв. файл
+
+            ' Accept only after a successful save, so a later RejectChanges cannot roll back data
+            ' already written.
+            FSTbl.AcceptChanges()
+            SM.InitCFSettings(False, False, Nothing, False)
+
+        Catch ex As Exception
+            FSTbl.RejectChanges()
+            MessageBox.Show(ex.Message, My.Resources.strings.TurboPlanner)
+        End Try
+    End Sub
+
+    Private Sub SettingsGridView_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles SettingsGridView.CellEndEdit
+        Dim FSTbl As SettingsTable = FS 'редактированная таблица
+
+        Select Case e.ColumnIndex
+            Case FieldName.Index 'изменилось имя поля
+                Dim fieldNameValue As String = String.Empty
+                If Not IsDBNull(SettingsGridView.Rows(e.RowIndex).Cells(FieldName.Index).Value) Then
+                    fieldNameValue = CStr(SettingsGridView.Rows(e.RowIndex).Cells(FieldName.Index).Value)
+                End If
+                Dim dr As DataRow = FSTbl.Rows.Find(fieldNameValue)
+
+                ' When the chosen field already has settings, its type and link flag are
+                ' pre-filled. The type is copied only if DataTypeTable knows it.
+                If dr IsNot Nothing Then
+                    If TP_VisualColumns.DataTypeTable.Rows.Contains(dr("DataType")) Then
+                        SettingsGridView.Rows(e.RowIndex).Cells(DataType.Index).Value = dr("DataType")
+                    End If
+                    Select Case CStr(dr("LinkWithAssn"))
+                        Case "WO", "RW"
+                            SettingsGridView.Rows(e.RowIndex).Cells(LinkWithAssn.Index).Value = True
+                        Case Else
+                            SettingsGridView.Rows(e.RowIndex).Cells(LinkWithAssn.Index).Value = False
+                    End Select
+                End If
+
+            Case FieldAlias.Index 'изменился заголовок поля
+                Dim fname As DataGridViewCell = SettingsGridView.Rows(e.RowIndex).Cells(FieldName.Index)
+                Dim fAlias As DataGridViewCell = SettingsGridView.Rows(e.RowIndex).Cells(FieldAlias.Index)
+                If Not IsDBNull(fAlias.Value) AndAlso Not IsDBNull(fname.Value) Then
+                    Dim fAliasIndex As Integer = dvFieldName.Find(fname.Value)
+                    If fAliasIndex >= 0 Then
+                        Dim oldDisplayName As String = CStr(dvFieldName(fAliasIndex).Item("DisplayName"))
+                        ' This takes the " (Name)" tail of the old text. If the old text had no
+                        ' tail, the whole old text becomes the tail. Example: "Old (Number1)"
+                        ' renamed to "New" gives "New (Number1)".
+                        Dim englisNameString As String = Regex.Match(oldDisplayName, " \(.*\)").ToString()
+                        If englisNameString = String.Empty Then englisNameString = String.Format(" ({0})", oldDisplayName)
+                        dvFieldName.BeginInit()
+                        dvFieldName(fAliasIndex).Item("DisplayName") = fAlias.Value + englisNameString
+                        dvFieldName.EndInit()
+                    End If
+                End If
+        End Select
+    End Sub
+
+    Private Sub SettingsGridView_RowValidating(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles SettingsGridView.RowValidating
+        Dim FSTbl As SettingsTable = FS 'редактированная таблица
+        ' Only rows where a cell edit began (CellBeginEdit sets the flag) are checked and saved.
+        ' Leaving an untouched row does nothing.
+        If Not isNeedValidate Then Exit Sub 'выходим из процедуры, если строка не редактировалась
+
+
+        Dim dgvRow As DataGridViewRow = SettingsGridView.Rows(e.RowIndex)
+        Dim dr As DataRow
+
+        Try
+            'проверяем введенные значения
+            If IsDBNull(dgvRow.Cells(FieldName.Index).Value) Then Throw New Exception("Укажите название поля")
+            If IsDBNull(dgvRow.Cells(FieldAlias.Index).Value) Then Throw New Exception("Укажите заголовок поля")
+            If IsDBNull(dgvRow.Cells(LinkParam.Index).Value) Then Throw New Exception("Укажите ресурс для связи с колонкой")
+            If IsDBNull(dgvRow.Cells(DataType.Index).Value) Then Throw New Exception(My.Resources.messages.VC_val_type)
+            Dim IsAliasExis As Boolean = False
+            For Each existingRow As DataRow In FSTbl.Rows 'проверяем наличие аналогичного Field Alias
+                ' Titles must be unique without regard to case, ignoring the row with the same
+                ' FieldName. Example: "cost" clashes with "Cost" on another field.
+                If existingRow.Item("FieldAlias").ToString.ToUpper = dgvRow.Cells(FieldAlias.Index).Value.ToUpper And _
+                    existingRow.Item("FieldName").ToString.ToUpper <> dgvRow.Cells(FieldName.Index).Value.ToUpper Then
+                    IsAliasExis = True
+                    Exit For
+                End If
+            Next
+
+            If IsAliasExis Then Throw New Exception(String.Format(My.Resources.messages.VC_fieldAlias, _
+                dgvRow.Cells(FieldAlias.Index).Value)) 'Заголовок <значение поля> уже занят. Укажите другой заголовок
+
+            ' This is a fresh row. Columns not set here keep NewRow's defaults, and SaveChange
+            ' copies them over the stored row.
+            dr = FSTbl.NewRow
+            dr("Mode") = "ON"
+            dr("FieldName") = dgvRow.Cells(FieldName.Index).Value
+            dr("FieldAlias") = dgvRow.Cells(FieldAlias.Index).Value
+            dr("LinkParam") = dgvRow.Cells(LinkParam.Index).Value
+            dr("DataType") = dgvRow.Cells(DataType.Index).Value
+
+            'связь с объектами
+            Dim linkWithAssnStr As String = "RO"
+            ' A checked box is stored as "RW" and an unchecked one as "RO". "WO" and "OFF" are
+            ' never written here.
+            If Not IsDBNull(dgvRow.Cells(LinkWithAssn.Index).Value) And dgvRow.Cells(LinkWithAssn.Index).Value IsNot Nothing AndAlso _
+                    Boolean.Parse(CStr(dgvRow.Cells(LinkWithAssn.Index).Value)) Then linkWithAssnStr = "RW"
+            dr("LinkWithAssn") = linkWithAssnStr
+
+            ' A checked box means "Group" and an unchecked one "Name", the reverse of the mapping
+            ' in UpdateFieldSettings.
+            Dim linkMehodStr As String = "Name"
+
+            If Not IsDBNull(dgvRow.Cells(LinkMethod.Index).Value) And dgvRow.Cells(LinkMethod.Index).Value IsNot Nothing AndAlso _
+                    Boolean.Parse(CStr(dgvRow.Cells(LinkMethod.Index).Value)) Then linkMehodStr = "Group"
+
+            dr("LinkMethod") = linkMehodStr
+
+            'Парсинг периодов
+            Dim onPeriodStr As String = TP_VisualColumns.OnPeriod_false
+            If Not IsDBNull(dgvRow.Cells(OnPeriod.Index).Value) And dgvRow.Cells(OnPeriod.Index).Value IsNot Nothing AndAlso _
+                    Boolean.Parse(CStr(dgvRow.Cells(OnPeriod.Index).Value)) Then onPeriodStr = TP_VisualColumns.OnPeriod_true
+
+            dr("OnPeriod") = onPeriodStr
+
+            Dim primaveraExportStr As String = My.Resources.ApplicationDependentStrings.NO
+            If Not IsDBNull(dgvRow.Cells(PrimaveraExport.Index).Value) And dgvRow.Cells(PrimaveraExport.Index).Value IsNot Nothing AndAlso _
+                    Boolean.Parse(CStr(dgvRow.Cells(PrimaveraExport.Index).Value)) Then primaveraExportStr = My.Resources.ApplicationDependentStrings.YES
+
+            dr("PrimaveraExport") = primaveraExportStr
+
+            'Сохраняем изменения в таблицу
+            SaveChange(dr)
+
+            fieldNameSelectForm.UpdateFieldNames()
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, My.Resources.strings.TurboPlanner)
+            ' Cancelling keeps focus on the invalid row. The flag stays set, so the row is checked
+            ' again when it is next left.
+            e.Cancel = True
+            Exit Sub
+        End Try
+        'Обновляем таблицу настроек после сохранения изменений
+        isNeedValidate = False
+        ' The grid is rebuilt from the saved table, so it shows stored values rather than what was
+        ' typed.
+        UpdateFieldSettings(CType(FSTbl, SettingsTable))
+
+    End Sub
+
+    Private Sub SettingsGridView_DataError(sender As Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles SettingsGridView.DataError
+        e.Cancel = False
+    End Sub
+
+    Private Sub UpdateFieldSettings(FieldSettings As SettingsTable)
+        ' With no table loaded, the form shows a message and falls back to global mode.
+        If FieldSettings Is Nothing Then
+            'настраиваемые поля не определены
+            MessageBox.Show(My.Resources.messages.VC_err_setfile, My.Resources.strings.TurboPlanner, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            tsbModeGlobal.PerformClick()
+            Exit Sub
+        End If
+
+        ' The conversions work on a copy, because the check-box columns need Boolean values while
+        ' the stored table keeps its codes.
+        Dim FieldSettingsCopy As DataTable = FieldSettings.Copy()
+
+        ' Mapping: OnPeriod_true becomes checked. "Name" becomes unchecked and anything else
+        ' checked. OFF/RO become unchecked and WO/RW checked. "Да" becomes checked.
+        For Each dr As DataRow In FieldSettingsCopy.Rows
+            'изменяем параметр "видимость на сроках"
+            If dr("OnPeriod") = TP_VisualColumns.OnPeriod_true Then dr("OnPeriod") = True Else dr("OnPeriod") = False
+
+            'изменяем параметр "поиск колонки"
+            If dr("LinkMethod") = "Name" Then dr("LinkMethod") = False Else dr("LinkMethod") = True
+
+            'изменяем параметр "Связь с документом"
+
+            If dr("LinkWithAssn") = "OFF" Or dr("LinkWithAssn") = "RO" Then
+                dr("LinkWithAssn") = False
+            ElseIf dr("LinkWithAssn") = "WO" Or dr("LinkWithAssn") = "RW" Then
+                dr("LinkWithAssn") = True
+            End If
+
+            'изменяем параметр "Свойство из задачи"
+            If dr("PrimaveraExport") = "Да" Then dr("PrimaveraExport") = True Else dr("PrimaveraExport") = False
+        Next
+
+        'Обновляем содержимое таблицы Visual Columns
+        isNeedValidate = False
+        ' The flag is cleared before rebinding, so row validation during the rebind does not save
+        ' again.
+        Me.SettingsView.BeginInit()
+        SettingsView.Table = FieldSettingsCopy
+        Me.SettingsView.EndInit()
+
+        applyRowFilter()
+    End Sub
+
+    Private Sub SettingsGridView_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles SettingsGridView.CellBeginEdit
+        isNeedValidate = True
+    End Sub
+
+    Private Sub tsbCreate_Click(sender As System.Object, e As System.EventArgs) Handles tsbCreate.Click
+        Dim fileName As String = PPInterop.application.ActiveProject.Name
+        If Not SM.IsSettingsInWeb Then
+            Dim dialog As New SaveFileDialog
+            dialog.Filter = My.Resources.strings.FileXml
+            dialog.InitialDirectory = SM.LocalFieldSettingsPath
+            fileName = Path.ChangeExtension(fileName, "Xml")
+            dialog.FileName = fileName
+            ' Cancelling does not stop creation. The file is still written under the project name
+            ' with an Xml extension.
+            If dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then fileName = IO.Path.GetFileName(dialog.FileName)
+        End If
+
+        SM.LocalFieldSettings = SM.GlobalFieldSettings
+        ' A new project file starts as a copy of the global settings.
+        SM.LocalFieldSettings.SaveToXml(SM.LocalFieldSettingsPath & Path.DirectorySeparatorChar & fileName, "VisualColumns")
+
+        tsbProjSettingsFile.Text = fileName
+
+        SM.ActiveProjectFieldSettings = fileName
+        tsbModeLocal.Checked = True
+        tsbModeGlobal.Checked = False
+        SM.InitCFSettings(False, True, Nothing, False)
+        UpdateFieldSettings(SM.LocalFieldSettings)
+
+        MsgBox(My.Resources.messages.VC_createdfile)
+    End Sub
+
+    Private Sub tsbBind_Click(sender As System.Object, e As System.EventArgs) Handles tsbBind.Click
+        Dim fileName As String
+        Dim dialog As New OpenFileDialog
+        dialog.InitialDirectory = SM.LocalFieldSettingsPath
+        dialog.Filter = My.Resources.strings.FileXml
+        If dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            fileName = IO.Path.GetFileName(dialog.FileName)
+            tsbProjSettingsFile.Text = fileName
+            SM.ActiveProjectFieldSettings = fileName
+            tsbModeLocal.Checked = True
+            tsbModeGlobal.Checked = False
+            SM.InitCFSettings(False, True, Nothing, True)
+            UpdateFieldSettings(SM.LocalFieldSettings)
+        End If
+    End Sub
+
+    Private Sub tsbUnbind_Click(sender As System.Object, e As System.EventArgs) Handles tsbUnbind.Click
+        Dim fileName As String = ""
+        ' Unbinding only acts when a file is bound. It clears the binding and returns to global
+        ' mode.
+        If SM.ActiveProjectFieldSettings <> fileName Then
+            SM.ActiveProjectFieldSettings = fileName
+            SM.InitCFSettings(False, True, Nothing, False)
+            tsbProjSettingsFile.Text = fileName
+            tsbModeLocal.Checked = False
+            tsbModeGlobal.Checked = True
+            UpdateFieldSettings(SM.GlobalFieldSettings)
+        End If
+    End Sub
+
+    Private Sub tsbModeLocal_Click(sender As System.Object, e As System.EventArgs) Handles tsbModeLocal.Click
+        tsbModeLocal.Checked = True
+        tsbModeGlobal.Checked = False
+        UpdateFieldSettings(SM.LocalFieldSettings)
+    End Sub
+
+    Private Sub tsbModeGlobal_Click(sender As System.Object, e As System.EventArgs) Handles tsbModeGlobal.Click
+        tsbModeLocal.Checked = False
+        tsbModeGlobal.Checked = True
+        UpdateFieldSettings(SM.GlobalFieldSettings)
+    End Sub
+
+    Private Sub SettingsGridView_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles SettingsGridView.KeyDown
+        'Removing settings by Delete key
+        Dim FSTbl As SettingsTable = FS 'сохраняемая таблица
+        Dim path As String = FSPath
+        Dim wConfName As String = WSConfName
+
+        ' Deleting keeps the row and its key: Mode becomes "OFF", ReservedBy "--" and every other
+        ' column empty. The entry then drops out of the row filter. A row with no field name is
+        ' ignored.
+        If e.KeyCode = Keys.Delete AndAlso SettingsGridView.CurrentRow IsNot Nothing Then
+            Dim deletedKey As String = ""
+            If SettingsGridView.CurrentRow.Cells(FieldName.Index).Value IsNot DBNull.Value Then
+                deletedKey = CStr(SettingsGridView.CurrentRow.Cells(FieldName.Index).Value)
+            End If
+
+            If deletedKey = "" Then Exit Sub
+
+            Dim dispName As String = ""
+            If SettingsGridView.CurrentRow.Cells(FieldAlias.Index).Value Is DBNull.Value Then
+                dispName = deletedKey
+            Else
+                dispName = CStr(SettingsGridView.CurrentRow.Cells(FieldAlias.Index).Value)
+            End If
+
+            If MessageBox.Show(String.Format(My.Resources.messages.Delete_field, dispName),
+                My.Resources.strings.TurboPlanner, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+                Try
+                    Dim rowFind As DataRow = FSTbl.Rows.Find(deletedKey)
+
+                    If rowFind IsNot Nothing Then
+                        rowFind.BeginEdit()
+                        For Icol As Integer = 0 To FSTbl.Columns.Count - 1
+                            Dim colName As String = FSTbl.Columns(Icol).ColumnName
+                            If colName <> FieldName.Name Then
+                                If colName = "Mode" Then
+                                    rowFind(Icol) = "OFF"
+                                ElseIf colName = ReservedBy.Name Then
+                                    rowFind(Icol) = "--"
+                                Else
+                                    rowFind(Icol) = String.Empty
+                                End If
+                            End If
+                        Next
+                        FSTbl.ValidateRow(rowFind)
+                        rowFind.EndEdit()
+                    Else
+                        ' A key missing from the table is reported through the same Catch as a
+                        ' failed save.
+                        Throw New Exception(String.Format("Файл настроек пользовательских полей не содержит поле {0}{1}{0}",
+                                                          Chr(34), dispName))
+                    End If
+
+                    If Not FSTbl.SaveToXml(path, wConfName) Then Throw New Exception(String.Format(My.Resources.messages.VC_err_readfile, vbNewLine, path)) 'сохраняем в Web или в соотв. файл
+
+                    FSTbl.AcceptChanges()
+                    SM.InitCFSettings(False, False, Nothing, False)
+                    UpdateFieldSettings(FSTbl)
+                    fieldNameSelectForm.UpdateFieldNames()
+                Catch ex As Exception
+                    FSTbl.RejectChanges()
+                    MessageBox.Show(ex.Message, My.Resources.strings.TurboPlanner)
+                End Try
+            End If
+
+        End If
+    End Sub
+
+
+    Private Sub SettingsGridView_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles SettingsGridView.CellClick
+        If fieldNameSelectForm Is Nothing Then Exit Sub
+        ' Header clicks (RowIndex -1) do not open the picker.
+        If e.RowIndex >= 0 And e.ColumnIndex = selectFieldButton.Index Then fieldNameSelectForm.Show()
+    End Sub
+
+    Private Sub fieldNameSelectForm_VisibleChanged(sender As Object, e As EventArgs) Handles fieldNameSelectForm.VisibleChanged
+        If fieldNameSelectForm.Visible = False Then
+            If fieldNameSelectForm.DialogResult = Windows.Forms.DialogResult.OK Then
+                SettingsGridView.CurrentRow.Cells(FieldName.Index).Value = fieldNameSelectForm.selectedField
+            End If
+        End If
+    End Sub
+End Class

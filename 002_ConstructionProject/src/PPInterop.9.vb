@@ -1,0 +1,2 @@
+Partial Friend Class PPInterop
+End Class

@@ -1,0 +1,6 @@
+Partial Class PRJ
+    Partial Class TasksDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,135 @@
+Imports System.ComponentModel
+Imports System.Globalization
+Imports System.Threading
+
+Public Class ProgressInfo
+    ''' <summary>
+    ''' Polls the shared reporter every 1000 ms, starting at once.
+    ''' </summary>
+    Private WithEvents updTimer As System.Threading.Timer
+    Dim logPath As String
+    Public Delegate Sub WorkCompletedHandler(ByVal result As Object, ByVal err As String, ByVal cancelled As Boolean)
+    Public Delegate Sub CancelHandler()
+    Public Delegate Function DoWorkHandler(ByVal argument As Object, ByVal worker As ProgressReporter, ByVal e As DoWorkEventArgs) As Object
+    ''' <summary>
+    ''' Shared: every window and every Start call use the same reporter and cancel method, so Start
+    ''' reinitialises them for each run.
+    ''' </summary>
+    Private Shared WorkCancelMethod As CancelHandler
+    Private Shared worker As ProgressReporter = New ProgressReporter()
+
+    Public Sub New()
+
+        ' Этот вызов является обязательным для конструктора форм Windows Forms.
+        InitializeComponent()
+
+        ' Добавьте все инициализирующие действия после вызова InitializeComponent().
+        Me.Text = worker.WorkName
+
+        updTimer = New System.Threading.Timer(AddressOf updateProgress, worker, 0, 1000)
+        Try
+            Dim path As String = IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location)
+            logPath = path & "\Log\Progress.txt"
+            ' Deleted whenever a window is created, so the log holds only errors from the latest
+            ' window; failures here are ignored.
+            If IO.File.Exists(logPath) Then IO.File.Delete(logPath)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub updateProgress(ByVal stateInfo As Object)
+        Try
+            If stateInfo.Finished Then
+                Me.Close()
+            End If
+
+
+            If stateInfo.ProgressPercentage >= Me.ProgressBar1.Minimum And _
+               stateInfo.ProgressPercentage <= Me.ProgressBar1.Maximum Then
+                Me.ProgressBar1.Value = stateInfo.ProgressPercentage
+            End If
+
+            If stateInfo.stateInfo IsNot Nothing Then Me.TaskLabel.Text = stateInfo.stateInfo.ToString
+        Catch ex As Exception
+            ' Errors are logged, not thrown, because an unhandled exception on a timer thread-pool
+            ' thread ends the process.
+            Try : IO.File.AppendAllText(logPath, ex.ToString) : Catch : End Try
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Sets the flag the work has to poll, then calls the optional cancel method given to Start.
+    ''' </summary>
+    Private Sub cancelButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CancelExecButton.Click
+        worker.CancellationPending = True
+        If WorkCancelMethod IsNot Nothing Then
+            WorkCancelMethod.Invoke()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Runs doWorkMethod on the calling thread and blocks until it ends, while the window runs on
+    ''' its own thread. err is an empty string on success; cancelled is whatever the work left in
+    ''' e.Cancel.
+    ''' </summary>
+    Public Shared Sub Start(ByVal workName As String, ByVal doWorkMethod As DoWorkHandler, ByVal workCompletedMethod As WorkCompletedHandler, ByVal argument As Object, Optional cancelMethod As CancelHandler = Nothing)
+        worker.Init(workName)
+        WorkCancelMethod = cancelMethod
+        Dim thread As Thread = New Thread(New ThreadStart(AddressOf ShowForm))
+        thread.Start()
+        Dim result As Object = Nothing
+        Dim err As String = ""
+        Dim e As DoWorkEventArgs = New DoWorkEventArgs(argument)
+        Try
+            result = doWorkMethod.Invoke(argument, worker, e)
+        Catch ex As Exception
+            err = ex.ToString
+        End Try
+        worker.Finished = True
+
+        ' Without a completion handler, a non-empty error is shown here; with one, the handler
+        ' receives the error text instead.
+        If workCompletedMethod Is Nothing Then
+            If ((err IsNot Nothing) And (err <> "")) Then
+                Misc.ShowExtError("", err)
+            End If
+        Else
+            workCompletedMethod.Invoke(result, err, e.Cancel)
+        End If
+    End Sub
+
+    Private Shared Sub ShowForm()
+        Dim psi As ProgressInfo = New ProgressInfo()
+        ' Application.Run gives this thread its own message loop, which ends when the timer closes
+        ' the window.
+        Application.Run(New ProgressInfo())
+    End Sub
+
+    Public Class ProgressReporter
+        Public WorkName As String = "Progress"
+        Public Lang As System.Globalization.CultureInfo
+        Public ProgressPercentage As Integer = 0
+        Public StateInfo As Object
+        Public CancellationPending As Boolean = False
+        Public Finished As Boolean = False
+
+        Public Sub Init(ByVal name As String)
+            Me.ProgressPercentage = 0
+            Me.StateInfo = Nothing
+            Me.CancellationPending = False
+            ' Finished is reset too, so the first tick of a new window does not close it at once.
+            Me.Finished = False
+            Me.WorkName = name
+        End Sub
+
+        Public Sub ReportProgress(ByVal percentProgress As Integer, ByVal userState As Object)
+            Try
+                Me.ProgressPercentage = percentProgress
+                Me.StateInfo = userState
+            Catch ex As Exception
+
+            End Try
+        End Sub
+    End Class
+End Class

@@ -1,0 +1,114 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ScaleReference
+    Inherits System.Windows.Forms.Form
+
+    'Форма переопределяет dispose для очистки списка компонентов.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Является обязательной для конструктора форм Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'Примечание: следующая процедура является обязательной для конструктора форм Windows Forms
+    'Для ее изменения используйте конструктор форм Windows Form.  
+    'Не изменяйте ее в редакторе исходного кода.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ScaleReference))
+        Me.tlp = New System.Windows.Forms.TableLayoutPanel()
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.tsbAdd = New System.Windows.Forms.ToolStripButton()
+        Me.tsbEdit = New System.Windows.Forms.ToolStripButton()
+        Me.tsbDelete = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.tsbRefresh = New System.Windows.Forms.ToolStripButton()
+        Me.bt_Cancel = New System.Windows.Forms.ToolStripButton()
+        Me.tlp.SuspendLayout()
+        Me.ToolStrip1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'tlp
+        '
+        resources.ApplyResources(Me.tlp, "tlp")
+        Me.tlp.Controls.Add(Me.ToolStrip1, 0, 0)
+        Me.tlp.Name = "tlp"
+        '
+        'ToolStrip1
+        '
+        resources.ApplyResources(Me.ToolStrip1, "ToolStrip1")
+        Me.ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbAdd, Me.tsbEdit, Me.tsbDelete, Me.ToolStripSeparator1, Me.tsbRefresh, Me.bt_Cancel})
+        Me.ToolStrip1.Name = "ToolStrip1"
+        '
+        'tsbAdd
+        '
+        Me.tsbAdd.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.tsbAdd.Image = My.Resources.Resources.add_16
+        resources.ApplyResources(Me.tsbAdd, "tsbAdd")
+        Me.tsbAdd.Name = "tsbAdd"
+        '
+        'tsbEdit
+        '
+        Me.tsbEdit.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.tsbEdit.Image = My.Resources.Resources.edit_16
+        resources.ApplyResources(Me.tsbEdit, "tsbEdit")
+        Me.tsbEdit.Name = "tsbEdit"
+        '
+        'tsbDelete
+        '
+        Me.tsbDelete.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.tsbDelete.Image = My.Resources.Resources.delete_16
+        resources.ApplyResources(Me.tsbDelete, "tsbDelete")
+        Me.tsbDelete.Name = "tsbDelete"
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        resources.ApplyResources(Me.ToolStripSeparator1, "ToolStripSeparator1")
+        '
+        'tsbRefresh
+        '
+        Me.tsbRefresh.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.tsbRefresh.Image = My.Resources.Resources.arrow_circle_double
+        resources.ApplyResources(Me.tsbRefresh, "tsbRefresh")
+        Me.tsbRefresh.Name = "tsbRefresh"
+        '
+        'bt_Cancel
+        '
+        Me.bt_Cancel.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.bt_Cancel.Image = My.Resources.Resources.Exit2
+        resources.ApplyResources(Me.bt_Cancel, "bt_Cancel")
+        Me.bt_Cancel.Name = "bt_Cancel"
+        '
+        'ScaleReference
+        '
+        resources.ApplyResources(Me, "$this")
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Controls.Add(Me.tlp)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "ScaleReference"
+        Me.tlp.ResumeLayout(False)
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents tlp As TableLayoutPanel
+    Friend WithEvents ToolStrip1 As ToolStrip
+    Friend WithEvents tsbRefresh As ToolStripButton
+    Friend WithEvents tsbDelete As ToolStripButton
+    Friend WithEvents tsbEdit As ToolStripButton
+    Friend WithEvents tsbAdd As ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents bt_Cancel As ToolStripButton
+End Class

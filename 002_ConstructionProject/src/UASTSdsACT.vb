@@ -1,0 +1,6 @@
+Partial Class UASTSdsACT
+    Partial Public Class RASCENKADataTable
+
+    End Class
+
+End Class

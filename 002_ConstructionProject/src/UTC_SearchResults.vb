@@ -1,0 +1,6 @@
+''' <summary>
+''' A user control with no members beyond its designer part.
+''' </summary>
+Public Class UTC_SearchResults
+
+End Class

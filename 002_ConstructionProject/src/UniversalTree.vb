@@ -1,0 +1,6 @@
+''' <summary>
+''' A form whose only member is the toolbar in its designer part.
+''' </summary>
+Public Class UniversalTree
+
+End Class

@@ -1,0 +1,6 @@
+Partial Class dsMilestones
+    Partial Public Class Milestone_GetByMasterProjCodeDataTable
+
+    End Class
+
+End Class

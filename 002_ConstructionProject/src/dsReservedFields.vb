@@ -1,0 +1,2 @@
+Partial Class dsReservedFields
+End Class

@@ -1,0 +1,20 @@
+''' <summary>
+''' Handle looks the host window up by class name on every read. It is IntPtr.Zero when no such
+''' window exists.
+''' </summary>
+Public Class AppWindow
+    Implements System.Windows.Forms.IWin32Window
+
+    Private wcaption As String = String.Empty
+
+    Public Sub New(ByVal caption As String)
+        Me.wcaption = caption
+    End Sub
+
+    Public ReadOnly Property Handle() As System.IntPtr Implements System.Windows.Forms.IWin32Window.Handle
+        Get
+            Return FindWindow("JWinproj-WhimperMainClass", Nothing)
+        End Get
+    End Property
+    Private Declare Auto Function FindWindow Lib "user32.dll" (ByVal lpClassName As String, ByVal lpWindowName As String) As IntPtr
+End Class
