@@ -11,7 +11,7 @@ Public Class FillDataControl
         Try
             InitGrid()
         Catch ex As Exception
-            DbErrorLog.Insert(ex)
+            Call New XlsErrorLog(ex).Save()
         End Try
 
     End Sub
@@ -159,7 +159,7 @@ Public Class FillDataControl
                 dr.AcceptChanges()
             End If
         Catch ex As Exception
-            DbErrorLog.Insert(ex)
+            Call New XlsErrorLog(ex).Save()
         End Try
     End Sub
 
@@ -191,7 +191,7 @@ Public Class FillDataControl
                 Table_RowChanged(sender, e)
 
             Catch ex As Exception
-                DbErrorLog.Insert(ex)
+                Call New XlsErrorLog(ex).Save()
             End Try
             EventsEnabled = True
         End If
@@ -207,7 +207,7 @@ Public Class FillDataControl
             Try
                 Table_RowDeleting(sender, e)
             Catch ex As Exception
-                DbErrorLog.Insert(ex)
+                Call New XlsErrorLog(ex).Save()
             End Try
             EventsEnabled = True
         End If
@@ -225,7 +225,7 @@ Public Class FillDataControl
             Try
                 dgv_ViewData_DataError(sender, e)
             Catch ex As Exception
-                DbErrorLog.Insert(ex)
+                Call New XlsErrorLog(ex).Save()
             End Try
             EventsEnabled = True
         End If
@@ -247,7 +247,7 @@ Public Class FillDataControl
             Try
                 dgv_ViewData_CurrentCellDirtyStateChanged(sender, e)
             Catch ex As Exception
-                DbErrorLog.Insert(ex)
+                Call New XlsErrorLog(ex).Save()
             End Try
             EventsEnabled = True
         End If

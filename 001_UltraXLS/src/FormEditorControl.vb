@@ -427,8 +427,8 @@ Public Class FormEditorControl
 
         ' Re-sorting by Number makes list order match Number again, which bDel and the row index
         ' below rely on. It builds a new list, so the grid must be rebound.
-        _form.SchemeList = (From q In _form.SchemeList
-                            Order By q.Number).ToBindingList()
+        _form.SchemeList = AdminMisc.ToBindingList(From q In _form.SchemeList
+                                                   Order By q.Number)
 
         dgvSelectedScheme.DataSource = _form.SchemeList
         dgvSelectedScheme.CurrentCell = dgvSelectedScheme.Item(colNumber.Name, currentNumber)

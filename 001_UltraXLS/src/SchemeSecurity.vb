@@ -1,13 +1,13 @@
 Imports System.ComponentModel
 
 Public Class SchemeSecurity
-    Private userList As New BindingList(Of TPExchange.XlsUser)
-    Private roleList As New BindingList(Of TPExchange.XlsRole)
-    Private grantList As New BindingList(Of TPExchange.SqlGrant)
+    Private userList As New BindingList(Of XlsUser)
+    Private roleList As New BindingList(Of XlsRole)
+    Private grantList As New BindingList(Of SqlGrant)
 
-    Sub Init(Optional grantList As BindingList(Of TPExchange.SqlGrant) = Nothing)
+    Sub Init(Optional grantList As BindingList(Of SqlGrant) = Nothing)
         ' IIf evaluates both arguments, so GetNewList runs even when a list is passed in.
-        Me.grantList = IIf(grantList Is Nothing, TPExchange.SqlGrant.GetNewList(), grantList)
+        Me.grantList = IIf(grantList Is Nothing, SqlGrant.GetNewList(), grantList)
         ' The grid is bound to this BindingList, so adds and removes appear in the grid without a
         ' refresh.
         dgvGrants.DataSource = Me.grantList
@@ -19,13 +19,13 @@ Public Class SchemeSecurity
         cbAll.Checked = False
         clbRoleUser.Items.Clear()
         If rbUser.Checked Then
-            userList = TPExchange.XlsUser.GetList(False)
-            For Each user As TPExchange.XlsUser In userList
+            userList = XlsUser.GetList(False)
+            For Each user As XlsUser In userList
                 clbRoleUser.Items.Add(user.Login)
             Next
         Else
-            roleList = TPExchange.XlsRole.GetList()
-            For Each role As TPExchange.XlsRole In roleList
+            roleList = XlsRole.GetList()
+            For Each role As XlsRole In roleList
                 clbRoleUser.Items.Add(role.Name)
             Next
         End If
@@ -40,7 +40,7 @@ Public Class SchemeSecurity
     End Sub
 
     Public Sub SaveGrant(viewName As String)
-        TPExchange.SqlGrant.Save(grantList, viewName)
+        SqlGrant.Save(grantList, viewName)
     End Sub
 
     Private Sub bAddGrant_Click(sender As Object, e As EventArgs) Handles bAddGrant.Click
@@ -58,7 +58,7 @@ Public Class SchemeSecurity
             If grantList.Where(Function(q) q.Name = checkedUserRole).Count > 0 Then
                 alreadyExists.Add(checkedUserRole)
             Else
-                Dim g As New TPExchange.SqlGrant()
+                Dim g As New SqlGrant()
                 g.Name = checkedUserRole
                 ' The radio buttons exclude each other, so exactly one of IsRole and IsUser is
                 ' set.
@@ -88,7 +88,7 @@ Public Class SchemeSecurity
         If dgvGrants.CurrentRow IsNot Nothing Then
             ' Single needs exactly one match, so it relies on bAddGrant_Click never adding a
             ' second grant with the same Name.
-            Dim g As TPExchange.SqlGrant = grantList.Single(Function(q) q.Name = dgvGrants.CurrentRow.Cells(Me.colName.Name).Value)
+            Dim g As SqlGrant = grantList.Single(Function(q) q.Name = dgvGrants.CurrentRow.Cells(Me.colName.Name).Value)
             grantList.Remove(g)
         End If
     End Sub

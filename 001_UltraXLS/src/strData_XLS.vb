@@ -8,6 +8,7 @@ Public Enum TableTypeEnum
     Detail
     TimeScale
     None
+    Resources
 End Enum
 Public Enum ScriptTypeEnum
     View
