@@ -1,0 +1,16 @@
+namespace SvcArchive {
+    
+    [System.Diagnostics.DebuggerStepThroughAttribute()]
+    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0")]
+    [System.Runtime.Serialization.DataContractAttribute(Name="ServerFault", Namespace="http://Microsoft.Office.Project.Interfaces/")]
+    [System.Runtime.Serialization.KnownTypeAttribute(typeof(SvcArchive.DefaultServerFault))]
+    [System.Runtime.Serialization.KnownTypeAttribute(typeof(SvcArchive.ServerExecutionFault))]
+    public partial class ServerFault : object {
+    }
+    
+    [System.Diagnostics.DebuggerStepThroughAttribute()]
+    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0")]
+    [System.Runtime.Serialization.DataContractAttribute(Name="ServerExecutionFault", Namespace="http://Microsoft.Office.Project.Interfaces/")]
+    public partial class ServerExecutionFault : SvcArchive.DefaultServerFault {
+    }
+}
