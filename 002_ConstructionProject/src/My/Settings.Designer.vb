@@ -43,6 +43,70 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("2008-09-01")>  _
+        Public ReadOnly Property MacroVersion() As Date
+            Get
+                Return CType(Me("MacroVersion"),Date)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("mail.example")>  _
+        Public ReadOnly Property supSMTP() As String
+            Get
+                Return CType(Me("supSMTP"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("26")>  _
+        Public ReadOnly Property supSMTPp() As Integer
+            Get
+                Return CType(Me("supSMTPp"),Integer)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("support@mail.example")>  _
+        Public ReadOnly Property supU() As String
+            Get
+                Return CType(Me("supU"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("<SMTP_PASSWORD>")>  _
+        Public ReadOnly Property supP() As String
+            Get
+                Return CType(Me("supP"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("support@mail.example")>  _
+        Public ReadOnly Property supMailAddress() As String
+            Get
+                Return CType(Me("supMailAddress"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=sqlserver.example;Initial Catalog=FenbeNia;Integrated Security=True")>  _
+        Public ReadOnly Property FenbeNiaConnectionString() As String
+            Get
+                Return CType(Me("FenbeNiaConnectionString"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

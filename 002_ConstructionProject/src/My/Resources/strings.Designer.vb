@@ -1597,6 +1597,12 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend Shared ReadOnly Property NorveRio() As String
+            Get
+                Return ResourceManager.GetString("NorveRio", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property OpenFileDialogFilter_MSP() As String
             Get
                 Return ResourceManager.GetString("OpenFileDialogFilter_MSP", resourceCulture)
