@@ -6,7 +6,7 @@ Partial Public Class dsMSP
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddMSP_RESOURCESRow( _
+        Public Overloads Function AddMSP_RESOURCESRow( _
                     ByVal PROJ_ID As Integer,  _
                     ByVal RES_UID As Integer,  _
                     ByVal RES_GUID As String,  _
