@@ -1,6 +1,528 @@
 ' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject):
-' the application object, kept in memory.
+' the application object, kept in memory. _MSProject holds its members (the code reaches them
+' through both names); Application adds the events the host raises. Its file format is MSPDI
+' XML whatever the extension: FileOpenEx reads it, FileSave/FileSaveAs write it. View commands
+' (views, tables, filters, sorting, selection) keep what they are told on the active project;
+' the host draws nothing and does not schedule.
 Namespace Microsoft.Office.Interop.MSProject
-    Public Class Application
+
+    Public Class EventInfo
+        Public Property Cancel As Boolean
     End Class
+
+    Public Delegate Sub _EProjectApp2_ProjectBeforeTaskChangeEventHandler(tsk As Task, Field As PjField, NewVal As Object, Info As EventInfo)
+    Public Delegate Sub _EProjectApp2_ProjectBeforeResourceChangeEventHandler(res As Resource, Field As PjField, NewVal As Object, Info As EventInfo)
+    Public Delegate Sub _EProjectApp2_ProjectBeforeAssignmentChangeEventHandler(asg As Assignment, Field As PjField, NewVal As Object, Info As EventInfo)
+
+    Partial Public MustInherit Class _MSProject
+        Private _active As Project
+        Private cursorRow As Integer = 1
+        Private cursorField As PjField = PjField.pjTaskName
+
+        Protected Sub New()
+            Projects = New Projects(Me)
+        End Sub
+
+        Public ReadOnly Property Projects As Projects
+        Public ReadOnly Property CommandBars As New Microsoft.Office.Core.CommandBars()
+        Public ReadOnly Property Windows2 As New Windows()
+        Public ReadOnly Property COMAddIns As New List(Of Object)
+        Public Property Name As String = "Project"
+        Public Property Version As String = "16.0"
+        Public Property Build As String = "16.0.5000"
+        Public Property LocaleID As Integer = Globalization.CultureInfo.CurrentCulture.LCID
+        Public Property Caption As String = "Project"
+        Public Property ScreenUpdating As Boolean = True
+        Public Property DisplayAlerts As Boolean = True
+        Public Property Calculation As PjCalculation = PjCalculation.pjAutomatic
+        Public Property StatusBar As Object = False
+        Public Property IsOffline As Boolean = True
+        Public Property DefaultView As String = "Gantt Chart"
+        Public Property NewTasksStartOn As PjNewTasksStartOnDate = PjNewTasksStartOnDate.pjProjectDate
+        Public Property DisplayPlanningWizard As Boolean
+        Public Property UsableHeight As Double = 600
+        Public Property UsableWidth As Double = 800
+
+        ''' <summary>The project the user works in; Nothing when none is open.</summary>
+        Public Property ActiveProject As Project
+            Get
+                Return _active
+            End Get
+            Set(value As Project)
+                _active = value
+                cursorRow = 1
+            End Set
+        End Property
+
+        Public ReadOnly Property ActiveWindow As Window
+            Get
+                Return If(Windows2.Count > 0, Windows2.Items(0), Nothing)
+            End Get
+        End Property
+
+        ''' <summary>The cell at the selection cursor of the active project's task sheet.</summary>
+        Public ReadOnly Property ActiveCell As Cell
+            Get
+                Dim c As New Cell With {.FieldID = cursorField}
+                If _active IsNot Nothing AndAlso cursorRow >= 1 AndAlso cursorRow <= _active.Tasks.Count Then c.Task = _active.Tasks.Items(cursorRow - 1)
+                Return c
+            End Get
+        End Property
+
+        Public ReadOnly Property ActiveSelection As Selection
+            Get
+                Dim s As New Selection
+                If _active IsNot Nothing Then
+                    s.Tasks = New Tasks(_active)
+                    If cursorRow >= 1 AndAlso cursorRow <= _active.Tasks.Count Then s.Tasks.Items.Add(_active.Tasks.Items(cursorRow - 1))
+                    s.Resources = New Resources(_active)
+                End If
+                Return s
+            End Get
+        End Property
+
+        Friend Function AddProject(p As Project) As Project
+            Projects.Items.Add(p)
+            Windows2.Items.Add(New Window With {.Caption = p.Name})
+            ActiveProject = p
+            Return p
+        End Function
+
+        Friend Sub OnTaskNew(p As Project, id As Integer)
+            RaiseTaskNew(p, id)
+        End Sub
+
+        Friend Sub OnAssignmentNew(p As Project, id As Integer)
+            RaiseAssignmentNew(p, id)
+        End Sub
+
+        Protected MustOverride Sub RaiseTaskNew(p As Project, id As Integer)
+        Protected MustOverride Sub RaiseAssignmentNew(p As Project, id As Integer)
+        Protected MustOverride Sub RaiseNewProject(p As Project)
+        Protected MustOverride Sub RaiseOpened(p As Project)
+        Protected MustOverride Function RaiseBeforeClose(p As Project) As Boolean
+        Protected MustOverride Function RaiseBeforeSave(p As Project, saveAsUi As Boolean) As Boolean
+        Protected MustOverride Sub RaiseAfterSave()
+        Protected MustOverride Sub RaiseCalculate(p As Project)
+        Protected MustOverride Function RaiseBeforeQuit() As Boolean
+
+#Region "Files"
+        ''' <summary>A new empty project (the template's content when a template file is named).</summary>
+        Public Function FileNew(Optional SummaryInfo As Object = Nothing, Optional Template As Object = Nothing,
+                                Optional FileNewDialog As Object = Nothing, Optional FileNewWorkpane As Object = Nothing) As Boolean
+            Dim p As New Project(Me)
+            If Template IsNot Nothing AndAlso Not TypeOf Template Is System.Reflection.Missing AndAlso CStr(Template) <> "" Then
+                Mspdi.Read(p, CStr(Template))
+                p.Name = "Project" & (Projects.Count + 1)
+                p.Path = ""
+            End If
+            AddProject(p)
+            RaiseNewProject(p)
+            Return True
+        End Function
+
+        ''' <summary>Opens an MSPDI XML file (whatever its extension) and makes it the active
+        ''' project; a project already open under that path is activated instead.</summary>
+        Public Function FileOpenEx(Optional Name As Object = Nothing, Optional [ReadOnly] As Object = Nothing, Optional Merge As Object = Nothing,
+                                   Optional TaskInformation As Object = Nothing, Optional Table As Object = Nothing, Optional Sheet As Object = Nothing,
+                                   Optional NoAuto As Object = Nothing, Optional UserID As Object = Nothing, Optional DatabasePassWord As Object = Nothing,
+                                   Optional FormatID As Object = Nothing, Optional Map As Object = Nothing, Optional openPool As Object = Nothing,
+                                   Optional Password As Object = Nothing, Optional WriteResPassword As Object = Nothing,
+                                   Optional IgnoreReadOnlyRecommended As Object = Nothing, Optional XMLName As Object = Nothing,
+                                   Optional DoNotLoadFromEnterprise As Object = Nothing) As Boolean
+            Dim path = IO.Path.GetFullPath(CStr(Name))
+            For Each open In Projects.Items
+                If String.Equals(open.FullName, path, StringComparison.OrdinalIgnoreCase) Then
+                    ActiveProject = open
+                    Return True
+                End If
+            Next
+            Dim p As New Project(Me)
+            Mspdi.Read(p, path)
+            p.Name = IO.Path.GetFileName(path)
+            p.Path = IO.Path.GetDirectoryName(path)
+            p.Saved = True
+            AddProject(p)
+            RaiseOpened(p)
+            Return True
+        End Function
+
+        Public Function FileOpen(Optional Name As Object = Nothing, Optional [ReadOnly] As Object = Nothing, Optional Merge As Object = Nothing,
+                                 Optional TaskInformation As Object = Nothing, Optional Table As Object = Nothing, Optional Sheet As Object = Nothing,
+                                 Optional NoAuto As Object = Nothing, Optional UserID As Object = Nothing, Optional DatabasePassWord As Object = Nothing,
+                                 Optional FormatID As Object = Nothing, Optional Map As Object = Nothing, Optional openPool As Object = Nothing) As Boolean
+            Return FileOpenEx(Name, [ReadOnly], Merge, TaskInformation, Table, Sheet, NoAuto, UserID, DatabasePassWord, FormatID, Map, openPool)
+        End Function
+
+        ''' <summary>Writes the active project to its file; an unsaved project has none and throws.</summary>
+        Public Function FileSave() As Boolean
+            If _active Is Nothing Then Return False
+            If _active.Path = "" Then Throw New InvalidOperationException("The project has not been saved yet; use FileSaveAs.")
+            If Not RaiseBeforeSave(_active, False) Then Return False
+            Mspdi.Write(_active, _active.FullName)
+            _active.Saved = True
+            RaiseAfterSave()
+            Return True
+        End Function
+
+        ''' <summary>Writes the active project as MSPDI XML under the name given, whatever the format.</summary>
+        Public Function FileSaveAs(Optional Name As Object = Nothing, Optional Format As Object = Nothing, Optional Backup As Object = Nothing,
+                                   Optional [ReadOnly] As Object = Nothing, Optional TaskInformation As Object = Nothing, Optional Filtered As Object = Nothing,
+                                   Optional Table As Object = Nothing, Optional UserID As Object = Nothing, Optional DatabasePassWord As Object = Nothing,
+                                   Optional FormatID As Object = Nothing, Optional Map As Object = Nothing, Optional Password As Object = Nothing,
+                                   Optional WriteResPassword As Object = Nothing, Optional ClearBaseline As Object = Nothing,
+                                   Optional ClearActuals As Object = Nothing, Optional ClearResourceRates As Object = Nothing,
+                                   Optional ClearFixedCosts As Object = Nothing, Optional XMLName As Object = Nothing,
+                                   Optional ClearConfirmed As Object = Nothing) As Boolean
+            If _active Is Nothing Then Return False
+            If Not RaiseBeforeSave(_active, True) Then Return False
+            _active.SaveAs(CStr(Name))
+            If Windows2.Count > 0 Then Windows2.Items(Projects.Items.IndexOf(_active)).Caption = _active.Name
+            RaiseAfterSave()
+            Return True
+        End Function
+
+        ''' <summary>Closes the active project, saving it first when told to (pjSave) and it has a file.</summary>
+        Public Function FileCloseEx(Optional Save As PjSaveType = PjSaveType.pjPromptSave, Optional CheckIn As Object = Nothing,
+                                    Optional NoAuto As Object = Nothing) As Boolean
+            Dim p = _active
+            If p Is Nothing Then Return False
+            If Not RaiseBeforeClose(p) Then Return False
+            If Save = PjSaveType.pjSave AndAlso p.Path <> "" Then
+                Mspdi.Write(p, p.FullName)
+                p.Saved = True
+            End If
+            Dim i = Projects.Items.IndexOf(p)
+            Projects.Items.RemoveAt(i)
+            If i < Windows2.Count Then Windows2.Items.RemoveAt(i)
+            ActiveProject = If(Projects.Count > 0, Projects.Items(Projects.Count - 1), Nothing)
+            Return True
+        End Function
+
+        Public Function FileClose(Optional Save As PjSaveType = PjSaveType.pjPromptSave, Optional NoAuto As Object = Nothing) As Boolean
+            Return FileCloseEx(Save, Nothing, NoAuto)
+        End Function
+
+        ''' <summary>Opens each file and inserts it as a subproject task of a new project (or of
+        ''' the active one when NewWindow is False).</summary>
+        Public Function ConsolidateProjects(Filenames As String, Optional NewWindow As Object = Nothing, Optional AttachToSources As Object = Nothing,
+                                            Optional PoolResources As Object = Nothing, Optional HideSubtasks As Object = Nothing) As Boolean
+            Dim target = _active
+            If target Is Nothing OrElse NewWindow Is Nothing OrElse (Not TypeOf NewWindow Is System.Reflection.Missing AndAlso CBool(NewWindow)) Then
+                target = AddProject(New Project(Me))
+            End If
+            For Each f In Filenames.Split(ChrW(9), ","c)
+                If f.Trim() = "" Then Continue For
+                Dim t = target.Tasks.Add(IO.Path.GetFileNameWithoutExtension(f))
+                t.Subproject = IO.Path.GetFullPath(f.Trim())
+                target.Subprojects.Items.Add(New Subproject With {.Index = target.Subprojects.Count + 1, .Path = CStr(t.Subproject)})
+            Next
+            ActiveProject = target
+            Return True
+        End Function
+
+        ''' <summary>Raises ApplicationBeforeClose; True when no handler cancelled.</summary>
+        Public Function Quit(Optional SaveChanges As PjSaveType = PjSaveType.pjPromptSave) As Boolean
+            Return RaiseBeforeQuit()
+        End Function
+#End Region
+
+#Region "Fields"
+        ''' <summary>The project whose custom fields the field commands work on: the active one.</summary>
+        Private ReadOnly Property Fields As Project
+            Get
+                If _active Is Nothing Then Throw New InvalidOperationException("No project is open.")
+                Return _active
+            End Get
+        End Property
+
+        ''' <summary>The constant of a field by its name or alias; an unknown name throws.</summary>
+        Public Function FieldNameToFieldConstant(FieldName As String, Optional FieldType As PjFieldType = PjFieldType.pjTask) As Integer
+            Return FieldTable.ConstantOf(FieldName, FieldType, If(_active Is Nothing, Nothing, _active.Aliases))
+        End Function
+
+        Public Function FieldConstantToFieldName(Field As Integer) As String
+            Dim n As String = Nothing
+            If Fields.Aliases.TryGetValue(Field, n) Then Return n
+            Return FieldTable.FieldName(Field, PjFieldType.pjTask)
+        End Function
+
+        Public Function CustomFieldRename(FieldID As PjCustomField, NewName As String, Optional Description As Object = Nothing, Optional ProjectServerName As Object = Nothing) As Boolean
+            FieldTable.FieldName(CInt(FieldID), PjFieldType.pjTask)
+            If NewName Is Nothing OrElse NewName = "" Then Fields.Aliases.Remove(CInt(FieldID)) Else Fields.Aliases(CInt(FieldID)) = NewName
+            Return True
+        End Function
+
+        ''' <summary>The alias of a custom field; empty when it has none.</summary>
+        Public Function CustomFieldGetName(FieldID As PjCustomField) As String
+            Dim n As String = Nothing
+            If Fields.Aliases.TryGetValue(CInt(FieldID), n) Then Return n
+            Return ""
+        End Function
+
+        Public Function CustomFieldValueListAdd(FieldID As PjCustomField, Value As Object, Optional Description As Object = Nothing, Optional Index As Object = Nothing) As Boolean
+            Dim list As List(Of KeyValuePair(Of String, String)) = Nothing
+            If Not Fields.ValueLists.TryGetValue(CInt(FieldID), list) Then
+                list = New List(Of KeyValuePair(Of String, String))
+                Fields.ValueLists(CInt(FieldID)) = list
+            End If
+            Dim entry = New KeyValuePair(Of String, String)(CStr(Value), If(Description Is Nothing OrElse TypeOf Description Is System.Reflection.Missing, "", CStr(Description)))
+            If Index IsNot Nothing AndAlso Not TypeOf Index Is System.Reflection.Missing Then list.Insert(CInt(Index) - 1, entry) Else list.Add(entry)
+            Return True
+        End Function
+
+        ''' <summary>The value or description of the value list's Index-th (1-based) entry; past the end throws.</summary>
+        Public Function CustomFieldValueListGetItem(CustomField As PjCustomField, Field As PjValueListItem, Index As Integer) As String
+            Dim list As List(Of KeyValuePair(Of String, String)) = Nothing
+            If Not Fields.ValueLists.TryGetValue(CInt(CustomField), list) OrElse Index < 1 OrElse Index > list.Count Then
+                Throw New ArgumentException("The value list has no item " & Index)
+            End If
+            Return If(Field = PjValueListItem.pjValueListDescription, list(Index - 1).Value, list(Index - 1).Key)
+        End Function
+
+        Public Function CustomFieldPropertiesEx(FieldID As PjCustomField, Optional Attribute As Object = Nothing, Optional SummaryCalc As Object = Nothing,
+                                                Optional GraphicalIndicators As Object = Nothing, Optional Required As Object = Nothing,
+                                                Optional CalcForAssignments As Object = Nothing, Optional SummaryCalcForAssignments As Object = Nothing) As Boolean
+            FieldTable.FieldName(CInt(FieldID), PjFieldType.pjTask)
+            Return True
+        End Function
+
+        ''' <summary>Sets a field, by name, on the task at the selection cursor.</summary>
+        Public Function SetTaskField(Field As String, Value As String, Optional AllSelectedTasks As Object = Nothing, Optional Create As Object = Nothing,
+                                     Optional TaskID As Object = Nothing, Optional ProjectName As Object = Nothing) As Boolean
+            Dim t = ActiveCell.Task
+            If t Is Nothing Then Return False
+            t.SetField(CType(FieldNameToFieldConstant(Field, PjFieldType.pjTask), PjField), Value)
+            Return True
+        End Function
+#End Region
+
+#Region "Calendar arithmetic"
+        ''' <summary>Working minutes between two dates on the standard calendar.</summary>
+        Public Function DateDifference(StartDate As Object, FinishDate As Object, Optional Calendar As Object = Nothing) As Integer
+            Return MSProject.Calendar.WorkingMinutes(CDate(StartDate), CDate(FinishDate))
+        End Function
+
+        ''' <summary>The date that many working minutes after a start, on the standard calendar.</summary>
+        Public Function DateAdd(StartDate As Object, Duration As Object, Optional Calendar As Object = Nothing) As Date
+            Return MSProject.Calendar.AddWorkingMinutes(CDate(StartDate), CDbl(Duration))
+        End Function
+
+        ''' <summary>Raises ProjectCalculate; the stand-in does not schedule.</summary>
+        Public Function CalculateProject() As Boolean
+            If _active IsNot Nothing Then RaiseCalculate(_active)
+            Return True
+        End Function
+#End Region
+
+#Region "Views, tables, filters and selection"
+        Public Function ViewApply(Optional Name As Object = Nothing, Optional SinglePane As Object = Nothing, Optional Toggle As Object = Nothing) As Boolean
+            If _active IsNot Nothing Then _active.CurrentView = Name
+            Return True
+        End Function
+
+        Public Function ViewApplyEx(Optional Name As Object = Nothing, Optional SinglePane As Object = Nothing, Optional Toggle As Object = Nothing,
+                                    Optional NoConfirm As Object = Nothing) As Boolean
+            Return ViewApply(Name, SinglePane, Toggle)
+        End Function
+
+        Public Function TableApply(Optional Name As Object = Nothing) As Boolean
+            If _active IsNot Nothing Then _active.CurrentTable = Name
+            Return True
+        End Function
+
+        Public Function TableEdit(Name As String, TaskTable As Boolean, Optional Create As Object = Nothing, Optional OverwriteExisting As Object = Nothing,
+                                  Optional NewName As Object = Nothing, Optional FieldName As Object = Nothing, Optional NewFieldName As Object = Nothing,
+                                  Optional Title As Object = Nothing, Optional Width As Object = Nothing, Optional Align As Object = Nothing,
+                                  Optional ShowInMenu As Object = Nothing, Optional LockFirstColumn As Object = Nothing, Optional DateFormat As Object = Nothing,
+                                  Optional RowHeight As Object = Nothing, Optional ColumnPosition As Object = Nothing, Optional AlignTitle As Object = Nothing,
+                                  Optional HeaderAutoRowHeightAdjustment As Object = Nothing, Optional WrapText As Object = Nothing) As Boolean
+            Return True
+        End Function
+
+        Public Function FilterApply(Optional Name As Object = Nothing, Optional Highlight As Object = Nothing, Optional Value1 As Object = Nothing,
+                                    Optional Value2 As Object = Nothing) As Boolean
+            If _active IsNot Nothing Then _active.CurrentFilter = Name
+            Return True
+        End Function
+
+        Public Function FilterClear() As Boolean
+            If _active IsNot Nothing Then _active.CurrentFilter = ""
+            Return True
+        End Function
+
+        Public Function FilterEdit(Name As String, TaskFilter As Boolean, Optional Create As Object = Nothing, Optional OverwriteExisting As Object = Nothing,
+                                   Optional Parenthesis As Object = Nothing, Optional NewName As Object = Nothing, Optional FieldName As Object = Nothing,
+                                   Optional NewFieldName As Object = Nothing, Optional Test As Object = Nothing, Optional Value As Object = Nothing,
+                                   Optional Operation As Object = Nothing, Optional ShowInMenu As Object = Nothing, Optional ShowSummaryTasks As Object = Nothing) As Boolean
+            Return True
+        End Function
+
+        Public Function Sort(Optional Key1 As Object = Nothing, Optional Ascending1 As Object = Nothing, Optional Key2 As Object = Nothing,
+                             Optional Ascending2 As Object = Nothing, Optional Key3 As Object = Nothing, Optional Ascending3 As Object = Nothing,
+                             Optional Renumber As Object = Nothing, Optional Outline As Object = Nothing) As Boolean
+            Return True
+        End Function
+
+        Public Function OutlineShowAllTasks() As Boolean
+            Return True
+        End Function
+
+        Public Function OutlineShowTasks(Optional OutlineNumber As PJTaskOutlineShowLevel = PJTaskOutlineShowLevel.pjTaskOutlineShowLevelMax, Optional ExpandInsertedProjects As Object = Nothing) As Boolean
+            Return True
+        End Function
+
+        Public Function OutlineIndent() As Boolean
+            Dim t = ActiveCell.Task
+            If t IsNot Nothing Then t.OutlineIndent()
+            Return True
+        End Function
+
+        Public Function OutlineOutdent() As Boolean
+            Dim t = ActiveCell.Task
+            If t IsNot Nothing Then t.OutlineOutdent()
+            Return True
+        End Function
+
+        Public Function FontEx(Optional Name As Object = Nothing, Optional Size As Object = Nothing, Optional Bold As Object = Nothing,
+                               Optional Italic As Object = Nothing, Optional Underline As Object = Nothing, Optional Color As Object = Nothing,
+                               Optional CellColor As Object = Nothing, Optional FontColor As Object = Nothing) As Boolean
+            Return True
+        End Function
+
+        Public Function OptionsSave(Optional ByVal DefaultFormat As Object = Nothing) As Boolean
+            Return True
+        End Function
+
+        ''' <summary>Inserts a blank task at the cursor row.</summary>
+        Public Function EditInsert() As Boolean
+            If _active Is Nothing Then Return False
+            _active.Tasks.Add(Nothing, cursorRow)
+            Return True
+        End Function
+
+        Public Function SelectAll() As Boolean
+            cursorRow = 1
+            Return True
+        End Function
+
+        Public Function SelectBeginning(Optional Extend As Object = Nothing) As Boolean
+            cursorRow = 1
+            Return True
+        End Function
+
+        Public Function SelectRow(Optional Row As Object = Nothing, Optional RowRelative As Object = Nothing, Optional Height As Object = Nothing,
+                                  Optional Extend As Object = Nothing, Optional Add As Object = Nothing) As Boolean
+            MoveCursor(Row, RowRelative)
+            Return True
+        End Function
+
+        ''' <summary>Moves the cursor to Row (relative to the cursor unless RowRelative is False).</summary>
+        Public Function SelectCell(Optional Row As Object = Nothing, Optional Column As Object = Nothing, Optional RowRelative As Object = Nothing,
+                                   Optional Extend As Object = Nothing, Optional Add As Object = Nothing) As Boolean
+            MoveCursor(Row, RowRelative)
+            Return True
+        End Function
+
+        Public Function SelectCellDown(Optional NumCells As Object = Nothing, Optional Extend As Object = Nothing) As Boolean
+            cursorRow += If(NumCells Is Nothing OrElse TypeOf NumCells Is System.Reflection.Missing, 1, CInt(NumCells))
+            Return True
+        End Function
+
+        Public Function SelectCellUp(Optional NumCells As Object = Nothing, Optional Extend As Object = Nothing) As Boolean
+            cursorRow = Math.Max(1, cursorRow - If(NumCells Is Nothing OrElse TypeOf NumCells Is System.Reflection.Missing, 1, CInt(NumCells)))
+            Return True
+        End Function
+
+        Public Function SelectCellRight(Optional NumCells As Object = Nothing, Optional Extend As Object = Nothing) As Boolean
+            Return True
+        End Function
+
+        Private Sub MoveCursor(row As Object, rowRelative As Object)
+            If row Is Nothing OrElse TypeOf row Is System.Reflection.Missing Then Return
+            Dim relative = rowRelative Is Nothing OrElse TypeOf rowRelative Is System.Reflection.Missing OrElse CBool(rowRelative)
+            cursorRow = Math.Max(1, If(relative, cursorRow + CInt(row), CInt(row)))
+        End Sub
+
+        ''' <summary>Selects the task of the given ID in the active project (the host's own way to
+        ''' move the cursor, used by the ProjectHost window).</summary>
+        Public Sub SelectTaskRow(id As Integer)
+            cursorRow = id
+        End Sub
+#End Region
+
+#Region "Enterprise"
+        ''' <summary>The server edition is not here: enterprise resources cannot be had.</summary>
+        Public Function EnterpriseResourceGet(ResourceID As Object) As Boolean
+            Throw New InvalidOperationException("No project server: enterprise resources are not available.")
+        End Function
+
+        Public Function EnterpriseResourcesImportEx(ResourceIDs As Object) As Boolean
+            Throw New InvalidOperationException("No project server: enterprise resources are not available.")
+        End Function
+#End Region
+    End Class
+
+    Public Class Application
+        Inherits _MSProject
+
+        Public Event NewProject(pj As Project)
+        Public Event ProjectBeforeOpen(pj As Project)
+        Public Event ProjectBeforeClose(pj As Project, Info As EventInfo)
+        Public Event ProjectBeforeSave(pj As Project, SaveAsUi As Boolean, Info As EventInfo)
+        Public Event ProjectAfterSave()
+        Public Event ProjectCalculate(pj As Project)
+        Public Event ProjectTaskNew(pj As Project, ID As Integer)
+        Public Event ProjectAssignmentNew(pj As Project, ID As Integer)
+        Public Event ProjectBeforeTaskChange As _EProjectApp2_ProjectBeforeTaskChangeEventHandler
+        Public Event ProjectBeforeTaskChange2 As _EProjectApp2_ProjectBeforeTaskChangeEventHandler
+        Public Event ProjectBeforeResourceChange As _EProjectApp2_ProjectBeforeResourceChangeEventHandler
+        Public Event ProjectBeforeResourceDelete(res As Resource, Info As EventInfo)
+        Public Event ProjectBeforeAssignmentChange As _EProjectApp2_ProjectBeforeAssignmentChangeEventHandler
+        Public Event ProjectBeforeAssignmentChange2 As _EProjectApp2_ProjectBeforeAssignmentChangeEventHandler
+        Public Event ApplicationBeforeClose(Info As EventInfo)
+
+        Protected Overrides Sub RaiseTaskNew(p As Project, id As Integer)
+            RaiseEvent ProjectTaskNew(p, id)
+        End Sub
+
+        Protected Overrides Sub RaiseAssignmentNew(p As Project, id As Integer)
+            RaiseEvent ProjectAssignmentNew(p, id)
+        End Sub
+
+        Protected Overrides Sub RaiseNewProject(p As Project)
+            RaiseEvent NewProject(p)
+        End Sub
+
+        Protected Overrides Sub RaiseOpened(p As Project)
+            RaiseEvent ProjectBeforeOpen(p)
+        End Sub
+
+        Protected Overrides Function RaiseBeforeClose(p As Project) As Boolean
+            Dim info As New EventInfo
+            RaiseEvent ProjectBeforeClose(p, info)
+            Return Not info.Cancel
+        End Function
+
+        Protected Overrides Function RaiseBeforeSave(p As Project, saveAsUi As Boolean) As Boolean
+            Dim info As New EventInfo
+            RaiseEvent ProjectBeforeSave(p, saveAsUi, info)
+            Return Not info.Cancel
+        End Function
+
+        Protected Overrides Sub RaiseAfterSave()
+            RaiseEvent ProjectAfterSave()
+        End Sub
+
+        Protected Overrides Sub RaiseCalculate(p As Project)
+            RaiseEvent ProjectCalculate(p)
+        End Sub
+
+        Protected Overrides Function RaiseBeforeQuit() As Boolean
+            Dim info As New EventInfo
+            RaiseEvent ApplicationBeforeClose(info)
+            Return Not info.Cancel
+        End Function
+    End Class
+
 End Namespace

@@ -1,0 +1,750 @@
+' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject):
+' projects, tasks, resources, assignments and what hangs on them, kept in memory. The host does
+' not schedule: what is set is kept and given back.
+Namespace Microsoft.Office.Interop.MSProject
+
+    ''' <summary>A 1-based list as the host's collections are: by index, Count, For Each.</summary>
+    <ComponentModel.EditorBrowsable(ComponentModel.EditorBrowsableState.Never)>
+    Public MustInherit Class _Collection(Of T)
+        Implements IEnumerable
+        Friend ReadOnly Items As New List(Of T)
+
+        Public ReadOnly Property Count As Integer
+            Get
+                Return Items.Count
+            End Get
+        End Property
+
+        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return Items.ToArray().GetEnumerator()
+        End Function
+    End Class
+
+    Public Class Projects
+        Inherits _Collection(Of Project)
+
+        ''' <summary>A project by its 1-based index or its name.</summary>
+        Default Public ReadOnly Property Item(Index As Object) As Project
+            Get
+                If TypeOf Index Is String Then
+                    For Each p In Items
+                        If String.Equals(p.Name, CStr(Index), StringComparison.OrdinalIgnoreCase) OrElse
+                           String.Equals(p.FullName, CStr(Index), StringComparison.OrdinalIgnoreCase) Then Return p
+                    Next
+                    Throw New ArgumentException("No open project named " & CStr(Index))
+                End If
+                Return Items(CInt(Index) - 1)
+            End Get
+        End Property
+
+        ''' <summary>A new empty project, made the active one.</summary>
+        Public Function Add(Optional DisplayProjectInfo As Object = Nothing, Optional Template As Object = Nothing, Optional FileNewDialog As Object = Nothing) As Project
+            Return Parent.AddProject(New Project(Parent))
+        End Function
+
+        Friend Sub New(app As _MSProject)
+            Parent = app
+        End Sub
+
+        Public ReadOnly Property Parent As _MSProject
+    End Class
+
+    Partial Public Class Project
+        Inherits _FieldStore
+        Friend ReadOnly App As _MSProject
+        Friend nextTaskUid As Integer = 1
+        Friend nextResourceUid As Integer = 1
+        Friend nextAssignmentUid As Integer = 1
+        ''' <summary>The project's names of its custom fields, by constant.</summary>
+        Friend ReadOnly Aliases As New Dictionary(Of Integer, String)
+        ''' <summary>The project's value lists of its custom fields, by constant.</summary>
+        Friend ReadOnly ValueLists As New Dictionary(Of Integer, List(Of KeyValuePair(Of String, String)))
+
+        Friend Sub New(app As _MSProject)
+            Me.App = app
+            Tasks = New Tasks(Me)
+            Resources = New Resources(Me)
+            ProjectSummaryTask = New Task(Me) With {.ID = 0, .UniqueID = 0, .OutlineLevel = 0, .Summary = True}
+            Name = "Project" & (app.Projects.Count + 1)
+        End Sub
+
+        Friend Overrides ReadOnly Property Entity As PjFieldType
+            Get
+                Return PjFieldType.pjProject
+            End Get
+        End Property
+
+        Public ReadOnly Property Application As Application
+            Get
+                Return CType(App, Application)
+            End Get
+        End Property
+
+        Public ReadOnly Property Parent As Application
+            Get
+                Return CType(App, Application)
+            End Get
+        End Property
+
+        Public ReadOnly Property Tasks As Tasks
+        Public ReadOnly Property Resources As Resources
+        Public ReadOnly Property ProjectSummaryTask As Task
+        Public ReadOnly Property OutlineCodes As New OutlineCodes(Me)
+        Public ReadOnly Property CustomDocumentProperties As New Microsoft.Office.Core.DocumentProperties()
+        Public ReadOnly Property Subprojects As New Subprojects()
+        Public Property Calendar As New Calendar() With {.Name = "Standard"}
+        Public Property Saved As Boolean = True
+
+        ''' <summary>The file name, without folder.</summary>
+        Public Property Name As String
+        ''' <summary>The folder of the file; empty before it is saved.</summary>
+        Public Property Path As String = ""
+
+        Public ReadOnly Property FullName As String
+            Get
+                If Path = "" Then Return Name
+                Return IO.Path.Combine(Path, Name)
+            End Get
+        End Property
+
+        Public Property Type As PjProjectType
+            Get
+                Return If(Path = "", PjProjectType.pjProjectTypeUnsaved, PjProjectType.pjProjectTypeNonEnterprise)
+            End Get
+            Set(value As PjProjectType)
+            End Set
+        End Property
+
+        ''' <summary>All assignments of the project's tasks.</summary>
+        Friend Iterator Function AllAssignments() As IEnumerable(Of Assignment)
+            For Each t In Tasks.Items
+                For Each a In t.Assignments.Items
+                    Yield a
+                Next
+            Next
+        End Function
+
+        Public Sub Activate()
+            App.ActiveProject = Me
+        End Sub
+
+        Public Sub SaveAs(Name As String, Optional Format As Object = Nothing, Optional Backup As Object = Nothing, Optional [ReadOnly] As Object = Nothing)
+            Me.Name = IO.Path.GetFileName(Name)
+            Me.Path = IO.Path.GetDirectoryName(IO.Path.GetFullPath(Name))
+            Mspdi.Write(Me, Name)
+            Saved = True
+        End Sub
+    End Class
+
+    Public Class Tasks
+        Inherits _Collection(Of Task)
+        Private ReadOnly project As Project
+
+        Friend Sub New(project As Project)
+            Me.project = project
+        End Sub
+
+        Public ReadOnly Property Parent As Project
+            Get
+                Return project
+            End Get
+        End Property
+
+        ''' <summary>A task by its ID (its 1-based row) or its name.</summary>
+        Default Public ReadOnly Property Item(Index As Object) As Task
+            Get
+                If TypeOf Index Is String AndAlso Not IsNumeric(Index) Then
+                    For Each t In Items
+                        If String.Equals(t.Name, CStr(Index), StringComparison.OrdinalIgnoreCase) Then Return t
+                    Next
+                    Throw New ArgumentException("No task named " & CStr(Index))
+                End If
+                Return Items(CInt(Index) - 1)
+            End Get
+        End Property
+
+        ''' <summary>A task by its unique ID; an unknown ID throws.</summary>
+        Public ReadOnly Property UniqueID(Index As Integer) As Task
+            Get
+                For Each t In Items
+                    If t.UniqueID = Index Then Return t
+                Next
+                Throw New ArgumentException("No task with unique ID " & Index)
+            End Get
+        End Property
+
+        ''' <summary>A new task at the end, or ahead of the row Before; the project's ProjectTaskNew follows.</summary>
+        Public Function Add(Optional Name As Object = Nothing, Optional Before As Object = Nothing) As Task
+            Dim t As New Task(project) With {.UniqueID = project.nextTaskUid}
+            project.nextTaskUid += 1
+            If Name IsNot Nothing AndAlso Not TypeOf Name Is System.Reflection.Missing Then t.Name = CStr(Name)
+            If Before IsNot Nothing AndAlso Not TypeOf Before Is System.Reflection.Missing AndAlso CInt(Before) >= 1 AndAlso CInt(Before) <= Items.Count Then
+                t.OutlineLevel = Items(CInt(Before) - 1).OutlineLevel
+                Items.Insert(CInt(Before) - 1, t)
+            Else
+                If Items.Count > 0 Then t.OutlineLevel = Math.Max(1, Items(Items.Count - 1).OutlineLevel)
+                Items.Add(t)
+            End If
+            Renumber()
+            project.Saved = False
+            project.App.OnTaskNew(project, t.ID)
+            Return t
+        End Function
+
+        Friend Sub Insert(t As Task)
+            Items.Add(t)
+            If t.UniqueID >= project.nextTaskUid Then project.nextTaskUid = t.UniqueID + 1
+        End Sub
+
+        Friend Sub Renumber()
+            For i = 0 To Items.Count - 1
+                Items(i).ID = i + 1
+            Next
+        End Sub
+    End Class
+
+    Partial Public Class Task
+        Inherits _FieldStore
+        Private ReadOnly _project As Project
+
+        Friend Sub New(project As Project)
+            _project = project
+            Assignments = New Assignments(Me)
+            OutlineLevel = 1
+        End Sub
+
+        Friend Overrides ReadOnly Property Entity As PjFieldType
+            Get
+                Return PjFieldType.pjTask
+            End Get
+        End Property
+
+        Public ReadOnly Property Application As Application
+            Get
+                Return CType(_project.App, Application)
+            End Get
+        End Property
+
+        Public ReadOnly Property Parent As Project
+            Get
+                Return _project
+            End Get
+        End Property
+
+        Public ReadOnly Property Assignments As Assignments
+
+        ''' <summary>The name of the project the task comes from: its own project's, unless set
+        ''' (a task of an inserted subproject names that project).</summary>
+        Public Property Project As String
+            Get
+                Dim v As Object = Nothing
+                If Values.TryGetValue("Project", v) Then Return CStr(v)
+                Return _project.Name
+            End Get
+            Set(value As String)
+                Values("Project") = value
+            End Set
+        End Property
+
+        Public Property ID As Integer
+        Public Property UniqueID As Integer
+        Public Property OutlineLevel As Short
+
+        ''' <summary>The task above with a smaller outline level; the project summary task for the top level.</summary>
+        Public ReadOnly Property OutlineParent As Task
+            Get
+                If Me Is _project.ProjectSummaryTask Then Return Nothing
+                Dim i = _project.Tasks.Items.IndexOf(Me)
+                For j = i - 1 To 0 Step -1
+                    If _project.Tasks.Items(j).OutlineLevel < OutlineLevel Then Return _project.Tasks.Items(j)
+                Next
+                Return _project.ProjectSummaryTask
+            End Get
+        End Property
+
+        ''' <summary>The tasks one outline level below, up to the next task of this level or above.</summary>
+        Public ReadOnly Property OutlineChildren As Tasks
+            Get
+                Dim result As New Tasks(_project)
+                Dim all = _project.Tasks.Items
+                Dim i = all.IndexOf(Me)
+                For j = i + 1 To all.Count - 1
+                    If all(j).OutlineLevel <= OutlineLevel Then Exit For
+                    If all(j).OutlineLevel = OutlineLevel + 1 Then result.Items.Add(all(j))
+                Next
+                Return result
+            End Get
+        End Property
+
+        Public Property Summary As Boolean
+            Get
+                If Me Is _project.ProjectSummaryTask Then Return True
+                Dim all = _project.Tasks.Items
+                Dim i = all.IndexOf(Me)
+                Return i >= 0 AndAlso i + 1 < all.Count AndAlso all(i + 1).OutlineLevel > OutlineLevel
+            End Get
+            Set(value As Boolean)
+            End Set
+        End Property
+
+        ''' <summary>The names of the assigned resources, separated by the list separator.</summary>
+        Public ReadOnly Property ResourceNames As String
+            Get
+                Return String.Join(",", Assignments.Items.Select(Function(a) a.ResourceName))
+            End Get
+        End Property
+
+        Public ReadOnly Property Resources As Resources
+            Get
+                Dim r As New Resources(_project)
+                For Each a In Assignments.Items
+                    r.Items.Add(a.Resource)
+                Next
+                Return r
+            End Get
+        End Property
+
+        Public ReadOnly Property TaskDependencies As New TaskDependencies()
+
+        Public Sub OutlineIndent()
+            OutlineLevel = CShort(OutlineLevel + 1)
+        End Sub
+
+        Public Sub OutlineOutdent()
+            If OutlineLevel > 1 Then OutlineLevel = CShort(OutlineLevel - 1)
+        End Sub
+
+        Public Sub OutlineShowSubTasks()
+        End Sub
+
+        Public Sub OutlineHideSubTasks()
+        End Sub
+
+        Public Sub LinkPredecessors(Tasks As Object, Optional Link As PjTaskLinkType = PjTaskLinkType.pjFinishToStart, Optional Lag As Object = Nothing)
+            For Each t As Task In If(TypeOf Tasks Is Task, {Tasks}, CType(Tasks, IEnumerable))
+                TaskDependencies.Items.Add(New TaskDependency With {.From = t, .[To] = Me, .Type = Link, .Lag = If(Lag Is Nothing, 0, Lag)})
+            Next
+        End Sub
+
+        Public Sub UnlinkPredecessors(Tasks As Object)
+            For Each t As Task In If(TypeOf Tasks Is Task, {Tasks}, CType(Tasks, IEnumerable))
+                TaskDependencies.Items.RemoveAll(Function(d) d.From Is t)
+            Next
+        End Sub
+
+        ''' <summary>Removes the task, its assignments and the tasks under it.</summary>
+        Public Sub Delete()
+            Dim all = _project.Tasks.Items
+            Dim i = all.IndexOf(Me)
+            If i < 0 Then Return
+            Dim n = 1
+            While i + n < all.Count AndAlso all(i + n).OutlineLevel > OutlineLevel
+                n += 1
+            End While
+            all.RemoveRange(i, n)
+            _project.Tasks.Renumber()
+            _project.Saved = False
+        End Sub
+
+        Public Function TimeScaleData(StartDate As Object, EndDate As Object, Optional Type As PjTaskTimescaledData = PjTaskTimescaledData.pjTaskTimescaledWork,
+                                      Optional TimeScaleUnit As PjTimescaleUnit = PjTimescaleUnit.pjTimescaleWeeks, Optional Count As Integer = 1) As TimeScaleValues
+            Return New TimeScaleValues(Me, CDate(StartDate), CDate(EndDate), Type.ToString(), TimeScaleUnit, Count)
+        End Function
+    End Class
+
+    Public Class Resources
+        Inherits _Collection(Of Resource)
+        Private ReadOnly project As Project
+
+        Friend Sub New(project As Project)
+            Me.project = project
+        End Sub
+
+        Public ReadOnly Property Parent As Project
+            Get
+                Return project
+            End Get
+        End Property
+
+        ''' <summary>A resource by its ID (its 1-based row) or its name.</summary>
+        Default Public ReadOnly Property Item(Index As Object) As Resource
+            Get
+                If TypeOf Index Is String AndAlso Not IsNumeric(Index) Then
+                    For Each r In Items
+                        If String.Equals(r.Name, CStr(Index), StringComparison.OrdinalIgnoreCase) Then Return r
+                    Next
+                    Throw New ArgumentException("No resource named " & CStr(Index))
+                End If
+                Return Items(CInt(Index) - 1)
+            End Get
+        End Property
+
+        Public ReadOnly Property UniqueID(Index As Integer) As Resource
+            Get
+                For Each r In Items
+                    If r.UniqueID = Index Then Return r
+                Next
+                Throw New ArgumentException("No resource with unique ID " & Index)
+            End Get
+        End Property
+
+        Public Function Add(Optional Name As Object = Nothing, Optional Before As Object = Nothing) As Resource
+            Dim r As New Resource(project) With {.UniqueID = project.nextResourceUid}
+            project.nextResourceUid += 1
+            If Name IsNot Nothing AndAlso Not TypeOf Name Is System.Reflection.Missing Then r.Name = CStr(Name)
+            If Before IsNot Nothing AndAlso Not TypeOf Before Is System.Reflection.Missing AndAlso CInt(Before) >= 1 AndAlso CInt(Before) <= Items.Count Then
+                Items.Insert(CInt(Before) - 1, r)
+            Else
+                Items.Add(r)
+            End If
+            Renumber()
+            project.Saved = False
+            Return r
+        End Function
+
+        Friend Sub Insert(r As Resource)
+            Items.Add(r)
+            If r.UniqueID >= project.nextResourceUid Then project.nextResourceUid = r.UniqueID + 1
+        End Sub
+
+        Friend Sub Renumber()
+            For i = 0 To Items.Count - 1
+                Items(i).ID = i + 1
+            Next
+        End Sub
+    End Class
+
+    Partial Public Class Resource
+        Inherits _FieldStore
+        Private ReadOnly _project As Project
+
+        Friend Sub New(project As Project)
+            _project = project
+            Type = PjResourceTypes.pjResourceTypeWork
+        End Sub
+
+        Friend Overrides ReadOnly Property Entity As PjFieldType
+            Get
+                Return PjFieldType.pjResource
+            End Get
+        End Property
+
+        Public ReadOnly Property Application As Application
+            Get
+                Return CType(_project.App, Application)
+            End Get
+        End Property
+
+        Public ReadOnly Property Parent As Project
+            Get
+                Return _project
+            End Get
+        End Property
+
+        Public Property ID As Integer
+        Public Property UniqueID As Integer
+        Public Property Type As PjResourceTypes
+
+        ''' <summary>The resource's assignments across the project's tasks.</summary>
+        Public ReadOnly Property Assignments As Assignments
+            Get
+                Dim result As New Assignments(Nothing, Me)
+                For Each a In _project.AllAssignments()
+                    If a.Resource Is Me Then result.Items.Add(a)
+                Next
+                Return result
+            End Get
+        End Property
+
+        Public ReadOnly Property CostRateTables As New CostRateTables()
+
+        ''' <summary>Removes the resource and its assignments.</summary>
+        Public Sub Delete()
+            For Each a As Assignment In Assignments
+                a.Delete()
+            Next
+            _project.Resources.Items.Remove(Me)
+            _project.Resources.Renumber()
+            _project.Saved = False
+        End Sub
+
+        Public Function TimeScaleData(StartDate As Object, EndDate As Object, Optional Type As PjResourceTimescaledData = PjResourceTimescaledData.pjResourceTimescaledWork,
+                                      Optional TimeScaleUnit As PjTimescaleUnit = PjTimescaleUnit.pjTimescaleWeeks, Optional Count As Integer = 1) As TimeScaleValues
+            Return New TimeScaleValues(Me, CDate(StartDate), CDate(EndDate), Type.ToString(), TimeScaleUnit, Count)
+        End Function
+    End Class
+
+    Public Class Assignments
+        Inherits _Collection(Of Assignment)
+        Private ReadOnly task As Task
+        Private ReadOnly resource As Resource
+
+        Friend Sub New(task As Task, Optional resource As Resource = Nothing)
+            Me.task = task
+            Me.resource = resource
+        End Sub
+
+        ''' <summary>An assignment by its 1-based position.</summary>
+        Default Public ReadOnly Property Item(Index As Object) As Assignment
+            Get
+                Return Items(CInt(Index) - 1)
+            End Get
+        End Property
+
+        Public ReadOnly Property UniqueID(Index As Integer) As Assignment
+            Get
+                For Each a In Items
+                    If a.UniqueID = Index Then Return a
+                Next
+                Throw New ArgumentException("No assignment with unique ID " & Index)
+            End Get
+        End Property
+
+        ''' <summary>Assigns a resource to a task (each by ID; the collection's own task or
+        ''' resource when left out); ProjectAssignmentNew follows.</summary>
+        Public Function Add(Optional TaskID As Object = Nothing, Optional ResourceID As Object = Nothing, Optional Units As Object = Nothing) As Assignment
+            Dim p = If(task IsNot Nothing, task.Parent, resource.Parent)
+            Dim t = If(TaskID Is Nothing OrElse TypeOf TaskID Is System.Reflection.Missing, task, p.Tasks(CInt(TaskID)))
+            Dim r = If(ResourceID Is Nothing OrElse TypeOf ResourceID Is System.Reflection.Missing, resource, p.Resources(CInt(ResourceID)))
+            If t Is Nothing OrElse r Is Nothing Then Throw New ArgumentException("An assignment needs a task and a resource.")
+            Dim a As New Assignment(t, r) With {.UniqueID = p.nextAssignmentUid}
+            p.nextAssignmentUid += 1
+            If Units IsNot Nothing AndAlso Not TypeOf Units Is System.Reflection.Missing Then a.Units = Units Else a.Units = 1
+            t.Assignments.Items.Add(a)
+            If task Is Nothing Then Items.Add(a)
+            p.Saved = False
+            p.App.OnAssignmentNew(p, a.UniqueID)
+            Return a
+        End Function
+    End Class
+
+    Partial Public Class Assignment
+        Inherits _FieldStore
+
+        Friend Sub New(task As Task, resource As Resource)
+            Me.Task = task
+            Me.Resource = resource
+        End Sub
+
+        Friend Overrides ReadOnly Property Entity As PjFieldType
+            Get
+                Return CType(3, PjFieldType)
+            End Get
+        End Property
+
+        Public ReadOnly Property Task As Task
+        Public ReadOnly Property Resource As Resource
+        Public Property UniqueID As Integer
+
+        Public ReadOnly Property Application As Application
+            Get
+                Return Task.Application
+            End Get
+        End Property
+
+        ''' <summary>The name of the project the assignment's task belongs to.</summary>
+        Public ReadOnly Property Project As String
+            Get
+                Return Task.Project
+            End Get
+        End Property
+
+        Public ReadOnly Property Parent As Project
+            Get
+                Return Task.Parent
+            End Get
+        End Property
+
+        Public ReadOnly Property TaskID As Integer
+            Get
+                Return Task.ID
+            End Get
+        End Property
+
+        Public ReadOnly Property TaskUniqueID As Integer
+            Get
+                Return Task.UniqueID
+            End Get
+        End Property
+
+        Public ReadOnly Property TaskName As String
+            Get
+                Return CStr(Task.Name)
+            End Get
+        End Property
+
+        Public ReadOnly Property ResourceID As Integer
+            Get
+                Return Resource.ID
+            End Get
+        End Property
+
+        Public ReadOnly Property ResourceUniqueID As Integer
+            Get
+                Return Resource.UniqueID
+            End Get
+        End Property
+
+        Public ReadOnly Property ResourceName As String
+            Get
+                Return CStr(Resource.Name)
+            End Get
+        End Property
+
+        Public ReadOnly Property ResourceType As PjResourceTypes
+            Get
+                Return Resource.Type
+            End Get
+        End Property
+
+        Public Sub Delete()
+            Task.Assignments.Items.Remove(Me)
+            Task.Parent.Saved = False
+        End Sub
+
+        Public Function TimeScaleData(StartDate As Object, EndDate As Object, Optional Type As PjAssignmentTimescaledData = PjAssignmentTimescaledData.pjAssignmentTimescaledWork,
+                                      Optional TimeScaleUnit As PjTimescaleUnit = PjTimescaleUnit.pjTimescaleWeeks, Optional Count As Integer = 1) As TimeScaleValues
+            Return New TimeScaleValues(Me, CDate(StartDate), CDate(EndDate), Type.ToString(), TimeScaleUnit, Count)
+        End Function
+    End Class
+
+    Public Class TaskDependencies
+        Inherits _Collection(Of TaskDependency)
+
+        Default Public ReadOnly Property Item(Index As Object) As TaskDependency
+            Get
+                Return Items(CInt(Index) - 1)
+            End Get
+        End Property
+    End Class
+
+    Public Class TaskDependency
+        Public Property From As Task
+        Public Property [To] As Task
+        Public Property Type As PjTaskLinkType
+        Public Property Lag As Object
+
+        Public Sub Delete()
+            [To].TaskDependencies.Items.Remove(Me)
+        End Sub
+    End Class
+
+    ''' <summary>The cells the user has selected in the active view.</summary>
+    Public Class Selection
+        Public Property Tasks As Tasks
+        Public Property Resources As Resources
+    End Class
+
+    ''' <summary>The active cell of the active view: its row's task or resource and its field.</summary>
+    Public Class Cell
+        Public Property Task As Task
+        Public Property Resource As Resource
+        Public Property Assignment As Assignment
+        Public Property FieldID As PjField
+
+        Public ReadOnly Property Text As String
+            Get
+                If Task IsNot Nothing Then Return Task.GetField(FieldID)
+                If Resource IsNot Nothing Then Return Resource.GetField(FieldID)
+                Return ""
+            End Get
+        End Property
+    End Class
+
+    Public Class Subprojects
+        Inherits _Collection(Of Subproject)
+
+        Default Public ReadOnly Property Item(Index As Object) As Subproject
+            Get
+                Return Items(CInt(Index) - 1)
+            End Get
+        End Property
+    End Class
+
+    Public Class Subproject
+        Public Property Index As Integer
+        Public Property Path As String
+        Public Property SourceProject As Project
+    End Class
+
+    Public Class CostRateTables
+        Inherits _Collection(Of CostRateTable)
+
+        Public Sub New()
+            For Each n In {"A", "B", "C", "D", "E"}
+                Items.Add(New CostRateTable With {.Name = n})
+            Next
+        End Sub
+
+        Default Public ReadOnly Property Item(Index As Object) As CostRateTable
+            Get
+                If TypeOf Index Is String Then Return Items.First(Function(c) c.Name = CStr(Index))
+                Return Items(CInt(Index) - 1)
+            End Get
+        End Property
+    End Class
+
+    Public Class CostRateTable
+        Public Property Name As String
+        Public ReadOnly Property PayRates As New PayRates()
+    End Class
+
+    Public Class PayRates
+        Inherits _Collection(Of PayRate)
+
+        Public Sub New()
+            Items.Add(New PayRate(Me) With {.EffectiveDate = DateTime.MinValue})
+        End Sub
+
+        Default Public ReadOnly Property Item(Index As Object) As PayRate
+            Get
+                Return Items(CInt(Index) - 1)
+            End Get
+        End Property
+
+        Public Function Add(EffectiveDate As Object, Optional StdRate As Object = Nothing, Optional OvtRate As Object = Nothing, Optional CostPerUse As Object = Nothing) As PayRate
+            Dim r As New PayRate(Me) With {.EffectiveDate = EffectiveDate, .StandardRate = StdRate, .OvertimeRate = OvtRate, .CostPerUse = CostPerUse}
+            Items.Add(r)
+            Return r
+        End Function
+    End Class
+
+    Public Class PayRate
+        Private ReadOnly owner As PayRates
+
+        Friend Sub New(owner As PayRates)
+            Me.owner = owner
+        End Sub
+
+        Public Sub Delete()
+            owner.Items.Remove(Me)
+        End Sub
+
+        Public Property EffectiveDate As Object
+        Public Property StandardRate As Object = 0
+        Public Property OvertimeRate As Object = 0
+        Public Property CostPerUse As Object = 0
+    End Class
+
+    Public Class Window
+        Public Property Caption As String = ""
+        Public Property Top As Double
+        Public Property Left As Double
+        Public Property Width As Double
+        Public Property Height As Double
+
+        Public Sub Activate()
+        End Sub
+    End Class
+
+    Public Class Windows
+        Inherits _Collection(Of Window)
+
+        Default Public ReadOnly Property Item(Index As Object) As Window
+            Get
+                Return Items(CInt(Index) - 1)
+            End Get
+        End Property
+    End Class
+
+End Namespace

@@ -1,0 +1,175 @@
+' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject):
+' the value store behind every task, resource, assignment and project. Each field keeps what
+' is set on it and gives it back; GetField/SetField reach the same values by field constant.
+Imports System.ComponentModel
+
+Namespace Microsoft.Office.Interop.MSProject
+
+    ''' <summary>Values by field name, with the defaults a new item shows.</summary>
+    <EditorBrowsable(EditorBrowsableState.Never)>
+    Public MustInherit Class _FieldStore
+        Friend ReadOnly Values As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+
+        Friend Function GetValue(name As String) As Object
+            Dim v As Object = Nothing
+            If Values.TryGetValue(name, v) Then Return v
+            Return FieldTable.DefaultValue(name)
+        End Function
+
+        Friend Sub SetValue(name As String, value As Object)
+            Values(name) = value
+        End Sub
+
+        Friend MustOverride ReadOnly Property Entity As PjFieldType
+
+        ''' <summary>The value of the field, as text (the host's GetField gives text).</summary>
+        Public Function GetField(FieldID As PjField) As String
+            Dim name = FieldTable.FieldName(CInt(FieldID), Entity)
+            Dim p = [GetType]().GetProperty(name, System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.IgnoreCase)
+            Dim v = If(p IsNot Nothing AndAlso p.GetIndexParameters().Length = 0, p.GetValue(Me, Nothing), GetValue(name))
+            If v Is Nothing Then Return ""
+            If TypeOf v Is Boolean Then Return If(CBool(v), "Yes", "No")
+            Return CStr(v)
+        End Function
+
+        Public Sub SetField(FieldID As PjField, Value As String)
+            Dim name = FieldTable.FieldName(CInt(FieldID), Entity)
+            Dim p = [GetType]().GetProperty(name, System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.IgnoreCase)
+            If p IsNot Nothing AndAlso p.CanWrite AndAlso p.GetIndexParameters().Length = 0 AndAlso p.PropertyType IsNot GetType(Object) Then
+                p.SetValue(Me, CTypeDynamic(Value, p.PropertyType), Nothing)
+            Else
+                SetValue(name, FieldTable.Convert(name, Value))
+            End If
+        End Sub
+    End Class
+
+    ''' <summary>Field constants and names: the enumerations' members, custom-field aliases and
+    ''' enterprise fields the code asks for by name.</summary>
+    Friend NotInheritable Class FieldTable
+        Private Shared ReadOnly byId As New Dictionary(Of Integer, String)
+        Private Shared ReadOnly byName As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
+        Private Shared nextEnterprise As Integer = 190000000
+        Private Const TaskBase As Integer = 188743680
+        Private Const ResourceBase As Integer = 205520896
+        Private Const AssignmentBase As Integer = 255852544
+
+        Shared Sub New()
+            Add(TaskBase + 94, PjFieldType.pjTask, "Notes")
+            Add(TaskBase + 222, PjFieldType.pjTask, "Hyperlink")
+            For Each t In {GetType(PjField), GetType(PjCustomField), GetType(PjAssignmentField)}
+                For Each n In [Enum].GetNames(t)
+                    Dim id = CInt([Enum].Parse(t, n))
+                    Dim name = n, entity = PjFieldType.pjTask
+                    For Each prefix In {"pjCustomTask", "pjCustomResource", "pjCustomAssignment", "pjTask", "pjResource", "pjAssignment"}
+                        If name.StartsWith(prefix, StringComparison.Ordinal) Then
+                            If prefix.EndsWith("Resource") Then entity = PjFieldType.pjResource
+                            If prefix.EndsWith("Assignment") Then entity = PjFieldType.pjProject + 1
+                            name = name.Substring(prefix.Length)
+                            Exit For
+                        End If
+                    Next
+                    Add(id, entity, name)
+                Next
+            Next
+            ' Every other field of a task, resource or assignment gets a constant of its own.
+            Dim seq = 4000
+            For Each e In {(GetType(Task), PjFieldType.pjTask, TaskBase), (GetType(Resource), PjFieldType.pjResource, ResourceBase),
+                           (GetType(Assignment), CType(3, PjFieldType), AssignmentBase)}
+                For Each p In e.Item1.GetProperties().OrderBy(Function(x) x.Name, StringComparer.Ordinal)
+                    If p.GetIndexParameters().Length > 0 OrElse byName.ContainsKey(Key(e.Item2, p.Name)) Then Continue For
+                    seq += 1
+                    Add(e.Item3 + seq, e.Item2, p.Name)
+                Next
+            Next
+        End Sub
+
+        Private Shared Function Key(entity As PjFieldType, name As String) As String
+            Return CInt(entity) & ":" & name
+        End Function
+
+        Private Shared Sub Add(id As Integer, entity As PjFieldType, name As String)
+            If Not byId.ContainsKey(id) Then byId(id) = name
+            If Not byName.ContainsKey(Key(entity, name)) Then byName(Key(entity, name)) = id
+        End Sub
+
+        ''' <summary>The field name of a constant; an unknown constant throws, as the host does.</summary>
+        Friend Shared Function FieldName(id As Integer, entity As PjFieldType) As String
+            Dim n As String = Nothing
+            If byId.TryGetValue(id, n) Then Return n
+            Throw New ArgumentException("The field constant " & id & " is not valid.")
+        End Function
+
+        ''' <summary>The constant of a field by its name or its alias in the project; an unknown name throws.</summary>
+        Friend Shared Function ConstantOf(name As String, entity As PjFieldType, Optional aliases As Dictionary(Of Integer, String) = Nothing) As Integer
+            For Each a In If(aliases, New Dictionary(Of Integer, String))
+                If String.Equals(a.Value, name, StringComparison.OrdinalIgnoreCase) AndAlso byName.ContainsKey(Key(entity, byId(a.Key))) AndAlso byName(Key(entity, byId(a.Key))) = a.Key Then Return a.Key
+            Next
+            Dim id As Integer
+            If byName.TryGetValue(Key(entity, name.Replace(" ", "")), id) Then Return id
+            Throw New ArgumentException("The field " & name & " does not exist.")
+        End Function
+
+        ''' <summary>Gives a name that the project file declares (an enterprise or file-defined
+        ''' field) its constant, so GetField/SetField reach it.</summary>
+        Friend Shared Function DeclareField(id As Integer, entity As PjFieldType, name As String) As Integer
+            If id = 0 Then
+                If byName.TryGetValue(Key(entity, name), id) Then Return id
+                nextEnterprise += 1
+                id = nextEnterprise
+            End If
+            Add(id, entity, name)
+            Return id
+        End Function
+
+        Friend Shared Function Known(id As Integer) As Boolean
+            Return byId.ContainsKey(id)
+        End Function
+
+        ''' <summary>A new item's value: no date ("NA"), No flags, zero amounts, empty text.</summary>
+        Friend Shared Function DefaultValue(name As String) As Object
+            Select Case Kind(name)
+                Case "Start", "Finish", "Date", "ActualStart", "ActualFinish", "Deadline", "ConstraintDate", "BaselineStart", "BaselineFinish",
+                     "EarlyStart", "EarlyFinish", "LateStart", "LateFinish", "DeliverableStart", "DeliverableFinish", "ProjectStart", "ProjectFinish"
+                    Return "NA"
+                Case "Flag", "Summary", "Milestone", "Critical", "Estimated", "Manual", "Marked", "Active", "ExternalTask", "Overallocated",
+                     "EffortDriven", "Enterprise", "EnterpriseGeneric", "CanLevel", "IsTeam", "IgnoreResourceCalendar", "SubProjectReadOnly"
+                    Return False
+                Case "Number", "Cost", "Work", "Duration"
+                    Return 0
+            End Select
+            If System.Text.RegularExpressions.Regex.IsMatch(name, "(Cost|Work|Duration|Units|Percent|Complete|Rate|Slack|Variance|Delay|Priority|PerDay|PerWeek|PerMonth|Digits|Accrual|ACWP|BCWP|BCWS|EAC|VAC|CPI|SPI|TCPI|CV|SV)$") Then Return 0
+            Return ""
+        End Function
+
+        ''' <summary>The kind of a field by its name: Text1 is Text, Baseline3Cost is Cost.</summary>
+        Friend Shared Function Kind(name As String) As String
+            Dim n = System.Text.RegularExpressions.Regex.Replace(name, "\d+", "")
+            If n.StartsWith("Baseline") AndAlso n.Length > 8 Then n = "Baseline" & n.Substring(8)
+            For Each k In {"OutlineCode", "Text", "Flag", "Number", "Cost", "Duration", "Work"}
+                If n = k OrElse n.EndsWith(k) AndAlso k <> "Text" Then Return k
+            Next
+            If n = "BaselineStart" OrElse n = "BaselineFinish" Then Return n
+            Return n
+        End Function
+
+        ''' <summary>Text handed to SetField, as the field keeps it.</summary>
+        Friend Shared Function Convert(name As String, value As String) As Object
+            Select Case Kind(name)
+                Case "Flag"
+                    Return value IsNot Nothing AndAlso (value.Equals("Yes", StringComparison.OrdinalIgnoreCase) OrElse value.Equals("True", StringComparison.OrdinalIgnoreCase) OrElse value = "1")
+                Case "Number", "Cost", "Work", "Duration"
+                    Dim d As Double
+                    If Double.TryParse(value, Globalization.NumberStyles.Any, Globalization.CultureInfo.CurrentCulture, d) Then Return d
+                    If Double.TryParse(value, Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, d) Then Return d
+                    Return value
+                Case "Start", "Finish", "Date"
+                    Dim dt As DateTime
+                    If DateTime.TryParse(value, dt) Then Return dt
+                    Return value
+                Case Else
+                    Return value
+            End Select
+        End Function
+    End Class
+
+End Namespace

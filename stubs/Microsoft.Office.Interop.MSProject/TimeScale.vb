@@ -1,0 +1,94 @@
+' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject):
+' timephased values. A range is cut into periods of the unit asked for; each period's value is
+' kept on its task, resource or assignment by data type and period start.
+Namespace Microsoft.Office.Interop.MSProject
+
+    Public Class TimeScaleValues
+        Inherits _Collection(Of TimeScaleValue)
+
+        Friend Sub New(owner As _FieldStore, startDate As Date, endDate As Date, type As String, unit As PjTimescaleUnit, count As Integer)
+            Dim s = PeriodStart(startDate, unit)
+            If count < 1 Then count = 1
+            Do
+                Dim e = s
+                For i = 1 To count
+                    e = NextPeriod(e, unit)
+                Next
+                Items.Add(New TimeScaleValue(owner, type, s, e))
+                s = e
+            Loop While s <= endDate
+        End Sub
+
+        Default Public ReadOnly Property Item(Index As Object) As TimeScaleValue
+            Get
+                Return Items(CInt(Index) - 1)
+            End Get
+        End Property
+
+        Public Function Add(Value As Object, Optional StartDate As Object = Nothing) As TimeScaleValue
+            Dim last = Items(Items.Count - 1)
+            last.Value = Value
+            Return last
+        End Function
+
+        Private Shared Function PeriodStart(d As Date, unit As PjTimescaleUnit) As Date
+            Select Case unit
+                Case PjTimescaleUnit.pjTimescaleYears : Return New Date(d.Year, 1, 1)
+                Case PjTimescaleUnit.pjTimescaleHalfYears : Return New Date(d.Year, If(d.Month <= 6, 1, 7), 1)
+                Case PjTimescaleUnit.pjTimescaleQuarters : Return New Date(d.Year, ((d.Month - 1) \ 3) * 3 + 1, 1)
+                Case PjTimescaleUnit.pjTimescaleMonths : Return New Date(d.Year, d.Month, 1)
+                Case PjTimescaleUnit.pjTimescaleThirdsOfMonths : Return New Date(d.Year, d.Month, If(d.Day <= 10, 1, If(d.Day <= 20, 11, 21)))
+                Case PjTimescaleUnit.pjTimescaleWeeks : Return d.Date.AddDays(-CInt(d.DayOfWeek))
+                Case PjTimescaleUnit.pjTimescaleHours : Return d.Date.AddHours(d.Hour)
+                Case PjTimescaleUnit.pjTimescaleMinutes : Return d.Date.AddMinutes(Math.Floor(d.TimeOfDay.TotalMinutes))
+                Case Else : Return d.Date
+            End Select
+        End Function
+
+        Private Shared Function NextPeriod(d As Date, unit As PjTimescaleUnit) As Date
+            Select Case unit
+                Case PjTimescaleUnit.pjTimescaleYears : Return d.AddYears(1)
+                Case PjTimescaleUnit.pjTimescaleHalfYears : Return d.AddMonths(6)
+                Case PjTimescaleUnit.pjTimescaleQuarters : Return d.AddMonths(3)
+                Case PjTimescaleUnit.pjTimescaleMonths : Return d.AddMonths(1)
+                Case PjTimescaleUnit.pjTimescaleThirdsOfMonths : Return If(d.Day < 21, d.AddDays(10), New Date(d.Year, d.Month, 1).AddMonths(1))
+                Case PjTimescaleUnit.pjTimescaleWeeks : Return d.AddDays(7)
+                Case PjTimescaleUnit.pjTimescaleHours : Return d.AddHours(1)
+                Case PjTimescaleUnit.pjTimescaleMinutes : Return d.AddMinutes(1)
+                Case Else : Return d.AddDays(1)
+            End Select
+        End Function
+    End Class
+
+    Public Class TimeScaleValue
+        Private ReadOnly owner As _FieldStore
+        Private ReadOnly key As String
+
+        Friend Sub New(owner As _FieldStore, type As String, startDate As Date, endDate As Date)
+            Me.owner = owner
+            Me.StartDate = startDate
+            Me.EndDate = endDate
+            key = "~" & type & "@" & startDate.ToString("o") & "/" & endDate.ToString("o")
+        End Sub
+
+        Public ReadOnly Property StartDate As Date
+        Public ReadOnly Property EndDate As Date
+
+        ''' <summary>The period's value; empty when none was set.</summary>
+        Public Property Value As Object
+            Get
+                Dim v As Object = Nothing
+                If owner.Values.TryGetValue(key, v) Then Return v
+                Return ""
+            End Get
+            Set(value As Object)
+                owner.Values(key) = value
+            End Set
+        End Property
+
+        Public Sub Clear()
+            owner.Values.Remove(key)
+        End Sub
+    End Class
+
+End Namespace
