@@ -42,6 +42,11 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Property DisplayPlanningWizard As Boolean
         Public Property UsableHeight As Double = 600
         Public Property UsableWidth As Double = 800
+        ''' <summary>The host window's position and size, in points.</summary>
+        Public Property Left As Double
+        Public Property Top As Double
+        Public Property Width As Double = 800
+        Public Property Height As Double = 600
 
         ''' <summary>The project the user works in; Nothing when none is open.</summary>
         Public Property ActiveProject As Project
