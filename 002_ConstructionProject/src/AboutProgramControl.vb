@@ -19,7 +19,7 @@ Public Class AboutProgramControl
             IsSettingsLoaded = True
 
         Catch exp As Exception
-            Misc.ShowErrorDialog(exp.ToString)
+            ixlemex.Misc.ShowErrorDialog(exp.ToString)
         End Try
     End Sub
 

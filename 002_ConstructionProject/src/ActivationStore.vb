@@ -2,7 +2,9 @@ Imports System.ServiceModel
 
 Class ActivationStore
 
-    Private Shared ReadOnly _licStoreUrl As String = $"https://vendor.example/downloads/lc"
+    ' The licence store and the licence service are read from the settings (LicStoreUrl,
+    ' wsULendpoint), never from a fixed address.
+    Private Shared ReadOnly _licStoreUrl As String = My.Settings.LicStoreUrl
     Private Shared ReadOnly _installUrl As String = $"https://vendor.example"
 
     ''' <summary>
@@ -11,7 +13,7 @@ Class ActivationStore
     ''' </summary>
     Public Shared ReadOnly Property wsULendpoint() As EndpointAddress
         Get
-            Return New EndpointAddress("https://vendor.example:443/ws/server.php")
+            Return New EndpointAddress(My.Settings.wsULendpoint)
         End Get
     End Property
 

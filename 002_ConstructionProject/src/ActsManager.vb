@@ -1,3 +1,4 @@
+Imports ConstructionProject.DALREBEX_Main
 Imports Microsoft.Office.Interop
 
 ''' <summary>

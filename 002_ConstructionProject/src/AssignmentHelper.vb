@@ -250,7 +250,7 @@ Class AssignmentHelper
     Public Shared Function GetOrCreateAssnByRes(t As MSProject.Task, r As MSProject.Resource) As MSProject.Assignment
         Dim a As MSProject.Assignment = GetAssnByRes(t, r)
         If a Is Nothing Then
-            Log("Добавляю назначение " & r.Name, level:=GlobalLogger.Messages.LogLevel.Debug)
+            Log("Добавляю назначение " & r.Name, msgType:=GlobalLogger.Messages.LogLevel.Debug)
             a = CreateAssnByRes(t, r)
         End If
         Return a
@@ -264,11 +264,11 @@ Class AssignmentHelper
                                     r As MSProject.Resource,
                                     Optional tryCloneResource As Boolean = True) As MSProject.Assignment
 
-        Log($"Добавляю назначение ресурса '{r.Name}' задаче '{t.Name}'", level:=GlobalLogger.Messages.LogLevel.Debug)
+        Log($"Добавляю назначение ресурса '{r.Name}' задаче '{t.Name}'", msgType:=GlobalLogger.Messages.LogLevel.Debug)
         Try
             Return t.Assignments.Add(t.ID, r.ID)
         Catch ex As Exception
-            Log("Назначение не добавлено", level:=GlobalLogger.Messages.LogLevel.Debug)
+            Log("Назначение не добавлено", msgType:=GlobalLogger.Messages.LogLevel.Debug)
             Throw New Exception("CreateAssnByResException", ex)
         End Try
     End Function

@@ -20,9 +20,9 @@ Public Class CalcLogger
     End Sub
 
     Public Sub Log(msgText As String, Optional taskId As Integer = -1, Optional msgType As GlobalLogger.Messages.LogLevel = GlobalLogger.Messages.LogLevel.Info,
-                   Optional skipStack As Integer = 0, Optional overrideModName As String = Nothing)
+                   Optional skipStack As Integer = 0, Optional msgSource As String = Nothing)
         If Disable Then Return
-        Dim msg = GlobalLogger.Log(msgText, , msgType, IIf(overrideModName Is Nothing, modName, overrideModName))
+        Dim msg = GlobalLogger.Log(msgText, , msgType, IIf(msgSource Is Nothing, modName, msgSource))
         ' The +1 skips this method's own frame, so the stored source is the caller.
         msg.StoreSource(skipStack + 1)
         msg.CalcID = calcID

@@ -46,6 +46,13 @@ Friend Class CallbackRegistrator
         End If
     End Sub
 
+    ' регистрация команды по идентификатору: строит дескриптор и возвращает его
+    Friend Shared Function RegisterCallback(id As String, Callback As Callback, Optional NeedDBConnection As Boolean = False, Optional NeedOpenProject As Boolean = False) As CallbackDescr
+        Dim cbDescr As New CallbackDescr(id, Callback, NeedDBConnection, NeedOpenProject)
+        RegisterCallback(cbDescr)
+        Return cbDescr
+    End Function
+
     ' обработчик нажатий на элемент управления
     Private Shared Sub CommandBarButtonHandler(ctrl As Microsoft.Office.Core.CommandBarButton, ByRef cancel As Boolean)
         Dim id As String

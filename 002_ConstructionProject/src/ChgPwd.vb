@@ -29,7 +29,7 @@ Public Class ChgPwd
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1_SQST_enterd.Click 'check SaltQuestion
 
         If _PwdRecoveyBySQST Then
-            If Hash512(TextBox1_SQST.Text, _uinfo.SALT) = _uinfo.SQST Then
+            If UserScr.Hash512(TextBox1_SQST.Text, _uinfo.SALT) = _uinfo.SQST Then
 
                 Label2_TypePwd.Visible = True
                 Label3_ReTypePwd.Visible = True
@@ -45,7 +45,7 @@ Public Class ChgPwd
                 Me.Close()
             End If
         Else
-            If Hash512(TextBox1_SQST.Text, _uinfo.SALT) = _uinfo.PWD Then
+            If UserScr.Hash512(TextBox1_SQST.Text, _uinfo.SALT) = _uinfo.PWD Then
 
                 Label2_TypePwd.Visible = True
                 Label3_ReTypePwd.Visible = True
@@ -66,7 +66,7 @@ Public Class ChgPwd
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2_NewPwds_Enterd.Click
         If TextBox2_Pwd1.Text = TextBox3_Pwd2.Text Then
 
-            Dim tmppwd As String = Hash512(TextBox2_Pwd1.Text, _uinfo.SALT)
+            Dim tmppwd As String = UserScr.Hash512(TextBox2_Pwd1.Text, _uinfo.SALT)
             Using wsc As New wsUL.CPULPortTypeClient(ActivationStore.HttpsBinding, ActivationStore.wsULendpoint)
 
                 If wsc.user_chPwd(_uinfo.UID, tmppwd, _uinfo.SALT, _uinfo.SQST) = 1 Then

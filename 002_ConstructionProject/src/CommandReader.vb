@@ -34,7 +34,7 @@ Public Class CommandReader
         Try
             Dim ZipFile = $"{SM.SharedLocalSettingsPath}\{TPExchange.Misc.LicenseExprortName}.zip"
             If SM.CheckInternetConnection() Then
-                Using webClient As Net.WebClient = New Net.WebClient
+                Using webClient As System.Net.WebClient = New System.Net.WebClient
                     webClient.Proxy = SM.ProxySet.GetProxy()
                     Dim LocalFile = $"{SM.SharedLocalSettingsPath}/{TPExchange.Misc.LicenseExprortName}.zip"
 

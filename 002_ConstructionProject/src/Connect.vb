@@ -167,7 +167,7 @@ Public NotInheritable Class Connect
         Try
 
             Dim AppVersion As Version = Nothing
-            If Version.TryParse(application.Build, AppVersion) Then
+            If System.Version.TryParse(application.Build, AppVersion) Then
                 ' Only hosts with major version 15 or lower are filtered here, and 16 and up
                 ' always pass. Within that range only 15.0 with build 4569 or higher is accepted.
                 ' For example, "14.0.7015" and "15.0.4420" are rejected, while "15.0.4569" and

@@ -67,4 +67,5 @@ Partial Public Class CreateExcelSchema
     Friend WithEvents btOpenPeriods As System.Windows.Forms.Button
 
     Private _schema As XmlNode
+    Private _xschema As New XmlDocument
 End Class

@@ -96,7 +96,7 @@ Public Class DALREBEX_CreatingEntResMT
             ' Select() with no filter returns every row of LookupTableTrees.
             all_RBS = lookupTableDs.LookupTableTrees.Select()
         Catch soapEx As SoapException
-        Catch wex As Net.WebException
+        Catch wex As System.Net.WebException
         Catch ex As Exception
         End Try
     End Sub

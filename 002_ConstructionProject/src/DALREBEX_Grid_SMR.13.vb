@@ -9,8 +9,6 @@ Imports WinFrame.WinGrid
 Partial Public Class DALREBEX_Grid_SMR
     Inherits System.Windows.Forms.Form
 
-    Public Property pj As Project
-    Public Property SubConNotAssignedTaskExist As Boolean
 
 #Region "OutCost Calculation"
     'Выполняется до расчета внутренних (см. комментарий в коде)

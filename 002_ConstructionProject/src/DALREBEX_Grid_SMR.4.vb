@@ -4,7 +4,6 @@ Imports WinFrame.WinGrid.Specialized
 Partial Public Class DALREBEX_Grid_SMR
     Inherits Form
 
-    Property pj As Microsoft.Office.Interop.MSProject.Project
 
     ''' <summary>
     ''' Returns True when the edit must be cancelled. Give exactly one of row or tsk: the row

@@ -9,7 +9,6 @@ Imports WinFrame.GanttImageComboBoxWinGrid.DrawItemsGantt
 Partial Public Class DALREBEX_Grid_SMR
     Inherits System.Windows.Forms.Form
 
-    Public Property pj As Project
     ''' <summary>
     ''' Returns True when the change is declined or fails (user cancel, bad task ID, any exception)
     ''' and False when it was applied.

@@ -242,7 +242,7 @@ Partial Public Class DALREBEX_Grid_SMR
                                     Else
                                         If assg.Start < Tstart Then assg.Start = Tstart
                                     End If
-                                    Windows.Forms.Application.DoEvents()
+                                    System.Windows.Forms.Application.DoEvents()
                                     assg.Number20 = Math.Round(assg.Work, 5)
                                     assg.Number17 = Math.Round((60 * pj.HoursPerDay * assg.Work) / assg.Task.Duration, 5)
                                     dCostFact = Round(assg.Work * assg.Cost2, 4)

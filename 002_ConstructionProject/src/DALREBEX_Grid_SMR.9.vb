@@ -3,8 +3,6 @@ Imports Microsoft.Office.Interop.MSProject
 Partial Public Class DALREBEX_Grid_SMR
     Inherits System.Windows.Forms.Form
 
-    Public Property inTask As Task
-    Public Property pj As Project
 
 
 #Region "Form Control"
@@ -149,7 +147,7 @@ Partial Public Class DALREBEX_Grid_SMR
             Else
                 Dim ReportPath_ = CType(ComboBox1_Reports.SelectedValue, String)
                 If Not String.IsNullOrEmpty(ReportPath_) AndAlso Not ReportPath_.Contains(DALREBEX_Constants.NoReportFound) _
-                Then TPExchange.TpImportExport.ExportSchema(ReportPath_, inTask.ID)
+                Then TpImportExport.ExportSchema(ReportPath_, inTask.ID)
             End If
         End If
     End Sub

@@ -122,7 +122,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                     For Each myAssignment As Object In Ass
                         Monitor.Enter(myAssignment)
                         Try
-                            Await ClearBS6_Assg(myAssignment)
+                            ClearBS6_Assg(myAssignment)
 
                             ' Each key is the start of a work period. A period ends where the next
                             ' one starts.
@@ -136,7 +136,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                             End If
                             ' Fills Ass_Prev with this assignment's values. Everything written to
                             ' the baselines below comes from it.
-                            Await ConstructionAssignmentUpdate_Async(myAssignment, SubCntField, Is_pjEnterprise, Ass_Prev)
+                            ConstructionAssignmentUpdate(myAssignment, SubCntField, Is_pjEnterprise, Ass_Prev.Assg_Work_Value, Ass_Prev.Assg_ActualWork_Value, Ass_Prev.Assg_Cost4_Value, Ass_Prev.Assg_Cost5_Value, Ass_Prev.Assg_Cost7_Value, Ass_Prev.Assg_Cost8_Value, Ass_Prev.Assg_Cost9_Value, Ass_Prev.Assg_Cost10_Value)
 
                             ' Cost resources skip the period split. All their timephased and total
                             ' baselines are zeroed in the Else branch instead.

@@ -1,7 +1,7 @@
 Imports Microsoft.Office.Interop.MSProject
 Imports Task = Microsoft.Office.Interop.MSProject.Task
 
-Partial Public Module DALREBEX_Main
+Partial Public NotInheritable Class DALREBEX_Main
 
     Partial Private Class TaskCalc
 
@@ -15,7 +15,7 @@ Partial Public Module DALREBEX_Main
         ''' Baseline6Cost is zeroed for manual tasks too. Errors are shown to the user, not
         ''' rethrown.
         ''' </summary>
-        Private Async Function ClearBS6_Task(task_ As Task) As System.Threading.Tasks.Task
+        Friend Shared Async Function ClearBS6_Task(task_ As Task) As System.Threading.Tasks.Task
             Try
                 If Not task_.Manual Then
 
@@ -196,7 +196,7 @@ Partial Public Module DALREBEX_Main
     ''' All clears finish before the project is recalculated, and the recalculation finishes before
     ''' any save. Any failure gives one critical message.
     ''' </summary>
-    Private Async Function C2_BaselinePrep(pj As Project, BS_NotUsed() As Boolean) As System.Threading.Tasks.Task
+    Private Shared Async Function C2_BaselinePrep(pj As Project, BS_NotUsed() As Boolean) As System.Threading.Tasks.Task
         Try
             Dim tasksAsync As New List(Of System.Threading.Tasks.Task)
 
@@ -218,4 +218,4 @@ Partial Public Module DALREBEX_Main
         Return
     End Function
 
-End Module
+End Class

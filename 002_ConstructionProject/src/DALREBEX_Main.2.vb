@@ -30,7 +30,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                     If CheckInStr("CON,СМР,БМР", tsk.Text29) Then
                         ShowProgress(String.Format(My.Resources.DALREBEXLoc_messages.MainProgress_pror, CStr(tsk.ID)))
                         ' This lets the progress message repaint during a long pass.
-                        Application.DoEvents()
+                        System.Windows.Forms.Application.DoEvents()
                         Dim origType As MSProject.PjTaskFixedType = tsk.Type
                         Dim mainAssg As MSProject.Assignment
                         Dim actualTsv, workTsv As MSProject.TimeScaleValues

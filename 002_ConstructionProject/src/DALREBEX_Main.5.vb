@@ -132,7 +132,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                 ct.ThrowIfCancellationRequested()
                 ShPrg.pjIndex = pj.ID
                 ShPrg.ProgressChanged(My.Resources.DALREBEXLoc_strings.DALREBEX_Main_ShowProgress_Start, 1)
-                Application.DoEvents()
+                System.Windows.Forms.Application.DoEvents()
             End If
 
             ' Manual mode keeps Project from recalculating during preparation. Automatic is
@@ -174,7 +174,7 @@ Partial Public NotInheritable Class DALREBEX_Main
             If cancellationPossible Then
                 ct.ThrowIfCancellationRequested()
                 ShPrg.ProgressChanged(My.Resources.DALREBEXLoc_strings.DALREBEX_Main_ShowProgress_PreProcessing, 5)
-                Application.DoEvents()
+                System.Windows.Forms.Application.DoEvents()
             End If
 
             Try
@@ -195,7 +195,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                             percentComplete_old = percentComplete
                             ShPrg.ProgressChanged(My.Resources.DALREBEXLoc_strings.DALREBEX_Main_ShowProgress_BSclearing, percentComplete)
                         End If
-                        Application.DoEvents()
+                        System.Windows.Forms.Application.DoEvents()
                     End If
                 Next m1
 
@@ -209,7 +209,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                     End If
 
                     ShowProgress(My.Resources.DALREBEXLoc_messages.MainProgress_clr & " ..." & m2 + 4 & " - 13")
-                    Application.DoEvents()
+                    System.Windows.Forms.Application.DoEvents()
 
                     If cancellationPossible Then
                         ct.ThrowIfCancellationRequested()
@@ -219,7 +219,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                             ShPrg.ProgressChanged(My.Resources.DALREBEXLoc_strings.DALREBEX_Main_ShowProgress_BSsaving, percentComplete)
                         End If
 
-                        Application.DoEvents()
+                        System.Windows.Forms.Application.DoEvents()
                     End If
                 Next m2
                 pj.Application.Calculation = MSP.PjCalculation.pjManual
@@ -314,7 +314,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                                         ShPrg.ProgressChanged(My.Resources.DALREBEXLoc_strings.DALREBEX_Main_ShowProgress_TaskProc, percentComplete)
                                     End If
 
-                                    Application.DoEvents()
+                                    System.Windows.Forms.Application.DoEvents()
                                 End If
 
                                 ' A task at 100 % gets Flag19 set. Nothing here clears it.
@@ -375,7 +375,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                                     ' The asgBs*Cost values and tbs4work read below are whatever
                                     ' this call leaves in them. They are not reset between
                                     ' assignments.
-                                    ConstructionAssignmentUpdate(asg, workScale, is4Server, actualCostAssgIN, tbs4work, asgBs4Cost, asgBs5Cost, asgBs7Cost, asgBs8Cost, asgBs9Cost, asgBs10Cost)
+                                    TaskCalc.ConstructionAssignmentUpdate(asg, workScale, is4Server, actualCostAssgIN, tbs4work, asgBs4Cost, asgBs5Cost, asgBs7Cost, asgBs8Cost, asgBs9Cost, asgBs10Cost)
 
                                     If asg.ResourceType <> MSP.PjResourceTypes.pjResourceTypeCost Then
                                         '----------Расчет выполненных объемов и стоимости по назначению--------------------
@@ -679,7 +679,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                                 ' BS6 is always cleared. It is rebuilt only when a Flag20
                                 ' assignment exists and baseline 6 is free. A failure is logged
                                 ' and the task loop goes on.
-                                ClearBS6_Task(ta)
+                                TaskCalc.ClearBS6_Task(ta)
                                 Try
                                     If String.IsNullOrEmpty(brc_bs6_task) = False Then
                                         If UsedBaselines(6) = False Then CreateActedTaskTimesphased_BS6data(ta)
@@ -718,7 +718,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                             ShPrg.ProgressChanged(My.Resources.DALREBEXLoc_strings.DALREBEX_Main_ShowProgress_ResProc, percentComplete)
                         End If
 
-                        Application.DoEvents()
+                        System.Windows.Forms.Application.DoEvents()
                     End If
                     Bs4CostAmIN = 0
                     Bs5CostAmIN = 0
@@ -892,7 +892,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                                     ShPrg.ProgressChanged(My.Resources.DALREBEXLoc_strings.DALREBEX_Main_ShowProgress_Totalization, percentComplete)
                                 End If
 
-                                Application.DoEvents()
+                                System.Windows.Forms.Application.DoEvents()
                             End If
 
                             ' Inserted subproject rows are not totalled here. Their parent copies

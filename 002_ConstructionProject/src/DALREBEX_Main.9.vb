@@ -7,7 +7,7 @@ Imports Microsoft.Office.Interop
 Imports Microsoft.Office.Interop.MSProject
 Imports System.Linq
 
-Partial Public Module DALREBEX_Main
+Partial Public NotInheritable Class DALREBEX_Main
 
     Private Partial Class TaskCalc
 
@@ -491,4 +491,4 @@ Partial Public Module DALREBEX_Main
 
     End Class
 
-End Module
+End Class

@@ -19,6 +19,8 @@ Public Enum EnumLanguage As Integer
   RU = 1049
   EN = 1033
   UK = 1058
+  ''' <summary>No particular language (not a locale).</summary>
+  Any = 0
 End Enum
 
 Public Enum EnumLicenseType As Integer
@@ -107,4 +109,24 @@ Public Enum UpdateStatuses As Integer
   Changed = 1
   Merged = 2
   Applyed = 3
+End Enum
+
+''' <summary>Error codes the configuration web service answers with (WebServiceManager.ShowError).</summary>
+Public Enum EnumWSError As Integer
+  WsFieldEmpty = 1
+  WsSIDNotFound = 2
+  WsSIDOutDated = 3
+  WsIpConflict = 4
+  WsLicenseNotFound = 5
+  WsAccessDenied = 6
+  WsCantSave = 7
+  WsWrongConfigType = 8
+  WsConfigTypeNotFound = 9
+  WsCompanyNotFound = 10
+  WsConfigNotFound = 11
+  WsSIDSaveError = 12
+  WsSIDCreateError = 13
+  WsTemplateNotFound = 14
+  WsUserNotFound = 15
+  WsUserDuplicate = 16
 End Enum

@@ -7,7 +7,7 @@ Public Class ExchangeLocalFoldersControl
             lfReadyForImportRestr.Checked = SM.settingsStoreManager.GetBool("lfReadyForImportRestr", False)
             IsSettingsLoaded = True
         Catch ex As Exception
-            Misc.ShowErrorDialog(ex.ToString)
+            ixlemex.Misc.ShowErrorDialog(ex.ToString)
         End Try
     End Sub
 
@@ -27,7 +27,7 @@ Public Class ExchangeLocalFoldersControl
                 End If
             End If
         Catch ex As Exception
-            Misc.ShowErrorDialog(ex.ToString)
+            ixlemex.Misc.ShowErrorDialog(ex.ToString)
         End Try
     End Sub
 

@@ -87,3 +87,56 @@ Public MustInherit Class ExecutionStep
     End Set
   End Property
 End Class
+''' <summary>
+''' A named sequence of steps, run in order by StartDoSteps. The run stops at the first step that
+''' fails; a step that throws CancelExecutionException ends it as cancelled.
+''' </summary>
+Public MustInherit Class ExecutionSteps
+  Public Event StepCompleted(ByVal s As ExecutionStep)
+  Public Event Completed(ByVal ok As Boolean, ByVal cancelled As Boolean)
+
+  Private _Name As String
+  Private ReadOnly _Steps As New System.ComponentModel.BindingList(Of ExecutionStep)
+
+  Public Sub New()
+  End Sub
+
+  Public Property Name() As String
+    Get
+      Return _Name
+    End Get
+    Set(ByVal value As String)
+      _Name = value
+    End Set
+  End Property
+
+  ''' <summary>The steps in running order; the dialogs bind their grid to this list.</summary>
+  Public ReadOnly Property Steps() As System.ComponentModel.BindingList(Of ExecutionStep)
+    Get
+      Return _Steps
+    End Get
+  End Property
+
+  Public Sub StartDoSteps()
+    Dim allOk As Boolean = True
+    Dim cancelled As Boolean = False
+    For Each s As ExecutionStep In _Steps
+      Try
+        s.Ok = s.DoStep()
+      Catch ex As CancelExecutionException
+        s.Ok = False
+        s.Status = ex.Message
+        cancelled = True
+      Catch ex As Exception
+        s.Ok = False
+        s.Status = ex.Message
+      End Try
+      RaiseEvent StepCompleted(s)
+      If Not s.Ok Then
+        allOk = False
+        Exit For
+      End If
+    Next
+    RaiseEvent Completed(allOk, cancelled)
+  End Sub
+End Class

@@ -16,8 +16,8 @@ Public Class ExportSchema
         Dim excelSchemasPath = SM.ExcelSchemasPath
         ' Without a stored schemas file an empty root is used, so the grid stays empty and any
         ' export reports nothing selected.
-        If IsFileExist(excelSchemasPath, "ExcelSchemas") Then
-            LoadXmlDoc(excelSchemasPath, "ExcelSchemas", xSchema)
+        If ConfigManager.IsFileExist(excelSchemasPath, "ExcelSchemas") Then
+            ConfigManager.LoadXmlDoc(excelSchemasPath, "ExcelSchemas", xSchema)
         Else
             xSchema.LoadXml("<Schemas></Schemas>")
         End If

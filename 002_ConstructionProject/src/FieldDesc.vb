@@ -48,7 +48,7 @@ Public Class FieldDesc
         End Get
     End Property
 
-    Friend ReadOnly Property FieldValue(task As MSProject.Task) As Object
+    Friend Default ReadOnly Property FieldValue(task As MSProject.Task) As Object
         Get
             ' Spaces are removed so a display name matches the task's property name, e.g. "Actual
             ' Work" becomes "ActualWork".

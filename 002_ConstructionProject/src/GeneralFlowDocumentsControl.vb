@@ -19,7 +19,7 @@ Public Class GeneralFlowDocumentsControl
 
             IsSettingsLoaded = True
         Catch ex As Exception
-            Misc.ShowErrorDialog(ex.ToString)
+            ixlemex.Misc.ShowErrorDialog(ex.ToString)
         End Try
     End Sub
 
@@ -37,7 +37,7 @@ Public Class GeneralFlowDocumentsControl
             SM.settingsStoreManager.SetItem("communicationTypeSharepoint", communicationTypeSharepoint.Checked)
             SM.settingsStoreManager.SetItem("communicationTypeSharepointOnline", communicationTypeSharepointOnline.Checked)
         Catch ex As Exception
-            Misc.ShowErrorDialog(ex.ToString)
+            ixlemex.Misc.ShowErrorDialog(ex.ToString)
         End Try
     End Sub
 End Class

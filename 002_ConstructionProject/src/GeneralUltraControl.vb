@@ -42,7 +42,7 @@ Public Class GeneralUltraControl
             IsSettingsLoaded = True
 
         Catch ex As Exception
-            Misc.ShowErrorDialog(ex.ToString)
+            ixlemex.Misc.ShowErrorDialog(ex.ToString)
         End Try
     End Sub
 
@@ -67,7 +67,7 @@ Public Class GeneralUltraControl
             SM.settingsStoreManager.SetItem("UltraDontPublishDetailResources", cbDontPublishDetailResources.Checked.ToString)
 
         Catch ex As Exception
-            Misc.ShowErrorDialog(ex.ToString)
+            ixlemex.Misc.ShowErrorDialog(ex.ToString)
         End Try
     End Sub
 End Class

@@ -475,7 +475,7 @@ Public Class LoadFromDocServices
     ''' </summary>
     Private Sub LoadFromDocServices_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         docMgr.Save()
-        LoadFromDocForm = Nothing
+        TpImportExport.LoadFromDocForm = Nothing
     End Sub
 
     Private Sub LoadFromDocServices_Shown(sender As Object, e As EventArgs) Handles Me.Shown

@@ -295,7 +295,7 @@ Partial Friend Class LoadFromExcelXML
             ' Subproject insert rows cannot be broken down. This is logged and nothing is added.
             If curentTask.Subproject <> "" Then
                 Dim msg = String.Format(My.Resources.strings.Excel_SubprojectTaskDetError, curentTask.Name)
-                Dim errRecord As New Errors.ErrorEntry(My.Resources.messages.LoadFromExcelXML_import, msg)
+                Dim errRecord As New ErrorEntry(My.Resources.messages.LoadFromExcelXML_import, msg)
                 _logger.Log(errRecord, _modName)
                 Exit Sub
             Else
@@ -471,7 +471,7 @@ Partial Friend Class LoadFromExcelXML
                             parentTaskFinded = False
                             If curentTask.Subproject <> "" Then
                                 Dim msg = String.Format(My.Resources.strings.Excel_SubprojectTaskDetError, curentTask.Name)
-                                Dim errRecord As New Errors.ErrorEntry(My.Resources.messages.LoadFromExcelXML_import, msg)
+                                Dim errRecord As New ErrorEntry(My.Resources.messages.LoadFromExcelXML_import, msg)
                                 _logger.Log(errRecord, _modName)
                             End If
                         End If

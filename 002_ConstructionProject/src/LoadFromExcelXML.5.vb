@@ -146,7 +146,7 @@ Partial Friend Class LoadFromExcelXML
         ofd.FileName = Me.filePath.Text
         ofd.Filter = String.Format("{0} Excel (*.xlsx,*.xml)|*.xlsx;*.xml", My.Resources.strings.Document)
 
-        If ofd.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+        If ofd.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
             Me.filePath.Text = ofd.FileName
             SelectFilePath = True
         Else

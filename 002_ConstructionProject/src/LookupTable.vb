@@ -26,7 +26,7 @@ Friend MustInherit Class LookupTable
             Next
 
             If Not String.IsNullOrEmpty(Errors) Then
-                Misc.ShowErrorDialog(String.Format(My.Resources.messages.Lookup_table_add, Name, Errors))
+                ixlemex.Misc.ShowErrorDialog(String.Format(My.Resources.messages.Lookup_table_add, Name, Errors))
                 Errors = String.Empty
             End If
 

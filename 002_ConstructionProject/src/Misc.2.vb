@@ -742,4 +742,13 @@ Module Misc
             Return retVal
         End Function
     End Class
+    ''' <summary>
+    ''' Base address the shared templates are downloaded from: the update address of the settings
+    ''' (CheckUpdates_url), without a trailing slash.
+    ''' </summary>
+    Friend ReadOnly Property MirrorLink As String
+        Get
+            Return SM.CheckUpdates_url.TrimEnd("/"c, "\"c)
+        End Get
+    End Property
 End Module

@@ -1,7 +1,7 @@
 Imports MSProject = Microsoft.Office.Interop.MSProject
 Imports MSO = Microsoft.Office.Interop.MSProject
 
-Partial Class PPInterop
+Partial Module PPInterop
 
     Partial Public Class TaskFields
         Inherits Fields
@@ -664,4 +664,4 @@ Partial Class PPInterop
 
     End Class
 
-End Class
+End Module

@@ -2,7 +2,7 @@ Option Explicit On
 
 Imports MSProject = Microsoft.Office.Interop.MSProject
 
-Partial Class PPInterop
+Partial Module PPInterop
 
     Partial Public Class TaskFields
         Inherits Fields
@@ -683,4 +683,4 @@ Partial Class PPInterop
 
     End Class
 
-End Class
+End Module

@@ -1,6 +1,6 @@
 Imports Microsoft.Office.Interop.MSProject
 
-Partial Friend Class PPInterop
+Partial Friend Module PPInterop
 
     Partial Public Class AssignmentFields
         Inherits Fields
@@ -751,4 +751,4 @@ Partial Friend Class PPInterop
 #End Region
     End Class
 
-End Class
+End Module

@@ -1,6 +1,6 @@
 Imports MSP = Microsoft.Office.Interop.MSProject
 
-Partial Class PPInterop
+Partial Module PPInterop
 
 	Partial Public Class AssignmentFields
 		Inherits Fields
@@ -574,4 +574,4 @@ Partial Class PPInterop
 
 	End Class
 
-End Class
+End Module

@@ -1,7 +1,7 @@
 Imports Microsoft.Office.Interop
 Imports Microsoft.Office.Interop.MSProject
 
-Partial Friend Class PPInterop
+Partial Friend Module PPInterop
 
     Partial Public Class AssignmentFields
         Inherits Fields
@@ -672,4 +672,4 @@ Partial Friend Class PPInterop
         End Property
     End Class
 
-End Class
+End Module

@@ -1,6 +1,6 @@
 Imports Microsoft.Office.Interop
 
-Partial Class PPInterop
+Partial Module PPInterop
 
     Partial Public Class ResourceFields
         Inherits Fields
@@ -751,4 +751,4 @@ Partial Class PPInterop
 
     End Class
 
-End Class
+End Module

@@ -5,7 +5,7 @@ Imports PX = Microsoft.Office.Project.Server
 Imports Microsoft.Office
 Imports VB = Microsoft.VisualBasic
 
-Partial Friend Class PPInterop
+Partial Friend Module PPInterop
 
     Partial Public Class ResourceFields
         Inherits Fields
@@ -622,4 +622,4 @@ Partial Friend Class PPInterop
     End Class
 
 
-End Class
+End Module

@@ -1,2 +1,2 @@
-Partial Friend Class PPInterop
-End Class
+Partial Friend Module PPInterop
+End Module

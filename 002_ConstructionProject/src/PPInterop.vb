@@ -1,7 +1,7 @@
 Imports MSProject = Microsoft.Office.Interop.MSProject
 Imports System.Reflection
 
-Partial Class PPInterop
+Partial Module PPInterop
 
 #Region "Measure Optimization"
     Partial Class MeasureChecker
@@ -719,4 +719,4 @@ Partial Class PPInterop
     End Class
 #End Region
 
-End Class
+End Module

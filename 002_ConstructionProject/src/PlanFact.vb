@@ -14,10 +14,10 @@ Public Class PlanFact
 			Dim ProjectFinish = CDate(PPInterop.application.ActiveProject.ProjectFinish)
 			' Builds one entry for each calendar month the project spans, from the first day to
 			' the last day. A project running from March to May gives three entries.
-			For Year = ProjectStart.Year To ProjectFinish.Year
+			For Year As Integer = ProjectStart.Year To ProjectFinish.Year
 				Dim FirstMonth = If(Year = ProjectStart.Year, ProjectStart.Month, 1)
 				Dim LastMonth = If(Year = ProjectFinish.Year, ProjectFinish.Month, 12)
-				For Month = FirstMonth To LastMonth
+				For Month As Integer = FirstMonth To LastMonth
 					PeriodValues.Add(New Date(Year, Month, 1), New Date(Year, Month, DateTime.DaysInMonth(Year, Month)))
 				Next
 			Next

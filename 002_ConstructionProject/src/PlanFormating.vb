@@ -1,3 +1,4 @@
+Imports Microsoft.Office.Interop
 ''' <summary>
 ''' Assignment block with one column per role. Each column is headed by the chosen resource and its
 ''' label, holds one data row per task, and ends in a total.
@@ -394,10 +395,10 @@ Public Class ResTotalsPart
                 WriteCell(sheet, coors, Nothing, ExcelDocument.XCell.XCellType.ct_String, "")
                 coors.y += 1
             Next
-            Dim dtarnge As Range = Nothing
+            Dim dtarnge As ExcelDocument.Range = Nothing
             ' With no rows, no validation is added.
             If rows > 0 Then
-                dtarnge = New Range(dtacoors.x, dtacoors.y, dtacoors.x, coors.y - 1)
+                dtarnge = New ExcelDocument.Range(dtacoors.x, dtacoors.y, dtacoors.x, coors.y - 1)
             End If
             If Not dtarnge Is Nothing Then
                 Dim sqref As String = "R" & dtarnge.yMin.ToString & "C" & dtarnge.xMin.ToString

@@ -103,7 +103,7 @@ Public Class ProgressInfo
         Dim psi As ProgressInfo = New ProgressInfo()
         ' Application.Run gives this thread its own message loop, which ends when the timer closes
         ' the window.
-        Application.Run(New ProgressInfo())
+        System.Windows.Forms.Application.Run(New ProgressInfo())
     End Sub
 
     Public Class ProgressReporter

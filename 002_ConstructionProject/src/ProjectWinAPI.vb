@@ -252,7 +252,7 @@ Public Class ProjectWinAPI
 
 
     Public Class ProjectAppWindow
-        Inherits AppWindow
+        Inherits ixlemex.AppWindow
 
         Private Shared window As ProjectAppWindow = Nothing
 
@@ -270,7 +270,7 @@ Public Class ProjectWinAPI
         End Function
 
         Public Sub New()
-            MyBase.New("JWinproj-WhimperMainClass", Nothing)
+            MyBase.New("JWinproj-WhimperMainClass")
         End Sub
 
     End Class

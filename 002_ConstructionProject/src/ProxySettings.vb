@@ -52,7 +52,7 @@ Public Class ProxyControl
 
 
         Catch exp As Exception
-            Misc.ShowErrorDialog(exp.ToString)
+            ixlemex.Misc.ShowErrorDialog(exp.ToString)
         End Try
     End Sub
 

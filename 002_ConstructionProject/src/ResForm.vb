@@ -35,7 +35,7 @@ Public Class ResForm
         Dim resPart As New ResPart(exportedRes, exportedTsks, resColumnsSettings)
         ' The filter and frozen pane start at the header row, one row below the column selection
         ' row.
-        Dim tblRange As New Range(coors.x, coors.y, coors.x, coors.y)
+        Dim tblRange As New ExcelDocument.Range(coors.x, coors.y, coors.x, coors.y)
         xsheet.autoFilterRef.xMin = tblRange.xMin
         xsheet.autoFilterRef.yMin = tblRange.yMin
         resPart.InsertHeaderInto(xsheet, coors)

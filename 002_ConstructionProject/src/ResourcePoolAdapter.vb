@@ -1,5 +1,5 @@
 Imports Microsoft.VisualBasic.CompilerServices
-Imports ResourcePoolControl
+Imports ConstructionProject.ResourcePoolControl
 Imports UltraXLS.CommonMisc
 Imports System.Data.SqlClient
 

@@ -33,8 +33,8 @@ Public Class ResourceType
     Return ""
   End Function
 
-  Public Shared Function GetList() As ComponentModel.BindingList(Of ResourceType)
-    Dim lst As New ComponentModel.BindingList(Of ResourceType)
+  Public Shared Function GetList() As System.ComponentModel.BindingList(Of ResourceType)
+    Dim lst As New System.ComponentModel.BindingList(Of ResourceType)
     ' Id -1 is outside the range GetById maps, so GetById returns an empty string for this entry.
     lst.Add(New ResourceType(-1, "Все"))
     lst.Add(New ResourceType(0, Labor))

@@ -1,3 +1,4 @@
+Imports ConstructionProject.DALREBEX_Main
 Imports System.Runtime.InteropServices
 Imports Microsoft.Office.Core
 Imports psiinterop
@@ -225,7 +226,7 @@ Public Class Ribbon
 #Region "Обработчики CallBACK"
 
 	Sub Btn6_Test_Click(control As IRibbonControl)
-		LT_localValuesCheck(Globals.Connect.Application.ActiveProject)
+		DALREBEX_PjServer.LT_localValuesCheck(Globals.Connect.Application.ActiveProject)
 	End Sub
 
 	''' <summary>

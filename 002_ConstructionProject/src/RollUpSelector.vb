@@ -1,3 +1,4 @@
+Imports ConstructionProject.DALREBEX_Main
 Imports WinFrame.WinGrid
 Imports ConstructionProject.Smeta
 Imports Microsoft.Office.Interop.MSProject

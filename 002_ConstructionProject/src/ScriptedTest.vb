@@ -239,7 +239,7 @@ Class ScriptedTest
         Public Overrides Sub exec(argv() As String)
             ' argv(1) must parse as an Integer for Tasks.Item. The value in argv(3) is passed on
             ' as text.
-            SetTaskFieldValue(application.ActiveProject.Tasks.Item(Integer.Parse(argv(1))), argv(2), argv(3))
+            TaskHelper.SetFieldValue(application.ActiveProject.Tasks.Item(Integer.Parse(argv(1))), argv(2), argv(3))
         End Sub
         Public Overrides Function Command() As String
             Return "set_task_field"
@@ -248,7 +248,7 @@ Class ScriptedTest
     Public Class CheckTaskField : Inherits ef
         Public Overrides Sub exec(argv() As String)
             ' The arguments are task index, field name, expected value and tolerance.
-            Dim val As Double = GetTaskFieldValue(application.ActiveProject.Tasks.Item(Integer.Parse(argv(1))), argv(2))
+            Dim val As Double = TaskHelper.GetFieldValue(application.ActiveProject.Tasks.Item(Integer.Parse(argv(1))), argv(2))
             Dim exp As Double = Double.Parse(argv(3))
             Dim eps As Double = Double.Parse(argv(4))
             ' The tolerance is inclusive: with expected 100 and eps 0.5, any value from 99.5 to
@@ -275,7 +275,7 @@ Class ScriptedTest
                 If a.ResourceName.Equals(argv(2)) Then asn = a : Exit For
             Next
             If asn Is Nothing Then logger.Log("Test FAILED: No such assignment", msgType:=GlobalLogger.Messages.LogLevel.Err, msgSource:=interpreter.logTag) : Exit Sub
-            Dim val As Double = GetAssignmentFieldValue(asn, argv(3))
+            Dim val As Double = AssignmentHelper.GetAssnField(asn, argv(3))
             Dim exp As Double = Double.Parse(argv(4))
             Dim eps As Double = Double.Parse(argv(5))
             If val < exp - eps Or val > exp + eps Then

@@ -376,7 +376,7 @@ Partial Friend Class SmetaRollUpManager
                         ' after synchronising.
                         ProgressBar1.Maximum = selTasksUID.Count + 2
                         ProgressBar1.Increment(1)
-                        Application.DoEvents()
+                        System.Windows.Forms.Application.DoEvents()
                         ' Optimizing Measure                        
                         Dim MeasureErrorHasShown As Boolean = False
                         For Each rr As dsARPS.ResourceRow In ResView.Rows
@@ -413,7 +413,7 @@ Partial Friend Class SmetaRollUpManager
                         ResView.AcceptChanges()
                         SynchResourcesWithXmlDS(TaskspDsArpsList)
                         ProgressBar1.Increment(1)
-                        Application.DoEvents()
+                        System.Windows.Forms.Application.DoEvents()
 
                         SaveResourceAssignmentsRolledUp(selTasksUID, False)
 

@@ -47,7 +47,7 @@ Partial Class SmetaRollUpManager
                     Next
                     ' Screen updates, auto-calculation and events are off during the bulk changes
                     ' and are restored below.
-                    Dim cs = AppState.Disable(screenUpd:=True, autoCalc:=True, events:=True)
+                    Dim cs = AppState.Disable(disableScreen:=True, disableCalculation:=True, disableEvents:=True)
 
                     For Each rollupRes In rollupResMap
                         ' In update mode, only resources already assigned to the task (matched by
@@ -114,7 +114,7 @@ Partial Class SmetaRollUpManager
                             Else
                                 rollupSaver = Savers(rollupSDoc.UASTS_DOCUMS_ID)
                             End If
-                            Dim cs = AppState.Disable(screenUpd:=True, autoCalc:=True, events:=True)
+                            Dim cs = AppState.Disable(disableScreen:=True, disableCalculation:=True, disableEvents:=True)
                             rollupSaver.LoadResourcesToMSP()
                             rollupSDoc.CalcFavoritesCounters()
                             rollupSaver.SavePositionAssignmentsToTask(rollupPosition)

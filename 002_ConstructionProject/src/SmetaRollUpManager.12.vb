@@ -287,7 +287,7 @@ Partial Class SmetaRollUpManager
                 For DocNo = Smeta.UASTS.STS_doc.Length - 1 To 0 Step -1
                     Dim pjRowTask As Microsoft.Office.Interop.MSProject.Task
                     ' Lets the progress text repaint between documents.
-                    Application.DoEvents()
+                    System.Windows.Forms.Application.DoEvents()
                     DALREBEX_Main.ShowProgress(String.Format("Загрузка локальной сметы {0} из {1}", Smeta.UASTS.STS_doc.Length - DocNo, Smeta.UASTS.STS_doc.Length))
                     Dim AddAfterNewtask As Boolean = False
                     For Each t As Microsoft.Office.Interop.MSProject.Task In CurPj.Tasks

@@ -5,7 +5,7 @@ Imports System.ComponentModel
 Imports System.Data.SqlClient
 Imports WinFrame.WinGrid
 Imports Microsoft.Office.Interop
-Imports MS = Microsoft.Office.Interop.MSProject
+Imports MSP = Microsoft.Office.Interop.MSProject
 Imports PsiInterfaces.ScheduleAdmin
 
 Partial Friend Class SmetaRollUpManager
@@ -28,8 +28,8 @@ Partial Friend Class SmetaRollUpManager
                 Dim T = CurPj.Tasks(r.pjTaskUID)
                 ' Only tasks whose Text29 passes CheckInStr against these codes are updated.
                 If CheckInStr("CON,СМР,БМР", T.Text29) Then
-                    Dim SmetaAsg = From a As MS.Assignment In T.Assignments Where a.Flag20
-                    Dim SmetaAssignment As MS.Assignment = Nothing
+                    Dim SmetaAsg = From a As MSP.Assignment In T.Assignments Where a.Flag20
+                    Dim SmetaAssignment As MSP.Assignment = Nothing
                     ' The cost fields go to an assignment only when exactly one Flag20 assignment
                     ' exists. With none or several, only the task fields change.
                     If SmetaAsg.Count = 1 Then
@@ -132,23 +132,23 @@ Partial Friend Class SmetaRollUpManager
         ' Only DOCUMS rows of type "8" take part; with none, the method does nothing.
         Dim ActualSD = From docum In Smeta.UASTS.STS_DataSet.DOCUMS Where docum.TIP = "8"
         If ActualSD.Any Then
-            Dim lst As New List(Of MS.Task)
+            Dim lst As New List(Of MSP.Task)
             ' Documents are processed in DocNo order, and this order decides where new tasks are
             ' inserted.
             Dim _docs As IOrderedEnumerable(Of Smeta.ARPSDoc) = Smeta.UASTS.STS_doc.OrderBy(Function(d) d.DocNo)
 
             For i As Integer = 0 To _docs.Count - 1
                 ' This keeps the form and its progress text repainting during a long loop.
-                Application.DoEvents()
-                ShowProgress(String.Format("Обновление локальной сметы {0} из {1}", i + 1, _docs.Count))
+                System.Windows.Forms.Application.DoEvents()
+                DALREBEX_Main.ShowProgress(String.Format("Обновление локальной сметы {0} из {1}", i + 1, _docs.Count))
 
                 ' If the document already has a task, nothing is created and the saver writes into
                 ' that task.
-                Dim NewSmetaPjTask As MS.Task = Smeta.UASTS.GetUPlevelTask(CurPj, _docs(i))
+                Dim NewSmetaPjTask As MSP.Task = Smeta.UASTS.GetUPlevelTask(CurPj, _docs(i))
                 If NewSmetaPjTask Is Nothing Then
                     '1.1 изначально проверим, есть ли задача-заголовок в проекте за которой уже числится созданная задача
-                    Dim STWtask As MS.Task = Nothing
-                    For Each task As MS.Task In CurPj.Tasks
+                    Dim STWtask As MSP.Task = Nothing
+                    For Each task As MSP.Task In CurPj.Tasks
                         ' Blank rows of the Tasks collection come back as Nothing.
                         If task IsNot Nothing Then
                             ' The header task is the first one whose Text19 equals the upper-cased
@@ -169,7 +169,7 @@ Partial Friend Class SmetaRollUpManager
                         ' This is the fallback when no header exists. It needs exactly one
                         ' top-level actual summary with Text18 "7" and Text29 "Работа"; with none
                         ' or several, nothing is created here.
-                        Dim PjSummaries = From t As MS.Task In CurPj.Tasks Where SmartCore.Extensions.TaskExtension.TaskExists(t) = False AndAlso SmartCore.Auxiliary.PrMSP.SummaryIsActual(t) AndAlso t.Summary = 1 AndAlso t.OutlineLevel = 1 AndAlso t.Text18 = "7" AndAlso t.Text29 = "Работа"
+                        Dim PjSummaries = From t As MSP.Task In CurPj.Tasks Where SmartCore.Extensions.TaskExtension.TaskExists(t) = False AndAlso SmartCore.Auxiliary.PrMSP.SummaryIsActual(t) AndAlso t.Summary = 1 AndAlso t.OutlineLevel = 1 AndAlso t.Text18 = "7" AndAlso t.Text29 = "Работа"
 
                         If (PjSummaries.Count = 1) Then
                             Dim LastTaswWithinSummary = PPInterop.GetLastTaskWithinSummary(PjSummaries(0))
@@ -178,7 +178,7 @@ Partial Friend Class SmetaRollUpManager
                             ' iteration's document rather than whatever value the counter has when
                             ' the query runs.
                             Dim __index As Integer = i
-                            Dim SmDocs = ActualSD.Where(Function(docum) docum.ID = _docs(__index).UASTS_DOCUMS_ID AndAlso docum.PARENTID = _docs(__index).UASTS_DOCUMS_ParetntID)
+                            Dim SmDocs = ActualSD.Where(Function(docum) docum.ID.Equals(_docs(__index).UASTS_DOCUMS_ID.ToString(), StringComparison.OrdinalIgnoreCase) AndAlso docum.IDPARENT.Equals(_docs(__index).UASTS_DOCUMS_ParetntID.ToString(), StringComparison.OrdinalIgnoreCase))
 
                             If LastTaswWithinSummary IsNot Nothing AndAlso SmDocs.Any Then
                                 ' A header for the document is added after the last task of that
@@ -208,7 +208,7 @@ Partial Friend Class SmetaRollUpManager
                                     ' Later documents follow the last task under the previous
                                     ' document's task, at the same level. If that task is absent,
                                     ' they go after the last task under the header.
-                                    Dim NewSmetaSumPjTask As MS.Task = Smeta.UASTS.GetUPlevelTask(CurPj, preds(ii - 1))
+                                    Dim NewSmetaSumPjTask As MSP.Task = Smeta.UASTS.GetUPlevelTask(CurPj, preds(ii - 1))
                                     If NewSmetaSumPjTask IsNot Nothing Then
                                         NewSmetaPjTask = CurPj.Tasks.Add(preds(ii).DocNo, PPInterop.GetLastTaskWithinSummary(NewSmetaSumPjTask).ID + 1)
                                         NewSmetaPjTask.OutlineLevel = NewSmetaSumPjTask.OutlineLevel
@@ -231,8 +231,8 @@ Partial Friend Class SmetaRollUpManager
             Next
 
             'If Documents are already added - then we will disable performing tasks (not SR - PROPUSK)
-            For Each STWtask As MS.Task In lst
-                For Each task As MS.Task In STWtask.OutlineChildren
+            For Each STWtask As MSP.Task In lst
+                For Each task As MSP.Task In STWtask.OutlineChildren
                     ' A summary child is switched off only when it is active and its Text19 parses
                     ' as a GUID that belongs to a loaded document.
                     Dim f As Boolean = Not (task Is Nothing) AndAlso task.Active AndAlso task.Summary AndAlso Guid.TryParse(task.Text19, Nothing)
@@ -297,7 +297,7 @@ Partial Friend Class SmetaRollUpManager
 
                     ' The second argument of Tasks.Add is the position to insert before, so t.ID
                     ' places the new task directly above t.
-                    Dim newTask As MS.Task = CurPj.Tasks.Add(My.Resources.DALREBEXLoc_strings.NewSMRTask, t.ID)
+                    Dim newTask As MSP.Task = CurPj.Tasks.Add(My.Resources.DALREBEXLoc_strings.NewSMRTask, t.ID)
                     ' The new task copies Text29 so the category check in the update handler
                     ' treats it like its neighbour. Number20 starts at 1 as its volume.
                     newTask.Text29 = t.Text29
@@ -348,7 +348,7 @@ Partial Friend Class SmetaRollUpManager
                     If _pmhLocal Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = False
 
                     ' Inserting before t.ID + 1 places the new task directly below t.
-                    Dim newTask As MS.Task = CurPj.Tasks.Add(My.Resources.DALREBEXLoc_strings.NewSMRTask, t.ID + 1)
+                    Dim newTask As MSP.Task = CurPj.Tasks.Add(My.Resources.DALREBEXLoc_strings.NewSMRTask, t.ID + 1)
                     newTask.Text29 = t.Text29
                     newTask.Number20 = 1
 

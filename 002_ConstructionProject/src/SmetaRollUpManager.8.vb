@@ -64,7 +64,7 @@ Partial Class SmetaRollUpManager
         ' Screen updating is forced on so the cleared grid repaints before reloading, then the
         ' previous setting is restored.
         DALREBEX_Main.CurPj.Application.ScreenUpdating = True
-        Application.DoEvents()
+        System.Windows.Forms.Application.DoEvents()
 
         TskListload(DALREBEX_Main.CurPj.ProjectSummaryTask, TaskGrid)
         DALREBEX_Main.CurPj.Application.ScreenUpdating = saveRowDraw

@@ -1,3 +1,4 @@
+Imports ConstructionProject.SM
 Public Class SmetaSettingsControl
     Public Sub New()
 

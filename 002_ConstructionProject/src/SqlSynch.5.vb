@@ -25,7 +25,7 @@ Partial Public Class SqlSynch
         Dim PjID As Integer
         Dim MSPXNamesDictionary As Dictionary(Of String, String)
 
-        Application.UseWaitCursor = True
+        System.Windows.Forms.Application.UseWaitCursor = True
 
         PjCalc = project.Application.Calculation
         Dim PmPjCode As String
@@ -114,7 +114,7 @@ Partial Public Class SqlSynch
                     ' are sent. A resource also needs a non-empty name and must pass
                     ' ResourceBelongsToProject.
                     If (Resource IsNot Nothing) AndAlso (Not String.IsNullOrEmpty(Resource.Name)) _
-                        AndAlso ResourceBelongsToProject(pj, Resource) _
+                        AndAlso DALREBEX_PjServer.ResourceBelongsToProject(pj, Resource) _
                         AndAlso (PublishTransferredResources OrElse Resource.Flag17) Then
                         mspResources.Rows.Add(PublishResource(mspResources, Resource, PjID, MSPXNamesDictionary))
                     End If
@@ -137,7 +137,7 @@ Partial Public Class SqlSynch
                     ' Inactive and external tasks are skipped, and so are their assignments and
                     ' timephased data. Progress is still counted for them.
                     If (tsk IsNot Nothing) AndAlso (tsk.Active) AndAlso (Not tsk.ExternalTask) Then
-                        Application.DoEvents()
+                        System.Windows.Forms.Application.DoEvents()
                         mspTasks.Rows.Add(PublishTask(mspTasks, tsk, PjID, MSPXNamesDictionary))
 
                         Dim data As System.Object
@@ -283,12 +283,12 @@ Partial Public Class SqlSynch
                         5 + CInt(85 * tsk.ID / project.Tasks.Count))
                     End If
                 Next
-                Application.DoEvents()
+                System.Windows.Forms.Application.DoEvents()
 
                 ' writing MSP.RESOURCES
                 Try
 
-                    Application.DoEvents()
+                    System.Windows.Forms.Application.DoEvents()
                     DALREBEX_Main.ShowProgress(String.Format(My.Resources.messages.SqlSyn_ShowProgress_2, StatusPreliminaryMessage, strTrsProj))
                     ' Resources are written before tasks, assignments and timephased data. If any
                     ' write returns False, the later tables are not sent.
@@ -309,11 +309,11 @@ Partial Public Class SqlSynch
                         Exit Function
                     Else
                         DALREBEX_Main.ShowProgress(String.Format(My.Resources.messages.SqlSyn_ShowProgress_21, strTrsProj))
-                        Application.UseWaitCursor = False
+                        System.Windows.Forms.Application.UseWaitCursor = False
                         MsgBox(String.Format(My.Resources.messages.SqlSyn_ShowProgress_Msg, vbCrLf, ex.ToString), , String.Format(My.Resources.messages.SqlSyn_ShowProgress_MsgRes, project.Name))
                         project.ShowTaskWarnings = True
                         project.Application.Calculation = PjCalc
-                        Application.UseWaitCursor = False
+                        System.Windows.Forms.Application.UseWaitCursor = False
                         result = False
                         Exit Function
                     End If
@@ -321,7 +321,7 @@ Partial Public Class SqlSynch
 
                 ' writing MSP.TASKS
                 Try
-                    Application.DoEvents()
+                    System.Windows.Forms.Application.DoEvents()
                     DALREBEX_Main.ShowProgress(String.Format(My.Resources.messages.SqlSyn_ShowProgress_3, StatusPreliminaryMessage, strTrsProj))
                     If Not BulkPublishToServer(CPStaskTableName,
                                                 mspTasks,
@@ -339,11 +339,11 @@ Partial Public Class SqlSynch
                     Else
                         DALREBEX_Main.ShowProgress(String.Format(My.Resources.messages.SqlSyn_ShowProgress_31, strTrsProj))
                         result = False
-                        Application.UseWaitCursor = False
+                        System.Windows.Forms.Application.UseWaitCursor = False
                         MsgBox(String.Format(My.Resources.messages.SqlSyn_ShowProgress_Msg, vbCrLf, ex.ToString), , String.Format(My.Resources.messages.SqlSyn_ShowProgress_MsgTasks, project.Name))
                         project.ShowTaskWarnings = True
                         project.Application.Calculation = PjCalc
-                        Application.UseWaitCursor = False
+                        System.Windows.Forms.Application.UseWaitCursor = False
                         result = False
                         Exit Function
                     End If
@@ -351,7 +351,7 @@ Partial Public Class SqlSynch
 
                 ' writing MSP_ASSIGNMENTS
                 Try
-                    Application.DoEvents()
+                    System.Windows.Forms.Application.DoEvents()
                     DALREBEX_Main.ShowProgress(String.Format(My.Resources.messages.SqlSyn_ShowProgress_4, StatusPreliminaryMessage, strTrsProj))
                     If Not BulkPublishToServer(CPSasnTableName,
                                                 mspAssignments,
@@ -369,11 +369,11 @@ Partial Public Class SqlSynch
                     Else
                         DALREBEX_Main.ShowProgress(String.Format(My.Resources.messages.SqlSyn_ShowProgress_41, strTrsProj))
                         result = False
-                        Application.UseWaitCursor = False
+                        System.Windows.Forms.Application.UseWaitCursor = False
                         MsgBox(String.Format(My.Resources.messages.SqlSyn_ShowProgress_Msg, vbCrLf, ex.ToString), , String.Format(My.Resources.messages.SqlSyn_ShowProgress_MsgAsg, project.Name))
                         project.ShowTaskWarnings = True
                         project.Application.Calculation = PjCalc
-                        Application.UseWaitCursor = False
+                        System.Windows.Forms.Application.UseWaitCursor = False
                         result = False
                         Exit Function
                     End If
@@ -381,7 +381,7 @@ Partial Public Class SqlSynch
 
                 ' writing MSP_TIMEPHASED_DATA
                 Try
-                    Application.DoEvents()
+                    System.Windows.Forms.Application.DoEvents()
                     DALREBEX_Main.ShowProgress(String.Format(My.Resources.messages.SqlSyn_ShowProgress_5, StatusPreliminaryMessage, strTrsProj))
                     If Not BulkPublishToServer(CPStphTableName,
                                                 mspTimes,
@@ -399,17 +399,17 @@ Partial Public Class SqlSynch
                     Else
                         DALREBEX_Main.ShowProgress(String.Format(My.Resources.messages.SqlSyn_ShowProgress_51, strTrsProj))
                         result = False
-                        Application.UseWaitCursor = False
+                        System.Windows.Forms.Application.UseWaitCursor = False
                         MsgBox(String.Format(My.Resources.messages.SqlSyn_ShowProgress_Msg, vbCrLf, ex.ToString), , String.Format(My.Resources.messages.SqlSyn_ShowProgress_MsgTime, project.Name))
                         project.ShowTaskWarnings = True
                         project.Application.Calculation = PjCalc
-                        Application.UseWaitCursor = False
+                        System.Windows.Forms.Application.UseWaitCursor = False
                         result = False
                         Exit Function
                     End If
                 End Try
 
-                Application.DoEvents()
+                System.Windows.Forms.Application.DoEvents()
                 ' PM properties are published and saved only after all four tables were written.
                 ' If either step fails, the result is False.
                 If Not ProjectProperties.Publish Then
@@ -447,7 +447,7 @@ Partial Public Class SqlSynch
         End Try
         ' Reached after the outer Try completes or its Catch runs. The Exit Function branches
         ' above do not pass through here.
-        Application.UseWaitCursor = False
+        System.Windows.Forms.Application.UseWaitCursor = False
         Return result
 
     End Function

@@ -52,7 +52,7 @@ Partial Public Class SqlSynch
                 'retry to send bulkInsert statement
                 Do
                     If retryCnt > 0 Then
-                        ShowProgress(String.Format(My.Resources.messages.SqlSyn_publshPj_Retry, retryCnt))
+                        DALREBEX_Main.ShowProgress(String.Format(My.Resources.messages.SqlSyn_publshPj_Retry, retryCnt))
                         'pause before retrying
                         Thread.Sleep(retryCnt * 1000)
                         GlobalLogger.Log(String.Format("RETRY publish project to CP Server, prjID '{0}', DataTable '{1}', sentRows: '{2}', rcvdRows: '{3}',  attempt:{4}", prjID, destTableName, sentRows, rcvdRows, retryCnt), String.Format("{0}.{1}", System.Reflection.MethodBase.GetCurrentMethod.DeclaringType.ToString, System.Reflection.MethodBase.GetCurrentMethod().Name), GlobalLogger.Messages.LogLevel.Warning, Nothing)
@@ -66,7 +66,7 @@ Partial Public Class SqlSynch
                     If sentRows > 1000 Then
                         bulkCopy.BatchSize = 500
                         bulkCopy.NotifyAfter = 1000
-                        AddHandler bulkCopy.SqlRowsCopied, Sub(s, e) ShowProgress(statusBarText & " " & e.RowsCopied)
+                        AddHandler bulkCopy.SqlRowsCopied, Sub(s, e) DALREBEX_Main.ShowProgress(statusBarText & " " & e.RowsCopied)
                     End If
 
                     bulkCopy.WriteToServer(sourceDT)

@@ -314,7 +314,7 @@ Partial Class TPSettings
         cfDeliverableGuid.Text = SM.settingsStoreManager.GetItem("cfDeliverableGuid")
         cfDeliverableType.Text = SM.settingsStoreManager.GetItem("cfDeliverableType")
 
-        Dim logger = Common.SimpleLogger.Instance
+        Dim logger = Singleton(Of SimpleLogger).Instance
 
 
         'загрузка локальных пересчитываних полей

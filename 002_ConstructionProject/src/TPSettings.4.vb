@@ -35,7 +35,7 @@ Partial Friend Class TPSettings
     Private Sub SelectTemplPathButton_Click(sender As Object, e As EventArgs) Handles SelectTemplPathButton.Click
         Dim dlgFolder As New System.Windows.Forms.FolderBrowserDialog()
         dlgFolder.SelectedPath = Me.TemplFolder.Text
-        If dlgFolder.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        If dlgFolder.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Me.TemplFolder.Text = dlgFolder.SelectedPath
         End If
     End Sub
@@ -97,7 +97,7 @@ Partial Friend Class TPSettings
         Try
             Dim dlgFile As New SkyDriveBrowserDialog(sdUser.Text, sdPassword.Text)
             dlgFile.ShowDialog()
-            If dlgFile.DialogResult = Windows.Forms.DialogResult.OK Then
+            If dlgFile.DialogResult = System.Windows.Forms.DialogResult.OK Then
                 sdFolderPath.Text = dlgFile.SelectedFolderPath
             End If
         Catch oEx As Exception

@@ -1,3 +1,4 @@
+Imports ConstructionProject.DALREBEX_Handlers
 Imports Microsoft.Office.Interop.MSProject
 Imports PSLib.Constants
 Imports PSLib

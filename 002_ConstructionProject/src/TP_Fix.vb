@@ -190,5 +190,16 @@ Friend Class TP_Fix
         End Get
     End Property
 
+    ''' <summary>Puts the integrity check and the subproject-link repair on the "TP System" toolbar.</summary>
+    Public Overrides Function Init() As Boolean
+        TPSysCommandBar = New ToolbarManager(PPInterop.application, "TP System")
+        integrityСheckButton = TPSysCommandBar.AddButton("TP_BTN_INTEGRITYCHECK")
+        AddHandler integrityСheckButton.Click, AddressOf IntegrityСheckButtonClick
+        repairSubprojLinksButton = TPSysCommandBar.AddButton("TP_BTN_REPAIRSUBPROJLINKS")
+        AddHandler repairSubprojLinksButton.Click, AddressOf RepairSubprojLinksButtonClick
+        TPSysCommandBar.Show()
+        Return True
+    End Function
+
 #End Region
 End Class

@@ -1,3 +1,4 @@
+Imports ConstructionProject.SM
 Imports System.Runtime.InteropServices
 Imports ConstructionProject.ResourceBudget
 Imports Microsoft.Office.Interop.MSProject
@@ -31,6 +32,33 @@ Partial Class TP_ResourceBudget
     Public Const msgLicenseNoWorkRes = "Лицензионное ограничение: редактирование трудовых ресурсов недоступно"
 
     '**************** CALLBACKS ****************
+
+    ''' <summary>
+    ''' Toolbar of hosts without a ribbon: the module's main commands as buttons. Each button is
+    ''' registered under the ribbon's id, and its click runs that command.
+    ''' </summary>
+    Private Sub addButtons()
+        Dim commands As New List(Of KeyValuePair(Of String, CallbackRegistrator.Callback)) From {
+            New KeyValuePair(Of String, CallbackRegistrator.Callback)("RB_BTN_ProjSettings", AddressOf selectPoolClick),
+            New KeyValuePair(Of String, CallbackRegistrator.Callback)("RB_BTN_ReloadNorms", AddressOf reloadClick),
+            New KeyValuePair(Of String, CallbackRegistrator.Callback)("RB_BTN_EditNorms", AddressOf editNormsClick),
+            New KeyValuePair(Of String, CallbackRegistrator.Callback)("RB_BTN_CreateRes", AddressOf createResClick),
+            New KeyValuePair(Of String, CallbackRegistrator.Callback)("RB_BTN_EditRes", AddressOf editResClick),
+            New KeyValuePair(Of String, CallbackRegistrator.Callback)("RB_BTN_AssignRes", AddressOf assignResClick),
+            New KeyValuePair(Of String, CallbackRegistrator.Callback)("RB_BTN_EditTask", AddressOf editTaskClick),
+            New KeyValuePair(Of String, CallbackRegistrator.Callback)("RB_BTN_CalculatePlan", AddressOf calculateClick),
+            New KeyValuePair(Of String, CallbackRegistrator.Callback)("RB_BTN_CalculateFactWithPeriod", AddressOf factClick),
+            New KeyValuePair(Of String, CallbackRegistrator.Callback)("RB_BTN_Colorize", AddressOf colorizeClick)}
+        For Each c In commands
+            Dim cbDescr = CallbackRegistrator.RegisterCallback(c.Key, c.Value, False, False)
+            cbDescr.ctrl = toolbar.AddButton(c.Key)
+            If cbDescr.ctrl IsNot Nothing Then
+                cbDescr.ctrl.Tag = c.Key
+                AddHandler cbDescr.ctrl.Click, Sub(ctrl As Microsoft.Office.Core.CommandBarButton, ByRef cancel As Boolean) CallbackRegistrator.OnAction(CStr(ctrl.Tag))
+            End If
+        Next
+        toolbar.Show()
+    End Sub
 
     Private Sub createToolBar()
         Try
@@ -187,7 +215,7 @@ Partial Class TP_ResourceBudget
             Dim settings = New ProjectCalculator(p)
             Dim form = New CalcSettings(settings)
             form.ShowDialog()
-            If form.DialogResult = Windows.Forms.DialogResult.OK Then
+            If form.DialogResult = System.Windows.Forms.DialogResult.OK Then
                 form.SaveSettings(settings)
             End If
         Catch ex As Exception
@@ -255,7 +283,7 @@ Partial Class TP_ResourceBudget
 
             If updateNormStore(settings, True) Then
                 Dim d As New AssignResDlg(normStore, formType)
-                If Not d.ShowDialog = Windows.Forms.DialogResult.OK Then Exit Sub
+                If Not d.ShowDialog = System.Windows.Forms.DialogResult.OK Then Exit Sub
                 Dim localRes = d.SelectedRes
                 Dim projectRes = localRes.AddToProject(project)
                 ' The code is copied onto the project resource after AddToProject, so it matches
@@ -510,7 +538,7 @@ Partial Class TP_ResourceBudget
         If ResProperties.GetKind(a.Resource) <> "0.ОБЪЕМЫ" Then
             Dim s = AppState.Disable(False, False, True)
             If SM.cfRBActualMode <> "" Then
-                SetAssigmentField(a.UniqueID, "ActualMode", LocalNorm.ActualModeToStr(LocalNorm.ActualizationMode.fact))
+                XMLCustomFieldsManage.SetAssigmentField(a.UniqueID, "ActualMode", LocalNorm.ActualModeToStr(LocalNorm.ActualizationMode.fact))
             End If
             AppState.Revert(s)
         End If
@@ -780,7 +808,7 @@ Partial Class TP_ResourceBudget
             calc.CheckPoolSelected()
             If calc.PoolFileNames.Count > 0 Then
                 Dim sf As New SelectPool(calc.PoolFileNames)
-                If sf.ShowDialog = Windows.Forms.DialogResult.OK Then
+                If sf.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                     Dim source As Object = Nothing
                     Try
                         ' SelectedFileName can throw when no file was chosen; source then stays
@@ -941,7 +969,7 @@ Partial Class TP_ResourceBudget
     Public Sub CheckResourceKind(ByVal pj As Project, ByVal res As Resource)
         ' Only when the current filter maps to a known resource category is a resource without a
         ' kind sent to resource creation.
-        If ResProperties.CategoryByKind(application.ActiveProject.CurrentFilter) <> ResProperties.Categories.Other Then
+        If ResProperties.CategoryByKind(application.ActiveProject.CurrentFilter) <> ResProperties.Categories.General Then
             If ResProperties.GetKind(res) = "" Then
                 ProjectCalculator.CreateResource(res, Nothing)
             End If

@@ -524,7 +524,7 @@ Friend Class TP_Smeta
             ' From Project version 14 on, new tasks are set to start on the project start date.
             If PPInterop.Version >= 14 Then
                 Dim proj As Microsoft.Office.Interop.MSProject._MSProject = PPInterop.application
-                proj.NewTasksStartOn(Microsoft.Office.Interop.MSProject.PjNewTasksStartOnDate.pjProjectDate)
+                proj.NewTasksStartOn = Microsoft.Office.Interop.MSProject.PjNewTasksStartOnDate.pjProjectDate
             End If
             Dim t As Microsoft.Office.Interop.MSProject.Task = Nothing
             If SM.Smeta.FastLoad Then
@@ -1778,7 +1778,7 @@ exitInfLoop:
         End If
         If path = String.Empty Then
             Select Case SM.Smeta.LoadSource
-                Case SmetaSettings.LoadSources.FileARPS
+                Case SmetaSettings.LoadSources.FileARPS110
                     MsgBox("Задайте путь к файлу АРПС")
                     Return String.Empty
                 Case Else

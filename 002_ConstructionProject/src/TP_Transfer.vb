@@ -1,4 +1,6 @@
 Imports ixlemex.PPInterop
+Imports ConstructionProject.Connect
+Imports ConstructionProject.SyneVik
 Imports ixlemex
 Imports psiinterop
 

@@ -60,7 +60,7 @@ Friend Class TP_TurboRiskManager
                 MessageBox.Show("Error in culture setting occured during Add-in loading. It is impossible to start Monte-Carlo analysis",
                                        "Turbo Risk Manager", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
-            mc.ShowDialog(Activation.License, CalcMode)
+            mc.ji(Activation.License, CalcMode)
         Catch ex As Exception
             CommonCatch(ex)
             ' On failure the view is reset to the resource-named all-tasks filter, sorted

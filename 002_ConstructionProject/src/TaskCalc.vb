@@ -15,7 +15,7 @@ Partial Public NotInheritable Class DALREBEX_Main
         ''' Is_pjEnterprise hide the class fields of the same name. Any exception ends the update
         ''' silently, so fields written before the failure keep their new values.
         ''' </summary>
-        Private Sub ConstructionAssignmentUpdate(ByVal assg_ As MSProject.Assignment, ByVal SubCntField As Long, ByVal Is_pjEnterprise As Boolean, Optional ByRef Assg_Work_Value As Double = 0D, Optional ByRef Assg_ActualWork_Value As Double = 0D,
+        Friend Shared Sub ConstructionAssignmentUpdate(ByVal assg_ As MSProject.Assignment, ByVal SubCntField As Long, ByVal Is_pjEnterprise As Boolean, Optional ByRef Assg_Work_Value As Double = 0D, Optional ByRef Assg_ActualWork_Value As Double = 0D,
                                         Optional ByRef Assg_Cost4_Value As Double = 0D, Optional ByRef Assg_Cost5_Value As Double = 0D, Optional ByRef Assg_Cost7_Value As Double = 0D, Optional ByRef Assg_Cost8_Value As Double = 0D,
                                         Optional ByRef Assg_Cost9_Value As Double = 0D, Optional ByRef Assg_Cost10_Value As Double = 0D)
             'Процедура изменения основных показателей Трудозатрат и Стоимости

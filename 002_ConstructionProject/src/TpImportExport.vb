@@ -1,3 +1,4 @@
+Imports ConstructionProject.SM
 Imports System.IO
 Imports System.Windows.Forms
 Imports System.Xml

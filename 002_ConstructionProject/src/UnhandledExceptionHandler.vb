@@ -3,7 +3,7 @@ Imports System.Threading
 
 Public Class UnhandledExceptionHandler
     Public Shared Sub Init()
-        AddHandler Application.ThreadException, AddressOf OnApplicationUnhandledException
+        AddHandler System.Windows.Forms.Application.ThreadException, AddressOf OnApplicationUnhandledException
         AddHandler AppDomain.CurrentDomain.UnhandledException, AddressOf OnDomainUnhandledException
     End Sub
 

@@ -250,7 +250,7 @@ Public Class User
                 End Try
             End If
 
-        Catch ex As Net.WebException
+        Catch ex As System.Net.WebException
             WebServiceManager.ServiceIsDead(ex.ToString)
         End Try
 

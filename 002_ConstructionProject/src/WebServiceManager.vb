@@ -54,7 +54,7 @@ Public Class WebServiceManager
                     End Select
                     Return Nothing
                 End Using
-            Catch ex As Net.WebException
+            Catch ex As System.Net.WebException
                 ServiceIsDead(ex.ToString)
                 Return Nothing
             End Try
@@ -136,7 +136,7 @@ Public Class WebServiceManager
                 ConfigManager.configsCollection(confName).version = resp(2)
                 ConfigManager.configsCollection(confName).content = value
             End Using
-        Catch ex As Net.WebException
+        Catch ex As System.Net.WebException
             ServiceIsDead(ex.ToString)
 
         End Try
@@ -183,7 +183,7 @@ Public Class WebServiceManager
                 End If
                 Return answ
             End Using
-        Catch ex As Net.WebException
+        Catch ex As System.Net.WebException
             ServiceIsDead(ex.ToString)
             Return Nothing
         End Try
@@ -210,7 +210,7 @@ Public Class WebServiceManager
                 End If
                 Return answ(1)
             End Using
-        Catch ex As Net.WebException
+        Catch ex As System.Net.WebException
             ServiceIsDead(ex.ToString)
             Return String.Empty
         End Try
@@ -240,7 +240,7 @@ Public Class WebServiceManager
             End Using
             Return result
 
-        Catch ex As Net.WebException
+        Catch ex As System.Net.WebException
             ServiceIsDead(ex.ToString)
 
 
@@ -267,7 +267,7 @@ Public Class WebServiceManager
                     ShowError(answ(1))
                 End If
             End Using
-        Catch ex As Net.WebException
+        Catch ex As System.Net.WebException
             ServiceIsDead(ex.ToString)
         End Try
 
@@ -289,7 +289,7 @@ Public Class WebServiceManager
                 End Select
                 Return Nothing
             End Using
-        Catch ex As Net.WebException
+        Catch ex As System.Net.WebException
             ServiceIsDead(ex.ToString)
             Return Nothing
 
@@ -308,7 +308,7 @@ Public Class WebServiceManager
                 End If
                 Return answ
             End Using
-        Catch ex As Net.WebException
+        Catch ex As System.Net.WebException
             ServiceIsDead(ex.ToString)
             Return Nothing
 
@@ -351,7 +351,7 @@ Public Class WebServiceManager
                 End If
                 Return answ(1)
             End Using
-        Catch ex As Net.WebException
+        Catch ex As System.Net.WebException
             ServiceIsDead(ex.ToString)
             Return String.Empty
         End Try
@@ -375,7 +375,7 @@ Public Class WebServiceManager
 
                 End If
             End Using
-        Catch ex As Net.WebException
+        Catch ex As System.Net.WebException
             ServiceIsDead(ex.ToString)
 
         End Try
@@ -398,7 +398,7 @@ Public Class WebServiceManager
                 End Try
 
             End Using
-        Catch ex As Net.WebException
+        Catch ex As System.Net.WebException
             ServiceIsDead(ex.ToString)
             Return Nothing
         End Try
@@ -442,7 +442,7 @@ Public Class WebServiceManager
         Return result
     End Function
 
-    Public Shared Function SavePulNorm(value As String, fileName) As String
+    Public Shared Function SavePulNorm(value As String, fileName As Object) As String
         GlobalLogger.Log("Обращение к серверу: сохранение справочника нормативов", , GlobalLogger.Messages.LogLevel.Info)
         Try
             Dim content = Convert.ToBase64String(Encoding.UTF8.GetBytes(value))
@@ -468,7 +468,7 @@ Public Class WebServiceManager
                 ConfigManager.PulNormCollection(resp(1)) = New PulNormData(resp(2), value)
                 Return resp(1)
             End Using
-        Catch ex As Net.WebException
+        Catch ex As System.Net.WebException
             ServiceIsDead(ex.ToString)
             Return String.Empty
         End Try
@@ -486,7 +486,7 @@ Public Class WebServiceManager
                 ' throws from ShowError first.
                 UpdateLocalPulNormList()
             End Using
-        Catch ex As Net.WebException
+        Catch ex As System.Net.WebException
             ServiceIsDead(ex.ToString)
         End Try
 
@@ -519,7 +519,7 @@ Public Class WebServiceManager
                     ShowError(result(1))
                 End If
             End Using
-        Catch ex As Net.WebException
+        Catch ex As System.Net.WebException
             ServiceIsDead(ex.ToString)
         End Try
     End Function
@@ -534,7 +534,7 @@ Public Class WebServiceManager
                     ShowError(result(1))
                 End If
             End Using
-        Catch ex As Net.WebException
+        Catch ex As System.Net.WebException
             ServiceIsDead(ex.ToString)
             Return Nothing
         End Try
@@ -564,7 +564,7 @@ Public Class WebServiceManager
                 User.Autoriz()
             End If
             ConfigManager.LoadMainConfigs()
-        Catch ex As Net.WebException
+        Catch ex As System.Net.WebException
             CheckWebService = False
         End Try
 

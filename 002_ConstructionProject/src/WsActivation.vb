@@ -21,6 +21,8 @@ Public Class WsActivation
             ' If the archive check fails, the archive is fetched from the web first. Loading is
             ' attempted either way.
             If Not LicenseExport.CheckArchive(SM.SharedLocalSettingsPath) Then LicLoadWeb()
+            ' LicLoadWeb clears the cached type, so EDU is set again before the search.
+            SM.CurrLicense = EnumLicenseType.EDU.ToString
 
             Dim l = LicenseExport.Load(SM.SharedLocalSettingsPath)
 
@@ -91,7 +93,7 @@ Public Class WsActivation
 
     Public Shared Function LicLoadWeb() As Boolean
         Dim r = True
-        Dim licFilename = String.Format("{0}\{1}.zip", SM.SharedLocalSettingsPath, Misc.LicenseExprortName)
+        Dim licFilename = String.Format("{0}\{1}.zip", SM.SharedLocalSettingsPath, TPExchange.Misc.LicenseExprortName)
 
         Try
             r = GetLicFromWS(licFilename)
@@ -101,7 +103,7 @@ Public Class WsActivation
             Try
                 Using wc = New WebClient()
                     wc.Proxy = SM.ProxySet.GetProxy
-                    wc.DownloadFile(String.Format("{0}/{1}.zip", ActivationStore.LicStoreUrl, Misc.LicenseExprortName), licFilename)
+                    wc.DownloadFile(String.Format("{0}/{1}.zip", ActivationStore.LicStoreUrl, TPExchange.Misc.LicenseExprortName), licFilename)
                 End Using
                 SM.CurrLicense = String.Empty
             Catch ex2 As Exception

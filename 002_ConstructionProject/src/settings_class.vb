@@ -149,7 +149,7 @@ Friend Class LocalCopyesOfEnterpriseFieldsSettingsStore(Of entityType)
                         Catch ex As Exception
 
                         End Try
-                        MsgBox(Misc.Printf(My.Resources.messages.Error_in_enterprise_to_local_field_copy, tName, enterpriseCFName, corrField_id.ToString, item, field_id.ToString, curValue) & MSProject.PjField.pjResourceText1.ToString & " " & MSProject.PjField.pjTaskText1.ToString _
+                        MsgBox(ixlemex.Misc.Printf(My.Resources.messages.Error_in_enterprise_to_local_field_copy, tName, enterpriseCFName, corrField_id.ToString, item, field_id.ToString, curValue) & MSProject.PjField.pjResourceText1.ToString & " " & MSProject.PjField.pjTaskText1.ToString _
                                & vbCr & vbCr & ex1.ToString)
                     End Try
                 End If
@@ -236,13 +236,13 @@ Friend Class LocalCopyesOfEnterpriseFieldsSettingsStore(Of entityType)
             Try
                 cfValue = SrcTask.GetField(CType(FieldId, MSProject.PjField))
             Catch ex As Exception
-                MsgBox(Misc.Printf(My.Resources.messages.Get_task_field_error, cfName))
+                MsgBox(ixlemex.Misc.Printf(My.Resources.messages.Get_task_field_error, cfName))
             End Try
             If cfValue <> String.Empty Then
                 Try
                     DstTask.SetField(CType(FieldId, MSProject.PjField), cfValue)
                 Catch ex As Exception
-                    MsgBox(Misc.Printf(My.Resources.messages.Set_task_field_error, cfValue, cfName))
+                    MsgBox(ixlemex.Misc.Printf(My.Resources.messages.Set_task_field_error, cfValue, cfName))
                 End Try
             End If
             local_cf = String.Empty
@@ -256,13 +256,13 @@ Friend Class LocalCopyesOfEnterpriseFieldsSettingsStore(Of entityType)
                 Try
                     cfValue = SrcTask.GetField(CType(localFieldId, MSProject.PjField))
                 Catch ex As Exception
-                    MsgBox(Misc.Printf(My.Resources.messages.Get_task_field_error, local_cf))
+                    MsgBox(ixlemex.Misc.Printf(My.Resources.messages.Get_task_field_error, local_cf))
                 End Try
                 If cfValue <> String.Empty Then
                     Try
                         DstTask.SetField(CType(localFieldId, MSProject.PjField), cfValue)
                     Catch ex As Exception
-                        MsgBox(Misc.Printf(My.Resources.messages.Set_task_field_error, cfValue, local_cf))
+                        MsgBox(ixlemex.Misc.Printf(My.Resources.messages.Set_task_field_error, cfValue, local_cf))
                     End Try
                 End If
             End If

@@ -3,6 +3,12 @@ Namespace ExcelDocument
 ''' Cell value with its type and style id. Coordinates are fixed once the cell is created.
 ''' </summary>
 Public Class XCell
+    ''' <summary>The data types a cell is written with (the dataType argument of the part writers).</summary>
+    Public NotInheritable Class XCellType
+        Public Const ct_String As String = "String"
+        Public Const ct_Number As String = "Number"
+    End Class
+
     Private _formula As String = String.Empty
     Private _coors As Coordinates
     Private _value As Object

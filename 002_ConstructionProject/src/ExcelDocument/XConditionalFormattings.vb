@@ -184,7 +184,7 @@ Public Class CFMarkFactIfCommentFilled
 
     Public Sub New(Styles As Dictionary(Of Integer, XCellStyle))
         Dim interior As New XInterior("#FF00B050", "Solid")
-        Dim xt As New XCellStyle("", "", Nothing, interior)
+        Dim xt As New XCellStyle("", "", Nothing, interior, False, "", Nothing)
         ' The rule's formatId is this key in the shared Styles dictionary.
         Dim idx As Integer = Styles.Count
         Styles.Add(idx, xt)

@@ -16,14 +16,14 @@ Public MustInherit Class LocalNorm : Inherits Norm
     Public Shared Function StrToActualMode(actualModeStr As String) As ActualizationMode
         ' Switch tests every pair in order: an empty or Nothing string maps to calculated, and any
         ' other text that is neither constant maps to fact.
-        Return Switch(actualModeStr = actualMode_calculated, ActualizationMode.calculated,
+        Return Microsoft.VisualBasic.Interaction.Switch(actualModeStr = actualMode_calculated, ActualizationMode.calculated,
                   actualModeStr = actualMode_fact, ActualizationMode.fact,
                   actualModeStr = "", ActualizationMode.calculated,
                   actualModeStr <> "", ActualizationMode.fact)
     End Function
     Public Shared Function ActualModeToStr(actualMode As ActualizationMode) As String
         ' Switch returns Nothing for any byte value other than the two defined modes.
-        Return Switch(actualMode = ActualizationMode.calculated, actualMode_calculated,
+        Return Microsoft.VisualBasic.Interaction.Switch(actualMode = ActualizationMode.calculated, actualMode_calculated,
                       actualMode = ActualizationMode.fact, actualMode_fact)
     End Function
 #End Region

@@ -1,5 +1,5 @@
 Imports ConstructionProject.ResourceBudget.ComplexResource.NormMap
-Imports GlobalLogger
+Imports ConstructionProject.GlobalLogger
 
 Namespace ResourceBudget
 

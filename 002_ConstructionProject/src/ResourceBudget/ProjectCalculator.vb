@@ -25,7 +25,7 @@ Partial Class ProjectCalculator
             Return m_actualFields
         End Get
     End Property
-    Private vcAdapter As adapters.VCAdapter = Modules.VisualColumns.CreateAdapter()
+    Private vcAdapter As VCAdapter = Modules.VisualColumns.CreateAdapter()
     ''' <summary>
     ''' Period is read from the application's active project, not from pProj. PoolFileNames is read
     ''' only here, so later changes to the stored pool names are not seen by this instance.

@@ -393,7 +393,7 @@ Public Class NormList
       ' changes. The list and the index stay in step.
       codeIndex.Add(norm.Role, norm)
     Catch ex As Exception
-      Throw New NormException(NormException.ErrorCode.TeamAddCost, ex)
+      Throw New NormException(NormException.ErrorCode.DuplicateNormCodeInCR, ex)
     End Try
     MyBase.Add(norm)
   End Sub
@@ -564,7 +564,7 @@ Public Class ResourceTeam
       ' RemoveCode, however, searches by CodeOfCR.
       nameIndex.Add(member.ResName, member)
     Catch ex As Exception
-      Throw New NormException(NormException.ErrorCode.TeamAddMember, ex)
+      Throw New NormException(NormException.ErrorCode.DuplicateMemberInTeam, ex)
     End Try
     If Not normStore.ContainsResName(rInfo.Name) Then
       Dim cr = New ComplexResource(normStore, rInfo)

@@ -746,7 +746,7 @@ Namespace Smeta
       project.CopyAssnFields(IIf(arpsDocument.isUASTS, arpsDocument.UASTS_DOCUMS_ID.ToString().ToUpper(), arpsDocument.DocDescr.DocNo + arpsDocument.DocDescr.DocName))
     End Sub
 
-    Default Private ReadOnly Property ChapterHasChild(chapter As ARPSDoc.Chapter) As Boolean
+    Private ReadOnly Property ChapterHasChild(chapter As ARPSDoc.Chapter) As Boolean
       Get
         Return (From ch In arpsDocument.Chapters Where ch.UASTS_ParentID = chapter.UASTS_ID).Count > 0
       End Get

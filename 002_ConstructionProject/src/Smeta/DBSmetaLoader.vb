@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Imports ConstructionProject.Smeta
-Imports ARPSScheme
+Imports ConstructionProject.Smeta.ARPSScheme
 Namespace Smeta
     ''' <summary>
     ''' Reads an estimate from SQL Server into the shared document and reads or writes its measure

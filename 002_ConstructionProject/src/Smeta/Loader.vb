@@ -116,7 +116,7 @@ Namespace Smeta
                     SM.SmetaFilePath.StartsWith("https://") Then
                         Dim settings As New Xml.XmlReaderSettings()
                         Dim XnResolver As New Xml.XmlUrlResolver
-                        XnResolver.Credentials = Net.CredentialCache.DefaultCredentials
+                        XnResolver.Credentials = System.Net.CredentialCache.DefaultCredentials
                         settings.XmlResolver = XnResolver
                         Try
                             Using reader As Xml.XmlReader = Xml.XmlReader.Create(SM.SmetaFilePath, settings)

@@ -23,13 +23,13 @@ Friend Class TRMSettings
             ' The probabilities button returns the same OK result with True, so this flag is the
             ' only way a caller can tell the two buttons apart.
             restoreOriginalState = False
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Me.Close()
         End If
     End Sub
 
     Private Sub CancelButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CnlButton.Click
-        Me.DialogResult = Windows.Forms.DialogResult.Cancel
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
 
@@ -121,7 +121,7 @@ Friend Class TRMSettings
         If Not checkFails Then
 
             restoreOriginalState = True
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Me.Close()
         End If
     End Sub
