@@ -64,7 +64,7 @@ Class DALREBEXTaskFields
                     ' The lookup gets the corrected value together with the raw input. The field
                     ' stores the corrected text only when a project is given; otherwise it stores
                     ' the raw value.
-                    AutoCorrVal = ReplaceForbiddenSymbolsAndCorrectLTvalue(value)
+                    AutoCorrVal = LookupTable.ReplaceForbiddenSymbolsAndCorrectLTvalue(value)
                     ' Registration runs before the write, so if Add throws, the empty Catch skips
                     ' the field write without any notice.
                     project.LT.Measure.Add(AutoCorrVal, value)
@@ -296,7 +296,7 @@ Class DALREBEXAssnFields
             Try
                 Dim AutoCorrVal As String = value
                 If Not String.IsNullOrWhiteSpace(value) Then
-                    AutoCorrVal = ReplaceForbiddenSymbolsAndCorrectLTvalue(value)
+                    AutoCorrVal = LookupTable.ReplaceForbiddenSymbolsAndCorrectLTvalue(value)
                     If project IsNot Nothing Then
                         project.LT.Measure.Add(AutoCorrVal, value)
                     Else
