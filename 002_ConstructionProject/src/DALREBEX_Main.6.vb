@@ -22,7 +22,7 @@ Partial Public NotInheritable Class DALREBEX_Main
         ' Keyed by date, with True for a working day. When exceptions overlap, the one processed
         ' later overwrites the earlier value.
         CurPjCalendarExceptions = New SortedDictionary(Of Date, Boolean)
-        For Each cal_exep As MSProject.Exception In pj.Calendar.Exceptions
+        For Each cal_exep As MSProject.CalendarException In pj.Calendar.Exceptions
             Select Case cal_exep.Type
                 Case PjExceptionType.pjDaily
                     Dim st As DateTime = cal_exep.Start

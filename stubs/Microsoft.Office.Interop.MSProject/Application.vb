@@ -26,7 +26,7 @@ Namespace Microsoft.Office.Interop.MSProject
         Public ReadOnly Property Projects As Projects
         Public ReadOnly Property CommandBars As New Microsoft.Office.Core.CommandBars()
         Public ReadOnly Property Windows2 As New Windows()
-        Public ReadOnly Property COMAddIns As New List(Of Object)
+        Public ReadOnly Property COMAddIns As New Microsoft.Office.Core.COMAddIns()
         Public Property Name As String = "Project"
         Public Property Version As String = "16.0"
         Public Property Build As String = "16.0.5000"
@@ -395,8 +395,20 @@ Namespace Microsoft.Office.Interop.MSProject
             Return True
         End Function
 
-        Public Function OptionsSave(Optional ByVal DefaultFormat As Object = Nothing) As Boolean
+        ''' <summary>Keeps the save options given (a left-out one stays as it was).</summary>
+        Public Function OptionsSave(Optional ByVal DefaultFormat As Object = Nothing, Optional ByVal ProjectsPath As Object = Nothing,
+                                    Optional ByVal UserTemplatesPath As Object = Nothing) As Boolean
+            If Given(DefaultFormat) Then SaveOptions("DefaultFormat") = DefaultFormat
+            If Given(ProjectsPath) Then SaveOptions("ProjectsPath") = ProjectsPath
+            If Given(UserTemplatesPath) Then SaveOptions("UserTemplatesPath") = UserTemplatesPath
             Return True
+        End Function
+
+        ''' <summary>The save options OptionsSave was given, by its parameters' names.</summary>
+        Friend ReadOnly SaveOptions As New Dictionary(Of String, Object)
+
+        Private Shared Function Given(v As Object) As Boolean
+            Return v IsNot Nothing AndAlso Not TypeOf v Is System.Reflection.Missing
         End Function
 
         ''' <summary>Inserts a blank task at the cursor row.</summary>

@@ -71,10 +71,25 @@ Namespace Microsoft.Office.Interop.MSProject
                             Optional Name As Object = Nothing, Optional Period As Object = Nothing, Optional DaysOfWeek As Object = Nothing,
                             Optional MonthPosition As Object = Nothing, Optional MonthItem As Object = Nothing, Optional Month As Object = Nothing,
                             Optional MonthDay As Object = Nothing) As CalendarException
-            Dim e As New CalendarException With {.Type = Type, .Start = Start, .Finish = If(Finish, Start), .Name = If(Name Is Nothing, "", CStr(Name)),
-                .Occurrences = Occurrences, .Period = Period, .DaysOfWeek = DaysOfWeek, .MonthPosition = MonthPosition, .MonthItem = MonthItem, .Month = Month, .MonthDay = MonthDay}
+            Dim e As New CalendarException With {.Type = Type, .Start = Start, .Finish = If(Finish, Start), .Name = If(Name Is Nothing, "", CStr(Name))}
+            ' Left out, a daily exception occurs on each day from Start to Finish; the others once.
+            If Given(Occurrences) Then
+                e.Occurrences = CInt(Occurrences)
+            ElseIf Type = PjExceptionType.pjDaily AndAlso IsDate(Start) AndAlso IsDate(e.Finish) Then
+                e.Occurrences = CInt((CDate(e.Finish).Date - CDate(Start).Date).TotalDays) + 1
+            End If
+            If Given(Period) Then e.Period = CInt(Period)
+            If Given(DaysOfWeek) Then e.DaysOfWeek = CInt(DaysOfWeek)
+            If Given(MonthPosition) Then e.MonthPosition = CType(MonthPosition, PjExceptionPosition)
+            If Given(MonthItem) Then e.MonthItem = CType(MonthItem, PjExceptionItem)
+            If Given(Month) Then e.Month = CInt(Month)
+            If Given(MonthDay) Then e.MonthDay = CInt(MonthDay)
             Items.Add(e)
             Return e
+        End Function
+
+        Private Shared Function Given(v As Object) As Boolean
+            Return v IsNot Nothing AndAlso Not TypeOf v Is System.Reflection.Missing
         End Function
     End Class
 
@@ -82,13 +97,15 @@ Namespace Microsoft.Office.Interop.MSProject
     ''' it Exception; here it is CalendarException, because a type named Exception in this
     ''' namespace would take the place of System.Exception in every file that imports it.)</summary>
     Public Class CalendarException
-        Public Property Occurrences As Object
-        Public Property Period As Object
-        Public Property DaysOfWeek As Object
-        Public Property MonthPosition As Object
-        Public Property MonthItem As Object
-        Public Property Month As Object
-        Public Property MonthDay As Object
+        Public Property Occurrences As Integer = 1
+        ''' <summary>Every how many days, weeks, months or years it recurs.</summary>
+        Public Property Period As Integer = 1
+        ''' <summary>The weekdays of a weekly exception, one bit a day.</summary>
+        Public Property DaysOfWeek As Integer
+        Public Property MonthPosition As PjExceptionPosition
+        Public Property MonthItem As PjExceptionItem
+        Public Property Month As Integer = 1
+        Public Property MonthDay As Integer = 1
         Public ReadOnly Property Shift1 As New Shift()
         Public ReadOnly Property Shift2 As New Shift()
         Public ReadOnly Property Shift3 As New Shift()

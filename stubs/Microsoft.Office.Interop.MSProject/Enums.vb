@@ -269,11 +269,11 @@ Namespace Microsoft.Office.Interop.MSProject
     End Enum
 
     Public Enum PjExceptionItem
-        pjItemSunday = 0
+        pjItemSunday = 3
     End Enum
 
     Public Enum PjExceptionPosition
-        pjLast = 0
+        pjLast = 4
     End Enum
 
     Public Enum PjExceptionType

@@ -2015,11 +2015,13 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("FreeSlack", value)
             End Set
         End Property
-        Public Property Guid As Object
+        ''' <summary>The task's GUID as text, given when it is first asked for and kept.</summary>
+        Public Property Guid As String
             Get
-                Return GetValue("Guid")
+                If CStr(GetValue("Guid")) = "" Then SetValue("Guid", System.Guid.NewGuid().ToString().ToUpperInvariant())
+                Return CStr(GetValue("Guid"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Guid", value)
             End Set
         End Property
@@ -2864,14 +2866,6 @@ Namespace Microsoft.Office.Interop.MSProject
             End Get
             Set(value As Object)
                 SetValue("ActualWork", value)
-            End Set
-        End Property
-        Public Property Availabilities As Object
-            Get
-                Return GetValue("Availabilities")
-            End Get
-            Set(value As Object)
-                SetValue("Availabilities", value)
             End Set
         End Property
         Public Property BCWP As Object

@@ -128,7 +128,10 @@ Namespace Microsoft.Office.Interop.MSProject
             App.ActiveProject = Me
         End Sub
 
-        Public Sub SaveAs(Name As String, Optional Format As Object = Nothing, Optional Backup As Object = Nothing, Optional [ReadOnly] As Object = Nothing)
+        ''' <summary>Writes the project as MSPDI XML; with no name, under its own file, or (never
+        ''' saved) under its name in the documents folder, where the host's dialog would offer it.</summary>
+        Public Sub SaveAs(Optional Name As String = Nothing, Optional Format As Object = Nothing, Optional Backup As Object = Nothing, Optional [ReadOnly] As Object = Nothing)
+            If String.IsNullOrEmpty(Name) Then Name = If(Path = "", IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), Me.Name & ".mpp"), FullName)
             Me.Name = IO.Path.GetFileName(Name)
             Me.Path = IO.Path.GetDirectoryName(IO.Path.GetFullPath(Name))
             Mspdi.Write(Me, Name)
@@ -457,6 +460,7 @@ Namespace Microsoft.Office.Interop.MSProject
         End Property
 
         Public ReadOnly Property CostRateTables As New CostRateTables()
+        Public ReadOnly Property Availabilities As New Availabilities()
 
         ''' <summary>Removes the resource and its assignments.</summary>
         Public Sub Delete()
@@ -724,6 +728,40 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Property StandardRate As Object = 0
         Public Property OvertimeRate As Object = 0
         Public Property CostPerUse As Object = 0
+    End Class
+
+    ''' <summary>The resource's availability periods, in the order they were added.</summary>
+    Public Class Availabilities
+        Inherits _Collection(Of Availability)
+
+        Default Public ReadOnly Property Item(Index As Object) As Availability
+            Get
+                Return Items(CInt(Index) - 1)
+            End Get
+        End Property
+
+        Public Function Add(AvailableFrom As Object, AvailableTo As Object, Optional AvailableUnit As Object = Nothing) As Availability
+            Dim a As New Availability(Me) With {.AvailableFrom = AvailableFrom, .AvailableTo = AvailableTo, .AvailableUnit = If(AvailableUnit, 100)}
+            Items.Add(a)
+            Return a
+        End Function
+    End Class
+
+    ''' <summary>A period and the units (percent) the resource is available in it.</summary>
+    Public Class Availability
+        Private ReadOnly owner As Availabilities
+
+        Friend Sub New(owner As Availabilities)
+            Me.owner = owner
+        End Sub
+
+        Public Sub Delete()
+            owner.Items.Remove(Me)
+        End Sub
+
+        Public Property AvailableFrom As Object
+        Public Property AvailableTo As Object
+        Public Property AvailableUnit As Object
     End Class
 
     Public Class Window

@@ -12,7 +12,7 @@ Namespace Microsoft.Office.Interop.MSProject
         ' Elements of the file that map to a field of the same name, by kind of value.
         Private Shared ReadOnly projectFields As String() = {"Title", "Author", "Manager", "Company", "CurrencySymbol"}
         Private Shared ReadOnly projectDates As String() = {"StartDate:ProjectStart", "FinishDate:ProjectFinish", "CurrentDate:CurrentDate"}
-        Private Shared ReadOnly taskText As String() = {"Name", "WBS", "Notes", "Hyperlink", "Contact"}
+        Private Shared ReadOnly taskText As String() = {"Name", "GUID:Guid", "WBS", "Notes", "Hyperlink", "Contact"}
         Private Shared ReadOnly taskDates As String() = {"Start", "Finish", "ActualStart", "ActualFinish", "Deadline", "ConstraintDate"}
         Private Shared ReadOnly taskDurations As String() = {"Duration", "Work", "ActualDuration", "ActualWork", "RemainingDuration", "RemainingWork"}
         Private Shared ReadOnly taskNumbers As String() = {"PercentComplete", "PercentWorkComplete", "Cost", "FixedCost", "Priority", "ConstraintType", "Type"}

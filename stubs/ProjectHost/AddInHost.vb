@@ -2,7 +2,8 @@
 ' marked StartupObject, ConstructionProject.Connect) is created with a Factory and a service
 ' provider that hands out the application, then driven through Initialize,
 ' InitializeDataBindings and FinishInitialization; its ribbon is asked for by interface. On
-' close, OnShutdown raises Shutdown.
+' close, OnShutdown raises Shutdown. It is listed in the application's COMAddIns; one that sets
+' its Connect to False is shut down there and shows no ribbon.
 Imports System.Reflection
 Imports Microsoft.Office.Core
 Imports Microsoft.Office.Tools
@@ -40,10 +41,18 @@ Friend Class AddInHost
         If startType Is Nothing Then Throw New InvalidOperationException(path & " has no start class.")
         AddIn = CType(Activator.CreateInstance(startType, New Factory(), CType(Me, IServiceProvider)), AddInBase)
         entry = CType(AddIn, IEntryPoint)
+        ' The host lists the add-in under its name and unloads it when told to disconnect.
+        Dim listed = app.COMAddIns.Register(New COMAddIn(startType.FullName, asm.GetName().Name) With {.Object = AddIn})
+        AddHandler listed.ConnectChanged, Sub()
+                                              If Not listed.Connect Then
+                                                  Shutdown()
+                                                  Ribbon = Nothing
+                                              End If
+                                          End Sub
         entry.Initialize()
         entry.InitializeDataBindings()
         entry.FinishInitialization()
-        Ribbon = TryCast(AddIn.RequestService(GetType(IRibbonExtensibility).GUID), IRibbonExtensibility)
+        If listed.Connect Then Ribbon = TryCast(AddIn.RequestService(GetType(IRibbonExtensibility).GUID), IRibbonExtensibility)
     End Sub
 
     Friend Sub Shutdown()

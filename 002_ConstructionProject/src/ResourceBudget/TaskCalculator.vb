@@ -377,7 +377,7 @@ Friend Class TaskCalculator
                 Next
                 ' The last day of the month is set through a daily exception rather than the work
                 ' week, so it can hold the remainder shift.
-                Dim exc As MSProject.Exception = resCal.Exceptions.Add(MSProject.PjExceptionType.pjDaily, finishDate, finishDate, , iterationDate.ToShortDateString)
+                Dim exc As MSProject.CalendarException = resCal.Exceptions.Add(MSProject.PjExceptionType.pjDaily, finishDate, finishDate, , iterationDate.ToShortDateString)
                 exc.Shift1.Start = "0:00"
                 ' The last day takes the remainder so the month totals exactly 6000 minutes. For
                 ' 31 days that is 6000 - 194 * 30 = 180 minutes; for 28 days it is 6000 - 214 * 27
