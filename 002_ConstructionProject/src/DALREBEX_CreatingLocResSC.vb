@@ -1,4 +1,5 @@
 Imports Microsoft.Office.Interop.MSProject
+Imports ConstructionProject.DALREBEX_Constants
 
 Public Class DALREBEX_CreatingLocResSC
     Public Property EntPj As Project

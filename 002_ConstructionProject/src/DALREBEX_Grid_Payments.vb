@@ -1,3 +1,4 @@
+Imports ConstructionProject.DALREBEX_Constants
 Partial Public Class DALREBEX_Grid_Payments
     Public WorkScaler As Double = DALREBEX_Constants.WorkScaler
 #Region "Properties"

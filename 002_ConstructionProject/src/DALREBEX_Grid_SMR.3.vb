@@ -2,6 +2,7 @@ Imports Microsoft.Office.Interop
 Imports WinFrame
 Imports WinFrame.WinGrid
 Imports WinFrame.WinGrid.Specialized
+Imports ConstructionProject.DALREBEX_Constants
 
 
 Partial Public Class DALREBEX_Grid_SMR

@@ -3,6 +3,7 @@ Imports System.Windows.Forms
 Imports WinFrame.WinGrid
 
 Imports Microsoft.Office.Interop
+Imports ConstructionProject.DALREBEX_Constants
 
 Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
 

@@ -7,6 +7,7 @@ Imports System.Data.SqlClient
 Imports Microsoft.Office.Interop.MSProject
 Imports WinFrame
 Imports WinFrame.WinGrid
+Imports ConstructionProject.DALREBEX_Constants
 
 Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
 

@@ -45,7 +45,7 @@ Partial Public Class DALREBEX_Handlers
         If ResBeforeChangeEventAllow Then
             Try
 
-                If DALREBEX_Main.CurPj.Flag18 Then
+                If DALREBEX_Main.CurPj.ProjectSummaryTask.Flag18 Then
 
                     If Field = PjField.pjResourceMaterialLabel Then
                         ' A non-empty material label is refused on local resources. Enterprise
@@ -88,7 +88,7 @@ Partial Public Class DALREBEX_Handlers
     Friend Shared Sub DALREBEX_ProjectBeforeResourceDelete(ByVal res As Resource, ByRef Info As EventInfo)
         Try
             'Предотвращение удаления ресурса, если он назначен на задачу с закупкой
-            If DALREBEX_Main.CurPj.Flag18 Then
+            If DALREBEX_Main.CurPj.ProjectSummaryTask.Flag18 Then
                 ' A resource cannot be deleted while a purchase task refers to it by name. Only
                 ' the first such task is reported.
                 For Each task As Task In Globals.Connect.Application.ActiveProject.Tasks

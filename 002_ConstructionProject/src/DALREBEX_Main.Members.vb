@@ -13,12 +13,8 @@ Partial Public NotInheritable Class DALREBEX_Main
         End Get
     End Property
 
-    ''' <summary>The help file, beside the add-in's assembly.</summary>
-    Public Shared ReadOnly Property HelpPathStr As String
-        Get
-            Return IO.Path.Combine(IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location), My.Resources.strings.HelpFile)
-        End Get
-    End Property
+    ''' <summary>Path of the help file; set at start from DALREBEX_Help.GetHelpPath.</summary>
+    Public Shared HelpPathStr As String
 
     ''' <summary>Minutes in one unit of work as the user types it (60 for hours, 60 × hours a day for days); set by IsWorkUnitsCorrect.</summary>
     Public Shared WorkScaler As Double = 60
@@ -151,13 +147,13 @@ Partial Public NotInheritable Class DALREBEX_Main
     ''' entries (left behind when the table was changed) is cleared.
     ''' </summary>
     Friend Shared Function FixTaskOutlineCodesBugs(task As Task) As Threading.Tasks.Task
-        FixOutlineCodes(task.Application.ActiveProject, Function(f) task.GetField(f), Sub(f) task.SetField(f, String.Empty), PjCustomField.pjCustomTaskOutlineCode1, PjCustomField.pjCustomTaskOutlineCode10)
+        FixOutlineCodes(task.Parent, Function(f) task.GetField(f), Sub(f) task.SetField(f, String.Empty), PjCustomField.pjCustomTaskOutlineCode1, PjCustomField.pjCustomTaskOutlineCode10)
         Return Threading.Tasks.Task.CompletedTask
     End Function
 
     ''' <summary>As FixTaskOutlineCodesBugs, for the outline codes of a resource.</summary>
     Friend Shared Sub FixResourceOutlineCodesBugs(res As Resource)
-        FixOutlineCodes(res.Application.ActiveProject, Function(f) res.GetField(f), Sub(f) res.SetField(f, String.Empty), PjCustomField.pjCustomResourceOutlineCode1, PjCustomField.pjCustomResourceOutlineCode10)
+        FixOutlineCodes(res.Parent, Function(f) res.GetField(f), Sub(f) res.SetField(f, String.Empty), PjCustomField.pjCustomResourceOutlineCode1, PjCustomField.pjCustomResourceOutlineCode10)
     End Sub
 
     Private Shared Sub FixOutlineCodes(pj As Project, read As Func(Of PjField, String), clear As Action(Of PjField), first As PjCustomField, last As PjCustomField)
@@ -260,4 +256,37 @@ Partial Public NotInheritable Class DALREBEX_Main
             value = 0
         End If
     End Sub
+
+    ''' <summary>
+    ''' Makes the project a construction project (Процедура добавления доп.полей): each custom field
+    ''' named by a resource "tmpl_CF_&lt;Field&gt;" (a resource field when it ends in "_Res") gets that
+    ''' name, the value lists of the task type (Text29) and of the units (Text30) get their default
+    ''' values, and the summary task's Flag18 marks the project. False (with the reason) when a step
+    ''' fails.
+    ''' </summary>
+    Public Shared Function CopySMRprjFieldsAndViewsIntoTargetProject(pj As Project) As Boolean
+        If pj Is Nothing Then Return False
+        Try
+            Dim app = pj.Application
+            Dim names = My.Resources.DALREBEXLoc_strings.ResourceManager.GetResourceSet(CultureInfo.CurrentUICulture, True, True)
+            For Each entry As DictionaryEntry In names
+                Dim key = CStr(entry.Key)
+                If Not key.StartsWith("tmpl_CF_") Then Continue For
+                Dim token = key.Substring("tmpl_CF_".Length)
+                Dim prefix = "pjCustomTask"
+                If token.EndsWith("_Res") Then prefix = "pjCustomResource" : token = token.Substring(0, token.Length - 4)
+                Dim field As PjCustomField
+                If [Enum].TryParse(prefix & token, field) Then app.CustomFieldRename(field, CStr(entry.Value))
+            Next
+            If Not CheckIfSMRLookUpTableBroken(pj, False) Then Return False
+            For Each pair In DALREBEX_PS_SetUp.Text30_DefaultValues
+                If Not CheckAndAddMeasure(pair(0), pj) Then Return False
+            Next
+            pj.ProjectSummaryTask.Flag18 = True
+            Return True
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Return False
+        End Try
+    End Function
 End Class

@@ -190,7 +190,7 @@ Public Class ExpressionEvaluator
                 If Accept("NOT") IsNot Nothing Then Return New Unary With {.Op = "NOT", .Operand = Level(2)}
                 Return Level(3)
             End If
-            If n = Levels.Length Then Return Power()
+            If n = Levels.Length Then Return Negation()
             Dim left = Level(n + 1)
             Do
                 Dim op = Accept(Levels(n))
@@ -199,17 +199,27 @@ Public Class ExpressionEvaluator
             Loop
         End Function
 
+        ''' <summary>Unary - binds looser than ^, as in Visual Basic: -2^2 is -4.</summary>
+        Private Function Negation() As Node
+            If Accept("-") IsNot Nothing Then Return New Unary With {.Op = "-", .Operand = Negation()}
+            If Accept("+") IsNot Nothing Then Return Negation()
+            Return Power()
+        End Function
+
         Private Function Power() As Node
             Dim left = Operand()
             While Accept("^") IsNot Nothing
-                left = New Binary With {.Op = "^", .Left = left, .Right = Operand()}
+                left = New Binary With {.Op = "^", .Left = left, .Right = Exponent()}
             End While
             Return left
         End Function
 
+        Private Function Exponent() As Node
+            If Accept("-") IsNot Nothing Then Return New Unary With {.Op = "-", .Operand = Exponent()}
+            Return Operand()
+        End Function
+
         Private Function Operand() As Node
-            If Accept("-") IsNot Nothing Then Return New Unary With {.Op = "-", .Operand = Operand()}
-            If Accept("+") IsNot Nothing Then Return Operand()
             If Accept("(") IsNot Nothing Then
                 Dim e = ParseExpression()
                 Expect(")")

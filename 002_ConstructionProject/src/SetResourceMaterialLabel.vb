@@ -1,3 +1,4 @@
+Imports ConstructionProject.DALREBEX_Main
 Imports ConstructionProject.DALREBEX_Handlers
 Imports System.Windows.Forms
 Imports MSP = Microsoft.Office.Interop.MSProject

@@ -5,6 +5,7 @@ Imports WinFrame
 Imports ConstructionProject.Misc
 Imports WinFrame.WinGrid.Specialized
 Imports ConstructionProject.My.Resources
+Imports ConstructionProject.DALREBEX_Constants
 
 Partial Class SmetaRollUpManager
     Inherits System.Windows.Forms.Form
@@ -64,12 +65,12 @@ Partial Class SmetaRollUpManager
         TskListload(CurPj.ProjectSummaryTask, wgProject)
 
         If ARPSDoc.DocSettings.SmetaType = Smeta.ESmetaType._OUT Then
-            SmetaType.Text = SMETA_CostOUTtype
-            SmetaType.ToolTipText = SMETA_CostOUTtypeToolTip
+            SmetaType.Text = messages.SMETA_CostOUTtype
+            SmetaType.ToolTipText = messages.SMETA_CostOUTtypeToolTip
             SmetaType.Checked = True
         Else
-            SmetaType.Text = SMETA_CostINtype
-            SmetaType.ToolTipText = SMETA_CostINtypeToolTip
+            SmetaType.Text = messages.SMETA_CostINtype
+            SmetaType.ToolTipText = messages.SMETA_CostINtypeToolTip
             SmetaType.Checked = False
         End If
 

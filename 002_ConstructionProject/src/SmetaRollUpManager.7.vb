@@ -3,6 +3,7 @@ Imports WinFrame
 Imports WinFrame.WinGrid
 Imports WinFrame.WinGrid.Specialized
 Imports VB = Microsoft.VisualBasic
+Imports ConstructionProject.DALREBEX_Constants
 
 Partial Friend Class SmetaRollUpManager
     Inherits System.Windows.Forms.Form
@@ -41,15 +42,15 @@ Partial Friend Class SmetaRollUpManager
 
             ' FValue is stored as formatted text, while FactFValue below stays a number rounded to
             ' 4 places.
-            NGridRow_.SetCellValue(NGridRow.NestedGrid.Columns("FValue_Nested"), VB.Format(System.Math.Round(Assg_.Work / DALREBEX_Constants.WorkScaler, 4), "#,###,##0.0###"))
-            NGridRow_.SetCellValue(NGridRow.NestedGrid.Columns("FactFValue_Nested"), System.Math.Round(Assg_.ActualWork / DALREBEX_Constants.WorkScaler, 4))
+            NGridRow_.SetCellValue(NGridRow.NestedGrid.Columns("FValue_Nested"), VB.Format(System.Math.Round(Assg_.Work / WorkScaler, 4), "#,###,##0.0###"))
+            NGridRow_.SetCellValue(NGridRow.NestedGrid.Columns("FactFValue_Nested"), System.Math.Round(Assg_.ActualWork / WorkScaler, 4))
             NGridRow_.SetCellValue(NGridRow.NestedGrid.Columns("Measure_Nested"), WorkUnits)
 
             If WorkDays <> 0 Then
                 ' Converts output per working minute into output per day, using 60 × HoursPerDay
                 ' minutes in a day. Example: Work/WorkScaler = 16, WorkDays = 960 and HoursPerDay
                 ' = 8 give 60 × 8 × 16 / 960 = 8 per day.
-                Productivity = System.Math.Round(60 * CurPj.HoursPerDay * Assg_.Work / (DALREBEX_Constants.WorkScaler * WorkDays), 4)
+                Productivity = System.Math.Round(60 * CurPj.HoursPerDay * Assg_.Work / (WorkScaler * WorkDays), 4)
             Else
                 Productivity = 0
             End If
@@ -112,7 +113,7 @@ Partial Friend Class SmetaRollUpManager
         ' WorkScaler. A material resource's Work is used as it stands.
         Dim CurCost As Double = Assg_.Work
         If Assg_.ResourceType = MSProject.PjResourceTypes.pjResourceTypeWork Then
-            CurCost /= DALREBEX_Constants.WorkScaler
+            CurCost /= WorkScaler
         End If
 
         ' Total purchase cost is Cost2, the per-unit purchase price, times the quantity. Example:

@@ -112,5 +112,5 @@ Partial Friend Class SmetaRollUpManager
     ''' Keyed by Guid, so the dictionary holds at most one saver for each key.
     ''' </summary>
     Public Savers As Generic.Dictionary(Of Guid, ARPStoMSPsaver)
-    Public ProjectLT As ProjectLookups
+    Public ProjectLT As Smeta.ProjectLookups
 End Class

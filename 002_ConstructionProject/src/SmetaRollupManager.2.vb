@@ -29,7 +29,7 @@ Partial Class SmetaRollUpManager
 
         ' Добавьте все инициализирующие действия после вызова InitializeComponent().
 
-        ProjectLT = New ProjectLookups(DALREBEX_Main.CurPj)
+        ProjectLT = New Smeta.ProjectLookups(DALREBEX_Main.CurPj)
 
         '====================== загрузка данных в нереальном времени ===================================================================================
         RollUpTasksDS = Nothing

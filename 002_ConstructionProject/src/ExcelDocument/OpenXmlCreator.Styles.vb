@@ -22,6 +22,17 @@ Partial Public Class OpenXmlCreator
                 sheetId += 1UI
             Next
             writeXmlInto(document)
+            ' A new file also gets what writeXmlInto leaves out: the conditional formats' styles,
+            ' the autofilter (when the sheet set one), the conditional formats and the data
+            ' validations, appended after sheetData in the schema's order.
+            For Each sheet As Sheet In sheets.Elements(Of Sheet)()
+                Dim excelSheet As XSheet = excelDoc.WorkBook.Sheets(sheet.Name.Value)
+                Dim ws As Worksheet = CType(workbookPart.GetPartById(sheet.Id), WorksheetPart).Worksheet
+                writeCFStyles(workbookPart.WorkbookStylesPart, excelSheet)
+                If excelSheet.autoFilterRef.xMax > 0 AndAlso excelSheet.autoFilterRef.yMax > 0 Then AddAutoFilter(ws, excelSheet)
+                writeConditionalFormattings(ws, excelSheet)
+                writeDataValidations(ws, excelSheet)
+            Next
             workbookPart.Workbook.Save()
         End Using
     End Sub

@@ -624,7 +624,7 @@ Namespace Smeta
             End Sub
 
             Public Shared Shadows Sub Init(ByVal r As ARPSScheme.Comment, ByRef fields As String())
-                r.Text = fields(1)
+                r.pe = fields(1)
             End Sub
         End Class
 
@@ -778,6 +778,10 @@ Namespace Smeta
             Public Sub New(ByVal initializer As ARPSScheme.Loader, ByRef fields As String())
                 MyBase.New(initializer, fields)
                 Me.fields = fields
+            End Sub
+            ''' <summary>A resource standing for a position (a resource line written as a work item), for workVolume of work.</summary>
+            Public Sub New(ByRef position As ARPSScheme.Position, Optional ByVal workVolume As Double = 1)
+                MyBase.New(position, workVolume)
             End Sub
 
             ''' <summary>

@@ -7,6 +7,12 @@ Namespace Smeta
         Public UASTS_DOCUMS_TIP As Int16
         Public UASTS_DOCUMS_KZ As Boolean = False
 
+        ''' <summary>The document's id as text (upper case), as tasks and roll-up links store it.</summary>
+        Public ReadOnly Property UASTS_ID As String
+            Get
+                Return UASTS_DOCUMS_ID.ToString().ToUpper()
+            End Get
+        End Property
         Public ReadOnly Property isUASTS() As Boolean
             Get
                 Return Not UASTS_DOCUMS_ID.Equals(Guid.Empty) OrElse UASTS_DOCUMS_TopLevel
@@ -1717,6 +1723,14 @@ Namespace Smeta
             Public Sub New(ByVal initializer As ARPSScheme.Loader, ByVal data As Object, ByVal Position As Position)
                 MyBase.New(initializer, data)
                 Position.AddAssignment(Me)
+            End Sub
+
+            ''' <summary>
+            ''' An assignment made from a position that stands for a resource, for workVolume of
+            ''' work; the caller adds it to the position it belongs to.
+            ''' </summary>
+            Public Sub New(ByVal position As ARPSScheme.Position, Optional ByVal workVolume As Double = 1)
+                MyBase.New(position, workVolume)
             End Sub
 
             ''' <summary>

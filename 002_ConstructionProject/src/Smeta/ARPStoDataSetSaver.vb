@@ -183,7 +183,7 @@ Friend Class ARPStoDataSetSaver
                             .FactPrice = resource.FactPrice
                             .RegionalPrice = resource.RegionalPrice
                             .NewMeasure = resource.NewMeasure
-                            .MeasureCoeff = CDouble(resource.MeasureCoeff)
+                            .MeasureCoeff = CDbl(resource.MeasureCoeff)
                             .isFavoriteResource = resource.isFavoriteResource
                         End With
                     End If
@@ -197,7 +197,7 @@ Friend Class ARPStoDataSetSaver
                 For Each positionRow As dsARPS.PositionRow In ds.Position.Rows
                     If arpsDocument.PositionsByNo.ContainsKey(positionRow.SN) Then
                         With arpsDocument.PositionsByNo(positionRow.SN)
-                            .MeasureCoeff = CDouble(positionRow.MeasureCoeff)
+                            .MeasureCoeff = CDbl(positionRow.MeasureCoeff)
                             .NewMeasure = positionRow.NewMeasure
                         End With
                     End If

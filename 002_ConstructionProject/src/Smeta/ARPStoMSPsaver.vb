@@ -23,7 +23,7 @@ Namespace Smeta
     Public Sub New(arpsDocument As ARPSDoc, project As Project, sumTask As MSP.Task)
       MyBase.New()
       Me.arpsDocument = arpsDocument
-      Me.msProject = project.ig
+      Me.msProject = project.PjProject
       Me.sumTask = sumTask
       Me.project = project
     End Sub
@@ -746,7 +746,7 @@ Namespace Smeta
       project.CopyAssnFields(IIf(arpsDocument.isUASTS, arpsDocument.UASTS_DOCUMS_ID.ToString().ToUpper(), arpsDocument.DocDescr.DocNo + arpsDocument.DocDescr.DocName))
     End Sub
 
-    Private ReadOnly Property ChapterHasChild(chapter As ARPSDoc.Chapter) As Boolean
+    Default Friend ReadOnly Property ChapterHasChild(chapter As ARPSDoc.Chapter) As Boolean
       Get
         Return (From ch In arpsDocument.Chapters Where ch.UASTS_ParentID = chapter.UASTS_ID).Count > 0
       End Get

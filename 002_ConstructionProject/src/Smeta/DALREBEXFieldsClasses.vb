@@ -2,6 +2,7 @@ Imports System.Globalization
 Imports Microsoft.Office.Interop
 
 Imports ConstructionProject.Smeta.ARPSDoc
+Imports ConstructionProject.DALREBEX_Constants
 Namespace Smeta
 ''' <summary>
 ''' Typed access to a task's estimate fields. Lookup tables are updated only when a project is

@@ -488,7 +488,7 @@ Namespace Smeta
         Public Overrides Sub Init(ByVal r As ARPSScheme.Comment, ByVal data As Object)
             Dim cmdata As dsSmetaSS.Comment_GetByParentRow = data
             If Not cmdata.IsLineNull Then r.Line = cmdata.Line Else r.Line = 0
-            If Not cmdata.IsCommentNull Then r.Comment = cmdata.Comment Else r.Comment = String.Empty
+            If Not cmdata.IsCommentNull Then r.pe = cmdata.Comment Else r.pe = String.Empty
         End Sub
         ''' <summary>
         ''' The data is late-bound because it can be either a Smeta_GetByProjectCodeRow or a

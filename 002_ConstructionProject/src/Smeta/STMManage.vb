@@ -183,7 +183,7 @@ Namespace Smeta
                 ' Estimate data is loaded only when none is stored; if loading fails, no plan is
                 ' built.
                 If Not smetaDataExists Then
-                    If (Not LoadSmetaData(SmetaProps)) Then Exit Function
+                    If (Not LoadSmetaDataSteps.LoadSmetaData(SmetaProps)) Then Exit Function
                 End If
 
                 ' check if smeta has control condition
@@ -328,7 +328,7 @@ Namespace Smeta
     ''' </summary>
     Friend Class ResIndex
 
-        Friend Sub New(ByVal keyFields() As String)
+        Friend Sub New(ByVal ParamArray keyFields() As String)
             Dim keyColumns As New Generic.List(Of DataColumn)
             For Each s As String In keyFields
                 Dim col As DataColumn = resIdx.Columns.Add(s, Type.GetType("System.String"))

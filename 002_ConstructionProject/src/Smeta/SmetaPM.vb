@@ -1,5 +1,6 @@
 Imports System.Reflection
 Imports Microsoft.Office.Core
+Imports ConstructionProject.DBSynch
 
 Namespace Smeta
 

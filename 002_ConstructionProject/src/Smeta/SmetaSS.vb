@@ -114,7 +114,7 @@ Friend Class SmetaSS
     ''' Maps each task's numeric Smeta value to the task. Blank rows come back as Nothing and are
     ''' skipped. Two tasks with the same value make Dictionary.Add throw.
     ''' </summary>
-    Private Function GetStmInProject(ByVal project As Project) As Dictionary(Of Integer, Task)
+    Private Function GetStmInProject(ByVal project As MSProject.Project) As Dictionary(Of Integer, Task)
         Dim Result As New Dictionary(Of Integer, Task)
         For Each task As Task In project.Tasks
             If task Is Nothing Then Continue For
@@ -212,7 +212,7 @@ Friend Class SmetaSS
                 Dim stm_manage As New STMManage
 
                 Dim newProject As Boolean = False
-                Dim p As Project = Nothing
+                Dim p As MSProject.Project = Nothing
                 Dim answ As MsgBoxResult = MsgBox("Создать новый проект (Да) или обновить существующий (Нет)? ", MsgBoxStyle.YesNo)
                 If answ = MsgBoxResult.Yes Then
                     Try
@@ -604,7 +604,7 @@ Friend Class SmetaSS
     ''' </summary>
     Private Sub GoToSmetaButtonClick(ByVal cbDescr As CallbackRegistrator.CallbackDescr)
         Try
-            Dim curr_project As Project = PPInterop.application.ActiveProject
+            Dim curr_project As MSProject.Project = PPInterop.application.ActiveProject
             Dim props As New ProjectProperties(curr_project)
             Dim AtCell As Task = Nothing
             Try
@@ -645,7 +645,7 @@ Friend Class SmetaSS
 
     Private Sub InsertSmetaSubprojectButtonClick(ByVal cbDescr As CallbackRegistrator.CallbackDescr)
         Try
-            Dim SPrj As Project = PPInterop.application.ActiveProject
+            Dim SPrj As MSProject.Project = PPInterop.application.ActiveProject
 
             Dim fd As New OpenFileDialog
             fd.Title = "Вставка проекта"
@@ -738,7 +738,7 @@ Friend Class SmetaSS
                 Dim R As DialogResult = .ShowDialog()
                 If R = DialogResult.OK Then
                     Dim ssVersionId As Integer = -1
-                    Dim IzmList As New IzmListForm With {.VersionId = .SelectedVersionId, .SSVersionId = ssVersionId, .ObjectId = .SelectedObjectId}
+                    Dim IzmList As New IzmListForm With {.VersionId = SmetaVersionSelect.SelectedVersionId, .SSVersionId = ssVersionId, .ObjectId = SmetaVersionSelect.SelectedObjectId}
                     IzmList.ShowDialog()
                 End If
             End With
@@ -873,7 +873,7 @@ Friend Class SmetaSS
             Dim adapter As New dsSmetaSSTableAdapters.SPAdapter With {.Connection = db}
 
             ' Ищем в проекте сметы временные позиции( которые проставили автозаполнением( !!!есть ошибка) - в результате "слетели" ссылки на позиции при удалении или был скопирован проект с другого компа - тогда сметы бы лежали в разных папках и содержняли разные id проектов
-            Dim project As Project = PPInterop.application.ActiveProject
+            Dim project As MSProject.Project = PPInterop.application.ActiveProject
             Dim prjName As String = project.Name
             Dim prjId As String = String.Empty
             Dim curPrjArchNum As String = String.Empty

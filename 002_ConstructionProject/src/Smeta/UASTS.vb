@@ -4,8 +4,11 @@ Namespace Smeta
     ''' <summary>
     ''' Loader of an estimate exported by the Ukrainian accounting system (UA STS) as XML. The file
     ''' reads into STS_DataSet (a UASTSds: PROJECT, DOCUMS, RAZDEL, RASCENKA, RESURS, STOIMOST, …);
-    ''' each DOCUMS row becomes one document of STS_doc, keyed by its ID. The edit data of a
-    ''' document is kept beside the estimate settings file, one file a document id.
+    ''' each DOCUMS row becomes one document of STS_doc, keyed by its ID, with its sections
+    ''' (RAZDEL) as chapters, its work items (RASCENKA) as positions and their resources (RESURS)
+    ''' as resource assignments, linked through ID/IDPARENT and IDPD (the document). The edit data of a
+    ''' document is kept beside the estimate settings file, one file a document id, and is applied
+    ''' to the document when it is loaded.
     ''' The state is shared, since one STS file is worked on at a time.
     ''' </summary>
     Friend Class UASTS
@@ -127,10 +130,66 @@ Namespace Smeta
                 If Not d.IsNull("TIP") Then Int16.TryParse(d.TIP, sdoc.UASTS_DOCUMS_TIP)
                 sdoc.DocNo = If(d.IsNull("NUMD"), String.Empty, d.NUMD)
                 Dim descr As New ARPSDoc.DocumentID(Me, d, sdoc)
+                LoadDocumentContent(ds, d.ID, sdoc)
+                Dim edited As New dsARPS
+                If ReadDataSet(edited, sdoc.UASTS_DOCUMS_ID) Then sdoc.LoadEdited(edited)
+                sdoc.Prepare()
                 docs.Add(sdoc)
             Next
             STS_doc = docs.ToArray()
             Return True
+        End Function
+
+        ''' <summary>
+        ''' Chapters, positions and resources of the document: a section's level is its depth under
+        ''' other sections; a work item goes to its section (or to a chapter "Без раздела"), and is
+        ''' kept in Positions by its ID.
+        ''' </summary>
+        Private Sub LoadDocumentContent(ds As UASTSds, docId As String, sdoc As ARPSDoc)
+            Dim sections = ds.RAZDEL.Where(Function(r) String.Equals(Text(r, "IDPD"), docId, StringComparison.OrdinalIgnoreCase)).ToList()
+            Dim chapters As New Dictionary(Of String, ARPSDoc.Chapter)(StringComparer.OrdinalIgnoreCase)
+            For Each r In sections
+                chapters(r.ID) = New ARPSDoc.Chapter(Me, r, sdoc)
+            Next
+            For Each r In sections
+                Dim ch = chapters(r.ID)
+                Dim parentId = Text(r, "IDPARENT")
+                Dim level As Short = 1
+                While chapters.ContainsKey(parentId) AndAlso level < 100
+                    If level = 1 Then ch.ParentChapter = chapters(parentId)
+                    level += 1S
+                    Dim pid = parentId
+                    parentId = Text(sections.First(Function(x) String.Equals(x.ID, pid, StringComparison.OrdinalIgnoreCase)), "IDPARENT")
+                End While
+                ch.Level = level
+            Next
+            Dim noSection As ARPSDoc.Chapter = Nothing
+            For Each p In ds.RASCENKA.Where(Function(x) String.Equals(Text(x, "IDPD"), docId, StringComparison.OrdinalIgnoreCase)).OrderBy(Function(x) Number(x, "NUMP"))
+                Dim ch As ARPSDoc.Chapter = Nothing
+                If Not chapters.TryGetValue(Text(p, "IDPARENT"), ch) Then
+                    If noSection Is Nothing Then
+                        noSection = New ARPSDoc.Chapter(Me, Nothing, sdoc)
+                        noSection.Name = "Без раздела"
+                        noSection.Level = 1
+                    End If
+                    ch = noSection
+                End If
+                Dim pos As New ARPSDoc.Position(Me, p, ch)
+                If Not sdoc.Positions.ContainsKey(pos.UASTS_ID) Then sdoc.Positions.Add(pos.UASTS_ID, pos)
+                For Each r In ds.RESURS.Where(Function(x) String.Equals(Text(x, "IDPARENT"), p.ID, StringComparison.OrdinalIgnoreCase))
+                    Dim ra As New ARPSDoc.ResourceAssignment(Me, r, pos)
+                Next
+            Next
+        End Sub
+
+        Private Shared Function Text(row As DataRow, column As String) As String
+            Return If(row.Table.Columns.Contains(column) AndAlso Not row.IsNull(column), row(column).ToString().Trim(), String.Empty)
+        End Function
+
+        Private Shared Function Number(row As DataRow, column As String) As Double
+            Dim v As Double
+            If row.Table.Columns.Contains(column) AndAlso Not row.IsNull(column) Then PPInterop.ParseNumber(row(column), v)
+            Return v
         End Function
 
         ''' <summary>The file of a document's edit data, beside the estimate settings file.</summary>
@@ -163,13 +222,58 @@ Namespace Smeta
         Public Overrides Sub Init(r As ARPSScheme.Comment, data As Object)
         End Sub
 
+        ''' <summary>A section (RAZDEL): number, name, its ID and its parent's.</summary>
         Public Overrides Sub Init(r As ARPSScheme.Chapter, data As Object)
+            Dim row = TryCast(data, DataRow)
+            If row Is Nothing Then Return
+            r.Number = Text(row, "NUMR")
+            r.Name = Misc.ReplaceForbiddenSymbolsForTaskname(Text(row, "NAMER"), SM.Smeta.replaceSymbol)
+            r.UASTS_ID = Text(row, "ID")
+            r.UASTS_ParentID = Text(row, "IDPARENT")
         End Sub
 
+        ''' <summary>
+        ''' A work item (RASCENKA): number, justification as code, name, unit, volume and the unit
+        ''' costs: total, salary, labour, machines, machinists' salary and labour, materials. The
+        ''' corrected values equal the loaded ones.
+        ''' </summary>
         Public Overrides Sub Init(r As ARPSScheme.Position, data As Object)
+            Dim row = TryCast(data, DataRow)
+            If row Is Nothing Then Return
+            r.Number = CInt(Number(row, "NUMP"))
+            r.Code = Text(row, "OBOSNOV")
+            r.Name = Misc.ReplaceForbiddenSymbolsForTaskname(Text(row, "NAMEP"), SM.Smeta.replaceSymbol)
+            r.Measure = Text(row, "SIZEP")
+            r.WorkVolume = Number(row, "VOLAP")
+            r.DirectCosts = Number(row, "EDALL") : r.DirectCostsWCorr = r.DirectCosts
+            r.BasicSalary = Number(row, "EDZP") : r.BasicSalaryWCorr = r.BasicSalary
+            r.WorkerWork = Number(row, "EDTRUD") : r.WorkerWorkWCorr = r.WorkerWork
+            r.MachMechExplCost = Number(row, "EDMASH") : r.MachMechExplCostWCorr = r.MachMechExplCost
+            r.MachinistSalary = Number(row, "EDMASHZP") : r.MachinistSalaryWCorr = r.MachinistSalary
+            r.MachinistWork = Number(row, "EDMASHTRUD") : r.MachinistWorkWCorr = r.MachinistWork
+            r.MaterialCost = Number(row, "EDMT") : r.MaterialCostWCorr = r.MaterialCost
+            r.UASTS_ID = Text(row, "ID")
+            r.UASTS_ParentRazdelID = Text(row, "IDPARENT")
         End Sub
 
+        ''' <summary>
+        ''' A resource (RESURS): justification as code, name, unit, its type (TIP 0 to 4 as in
+        ''' ETypeId, material otherwise), the norm per unit of work and the unit price.
+        ''' </summary>
         Public Overrides Sub Init(r As ARPSScheme.Resource, data As Object)
+            Dim row = TryCast(data, DataRow)
+            If row Is Nothing Then Return
+            r.FromTask = False
+            r.Code = Text(row, "OBOSNOV")
+            r.Name = Misc.ReplaceResForbiddenSymbols(Text(row, "NAMER"), SM.Smeta.replaceSymbol)
+            r.Measure = Text(row, "SIZER")
+            Dim tip = CInt(Number(row, "TIP"))
+            r.TypeId = If(tip >= 0 AndAlso tip <= 4, tip, ARPSScheme.Resource.ETypeId.Material)
+            r.RatePerVolume = Number(row, "NORMR")
+            r.NormPrice = Number(row, "SMTPR")
+            r.FactPrice = r.NormPrice
+            Dim parentId As Guid
+            If Guid.TryParse(Text(row, "IDPARENT"), parentId) Then r.UASTS_ParentID = parentId
         End Sub
 
         Public Overrides Sub Init(r As ARPSScheme.Coeff, data As Object)
