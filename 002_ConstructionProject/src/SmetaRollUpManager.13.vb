@@ -169,7 +169,7 @@ Partial Friend Class SmetaRollUpManager
                         ' This is the fallback when no header exists. It needs exactly one
                         ' top-level actual summary with Text18 "7" and Text29 "Работа"; with none
                         ' or several, nothing is created here.
-                        Dim PjSummaries = From t As MSP.Task In CurPj.Tasks Where SmartCore.Extensions.TaskExtension.TaskExists(t) = False AndAlso SmartCore.Auxiliary.PrMSP.SummaryIsActual(t) AndAlso t.Summary = 1 AndAlso t.OutlineLevel = 1 AndAlso t.Text18 = "7" AndAlso t.Text29 = "Работа"
+                        Dim PjSummaries = From t As MSP.Task In CurPj.Tasks Where SmartCore.Extensions.TaskExtension.TaskExists(t) = False AndAlso SmartCore.Auxiliary.PrMSP.SummaryIsActual(t) AndAlso t.Summary AndAlso t.OutlineLevel = 1 AndAlso t.Text18 = "7" AndAlso t.Text29 = "Работа"
 
                         If (PjSummaries.Count = 1) Then
                             Dim LastTaswWithinSummary = PPInterop.GetLastTaskWithinSummary(PjSummaries(0))

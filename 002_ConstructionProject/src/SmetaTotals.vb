@@ -43,9 +43,9 @@ Public Class SmetaTotals
             ' These orders match the Items stages: 1 with coefficients, 2 with overheads and
             ' profit, 3 in current prices.
             Select Case ct.Id
-                Case ARPSScheme.CoeffType.CoeffsAppliedOrderIndexSummFromItog
+                Case ARPSScheme.CoeffType.Inflation
                     order = 3
-                Case ARPSScheme.CoeffType.CoeffsAppliedOrderPosMatMach, ARPSScheme.CoeffType.CoeffsAppliedOrderPosOverhProf
+                Case ARPSScheme.CoeffType.Overheads, ARPSScheme.CoeffType.Profit
                     order = 2
                 Case Else
                     order = 1

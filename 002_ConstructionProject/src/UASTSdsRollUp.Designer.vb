@@ -317,6 +317,16 @@ Public Class UASTSdsRollUp
         
         Private columnSmetaID As Global.System.Data.DataColumn
         
+        Private columnsdID As Global.System.Data.DataColumn
+        
+        Private columnroot_smTaskUID As Global.System.Data.DataColumn
+        
+        Private columnDALREBEXTaskUID As Global.System.Data.DataColumn
+        
+        Private columnTaskUID As Global.System.Data.DataColumn
+        
+        Private columnUASTS_DOCUMS_ID As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub New()
@@ -377,6 +387,46 @@ Public Class UASTSdsRollUp
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property sdIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsdID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property root_smTaskUIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnroot_smTaskUID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DALREBEXTaskUIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDALREBEXTaskUID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property TaskUIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTaskUID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property UASTS_DOCUMS_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUASTS_DOCUMS_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -413,9 +463,9 @@ Public Class UASTSdsRollUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Overloads Function AddRollUpTasksRow(ByVal smTaskUID As String, ByVal parentRollUpTaskInfoRowByRollUpTaskInfo_RollUpTasks As RollUpTaskInfoRow, ByVal SmetaID As String) As RollUpTasksRow
+        Public Overloads Function AddRollUpTasksRow(ByVal smTaskUID As String, ByVal parentRollUpTaskInfoRowByRollUpTaskInfo_RollUpTasks As RollUpTaskInfoRow, ByVal SmetaID As String, ByVal sdID As String, ByVal root_smTaskUID As String, ByVal DALREBEXTaskUID As Integer, ByVal TaskUID As Integer, ByVal UASTS_DOCUMS_ID As System.Guid) As RollUpTasksRow
             Dim rowRollUpTasksRow As RollUpTasksRow = CType(Me.NewRow,RollUpTasksRow)
-            Dim columnValuesArray() As Object = New Object() {smTaskUID, Nothing, SmetaID}
+            Dim columnValuesArray() As Object = New Object() {smTaskUID, Nothing, SmetaID, sdID, root_smTaskUID, DALREBEXTaskUID, TaskUID, UASTS_DOCUMS_ID}
             If (Not (parentRollUpTaskInfoRowByRollUpTaskInfo_RollUpTasks) Is Nothing) Then
                 columnValuesArray(1) = parentRollUpTaskInfoRowByRollUpTaskInfo_RollUpTasks(0)
             End If
@@ -450,6 +500,11 @@ Public Class UASTSdsRollUp
             Me.columnsmTaskUID = MyBase.Columns("smTaskUID")
             Me.columnpjTaskUID = MyBase.Columns("pjTaskUID")
             Me.columnSmetaID = MyBase.Columns("SmetaID")
+            Me.columnsdID = MyBase.Columns("sdID")
+            Me.columnroot_smTaskUID = MyBase.Columns("root_smTaskUID")
+            Me.columnDALREBEXTaskUID = MyBase.Columns("DALREBEXTaskUID")
+            Me.columnTaskUID = MyBase.Columns("TaskUID")
+            Me.columnUASTS_DOCUMS_ID = MyBase.Columns("UASTS_DOCUMS_ID")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -461,6 +516,16 @@ Public Class UASTSdsRollUp
             MyBase.Columns.Add(Me.columnpjTaskUID)
             Me.columnSmetaID = New Global.System.Data.DataColumn("SmetaID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSmetaID)
+            Me.columnsdID = New Global.System.Data.DataColumn("sdID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsdID)
+            Me.columnroot_smTaskUID = New Global.System.Data.DataColumn("root_smTaskUID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnroot_smTaskUID)
+            Me.columnDALREBEXTaskUID = New Global.System.Data.DataColumn("DALREBEXTaskUID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDALREBEXTaskUID)
+            Me.columnTaskUID = New Global.System.Data.DataColumn("TaskUID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTaskUID)
+            Me.columnUASTS_DOCUMS_ID = New Global.System.Data.DataColumn("UASTS_DOCUMS_ID", GetType(Global.System.Guid), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUASTS_DOCUMS_ID)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("RollUpTasksKey1", New Global.System.Data.DataColumn() {Me.columnsmTaskUID}, true))
             Me.columnsmTaskUID.AllowDBNull = false
             Me.columnsmTaskUID.Unique = true
@@ -615,6 +680,16 @@ Public Class UASTSdsRollUp
         
         Private columnRolledUP As Global.System.Data.DataColumn
         
+        Private columnsmTaskUID As Global.System.Data.DataColumn
+        
+        Private columnsdID As Global.System.Data.DataColumn
+        
+        Private columnroot_smTaskUID As Global.System.Data.DataColumn
+        
+        Private columnDALREBEXTaskUID As Global.System.Data.DataColumn
+        
+        Private columnSmetaUID As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub New()
@@ -707,6 +782,46 @@ Public Class UASTSdsRollUp
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property smTaskUIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsmTaskUID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property sdIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsdID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property root_smTaskUIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnroot_smTaskUID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DALREBEXTaskUIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDALREBEXTaskUID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property SmetaUIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSmetaUID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -743,9 +858,9 @@ Public Class UASTSdsRollUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Overloads Function AddRollUpTaskInfoRow(ByVal pjTaskUID As Integer, ByVal Color As String, ByVal FV As Double, ByVal ML As String, ByVal Name As String, ByVal Cost As Double, ByVal RolledUP As Boolean) As RollUpTaskInfoRow
+        Public Overloads Function AddRollUpTaskInfoRow(ByVal pjTaskUID As Integer, ByVal Color As String, ByVal FV As Double, ByVal ML As String, ByVal Name As String, ByVal Cost As Double, ByVal RolledUP As Boolean, ByVal smTaskUID As String, ByVal sdID As String, ByVal root_smTaskUID As String, ByVal DALREBEXTaskUID As Integer, ByVal SmetaUID As Integer) As RollUpTaskInfoRow
             Dim rowRollUpTaskInfoRow As RollUpTaskInfoRow = CType(Me.NewRow,RollUpTaskInfoRow)
-            Dim columnValuesArray() As Object = New Object() {pjTaskUID, Color, FV, ML, Name, Cost, RolledUP}
+            Dim columnValuesArray() As Object = New Object() {pjTaskUID, Color, FV, ML, Name, Cost, RolledUP, smTaskUID, sdID, root_smTaskUID, DALREBEXTaskUID, SmetaUID}
             rowRollUpTaskInfoRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowRollUpTaskInfoRow)
             Return rowRollUpTaskInfoRow
@@ -781,6 +896,11 @@ Public Class UASTSdsRollUp
             Me.columnName = MyBase.Columns("Name")
             Me.columnCost = MyBase.Columns("Cost")
             Me.columnRolledUP = MyBase.Columns("RolledUP")
+            Me.columnsmTaskUID = MyBase.Columns("smTaskUID")
+            Me.columnsdID = MyBase.Columns("sdID")
+            Me.columnroot_smTaskUID = MyBase.Columns("root_smTaskUID")
+            Me.columnDALREBEXTaskUID = MyBase.Columns("DALREBEXTaskUID")
+            Me.columnSmetaUID = MyBase.Columns("SmetaUID")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -800,6 +920,16 @@ Public Class UASTSdsRollUp
             MyBase.Columns.Add(Me.columnCost)
             Me.columnRolledUP = New Global.System.Data.DataColumn("RolledUP", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRolledUP)
+            Me.columnsmTaskUID = New Global.System.Data.DataColumn("smTaskUID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsmTaskUID)
+            Me.columnsdID = New Global.System.Data.DataColumn("sdID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsdID)
+            Me.columnroot_smTaskUID = New Global.System.Data.DataColumn("root_smTaskUID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnroot_smTaskUID)
+            Me.columnDALREBEXTaskUID = New Global.System.Data.DataColumn("DALREBEXTaskUID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDALREBEXTaskUID)
+            Me.columnSmetaUID = New Global.System.Data.DataColumn("SmetaUID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSmetaUID)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("RollUpTaskInfoKey1", New Global.System.Data.DataColumn() {Me.columnpjTaskUID}, true))
             Me.columnpjTaskUID.AllowDBNull = false
             Me.columnpjTaskUID.Unique = true
@@ -992,6 +1122,81 @@ Public Class UASTSdsRollUp
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property sdID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRollUpTasks.sdIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'sdID' в таблице 'RollUpTasks' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRollUpTasks.sdIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property root_smTaskUID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRollUpTasks.root_smTaskUIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'root_smTaskUID' в таблице 'RollUpTasks' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRollUpTasks.root_smTaskUIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DALREBEXTaskUID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableRollUpTasks.DALREBEXTaskUIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'DALREBEXTaskUID' в таблице 'RollUpTasks' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRollUpTasks.DALREBEXTaskUIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TaskUID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableRollUpTasks.TaskUIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'TaskUID' в таблице 'RollUpTasks' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRollUpTasks.TaskUIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property UASTS_DOCUMS_ID() As Global.System.Guid
+            Get
+                Try 
+                    Return CType(Me(Me.tableRollUpTasks.UASTS_DOCUMS_IDColumn),Global.System.Guid)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'UASTS_DOCUMS_ID' в таблице 'RollUpTasks' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRollUpTasks.UASTS_DOCUMS_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property RollUpTaskInfoRow() As RollUpTaskInfoRow
             Get
                 Return CType(Me.GetParentRow(Me.Table.ParentRelations("RollUpTaskInfo_RollUpTasks")),RollUpTaskInfoRow)
@@ -1139,6 +1344,81 @@ Public Class UASTSdsRollUp
             End Get
             Set
                 Me(Me.tableRollUpTaskInfo.RolledUPColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property smTaskUID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRollUpTaskInfo.smTaskUIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'smTaskUID' в таблице 'RollUpTaskInfo' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRollUpTaskInfo.smTaskUIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property sdID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRollUpTaskInfo.sdIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'sdID' в таблице 'RollUpTaskInfo' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRollUpTaskInfo.sdIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property root_smTaskUID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRollUpTaskInfo.root_smTaskUIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'root_smTaskUID' в таблице 'RollUpTaskInfo' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRollUpTaskInfo.root_smTaskUIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DALREBEXTaskUID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableRollUpTaskInfo.DALREBEXTaskUIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'DALREBEXTaskUID' в таблице 'RollUpTaskInfo' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRollUpTaskInfo.DALREBEXTaskUIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SmetaUID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableRollUpTaskInfo.SmetaUIDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("Значение для столбца 'SmetaUID' в таблице 'RollUpTaskInfo' равно DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRollUpTaskInfo.SmetaUIDColumn) = value
             End Set
         End Property
         
