@@ -27,7 +27,7 @@ Public Class ActivationRequestCP
         Me.tbEmail.Text = SM.settingsStoreManager.GetItem("ActivationEmail")
         Me.tbIDComp.Text = SM.ComputerID
 
-        Net.ServicePointManager.SecurityProtocol = Net.SecurityProtocolType.Tls12
+        System.Net.ServicePointManager.SecurityProtocol = System.Net.SecurityProtocolType.Tls12
     End Sub
 
     Private Sub bCancel_Click(sender As Object, e As EventArgs) Handles bCancel.Click

@@ -46,9 +46,11 @@ Friend Class RBImport
                 Case Smeta.ARPSScheme.RecordType.Task
                     addOthersNorm(cr, pos, listedMaterialCost)
                     cr = Nothing
-                    pos = rec
+                    pos = TryCast(rec, Smeta.ARPS.Position)
                     listedMaterialCost = 0
-                    If Not pos.PosIsResource Then
+                    If pos Is Nothing Then
+                        errors.Write("Строка " & rec.Line & " не прочитана: работа пропущена")
+                    ElseIf Not pos.PosIsResource Then
                         Dim volume As New RB.ResProperties(RB.ResProperties.ResKind_Volume)
                         volume.Name = pos.Name
                         volume.Code = pos.Code
@@ -57,8 +59,10 @@ Friend Class RBImport
                         pool.AddCR(cr)
                     End If
                 Case Smeta.ARPSScheme.RecordType.Res
-                    Dim res As Smeta.ARPSScheme.Resource = rec
-                    If cr Is Nothing Then
+                    Dim res = TryCast(rec, Smeta.ARPSScheme.Resource)
+                    If res Is Nothing Then
+                        errors.Write("Строка " & rec.Line & " не прочитана: ресурс пропущен")
+                    ElseIf cr Is Nothing Then
                         errors.Write("Ресурс вне работы пропущен: " & res.Code & " " & res.Name)
                     ElseIf res.RatePerVolume = 0 Then
                         errors.Write("Нулевой расход ресурса " & res.Code & " в работе " & pos.Name)

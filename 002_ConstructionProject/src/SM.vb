@@ -487,10 +487,13 @@ Friend NotInheritable Class SM
             Return GetSetting("MyResource", usersSettingsStoreManager)
         End Get
     End Property
-    Friend Shared ReadOnly Property inboxProjectPath As String
+    Friend Shared Property inboxProjectPath As String
         Get
             Return GetSetting("inboxProject", usersSettingsStoreManager)
         End Get
+        Set(value As String)
+            usersSettingsStoreManager.SetItem("inboxProject", value)
+        End Set
     End Property
     Friend Shared ReadOnly Property incomingDocsFolder As String
         Get

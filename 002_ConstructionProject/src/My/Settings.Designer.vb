@@ -100,6 +100,24 @@ Namespace My
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://localhost:9/userlicensing")>  _
+        Public ReadOnly Property wsULendpoint() As String
+            Get
+                Return CType(Me("wsULendpoint"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://localhost:9/licstore")>  _
+        Public ReadOnly Property LicStoreUrl() As String
+            Get
+                Return CType(Me("LicStoreUrl"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=sqlserver.example;Initial Catalog=FenbeNia;Integrated Security=True")>  _
         Public ReadOnly Property FenbeNiaConnectionString() As String

@@ -1044,7 +1044,7 @@ Friend Class SmetaSS
             Dim stg As StructuredStorageWrapper.IPropertySetStorage = Nothing
 
             Dim res As UInteger = StructuredStorageWrapper.ole32.StgOpenStorageEx("C:\Users\user\OneDrive\Excel\Портфель проектов\2016-01-22T10-42-36__1881__Объект\_2609___1_1061_6.mpp",
-                 STGM_READ Or STGM_SHARE_EXCLUSIVE, StructuredStorageWrapper.STGFMT.STGFMT_FILE, 0, IntPtr.Zero, IntPtr.Zero, CLSID_STATPROPSETSTG, stg)
+                 STGM_READ Or STGM_SHARE_EXCLUSIVE, StructuredStorageWrapper.STGFMT.FILE, 0, IntPtr.Zero, IntPtr.Zero, CLSID_STATPROPSETSTG, stg)
 
             If res <> 0 Then
                 Throw New System.ComponentModel.Win32Exception(BitConverter.ToInt32(BitConverter.GetBytes(res), 0))
