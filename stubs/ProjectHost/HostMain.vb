@@ -13,6 +13,8 @@ Imports MSProject = Microsoft.Office.Interop.MSProject
 Friend Module HostMain
 
     Private Const AddInFile As String = "ConstructionProject.dll"
+    ''' <summary>The add-in's folder: the host finds the add-in's own libraries there.</summary>
+    Private addInFolder As String
 
     <STAThread>
     Friend Sub Main(args As String())
@@ -44,6 +46,7 @@ Friend Module HostMain
         Dim found = FindAddIn(addInPath)
         If found IsNot Nothing Then
             addIn = New AddInHost(app)
+            addInFolder = IO.Path.GetDirectoryName(found)
             Try
                 addIn.Load(found)
             Catch ex As Exception
@@ -74,12 +77,14 @@ Friend Module HostMain
     End Function
 
     ''' <summary>The add-in's references to the host's libraries get the copies the host has
-    ''' loaded, so both sides share one Application type.</summary>
+    ''' loaded, so both sides share one Application type; its other libraries come from its folder.</summary>
     Private Function ResolveLoaded(sender As Object, e As ResolveEventArgs) As Assembly
         Dim wanted = New AssemblyName(e.Name).Name
         For Each a In AppDomain.CurrentDomain.GetAssemblies()
             If String.Equals(a.GetName().Name, wanted, StringComparison.OrdinalIgnoreCase) Then Return a
         Next
+        Dim own = If(addInFolder Is Nothing, Nothing, IO.Path.Combine(addInFolder, wanted & ".dll"))
+        If own IsNot Nothing AndAlso IO.File.Exists(own) Then Return Assembly.LoadFrom(own)
         Return Nothing
     End Function
 
