@@ -35,6 +35,29 @@ Public Class ServicesTests
         Assert.Equal("login", body.Elements().First().Name.LocalName)
     End Sub
 
+    <Fact>
+    Public Sub RefusedLicenceServiceLeavesTheProgramUnlicensedAndSaysSo()
+        ' No licence archive is stored here and nothing answers at the licence service's address
+        ' from the settings, so the archive download is refused.
+        Dim shown As New List(Of String)
+        Dim closer As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub()
+                                    For Each f In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().ToList()
+                                        shown.Add(f.GetType().Name)
+                                        f.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            Assert.Equal("EDU", WsActivation.GetLicenseType())
+            ' The type stays cached as EDU, so the next reading neither asks nor tells again.
+            Assert.Equal("EDU", WsActivation.GetLicenseType())
+        Finally
+            closer.Stop()
+        End Try
+        Assert.Single(shown)
+    End Sub
+
     ''' <summary>An address on this machine where nothing listens; no request leaves the process.</summary>
     Private Shared Function LocalEndpoint(scheme As String) As EndpointAddress
         Return New EndpointAddress(scheme & "://127.0.0.1:1/ws/server.php")
