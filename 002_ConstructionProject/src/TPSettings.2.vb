@@ -31,12 +31,6 @@ Partial Friend Class TPSettings
         Panel_Proxy.Size = asz
         Me.Controls.Add(Panel_Proxy)
 
-        Panel_RB = New RBMSettingsPanel
-        Panel_RB.Name = "Panel_RB"
-        Panel_RB.Location = aloc
-        Panel_RB.Size = asz
-        Me.Controls.Add(Panel_RB)
-
     End Sub
 
     Private Sub CFCheck(ByVal cfBox As TextBox, Optional ByVal fType As MSP.PjFieldType = MSP.PjFieldType.pjTask)
