@@ -146,7 +146,8 @@ Public NotInheritable Class Connect
             ' True.
             SM.IsFirsInstallation = True
             ShowStarWizard()
-            EpReport.FixAppDomain()
+            ' Mono has no Evidence.AddHostEvidence, so FixAppDomain cannot be compiled there.
+            If Type.GetType("Mono.Runtime") Is Nothing Then EpReport.FixAppDomain()
         Catch exc As Exception
             ' The full exception text is shown and not rethrown. The add-in stays loaded with
             ' whatever steps completed before the failure.

@@ -117,7 +117,7 @@ Class ImpExp
     Private Shared Sub ReadPMdb(ByVal cbDescr As CallbackRegistrator.CallbackDescr)
         Try
             Dim sl = Singleton(Of SimpleLogger).Instance
-
+            sl.ClearLog()
             Using dlg = New P6DBConnect()
                 dlg.ShowDialog()
                 ' A Nothing model means the connection dialog produced no project, so nothing is

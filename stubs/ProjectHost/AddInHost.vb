@@ -1,9 +1,9 @@
-' The host: the add-in's side of the start, as the host runs it. The start class (the one
-' marked StartupObject, ConstructionProject.Connect) is created with a Factory and a service
-' provider that hands out the application, then driven through Initialize,
-' InitializeDataBindings and FinishInitialization; its ribbon is asked for by interface. On
-' close, OnShutdown raises Shutdown. It is listed in the application's COMAddIns; one that sets
-' its Connect to False is shut down there and shows no ribbon.
+' The host: the add-in's side of the start, as the host runs it. Each start class (marked
+' StartupObject, in its order: ConstructionProject.Connect first) is created with a Factory and a
+' service provider that hands out the application, then driven through Initialize,
+' InitializeDataBindings and FinishInitialization; each is asked for its ribbon by interface. On
+' close, OnShutdown raises Shutdown. The add-in is listed once in the application's COMAddIns;
+' one that sets its Connect to False is shut down there and shows no ribbon.
 Imports System.Reflection
 Imports Microsoft.Office.Core
 Imports Microsoft.Office.Tools
@@ -14,14 +14,16 @@ Friend Class AddInHost
     Implements IServiceProvider
 
     Private ReadOnly app As MSProject.Application
-    Private entry As IEntryPoint
+    Private ReadOnly entries As New List(Of IEntryPoint)
 
     Friend Sub New(app As MSProject.Application)
         Me.app = app
     End Sub
 
+    ''' <summary>The first start object (the add-in's Connect).</summary>
     Friend Property AddIn As AddInBase
-    Friend Property Ribbon As IRibbonExtensibility
+    ''' <summary>The ribbons of the start objects, in their order.</summary>
+    Friend ReadOnly Property Ribbons As New List(Of IRibbonExtensibility)
 
     ''' <summary>The host's objects by type: the application.</summary>
     Public Function GetService(serviceType As Type) As Object Implements IServiceProvider.GetService
@@ -37,26 +39,37 @@ Friend Class AddInHost
         Catch ex As ReflectionTypeLoadException
             types = ex.Types.Where(Function(t) t IsNot Nothing).ToArray()
         End Try
-        Dim startType = types.FirstOrDefault(Function(t) t.GetCustomAttributes(GetType(StartupObjectAttribute), False).Length > 0)
-        If startType Is Nothing Then Throw New InvalidOperationException(path & " has no start class.")
-        AddIn = CType(Activator.CreateInstance(startType, New Factory(), CType(Me, IServiceProvider)), AddInBase)
-        entry = CType(AddIn, IEntryPoint)
+        Dim startTypes = types.Where(Function(t) t.GetCustomAttributes(GetType(StartupObjectAttribute), False).Length > 0).
+            OrderBy(Function(t) CType(t.GetCustomAttributes(GetType(StartupObjectAttribute), False)(0), StartupObjectAttribute).Order).ToList()
+        If startTypes.Count = 0 Then Throw New InvalidOperationException(path & " has no start class.")
+        Dim objects = startTypes.Select(Function(t) CType(Activator.CreateInstance(t, New Factory(), CType(Me, IServiceProvider)), AddInBase)).ToList()
+        AddIn = objects(0)
+        entries.AddRange(objects.Cast(Of IEntryPoint)())
         ' The host lists the add-in under its name and unloads it when told to disconnect.
-        Dim listed = app.COMAddIns.Register(New COMAddIn(startType.FullName, asm.GetName().Name) With {.Object = AddIn})
+        Dim listed = app.COMAddIns.Register(New COMAddIn(startTypes(0).FullName, asm.GetName().Name) With {.Object = AddIn})
         AddHandler listed.ConnectChanged, Sub()
                                               If Not listed.Connect Then
                                                   Shutdown()
-                                                  Ribbon = Nothing
+                                                  Ribbons.Clear()
                                               End If
                                           End Sub
-        entry.Initialize()
-        entry.InitializeDataBindings()
-        entry.FinishInitialization()
-        If listed.Connect Then Ribbon = TryCast(AddIn.RequestService(GetType(IRibbonExtensibility).GUID), IRibbonExtensibility)
+        For Each entry In entries.ToList()
+            If Not listed.Connect Then Exit For
+            entry.Initialize()
+            entry.InitializeDataBindings()
+            entry.FinishInitialization()
+        Next
+        If Not listed.Connect Then Return
+        For Each o In objects
+            Dim r = TryCast(o.RequestService(GetType(IRibbonExtensibility).GUID), IRibbonExtensibility)
+            If r IsNot Nothing Then Ribbons.Add(r)
+        Next
     End Sub
 
     Friend Sub Shutdown()
-        If entry IsNot Nothing Then entry.OnShutdown()
-        entry = Nothing
+        For Each entry In entries
+            entry.OnShutdown()
+        Next
+        entries.Clear()
     End Sub
 End Class

@@ -1,6 +1,7 @@
-' The host: its window. The add-in's ribbon on top, the active project's task list under it,
-' and the host's own file commands (open, save, save as) in its menu. Closing the window raises
-' the application's ApplicationBeforeClose and then the add-in's Shutdown.
+' The host: its window. The add-in's ribbons on top (their tabs side by side), the active
+' project's task list under it, and the host's own file commands (open, save, save as) in its
+' menu. Closing the window raises the application's ApplicationBeforeClose and then the
+' add-in's Shutdown.
 Imports MSProject = Microsoft.Office.Interop.MSProject
 
 Friend Class HostWindow
@@ -8,17 +9,17 @@ Friend Class HostWindow
 
     Private ReadOnly app As MSProject.Application
     Private ReadOnly addIn As AddInHost
-    Private ReadOnly tabs As New TabControl With {.Dock = DockStyle.Top, .Height = 130}
+    Private ReadOnly tabs As New TabControl With {.Dock = DockStyle.Top, .Height = 170}
     Private ReadOnly taskList As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True, .HideSelection = False, .MultiSelect = False}
     Private ReadOnly status As New StatusStrip()
     Private ReadOnly statusText As New ToolStripStatusLabel()
-    Private ribbonView As RibbonView
+    Private ReadOnly ribbonViews As New List(Of RibbonView)
 
     Friend Sub New(app As MSProject.Application, addIn As AddInHost)
         Me.app = app
         Me.addIn = addIn
         Text = "Project"
-        Size = New Size(1000, 640)
+        Size = New Size(1200, 760)
 
         For Each header In {"ID", "Name", "Duration", "Start", "Finish", "Resource Names"}
             taskList.Columns.Add(header, If(header = "Name", 300, If(header = "ID", 50, 130)))
@@ -36,7 +37,7 @@ Friend Class HostWindow
         status.Items.Add(statusText)
 
         Controls.Add(taskList)
-        If addIn IsNot Nothing AndAlso addIn.Ribbon IsNot Nothing Then Controls.Add(tabs)
+        If addIn IsNot Nothing AndAlso addIn.Ribbons.Count > 0 Then Controls.Add(tabs)
         Controls.Add(menu)
         Controls.Add(status)
         MainMenuStrip = menu
@@ -49,9 +50,12 @@ Friend Class HostWindow
 
     Protected Overrides Sub OnLoad(e As EventArgs)
         MyBase.OnLoad(e)
-        If addIn IsNot Nothing AndAlso addIn.Ribbon IsNot Nothing Then
-            ribbonView = New RibbonView(addIn.Ribbon, tabs, Me)
-            AddHandler ribbonView.ActionDone, AddressOf ShowProject
+        If addIn IsNot Nothing Then
+            For Each ribbon In addIn.Ribbons
+                Dim view As New RibbonView(ribbon, tabs, Me)
+                AddHandler view.ActionDone, AddressOf ShowProject
+                ribbonViews.Add(view)
+            Next
         End If
         ShowProject()
     End Sub

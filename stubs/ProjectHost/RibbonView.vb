@@ -14,6 +14,8 @@ Friend Class RibbonView
     Private ReadOnly tabs As TabControl
     Private ReadOnly window As Form
     Private rebuilding As Boolean
+    ''' <summary>The tabs this ribbon shows; other ribbons' tabs share the tab control.</summary>
+    Private ReadOnly pages As New List(Of TabPage)
 
     ''' <summary>Raised after a control's action ran, so the window can show what changed.</summary>
     Friend Event ActionDone()
@@ -74,21 +76,24 @@ Friend Class RibbonView
     End Class
 
     ''' <summary>Calls the ribbon's method of that name; a missing callback or one that throws
-    ''' is reported on the error output and gives Nothing, as the host goes on without it.</summary>
+    ''' is reported on the error output (once a name) and gives Nothing, as the host goes on
+    ''' without it.</summary>
     Private Function Invoke(name As String, ParamArray args As Object()) As Object
         Dim m = ribbon.GetType().GetMethods(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.IgnoreCase) _
             .FirstOrDefault(Function(x) String.Equals(x.Name, name, StringComparison.OrdinalIgnoreCase) AndAlso x.GetParameters().Length = args.Length)
         If m Is Nothing Then
-            Console.Error.WriteLine("Ribbon callback not found: " & name & " (" & args.Length & " arguments)")
+            If reported.Add(name) Then Console.Error.WriteLine("Ribbon callback not found: " & name & " (" & args.Length & " arguments)")
             Return Nothing
         End If
         Try
             Return m.Invoke(ribbon, args)
         Catch ex As TargetInvocationException
-            Console.Error.WriteLine("Ribbon callback " & name & " failed: " & ex.InnerException.ToString())
+            If reported.Add(name) Then Console.Error.WriteLine("Ribbon callback " & name & " failed: " & ex.InnerException.ToString())
             Return Nothing
         End Try
     End Function
+
+    Private ReadOnly reported As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
 
     Private Shared Function Attr(e As XElement, name As String) As String
         Dim a = e.Attribute(name)
@@ -168,11 +173,12 @@ Friend Class RibbonView
         Try
             Dim selected = tabs.SelectedIndex
             tabs.SuspendLayout()
-            Dim old = tabs.TabPages.Cast(Of TabPage)().ToList()
-            tabs.TabPages.Clear()
-            For Each page In old
+            Dim at = If(pages.Count > 0, tabs.TabPages.IndexOf(pages(0)), tabs.TabCount)
+            For Each page In pages
+                tabs.TabPages.Remove(page)
                 page.Dispose()
             Next
+            pages.Clear()
             For Each ribbonNode In Named(markup, "ribbon")
                 For Each tabsNode In Named(ribbonNode, "tabs")
                     For Each tabNode In Named(tabsNode, "tab")
@@ -182,7 +188,7 @@ Friend Class RibbonView
                         For Each group In Named(tabNode, "group")
                             If Not Flag(group, "visible", "getVisible", True) Then Continue For
                             Dim box As New GroupBox With {.Text = Label(group), .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Padding = New Padding(2, 2, 2, 2)}
-                            Dim strip As New ToolStrip With {.GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.Fill, .LayoutStyle = ToolStripLayoutStyle.Flow, .AutoSize = True, .CanOverflow = False}
+                            Dim strip As New ToolStrip With {.Font = box.Font, .GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.Fill, .LayoutStyle = ToolStripLayoutStyle.Flow, .AutoSize = True, .CanOverflow = False}
                             For Each c In group.Elements()
                                 AddControl(strip.Items, c)
                             Next
@@ -190,7 +196,8 @@ Friend Class RibbonView
                             flow.Controls.Add(box)
                         Next
                         page.Controls.Add(flow)
-                        tabs.TabPages.Add(page)
+                        tabs.TabPages.Insert(at + pages.Count, page)
+                        pages.Add(page)
                     Next
                 Next
             Next
