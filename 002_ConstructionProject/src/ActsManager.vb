@@ -1,4 +1,3 @@
-Imports ConstructionProject.DALREBEX_Main
 Imports Microsoft.Office.Interop
 
 ''' <summary>

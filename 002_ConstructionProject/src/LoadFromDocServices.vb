@@ -4,9 +4,6 @@ Imports System.Linq
 Imports System.Runtime.InteropServices
 Imports System.Xml
 Imports Microsoft.Office.Interop.MSProject
-Imports ConstructionProject.SM
-Imports ConstructionProject.TPPath
-Imports ConstructionProject.SyneVik
 
 Public Class LoadFromDocServices
     Private Excel_CheckingDocServiceUpdates As String = ""

@@ -1,4 +1,3 @@
-Imports Microsoft.Office.Interop
 ''' <summary>
 ''' Assignment block with one column per role. Each column is headed by the chosen resource and its
 ''' label, holds one data row per task, and ends in a total.

@@ -1,6 +1,4 @@
 Imports ConstructionProject.DALREBEX_Constants
-Imports ConstructionProject.DALREBEX_Main
-Imports ConstructionProject.DALREBEX_Handlers
 Imports MSProject = Microsoft.Office.Interop.MSProject
 
 ''' <summary>

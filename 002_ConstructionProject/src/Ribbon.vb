@@ -1,4 +1,3 @@
-Imports ConstructionProject.DALREBEX_Main
 Imports System.Runtime.InteropServices
 Imports Microsoft.Office.Core
 Imports psiinterop

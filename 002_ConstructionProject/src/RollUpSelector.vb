@@ -1,4 +1,3 @@
-Imports ConstructionProject.DALREBEX_Main
 Imports WinFrame.WinGrid
 Imports ConstructionProject.Smeta
 Imports Microsoft.Office.Interop.MSProject

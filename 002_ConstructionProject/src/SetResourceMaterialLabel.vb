@@ -1,4 +1,3 @@
-Imports ConstructionProject.DALREBEX_Handlers
 Imports System.Windows.Forms
 Imports MSP = Microsoft.Office.Interop.MSProject
 

@@ -1,4 +1,3 @@
-Imports ConstructionProject.SM
 Public Class SmetaSettingsControl
     Public Sub New()
 

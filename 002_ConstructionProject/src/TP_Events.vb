@@ -1,4 +1,3 @@
-Imports ConstructionProject.DALREBEX_Handlers
 Imports Microsoft.Office.Interop.MSProject
 Imports PSLib.Constants
 Imports PSLib

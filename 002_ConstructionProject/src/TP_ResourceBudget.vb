@@ -1,4 +1,3 @@
-Imports ConstructionProject.SM
 Imports System.Runtime.InteropServices
 Imports ConstructionProject.ResourceBudget
 Imports Microsoft.Office.Interop.MSProject

@@ -1,6 +1,4 @@
 Imports ixlemex.PPInterop
-Imports ConstructionProject.Connect
-Imports ConstructionProject.SyneVik
 Imports ixlemex
 Imports psiinterop
 

@@ -1,4 +1,3 @@
-Imports ConstructionProject.SM
 Imports System.IO
 Imports System.Windows.Forms
 Imports System.Xml

@@ -1,6 +1,5 @@
 Imports System.Reflection
 Imports Microsoft.Office.Core
-Imports ConstructionProject.DBSynch
 
 Namespace Smeta
 
