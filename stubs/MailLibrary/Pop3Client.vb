@@ -14,20 +14,21 @@ Namespace MailLibrary.Pop3
         Public DataFolder As String
         Public MsgIdStoragePath As String
 
-        Private ReadOnly user As String, password As String, host As String, port As Integer, ssl As Boolean
+        Private ReadOnly user As String, password As String, host As String, port As String, ssl As Boolean
         Private client As MailKit.Net.Pop3.Pop3Client
         Private index As Integer
         Private knownIds As HashSet(Of String)
         Private list As DataTable
 
-        Public Sub New(user As String, password As String, host As String, port As Integer, ssl As Boolean)
+        ''' <summary>The port as the settings keep it; an empty one is the protocol's default.</summary>
+        Public Sub New(user As String, password As String, host As String, port As String, ssl As Boolean)
             Me.user = user : Me.password = password : Me.host = host : Me.port = port : Me.ssl = ssl
         End Sub
 
         ''' <summary>Signs in and starts a new list of received files.</summary>
         Public Sub OpenInbox()
             client = New MailKit.Net.Pop3.Pop3Client()
-            client.Connect(host, port, If(ssl, SecureSocketOptions.SslOnConnect, SecureSocketOptions.Auto))
+            client.Connect(host, If(String.IsNullOrEmpty(port), 0, CInt(port)), If(ssl, SecureSocketOptions.SslOnConnect, SecureSocketOptions.Auto))
             client.Authenticate(user, password)
             index = 0
             knownIds = New HashSet(Of String)(If(File.Exists(MsgIdStoragePath), File.ReadAllLines(MsgIdStoragePath), New String() {}))

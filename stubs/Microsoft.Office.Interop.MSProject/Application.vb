@@ -17,6 +17,8 @@ Namespace Microsoft.Office.Interop.MSProject
     Partial Public MustInherit Class _MSProject
         Private _active As Project
         Private cursorRow As Integer = 1
+        ''' <summary>Set by SelectAll: the selection holds every task until the cursor moves.</summary>
+        Private allSelected As Boolean
         Private cursorField As PjField = PjField.pjTaskName
 
         Protected Sub New()
@@ -56,6 +58,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Set(value As Project)
                 _active = value
                 cursorRow = 1
+                allSelected = False
             End Set
         End Property
 
@@ -79,7 +82,11 @@ Namespace Microsoft.Office.Interop.MSProject
                 Dim s As New Selection
                 If _active IsNot Nothing Then
                     s.Tasks = New Tasks(_active)
-                    If cursorRow >= 1 AndAlso cursorRow <= _active.Tasks.Count Then s.Tasks.Items.Add(_active.Tasks.Items(cursorRow - 1))
+                    If allSelected Then
+                        s.Tasks.Items.AddRange(_active.Tasks.Items)
+                    ElseIf cursorRow >= 1 AndAlso cursorRow <= _active.Tasks.Count Then
+                        s.Tasks.Items.Add(_active.Tasks.Items(cursorRow - 1))
+                    End If
                     s.Resources = New Resources(_active)
                 End If
                 Return s
@@ -420,11 +427,13 @@ Namespace Microsoft.Office.Interop.MSProject
 
         Public Function SelectAll() As Boolean
             cursorRow = 1
+            allSelected = True
             Return True
         End Function
 
         Public Function SelectBeginning(Optional Extend As Object = Nothing) As Boolean
             cursorRow = 1
+            allSelected = False
             Return True
         End Function
 
@@ -443,11 +452,13 @@ Namespace Microsoft.Office.Interop.MSProject
 
         Public Function SelectCellDown(Optional NumCells As Object = Nothing, Optional Extend As Object = Nothing) As Boolean
             cursorRow += If(NumCells Is Nothing OrElse TypeOf NumCells Is System.Reflection.Missing, 1, CInt(NumCells))
+            allSelected = False
             Return True
         End Function
 
         Public Function SelectCellUp(Optional NumCells As Object = Nothing, Optional Extend As Object = Nothing) As Boolean
             cursorRow = Math.Max(1, cursorRow - If(NumCells Is Nothing OrElse TypeOf NumCells Is System.Reflection.Missing, 1, CInt(NumCells)))
+            allSelected = False
             Return True
         End Function
 
@@ -459,12 +470,14 @@ Namespace Microsoft.Office.Interop.MSProject
             If row Is Nothing OrElse TypeOf row Is System.Reflection.Missing Then Return
             Dim relative = rowRelative Is Nothing OrElse TypeOf rowRelative Is System.Reflection.Missing OrElse CBool(rowRelative)
             cursorRow = Math.Max(1, If(relative, cursorRow + CInt(row), CInt(row)))
+            allSelected = False
         End Sub
 
         ''' <summary>Selects the task of the given ID in the active project (the host's own way to
         ''' move the cursor, used by the ProjectHost window).</summary>
         Public Sub SelectTaskRow(id As Integer)
             cursorRow = id
+            allSelected = False
         End Sub
 #End Region
 

@@ -2057,14 +2057,6 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("IgnoreResourceCalendar", value)
             End Set
         End Property
-        Public Property Index As Object
-            Get
-                Return GetValue("Index")
-            End Get
-            Set(value As Object)
-                SetValue("Index", value)
-            End Set
-        End Property
         Public Property LateFinish As Object
             Get
                 Return GetValue("LateFinish")
@@ -2423,22 +2415,6 @@ Namespace Microsoft.Office.Interop.MSProject
             End Get
             Set(value As Object)
                 SetValue("PhysicalPercentComplete", value)
-            End Set
-        End Property
-        Public Property PredecessorTasks As Object
-            Get
-                Return GetValue("PredecessorTasks")
-            End Get
-            Set(value As Object)
-                SetValue("PredecessorTasks", value)
-            End Set
-        End Property
-        Public Property Predecessors As Object
-            Get
-                Return GetValue("Predecessors")
-            End Get
-            Set(value As Object)
-                SetValue("Predecessors", value)
             End Set
         End Property
         Public Property Priority As Object

@@ -236,13 +236,14 @@ Namespace Microsoft.Office.Interop.MSProject
 
         Public ReadOnly Property Assignments As Assignments
 
-        ''' <summary>The name of the project the task comes from: its own project's, unless set
-        ''' (a task of an inserted subproject names that project).</summary>
+        ''' <summary>The name of the project the task comes from, without its file extension (as
+        ''' Project.Project gives it): its own project's, unless set (a task of an inserted
+        ''' subproject names that project).</summary>
         Public Property Project As String
             Get
                 Dim v As Object = Nothing
                 If Values.TryGetValue("Project", v) Then Return CStr(v)
-                Return _project.Name
+                Return _project.Project
             End Get
             Set(value As String)
                 Values("Project") = value
@@ -252,6 +253,14 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Property ID As Integer
         Public Property UniqueID As Integer
         Public Property OutlineLevel As Short
+
+        ''' <summary>The task's place in its project's tasks (1 for the first); 0 for the project
+        ''' summary task.</summary>
+        Public ReadOnly Property Index As Integer
+            Get
+                Return _project.Tasks.Items.IndexOf(Me) + 1
+            End Get
+        End Property
 
         ''' <summary>The task above with a smaller outline level; the project summary task for the top level.</summary>
         Public ReadOnly Property OutlineParent As Task
@@ -334,6 +343,34 @@ Namespace Microsoft.Office.Interop.MSProject
                 TaskDependencies.Items.RemoveAll(Function(d) d.From Is t)
             Next
         End Sub
+
+        ''' <summary>The tasks this task is linked to as their successor.</summary>
+        Public ReadOnly Property PredecessorTasks As Tasks
+            Get
+                Dim r As New Tasks(_project)
+                r.Items.AddRange(TaskDependencies.Items.Where(Function(d) d.To Is Me).Select(Function(d) d.From))
+                Return r
+            End Get
+        End Property
+
+        ''' <summary>The links to predecessors as text: their IDs, each followed by the link type
+        ''' when it is not finish-to-start ("2,3SS"). Setting it replaces the links.</summary>
+        Public Property Predecessors As String
+            Get
+                Dim types = {"FF", "FS", "SF", "SS"}
+                Return String.Join(",", TaskDependencies.Items.Where(Function(d) d.To Is Me).Select(
+                    Function(d) d.From.ID & If(d.Type = PjTaskLinkType.pjFinishToStart, "", types(CInt(d.Type)))))
+            End Get
+            Set(value As String)
+                TaskDependencies.Items.RemoveAll(Function(d) d.To Is Me)
+                For Each part In If(value, "").Split({","c, ";"c}, StringSplitOptions.RemoveEmptyEntries)
+                    Dim m = Text.RegularExpressions.Regex.Match(part.Trim(), "^(\d+)(FF|FS|SF|SS)?", Text.RegularExpressions.RegexOptions.IgnoreCase)
+                    If Not m.Success Then Throw New ArgumentException("Not a predecessor: " & part)
+                    Dim link = If(m.Groups(2).Success, CType(Array.IndexOf({"FF", "FS", "SF", "SS"}, m.Groups(2).Value.ToUpperInvariant()), PjTaskLinkType), PjTaskLinkType.pjFinishToStart)
+                    LinkPredecessors(_project.Tasks.Item(CInt(m.Groups(1).Value)), link)
+                Next
+            End Set
+        End Property
 
         ''' <summary>Removes the task, its assignments and the tasks under it.</summary>
         Public Sub Delete()

@@ -56,6 +56,7 @@ Friend Class HostWindow
                 AddHandler view.ActionDone, AddressOf ShowProject
                 ribbonViews.Add(view)
             Next
+            addIn.Start()
         End If
         ShowProject()
     End Sub

@@ -169,7 +169,7 @@ Friend Class TRMSettings
                         reservedBy = sRow.Item("ReservedBy")
                         ' Matches "RISK" anywhere in ReservedBy and is case-sensitive.
                         If Regex.IsMatch(reservedBy, "RISK") Then
-                            fieldAlias = sRow.Item("FieldAlias")
+                            fieldAlias = sRow.Item("FieldAlias").ToString
                             If IsDBNull(fieldAlias) Or String.IsNullOrEmpty(fieldAlias) Then
                                 ' A user alias wins. Otherwise the built-in description is used,
                                 ' or empty text for an unlisted reservation.

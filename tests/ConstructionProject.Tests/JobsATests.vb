@@ -1,0 +1,211 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports ConstructionProject
+Imports MSProject = Microsoft.Office.Interop.MSProject
+
+''' <summary>
+''' Jobs of ResLeveling, TP_ResourceBudget and TP_TurboRiskManager run by their ids through CallbackRegistrator against
+''' the host with the example project open; a timer answers the message boxes they show.
+''' </summary>
+Public Class JobsATests
+    Implements IDisposable
+
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "JobsATests_" & Guid.NewGuid().ToString("N"))
+
+    Public Sub New()
+        StartAddIn()
+        Directory.CreateDirectory(dir)
+        OpenExample()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        While App.ActiveProject IsNot Nothing
+            App.FileCloseEx(MSProject.PjSaveType.pjDoNotSave)
+        End While
+        Directory.Delete(dir, True)
+    End Sub
+
+    ''' <summary>
+    ''' Levelling links the later of two overlapping tasks of one resource to the earlier, after
+    ''' the user agrees to add links where tasks already have some, and notes the link in Text12;
+    ''' removing the links takes away only the ones it noted.
+    ''' </summary>
+    <Fact>
+    Public Sub LevellingLinksOverlappingTasksOfOneResourceAndRemovesOnlyItsOwnLinks()
+        Dim tasks = App.ActiveProject.Tasks
+        tasks(4).Start = #3/4/2025 8:00:00 AM#
+        tasks(4).Assignments.Add(4, 1)
+
+        Dim asked = Run("TP_BTN_RL_ADDLINKS", "Yes")
+
+        Assert.Equal({"MessageBoxForm"}, asked)
+        Assert.Equal("3,2", tasks(4).Predecessors)
+        Assert.Equal("2", tasks(4).Text12)
+        Assert.Equal("", tasks(4).Text13)
+
+        Run("TP_BTN_RL_DELLINKS", Nothing)
+
+        Assert.Equal("3", tasks(4).Predecessors)
+        Assert.Equal("2", tasks(3).Predecessors)
+        Assert.Equal("", tasks(4).Text12)
+    End Sub
+
+    ''' <summary>
+    ''' The resource module's jobs want all its field settings: without them a filter job only
+    ''' names the missing ones. With them a kind filter is applied to the resource sheet, a new
+    ''' resource takes the filtered kind's name, and the reset job clears the filter.
+    ''' </summary>
+    <Fact>
+    Public Sub ResourceKindFilterNeedsTheModuleSettingsAndNamesNewResourcesByTheFilteredKind()
+        Dim pj = App.ActiveProject
+        Assert.Equal({"MessageBoxForm"}, Run("RB_BTN_FilterWork", Nothing))
+        Assert.Equal("", CStr(pj.CurrentFilter))
+
+        Dim fields = GetType(SM).GetFields(BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).Where(Function(f) f.Name.StartsWith("cfRB")).ToList()
+        Try
+            For Each f In fields
+                f.SetValue(Nothing, "Text" & (21 + fields.IndexOf(f)))
+            Next
+
+            Assert.Empty(Run("RB_BTN_FilterWork", Nothing))
+            Assert.Equal("3.ТРУД", CStr(pj.CurrentFilter))
+            Run("RB_BTN_CreateRes", Nothing)
+            Assert.Equal("Новый трудовой ресурс", CStr(pj.Resources(4).Name))
+
+            Run("RB_BTN_ResetFilter", Nothing)
+            Assert.Equal("", CStr(pj.CurrentFilter))
+        Finally
+            For Each f In fields
+                f.SetValue(Nothing, String.Empty)
+            Next
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Risk analysis wants the risk fields reserved in the field settings. With them, once its
+    ''' settings dialog is confirmed, it draws each task's duration from the triangle of the
+    ''' optimistic, expected and pessimistic estimates and writes the mean to the precise-duration
+    ''' field and the spread to the dispersion field.
+    ''' </summary>
+    <Fact>
+    Public Sub RiskAnalysisWritesTheMeanOfTheDrawnDurationsToThePreciseDurationField()
+        Dim pj = App.ActiveProject
+        Assert.DoesNotContain("TRMSettings", Run("TRM_MONTECARLO_BUTTONNAME", Nothing))
+
+        Dim reserved = {"OptDuration=Duration1", "EstDuration=Duration2", "PesDuration=Duration3", "PreciseDuration=Number1", "DurationDisp=Number2",
+                        "OptCost=Cost1", "EstCost=Cost2", "PesCost=Cost3", "PreciseCost=Number3", "CostDisp=Number4", "OutlineCode=OutlineCode7"}
+        Dim rows = reserved.Select(Function(r) SM.FieldSettings.Rows.Add(Nothing, r.Split("="c)(1), Nothing, "RISK.TRM" & r.Split("="c)(0))).ToList()
+        Try
+            For Each t As MSProject.Task In pj.Tasks
+                t.Duration1 = 480 : t.Duration2 = 960 : t.Duration3 = 1920
+            Next
+
+            Dim seen = Run("TRM_MONTECARLO_BUTTONNAME", Nothing, "TRMSettings")
+
+            Assert.Equal({"TRMSettings"}, seen.Where(Function(n) n <> "MessageBoxForm"))
+
+            For Each t In pj.Tasks.Cast(Of MSProject.Task)().Where(Function(x) Not x.Summary)
+                Assert.InRange(CDbl(t.Number1), 1120 * 0.85, 1120 * 1.15)
+                Assert.InRange(CDbl(t.Number2), 1.0, 1920 - 480)
+            Next
+        Finally
+            rows.ForEach(Sub(r) SM.FieldSettings.Rows.Remove(r))
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The aliases given to fields in the field settings become the names of the host's custom
+    ''' fields.
+    ''' </summary>
+    <Fact>
+    Public Sub FieldAliasesFromTheFieldSettingsRenameTheCustomFields()
+        Dim row = SM.FieldSettings.Rows.Add("ON", "Text5", "Объём работ")
+        Try
+            Run("TP_BTN_SETCFALIASES", Nothing)
+
+            Assert.Equal("Объём работ", App.CustomFieldGetName(MSProject.PjCustomField.pjCustomTaskText5))
+        Finally
+            SM.FieldSettings.Rows.Remove(row)
+            App.CustomFieldRename(MSProject.PjCustomField.pjCustomTaskText5, "")
+        End Try
+    End Sub
+
+#Region "Harness"
+    Private Shared ReadOnly Property App As MSProject.Application
+        Get
+            Return PPInterop.application
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The add-in's start as the host runs it, up to the modules' registration (the steps after it
+    ''' ask for a shared folder in a dialog), once for all test classes.
+    ''' </summary>
+    Private Shared Sub StartAddIn()
+        If TPModulesRegistrator.GetRegisteredModule(GetType(ResLeveling)) IsNot Nothing Then Return
+        Dim addIn As New Connect(New Microsoft.Office.Tools.Factory(), New Host(New MSProject.Application()))
+        CType(addIn, Microsoft.VisualStudio.Tools.Applications.Runtime.IEntryPoint).Initialize()
+        Dim [step] = Sub(name As String) GetType(Connect).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(addIn, Nothing)
+        [step]("ProjectServerInit")
+        PPInterop.Init(addIn.Application)
+        [step]("CultureInit")
+        [step]("SettingsInit")
+        [step]("CreateMainToolbar")
+        [step]("FunctionalModulesInit")
+    End Sub
+
+    Private Class Host
+        Implements IServiceProvider
+        Private ReadOnly app As MSProject.Application
+        Public Sub New(app As MSProject.Application)
+            Me.app = app
+        End Sub
+        Public Function GetService(serviceType As Type) As Object Implements IServiceProvider.GetService
+            Return If(serviceType.IsInstanceOfType(app), app, Nothing)
+        End Function
+    End Class
+
+    ''' <summary>Opens a copy of the host's example project.</summary>
+    Private Sub OpenExample()
+        Dim root = Path.GetDirectoryName(GetType(JobsATests).Assembly.Location)
+        While Not File.Exists(Path.Combine(root, "stubs", "ProjectHost", "example.xml"))
+            root = Path.GetDirectoryName(root)
+        End While
+        Dim copy = Path.Combine(dir, "example.xml")
+        File.Copy(Path.Combine(root, "stubs", "ProjectHost", "example.xml"), copy)
+        App.FileOpenEx(copy)
+    End Sub
+
+    ''' <summary>
+    ''' Runs the command; a message box that opens meanwhile is answered with the button
+    ''' messageAnswer (or closed), a window of the type named confirm with OK, any other window is
+    ''' closed. The type names of the windows seen are returned.
+    ''' </summary>
+    Private Shared Function Run(id As String, messageAnswer As String, Optional confirm As String = Nothing) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim handled As New HashSet(Of Form)
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick,
+                Sub()
+                    Dim f = System.Windows.Forms.Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso x.Modal AndAlso Not handled.Contains(x))
+                    If f Is Nothing Then Return
+                    handled.Add(f)
+                    seen.Add(f.GetType().Name)
+                    f.BeginInvoke(Sub()
+                                      If messageAnswer IsNot Nothing AndAlso f.GetType().Name = "MessageBoxForm" Then
+                                          f.Controls.OfType(Of Button)().First(Function(b) b.Text = messageAnswer).PerformClick()
+                                      ElseIf f.GetType().Name = confirm Then
+                                          f.DialogResult = DialogResult.OK
+                                      Else
+                                          f.DialogResult = DialogResult.Cancel
+                                          f.Close()
+                                      End If
+                                  End Sub)
+                End Sub
+            timer.Start()
+            CallbackRegistrator.OnAction(id)
+        End Using
+        Return seen
+    End Function
+#End Region
+End Class

@@ -1,0 +1,225 @@
+Imports System.Reflection
+Imports System.Text
+Imports System.Windows.Forms
+Imports ConstructionProject
+Imports MSProject = Microsoft.Office.Interop.MSProject
+
+''' <summary>
+''' Jobs of TP_UpDown, TpImportExport and TP_Smeta run by their ids through CallbackRegistrator
+''' against the host with a project open; the user's part in their dialogs is played by a timer
+''' that picks the file in a file dialog and closes every other window.
+''' </summary>
+Public Class JobsBTests
+    Implements IDisposable
+
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "JobsBTests_" & Guid.NewGuid().ToString("N"))
+
+    Public Sub New()
+        StartAddIn()
+        Directory.CreateDirectory(dir)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        While App.ActiveProject IsNot Nothing
+            App.FileCloseEx(MSProject.PjSaveType.pjDoNotSave)
+        End While
+        Directory.Delete(dir, True)
+        ' The licence type a job read is cached; the next reader looks it up again.
+        SM.CurrLicense = String.Empty
+        LicenseRestrictions.currentLic = String.Empty
+    End Sub
+
+    ''' <summary>
+    ''' Deleting links clears the predecessors of the tasks the task-type field marks as input and
+    ''' leaves the others'; with no task-type field set the job changes nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub DeleteLinksClearsOnlyInputTasksPredecessors()
+        App.FileNew()
+        Dim tasks = {"Земляные работы", "Фундамент", "Каркас"}.Select(Function(n) App.ActiveProject.Tasks.Add(n)).ToList()
+        tasks(1).Predecessors = "1"
+        tasks(2).Predecessors = "1"
+        tasks(1).Text5 = ConstructionProject.My.Resources.ObjectDependentStrings.TP_TASKTYPE_IN
+
+        Dim saved = SM.settingsStoreManager.GetItem("cfTaskType")
+        Try
+            SM.settingsStoreManager.SetItem("cfTaskType", "")
+            SM.LoadSettings()
+            Run("TP_BTN_DELLINKS", Nothing)
+            Assert.Equal("1", CStr(tasks(1).Predecessors))
+
+            SM.settingsStoreManager.SetItem("cfTaskType", "Text5")
+            SM.LoadSettings()
+            Dim seen = Run("TP_BTN_DELLINKS", Nothing)
+            Assert.Empty(seen)
+            Assert.Equal("", CStr(tasks(1).Predecessors))
+            Assert.Equal("1", CStr(tasks(2).Predecessors))
+        Finally
+            SM.settingsStoreManager.SetItem("cfTaskType", saved)
+            SM.LoadSettings()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Undoing a group, once the user agrees, puts one task of the group's name in place of the
+    ''' summary task and the tasks under it.
+    ''' </summary>
+    <Fact>
+    Public Sub UndoGroupLeavesOneTaskInPlaceOfTheSummary()
+        OpenExample()
+        Dim names = App.ActiveProject.Tasks.Cast(Of MSProject.Task)().Select(Function(t) CStr(t.Name)).ToArray()
+        App.ActiveProject.Tasks.Add("Монтаж").OutlineIndent()
+        App.SelectTaskRow(names.Length)
+
+        Dim seen = Run("TP_BTN_UNDOSUBPROJ", Nothing, "Yes")
+
+        Assert.Empty(seen)
+        Assert.Equal(names, App.ActiveProject.Tasks.Cast(Of MSProject.Task)().Select(Function(t) CStr(t.Name)).ToArray())
+        Assert.False(App.ActiveProject.Tasks(names.Length).Summary)
+    End Sub
+
+    ''' <summary>The Primavera export writes the chosen .xer file with a TASK row for each task.</summary>
+    <Fact>
+    Public Sub XerExportWritesEachTaskToTheChosenFile()
+        OpenExample()
+        Dim target = Path.Combine(dir, "out.xer")
+
+        Run("TP_BTN_EXPORTXER", target)
+
+        Assert.True(File.Exists(target))
+        Dim text = File.ReadAllText(target, Encoding.GetEncoding(1251))
+        Assert.Contains("%T" & vbTab & "TASK", text)
+        For Each t As MSProject.Task In App.ActiveProject.Tasks
+            Assert.Contains(vbTab & t.Name & vbTab, text)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Import by e-mail opens the list of received documents even when no mail server is set up
+    ''' (the port is read when the inbox is opened).
+    ''' </summary>
+    <Fact>
+    Public Sub ImportByEmailOpensTheReceivedDocumentsList()
+        OpenExample()
+
+        Dim seen = Run("Excel_ImportByEmail", Nothing)
+
+        Assert.Equal({"LoadFromLocalReceiver"}, seen)
+    End Sub
+
+    ''' <summary>
+    ''' Loading norms from the estimate file saves them, to the file the user picks, as a norm pool
+    ''' with the estimate's work position and its resources' rates.
+    ''' </summary>
+    <Fact>
+    Public Sub EstimateNormsAreSavedAsANormPool()
+        OpenExample()
+        Dim estimate = Path.Combine(dir, "est.arp")
+        File.WriteAllLines(estimate, {
+            "1#АРПС#Prog#1.10",
+            "20#1#E01-01#м3#Разработка грунта#0#10#5#0#4#0#0#0#3#1#0#0#0#0#0#0#0#0#0#0#1#2#0#0#0",
+            "30#1-100#чел.-ч#Рабочий#0#2#10#10#10"}, Encoding.GetEncoding(Smeta.ARPS._CodePage))
+        Dim target = Path.Combine(dir, "norms.xml")
+        Dim savedPath = SM.SmetaFilePath
+        Try
+            SM.SmetaFilePath = estimate
+            Run("SmetaLoadRBNorms", target)
+        Finally
+            SM.SmetaFilePath = savedPath
+        End Try
+
+        Dim pool = ResourceBudget.XMLNormPool.Load(target, New CalcLogger())
+        Dim work = pool.GetCRByName("Разработка грунта")
+        Assert.Equal("E01-01", work.Code)
+        Assert.Equal(2D, work.NormByCode("1-100").Rate)
+    End Sub
+
+#Region "Harness"
+    Private Shared ReadOnly Property App As MSProject.Application
+        Get
+            Return PPInterop.application
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The add-in's start as the host runs it, up to the modules' registration (the steps after it
+    ''' ask for a shared folder in a dialog), once for all test classes.
+    ''' </summary>
+    Private Shared Sub StartAddIn()
+        If TPModulesRegistrator.GetRegisteredModule(GetType(TP_UpDown)) IsNot Nothing Then Return
+        Dim addIn As New Connect(New Microsoft.Office.Tools.Factory(), New Host(New MSProject.Application()))
+        CType(addIn, Microsoft.VisualStudio.Tools.Applications.Runtime.IEntryPoint).Initialize()
+        Dim [step] = Sub(name As String) GetType(Connect).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(addIn, Nothing)
+        [step]("ProjectServerInit")
+        PPInterop.Init(addIn.Application)
+        [step]("CultureInit")
+        [step]("SettingsInit")
+        [step]("CreateMainToolbar")
+        [step]("FunctionalModulesInit")
+    End Sub
+
+    Private Class Host
+        Implements IServiceProvider
+        Private ReadOnly app As MSProject.Application
+        Public Sub New(app As MSProject.Application)
+            Me.app = app
+        End Sub
+        Public Function GetService(serviceType As Type) As Object Implements IServiceProvider.GetService
+            Return If(serviceType.IsInstanceOfType(app), app, Nothing)
+        End Function
+    End Class
+
+    ''' <summary>Opens a copy of the host's example project.</summary>
+    Private Sub OpenExample()
+        Dim root = Path.GetDirectoryName(GetType(JobsBTests).Assembly.Location)
+        While Not File.Exists(Path.Combine(root, "stubs", "ProjectHost", "example.xml"))
+            root = Path.GetDirectoryName(root)
+        End While
+        Dim copy = Path.Combine(dir, "example.xml")
+        File.Copy(Path.Combine(root, "stubs", "ProjectHost", "example.xml"), copy)
+        App.FileOpenEx(copy)
+    End Sub
+
+    ''' <summary>
+    ''' Runs the command; each modal window that opens meanwhile is answered: a file dialog gets
+    ''' fileName, a message box its button messageAnswer (or it is closed), any other window is
+    ''' closed. The type names of the windows seen other than file dialogs and messages are
+    ''' returned.
+    ''' </summary>
+    Private Shared Function Run(id As String, fileName As String, Optional messageAnswer As String = Nothing) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim handled As New HashSet(Of Form)
+        ' Mono's file dialogs open in the folder used last (kept in its settings), which a former
+        ' run may have deleted; they start in the chosen file's folder instead.
+        If fileName IsNot Nothing Then
+            GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig")?.GetMethod("SetValue", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic)?.
+                Invoke(Nothing, {"FileDialog", "LastFolder", Path.GetDirectoryName(fileName)})
+        End If
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick,
+                Sub()
+                    Dim f = System.Windows.Forms.Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso x.Modal AndAlso Not handled.Contains(x))
+                    If f Is Nothing Then Return
+                    handled.Add(f)
+                    f.BeginInvoke(Sub()
+                                      Dim owner = TryCast(f.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic)?.GetValue(f), FileDialog)
+                                      If owner IsNot Nothing AndAlso fileName IsNot Nothing Then
+                                          Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(owner)
+                                          CType(field("fileNameComboBox"), ComboBox).Text = fileName
+                                          CType(field("openSaveButton"), Button).PerformClick()
+                                      ElseIf messageAnswer IsNot Nothing AndAlso f.GetType().Name = "MessageBoxForm" Then
+                                          f.Controls.OfType(Of Button)().First(Function(b) b.Text = messageAnswer).PerformClick()
+                                      Else
+                                          If owner Is Nothing AndAlso f.GetType().Name <> "MessageBoxForm" Then seen.Add(f.GetType().Name)
+                                          f.DialogResult = DialogResult.Cancel
+                                          f.Close()
+                                      End If
+                                  End Sub)
+                End Sub
+            timer.Start()
+            CallbackRegistrator.OnAction(id)
+        End Using
+        Return seen
+    End Function
+#End Region
+End Class
