@@ -1,8 +1,7 @@
 ' The host: the add-in's side of the start, as the host runs it. Each start class (marked
 ' StartupObject, in its order: ConstructionProject.Connect first) is created with a Factory and a
-' service provider that hands out the application, then driven through Initialize and
-' InitializeDataBindings; each is asked for its ribbon by interface, and once the ribbons are
-' loaded, FinishInitialization raises its Startup. On
+' service provider that hands out the application, then driven through Initialize,
+' InitializeDataBindings and FinishInitialization; each is asked for its ribbon by interface. On
 ' close, OnShutdown raises Shutdown. The add-in is listed once in the application's COMAddIns;
 ' one that sets its Connect to False is shut down there and shows no ribbon.
 Imports System.Reflection
@@ -16,7 +15,6 @@ Friend Class AddInHost
 
     Private ReadOnly app As MSProject.Application
     Private ReadOnly entries As New List(Of IEntryPoint)
-    Private listed As COMAddIn
 
     Friend Sub New(app As MSProject.Application)
         Me.app = app
@@ -55,23 +53,16 @@ Friend Class AddInHost
                                                   Ribbons.Clear()
                                               End If
                                           End Sub
-        Me.listed = listed
         For Each entry In entries.ToList()
+            If Not listed.Connect Then Exit For
             entry.Initialize()
             entry.InitializeDataBindings()
+            entry.FinishInitialization()
         Next
-        ' As the host does, each start object is asked for its ribbon before its Startup runs.
+        If Not listed.Connect Then Return
         For Each o In objects
             Dim r = TryCast(o.RequestService(GetType(IRibbonExtensibility).GUID), IRibbonExtensibility)
             If r IsNot Nothing Then Ribbons.Add(r)
-        Next
-    End Sub
-
-    ''' <summary>Raises each start object's Startup, once its ribbon is loaded (onLoad has run).</summary>
-    Friend Sub Start()
-        For Each entry In entries.ToList()
-            If Not listed.Connect Then Exit For
-            entry.FinishInitialization()
         Next
     End Sub
 

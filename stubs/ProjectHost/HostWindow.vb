@@ -56,7 +56,6 @@ Friend Class HostWindow
                 AddHandler view.ActionDone, AddressOf ShowProject
                 ribbonViews.Add(view)
             Next
-            addIn.Start()
         End If
         ShowProject()
     End Sub
