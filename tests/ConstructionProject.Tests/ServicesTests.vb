@@ -38,7 +38,10 @@ Public Class ServicesTests
     <Fact>
     Public Sub RefusedLicenceServiceLeavesTheProgramUnlicensedAndSaysSo()
         ' No licence archive is stored here and nothing answers at the licence service's address
-        ' from the settings, so the archive download is refused.
+        ' from the settings, so the archive download is refused. A type cached by an earlier
+        ' reading is cleared first.
+        SM.CurrLicense = String.Empty
+        LicenseRestrictions.currentLic = String.Empty
         Dim shown As New List(Of String)
         Dim closer As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler closer.Tick, Sub()
