@@ -15,13 +15,11 @@ Public Class JobsATests
     Public Sub New()
         StartAddIn()
         Directory.CreateDirectory(dir)
-        OpenExample()
+        OpenExample(dir)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        While App.ActiveProject IsNot Nothing
-            App.FileCloseEx(MSProject.PjSaveType.pjDoNotSave)
-        End While
+        CloseAll()
         Directory.Delete(dir, True)
     End Sub
 
@@ -131,51 +129,6 @@ Public Class JobsATests
     End Sub
 
 #Region "Harness"
-    Private Shared ReadOnly Property App As MSProject.Application
-        Get
-            Return PPInterop.application
-        End Get
-    End Property
-
-    ''' <summary>
-    ''' The add-in's start as the host runs it, up to the modules' registration (the steps after it
-    ''' ask for a shared folder in a dialog), once for all test classes.
-    ''' </summary>
-    Private Shared Sub StartAddIn()
-        If TPModulesRegistrator.GetRegisteredModule(GetType(ResLeveling)) IsNot Nothing Then Return
-        Dim addIn As New Connect(New Microsoft.Office.Tools.Factory(), New Host(New MSProject.Application()))
-        CType(addIn, Microsoft.VisualStudio.Tools.Applications.Runtime.IEntryPoint).Initialize()
-        Dim [step] = Sub(name As String) GetType(Connect).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(addIn, Nothing)
-        [step]("ProjectServerInit")
-        PPInterop.Init(addIn.Application)
-        [step]("CultureInit")
-        [step]("SettingsInit")
-        [step]("CreateMainToolbar")
-        [step]("FunctionalModulesInit")
-    End Sub
-
-    Private Class Host
-        Implements IServiceProvider
-        Private ReadOnly app As MSProject.Application
-        Public Sub New(app As MSProject.Application)
-            Me.app = app
-        End Sub
-        Public Function GetService(serviceType As Type) As Object Implements IServiceProvider.GetService
-            Return If(serviceType.IsInstanceOfType(app), app, Nothing)
-        End Function
-    End Class
-
-    ''' <summary>Opens a copy of the host's example project.</summary>
-    Private Sub OpenExample()
-        Dim root = Path.GetDirectoryName(GetType(JobsATests).Assembly.Location)
-        While Not File.Exists(Path.Combine(root, "stubs", "ProjectHost", "example.xml"))
-            root = Path.GetDirectoryName(root)
-        End While
-        Dim copy = Path.Combine(dir, "example.xml")
-        File.Copy(Path.Combine(root, "stubs", "ProjectHost", "example.xml"), copy)
-        App.FileOpenEx(copy)
-    End Sub
-
     ''' <summary>
     ''' Runs the command; a message box that opens meanwhile is answered with the button
     ''' messageAnswer (or closed), a window of the type named confirm with OK, any other window is

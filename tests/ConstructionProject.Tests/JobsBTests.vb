@@ -20,9 +20,7 @@ Public Class JobsBTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        While App.ActiveProject IsNot Nothing
-            App.FileCloseEx(MSProject.PjSaveType.pjDoNotSave)
-        End While
+        CloseAll()
         Directory.Delete(dir, True)
         ' The licence type a job read is cached; the next reader looks it up again.
         SM.CurrLicense = String.Empty
@@ -66,7 +64,7 @@ Public Class JobsBTests
     ''' </summary>
     <Fact>
     Public Sub UndoGroupLeavesOneTaskInPlaceOfTheSummary()
-        OpenExample()
+        OpenExample(dir)
         Dim names = App.ActiveProject.Tasks.Cast(Of MSProject.Task)().Select(Function(t) CStr(t.Name)).ToArray()
         App.ActiveProject.Tasks.Add("Монтаж").OutlineIndent()
         App.SelectTaskRow(names.Length)
@@ -81,7 +79,7 @@ Public Class JobsBTests
     ''' <summary>The Primavera export writes the chosen .xer file with a TASK row for each task.</summary>
     <Fact>
     Public Sub XerExportWritesEachTaskToTheChosenFile()
-        OpenExample()
+        OpenExample(dir)
         Dim target = Path.Combine(dir, "out.xer")
 
         Run("TP_BTN_EXPORTXER", target)
@@ -100,7 +98,7 @@ Public Class JobsBTests
     ''' </summary>
     <Fact>
     Public Sub ImportByEmailOpensTheReceivedDocumentsList()
-        OpenExample()
+        OpenExample(dir)
 
         Dim seen = Run("Excel_ImportByEmail", Nothing)
 
@@ -113,7 +111,7 @@ Public Class JobsBTests
     ''' </summary>
     <Fact>
     Public Sub EstimateNormsAreSavedAsANormPool()
-        OpenExample()
+        OpenExample(dir)
         Dim estimate = Path.Combine(dir, "est.arp")
         File.WriteAllLines(estimate, {
             "1#АРПС#Prog#1.10",
@@ -135,51 +133,6 @@ Public Class JobsBTests
     End Sub
 
 #Region "Harness"
-    Private Shared ReadOnly Property App As MSProject.Application
-        Get
-            Return PPInterop.application
-        End Get
-    End Property
-
-    ''' <summary>
-    ''' The add-in's start as the host runs it, up to the modules' registration (the steps after it
-    ''' ask for a shared folder in a dialog), once for all test classes.
-    ''' </summary>
-    Private Shared Sub StartAddIn()
-        If TPModulesRegistrator.GetRegisteredModule(GetType(TP_UpDown)) IsNot Nothing Then Return
-        Dim addIn As New Connect(New Microsoft.Office.Tools.Factory(), New Host(New MSProject.Application()))
-        CType(addIn, Microsoft.VisualStudio.Tools.Applications.Runtime.IEntryPoint).Initialize()
-        Dim [step] = Sub(name As String) GetType(Connect).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(addIn, Nothing)
-        [step]("ProjectServerInit")
-        PPInterop.Init(addIn.Application)
-        [step]("CultureInit")
-        [step]("SettingsInit")
-        [step]("CreateMainToolbar")
-        [step]("FunctionalModulesInit")
-    End Sub
-
-    Private Class Host
-        Implements IServiceProvider
-        Private ReadOnly app As MSProject.Application
-        Public Sub New(app As MSProject.Application)
-            Me.app = app
-        End Sub
-        Public Function GetService(serviceType As Type) As Object Implements IServiceProvider.GetService
-            Return If(serviceType.IsInstanceOfType(app), app, Nothing)
-        End Function
-    End Class
-
-    ''' <summary>Opens a copy of the host's example project.</summary>
-    Private Sub OpenExample()
-        Dim root = Path.GetDirectoryName(GetType(JobsBTests).Assembly.Location)
-        While Not File.Exists(Path.Combine(root, "stubs", "ProjectHost", "example.xml"))
-            root = Path.GetDirectoryName(root)
-        End While
-        Dim copy = Path.Combine(dir, "example.xml")
-        File.Copy(Path.Combine(root, "stubs", "ProjectHost", "example.xml"), copy)
-        App.FileOpenEx(copy)
-    End Sub
-
     ''' <summary>
     ''' Runs the command; each modal window that opens meanwhile is answered: a file dialog gets
     ''' fileName, a message box its button messageAnswer (or it is closed), any other window is
