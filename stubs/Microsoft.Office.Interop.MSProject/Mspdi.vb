@@ -16,7 +16,7 @@ Namespace Microsoft.Office.Interop.MSProject
         Private Shared ReadOnly taskDates As String() = {"Start", "Finish", "ActualStart", "ActualFinish", "Deadline", "ConstraintDate"}
         Private Shared ReadOnly taskDurations As String() = {"Duration", "Work", "ActualDuration", "ActualWork", "RemainingDuration", "RemainingWork"}
         Private Shared ReadOnly taskNumbers As String() = {"PercentComplete", "PercentWorkComplete", "Cost", "FixedCost", "Priority", "ConstraintType", "Type"}
-        Private Shared ReadOnly taskFlags As String() = {"Milestone", "Manual", "Estimated", "EffortDriven"}
+        Private Shared ReadOnly taskFlags As String() = {"Milestone", "Manual", "Estimated", "EffortDriven", "Active"}
         Private Shared ReadOnly resourceText As String() = {"Name", "Code", "Group", "MaterialLabel", "Initials", "EmailAddress:EMailAddress", "Notes"}
         Private Shared ReadOnly resourceNumbers As String() = {"StandardRate", "OvertimeRate", "CostPerUse", "MaxUnits", "Cost"}
         Private Shared ReadOnly assignmentDates As String() = {"Start", "Finish", "ActualStart", "ActualFinish"}

@@ -125,15 +125,17 @@ Namespace Microsoft.Office.Interop.MSProject
             Return byId.ContainsKey(id)
         End Function
 
-        ''' <summary>A new item's value: no date ("NA"), No flags, zero amounts, empty text.</summary>
+        ''' <summary>A new item's value: no date ("NA"), No flags but Active, zero amounts, empty text.</summary>
         Friend Shared Function DefaultValue(name As String) As Object
             Select Case Kind(name)
                 Case "Start", "Finish", "Date", "ActualStart", "ActualFinish", "Deadline", "ConstraintDate", "BaselineStart", "BaselineFinish",
                      "EarlyStart", "EarlyFinish", "LateStart", "LateFinish", "DeliverableStart", "DeliverableFinish", "ProjectStart", "ProjectFinish"
                     Return "NA"
-                Case "Flag", "Summary", "Milestone", "Critical", "Estimated", "Manual", "Marked", "Active", "ExternalTask", "Overallocated",
+                Case "Flag", "Summary", "Milestone", "Critical", "Estimated", "Manual", "Marked", "ExternalTask", "Overallocated",
                      "EffortDriven", "Enterprise", "EnterpriseGeneric", "CanLevel", "IsTeam", "IgnoreResourceCalendar", "SubProjectReadOnly"
                     Return False
+                Case "Active"
+                    Return True
                 Case "Number", "Cost", "Work", "Duration"
                     Return 0
             End Select
