@@ -31,7 +31,7 @@ Friend Module Harness
         [step]("FunctionalModulesInit")
     End Sub
 
-    Private Class Host
+    Friend Class Host
         Implements IServiceProvider
         Private ReadOnly app As MSProject.Application
         Public Sub New(app As MSProject.Application)
