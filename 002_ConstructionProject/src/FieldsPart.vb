@@ -57,12 +57,17 @@ Public Class FieldsPart
         _detTaskUid = taskUid
     End Sub
 
-    ''' <summary>One header per field; coors ends on the last header cell.</summary>
+    ''' <summary>
+    ''' One header per field; coors ends on the last header cell. The headers of the fields the
+    ''' schema loads back form the range "toLoad" that the import reads.
+    ''' </summary>
     Public Sub InsertHeaderInto(ByVal sheet As XSheet, ByRef coors As Coordinates)
+        Dim toLoad As New NamedRange("toLoad")
         For i = 0 To _fields.Count - 1
             If i > 0 Then coors.x += 1
-            WriteHeaderCell(sheet, coors, _fields(i).Header, Nothing, "sHDR", "String")
+            WriteHeaderCell(sheet, coors, _fields(i).Header, If(_fields(i).ToLoad, toLoad, Nothing), "sHDR", "String")
         Next
+        If toLoad.Parts.Count > 0 Then sheet.NamedRanges.Add(toLoad)
     End Sub
 
     ''' <summary>

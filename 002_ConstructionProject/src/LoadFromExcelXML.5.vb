@@ -195,8 +195,9 @@ Partial Friend Class LoadFromExcelXML
             For Each xcol As ExcelDocument.XColumn In _excelSheet.Columns
                 colIndex = Worksheet.Columns.Add(xcol.ID.ToString, xcol.ID.ToString)
                 With Worksheet.Columns(colIndex)
-                    ' Excel widths are scaled by 1.5 for the grid. For example, 40 becomes 60.
-                    .Width = xcol.Width * 1.5
+                    ' Excel widths are scaled by 1.5 for the grid. For example, 40 becomes 60; a
+                    ' narrower column (the forms' gap columns have width 0) keeps the grid's minimum.
+                    .Width = Math.Max(xcol.Width * 1.5, .MinimumWidth)
                     .SortMode = DataGridViewColumnSortMode.NotSortable
                 End With
 

@@ -403,52 +403,52 @@ Partial Friend Class LoadFromExcelXML
     Friend WithEvents bOpenInExcel As System.Windows.Forms.Button
     Friend WithEvents bOpenFolder As System.Windows.Forms.Button
 
-    Public FormulasFromTemplate As Dictionary(Of String, Dictionary(Of String, String))
-    Private _logger As SimpleLogger
-    Private _modName
-    Private _fieldsDictionary As Dictionary(Of String, PjField)
-    Private _keyFields As List(Of PjField)
-    Private _taskResExKeyList As List(Of TaskResourceExcelKeys)
+    Public FormulasFromTemplate As New Dictionary(Of String, Dictionary(Of String, String))
+    Private _logger As SimpleLogger = Singleton(Of SimpleLogger).Instance
+    Private _modName = My.Resources.strings.GL_mod_forms
+    Private _fieldsDictionary As New Dictionary(Of String, PjField)
+    Private _keyFields As New List(Of PjField)
+    Private _taskResExKeyList As New List(Of TaskResourceExcelKeys)
     Private Const ForbiddenSymbol As String = vbCr
 
     Private _dataBeginRow As Integer
     Private _dataEndRow As Integer
 #Region "For verification of data in excel"
 
-    Private _mppKeys As List(Of String)
-    Private _spaceCountList As List(Of KeyValuePair(Of Microsoft.Office.Interop.MSProject.Task, Integer))
-    Private _newTaskKeys As List(Of String)
+    Private _mppKeys As New List(Of String)
+    Private _spaceCountList As New List(Of KeyValuePair(Of Microsoft.Office.Interop.MSProject.Task, Integer))
+    Private _newTaskKeys As New List(Of String)
     Private _newTaskNamesRange As NamedRange
     Private _taskNamesLocalRange As NamedRange
     Private _syncCodeNamedRange As NamedRange
     Private _excelSheet As XSheet
 #End Region
     Public LoadType As ExcelLoadType
-    Private _baseHeaders As List(Of Integer)
-    Private _receiverHeaders As List(Of Integer)
+    Private _baseHeaders As New List(Of Integer)
+    Private _receiverHeaders As New List(Of Integer)
 
     Private _assignResColumnIdx As Integer
     Private _OverrunColumnIdx As Integer
     Private _RemainWorkColumnIdx As Integer
 
-    Private _selectedFieldsDictionary As Dictionary(Of Integer, DataGridViewRow)
+    Private _selectedFieldsDictionary As New Dictionary(Of Integer, DataGridViewRow)
 
 
-    Private _headers As CellsArea
-    Private _headersToLoad As CellsArea
-    Private _resourceColumns As CellsArea
-    Private _keyColumns As CellsArea
-    Private _keyResColumns As CellsArea
+    Private _headers As New CellsArea(Color.LightSkyBlue)
+    Private _headersToLoad As New CellsArea(Color.LightGreen)
+    Private _resourceColumns As New CellsArea(Color.Khaki)
+    Private _keyColumns As New CellsArea(Color.Orange)
+    Private _keyResColumns As New CellsArea(Color.Plum)
 
-    Private _tsdPlanDic As Dictionary(Of Integer, ArrayList)
-    Private _tsdFactDic As Dictionary(Of Integer, ArrayList)
-    Private _tsdCommentsDic As Dictionary(Of Integer, ArrayList)
-    Private _resColumnUidDic As Dictionary(Of Integer, Integer)
+    Private _tsdPlanDic As New Dictionary(Of Integer, ArrayList)
+    Private _tsdFactDic As New Dictionary(Of Integer, ArrayList)
+    Private _tsdCommentsDic As New Dictionary(Of Integer, ArrayList)
+    Private _resColumnUidDic As New Dictionary(Of Integer, Integer)
 
     Public GantResUID As Integer
 
-    Private _tsdDates As ArrayList
-    Private _invalidIntervals As Dictionary(Of DateTime, DateTime)
+    Private _tsdDates As New ArrayList
+    Private _invalidIntervals As New Dictionary(Of DateTime, DateTime)
 
     Private _showPreview As Boolean
     Private _boundToProject As Boolean
@@ -456,14 +456,14 @@ Partial Friend Class LoadFromExcelXML
     Private _pjFolder As String
     Private _pathReal As String
 
-    Private _fieldSchemaDictionary As Dictionary(Of String, String)
+    Private _fieldSchemaDictionary As New Dictionary(Of String, String)
     Public LoadedWithErrors As Boolean
 
 
     ''' <summary>
     ''' At class level, Dim declares Private fields.
     ''' </summary>
-    Dim xschema As XmlDocument
+    Dim xschema As New XmlDocument
     Dim doc As XmlDocument
     Dim ready As Boolean
     Dim preload As Integer

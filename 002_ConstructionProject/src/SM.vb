@@ -495,9 +495,12 @@ Friend NotInheritable Class SM
             usersSettingsStoreManager.SetItem("inboxProject", value)
         End Set
     End Property
+    ''' <summary>The folder received documents are saved to: the stored folder, else the user's inbox folder.</summary>
     Friend Shared ReadOnly Property incomingDocsFolder As String
         Get
-            Return GetSetting("incomingDocsFolder")
+            Dim folder As String = GetSetting("incomingDocsFolder")
+            If folder = String.Empty Then folder = InboxFolderPath
+            Return folder
         End Get
     End Property
     ''' <summary>The exchange-forms folder: the stored folder, else the local-folders root.</summary>

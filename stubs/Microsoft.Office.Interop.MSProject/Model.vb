@@ -306,6 +306,15 @@ Namespace Microsoft.Office.Interop.MSProject
             End Get
         End Property
 
+        ''' <summary>The duration as the host shows it, in days of the project's working day
+        ''' ("3 days"; "0.5 days" for four hours of an eight-hour day).</summary>
+        Public ReadOnly Property DurationText As String
+            Get
+                Dim hours As Double = If(IsNumeric(_project.HoursPerDay) AndAlso CDbl(_project.HoursPerDay) > 0, CDbl(_project.HoursPerDay), 8)
+                Return (CDbl(If(IsNumeric(Duration), Duration, 0)) / (60 * hours)).ToString(Globalization.CultureInfo.InvariantCulture) & " days"
+            End Get
+        End Property
+
         Public ReadOnly Property Resources As Resources
             Get
                 Dim r As New Resources(_project)
