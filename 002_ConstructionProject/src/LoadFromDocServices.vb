@@ -254,10 +254,14 @@ Public Class LoadFromDocServices
                     docRow("StatusID") = SkyDriveIntegration.WebDocStatus.Received
                 End If
 
-                ' The file date comes from the workbook's Info_CurrentDate cell. An empty result
-                ' ends the check here, after NotFound and the Received status have already been
-                ' written.
-                Dim datestr As String = FileFormulaFlag(webItm.Path)
+                ' The file date comes from the workbook's Info_CurrentDate cell, read from a copy
+                ' downloaded to the temp folder as for the import. An empty result ends the check
+                ' here, after NotFound and the Received status have already been written.
+                Dim tempFileName = TempFolder & "\" & webItm.Name
+                If File.Exists(tempFileName) Then File.Delete(tempFileName)
+                serviceClient.DownLoadFile(webItm, tempFileName)
+                Dim datestr As String = FileFormulaFlag(tempFileName)
+                File.Delete(tempFileName)
                 If datestr = "" Then
                     Return 'exit function
                 End If

@@ -13,9 +13,12 @@ Public Class ExcelImportTests
 
     Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "ExcelImportTests_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly saved As New Dictionary(Of String, Byte())
+    Private ReadOnly settings As New Dictionary(Of String, String)
 
     Public Sub New()
         StartAddIn()
+        ' The settings as the start reads them after choosing the shared folder.
+        SM.LoadSettings()
         Directory.CreateDirectory(dir)
         ' The exchange-form schema and an open period, as the schema editor and the period
         ' editor write them; the user's own files are put back afterwards.
@@ -28,6 +31,9 @@ Public Class ExcelImportTests
         CloseAll()
         For Each kept In saved
             If kept.Value Is Nothing Then File.Delete(kept.Key) Else File.WriteAllBytes(kept.Key, kept.Value)
+        Next
+        For Each kept In settings
+            SM.settingsStoreManager.SetItem(kept.Key, kept.Value)
         Next
         BulkOfPeriods.Reload()
         Directory.Delete(dir, True)
@@ -56,6 +62,58 @@ Public Class ExcelImportTests
         Assert.Equal({"Concrete footings", "2400"}, {CStr(App.ActiveProject.Tasks.Item(3).Name), CStr(App.ActiveProject.Tasks.Item(3).Duration)})
     End Sub
 
+    ''' <summary>
+    ''' Export to the local folders, the user changes the form there and saves it later, import
+    ''' from the local folders: the document is found changed and its values reach the project.
+    ''' </summary>
+    <Fact>
+    Public Sub LocalFoldersImportLoadsTheChangedTrackedForm()
+        OpenExample(dir)
+        App.ActiveProject.CurrentDate = Date.Today
+        Keep(SM.LocalFoldersTrackingPath, Nothing)
+        Dim seen = Run("Excel_ExportToLocalFolders", Answer(Nothing))
+        Dim tracking As New SkyDriveIntegration.DocumentTrackingManager(SM.LocalFoldersTrackingPath, "LocalFoldersTracking")
+        Dim written = PPInterop.GetFullPath(CStr(tracking.DocumentsTable.Rows.Cast(Of DataRow)().Single()("FullPath")))
+        Edit(written, "Excavation", "Trenching", "Ground", 4)
+
+        seen.AddRange(Run("Excel_ImportFromLocalFolders", Answer(Nothing)))
+
+        Dim t = App.ActiveProject.Tasks.Item(2)
+        Assert.True("Trenching" = CStr(t.Name), String.Join("; ", seen))
+        Assert.Equal("Ground", CStr(t.Text1))
+        Assert.Equal(4 * 480.0, CDbl(t.Duration))
+    End Sub
+
+    ''' <summary>
+    ''' Export to the cloud store, the user changes the form there, import from the store: the
+    ''' document's status moves on from sent to loaded and its values reach the project.
+    ''' </summary>
+    <Fact>
+    Public Sub CloudStoreImportMovesTheChangedDocumentOnToLoaded()
+        OpenExample(dir)
+        App.ActiveProject.CurrentDate = Date.Today
+        Keep(SM.SkyDriveTrackingPath, Nothing)
+        Dim storeRoot = HgCo.WindowsLive.SkyDrive.SkyDriveSession.StoreRoot
+        HgCo.WindowsLive.SkyDrive.SkyDriveSession.StoreRoot = Path.Combine(dir, "store")
+        Directory.CreateDirectory(Path.Combine(dir, "store", "site", "Forms"))
+        Setting("sdUser", "site")
+        Setting("sdFolderPath", "Forms")
+        Try
+            Dim seen = Run("Excel_ExportToSkyDrive", Answer(Nothing))
+            Dim sent = New SkyDriveIntegration.DocumentTrackingManager(SM.SkyDriveTrackingPath, "SkyDriveTracking").DocumentsTable.Rows.Cast(Of DataRow)().Single()
+            Assert.True(SkyDriveIntegration.WebDocStatus.Sent = CInt(sent("StatusID")), String.Join("; ", seen))
+            Edit(Path.Combine(dir, "store", "site") & CStr(sent("FullPath")), "Excavation", "Trenching", "Ground", 4)
+
+            seen.AddRange(Run("Excel_ImportFromSkyDrive", Answer(Nothing)))
+
+            Dim loaded = New SkyDriveIntegration.DocumentTrackingManager(SM.SkyDriveTrackingPath, "SkyDriveTracking").DocumentsTable.Rows.Cast(Of DataRow)().Single()
+            Assert.True(SkyDriveIntegration.WebDocStatus.Received = CInt(loaded("StatusID")), String.Join("; ", seen))
+            Assert.Equal("Trenching", CStr(App.ActiveProject.Tasks.Item(2).Name))
+        Finally
+            HgCo.WindowsLive.SkyDrive.SkyDriveSession.StoreRoot = storeRoot
+        End Try
+    End Sub
+
 #Region "Harness"
     Private Const SchemaXml As String =
         "<Schemas><Schema ID=""Tasks""><Entity type=""Task"" name=""TS""><Fields>" &
@@ -77,9 +135,16 @@ Public Class ExcelImportTests
         End Get
     End Property
 
+    ''' <summary>Sets the setting; Dispose puts back what was there.</summary>
+    Private Sub Setting(name As String, value As String)
+        If Not settings.ContainsKey(name) Then settings(name) = SM.settingsStoreManager.GetItem(name)
+        SM.settingsStoreManager.SetItem(name, value)
+    End Sub
+
+    ''' <summary>Writes the file (deletes it for Nothing); Dispose puts back what was there.</summary>
     Private Sub Keep(file As String, text As String)
         saved(file) = If(IO.File.Exists(file), IO.File.ReadAllBytes(file), Nothing)
-        IO.File.WriteAllText(file, text)
+        If text Is Nothing Then IO.File.Delete(file) Else IO.File.WriteAllText(file, text)
     End Sub
 
     ''' <summary>The user's part: the schema "Tasks", the file, OK to messages and the import preview.</summary>
@@ -87,6 +152,9 @@ Public Class ExcelImportTests
         Return Sub(f)
                    If TypeOf f Is SelectSchema Then
                        CType(f, SelectSchema).tsbSendSchema.PerformClick()
+                   ElseIf TypeOf f Is LoadFromDocServices Then
+                       CType(f, LoadFromDocServices).tsb_Load.PerformClick()
+                       f.Close()
                    ElseIf TypeOf f Is LoadFromExcelXML Then
                        Click(f, "OK_Button")
                    ElseIf FileDialogOf(f) IsNot Nothing Then
@@ -115,6 +183,11 @@ Public Class ExcelImportTests
                 strings.AppendChild(New OX.SharedStringItem(New OX.Text(change.Item2)))
                 cellOf(change.Item1).DataType = OX.CellValues.SharedString
                 cellOf(change.Item1).CellValue = New OX.CellValue(CStr(strings.ChildElements.Count - 1))
+            Next
+            ' Excel works out NOW() again on opening the form and keeps the time of saving, ten
+            ' minutes after the export.
+            For Each c In cells.Where(Function(x) x.CellFormula?.Text = "NOW()")
+                c.CellValue = New OX.CellValue(Date.Now.AddMinutes(10).ToOADate().ToString(Globalization.CultureInfo.InvariantCulture))
             Next
             cellOf("Duration").DataType = Nothing
             cellOf("Duration").CellValue = New OX.CellValue(days.ToString(Globalization.CultureInfo.InvariantCulture))
