@@ -1,0 +1,197 @@
+Imports System.Windows.Forms
+Imports ConstructionProject
+Imports DocumentFormat.OpenXml.Packaging
+Imports OX = DocumentFormat.OpenXml.Spreadsheet
+Imports MSProject = Microsoft.Office.Interop.MSProject
+
+''' <summary>
+''' The Excel import jobs run by their ids through CallbackRegistrator on a workbook that the
+''' matching export job wrote from the example project and a user then changed.
+''' </summary>
+Public Class ExcelImportTests
+    Implements IDisposable
+
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "ExcelImportTests_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly saved As New Dictionary(Of String, Byte())
+    Private ReadOnly settings As New Dictionary(Of String, String)
+
+    Public Sub New()
+        StartAddIn()
+        ' The settings as the start reads them after choosing the shared folder.
+        SM.LoadSettings()
+        Directory.CreateDirectory(dir)
+        ' The exchange-form schema and an open period, as the schema editor and the period
+        ' editor write them; the user's own files are put back afterwards.
+        Keep(SM.ExcelSchemasPath, SchemaXml)
+        Keep(SM.TimesheetPeriodsFile, PeriodsXml)
+        BulkOfPeriods.Reload()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+        For Each kept In saved
+            If kept.Value Is Nothing Then File.Delete(kept.Key) Else File.WriteAllBytes(kept.Key, kept.Value)
+        Next
+        For Each kept In settings
+            SM.settingsStoreManager.SetItem(kept.Key, kept.Value)
+        Next
+        BulkOfPeriods.Reload()
+        Directory.Delete(dir, True)
+    End Sub
+
+    ''' <summary>
+    ''' Export to a file, change a task's name, Text1 and duration in the workbook, import the
+    ''' file: the open project's task takes the three values.
+    ''' </summary>
+    <Fact>
+    Public Sub FileImportChangesTheTaskValuesEditedInTheExportedWorkbook()
+        OpenExample(dir)
+        App.ActiveProject.CurrentDate = Date.Today
+        Dim target = Path.Combine(dir, "out.xlsx")
+        Dim seen = Run("Excel_ExportToFile", Answer(target))
+        Dim written = Directory.GetFiles(dir, "*.xlsx").Single()
+        Edit(written, "Excavation", "Trenching", "Ground", 4)
+
+        seen.AddRange(Run("Excel_ImportFromFile", Answer(written)))
+
+        Dim t = App.ActiveProject.Tasks.Item(2)
+        Assert.True("Trenching" = CStr(t.Name), String.Join("; ", seen))
+        Assert.Equal("Ground", CStr(t.Text1))
+        Assert.Equal(4 * 480.0, CDbl(t.Duration))
+        ' The rows the user left as they were leave their tasks as they were.
+        Assert.Equal({"Concrete footings", "2400"}, {CStr(App.ActiveProject.Tasks.Item(3).Name), CStr(App.ActiveProject.Tasks.Item(3).Duration)})
+    End Sub
+
+    ''' <summary>
+    ''' Export to the local folders, the user changes the form there and saves it later, import
+    ''' from the local folders: the document is found changed and its values reach the project.
+    ''' </summary>
+    <Fact>
+    Public Sub LocalFoldersImportLoadsTheChangedTrackedForm()
+        OpenExample(dir)
+        App.ActiveProject.CurrentDate = Date.Today
+        Keep(SM.LocalFoldersTrackingPath, Nothing)
+        Dim seen = Run("Excel_ExportToLocalFolders", Answer(Nothing))
+        Dim tracking As New SkyDriveIntegration.DocumentTrackingManager(SM.LocalFoldersTrackingPath, "LocalFoldersTracking")
+        Dim written = PPInterop.GetFullPath(CStr(tracking.DocumentsTable.Rows.Cast(Of DataRow)().Single()("FullPath")))
+        Edit(written, "Excavation", "Trenching", "Ground", 4)
+
+        seen.AddRange(Run("Excel_ImportFromLocalFolders", Answer(Nothing)))
+
+        Dim t = App.ActiveProject.Tasks.Item(2)
+        Assert.True("Trenching" = CStr(t.Name), String.Join("; ", seen))
+        Assert.Equal("Ground", CStr(t.Text1))
+        Assert.Equal(4 * 480.0, CDbl(t.Duration))
+    End Sub
+
+    ''' <summary>
+    ''' Export to the cloud store, the user changes the form there, import from the store: the
+    ''' document's status moves on from sent to loaded and its values reach the project.
+    ''' </summary>
+    <Fact>
+    Public Sub CloudStoreImportMovesTheChangedDocumentOnToLoaded()
+        OpenExample(dir)
+        App.ActiveProject.CurrentDate = Date.Today
+        Keep(SM.SkyDriveTrackingPath, Nothing)
+        Dim storeRoot = HgCo.WindowsLive.SkyDrive.SkyDriveSession.StoreRoot
+        HgCo.WindowsLive.SkyDrive.SkyDriveSession.StoreRoot = Path.Combine(dir, "store")
+        Directory.CreateDirectory(Path.Combine(dir, "store", "site", "Forms"))
+        Setting("sdUser", "site")
+        Setting("sdFolderPath", "Forms")
+        Try
+            Dim seen = Run("Excel_ExportToSkyDrive", Answer(Nothing))
+            Dim sent = New SkyDriveIntegration.DocumentTrackingManager(SM.SkyDriveTrackingPath, "SkyDriveTracking").DocumentsTable.Rows.Cast(Of DataRow)().Single()
+            Assert.True(SkyDriveIntegration.WebDocStatus.Sent = CInt(sent("StatusID")), String.Join("; ", seen))
+            Edit(Path.Combine(dir, "store", "site") & CStr(sent("FullPath")), "Excavation", "Trenching", "Ground", 4)
+
+            seen.AddRange(Run("Excel_ImportFromSkyDrive", Answer(Nothing)))
+
+            Dim loaded = New SkyDriveIntegration.DocumentTrackingManager(SM.SkyDriveTrackingPath, "SkyDriveTracking").DocumentsTable.Rows.Cast(Of DataRow)().Single()
+            Assert.True(SkyDriveIntegration.WebDocStatus.Received = CInt(loaded("StatusID")), String.Join("; ", seen))
+            Assert.Equal("Trenching", CStr(App.ActiveProject.Tasks.Item(2).Name))
+        Finally
+            HgCo.WindowsLive.SkyDrive.SkyDriveSession.StoreRoot = storeRoot
+        End Try
+    End Sub
+
+#Region "Harness"
+    Private Const SchemaXml As String =
+        "<Schemas><Schema ID=""Tasks""><Entity type=""Task"" name=""TS""><Fields>" &
+        "<Field name=""Unique ID"" cfName=""Unique ID"" type=""Number"" style=""sROsNUM"" toLoad=""False"" SummaryRows=""True"" Enterprize=""False"" />" &
+        "<Field name=""Name"" cfName=""Name"" type=""String"" style=""sTXT"" toLoad=""True"" SummaryRows=""True"" Enterprize=""False"" />" &
+        "<Field name=""Text1"" cfName=""Text1"" type=""String"" style=""sTXT"" toLoad=""True"" SummaryRows=""True"" Enterprize=""False"" />" &
+        "<Field name=""Duration"" cfName=""Duration"" type=""Number"" style=""sDUR"" toLoad=""True"" SummaryRows=""True"" Enterprize=""False"" />" &
+        "</Fields><FileFormat Type=""OpenXml"" />" &
+        "<TSData><ShowTSData>False</ShowTSData><PlanDataType>0</PlanDataType><Period Dimension=""Week"" Type=""Entire"" /><ShowFact>False</ShowFact></TSData>" &
+        "<Finance><Show>False</Show><DiscountRate>0</DiscountRate></Finance><Detalisation><Show>False</Show><Type /><Size>0</Size></Detalisation>" &
+        "<Synchronization><SyncCode>Unique ID</SyncCode><LoadNew>False</LoadNew></Synchronization>" &
+        "<Template useTemplate=""False"" path="""" /><BootPriority>0</BootPriority><TimeVisible>False</TimeVisible><MoveToArchive>False</MoveToArchive>" &
+        "</Entity></Schema></Schemas>"
+
+    Private Shared ReadOnly Property PeriodsXml As String
+        Get
+            Return "<Periods><Periods><Guid>" & Guid.NewGuid().ToString() & "</Guid><PeriodLabel>1</PeriodLabel>" &
+                $"<StartDate>{Date.Today.AddDays(-10):s}</StartDate><EndDate>{Date.Today.AddDays(20):s}</EndDate><Closed>false</Closed></Periods></Periods>"
+        End Get
+    End Property
+
+    ''' <summary>Sets the setting; Dispose puts back what was there.</summary>
+    Private Sub Setting(name As String, value As String)
+        If Not settings.ContainsKey(name) Then settings(name) = SM.settingsStoreManager.GetItem(name)
+        SM.settingsStoreManager.SetItem(name, value)
+    End Sub
+
+    ''' <summary>Writes the file (deletes it for Nothing); Dispose puts back what was there.</summary>
+    Private Sub Keep(file As String, text As String)
+        saved(file) = If(IO.File.Exists(file), IO.File.ReadAllBytes(file), Nothing)
+        If text Is Nothing Then IO.File.Delete(file) Else IO.File.WriteAllText(file, text)
+    End Sub
+
+    ''' <summary>The user's part: the schema "Tasks", the file, OK to messages and the import preview.</summary>
+    Private Shared Function Answer(fileName As String) As Action(Of Form)
+        Return Sub(f)
+                   If TypeOf f Is SelectSchema Then
+                       CType(f, SelectSchema).tsbSendSchema.PerformClick()
+                   ElseIf TypeOf f Is LoadFromDocServices Then
+                       CType(f, LoadFromDocServices).tsb_Load.PerformClick()
+                       f.Close()
+                   ElseIf TypeOf f Is LoadFromExcelXML Then
+                       Click(f, "OK_Button")
+                   ElseIf FileDialogOf(f) IsNot Nothing Then
+                       ChooseFile(f, fileName)
+                   ElseIf f.GetType().Name = "MessageBoxForm" Then
+                       f.DialogResult = DialogResult.OK
+                   Else
+                       If TypeOf f Is FeedBack Then Console.WriteLine(Bugs.LastException)
+                       f.DialogResult = DialogResult.Cancel
+                   End If
+               End Sub
+    End Function
+
+    ''' <summary>
+    ''' Changes the name, Text1 and duration (days) in the row of the task named taskName, as a
+    ''' user does in the spreadsheet: new texts go to the shared strings.
+    ''' </summary>
+    Private Shared Sub Edit(workbook As String, taskName As String, newName As String, newText As String, days As Double)
+        Using pkg As SpreadsheetDocument = SpreadsheetDocument.Open(workbook, True)
+            Dim strings = pkg.WorkbookPart.SharedStringTablePart.SharedStringTable
+            Dim cells = pkg.WorkbookPart.WorksheetParts.Single().Worksheet.Descendants(Of OX.Cell)().ToList()
+            Dim textOf = Function(c As OX.Cell) If(c.DataType Is Nothing, c.CellValue?.Text, strings.ChildElements(CInt(c.CellValue.Text)).InnerText)
+            Dim row = cells.First(Function(c) textOf(c) = taskName).CellReference.Value.TrimStart("ABCDEFGHIJKLMNOPQRSTUVWXYZ".ToCharArray())
+            Dim cellOf = Function(title As String) cells.First(Function(c) c.CellReference.Value = cells.First(Function(h) textOf(h) = title).CellReference.Value.TrimEnd("0123456789".ToCharArray()) & row)
+            For Each change In {("Name", newName), ("Text1", newText)}
+                strings.AppendChild(New OX.SharedStringItem(New OX.Text(change.Item2)))
+                cellOf(change.Item1).DataType = OX.CellValues.SharedString
+                cellOf(change.Item1).CellValue = New OX.CellValue(CStr(strings.ChildElements.Count - 1))
+            Next
+            ' Excel works out NOW() again on opening the form and keeps the time of saving, ten
+            ' minutes after the export.
+            For Each c In cells.Where(Function(x) x.CellFormula?.Text = "NOW()")
+                c.CellValue = New OX.CellValue(Date.Now.AddMinutes(10).ToOADate().ToString(Globalization.CultureInfo.InvariantCulture))
+            Next
+            cellOf("Duration").DataType = Nothing
+            cellOf("Duration").CellValue = New OX.CellValue(days.ToString(Globalization.CultureInfo.InvariantCulture))
+        End Using
+    End Sub
+#End Region
+End Class
