@@ -163,10 +163,7 @@ Friend Class TP_Events
 #Region "обработчик события открытии Проекта"
 
 
-    ''' <summary>
-    ''' Only NewProject is handled here.
-    ''' </summary>
-    Private Shared Sub DALREBEX__OpenOrNewProject(pj As Project) Handles application.NewProject
+    Private Shared Sub DALREBEX__OpenOrNewProject(pj As Project) Handles application.NewProject, application.ProjectBeforeOpen
         DALREBEX_OpenOrNewProject(pj)
     End Sub
 #End Region ' конец обработчика события открытия Проекта

@@ -29,6 +29,8 @@ Friend Module Harness
         [step]("SettingsInit")
         [step]("CreateMainToolbar")
         [step]("FunctionalModulesInit")
+        ' The host's events reach the add-in through the handlers the start creates next.
+        GetType(Connect).GetField("_tpEvents", BindingFlags.Static Or BindingFlags.NonPublic).SetValue(Nothing, New TP_Events(addIn.Application))
     End Sub
 
     Private Class Host
