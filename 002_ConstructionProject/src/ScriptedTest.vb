@@ -124,6 +124,7 @@ Class ScriptedTest
         addCommand(New RunRBMTest)
         addCommand(New LoadForm)
         addCommand(New ExecScript)
+        addCommand(New LoadCFSettings)
         addCommand(New ShowLog)
         addCommand(New ChangeDir)
         addCommand(New Echo)
