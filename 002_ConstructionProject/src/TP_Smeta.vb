@@ -713,16 +713,16 @@ Friend Class TP_Smeta
 
                     If String.IsNullOrEmpty(smetaFileName) Then
                         ' The name is the first 10 characters of the task name, or the smeta file
-                        ' name, followed by "_FACT(" plus today's short date plus ").xml".
-                        saveActualFile.FileName = If(sTask.Name.Length > 10, sTask.Name.Remove(10), sTask.Name) & String.Format("_FACT({0}).xml", DateTime.Today.ToShortDateString)
+                        ' name, followed by "_FACT(", today's date as dd.MM.yyyy and ").xml".
+                        saveActualFile.FileName = If(sTask.Name.Length > 10, sTask.Name.Remove(10), sTask.Name) & String.Format("_FACT({0}).xml", DateTime.Today.ToString("dd.MM.yyyy"))
                     Else
-                        saveActualFile.FileName = smetaFileName & String.Format("_FACT({0}).xml", DateTime.Today.ToShortDateString)
+                        saveActualFile.FileName = smetaFileName & String.Format("_FACT({0}).xml", DateTime.Today.ToString("dd.MM.yyyy"))
                     End If
                     If saveActualFile.ShowDialog = DialogResult.OK Then
                         smetaActFullPath = saveActualFile.FileName
                         ' Text18 keeps the chosen path without today's "_FACT(...)" part, so the
                         ' next export proposes the same folder and name.
-                        sTask.Text18 = smetaActFullPath.Replace(String.Format("_FACT({0})", DateTime.Today.ToShortDateString), "")
+                        sTask.Text18 = smetaActFullPath.Replace(String.Format("_FACT({0})", DateTime.Today.ToString("dd.MM.yyyy")), "")
                     Else
                         MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.SMETA_ActUploadFolderIsNotSelected, sTask.Name), MsgBoxStyle.Exclamation)
                         ' A skipped smeta suppresses the final success message, but the remaining
@@ -732,9 +732,9 @@ Friend Class TP_Smeta
                     End If
                 Else
                     If String.IsNullOrEmpty(smetaFileName) Then
-                        smetaActFullPath = smetaPath & "\" & If(sTask.Name.Length > 10, sTask.Name.Remove(10), sTask.Name) & String.Format("_FACT({0}).xml", DateTime.Today.ToShortDateString)
+                        smetaActFullPath = smetaPath & "\" & If(sTask.Name.Length > 10, sTask.Name.Remove(10), sTask.Name) & String.Format("_FACT({0}).xml", DateTime.Today.ToString("dd.MM.yyyy"))
                     Else
-                        smetaActFullPath = smetaPath & "\" & smetaFileName & String.Format("_FACT({0}).xml", DateTime.Today.ToShortDateString)
+                        smetaActFullPath = smetaPath & "\" & smetaFileName & String.Format("_FACT({0}).xml", DateTime.Today.ToString("dd.MM.yyyy"))
                     End If
                 End If
 
