@@ -24,7 +24,7 @@ Public Class ExportSchema
 
         For Each xSchem As XmlNode In xSchema.SelectNodes("//Schema")
             Dim index As Integer = dgvShemas.Rows.Add()
-            dgvShemas.Rows(index).Cells(ID.Name).Value = xSchem.Attributes.Item("ID").Value
+            dgvShemas.Rows(index).Cells(ID.Name).Value = xSchem.Attributes("ID").Value
 
             Dim xEntity As XmlNode = xSchem.SelectSingleNode("Entity")
             ' Presence of BulkExport/ByRequest alone means Yes; its value is not read. Every
