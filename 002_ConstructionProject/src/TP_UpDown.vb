@@ -1908,11 +1908,12 @@ FunctionExit:
 
             Do Until projCFCopy = String.Empty
                 prjTFields = New TaskToProjFields
-                prjTFields.tFiledName = taskFieldName
-                prjTFields.pFiledName = projFieldName
                 prjTFields.pFieldId = CustFieldIdGet(projCFCopy, projFieldName, invalidFieldNames)
                 prjTFields.tFieldId = CustFieldIdGet(taskCFCopy, taskFieldName, invalidFieldNames)
-                prjTFields.FieldValue = PPInterop.application.ActiveProject.ProjectSummaryTask.GetField(prjTFields.pFieldId)
+                prjTFields.tFiledName = taskFieldName
+                prjTFields.pFiledName = projFieldName
+                ' An invalid name leaves the id 0: it is reported below and skipped by DoEPS.
+                If prjTFields.pFieldId <> 0 Then prjTFields.FieldValue = PPInterop.application.ActiveProject.ProjectSummaryTask.GetField(prjTFields.pFieldId)
                 cfList.Add(prjTFields)
             Loop
 
