@@ -1,0 +1,137 @@
+Imports System.Windows.Forms
+Imports ConstructionProject
+Imports MSProject = Microsoft.Office.Interop.MSProject
+
+''' <summary>
+''' Jobs of the add-in that nothing started or that a slip stopped: the DALREBEX project matching,
+''' the autostart script's field settings, the Excel exports by schema, the act file of the
+''' estimate, the project cards and the DALREBEX value check.
+''' </summary>
+Public Class AddInMendsTests
+    Implements IDisposable
+
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "AddInMendsTests_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly savedSchemas As String
+
+    Public Sub New()
+        StartAddIn()
+        Directory.CreateDirectory(dir)
+        savedSchemas = If(File.Exists(SM.ExcelSchemasPath), File.ReadAllText(SM.ExcelSchemasPath), Nothing)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+        Directory.Delete(dir, True)
+        If savedSchemas Is Nothing Then File.Delete(SM.ExcelSchemasPath) Else File.WriteAllText(SM.ExcelSchemasPath, savedSchemas)
+    End Sub
+
+    ''' <summary>Opening a project makes it the one the DALREBEX and estimate jobs work on.</summary>
+    <Fact>
+    Public Sub OpeningAProjectMakesItTheCurrentDalrebexProject()
+        DALREBEX_Main.CurPj = Nothing
+
+        OpenExample(dir)
+
+        Assert.Same(App.ActiveProject, DALREBEX_Main.CurPj)
+    End Sub
+
+    ''' <summary>The autostart command load_custom_fields loads a field set from a file beside the script.</summary>
+    <Fact>
+    Public Sub AutostartScriptLoadsCustomFieldSettings()
+        Dim row = SM.FieldSettings.Rows.Add("ON", "Text7", "Бригада")
+        Try
+            SM.FieldSettings.SaveToXml(Path.Combine(dir, "fields.xml"), "CustomFieldSet")
+            SM.FieldSettings.Rows.Remove(row)
+            File.WriteAllText(Path.Combine(dir, "autostart"), "load_custom_fields fields.xml" & vbLf)
+
+            Dim log As New CalcLogger
+            Call New ScriptedTest(True).Run(dir & "\autostart", log)
+
+            Assert.Contains(SM.FieldSettings.Rows.Cast(Of DataRow)(), Function(r) CStr(r(1)) = "Text7" AndAlso CStr(r(2)) = "Бригада")
+        Finally
+            For Each r In SM.FieldSettings.Rows.Cast(Of DataRow)().Where(Function(x) CStr(x(1)) = "Text7").ToList()
+                SM.FieldSettings.Rows.Remove(r)
+            Next
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The act of an estimate is written beside the estimate's file, named after the estimate's
+    ''' task and today's date, whatever the culture's date separator.
+    ''' </summary>
+    <Fact>
+    Public Sub ActualsOfAnEstimateGoToAnActFileBesideTheEstimate()
+        OpenExample(dir)
+        Dim estimate = App.ActiveProject.Tasks(1)
+        estimate.Text18 = dir & "\smeta.xml"
+        estimate.Text19 = Guid.NewGuid().ToString()
+
+        Dim seen = Run("SmetaSendActual", Sub(f) f.DialogResult = DialogResult.Yes)
+
+        Dim act = Path.Combine(dir, "Foundation_FACT(" & Date.Today.ToString("dd.MM.yyyy") & ").xml")
+        Assert.True(File.Exists(act), String.Join("; ", seen) & String.Join(",", Directory.GetFiles(dir, "*", SearchOption.AllDirectories)))
+        Assert.Contains(estimate.Text19, File.ReadAllText(act))
+    End Sub
+
+    ''' <summary>"Экспорт" in the schema list packs the ticked schemas into an archive.</summary>
+    <Fact>
+    Public Sub SchemaListExportPacksTheTickedSchemaIntoAnArchive()
+        OpenExample(dir)
+        WriteSchemas()
+
+        Dim seen = Run("Excel_ExportToFile",
+                       Sub(f)
+                           If TypeOf f Is SelectSchema Then
+                               CType(f, SelectSchema).tsbExport.PerformClick()
+                               f.DialogResult = DialogResult.Cancel
+                           ElseIf TypeOf f Is ExportSchema Then
+                               Dim form = CType(f, ExportSchema)
+                               form.dgvShemas.Rows(0).Cells(form.colSelected.Name).Value = True
+                               form.tbPath.Text = dir
+                               form.tbName.Text = "crews"
+                               Click(f, "bExport")
+                           Else
+                               f.Close()
+                           End If
+                       End Sub)
+
+        Using zip = Ionic.Zip.ZipFile.Read(Path.Combine(dir, "crews.zip"))
+            Assert.Contains("ID=""Crews""", New StreamReader(zip("ExcelSchemas.xml").OpenReader()).ReadToEnd())
+        End Using
+        Assert.Contains("message:" & ConstructionProject.My.Resources.messages.ExportSchema_ExportSuccessfully, seen)
+    End Sub
+
+    ''' <summary>An unknown field name in the project-card settings is named to the user.</summary>
+    <Fact>
+    Public Sub ProjectCardsNameAnUnknownFieldOfTheSettings()
+        OpenExample(dir)
+        Dim saved = {SM.CustomFields, SM.TaskCustomFields}
+        Try
+            SM.CustomFields = "Text3;NoSuchField"
+            SM.TaskCustomFields = "Text4;Text5"
+
+            Dim seen = Run("TP_BTN_UPDPRJCARD", Sub(f) f.Close())
+
+            Assert.Equal({"message:" & ConstructionProject.My.Resources.messages.invalidFieldNames & " 'NoSuchField'"}, seen)
+        Finally
+            SM.CustomFields = saved(0)
+            SM.TaskCustomFields = saved(1)
+        End Try
+    End Sub
+
+#Region "Harness"
+    ''' <summary>
+    ''' The schema file as the schema editor writes it, with one schema: the task names grouped
+    ''' into documents by the crew in Text5, one document a summary task.
+    ''' </summary>
+    Private Shared Sub WriteSchemas()
+        File.WriteAllText(SM.ExcelSchemasPath,
+            "<Schemas><Schema ID=""Crews""><Entity type=""Task"" name=""TS"">" &
+            "<Fields><Field name=""Name"" cfName=""Name"" type=""String"" style=""sTXT"" toLoad=""False"" SummaryRows=""True"" /></Fields>" &
+            "<GroupReport><Field Name=""Text5"" /></GroupReport><Subfolder /><ByWBSOptions><FormNameFormula>[Name]</FormNameFormula></ByWBSOptions>" &
+            "<FileFormat Type=""OpenXml"" /><TSData><ShowTSData>False</ShowTSData><PlanDataType>Work</PlanDataType><Period Type=""Entire"" /></TSData>" &
+            "<Finance><Show>False</Show><DiscountRate>0</DiscountRate></Finance><Detalisation><Show>True</Show><Type>Fixed</Type><Size>0</Size></Detalisation>" &
+            "</Entity></Schema></Schemas>")
+    End Sub
+#End Region
+End Class
