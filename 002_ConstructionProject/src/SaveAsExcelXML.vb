@@ -1717,9 +1717,17 @@ Friend Class SaveAsExcelXML
 
     Friend Sub SaveDocsScenario()
         CanceledByUser = False
-        ' Forces the WBS scenario onto whatever schema is loaded; the schema's other settings
-        ' still apply.
-        exportSchema.ExchangeScenario = New ExchangeSchema.SumTaskExport
+        Dim schameDialog As New SelectSchema
+        If schameDialog.ShowDialog <> DialogResult.OK Or schameDialog.GetSchemaName() = "" Then
+            CanceledByUser = True
+            Exit Sub
+        End If
+        exportSchema.Load(schameDialog.GetSchemaName())
+        ' Forces the WBS scenario onto the chosen schema, grouped by its group report's field, with
+        ' the export type the forms read, as SaveToDocServiceScenario does; the schema's other
+        ' settings still apply.
+        exportSchema.ExchangeScenario = New ExchangeSchema.SumTaskExport With {.SpvFieldName = TryCast(exportSchema.ExchangeScenario, ExchangeSchema.GroupReport)?.FieldName}
+        SM.exportType = ExcelExportType.WBS
         readPjBindingSettings()
         Dim xlSaveFileDialog As New SaveFileDialog() With {
             .Filter = $"{strings.FileOpenXml} (*.xlsx)|*.xlsx|MS Excel/XML (*.xml)|*.xml"

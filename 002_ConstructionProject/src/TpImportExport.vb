@@ -90,6 +90,22 @@ Friend Class TpImportExport
     End Sub
 
     Private Shared Sub ExportDocsToFileButtonClick(cbDescr As CallbackRegistrator.CallbackDescr)
+        Try
+            If application.ActiveProject Is Nothing Then Exit Sub
+            Dim logger As SimpleLogger = Singleton(Of SimpleLogger).Instance
+            logger.ClearLog
+            Dim exporter = New SaveAsExcelXML
+            exporter.SaveDocsScenario
+            If Not exporter.CanceledByUser Then
+                If logger.HasErrors Then
+                    logger.Show
+                Else
+                    MsgBox(My.Resources.messages.Saving_finished)
+                End If
+            End If
+        Catch ex As Exception
+            ShowExtError("", ex.ToString)
+        End Try
     End Sub
 
     Private Shared Sub ExportToSkyDriveButtonClick(cbDescr As CallbackRegistrator.CallbackDescr)
@@ -394,9 +410,13 @@ Friend Class TpImportExport
             Dim logger As SimpleLogger = Singleton(Of SimpleLogger).Instance
             logger.ClearLog
             Dim exporter As New SaveAsExcelXML
+            ' The scenario asks for a schema only for OneSchema and Report exports, so the WBS
+            ' export's schema is chosen here.
+            Dim schemaDialog As New SelectSchema
+            If schemaDialog.ShowDialog <> DialogResult.OK OrElse schemaDialog.GetSchemaName() = "" Then Exit Sub
             ' WBS export reuses the local-folders manager, tracking file and export folder and
             ' changes only the export type.
-            exporter.SaveToDocServiceScenario(New LocalFoldersManager(lfReadyForImportRestr), New DocumentTrackingManager(LocalFoldersTrackingPath, "LocalFoldersTracking"), LFExFormFolderPath, ExcelExportType.WBS, Nothing)
+            exporter.SaveToDocServiceScenario(New LocalFoldersManager(lfReadyForImportRestr), New DocumentTrackingManager(LocalFoldersTrackingPath, "LocalFoldersTracking"), LFExFormFolderPath, ExcelExportType.WBS, schemaDialog.GetSchemaName())
             If Not (exporter.CanceledByUser) Then
                 If logger.HasErrors Then
                     logger.Show

@@ -12,6 +12,8 @@ Public Class AddInMendsTests
 
     Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "AddInMendsTests_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly savedSchemas As String
+    ''' <summary>The crew that marks documents; a WBS export builds them in a folder of its name under the temporary folder.</summary>
+    Private ReadOnly crew As String = "Crew " & Guid.NewGuid().ToString("N").Substring(0, 6)
 
     Public Sub New()
         StartAddIn()
@@ -22,6 +24,7 @@ Public Class AddInMendsTests
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseAll()
         Directory.Delete(dir, True)
+        If Directory.Exists(Path.Combine(Path.GetTempPath(), crew)) Then Directory.Delete(Path.Combine(Path.GetTempPath(), crew), True)
         If savedSchemas Is Nothing Then File.Delete(SM.ExcelSchemasPath) Else File.WriteAllText(SM.ExcelSchemasPath, savedSchemas)
     End Sub
 
@@ -69,7 +72,7 @@ Public Class AddInMendsTests
         Dim seen = Run("SmetaSendActual", Sub(f) f.DialogResult = DialogResult.Yes)
 
         Dim act = Path.Combine(dir, "Foundation_FACT(" & Date.Today.ToString("dd.MM.yyyy") & ").xml")
-        Assert.True(File.Exists(act), String.Join("; ", seen) & String.Join(",", Directory.GetFiles(dir, "*", SearchOption.AllDirectories)))
+        Assert.True(File.Exists(act), String.Join("; ", seen))
         Assert.Contains(estimate.Text19, File.ReadAllText(act))
     End Sub
 
@@ -101,6 +104,45 @@ Public Class AddInMendsTests
         Assert.Contains("message:" & ConstructionProject.My.Resources.messages.ExportSchema_ExportSuccessfully, seen)
     End Sub
 
+    ''' <summary>
+    ''' Exporting the documents to a file asks for a schema and a file, then writes one document
+    ''' per crew marked in a summary task, in the crew's folder beside the file.
+    ''' </summary>
+    <Fact>
+    Public Sub DocumentsExportWritesADocumentPerMarkedCrewBesideTheChosenFile()
+        OpenExample(dir)
+        WriteSchemas()
+        MarkCrew()
+
+        Dim seen = Run("Excel_ExportDocsToFile", AddressOf ChooseSchemaAndFile)
+
+        Assert.True(File.Exists(Path.Combine(dir, crew, "EXAMPLE_Foundation_Crews.xlsx")), String.Join("; ", seen))
+    End Sub
+
+    ''' <summary>
+    ''' The export by WBS asks for its schema, then puts one document per crew marked in a summary
+    ''' task in the crew's folder of the local exchange folder.
+    ''' </summary>
+    <Fact>
+    Public Sub WbsExportPutsTheDocumentsOfTheChosenSchemaInTheExchangeFolder()
+        OpenExample(dir)
+        WriteSchemas()
+        MarkCrew()
+
+        Dim saved = SM.settingsStoreManager.GetItem("LFExFormFolder")
+        Dim seen As List(Of String)
+        Try
+            SM.settingsStoreManager.SetItem("LFExFormFolder", dir)
+            SM.LoadSettings()
+            seen = Run("Excel_ExportByWBS", AddressOf ChooseSchemaAndFile)
+        Finally
+            SM.settingsStoreManager.SetItem("LFExFormFolder", saved)
+        End Try
+
+        Assert.Equal("SelectSchema", seen(0))
+        Assert.True(File.Exists(Path.Combine(dir, crew, "EXAMPLE_Foundation_Crews.xlsx")), String.Join("; ", seen))
+    End Sub
+
     ''' <summary>An unknown field name in the project-card settings is named to the user.</summary>
     <Fact>
     Public Sub ProjectCardsNameAnUnknownFieldOfTheSettings()
@@ -127,11 +169,29 @@ Public Class AddInMendsTests
     Private Shared Sub WriteSchemas()
         File.WriteAllText(SM.ExcelSchemasPath,
             "<Schemas><Schema ID=""Crews""><Entity type=""Task"" name=""TS"">" &
-            "<Fields><Field name=""Name"" cfName=""Name"" type=""String"" style=""sTXT"" toLoad=""False"" SummaryRows=""True"" /></Fields>" &
+            "<Fields><Field name=""ID"" cfName=""Unique ID"" type=""String"" style=""sRO"" toLoad=""False"" SummaryRows=""True"" />" &
+            "<Field name=""Name"" cfName=""Name"" type=""String"" style=""sTXT"" toLoad=""False"" SummaryRows=""True"" /></Fields>" &
             "<GroupReport><Field Name=""Text5"" /></GroupReport><Subfolder /><ByWBSOptions><FormNameFormula>[Name]</FormNameFormula></ByWBSOptions>" &
-            "<FileFormat Type=""OpenXml"" /><TSData><ShowTSData>False</ShowTSData><PlanDataType>Work</PlanDataType><Period Type=""Entire"" /></TSData>" &
+            "<FileFormat Type=""OpenXml"" /><TSData><ShowTSData>False</ShowTSData><PlanDataType>0</PlanDataType><Period Type=""Entire"" /></TSData>" &
             "<Finance><Show>False</Show><DiscountRate>0</DiscountRate></Finance><Detalisation><Show>True</Show><Type>Fixed</Type><Size>0</Size></Detalisation>" &
             "</Entity></Schema></Schemas>")
+    End Sub
+
+    ''' <summary>A crew is marked on Excavation, under the summary task Foundation (the project's current date as the host keeps it).</summary>
+    Private Sub MarkCrew()
+        App.ActiveProject.CurrentDate = #3/10/2025#
+        App.ActiveProject.Tasks(2).Text5 = crew
+        App.ActiveProject.Tasks(2).Estimated = True
+    End Sub
+
+    Private Sub ChooseSchemaAndFile(f As Form)
+        If TypeOf f Is SelectSchema Then
+            f.DialogResult = DialogResult.OK
+        ElseIf FileDialogOf(f) IsNot Nothing Then
+            ChooseFile(f, Path.Combine(dir, "plan.xlsx"))
+        Else
+            f.Close()
+        End If
     End Sub
 #End Region
 End Class
