@@ -7,7 +7,36 @@ Public Class DALREBEX_PjServer
     Public Shared Sub SavePOcred()
     End Sub
 
+    ''' <summary>
+    ''' Checks the local values of the lookup tables: each task's type (Text29) and unit (Text30)
+    ''' must be one of the values of that field's value list, as the forms offer them. The tasks
+    ''' whose value is missing from a list are named to the user; a field without a list is not
+    ''' checked.
+    ''' </summary>
     Public Shared Sub LT_localValuesCheck(pj As MSP.Project)
+        If pj Is Nothing Then Exit Sub
+        Dim failed As New List(Of String)
+        For Each field In {MSP.PjCustomField.pjCustomTaskText29, MSP.PjCustomField.pjCustomTaskText30}
+            Dim values As New List(Of String)
+            Do
+                Try
+                    values.Add(pj.Application.CustomFieldValueListGetItem(field, MSP.PjValueListItem.pjValueListValue, values.Count + 1))
+                Catch
+                    Exit Do
+                End Try
+            Loop
+            If values.Count = 0 Then Continue For
+            Dim fieldName As String = pj.Application.CustomFieldGetName(field)
+            If fieldName = "" Then fieldName = field.ToString().Replace("pjCustomTask", "")
+            For Each t As MSP.Task In pj.Tasks
+                If t Is Nothing Then Continue For
+                Dim value As String = t.GetField(CType(field, MSP.PjField))
+                If value <> "" AndAlso Not values.Any(Function(v) String.Equals(v, value, StringComparison.CurrentCultureIgnoreCase)) Then
+                    failed.Add(String.Format("{0} {1}: {2} = {3}", t.ID, t.Name, fieldName, value))
+                End If
+            Next
+        Next
+        If failed.Count > 0 Then MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.PjServer_LT_localValues, vbNewLine, String.Join(vbNewLine, failed)), MsgBoxStyle.Exclamation, pj.Name)
     End Sub
 
     ' Возвращает фильтр таблиц подстановки

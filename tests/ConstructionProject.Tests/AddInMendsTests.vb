@@ -161,6 +161,33 @@ Public Class AddInMendsTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' In a project made a construction project, "Проверка значений" names the tasks whose type or
+    ''' unit is not in that field's value list.
+    ''' </summary>
+    <Fact>
+    Public Sub ValueCheckNamesTheTasksWhoseTypeOrUnitIsNotInItsList()
+        OpenExample(dir)
+        Assert.True(DALREBEX_Main.CopySMRprjFieldsAndViewsIntoTargetProject(App.ActiveProject))
+        Dim tasks = App.ActiveProject.Tasks
+        tasks(2).Text29 = ConstructionProject.My.Resources.DALREBEXLoc_strings.SMR
+        tasks(2).Text30 = ConstructionProject.My.Resources.DALREBEXLoc_strings.ML_m3
+        tasks(3).Text30 = "бочка"
+        tasks(4).Text29 = "Разное"
+
+        Dim seen As List(Of String)
+        Using answerer As New DialogAnswerer(Sub(f) f.Close())
+            Call New DALREBEX_Ribbon().Btn6_Test_Click(Nothing)
+            seen = answerer.Seen
+        End Using
+
+        Dim message = Assert.Single(seen)
+        Assert.Contains("3 Concrete footings", message)
+        Assert.Contains("бочка", message)
+        Assert.Contains("4 Steel frame", message)
+        Assert.DoesNotContain("Excavation", message)
+    End Sub
+
 #Region "Harness"
     ''' <summary>
     ''' The schema file as the schema editor writes it, with one schema: the task names grouped

@@ -823,6 +823,12 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend Shared ReadOnly Property PjServer_LT_localValues() As String
+            Get
+                Return ResourceManager.GetString("PjServer_LT_localValues", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property PjServer_LT_wait() As String
             Get
                 Return ResourceManager.GetString("PjServer_LT_wait", resourceCulture)
