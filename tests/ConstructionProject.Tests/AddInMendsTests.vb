@@ -41,7 +41,7 @@ Public Class AddInMendsTests
     ''' <summary>The autostart command load_custom_fields loads a field set from a file beside the script.</summary>
     <Fact>
     Public Sub AutostartScriptLoadsCustomFieldSettings()
-        Dim row = SM.FieldSettings.Rows.Add("ON", "Text7", "Бригада")
+        Dim row = SM.FieldSettings.Rows.Add("ON", "Text7", "Бригада", "--", "OFF")
         Try
             SM.FieldSettings.SaveToXml(Path.Combine(dir, "fields.xml"), "CustomFieldSet")
             SM.FieldSettings.Rows.Remove(row)
