@@ -19,7 +19,13 @@ Friend Module Harness
     ''' ask for a shared folder in a dialog), once for all test classes.
     ''' </summary>
     Friend Sub StartAddIn()
-        If TPModulesRegistrator.GetRegisteredModule(GetType(ImpExp)) IsNot Nothing Then Return
+        If TPModulesRegistrator.GetRegisteredModule(GetType(ImpExp)) Is Nothing Then Start()
+        ' The host's events reach the add-in through the handlers the start creates next.
+        Dim events = GetType(Connect).GetField("_tpEvents", BindingFlags.Static Or BindingFlags.NonPublic)
+        If events.GetValue(Nothing) Is Nothing Then events.SetValue(Nothing, New TP_Events(App))
+    End Sub
+
+    Private Sub Start()
         Dim addIn As New Connect(New Microsoft.Office.Tools.Factory(), New Host(New MSProject.Application()))
         CType(addIn, Microsoft.VisualStudio.Tools.Applications.Runtime.IEntryPoint).Initialize()
         Dim [step] = Sub(name As String) GetType(Connect).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(addIn, Nothing)
@@ -29,8 +35,6 @@ Friend Module Harness
         [step]("SettingsInit")
         [step]("CreateMainToolbar")
         [step]("FunctionalModulesInit")
-        ' The host's events reach the add-in through the handlers the start creates next.
-        GetType(Connect).GetField("_tpEvents", BindingFlags.Static Or BindingFlags.NonPublic).SetValue(Nothing, New TP_Events(addIn.Application))
     End Sub
 
     Private Class Host
@@ -70,6 +74,10 @@ Friend Module Harness
 
     ''' <summary>Runs the command by its id as a click does; each modal window it opens is handed to answer.</summary>
     Friend Function Run(id As String, answer As Action(Of Form)) As List(Of String)
+        ' Mono's file dialogs open in the folder used last, which a former test may have deleted
+        ' (the dialog then stops on a message); they start in the temporary folder instead.
+        GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig")?.GetMethod("SetValue", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic)?.
+            Invoke(Nothing, {"FileDialog", "LastFolder", Path.GetTempPath()})
         Using answerer As New DialogAnswerer(answer)
             CallbackRegistrator.OnAction(id)
             Return answerer.Seen
