@@ -1,6 +1,7 @@
 ' Stand-in for MPXJ's project entities (net.sf.mpxj): Task, Resource and ResourceAssignment over
 ' one field store each, keyed by the field names of the host's XML format (Name, Start, Work,
-' Text1, Baseline1Cost, ...), with the getters and setters the callers use.
+' Text1, Baseline1Cost, ...), with the getters and setters the callers use; the links between
+' tasks (Relation) with their type and lag.
 Imports java.util
 
 Namespace net.sf.mpxj
@@ -224,6 +225,8 @@ Namespace net.sf.mpxj
         Inherits FieldContainer
         Friend ReadOnly Children As New ArrayList
         Friend ReadOnly Assignments As New ArrayList
+        Friend ReadOnly Predecessors As New ArrayList
+        Friend ReadOnly Successors As New ArrayList
         Friend Parent As Task
         Friend SubProjectValue As SubProject
 
@@ -245,6 +248,24 @@ Namespace net.sf.mpxj
 
         Public Function getSubProject() As SubProject
             Return SubProjectValue
+        End Function
+
+        ''' <summary>The links to this task's predecessors: each relation's source is this task, its target the predecessor.</summary>
+        Public Function getPredecessors() As List
+            Return Predecessors
+        End Function
+
+        ''' <summary>The links from this task to its successors: each relation's source is the successor, its target this task.</summary>
+        Public Function getSuccessors() As List
+            Return Successors
+        End Function
+
+        ''' <summary>Links this task to a predecessor with the type and lag given (FS and no lag when Nothing).</summary>
+        Public Function addPredecessor(targetTask As Task, type As RelationType, lag As Duration) As Relation
+            Dim r As New Relation(Me, targetTask, If(type, RelationType.FINISH_START), If(lag, Duration.getInstance(0, TimeUnit.DAYS)))
+            Predecessors.add(r)
+            targetTask.Successors.add(r)
+            Return r
         End Function
 
         Public Function getWBS() As String
@@ -576,6 +597,33 @@ Namespace net.sf.mpxj
             End Select
             Timephased(kind) = list
             Return list
+        End Function
+    End Class
+
+    ''' <summary>A link between two tasks: its source task follows its target task.</summary>
+    Public Class Relation
+        Private ReadOnly _source As Task, _target As Task
+        Private ReadOnly _type As RelationType
+        Private ReadOnly _lag As Duration
+
+        Friend Sub New(source As Task, target As Task, type As RelationType, lag As Duration)
+            _source = source : _target = target : _type = type : _lag = lag
+        End Sub
+
+        Public Function getSourceTask() As Task
+            Return _source
+        End Function
+
+        Public Function getTargetTask() As Task
+            Return _target
+        End Function
+
+        Public Function [getType]() As RelationType
+            Return _type
+        End Function
+
+        Public Function getLag() As Duration
+            Return _lag
         End Function
     End Class
 

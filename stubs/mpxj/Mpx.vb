@@ -1,10 +1,10 @@
 ' Stand-in for MPXJ's MPX reader and writer (net.sf.mpxj.mpx): MPX is a text format of records,
 ' one a line, fields separated by the delimiter the header line names (MPX,... or MPX;...). The
 ' writer takes separators, number and date formats from its locale and states them in records 10
-' (currency) and 12 (date and time); the reader takes them from those records. Tasks (60/70/71),
-' resources (40/50/51) and assignments (75) are written with text table definitions that name
-' their fields; the reader reads the fields those definitions name and refuses the numeric ones
-' (41/61).
+' (currency) and 12 (date and time); the reader takes them from those records. Tasks (60/70/71,
+' their links in the Predecessors field), resources (40/50/51) and assignments (75) are written
+' with text table definitions that name their fields; the reader reads the fields those
+' definitions name and refuses the numeric ones (41/61).
 Imports System.Globalization
 Imports System.Text
 
@@ -24,7 +24,7 @@ Namespace net.sf.mpxj.mpx
         Public Shared ReadOnly TaskColumns As String() = Fields(
             "ID UID Name WBS OutlineLevel OutlineNumber Priority Start Finish Duration Work Cost FixedCost ActualStart ActualFinish ActualDuration " &
             "ActualWork ActualCost RemainingDuration RemainingWork PercentComplete PercentWorkComplete BaselineStart BaselineFinish BaselineDuration " &
-            "BaselineWork BaselineCost Milestone Summary Critical Marked EarlyStart EarlyFinish LateStart LateFinish TotalSlack FreeSlack",
+            "BaselineWork BaselineCost Milestone Summary Critical Marked EarlyStart EarlyFinish LateStart LateFinish TotalSlack FreeSlack Predecessors",
             {("Text", 10), ("Number", 5), ("Flag", 10), ("Cost", 3), ("Date", 5), ("Duration", 3), ("Start", 5), ("Finish", 5)})
         Public Shared ReadOnly ResourceColumns As String() = Fields(
             "ID UID Name Code Group EmailAddress MaxUnits StandardRate OvertimeRate CostPerUse Cost BaselineCost ActualCost Work BaselineWork " &
@@ -136,6 +136,32 @@ Namespace net.sf.mpxj.mpx
             End Select
         End Function
 
+        ''' <summary>A task's links as the Predecessors field has them: the predecessor's ID, its type
+        ''' unless FS, and the lag unless none (2, 3SS, 4FS+1.5d), separated by the delimiter.</summary>
+        Public Function Links(t As Task) As String
+            Return Quote(String.Join(Delimiter, t.Predecessors.Cast(Of Relation).Select(Function(r)
+                Dim lag = r.getLag.getDuration
+                Dim type = If(r.getType Is RelationType.FINISH_START AndAlso lag = 0, "", r.getType.Code)
+                Return r.getTargetTask.getID.intValue & type & If(lag = 0, "", If(lag > 0, "+", "-") & Math.Abs(lag).ToString("0.##########", Numbers) & r.getLag.getUnits.getName)
+            End Function)))
+        End Function
+
+        ''' <summary>Links the tasks to the predecessors their Predecessors field names.</summary>
+        Public Sub ReadLinks(file As ProjectFile)
+            For Each t As Task In file.getTasks
+                Dim text = t.Str("Predecessors")
+                t.SetValue("Predecessors", Nothing)
+                For Each item In If(text, "").Split(Delimiter)
+                    Dim m = RegularExpressions.Regex.Match(item.Trim, "^(\d+)\s*(FS|SS|FF|SF)?\s*(?:([+-][0-9.,\s]+)\s*e?(mo|m|h|d|w)?)?", RegularExpressions.RegexOptions.IgnoreCase)
+                    Dim target = If(m.Success, file.getTaskByID(New java.lang.Integer(CInt(m.Groups(1).Value))), Nothing)
+                    If target Is Nothing Then Continue For
+                    Dim type = If(RelationType.All.FirstOrDefault(Function(r) r.Code.Equals(m.Groups(2).Value, StringComparison.OrdinalIgnoreCase)), RelationType.FINISH_START)
+                    Dim units = If(TimeUnit.All.FirstOrDefault(Function(u) u.getName.Equals(m.Groups(4).Value, StringComparison.OrdinalIgnoreCase)), TimeUnit.DAYS)
+                    t.addPredecessor(target, type, Duration.getInstance(If(m.Groups(3).Success, ParseNumber(m.Groups(3).Value), 0), units))
+                Next
+            Next
+        End Sub
+
         Public Function Parse(kind As Kind, text As String, props As ProjectProperties) As Object
             text = text.Trim
             If text = "" Then Return Nothing
@@ -207,7 +233,7 @@ Namespace net.sf.mpxj.mpx
                 line({"60"}.Concat(MpxFormat.TaskColumns.Select(AddressOf MpxFormat.DisplayName)).ToArray)
                 For Each t As Task In file.getTasks
                     If t.getID.intValue = 0 Then Continue For ' the project summary task is the file itself
-                    line({"70"}.Concat(MpxFormat.TaskColumns.Select(Function(n) f.Format(n, MpxFormat.KindOf(n, TaskFields), t.GetValue(n), props))).ToArray)
+                    line({"70"}.Concat(MpxFormat.TaskColumns.Select(Function(n) If(n = "Predecessors", f.Links(t), f.Format(n, MpxFormat.KindOf(n, TaskFields), t.GetValue(n), props)))).ToArray)
                     If t.getNotes <> "" Then line({"71", f.Quote(t.getNotes)})
                     For Each a As ResourceAssignment In t.Assignments
                         Dim fmt = Function(n As String) f.Format(n, MpxFormat.KindOf(n, AssignmentFields), a.GetValue(n), props)
@@ -284,6 +310,7 @@ Namespace net.sf.mpxj.mpx
                     a.SetValue(names(i), value)
                 Next
             Next
+            f.ReadLinks(file)
             file.Complete()
             Return file
         End Function

@@ -2,7 +2,8 @@
 ' (namespace http://schemas.microsoft.com/project). Reads and writes the project header, the base
 ' calendar's working week, tasks, resources and assignments with the fields of FieldKinds, their
 ' baselines, custom fields (ExtendedAttribute, matched by the FieldName of the project's
-' definitions; the FieldIDs written are this writer's own) and assignments' timephased data.
+' definitions; the FieldIDs written are this writer's own), tasks' predecessor links with their
+' type and lag (PredecessorLink) and assignments' timephased data.
 Imports System.Globalization
 Imports System.Xml
 
@@ -54,9 +55,11 @@ Namespace net.sf.mpxj.mspdi
                 Next
             Next
 
+            Dim links As New List(Of (Task As Task, Link As XElement))
             For Each e In root.Elements(ns + "Tasks").Elements(ns + "Task")
                 Dim t = file.AddTask
                 ReadFields(e, ns, t, TaskFields, customNames, FieldTypeClass.TASK)
+                links.AddRange(e.Elements(ns + "PredecessorLink").Select(Function(l) (t, l)))
                 Dim subProject = e.Element(ns + "SubprojectName")?.Value
                 If Not String.IsNullOrEmpty(subProject) Then file.AddSubProject(t, subProject)
             Next
@@ -64,6 +67,14 @@ Namespace net.sf.mpxj.mspdi
                 ReadFields(e, ns, file.AddResource, ResourceFields, customNames, FieldTypeClass.RESOURCE)
             Next
             Dim tasksByUid = file.getTasks.Cast(Of Task).Where(Function(t) t.getUniqueID IsNot Nothing).ToDictionary(Function(t) t.getUniqueID.intValue)
+            ' Links: the predecessor by its UID, the lag in tenths of a minute shown in the unit of LagFormat.
+            For Each link In links
+                Dim target As Task = Nothing
+                If Not tasksByUid.TryGetValue(CInt(If(link.Link.Element(ns + "PredecessorUID")?.Value, "-1")), target) Then Continue For
+                Dim type = NamedValue.ByValue(RelationType.All, CInt(If(link.Link.Element(ns + "Type")?.Value, "1")))
+                Dim lag = Duration.getInstance(Double.Parse(If(link.Link.Element(ns + "LinkLag")?.Value, "0"), CultureInfo.InvariantCulture) / 10, TimeUnit.MINUTES)
+                link.Task.addPredecessor(target, type, lag.ConvertTo(LagUnits(CInt(If(link.Link.Element(ns + "LagFormat")?.Value, "7"))), props))
+            Next
             For Each e In root.Elements(ns + "Assignments").Elements(ns + "Assignment")
                 Dim task As Task = Nothing
                 If Not tasksByUid.TryGetValue(CInt(e.Element(ns + "TaskUID").Value), task) Then Continue For
@@ -76,6 +87,11 @@ Namespace net.sf.mpxj.mspdi
             Next
             file.Complete()
             Return file
+        End Function
+
+        ''' <summary>The unit of a link's lag format: 3 (and 4, elapsed) minutes, 5 hours, 7 days, 9 weeks, 11 months.</summary>
+        Friend Shared Function LagUnits(format As Integer) As TimeUnit
+            Return If(format >= 3 AndAlso format <= 12, TimeUnit.All((format - 3) \ 2), TimeUnit.DAYS)
         End Function
 
         ''' <summary>Resource fields' IDs start at 205520896 and assignment fields' at 255852544; task fields' below.</summary>
@@ -231,6 +247,12 @@ Namespace net.sf.mpxj.mspdi
             root.Add(New XElement(Ns + "Tasks", tasks.Select(Function(t)
                                                                  Dim e = EntityXml("Task", t, TaskFields, FieldTypeClass.TASK)
                                                                  If t.SubProjectValue IsNot Nothing Then e.Add(New XElement(Ns + "SubprojectName", t.SubProjectValue.getFullPath))
+                                                                 For Each r As Relation In t.Predecessors
+                                                                     e.Add(New XElement(Ns + "PredecessorLink", New XElement(Ns + "PredecessorUID", r.getTargetTask.getUniqueID.intValue),
+                                                                         New XElement(Ns + "Type", r.getType.getValue), New XElement(Ns + "CrossProject", 0),
+                                                                         New XElement(Ns + "LinkLag", Math.Round(r.getLag.ConvertTo(TimeUnit.MINUTES, props).getDuration * 10)),
+                                                                         New XElement(Ns + "LagFormat", 3 + 2 * r.getLag.getUnits.getValue)))
+                                                                 Next
                                                                  Return e
                                                              End Function)))
             root.Add(New XElement(Ns + "Resources", resources.Select(Function(r) EntityXml("Resource", r, ResourceFields, FieldTypeClass.RESOURCE))))

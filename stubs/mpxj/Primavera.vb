@@ -1,9 +1,10 @@
 ' Stand-in for MPXJ's Primavera readers (net.sf.mpxj.primavera): PrimaveraPMFileReader reads a P6
-' XML export (PMXML: APIBusinessObjects with Project, WBS, Activity, Resource and
+' XML export (PMXML: APIBusinessObjects with Project, WBS, Activity, Relationship, Resource and
 ' ResourceAssignment elements); PrimaveraDatabaseReader reads the same objects from a P6 database
 ' through the ADO.NET connection that its caller opens (java.sql.Connection from DriverManager):
 ' no database server is part of this stand-in. Both build the project as MPXJ does: WBS elements
-' become summary tasks, activities their child tasks, with resources and assignments.
+' become summary tasks, activities their child tasks, with resources and assignments (and, from
+' PMXML, the activities' links).
 Imports System.Data
 Imports System.Globalization
 
@@ -17,6 +18,7 @@ Namespace net.sf.mpxj.primavera
         Public ReadOnly Activities As New List(Of Dictionary(Of String, Object))
         Public ReadOnly Resources As New List(Of Dictionary(Of String, Object))
         Public ReadOnly Assignments As New List(Of Dictionary(Of String, Object))
+        Public ReadOnly Relationships As New List(Of Dictionary(Of String, Object))
 
         Private Shared Function Value(row As Dictionary(Of String, Object), name As String) As Object
             Dim v As Object = Nothing
@@ -136,6 +138,15 @@ Namespace net.sf.mpxj.primavera
                 Put(asg, "Start", If(DateOf(a, "ActualStartDate", "StartDate", "PlannedStartDate"), t.getStart))
                 Put(asg, "Finish", If(DateOf(a, "ActualFinishDate", "FinishDate", "PlannedFinishDate"), t.getFinish))
             Next
+            ' Links: the type as P6 names it ("Finish to Start"...), the lag in hours.
+            For Each rel In Relationships
+                Dim successor As Task = Nothing, predecessor As Task = Nothing
+                If Not tasksByActivity.TryGetValue(If(Text(rel, "SuccessorActivityObjectId"), ""), successor) OrElse
+                   Not tasksByActivity.TryGetValue(If(Text(rel, "PredecessorActivityObjectId"), ""), predecessor) Then Continue For
+                Dim type = If(Text(rel, "Type"), "").Split(" "c)
+                Dim code = If(type.Length = 3, type(0).Substring(0, 1) & type(2).Substring(0, 1), "FS").ToUpperInvariant
+                successor.addPredecessor(predecessor, RelationType.All.FirstOrDefault(Function(r) r.Code = code), Hours(If(Number(rel, "Lag"), 0)))
+            Next
             file.Complete()
             ' Summary tasks span their children, innermost first.
             For Each t In file.getTasks.Cast(Of Task).Reverse
@@ -171,6 +182,7 @@ Namespace net.sf.mpxj.primavera
                     Case "WBS" : data.Wbs.Add(rowOf(e))
                     Case "Activity" : data.Activities.Add(rowOf(e))
                     Case "ResourceAssignment" : data.Assignments.Add(rowOf(e))
+                    Case "Relationship" : data.Relationships.Add(rowOf(e))
                 End Select
             Next
             For Each e In root.Elements.Where(Function(x) x.Name.LocalName = "Resource")

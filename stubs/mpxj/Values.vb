@@ -1,5 +1,5 @@
 ' Stand-in for MPXJ's value types (net.sf.mpxj): Duration, TimeUnit, Rate, DateRange, Day and the
-' small enumerations (ResourceType, TaskMode, Priority, AccrueType, BookingType, FieldTypeClass,
+' small enumerations (ResourceType, RelationType, TaskMode, Priority, AccrueType, BookingType, FieldTypeClass,
 ' mpp.TimescaleUnits), with the members the callers use.
 Namespace net.sf.mpxj
 
@@ -181,6 +181,23 @@ Namespace net.sf.mpxj
 
         Private Sub New(name As String, value As Integer)
             MyBase.New(name, value)
+        End Sub
+    End Class
+
+    ''' <summary>How a link ties its task to its predecessor; the values are MSPDI's link types.</summary>
+    Public Class RelationType
+        Inherits NamedValue
+        Public Shared ReadOnly FINISH_FINISH As New RelationType("FINISH_FINISH", 0, "FF")
+        Public Shared ReadOnly FINISH_START As New RelationType("FINISH_START", 1, "FS")
+        Public Shared ReadOnly START_FINISH As New RelationType("START_FINISH", 2, "SF")
+        Public Shared ReadOnly START_START As New RelationType("START_START", 3, "SS")
+        Friend Shared ReadOnly All As RelationType() = {FINISH_FINISH, FINISH_START, START_FINISH, START_START}
+        ''' <summary>The type's code in MPX: FS, SS, FF, SF.</summary>
+        Friend ReadOnly Code As String
+
+        Private Sub New(name As String, value As Integer, code As String)
+            MyBase.New(name, value)
+            Me.Code = code
         End Sub
     End Class
 
