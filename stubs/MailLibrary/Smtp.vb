@@ -13,12 +13,13 @@ Namespace MailLibrary
         End Sub
 
         ''' <summary>
-        ''' Sends a message with the given subject from fromAddress to toAddress, each file of
-        ''' files attached; empty slots of files are skipped.
+        ''' Sends a message with the given subject and no text from fromAddress to toAddress, each
+        ''' file of files attached; empty slots of files are skipped.
         ''' </summary>
         Public Sub SendNewMsg(subject As String, toAddress As String, fromAddress As String, files As String())
             Using msg As New MailMessage(fromAddress, toAddress)
                 msg.Subject = subject
+                msg.Body = String.Empty
                 If files IsNot Nothing Then
                     For Each f As String In files
                         If Not String.IsNullOrEmpty(f) Then msg.Attachments.Add(New Attachment(f))

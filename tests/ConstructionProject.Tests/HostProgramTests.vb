@@ -1,10 +1,13 @@
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Threading
 Imports System.Windows.Forms
 Imports ConstructionProject
 Imports MSProject = Microsoft.Office.Interop.MSProject
 
 ''' <summary>
 ''' Jobs that rest on the host program and the outside libraries as the add-in reaches them: task
-''' links through the MPXJ formats.
+''' links through the MPXJ formats, mail through the SMTP client.
 ''' </summary>
 Public Class HostProgramTests
     Implements IDisposable
@@ -59,11 +62,91 @@ Public Class HostProgramTests
         Assert.Equal({"Cure slab<Pour slab pjFinishToFinish", "Erect walls<Cure slab pjFinishToStart"}, Links(App.ActiveProject))
     End Sub
 
+    ''' <summary>
+    ''' Export by e-mail of a detail request sends the form, as an attachment of a message with no
+    ''' text, to the address in the selected task's request field, through the SMTP server the
+    ''' settings name.
+    ''' </summary>
+    <Fact>
+    Public Sub ExportByEmailSendsTheFormToTheAddressOfTheSelectedTask()
+        OpenExample(dir)
+        App.ActiveProject.Tasks(2).Text5 = "site@example.test"
+        App.ActiveProject.CurrentDate = #3/10/2025#
+        App.FileSave()
+        App.SelectTaskRow(2)
+        Dim schemas = SM.ExcelSchemasPath
+        Directory.CreateDirectory(Path.GetDirectoryName(schemas))
+        Dim hadSchemas = File.Exists(schemas)
+        If hadSchemas Then File.Copy(schemas, Path.Combine(dir, "schemas.xml"))
+        File.WriteAllText(schemas, "<Schemas><Schema ID=""Request""><Entity type=""Task""><Fields>" &
+            "<Field cfName=""Unique ID"" name=""UID"" toLoad=""False"" style="""" type=""String"" SummaryRows=""False"" />" &
+            "<Field cfName=""Name"" name=""Task"" toLoad=""False"" style="""" type=""String"" SummaryRows=""False"" /></Fields>" &
+            "<TSData><ShowTSData>False</ShowTSData></TSData><Finance><Show>False</Show></Finance><DetalizationRequest><Field Name=""Text5"" /></DetalizationRequest></Entity></Schema></Schemas>")
+        Dim settings = {"smtpHost", "smtpPort", "smtpEmail"}
+        Dim saved = settings.Select(Function(n) SM.settingsStoreManager.GetItem(n)).ToArray()
+        Dim listener As New TcpListener(IPAddress.Loopback, 0)
+        listener.Start()
+        Dim mail As String = ""
+        Dim server As New Thread(Sub()
+                                      Try
+                                          mail = ReceiveMail(listener)
+                                      Catch ex As SocketException
+                                      End Try
+                                  End Sub)
+        server.Start()
+        Try
+            SM.settingsStoreManager.SetItem("smtpHost", "127.0.0.1")
+            SM.settingsStoreManager.SetItem("smtpPort", CStr(CType(listener.LocalEndpoint, IPEndPoint).Port))
+            SM.settingsStoreManager.SetItem("smtpEmail", "planner@example.test")
+
+            Dim seen = Run("Excel_ExportByEmail", Sub(f)
+                                                      If TypeOf f Is SelectSchema Then CType(f, SelectSchema).tsbSendSchema.PerformClick() Else f.DialogResult = DialogResult.OK
+                                                  End Sub)
+
+            server.Join(15000)
+            Assert.Equal({"SelectSchema", "message:" & ConstructionProject.My.Resources.messages.Saving_finished}, seen)
+            Assert.Contains("RCPT TO:<site@example.test>", mail)
+            Assert.Contains("attachment; filename=""Request_example_site@example.test.xlsx""", mail)
+            Assert.Contains("UEsDB", mail) ' the workbook: a zip package, in base64
+        Finally
+            listener.Stop()
+            For i = 0 To settings.Length - 1
+                SM.settingsStoreManager.SetItem(settings(i), saved(i))
+            Next
+            If hadSchemas Then File.Copy(Path.Combine(dir, "schemas.xml"), schemas, True) Else File.Delete(schemas)
+        End Try
+    End Sub
+
 #Region "Helpers"
     ''' <summary>Each link as successor&lt;predecessor and type.</summary>
     Private Shared Function Links(p As MSProject.Project) As String()
         Return p.Tasks.Cast(Of MSProject.Task)().SelectMany(Function(t) t.TaskDependencies.Cast(Of MSProject.TaskDependency)().
             Select(Function(d) CStr(t.Name) & "<" & CStr(d.From.Name) & " " & d.Type.ToString())).OrderBy(Function(s) s).ToArray()
+    End Function
+
+    ''' <summary>Plays an SMTP server for one message; gives the commands and data it received.</summary>
+    Private Shared Function ReceiveMail(listener As TcpListener) As String
+        Dim received As New Text.StringBuilder
+        Using client = listener.AcceptTcpClient(), stream = client.GetStream(),
+              reader As New StreamReader(stream), writer As New StreamWriter(stream) With {.AutoFlush = True, .NewLine = vbCrLf}
+            writer.WriteLine("220 localhost")
+            Dim inData = False
+            Do
+                Dim line = reader.ReadLine()
+                If line Is Nothing Then Exit Do
+                received.AppendLine(line)
+                If inData Then
+                    If line = "." Then inData = False : writer.WriteLine("250 queued")
+                ElseIf line.StartsWith("DATA") Then
+                    inData = True : writer.WriteLine("354 go on")
+                ElseIf line.StartsWith("QUIT") Then
+                    writer.WriteLine("221 bye") : Exit Do
+                Else
+                    writer.WriteLine("250 ok")
+                End If
+            Loop
+        End Using
+        Return received.ToString()
     End Function
 #End Region
 End Class
