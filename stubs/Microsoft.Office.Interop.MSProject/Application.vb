@@ -68,11 +68,16 @@ Namespace Microsoft.Office.Interop.MSProject
             End Get
         End Property
 
-        ''' <summary>The cell at the selection cursor of the active project's task sheet.</summary>
+        ''' <summary>The cell at the selection cursor of the active project's task sheet, or of its
+        ''' resource sheet when the view applied is a resource view (Resource Sheet, Resource Usage...).</summary>
         Public ReadOnly Property ActiveCell As Cell
             Get
                 Dim c As New Cell With {.FieldID = cursorField}
-                If _active IsNot Nothing AndAlso cursorRow >= 1 AndAlso cursorRow <= _active.Tasks.Count Then c.Task = _active.Tasks.Items(cursorRow - 1)
+                If _active IsNot Nothing AndAlso CStr(_active.CurrentView).StartsWith("Resource", StringComparison.OrdinalIgnoreCase) Then
+                    If cursorRow >= 1 AndAlso cursorRow <= _active.Resources.Count Then c.Resource = _active.Resources.Items(cursorRow - 1)
+                ElseIf _active IsNot Nothing AndAlso cursorRow >= 1 AndAlso cursorRow <= _active.Tasks.Count Then
+                    c.Task = _active.Tasks.Items(cursorRow - 1)
+                End If
                 Return c
             End Get
         End Property
