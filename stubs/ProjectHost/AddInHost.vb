@@ -1,8 +1,9 @@
 ' The host: the add-in's side of the start, as the host runs it. Each start class (marked
 ' StartupObject, in its order: ConstructionProject.Connect first) is created with a Factory and a
-' service provider that hands out the application, then driven through Initialize,
-' InitializeDataBindings and FinishInitialization; each is asked for its ribbon by interface. On
-' close, OnShutdown raises Shutdown. The add-in is listed once in the application's COMAddIns;
+' service provider that hands out the application, then driven through Initialize and
+' InitializeDataBindings; each is asked for its ribbon by interface, whose markup is read and
+' onLoad called, and then FinishInitialization raises its Startup. On close, OnShutdown raises
+' Shutdown. The add-in is listed once in the application's COMAddIns;
 ' one that sets its Connect to False is shut down there and shows no ribbon.
 Imports System.Reflection
 Imports Microsoft.Office.Core
@@ -23,7 +24,7 @@ Friend Class AddInHost
     ''' <summary>The first start object (the add-in's Connect).</summary>
     Friend Property AddIn As AddInBase
     ''' <summary>The ribbons of the start objects, in their order.</summary>
-    Friend ReadOnly Property Ribbons As New List(Of IRibbonExtensibility)
+    Friend ReadOnly Property Ribbons As New List(Of RibbonView)
 
     ''' <summary>The host's objects by type: the application.</summary>
     Public Function GetService(serviceType As Type) As Object Implements IServiceProvider.GetService
@@ -53,16 +54,17 @@ Friend Class AddInHost
                                                   Ribbons.Clear()
                                               End If
                                           End Sub
-        For Each entry In entries.ToList()
-            If Not listed.Connect Then Exit For
+        For Each entry In entries
             entry.Initialize()
             entry.InitializeDataBindings()
-            entry.FinishInitialization()
         Next
-        If Not listed.Connect Then Return
         For Each o In objects
             Dim r = TryCast(o.RequestService(GetType(IRibbonExtensibility).GUID), IRibbonExtensibility)
-            If r IsNot Nothing Then Ribbons.Add(r)
+            If r IsNot Nothing Then Ribbons.Add(New RibbonView(r))
+        Next
+        For Each entry In entries.ToList()
+            If Not listed.Connect Then Exit For
+            entry.FinishInitialization()
         Next
     End Sub
 

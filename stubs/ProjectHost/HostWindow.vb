@@ -1,7 +1,10 @@
 ' The host: its window. The add-in's ribbons on top (their tabs side by side), the active
-' project's task list under it, and the host's own file commands (open, save, save as) in its
-' menu. Closing the window raises the application's ApplicationBeforeClose and then the
-' add-in's Shutdown.
+' project's view under it: its task list, or its resource sheet when the view applied (from the
+' View menu or by ViewApply) is a resource view; the host's own file commands (open, save, save
+' as) in its menu. Moving the selection makes the ribbons ask their callbacks again, as the
+' controls that follow the active cell need; a right click on a row shows the host's context
+' menu of a task or a resource with the add-in's entries. Closing the window raises the
+' application's ApplicationBeforeClose and then the add-in's Shutdown.
 Imports MSProject = Microsoft.Office.Interop.MSProject
 
 Friend Class HostWindow
@@ -13,7 +16,6 @@ Friend Class HostWindow
     Private ReadOnly taskList As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True, .HideSelection = False, .MultiSelect = False}
     Private ReadOnly status As New StatusStrip()
     Private ReadOnly statusText As New ToolStripStatusLabel()
-    Private ReadOnly ribbonViews As New List(Of RibbonView)
 
     Friend Sub New(app As MSProject.Application, addIn As AddInHost)
         Me.app = app
@@ -21,10 +23,8 @@ Friend Class HostWindow
         Text = "Project"
         Size = New Size(1200, 760)
 
-        For Each header In {"ID", "Name", "Duration", "Start", "Finish", "Resource Names"}
-            taskList.Columns.Add(header, If(header = "Name", 300, If(header = "ID", 50, 130)))
-        Next
         AddHandler taskList.SelectedIndexChanged, AddressOf TaskSelected
+        AddHandler taskList.MouseUp, AddressOf ShowContextMenu
 
         Dim menu As New MenuStrip()
         Dim file As New ToolStripMenuItem("&File")
@@ -34,6 +34,11 @@ Friend Class HostWindow
         file.DropDownItems.Add("&Close project", Nothing, Sub() Run(Sub() app.FileCloseEx(MSProject.PjSaveType.pjPromptSave)))
         file.DropDownItems.Add("E&xit", Nothing, Sub() Close())
         menu.Items.Add(file)
+        Dim view As New ToolStripMenuItem("&View")
+        For Each viewName In {"Gantt Chart", "Resource Sheet"}
+            view.DropDownItems.Add(viewName, Nothing, Sub() Run(Sub() app.ViewApply(viewName)))
+        Next
+        menu.Items.Add(view)
         status.Items.Add(statusText)
 
         Controls.Add(taskList)
@@ -51,10 +56,9 @@ Friend Class HostWindow
     Protected Overrides Sub OnLoad(e As EventArgs)
         MyBase.OnLoad(e)
         If addIn IsNot Nothing Then
-            For Each ribbon In addIn.Ribbons
-                Dim view As New RibbonView(ribbon, tabs, Me)
+            For Each view In addIn.Ribbons
                 AddHandler view.ActionDone, AddressOf ShowProject
-                ribbonViews.Add(view)
+                view.Show(tabs, Me)
             Next
         End If
         ShowProject()
@@ -73,37 +77,79 @@ Friend Class HostWindow
         MyBase.OnFormClosed(e)
     End Sub
 
-    ''' <summary>The active project's tasks, indented by outline level.</summary>
+    ''' <summary>The active view of the active project: its resources in a resource view, else its tasks, indented by outline level.</summary>
     Private Sub ShowProject()
         Dim p = app.ActiveProject
         taskList.BeginUpdate()
         taskList.Items.Clear()
+        Dim headers = If(OnResources(), {"ID", "Name", "Type", "Material Label", "Initials"}, {"ID", "Name", "Duration", "Start", "Finish", "Resource Names"})
+        If Not taskList.Columns.Cast(Of ColumnHeader)().Select(Function(c) c.Text).SequenceEqual(headers) Then
+            taskList.Columns.Clear()
+            For Each header In headers
+                taskList.Columns.Add(header, If(header = "Name", 300, If(header = "ID", 50, 130)))
+            Next
+        End If
         If p Is Nothing Then
             Text = "Project"
             statusText.Text = "No project open" & If(addIn Is Nothing, " - no add-in", "")
         Else
             Text = p.Name & " - Project"
             Dim minutesPerDay = If(IsNumeric(p.HoursPerDay) AndAlso CDbl(p.HoursPerDay) > 0, CDbl(p.HoursPerDay) * 60, 480)
-            For Each t As MSProject.Task In p.Tasks
-                Dim row As New ListViewItem(CStr(t.ID))
-                row.SubItems.Add(New String(" "c, 4 * Math.Max(0, t.OutlineLevel - 1)) & CStr(t.Name))
-                row.SubItems.Add(If(IsNumeric(t.Duration), (CDbl(t.Duration) / minutesPerDay).ToString("0.##") & " d", ""))
-                row.SubItems.Add(If(TypeOf t.Start Is Date, CDate(t.Start).ToString("g"), CStr(t.Start)))
-                row.SubItems.Add(If(TypeOf t.Finish Is Date, CDate(t.Finish).ToString("g"), CStr(t.Finish)))
-                row.SubItems.Add(t.ResourceNames)
-                If t.Summary Then row.Font = New Font(taskList.Font, FontStyle.Bold)
-                row.Tag = t
-                taskList.Items.Add(row)
-            Next
+            If OnResources() Then
+                For Each r As MSProject.Resource In p.Resources
+                    Dim row As New ListViewItem(CStr(r.ID))
+                    row.SubItems.Add(CStr(r.Name))
+                    row.SubItems.Add(r.Type.ToString().Replace("pjResourceType", ""))
+                    row.SubItems.Add(CStr(r.MaterialLabel))
+                    row.SubItems.Add(CStr(r.Initials))
+                    taskList.Items.Add(row)
+                Next
+            Else
+                For Each t As MSProject.Task In p.Tasks
+                    Dim row As New ListViewItem(CStr(t.ID))
+                    row.SubItems.Add(New String(" "c, 4 * Math.Max(0, t.OutlineLevel - 1)) & CStr(t.Name))
+                    row.SubItems.Add(If(IsNumeric(t.Duration), (CDbl(t.Duration) / minutesPerDay).ToString("0.##") & " d", ""))
+                    row.SubItems.Add(If(TypeOf t.Start Is Date, CDate(t.Start).ToString("g"), CStr(t.Start)))
+                    row.SubItems.Add(If(TypeOf t.Finish Is Date, CDate(t.Finish).ToString("g"), CStr(t.Finish)))
+                    row.SubItems.Add(t.ResourceNames)
+                    If t.Summary Then row.Font = New Font(taskList.Font, FontStyle.Bold)
+                    row.Tag = t
+                    taskList.Items.Add(row)
+                Next
+            End If
             statusText.Text = p.FullName & "  |  " & p.Tasks.Count & " tasks, " & p.Resources.Count & " resources" &
                 If(addIn Is Nothing, "  |  no add-in", "")
         End If
         taskList.EndUpdate()
     End Sub
 
+    ''' <summary>Whether the active project's view lists resources (Resource Sheet, Resource Usage...).</summary>
+    Private Function OnResources() As Boolean
+        Return app.ActiveProject IsNot Nothing AndAlso CStr(app.ActiveProject.CurrentView).StartsWith("Resource", StringComparison.OrdinalIgnoreCase)
+    End Function
+
+    ''' <summary>Moves the active cell to the row chosen; the ribbons ask their callbacks again.</summary>
     Private Sub TaskSelected(sender As Object, e As EventArgs)
         If taskList.SelectedItems.Count = 0 Then Return
-        app.SelectTaskRow(CType(taskList.SelectedItems(0).Tag, MSProject.Task).ID)
+        If OnResources() Then
+            app.SelectRow(taskList.SelectedIndices(0) + 1, False)
+        Else
+            app.SelectTaskRow(CType(taskList.SelectedItems(0).Tag, MSProject.Task).ID)
+        End If
+        If addIn IsNot Nothing Then addIn.Ribbons.ForEach(Sub(v) v.Invalidate())
+    End Sub
+
+    ''' <summary>A right click selects the row under the mouse and shows the context menu of a task
+    ''' or a resource with the entries the add-in's markup adds to it.</summary>
+    Private Sub ShowContextMenu(sender As Object, e As MouseEventArgs)
+        Dim hit = taskList.GetItemAt(e.X, e.Y)
+        If e.Button <> MouseButtons.Right OrElse hit Is Nothing OrElse addIn Is Nothing Then Return
+        hit.Selected = True
+        Dim menu As New ContextMenuStrip()
+        For Each view In addIn.Ribbons
+            view.AddContextMenu(If(OnResources(), "ContextMenuResource", "ContextMenuTask"), menu.Items)
+        Next
+        If menu.Items.Count > 0 Then menu.Show(taskList, e.Location)
     End Sub
 
     Private Sub OpenFile(sender As Object, e As EventArgs)

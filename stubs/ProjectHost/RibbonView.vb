@@ -1,8 +1,10 @@
 ' The host: the add-in's ribbon as the host shows it. The markup (customUI XML) names the
 ' callbacks; they are found on the ribbon object by name and called by reflection, as the host
-' does: onLoad once with the IRibbonUI, then getLabel/getVisible/getEnabled/getImage/
-' getScreentip (and the dropDown/editBox/toggle callbacks) for each control, and onAction on a
-' click. Invalidate and InvalidateControl make the host ask again.
+' does: the markup is read and onLoad called once with the IRibbonUI before the add-in's Startup;
+' when the window shows the ribbon, getLabel/getVisible/getEnabled/getImage/getScreentip (and
+' the dropDown/editBox/toggle callbacks) for each control, and onAction on a click. Invalidate
+' and InvalidateControl make the host ask again. The entries the markup adds to the host's
+' context menus (contextMenus) are asked for theirs each time such a menu opens.
 Imports System.Reflection
 Imports Microsoft.Office.Core
 
@@ -11,8 +13,8 @@ Friend Class RibbonView
 
     Private ReadOnly ribbon As Object
     Private ReadOnly markup As XElement
-    Private ReadOnly tabs As TabControl
-    Private ReadOnly window As Form
+    Private tabs As TabControl
+    Private window As Form
     Private rebuilding As Boolean
     ''' <summary>The tabs this ribbon shows; other ribbons' tabs share the tab control.</summary>
     Private ReadOnly pages As New List(Of TabPage)
@@ -20,10 +22,8 @@ Friend Class RibbonView
     ''' <summary>Raised after a control's action ran, so the window can show what changed.</summary>
     Friend Event ActionDone()
 
-    Friend Sub New(ribbon As IRibbonExtensibility, tabs As TabControl, window As Form)
+    Friend Sub New(ribbon As IRibbonExtensibility)
         Me.ribbon = ribbon
-        Me.tabs = tabs
-        Me.window = window
         Dim xml = ribbon.GetCustomUI("Microsoft.Project.Project")
         If String.IsNullOrEmpty(xml) Then
             markup = Nothing
@@ -32,10 +32,18 @@ Friend Class RibbonView
         markup = XElement.Parse(xml)
         Dim onLoad = Attr(markup, "onLoad")
         If onLoad IsNot Nothing Then Invoke(onLoad, Me)
+    End Sub
+
+    ''' <summary>Shows the ribbon's tabs in the window's tab control.</summary>
+    Friend Sub Show(tabs As TabControl, window As Form)
+        Me.tabs = tabs
+        Me.window = window
         Build()
     End Sub
 
+    ''' <summary>Asks every callback again; before the ribbon is shown there is nothing to ask yet.</summary>
     Public Sub Invalidate() Implements IRibbonUI.Invalidate
+        If window Is Nothing Then Return
         If window.InvokeRequired Then
             window.BeginInvoke(New MethodInvoker(AddressOf Build))
         Else
@@ -166,46 +174,60 @@ Friend Class RibbonView
         Return e.Elements().Where(Function(x) x.Name.LocalName = name)
     End Function
 
-    ''' <summary>Shows every visible tab of the markup with its groups and controls.</summary>
+    ''' <summary>Shows every visible tab of the markup with its groups and controls. A tab shown
+    ''' before keeps its page, whose content is made anew.</summary>
     Private Sub Build()
         If markup Is Nothing OrElse rebuilding Then Return
         rebuilding = True
         Try
-            Dim selected = tabs.SelectedIndex
             tabs.SuspendLayout()
             Dim at = If(pages.Count > 0, tabs.TabPages.IndexOf(pages(0)), tabs.TabCount)
-            For Each page In pages
+            Dim shown = Named(markup, "ribbon").SelectMany(Function(r) Named(r, "tabs")).SelectMany(Function(t) Named(t, "tab")).
+                Where(Function(t) Flag(t, "visible", "getVisible", True)).ToList()
+            For Each page In pages.Where(Function(p) Not shown.Contains(CType(p.Tag, XElement))).ToList()
                 tabs.TabPages.Remove(page)
+                pages.Remove(page)
                 page.Dispose()
             Next
-            pages.Clear()
-            For Each ribbonNode In Named(markup, "ribbon")
-                For Each tabsNode In Named(ribbonNode, "tabs")
-                    For Each tabNode In Named(tabsNode, "tab")
-                        If Not Flag(tabNode, "visible", "getVisible", True) Then Continue For
-                        Dim page As New TabPage(Label(tabNode))
-                        Dim flow As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = True}
-                        For Each group In Named(tabNode, "group")
-                            If Not Flag(group, "visible", "getVisible", True) Then Continue For
-                            Dim box As New GroupBox With {.Text = Label(group), .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Padding = New Padding(2, 2, 2, 2)}
-                            Dim strip As New ToolStrip With {.Font = box.Font, .GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.Fill, .LayoutStyle = ToolStripLayoutStyle.Flow, .AutoSize = True, .CanOverflow = False}
-                            For Each c In group.Elements()
-                                AddControl(strip.Items, c)
-                            Next
-                            box.Controls.Add(strip)
-                            flow.Controls.Add(box)
-                        Next
-                        page.Controls.Add(flow)
-                        tabs.TabPages.Insert(at + pages.Count, page)
-                        pages.Add(page)
-                    Next
+            For Each tabNode In shown
+                Dim page = pages.FirstOrDefault(Function(p) p.Tag Is tabNode)
+                If page Is Nothing Then
+                    page = New TabPage With {.Tag = tabNode}
+                    tabs.TabPages.Insert(at + shown.IndexOf(tabNode), page)
+                    pages.Insert(shown.IndexOf(tabNode), page)
+                End If
+                page.Text = Label(tabNode)
+                For Each old In page.Controls.Cast(Of Windows.Forms.Control)().ToList()
+                    old.Dispose()
                 Next
+                Dim flow As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = True}
+                For Each group In Named(tabNode, "group")
+                    If Not Flag(group, "visible", "getVisible", True) Then Continue For
+                    Dim box As New GroupBox With {.Text = Label(group), .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Padding = New Padding(2, 2, 2, 2)}
+                    Dim strip As New ToolStrip With {.Font = box.Font, .GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.Fill, .LayoutStyle = ToolStripLayoutStyle.Flow, .AutoSize = True, .CanOverflow = False}
+                    For Each c In group.Elements()
+                        AddControl(strip.Items, c)
+                    Next
+                    box.Controls.Add(strip)
+                    flow.Controls.Add(box)
+                Next
+                page.Controls.Add(flow)
             Next
-            If selected >= 0 AndAlso selected < tabs.TabCount Then tabs.SelectedIndex = selected
             tabs.ResumeLayout()
         Finally
             rebuilding = False
         End Try
+    End Sub
+
+    ''' <summary>Adds the entries the markup gives the host's context menu of that name
+    ''' (ContextMenuTask, ContextMenuResource), their callbacks asked now.</summary>
+    Friend Sub AddContextMenu(idMso As String, items As ToolStripItemCollection)
+        If markup Is Nothing Then Return
+        For Each menu In Named(markup, "contextMenus").SelectMany(Function(m) Named(m, "contextMenu")).Where(Function(m) Attr(m, "idMso") = idMso)
+            For Each c In menu.Elements()
+                AddControl(items, c)
+            Next
+        Next
     End Sub
 
     Private Sub AddControl(items As ToolStripItemCollection, c As XElement)

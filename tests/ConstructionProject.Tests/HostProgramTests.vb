@@ -2,12 +2,14 @@ Imports System.Net
 Imports System.Net.Sockets
 Imports System.Threading
 Imports System.Windows.Forms
+Imports System.Xml.Linq
 Imports ConstructionProject
 Imports MSProject = Microsoft.Office.Interop.MSProject
 
 ''' <summary>
-''' Jobs that rest on the host program and the outside libraries as the add-in reaches them: task
-''' links through the MPXJ formats, mail through the SMTP client.
+''' Jobs that rest on the host program and the outside libraries as the add-in reaches them: the
+''' start and the ribbons in the host's order, context menus, the resource sheet, task links
+''' through the MPXJ formats, mail through the SMTP client.
 ''' </summary>
 Public Class HostProgramTests
     Implements IDisposable
@@ -117,7 +119,132 @@ Public Class HostProgramTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The host reads the ribbons' markup and calls their onLoad before the add-in's Startup, so a
+    ''' first start whose shared-folder dialog is cancelled hides the add-in's ribbon without an
+    ''' error; the host then shows the second ribbon alone.
+    ''' </summary>
+    <Fact>
+    Public Sub StartWhoseSharedFolderDialogIsCancelledEndsWithoutAnErrorAndHidesTheRibbon()
+        Dim saved = SM.RegDirectorySharingPath
+        Dim tests = GetType(HostProgramTests).Assembly.Location
+        Dim domain = AppDomain.CreateDomain("cancelled start", Nothing, New AppDomainSetup With {.ApplicationBase = Path.GetDirectoryName(tests), .ConfigurationFile = tests & ".config"})
+        Try
+            Dim start = CType(domain.CreateInstanceAndUnwrap(GetType(CancelledStart).Assembly.FullName, GetType(CancelledStart).FullName), CancelledStart)
+
+            Dim seen = start.Run()
+
+            ' The offer of a default folder opens while the dialog closes, so it is answered first.
+            Assert.Equal({"message:" & ConstructionProject.My.Resources.messages.DirSharing_EmptyPath, "DirectorySharing",
+                          "message:" & ConstructionProject.My.Resources.messages.DirSharing_NoRootFolderSpecified, "tab:DALREBEX"}, seen)
+        Finally
+            AppDomain.Unload(domain)
+            SM.RegDirectorySharingPath = saved
+        End Try
+    End Sub
+
+    ''' <summary>A first start as the host runs it, in a domain of its own (a start sets the add-in's shared state).</summary>
+    Public Class CancelledStart
+        Inherits MarshalByRefObject
+
+        ''' <summary>The windows the start showed (the user cancels each), then the tabs the host shows.</summary>
+        Public Function Run() As String()
+            SM.RegDirectorySharingPath = ""
+            Dim host As New ProjectHost.AddInHost(New MSProject.Application())
+            Using answerer As New DialogAnswerer(Sub(f)
+                                                     If TypeOf f Is DirectorySharing Then Click(f, "Button1_Cancel") Else f.DialogResult = DialogResult.No
+                                                 End Sub),
+                  window As New Form(), tabs As New TabControl()
+                host.Load(GetType(Connect).Assembly.Location)
+                For Each view In host.Ribbons
+                    view.Show(tabs, window)
+                Next
+                Return answerer.Seen.Concat(tabs.TabPages.Cast(Of TabPage)().Select(Function(p) "tab:" & p.Text)).ToArray()
+            End Using
+        End Function
+    End Class
+
+    ''' <summary>
+    ''' The task's context menu offers the entries whose getVisible holds for the task under the
+    ''' cursor, asked each time it opens; an entry runs its handler: an empty task of a converted
+    ''' project becomes a work task, whose menu then offers its works.
+    ''' </summary>
+    <Fact>
+    Public Sub TaskContextMenuOffersTheEntriesForTheTaskUnderTheCursorAndRunsTheirHandlers()
+        OpenExample(dir)
+        App.ActiveProject.ProjectSummaryTask.Flag18 = True
+        App.SelectTaskRow(2)
+        Dim previous = Ribbon.myRibbon
+        Using window As New Form(), tabs As New TabControl(), menu As New ContextMenuStrip()
+            Try
+                Dim view As New ProjectHost.RibbonView(New Ribbon())
+                view.Show(tabs, window)
+                Dim entries = Function()
+                                  menu.Items.Clear()
+                                  view.AddContextMenu("ContextMenuTask", menu.Items)
+                                  Return menu.Items.Cast(Of ToolStripItem)().ToList()
+                              End Function
+
+                Dim offered = entries()
+                Assert.Equal({"DALREBEX_CM_SMR_TaskConvertCell"}, offered.Select(AddressOf Id))
+                offered(0).PerformClick()
+
+                Assert.Equal(DALREBEX_Constants.Text29_SMR, App.ActiveProject.Tasks(2).Text29)
+                Assert.Equal({"DALREBEX_CM_SMR_TaskCell"}, entries().Select(AddressOf Id))
+            Finally
+                Ribbon.myRibbon = previous
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' In the resource sheet the unit button shows for a material resource under the cursor, not for
+    ''' a work resource; the unit chosen in its window is kept in the resource.
+    ''' </summary>
+    <Fact>
+    Public Sub UnitButtonFollowsTheResourceUnderTheCursorAndTheChosenUnitIsKept()
+        OpenExample(dir)
+        App.CustomFieldValueListAdd(MSProject.PjCustomField.pjCustomTaskText30, "т", "тонна")
+        App.ViewApply("Resource Sheet")
+        Using window As New Form(), tabs As New TabControl()
+            Dim view As New ProjectHost.RibbonView(New DALREBEX_Ribbon())
+            view.Show(tabs, window)
+            Dim unitButton = Function(row As Integer)
+                                 App.SelectRow(row, False)
+                                 view.Invalidate()
+                                 Return Buttons(tabs).SingleOrDefault(Function(b) Id(b) = "DALREBEX_BtnSetMatLabel")
+                             End Function
+
+            Assert.Null(unitButton(1))
+            Using New DialogAnswerer(Sub(f)
+                                         Dim units = CType(f, SetResourceMaterialLabel).ListView1_MatLabels
+                                         units.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "т").Selected = True
+                                         ' The window closes itself through Form.ActiveForm, which Mono under Xvfb
+                                         ' (no window manager) leaves empty; the unit is kept before that.
+                                         Try
+                                             Click(f, "Button1_OK")
+                                         Catch ex As NullReferenceException
+                                         End Try
+                                         f.Close()
+                                     End Sub)
+                unitButton(2).PerformClick()
+            End Using
+
+            Assert.Equal("т", App.ActiveProject.Resources(2).MaterialLabel)
+        End Using
+    End Sub
+
 #Region "Helpers"
+    ''' <summary>The id the markup gives a ribbon or menu entry.</summary>
+    Private Shared Function Id(item As ToolStripItem) As String
+        Return CType(item.Tag, XElement).Attribute("id").Value
+    End Function
+
+    ''' <summary>The buttons the ribbon shows on its tabs.</summary>
+    Private Shared Function Buttons(tabs As TabControl) As IEnumerable(Of ToolStripItem)
+        Return tabs.TabPages.Cast(Of TabPage)().SelectMany(Function(p) p.Controls(0).Controls.Cast(Of Control)()).
+            SelectMany(Function(g) g.Controls.OfType(Of ToolStrip)()).SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)())
+    End Function
     ''' <summary>Each link as successor&lt;predecessor and type.</summary>
     Private Shared Function Links(p As MSProject.Project) As String()
         Return p.Tasks.Cast(Of MSProject.Task)().SelectMany(Function(t) t.TaskDependencies.Cast(Of MSProject.TaskDependency)().
