@@ -3,8 +3,8 @@
 ' service provider that hands out the application, then driven through Initialize and
 ' InitializeDataBindings; each is asked for its ribbon by interface, whose markup is read and
 ' onLoad called, and then FinishInitialization raises its Startup. On close, OnShutdown raises
-' Shutdown. The add-in is listed once in the application's COMAddIns;
-' one that sets its Connect to False is shut down there and shows no ribbon.
+' Shutdown. The add-in is listed once in the application's COMAddIns; one that sets its Connect
+' to False is shut down there and shows no ribbon.
 Imports System.Reflection
 Imports Microsoft.Office.Core
 Imports Microsoft.Office.Tools
@@ -54,7 +54,8 @@ Friend Class AddInHost
                                                   Ribbons.Clear()
                                               End If
                                           End Sub
-        For Each entry In entries
+        For Each entry In entries.ToList()
+            If Not listed.Connect Then Exit For
             entry.Initialize()
             entry.InitializeDataBindings()
         Next
