@@ -199,7 +199,8 @@ Public Class HostProgramTests
 
     ''' <summary>
     ''' In the resource sheet the unit button shows for a material resource under the cursor, not for
-    ''' a work resource; the unit chosen in its window is kept in the resource.
+    ''' a work resource; OK in its window keeps the chosen unit in the resource and closes the window
+    ''' without an error (an answer ended by an error is not listed in Seen).
     ''' </summary>
     <Fact>
     Public Sub UnitButtonFollowsTheResourceUnderTheCursorAndTheChosenUnitIsKept()
@@ -216,18 +217,17 @@ Public Class HostProgramTests
                              End Function
 
             Assert.Null(unitButton(1))
-            Using New DialogAnswerer(Sub(f)
-                                         Dim units = CType(f, SetResourceMaterialLabel).ListView1_MatLabels
-                                         units.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "т").Selected = True
-                                         ' The window closes itself through Form.ActiveForm, which Mono under Xvfb
-                                         ' (no window manager) leaves empty; the unit is kept before that.
-                                         Try
-                                             Click(f, "Button1_OK")
-                                         Catch ex As NullReferenceException
-                                         End Try
-                                         f.Close()
-                                     End Sub)
+            Using answerer As New DialogAnswerer(Sub(f)
+                                                     Dim units = CType(f, SetResourceMaterialLabel).ListView1_MatLabels
+                                                     units.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "т").Selected = True
+                                                     Try
+                                                         Click(f, "Button1_OK")
+                                                     Finally
+                                                         f.Close() ' a failing OK then fails the test instead of leaving the window open
+                                                     End Try
+                                                 End Sub)
                 unitButton(2).PerformClick()
+                Assert.Equal({"SetResourceMaterialLabel"}, answerer.Seen)
             End Using
 
             Assert.Equal("т", App.ActiveProject.Resources(2).MaterialLabel)
