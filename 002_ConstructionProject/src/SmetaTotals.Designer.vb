@@ -152,7 +152,6 @@ Partial Class SmetaTotals
         '
         Me.TotalsBindingSource.DataMember = "Totals"
         Me.TotalsBindingSource.DataSource = Me.DsTotals
-        Me.TotalsBindingSource.Sort = "Order"
         '
         'DsTotals
         '
@@ -239,7 +238,6 @@ Partial Class SmetaTotals
         '
         Me.ItemsBindingSource.DataMember = "Items"
         Me.ItemsBindingSource.DataSource = Me.DsTotals
-        Me.ItemsBindingSource.Sort = "Order"
         '
         'dgv_Coeffs
         '
@@ -275,7 +273,6 @@ Partial Class SmetaTotals
         '
         Me.CoeffsBindingSource.DataMember = "Coeffs"
         Me.CoeffsBindingSource.DataSource = Me.DsTotals
-        Me.CoeffsBindingSource.Sort = "Order"
         '
         'Order
         '
@@ -424,6 +421,11 @@ Partial Class SmetaTotals
         CType(Me.ItemsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dgv_Coeffs, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CoeffsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        ' The sorts are set once the binding sources have their lists: Mono finds no "Order" column
+        ' before EndInit.
+        Me.TotalsBindingSource.Sort = "Order"
+        Me.ItemsBindingSource.Sort = "Order"
+        Me.CoeffsBindingSource.Sort = "Order"
         Me.ResumeLayout(False)
 
     End Sub

@@ -284,7 +284,8 @@ Friend Class TP_Smeta
                 assnForm.Location = New Point(rect.Right - assnForm.Width, rect.Bottom - assnForm.Height)
                 assnForm.StartPosition = FormStartPosition.CenterParent
                 Dim owner = New ixlemex.AppWindow(application.Caption)
-                assnForm.Show(owner)
+                ' Without a host window to be had the form opens with no owner.
+                If owner.Handle = IntPtr.Zero Then assnForm.Show() Else assnForm.Show(owner)
             End If
         Catch ex As Exception
             ShowExtError("", ex.ToString)

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Handle looks the host window up by class name on every read. It is IntPtr.Zero when no such
-''' window exists.
+''' window exists, or when the system has no window lookup (Mono has no user32).
 ''' </summary>
 Public Class AppWindow
     Implements System.Windows.Forms.IWin32Window
@@ -13,7 +13,11 @@ Public Class AppWindow
 
     Public ReadOnly Property Handle() As System.IntPtr Implements System.Windows.Forms.IWin32Window.Handle
         Get
-            Return FindWindow("JWinproj-WhimperMainClass", Nothing)
+            Try
+                Return FindWindow("JWinproj-WhimperMainClass", Nothing)
+            Catch ex As Exception When TypeOf ex Is EntryPointNotFoundException OrElse TypeOf ex Is DllNotFoundException
+                Return IntPtr.Zero
+            End Try
         End Get
     End Property
     Private Declare Auto Function FindWindow Lib "user32.dll" (ByVal lpClassName As String, ByVal lpWindowName As String) As IntPtr

@@ -117,9 +117,12 @@ Public Class FilterBuilder
       Dim filterText As String = "1=1"
       For Each row As DataGridViewRow In Rows
         If row.IsNewRow Then Continue For
-        ' Each field cell must hold a key of fields (a caption); a null or unknown caption throws
-        ' here, before any text is built.
-        Dim fieldName As String = fields(CStr(row.Cells(FilterBuilder_FieldName).Value))
+        ' A row with no field (Mono's new-row placeholder once an edit began on it) adds no
+        ' condition; any other field cell must hold a key of fields (a caption), an unknown caption
+        ' throws here, before any text is built.
+        Dim caption As String = CStr(row.Cells(FilterBuilder_FieldName).Value)
+        If caption = "" Then Continue For
+        Dim fieldName As String = fields(caption)
         ' A caption mapped to an empty column name drops the row from the filter.
         If fieldName = "" Then Continue For
         Dim andOr As String = CStr(row.Cells(FilterBuilder_AndOr).Value)

@@ -1,0 +1,85 @@
+Imports System.Text
+Imports System.Windows.Forms
+Imports ConstructionProject
+Imports MSProject = Microsoft.Office.Interop.MSProject
+
+''' <summary>
+''' Windows of the estimate and DALREBEX jobs that open on Mono: run by their ids on the example
+''' project with a small estimate file, each window is looked at while it is open.
+''' </summary>
+Public Class MonoFormsTests
+    Implements IDisposable
+
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "MonoFormsTests_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly savedPath As String
+
+    Public Sub New()
+        StartAddIn()
+        SM.LoadSettings()
+        Directory.CreateDirectory(dir)
+        OpenExample(dir)
+        ' The project the estimate jobs work on, as opening it makes it.
+        DALREBEX_Main.CurPj = App.ActiveProject
+        Dim estimate = Path.Combine(dir, "est.arp")
+        File.WriteAllLines(estimate, {
+            "1#АРПС#Prog#1.10",
+            "20#1#E01-01#м3#Разработка грунта#0#10#5#0#4#0#0#0#3#1#0#0#0#0#0#0#0#0#0#0#1#2#0#0#0",
+            "30#1-100#чел.-ч#Рабочий#0#2#10#10#10"}, Encoding.GetEncoding(Smeta.ARPS._CodePage))
+        savedPath = SM.SmetaFilePath
+        SM.SmetaFilePath = estimate
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        SM.SmetaFilePath = savedPath
+        For Each f In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
+            f.Close()
+        Next
+        CloseAll()
+        Directory.Delete(dir, True)
+    End Sub
+
+    ''' <summary>The user's answer: the estimate's parameters as they are (OK), any other window closed.</summary>
+    Private Shared Sub Answer(f As Form)
+        If TypeOf f Is ARPSEdit Then Click(f, "OkButton") Else f.Close()
+    End Sub
+
+    ''' <summary>The modeless window of this type the job left open (closed by Dispose).</summary>
+    Private Shared Function Opened(Of T As Form)() As T
+        Return System.Windows.Forms.Application.OpenForms.OfType(Of T)().Single()
+    End Function
+
+    ''' <summary>The estimate view opens without the host's window to own it.</summary>
+    <Fact>
+    Public Sub SmetaViewOpensTheEstimateView()
+        Dim seen = Run("SmetaView", AddressOf Answer)
+
+        Assert.Empty(seen.Except({"ARPSEdit"}))
+        Assert.True(Opened(Of Smeta.AddResources)().Visible)
+    End Sub
+
+    ''' <summary>The estimate's totals open with their stages in order.</summary>
+    <Fact>
+    Public Sub SmetaEndOpensTheTotals()
+        Dim seen = Run("SmetaEnd", AddressOf Answer)
+
+        Assert.Empty(seen.Except({"ARPSEdit"}))
+        Dim totals = Opened(Of SmetaTotals)()
+        Assert.Equal("Order", totals.ItemsBindingSource.Sort)
+        Assert.Equal({"Прямые затраты по смете", "С учетом коэффициентов к итогам", "Включая НР и СП", "В текущих ценах"},
+                     totals.dgv_Totals.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)))
+    End Sub
+
+    ''' <summary>The key resources dialog opens with the estimate's resources and positions, unfiltered.</summary>
+    <Fact>
+    Public Sub SmetaFavouriteResOpensTheResourceChoice()
+        Dim codes As String() = Nothing
+        Dim seen = Run("SmetaFavouriteRes", Sub(f)
+                                                Dim d = TryCast(f, Smeta.LoadFavoriteResources)
+                                                If d IsNot Nothing Then codes = d.ResourcesView.Cast(Of DataRowView)().Select(Function(r) CStr(r("Code"))).ToArray()
+                                                Answer(f)
+                                            End Sub)
+
+        Assert.Equal({"LoadFavoriteResources"}, seen.Except({"ARPSEdit"}))
+        Assert.Equal({"1-100", "E01-01"}, codes)
+    End Sub
+End Class
