@@ -101,6 +101,15 @@ Namespace WinFrame.WinGrid
             End Get
         End Property
 
+        ''' <summary>Where the column's header is; a grid not drawn yet is laid out first.</summary>
+        Public Shadows ReadOnly Property Bounds As Rectangle
+            Get
+                Dim root = If(_grid IsNot Nothing, _grid.RootGrid, Nothing)
+                If root IsNot Nothing Then root.EnsureLayout()
+                Return _bounds
+            End Get
+        End Property
+
         Private Sub Changed()
             If _grid IsNot Nothing Then _grid.LayoutChanged()
         End Sub

@@ -217,7 +217,7 @@ Namespace WinFrame.WinGrid
 
         ' ---- layout ----
 
-        Private Sub EnsureLayout()
+        Friend Sub EnsureLayout()
             If _layoutValid Then Return
             _layoutValid = True
             _lines.Clear()
@@ -318,6 +318,9 @@ Namespace WinFrame.WinGrid
                     x += shift
                 End If
             End If
+            For Each c As GridColumn In g.Columns
+                c._bounds = New Rectangle(c._contentX, c._bounds.Y, c._actualWidth, c._bounds.Height)
+            Next
             Return x
         End Function
 
