@@ -38,9 +38,10 @@ Public Class MonoFormsTests
         Directory.Delete(dir, True)
     End Sub
 
-    ''' <summary>The user's answer: the estimate's parameters as they are (OK), any other window closed.</summary>
+    ''' <summary>The user's answer: the estimate's parameters as they are (OK), "No" to a question, any other window closed.</summary>
     Private Shared Sub Answer(f As Form)
-        If TypeOf f Is ARPSEdit Then Click(f, "OkButton") Else f.Close()
+        Dim no = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "No")
+        If TypeOf f Is ARPSEdit Then Click(f, "OkButton") Else If no IsNot Nothing Then no.PerformClick() Else f.Close()
     End Sub
 
     ''' <summary>The modeless window of this type the job left open (closed by Dispose).</summary>
@@ -81,5 +82,33 @@ Public Class MonoFormsTests
 
         Assert.Equal({"LoadFavoriteResources"}, seen.Except({"ARPSEdit"}))
         Assert.Equal({"1-100", "E01-01"}, codes)
+    End Sub
+
+    ''' <summary>
+    ''' The works of a construction task (the project made one, the task typed as such) open below
+    ''' the task list with the details panel at its full height, listing the task and its resource.
+    ''' </summary>
+    <Fact>
+    Public Sub SmrTaskDataOpensWithItsDetailsPanel()
+        Dim ribbon As New Ribbon()
+        Using New DialogAnswerer(AddressOf Answer)
+            ribbon.Btn11_ConvertExistingToCP_Click(Nothing)
+            App.ActiveProject.ScheduleFromStart = True ' as the project information has it
+            App.ActiveProject.Tasks(2).Text29 = "СМР"
+            App.SelectTaskRow(2)
+
+            ribbon.Btn2_SMR_TaskData_Click(Nothing)
+        End Using
+
+        Dim form = Opened(Of DALREBEX_Grid_SMR)()
+        Dim grid = form.SGrid_SMR
+        Dim details = form.SplitContainer2
+        Assert.Equal(grid.PointToScreen(Drawing.Point.Empty).X, details.PointToScreen(Drawing.Point.Empty).X)
+        Assert.True(details.PointToScreen(Drawing.Point.Empty).Y >= grid.PointToScreen(New Drawing.Point(0, grid.Height)).Y)
+        Assert.True(details.Height >= form.GroupBox1_VSReports.Bottom AndAlso details.Height >= form.Button1_Cancel.Bottom)
+        Dim taskRow = grid.Rows.Single()
+        Assert.Equal("Excavation", taskRow.Cells(0).Text)
+        Dim resourceRows = taskRow.NestedRows.OfType(Of WinFrame.WinGrid.NestedGridRow)().Single().NestedGrid.Rows
+        Assert.Equal("Excavator crew", resourceRows.Single().Cells(0).Text)
     End Sub
 End Class
