@@ -26,6 +26,13 @@ Public Class ChangeUser
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub SaveUsers()
+        ' Where the constraints wait for the save (Mono), the rows left wholly empty go first.
+        If Not usersDataSet.EnforceConstraints Then
+            For Each row As DataRow In usersTable.Select("userName IS NULL AND settingsPath IS NULL")
+                row.Delete()
+            Next
+            usersDataSet.EnforceConstraints = True
+        End If
         ' Commits pending grid edits so the written file matches what the grid shows.
         usersTable.AcceptChanges()
         ' Overwrites the whole file with the current list each time.
@@ -77,7 +84,24 @@ Public Class ChangeUser
     End Sub
 
     Private Sub ChangeUser_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono's grid adds its new row to the list before a name is typed, which the users'
+        ' constraints refuse: there the list keeps an empty row of its own to type a user into, and
+        ' the constraints are checked when the list is saved.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            usersDataSet.EnforceConstraints = False
+            usersGridView.AllowUserToAddRows = False
+            KeepEmptyRow()
+        End If
+    End Sub
 
+    Private Sub usersGridView_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles usersGridView.CellValueChanged
+        ' Once the empty row is typed into, another one takes its place (after the grid's commit).
+        If Not usersDataSet.EnforceConstraints Then BeginInvoke(New MethodInvoker(AddressOf KeepEmptyRow))
+    End Sub
+
+    ''' <summary>Adds an empty row to type a new user into, unless the list has one.</summary>
+    Private Sub KeepEmptyRow()
+        If usersTable.Select("userName IS NULL AND settingsPath IS NULL").Length = 0 Then usersTable.Rows.Add()
     End Sub
 
 #End Region

@@ -111,4 +111,43 @@ Public Class MonoFormsTests
         Dim resourceRows = taskRow.NestedRows.OfType(Of WinFrame.WinGrid.NestedGridRow)().Single().NestedGrid.Rows
         Assert.Equal("Excavator crew", resourceRows.Single().Cells(0).Text)
     End Sub
+
+    ''' <summary>
+    ''' A user typed into the users grid's empty row is saved to the users list; a row given a
+    ''' folder but no name is refused when the list is saved.
+    ''' </summary>
+    <Fact>
+    Public Sub ChangeUserSavesAUserTypedIntoTheGrid()
+        Dim usersFile = Path.Combine(SM.SharedLocalSettingsPath, "Users.xml")
+        Dim saved = If(File.Exists(usersFile), File.ReadAllText(usersFile), Nothing)
+        Dim type = Sub(f As Form, column As Integer, text As String)
+                       Dim grid = CType(f, ChangeUser).usersGridView
+                       grid.CurrentCell = grid.Rows(grid.Rows.Count - 1).Cells(column)
+                       grid.BeginEdit(True)
+                       grid.EditingControl.Text = text
+                       grid.EndEdit()
+                       Click(f, "OK_Button")
+                   End Sub
+        Try
+            If saved IsNot Nothing Then File.Delete(usersFile)
+            Dim refused As Exception = Nothing
+            Run("TP_BTN_CHANGEUSER", Sub(f)
+                                         Try
+                                             If TypeOf f Is ChangeUser Then type(f, 1, Path.Combine(dir, "nobody"))
+                                         Catch ex As DataException
+                                             refused = ex
+                                         End Try
+                                         f.Close()
+                                     End Sub)
+            Assert.IsType(Of ConstraintException)(refused)
+
+            Run("TP_BTN_CHANGEUSER", Sub(f) If TypeOf f Is ChangeUser Then type(f, 0, "Иван") Else f.Close())
+
+            Dim users As New DataSet()
+            users.ReadXml(usersFile)
+            Assert.Equal({"Иван"}, users.Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("userName"))))
+        Finally
+            If saved Is Nothing Then File.Delete(usersFile) Else File.WriteAllText(usersFile, saved)
+        End Try
+    End Sub
 End Class
