@@ -434,7 +434,7 @@ Class AssignmentHelper
 
     ''' <summary>
     ''' Work resources return hours (minutes / 60). For other resources, the actual volume is
-    ''' ActualWork but the planned volume is Units, not Work.
+    ''' ActualWork / 60 (their work is the quantity times 60) but the planned volume is Units.
     ''' </summary>
     Public Shared Function GetResVolume(ByRef assn As MSProject.Assignment, Optional isActual As Boolean = False) As Decimal
 
@@ -448,7 +448,7 @@ Class AssignmentHelper
 
         Else
             If isActual Then
-                res = CDec(assn.ActualWork)
+                res = CDec(assn.ActualWork) / 60
             Else
                 res = CDec(assn.Units)
             End If

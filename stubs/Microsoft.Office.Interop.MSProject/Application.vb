@@ -19,6 +19,9 @@ Namespace Microsoft.Office.Interop.MSProject
         Private cursorRow As Integer = 1
         ''' <summary>Set by SelectAll: the selection holds every task until the cursor moves.</summary>
         Private allSelected As Boolean
+        ''' <summary>Set by SelectCellDown/SelectCellUp with Extend: the rows the selection reaches
+        ''' below (above, when negative) the cursor, which stays where the selection began.</summary>
+        Private extendRows As Integer
         Private cursorField As PjField = PjField.pjTaskName
 
         Protected Sub New()
@@ -50,15 +53,18 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Property Width As Double = 800
         Public Property Height As Double = 600
 
-        ''' <summary>The project the user works in; Nothing when none is open.</summary>
+        ''' <summary>The project the user works in; Nothing when none is open. Each project's window
+        ''' keeps its own cursor row.</summary>
         Public Property ActiveProject As Project
             Get
                 Return _active
             End Get
             Set(value As Project)
+                If _active IsNot Nothing Then _active.cursorRow = cursorRow
                 _active = value
-                cursorRow = 1
+                cursorRow = If(value Is Nothing, 1, value.cursorRow)
                 allSelected = False
+                extendRows = 0
             End Set
         End Property
 
@@ -84,8 +90,10 @@ Namespace Microsoft.Office.Interop.MSProject
                     s.Tasks = New Tasks(_active)
                     If allSelected Then
                         s.Tasks.Items.AddRange(_active.Tasks.Items)
-                    ElseIf cursorRow >= 1 AndAlso cursorRow <= _active.Tasks.Count Then
-                        s.Tasks.Items.Add(_active.Tasks.Items(cursorRow - 1))
+                    Else
+                        For row = Math.Min(cursorRow, cursorRow + extendRows) To Math.Max(cursorRow, cursorRow + extendRows)
+                            If row >= 1 AndAlso row <= _active.Tasks.Count Then s.Tasks.Items.Add(_active.Tasks.Items(row - 1))
+                        Next
                     End If
                     s.Resources = New Resources(_active)
                 End If
@@ -126,15 +134,16 @@ Namespace Microsoft.Office.Interop.MSProject
             If Template IsNot Nothing AndAlso Not TypeOf Template Is System.Reflection.Missing AndAlso CStr(Template) <> "" Then
                 Mspdi.Read(p, CStr(Template))
                 p.Name = "Project" & (Projects.Count + 1)
-                p.Path = ""
+                p.Path = Nothing
             End If
             AddProject(p)
             RaiseNewProject(p)
             Return True
         End Function
 
-        ''' <summary>Opens an MSPDI XML file (whatever its extension) and makes it the active
-        ''' project; a project already open under that path is activated instead.</summary>
+        ''' <summary>Opens an MSPDI XML file (whatever its extension; a name without one is the
+        ''' .mpp file) and makes it the active project; a project already open under that path is
+        ''' activated instead.</summary>
         Public Function FileOpenEx(Optional Name As Object = Nothing, Optional [ReadOnly] As Object = Nothing, Optional Merge As Object = Nothing,
                                    Optional TaskInformation As Object = Nothing, Optional Table As Object = Nothing, Optional Sheet As Object = Nothing,
                                    Optional NoAuto As Object = Nothing, Optional UserID As Object = Nothing, Optional DatabasePassWord As Object = Nothing,
@@ -142,7 +151,7 @@ Namespace Microsoft.Office.Interop.MSProject
                                    Optional Password As Object = Nothing, Optional WriteResPassword As Object = Nothing,
                                    Optional IgnoreReadOnlyRecommended As Object = Nothing, Optional XMLName As Object = Nothing,
                                    Optional DoNotLoadFromEnterprise As Object = Nothing) As Boolean
-            Dim path = IO.Path.GetFullPath(CStr(Name))
+            Dim path = FileOf(CStr(Name))
             For Each open In Projects.Items
                 If String.Equals(open.FullName, path, StringComparison.OrdinalIgnoreCase) Then
                     ActiveProject = open
@@ -215,22 +224,46 @@ Namespace Microsoft.Office.Interop.MSProject
             Return FileCloseEx(Save, Nothing, NoAuto)
         End Function
 
-        ''' <summary>Opens each file and inserts it as a subproject task of a new project (or of
-        ''' the active one when NewWindow is False).</summary>
+        ''' <summary>Inserts each file into the active project ahead of the selected task (into a
+        ''' new project when NewWindow is True), at that task's outline level, and selects the
+        ''' inserted row: linked (AttachToSources True or left out), a subproject task that names
+        ''' the file; otherwise a summary task with a copy of the file's tasks, their assignments
+        ''' and resources below it. A name without extension is taken as the default .mpp file.</summary>
         Public Function ConsolidateProjects(Filenames As String, Optional NewWindow As Object = Nothing, Optional AttachToSources As Object = Nothing,
                                             Optional PoolResources As Object = Nothing, Optional HideSubtasks As Object = Nothing) As Boolean
             Dim target = _active
-            If target Is Nothing OrElse NewWindow Is Nothing OrElse (Not TypeOf NewWindow Is System.Reflection.Missing AndAlso CBool(NewWindow)) Then
+            Dim row = If(target Is Nothing, 1, Math.Min(cursorRow, target.Tasks.Count + 1))
+            If target Is Nothing OrElse (Given(NewWindow) AndAlso CBool(NewWindow)) Then
                 target = AddProject(New Project(Me))
+                row = 1
             End If
+            Dim first = row
             For Each f In Filenames.Split(ChrW(9), ","c)
                 If f.Trim() = "" Then Continue For
-                Dim t = target.Tasks.Add(IO.Path.GetFileNameWithoutExtension(f))
-                t.Subproject = IO.Path.GetFullPath(f.Trim())
-                target.Subprojects.Items.Add(New Subproject With {.Index = target.Subprojects.Count + 1, .Path = CStr(t.Subproject)})
+                Dim path = FileOf(f.Trim())
+                Dim source As New Project(Me)
+                Mspdi.Read(source, path)
+                Dim t = target.Tasks.Add(IO.Path.GetFileNameWithoutExtension(path), row)
+                If TypeOf source.ProjectStart Is Date Then t.Values("Start") = source.ProjectStart
+                If TypeOf source.ProjectFinish Is Date Then t.Values("Finish") = source.ProjectFinish
+                If Not Given(AttachToSources) OrElse CBool(AttachToSources) Then
+                    t.Values("Subproject") = path
+                    target.Subprojects.Items.Add(New Subproject With {.Index = target.Subprojects.Count + 1, .Path = path})
+                Else
+                    row += target.Tasks.InsertCopies(source, row, t.OutlineLevel)
+                End If
+                row += 1
             Next
             ActiveProject = target
+            cursorRow = first
             Return True
+        End Function
+
+        ''' <summary>The file a project name stands for: as given, or with the default .mpp extension.</summary>
+        Friend Shared Function FileOf(name As String) As String
+            Dim path = IO.Path.GetFullPath(name)
+            If Not IO.File.Exists(path) AndAlso IO.Path.GetExtension(path) = "" Then path &= ".mpp"
+            Return path
         End Function
 
         ''' <summary>Raises ApplicationBeforeClose; True when no handler cancelled.</summary>
@@ -384,17 +417,31 @@ Namespace Microsoft.Office.Interop.MSProject
             Return True
         End Function
 
+        ''' <summary>The selected tasks, with the tasks under them, one level deeper.</summary>
         Public Function OutlineIndent() As Boolean
-            Dim t = ActiveCell.Task
-            If t IsNot Nothing Then t.OutlineIndent()
+            ShiftSelection(1)
             Return True
         End Function
 
+        ''' <summary>The selected tasks, with the tasks under them, one level up (not above the top).</summary>
         Public Function OutlineOutdent() As Boolean
-            Dim t = ActiveCell.Task
-            If t IsNot Nothing Then t.OutlineOutdent()
+            ShiftSelection(-1)
             Return True
         End Function
+
+        Private Sub ShiftSelection(levels As Integer)
+            If _active Is Nothing Then Return
+            Dim all = _active.Tasks.Items
+            Dim moved As New HashSet(Of Task)
+            For Each t As Task In ActiveSelection.Tasks
+                Dim i = all.IndexOf(t)
+                moved.UnionWith(all.Skip(i).TakeWhile(Function(x, k) k = 0 OrElse x.OutlineLevel > t.OutlineLevel))
+            Next
+            If moved.Any(Function(t) t.OutlineLevel + levels < 1) Then Return
+            For Each t In moved
+                t.OutlineLevel = CShort(t.OutlineLevel + levels)
+            Next
+        End Sub
 
         Public Function FontEx(Optional Name As Object = Nothing, Optional Size As Object = Nothing, Optional Bold As Object = Nothing,
                                Optional Italic As Object = Nothing, Optional Underline As Object = Nothing, Optional Color As Object = Nothing,
@@ -428,12 +475,14 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Function SelectAll() As Boolean
             cursorRow = 1
             allSelected = True
+            extendRows = 0
             Return True
         End Function
 
         Public Function SelectBeginning(Optional Extend As Object = Nothing) As Boolean
             cursorRow = 1
             allSelected = False
+            extendRows = 0
             Return True
         End Function
 
@@ -450,14 +499,28 @@ Namespace Microsoft.Office.Interop.MSProject
             Return True
         End Function
 
+        ''' <summary>Moves the cursor down, or with Extend the selection's far end.</summary>
         Public Function SelectCellDown(Optional NumCells As Object = Nothing, Optional Extend As Object = Nothing) As Boolean
-            cursorRow += If(NumCells Is Nothing OrElse TypeOf NumCells Is System.Reflection.Missing, 1, CInt(NumCells))
+            Dim n = If(NumCells Is Nothing OrElse TypeOf NumCells Is System.Reflection.Missing, 1, CInt(NumCells))
+            If Given(Extend) AndAlso CBool(Extend) Then
+                extendRows += n
+            Else
+                cursorRow += n
+                extendRows = 0
+            End If
             allSelected = False
             Return True
         End Function
 
+        ''' <summary>Moves the cursor up, or with Extend the selection's far end (not above the first row).</summary>
         Public Function SelectCellUp(Optional NumCells As Object = Nothing, Optional Extend As Object = Nothing) As Boolean
-            cursorRow = Math.Max(1, cursorRow - If(NumCells Is Nothing OrElse TypeOf NumCells Is System.Reflection.Missing, 1, CInt(NumCells)))
+            Dim n = If(NumCells Is Nothing OrElse TypeOf NumCells Is System.Reflection.Missing, 1, CInt(NumCells))
+            If Given(Extend) AndAlso CBool(Extend) Then
+                extendRows = Math.Max(1 - cursorRow, extendRows - n)
+            Else
+                cursorRow = Math.Max(1, cursorRow - n)
+                extendRows = 0
+            End If
             allSelected = False
             Return True
         End Function
@@ -471,6 +534,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Dim relative = rowRelative Is Nothing OrElse TypeOf rowRelative Is System.Reflection.Missing OrElse CBool(rowRelative)
             cursorRow = Math.Max(1, If(relative, cursorRow + CInt(row), CInt(row)))
             allSelected = False
+            extendRows = 0
         End Sub
 
         ''' <summary>Selects the task of the given ID in the active project (the host's own way to
@@ -478,6 +542,7 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Sub SelectTaskRow(id As Integer)
             cursorRow = id
             allSelected = False
+            extendRows = 0
         End Sub
 #End Region
 

@@ -90,7 +90,7 @@ Namespace Microsoft.Office.Interop.MSProject
 
         Private Shared Sub CopyInto(item As _FieldStore, target As Integer)
             For Each n In Names(target)
-                item.SetValue(n.Target, item.GetValue(n.Source))
+                item.Values(n.Target) = item.GetValue(n.Source)
             Next
         End Sub
 

@@ -132,13 +132,11 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("HoursPerDay", value)
             End Set
         End Property
-        Public Property ID As Object
+        ''' <summary>The project's index among the open projects.</summary>
+        Public ReadOnly Property ID As Object
             Get
-                Return GetValue("ID")
+                Return App.Projects.Items.IndexOf(Me) + 1
             End Get
-            Set(value As Object)
-                SetValue("ID", value)
-            End Set
         End Property
         Public Property Manager As Object
             Get
@@ -2018,7 +2016,7 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' <summary>The task's GUID as text, given when it is first asked for and kept.</summary>
         Public Property Guid As String
             Get
-                If CStr(GetValue("Guid")) = "" Then SetValue("Guid", System.Guid.NewGuid().ToString().ToUpperInvariant())
+                If CStr(GetValue("Guid")) = "" Then Values("Guid") = System.Guid.NewGuid().ToString().ToUpperInvariant()
                 Return CStr(GetValue("Guid"))
             End Get
             Set(value As String)
@@ -2361,13 +2359,20 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("OutlineCode9", value)
             End Set
         End Property
-        Public Property OutlineNumber As Object
+        ''' <summary>The task's place in the outline as text ("3.1"); "0" for the project summary task.</summary>
+        Public ReadOnly Property OutlineNumber As String
             Get
-                Return GetValue("OutlineNumber")
+                Dim numbers As New List(Of Integer)
+                For Each t In Parent.Tasks.Items
+                    If numbers.Count > t.OutlineLevel Then numbers.RemoveRange(t.OutlineLevel, numbers.Count - t.OutlineLevel)
+                    While numbers.Count < t.OutlineLevel
+                        numbers.Add(0)
+                    End While
+                    numbers(numbers.Count - 1) += 1
+                    If t Is Me Then Return String.Join(".", numbers)
+                Next
+                Return "0"
             End Get
-            Set(value As Object)
-                SetValue("OutlineNumber", value)
-            End Set
         End Property
         Public Property Overallocated As Object
             Get
@@ -3756,11 +3761,13 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("Group", value)
             End Set
         End Property
-        Public Property Guid As Object
+        ''' <summary>The resource's GUID as text, given when it is first asked for and kept.</summary>
+        Public Property Guid As String
             Get
-                Return GetValue("Guid")
+                If CStr(GetValue("Guid")) = "" Then Values("Guid") = System.Guid.NewGuid().ToString().ToUpperInvariant()
+                Return CStr(GetValue("Guid"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Guid", value)
             End Set
         End Property
@@ -5215,13 +5222,11 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("RemainingWork", value)
             End Set
         End Property
-        Public Property ResourceGuid As Object
+        ''' <summary>The GUID of the assigned resource.</summary>
+        Public ReadOnly Property ResourceGuid As String
             Get
-                Return GetValue("ResourceGuid")
+                Return Resource.Guid
             End Get
-            Set(value As Object)
-                SetValue("ResourceGuid", value)
-            End Set
         End Property
         Public Property Start As Object
             Get
@@ -5495,12 +5500,14 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("Text9", value)
             End Set
         End Property
+        ''' <summary>The units; a material's units are its quantity, and its work follows them.</summary>
         Public Property Units As Object
             Get
                 Return GetValue("Units")
             End Get
             Set(value As Object)
                 SetValue("Units", value)
+                If Resource.Type = PjResourceTypes.pjResourceTypeMaterial AndAlso IsNumeric(value) Then Values("Work") = CDbl(value) * 60
             End Set
         End Property
         Public Property WBS As Object
@@ -5511,12 +5518,14 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("WBS", value)
             End Set
         End Property
+        ''' <summary>The work in minutes; a material's work is its quantity ×60, and its units follow it.</summary>
         Public Property Work As Object
             Get
                 Return GetValue("Work")
             End Get
             Set(value As Object)
                 SetValue("Work", value)
+                If Resource.Type = PjResourceTypes.pjResourceTypeMaterial AndAlso IsNumeric(value) Then Values("Units") = CDbl(value) / 60
             End Set
         End Property
         Public Property WorkContour As Object

@@ -1,6 +1,7 @@
 ' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject):
 ' projects, tasks, resources, assignments and what hangs on them, kept in memory. The host does
-' not schedule: what is set is kept and given back.
+' not schedule: what is set is kept and given back; a material assignment's units and work go
+' together.
 Namespace Microsoft.Office.Interop.MSProject
 
     ''' <summary>A 1-based list as the host's collections are: by index, Count, For Each.</summary>
@@ -23,12 +24,13 @@ Namespace Microsoft.Office.Interop.MSProject
     Public Class Projects
         Inherits _Collection(Of Project)
 
-        ''' <summary>A project by its 1-based index or its name.</summary>
+        ''' <summary>A project by its 1-based index or its name (with or without its extension).</summary>
         Default Public ReadOnly Property Item(Index As Object) As Project
             Get
                 If TypeOf Index Is String Then
                     For Each p In Items
                         If String.Equals(p.Name, CStr(Index), StringComparison.OrdinalIgnoreCase) OrElse
+                           String.Equals(p.Project, CStr(Index), StringComparison.OrdinalIgnoreCase) OrElse
                            String.Equals(p.FullName, CStr(Index), StringComparison.OrdinalIgnoreCase) Then Return p
                     Next
                     Throw New ArgumentException("No open project named " & CStr(Index))
@@ -55,6 +57,8 @@ Namespace Microsoft.Office.Interop.MSProject
         Friend nextTaskUid As Integer = 1
         Friend nextResourceUid As Integer = 1
         Friend nextAssignmentUid As Integer = 1
+        ''' <summary>The cursor row of the project's window while another project is active.</summary>
+        Friend cursorRow As Integer = 1
         ''' <summary>The project's names of its custom fields, by constant.</summary>
         Friend ReadOnly Aliases As New Dictionary(Of Integer, String)
         ''' <summary>The project's value lists of its custom fields, by constant.</summary>
@@ -97,8 +101,8 @@ Namespace Microsoft.Office.Interop.MSProject
 
         ''' <summary>The file name, without folder.</summary>
         Public Property Name As String
-        ''' <summary>The folder of the file; empty before it is saved.</summary>
-        Public Property Path As String = ""
+        ''' <summary>The folder of the file; Nothing before it is saved, as the host gives it.</summary>
+        Public Property Path As String
 
         Public ReadOnly Property FullName As String
             Get
@@ -129,9 +133,11 @@ Namespace Microsoft.Office.Interop.MSProject
         End Sub
 
         ''' <summary>Writes the project as MSPDI XML; with no name, under its own file, or (never
-        ''' saved) under its name in the documents folder, where the host's dialog would offer it.</summary>
+        ''' saved) under its name in the documents folder, where the host's dialog would offer it; a name
+        ''' without extension gets the default .mpp.</summary>
         Public Sub SaveAs(Optional Name As String = Nothing, Optional Format As Object = Nothing, Optional Backup As Object = Nothing, Optional [ReadOnly] As Object = Nothing)
             If String.IsNullOrEmpty(Name) Then Name = If(Path = "", IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), Me.Name & ".mpp"), FullName)
+            If IO.Path.GetExtension(Name) = "" Then Name &= ".mpp"
             Me.Name = IO.Path.GetFileName(Name)
             Me.Path = IO.Path.GetDirectoryName(IO.Path.GetFullPath(Name))
             Mspdi.Write(Me, Name)
@@ -176,11 +182,16 @@ Namespace Microsoft.Office.Interop.MSProject
             End Get
         End Property
 
-        ''' <summary>A new task at the end, or ahead of the row Before; the project's ProjectTaskNew follows.</summary>
+        ''' <summary>A new task at the end, or ahead of the row Before, starting at the project's start
+        ''' with an estimated day's duration; the project's ProjectTaskNew follows.</summary>
         Public Function Add(Optional Name As Object = Nothing, Optional Before As Object = Nothing) As Task
             Dim t As New Task(project) With {.UniqueID = project.nextTaskUid}
+            t.Values("Start") = CDate(project.ProjectStart)
+            t.Values("Duration") = 480
+            t.Values("Finish") = Calendar.AddWorkingMinutes(CDate(project.ProjectStart), 480)
+            t.Values("Estimated") = True
             project.nextTaskUid += 1
-            If Name IsNot Nothing AndAlso Not TypeOf Name Is System.Reflection.Missing Then t.Name = CStr(Name)
+            If Name IsNot Nothing AndAlso Not TypeOf Name Is System.Reflection.Missing Then t.Values("Name") = CStr(Name)
             If Before IsNot Nothing AndAlso Not TypeOf Before Is System.Reflection.Missing AndAlso CInt(Before) >= 1 AndAlso CInt(Before) <= Items.Count Then
                 t.OutlineLevel = Items(CInt(Before) - 1).OutlineLevel
                 Items.Insert(CInt(Before) - 1, t)
@@ -198,6 +209,47 @@ Namespace Microsoft.Office.Interop.MSProject
             Items.Add(t)
             If t.UniqueID >= project.nextTaskUid Then project.nextTaskUid = t.UniqueID + 1
         End Sub
+
+        ''' <summary>Copies another project's tasks, with their links, assignments and the
+        ''' resources these need (found by name, else copied), after the row given and below its
+        ''' outline level; gives the number of tasks copied.</summary>
+        Friend Function InsertCopies(source As Project, row As Integer, level As Integer) As Integer
+            Dim copies As New Dictionary(Of Task, Task)
+            For Each s In source.Tasks.Items
+                Dim c As New Task(project) With {.UniqueID = project.nextTaskUid, .OutlineLevel = CShort(level + s.OutlineLevel)}
+                project.nextTaskUid += 1
+                For Each kv In s.Values.Where(Function(v) v.Key <> "Guid")
+                    c.Values(kv.Key) = kv.Value
+                Next
+                Items.Insert(row + copies.Count, c)
+                copies(s) = c
+                For Each a In s.Assignments.Items
+                    Dim r = project.Resources.Items.FirstOrDefault(Function(x) String.Equals(CStr(x.Name), CStr(a.Resource.Name), StringComparison.OrdinalIgnoreCase))
+                    If r Is Nothing Then
+                        r = New Resource(project) With {.UniqueID = project.nextResourceUid, .Type = a.Resource.Type}
+                        For Each kv In a.Resource.Values.Where(Function(v) v.Key <> "Guid")
+                            r.Values(kv.Key) = kv.Value
+                        Next
+                        project.Resources.Insert(r)
+                    End If
+                    Dim n As New Assignment(c, r) With {.UniqueID = project.nextAssignmentUid}
+                    project.nextAssignmentUid += 1
+                    For Each kv In a.Values
+                        n.Values(kv.Key) = kv.Value
+                    Next
+                    c.Assignments.Items.Add(n)
+                Next
+            Next
+            For Each s In copies.Keys
+                For Each d In s.TaskDependencies.Items.Where(Function(x) copies.ContainsKey(x.From))
+                    copies(s).TaskDependencies.Items.Add(New TaskDependency With {.From = copies(d.From), .[To] = copies(s), .Type = d.Type, .Lag = d.Lag})
+                Next
+            Next
+            Renumber()
+            project.Resources.Renumber()
+            project.Saved = False
+            Return copies.Count
+        End Function
 
         Friend Sub Renumber()
             For i = 0 To Items.Count - 1
@@ -221,6 +273,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 Return PjFieldType.pjTask
             End Get
         End Property
+
 
         Public ReadOnly Property Application As Application
             Get
@@ -288,9 +341,10 @@ Namespace Microsoft.Office.Interop.MSProject
             End Get
         End Property
 
+        ''' <summary>True for a task with deeper tasks below it and for a subproject's task.</summary>
         Public Property Summary As Boolean
             Get
-                If Me Is _project.ProjectSummaryTask Then Return True
+                If Me Is _project.ProjectSummaryTask OrElse CStr(Subproject) <> "" Then Return True
                 Dim all = _project.Tasks.Items
                 Dim i = all.IndexOf(Me)
                 Return i >= 0 AndAlso i + 1 < all.Count AndAlso all(i + 1).OutlineLevel > OutlineLevel
@@ -318,13 +372,27 @@ Namespace Microsoft.Office.Interop.MSProject
 
         Public ReadOnly Property TaskDependencies As New TaskDependencies()
 
+        ''' <summary>One level deeper, with the tasks under it.</summary>
         Public Sub OutlineIndent()
-            OutlineLevel = CShort(OutlineLevel + 1)
+            For Each t In WithSubtasks()
+                t.OutlineLevel = CShort(t.OutlineLevel + 1)
+            Next
         End Sub
 
+        ''' <summary>One level up (not above the top level), with the tasks under it.</summary>
         Public Sub OutlineOutdent()
-            If OutlineLevel > 1 Then OutlineLevel = CShort(OutlineLevel - 1)
+            If OutlineLevel = 1 Then Return
+            For Each t In WithSubtasks()
+                t.OutlineLevel = CShort(t.OutlineLevel - 1)
+            Next
         End Sub
+
+        ''' <summary>The task and the deeper tasks that follow it.</summary>
+        Private Function WithSubtasks() As List(Of Task)
+            Dim all = _project.Tasks.Items
+            Dim i = all.IndexOf(Me)
+            Return all.Skip(i).TakeWhile(Function(t, k) k = 0 OrElse t.OutlineLevel > OutlineLevel).ToList()
+        End Function
 
         Public Sub OutlineShowSubTasks()
         End Sub
@@ -431,7 +499,7 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Function Add(Optional Name As Object = Nothing, Optional Before As Object = Nothing) As Resource
             Dim r As New Resource(project) With {.UniqueID = project.nextResourceUid}
             project.nextResourceUid += 1
-            If Name IsNot Nothing AndAlso Not TypeOf Name Is System.Reflection.Missing Then r.Name = CStr(Name)
+            If Name IsNot Nothing AndAlso Not TypeOf Name Is System.Reflection.Missing Then r.Values("Name") = CStr(Name)
             If Before IsNot Nothing AndAlso Not TypeOf Before Is System.Reflection.Missing AndAlso CInt(Before) >= 1 AndAlso CInt(Before) <= Items.Count Then
                 Items.Insert(CInt(Before) - 1, r)
             Else
@@ -468,6 +536,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 Return PjFieldType.pjResource
             End Get
         End Property
+
 
         Public ReadOnly Property Application As Application
             Get
@@ -572,6 +641,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 Return CType(3, PjFieldType)
             End Get
         End Property
+
 
         Public ReadOnly Property Task As Task
         Public ReadOnly Property Resource As Resource

@@ -12,12 +12,12 @@ Namespace Microsoft.Office.Interop.MSProject
         ' Elements of the file that map to a field of the same name, by kind of value.
         Private Shared ReadOnly projectFields As String() = {"Title", "Author", "Manager", "Company", "CurrencySymbol"}
         Private Shared ReadOnly projectDates As String() = {"StartDate:ProjectStart", "FinishDate:ProjectFinish", "CurrentDate:CurrentDate"}
-        Private Shared ReadOnly taskText As String() = {"Name", "GUID:Guid", "WBS", "Notes", "Hyperlink", "Contact"}
+        Private Shared ReadOnly taskText As String() = {"Name", "GUID:Guid", "WBS", "Notes", "Hyperlink", "Contact", "SubprojectName:Subproject"}
         Private Shared ReadOnly taskDates As String() = {"Start", "Finish", "ActualStart", "ActualFinish", "Deadline", "ConstraintDate"}
         Private Shared ReadOnly taskDurations As String() = {"Duration", "Work", "ActualDuration", "ActualWork", "RemainingDuration", "RemainingWork"}
         Private Shared ReadOnly taskNumbers As String() = {"PercentComplete", "PercentWorkComplete", "Cost", "FixedCost", "Priority", "ConstraintType", "Type"}
         Private Shared ReadOnly taskFlags As String() = {"Milestone", "Manual", "Estimated", "EffortDriven", "Active"}
-        Private Shared ReadOnly resourceText As String() = {"Name", "Code", "Group", "MaterialLabel", "Initials", "EmailAddress:EMailAddress", "Notes"}
+        Private Shared ReadOnly resourceText As String() = {"Name", "GUID:Guid", "Code", "Group", "MaterialLabel", "Initials", "EmailAddress:EMailAddress", "Notes"}
         Private Shared ReadOnly resourceNumbers As String() = {"StandardRate", "OvertimeRate", "CostPerUse", "MaxUnits", "Cost"}
         Private Shared ReadOnly assignmentDates As String() = {"Start", "Finish", "ActualStart", "ActualFinish"}
         Private Shared ReadOnly assignmentNumbers As String() = {"Units", "Cost", "ActualCost"}
@@ -128,32 +128,32 @@ Namespace Microsoft.Office.Interop.MSProject
             Next
             For Each f In durations
                 Dim e = x.Element(ns + f)
-                If e IsNot Nothing Then item.SetValue(f, Minutes(e.Value))
+                If e IsNot Nothing Then item.Values(f) = Minutes(e.Value)
             Next
             For Each f In numbers
                 Dim e = x.Element(ns + f)
-                If e IsNot Nothing Then item.SetValue(f, Num(e, 0))
+                If e IsNot Nothing Then item.Values(f) = Num(e, 0)
             Next
             For Each f In flags
                 Dim e = x.Element(ns + f)
-                If e IsNot Nothing Then item.SetValue(f, e.Value = "1" OrElse e.Value.Equals("true", StringComparison.OrdinalIgnoreCase))
+                If e IsNot Nothing Then item.Values(f) = (e.Value = "1" OrElse e.Value.Equals("true", StringComparison.OrdinalIgnoreCase))
             Next
             For Each ea In x.Elements(ns + "ExtendedAttribute")
                 Dim id = CInt(Num(ea.Element(ns + "FieldID"), 0))
                 If Not FieldTable.Known(id) Then Continue For
                 Dim name = FieldTable.FieldName(id, PjFieldType.pjTask)
-                item.SetValue(name, FieldTable.Convert(name, CStr(ea.Element(ns + "Value"))))
+                item.Values(name) = FieldTable.Convert(name, CStr(ea.Element(ns + "Value")))
             Next
         End Sub
 
         Private Shared Sub ReadText(x As XElement, xmlName As String, field As String, item As _FieldStore)
             Dim e = x.Element(ns + xmlName)
-            If e IsNot Nothing Then item.SetValue(field, e.Value)
+            If e IsNot Nothing Then item.Values(field) = e.Value
         End Sub
 
         Private Shared Sub ReadDate(x As XElement, xmlName As String, field As String, item As _FieldStore)
             Dim e = x.Element(ns + xmlName)
-            If e IsNot Nothing AndAlso e.Value <> "" Then item.SetValue(field, DateTime.Parse(e.Value, Globalization.CultureInfo.InvariantCulture))
+            If e IsNot Nothing AndAlso e.Value <> "" Then item.Values(field) = DateTime.Parse(e.Value, Globalization.CultureInfo.InvariantCulture)
         End Sub
 
         Private Shared Function Num(e As XElement, fallback As Double) As Double

@@ -125,21 +125,24 @@ Namespace Microsoft.Office.Interop.MSProject
             Return byId.ContainsKey(id)
         End Function
 
-        ''' <summary>A new item's value: no date ("NA"), No flags but Active, zero amounts, empty text.</summary>
+        ''' <summary>A new item's value: no date ("NA"), No flags but Active, zero amounts and types,
+        ''' today as the current date and a new project's start, empty text.</summary>
         Friend Shared Function DefaultValue(name As String) As Object
             Select Case Kind(name)
                 Case "Start", "Finish", "Date", "ActualStart", "ActualFinish", "Deadline", "ConstraintDate", "BaselineStart", "BaselineFinish",
-                     "EarlyStart", "EarlyFinish", "LateStart", "LateFinish", "DeliverableStart", "DeliverableFinish", "ProjectStart", "ProjectFinish"
+                     "EarlyStart", "EarlyFinish", "LateStart", "LateFinish", "DeliverableStart", "DeliverableFinish", "ProjectFinish"
                     Return "NA"
                 Case "Flag", "Summary", "Milestone", "Critical", "Estimated", "Manual", "Marked", "ExternalTask", "Overallocated",
-                     "EffortDriven", "Enterprise", "EnterpriseGeneric", "CanLevel", "IsTeam", "IgnoreResourceCalendar", "SubProjectReadOnly"
+                     "EffortDriven", "Enterprise", "EnterpriseGeneric", "CanLevel", "IsTeam", "IgnoreResourceCalendar", "SubProjectReadOnly", "Budget"
                     Return False
                 Case "Active"
                     Return True
+                Case "CurrentDate", "ProjectStart"
+                    Return DateTime.Today.AddHours(8)
                 Case "Number", "Cost", "Work", "Duration"
                     Return 0
             End Select
-            If System.Text.RegularExpressions.Regex.IsMatch(name, "(Cost|Work|Duration|Units|Percent|Complete|Rate|Slack|Variance|Delay|Priority|PerDay|PerWeek|PerMonth|Digits|Accrual|ACWP|BCWP|BCWS|EAC|VAC|CPI|SPI|TCPI|CV|SV)$") Then Return 0
+            If System.Text.RegularExpressions.Regex.IsMatch(name, "(Cost|Work|Duration|Units|Percent|Complete|Rate|Slack|Variance|Delay|Priority|PerDay|PerWeek|PerMonth|Digits|Accrual|Type|ACWP|BCWP|BCWS|EAC|VAC|CPI|SPI|TCPI|CV|SV)$") Then Return 0
             Return ""
         End Function
 

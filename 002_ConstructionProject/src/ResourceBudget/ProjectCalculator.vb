@@ -659,14 +659,14 @@ Partial Class ProjectCalculator
                 Dim codes As List(Of String) = collectCodes(pool)
                 Dim vol As Decimal = Nothing
                 Dim cr As ComplexResource = Nothing
-                ' The first assignment of kind "0.ОБЪЕМЫ" gives the volume (its Work) and the
-                ' complex resource whose norms are rebuilt. It is taken from the pool or added to
-                ' it.
+                ' The first assignment of kind "0.ОБЪЕМЫ" gives the volume (its Work, the quantity
+                ' times 60) and the complex resource whose norms are rebuilt. It is taken from the
+                ' pool or added to it.
                 For Each a As Microsoft.Office.Interop.MSProject.Assignment In t.Assignments
                     If a.ResourceName <> "" Then
                         Dim r As Microsoft.Office.Interop.MSProject.Resource = AssignmentHelper.GetResource(proj, a)
                         If ResProperties.GetKind(r) = "0.ОБЪЕМЫ" Then
-                            vol = a.Work
+                            vol = a.Work / 60
                             If pool.ContainsResName(r.Name) Then
                                 cr = pool.GetCRByName(r.Name)
                             Else
@@ -726,9 +726,9 @@ Partial Class ProjectCalculator
                                     norm = New SourceNorm(rp)
                                     cr.AddNorm(rp, norm)
                                 End If
-                                ' Work per unit of volume. For example, work 200 and vol 40 give
-                                ' 5.
-                                norm.Rate = a.Work / vol
+                                ' Quantity per unit of volume. For example, work 12000 (a quantity
+                                ' of 200) and vol 40 give 5.
+                                norm.Rate = a.Work / 60 / vol
                             End If
                         End If
                     Next

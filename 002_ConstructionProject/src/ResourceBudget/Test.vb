@@ -586,8 +586,9 @@ Friend Class Test
         Dim av As AssignmentValue = expectedResult(ass.ResourceName)
 
         ' This scales the AssignmentValue stored in expectedResult in place. TestPlan relies on
-        ' generatePlanTestData building fresh instances before it checks them.
-        If ass.ResourceType = Microsoft.Office.Interop.MSProject.PjResourceTypes.pjResourceTypeWork Then av.Work *= 60
+        ' generatePlanTestData building fresh instances before it checks them. Interop Work is in
+        ' minutes for every resource type: a material's is its quantity times 60.
+        av.Work *= 60
 
         If Not approxEqual(av.Units, ass.Units) Then res &= "Ресурс [" & ass.ResourceName & "]. Expected Units: " & av.Units & ", Actual Units: " & ass.Units & vbNewLine
         If Not approxEqual(av.Work, ass.Work) Then res &= "Ресурс [" & ass.ResourceName & "]. Expected Work: " & av.Work & ", Actual Work: " & ass.Work & vbNewLine

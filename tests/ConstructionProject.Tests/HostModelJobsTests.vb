@@ -1,0 +1,218 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports ConstructionProject
+Imports MSProject = Microsoft.Office.Interop.MSProject
+
+''' <summary>
+''' Jobs that read the host's object model as the host keeps it (active tasks, outline numbers, new
+''' tasks' dates, subprojects, resource GUIDs, material quantities, the calculation and the change
+''' events), run by their ids through CallbackRegistrator.
+''' </summary>
+Public Class HostModelJobsTests
+    Implements IDisposable
+
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "HostModelJobs_" & Guid.NewGuid().ToString("N"))
+
+    Public Sub New()
+        StartAddIn()
+        Directory.CreateDirectory(dir)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+        Directory.Delete(dir, True)
+    End Sub
+
+    ''' <summary>
+    ''' The export to a file, with the schema the user picks in its list, writes a row for each of
+    ''' the project's tasks.
+    ''' </summary>
+    <Fact>
+    Public Sub TaskFormExportWritesTheProjectsTaskRows()
+        OpenExample(dir)
+        Dim target = Path.Combine(dir, "form.xlsx")
+        Dim schemas = SM.ExcelSchemasPath
+        Dim saved = If(File.Exists(schemas), File.ReadAllText(schemas), Nothing)
+        Dim field = Function(name As String) $"<Field name='{name}' cfName='{name}' type='String' style='sTXT' toLoad='False' SummaryRows='' />"
+        File.WriteAllText(schemas, $"<Schemas><Schema ID='Tasks'><Entity type='Task' name='TS'><Fields>{field("Unique ID")}{field("Name")}</Fields><TSData><ShowTSData>False</ShowTSData></TSData><Finance /><Detalisation /></Entity></Schema></Schemas>")
+        ' The user has a period open, as the periods manager keeps it.
+        Dim periods = CType(GetType(BulkOfPeriods).GetField("periods", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), DataTable)
+        Dim period = periods.Rows.Add(Guid.NewGuid(), "March", #3/1/2025#, #3/31/2025#, False)
+        Try
+            Dim seen = Run("Excel_ExportToFile",
+                Sub(f)
+                    If TypeOf f Is SelectSchema Then
+                        With CType(f, SelectSchema)
+                            .dgvShemas.CurrentCell = .dgvShemas.Rows(0).Cells(0)
+                            .tsbSendSchema.PerformClick()
+                        End With
+                    ElseIf FileDialogOf(f) IsNot Nothing Then
+                        ChooseFile(f, target)
+                    Else
+                        f.Close()
+                    End If
+                End Sub)
+            ' The form is saved under the schema's name before the chosen one.
+            Dim written = Path.Combine(dir, "Tasks_form.xlsx")
+            Assert.True(File.Exists(written), String.Join("; ", seen))
+            Using book As New OfficeOpenXml.ExcelPackage(New FileInfo(written))
+                Dim cells = book.Workbook.Worksheets(1).Cells.Select(Function(c) CStr(c.Value)).ToList()
+                Assert.All({"Foundation", "Excavation", "Concrete footings", "Steel frame"}, Sub(name) Assert.Contains(name, cells))
+            End Using
+        Finally
+            periods.Rows.Remove(period)
+            If saved Is Nothing Then File.Delete(schemas) Else File.WriteAllText(schemas, saved)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' A task group is made from the template its task names: the template's tasks, in their
+    ''' outline, come in under the task, whose other rows stay as they were.
+    ''' </summary>
+    <Fact>
+    Public Sub CreateTaskGroupPutsTheTemplatesTasksUnderTheTask()
+        Dim template = WriteTemplate()
+        OpenExample(dir)
+        App.ActiveProject.Tasks(4).Text2 = Path.GetFileNameWithoutExtension(template)
+        App.SelectTaskRow(4)
+        Dim saved = SM.settingsStoreManager.GetItem("cfTemplate")
+        Try
+            SM.settingsStoreManager.SetItem("cfTemplate", "Text2")
+            SM.LoadSettings()
+            Dim seen = Run("TP_BTN_CRETASKSGROUP", Sub(f) f.Close())
+
+            Dim rows = App.ActiveProject.Tasks.Cast(Of MSProject.Task)().Select(Function(t) t.OutlineLevel & " " & CStr(t.Name)).ToArray()
+            Assert.Equal({"1 Foundation", "2 Excavation", "2 Concrete footings", "1 Steel frame", "2 Masonry", "3 Bricks", "3 Mortar", "2 Plaster"}, rows)
+            Assert.Empty(seen)
+        Finally
+            SM.settingsStoreManager.SetItem("cfTemplate", saved)
+            SM.LoadSettings()
+            File.Delete(template)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A subproject made from the task's template takes the task's place in the saved project as
+    ''' a subproject task; opening it opens the subproject's file with the template's tasks.
+    ''' </summary>
+    <Fact>
+    Public Sub CreatedSubprojectReplacesTheTaskAndOpensFromIt()
+        Dim template = WriteTemplate()
+        OpenExample(dir)
+        App.ActiveProject.Tasks(4).Text2 = Path.GetFileNameWithoutExtension(template)
+        App.SelectTaskRow(4)
+        Dim saved = SM.settingsStoreManager.GetItem("cfTemplate")
+        Try
+            SM.settingsStoreManager.SetItem("cfTemplate", "Text2")
+            SM.LoadSettings()
+            ' (The licence check asks the licence service first, which refuses.)
+            Dim seen = Run("TP_BTN_CRESUBPROJ", Sub(f) f.Close())
+            Assert.DoesNotContain("FeedBack", seen)
+
+            Dim master = App.ActiveProject
+            Assert.Equal({"Foundation", "Excavation", "Concrete footings", "Steel frame"}, master.Tasks.Cast(Of MSProject.Task)().Select(Function(t) CStr(t.Name)).ToArray())
+            Dim subproject = CStr(master.Tasks(4).Subproject)
+            Assert.Equal(Path.Combine(dir, "Steel frame - example.mpp"), subproject)
+
+            App.SelectTaskRow(4)
+            Assert.Empty(Run("TP_BTN_OPENSUBPROJ", Sub(f) f.Close()))
+            Assert.Equal(subproject, App.ActiveProject.FullName)
+            Assert.Equal({"Masonry", "Bricks", "Mortar", "Plaster"}, App.ActiveProject.Tasks.Cast(Of MSProject.Task)().Select(Function(t) CStr(t.Name)).ToArray())
+        Finally
+            SM.settingsStoreManager.SetItem("cfTemplate", saved)
+            SM.LoadSettings()
+            File.Delete(template)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The autostart command run_rbm_test checks the resource calculation in a new project; its
+    ''' plan in the project (a new task, its volume, the expanded resources) passes.
+    ''' </summary>
+    <Fact>
+    Public Sub ResourceModuleSelfTestPassesInANewProject()
+        Dim script = dir & "\autostart"
+        File.WriteAllText(script, "new" & vbLf & "run_rbm_test" & vbLf)
+        Dim logger As New CalcLogger
+        WithResourceBudgetFields(
+            Sub()
+                Using New DialogAnswerer(Sub(f) f.Close())
+                    Call New ScriptedTest(True).Run(script, logger)
+                End Using
+            End Sub)
+        Dim results = GlobalLogger.Inst.LogItems.Select(Function(m) m.Text).Where(Function(t) t.Contains("тест")).ToList()
+        Assert.Contains(results, Function(t) t.StartsWith("План в интерфейсе - тест пройден"))
+        Assert.DoesNotContain(results, Function(t) t.Contains("не пройден"))
+    End Sub
+
+    ''' <summary>
+    ''' The plan calculation expands a task's volume by the project's norms: 10 m3 at 2.5 h/m3 of a
+    ''' worker is 25 h of work, at 400 kg/m3 of steel 4000 kg.
+    ''' </summary>
+    <Fact>
+    Public Sub PlanCalculationExpandsTheVolumeByTheNorms()
+        OpenExample(dir)
+        Dim pool As New ResourceBudget.NormPool
+        Dim volume As New ResourceBudget.ResProperties("0.ОБЪЕМЫ", Nothing) With {.Name = "Бетонирование", .Code = "БЕТ"}
+        Dim worker As New ResourceBudget.ResProperties("3.ТРУД", Nothing) With {.Name = "Бетонщик", .Code = "БЕЩ"}
+        Dim steel As New ResourceBudget.ResProperties("2.МАТ", Nothing) With {.Name = "Арматура", .Code = "АРМ"}
+        Dim works As New ResourceBudget.ComplexResource(pool, volume)
+        Dim norm As New ResourceBudget.SourceNorm(worker)
+        norm.SetDefaults(worker)
+        norm.Productivity = 0.4
+        norm.Quantity = 1
+        works.AddNorm(worker, norm)
+        norm = New ResourceBudget.SourceNorm(steel)
+        norm.SetDefaults(steel)
+        norm.Rate = 400
+        works.AddNorm(steel, norm)
+        pool.AddCR(works)
+        Dim poolFile = Path.Combine(dir, "norms.xml")
+        ResourceBudget.XMLNormPool.Save(pool, poolFile)
+        Dim project = App.ActiveProject
+        Dim task = project.Tasks.Add("Плита")
+        WithResourceBudgetFields(
+            Sub()
+                Dim settings As New ResourceBudget.ProjectCalculator(project)
+                settings.SetPoolSource(ResourceBudget.ProjectCalculator.EPoolSource.XML, New List(Of Object) From {poolFile})
+                settings.EnableCalculation = True
+                ' The user enters the volume, 10 m3, as the volume resource's units.
+                task.Assignments.Add(ResourceID:=volume.AddToProject(project).ID).Units = 10
+                Run("RB_BTN_CalculatePlan", Sub(f) f.Close())
+            End Sub)
+
+        Dim assigned = task.Assignments.Cast(Of MSProject.Assignment)().ToDictionary(Function(a) a.ResourceName)
+        Assert.Equal(25 * 60, CDbl(assigned("Бетонщик").Work), 3)
+        Assert.Equal(4000, CDbl(assigned("Арматура").Units), 3)
+    End Sub
+
+    ''' <summary>Runs a job with the resource module's assignment and task fields set, as its settings keep them.</summary>
+    Private Shared Sub WithResourceBudgetFields(job As Action)
+        Dim fields = {"cfRBAssnResKind=Text20", "cfRBFormula=Text21", "cfRBNormCode=Text22", "cfRBCalcMode=Text23", "cfRBActualMode=Text24",
+                      "cfRBProductivity=Number11", "cfRBQuantity=Number12", "cfRBRate=Number13", "cfRBUtilization=Number14",
+                      "cfRBCorrection=Number15", "cfRBFixedExpense=Number16"}.Select(Function(f) f.Split("="c)).ToList()
+        Dim saved = fields.Select(Function(f) SM.settingsStoreManager.GetItem(f(0))).ToList()
+        Try
+            fields.ForEach(Sub(f) SM.settingsStoreManager.SetItem(f(0), f(1)))
+            SM.LoadSettings()
+            job()
+        Finally
+            For i = 0 To fields.Count - 1
+                SM.settingsStoreManager.SetItem(fields(i)(0), saved(i))
+            Next
+            SM.LoadSettings()
+        End Try
+    End Sub
+
+    ''' <summary>A template in the templates folder: a summary task of two, and one more task.</summary>
+    Private Shared Function WriteTemplate() As String
+        Dim template = Path.Combine(SM.TemplatesLocation, "Walls" & Guid.NewGuid().ToString("N") & ".mpt")
+        File.WriteAllText(template,
+            "<Project xmlns='http://schemas.microsoft.com/project'><Tasks>" &
+            "<Task><UID>1</UID><Name>Masonry</Name><OutlineLevel>1</OutlineLevel><Duration>PT16H0M0S</Duration></Task>" &
+            "<Task><UID>2</UID><Name>Bricks</Name><OutlineLevel>2</OutlineLevel><Duration>PT8H0M0S</Duration></Task>" &
+            "<Task><UID>3</UID><Name>Mortar</Name><OutlineLevel>2</OutlineLevel><Duration>PT8H0M0S</Duration></Task>" &
+            "<Task><UID>4</UID><Name>Plaster</Name><OutlineLevel>1</OutlineLevel><Duration>PT8H0M0S</Duration></Task>" &
+            "</Tasks></Project>")
+        Return template
+    End Function
+End Class
