@@ -3,7 +3,7 @@
 ' through both names); Application adds the events the host raises. Its file format is MSPDI
 ' XML whatever the extension: FileOpenEx reads it, FileSave/FileSaveAs write it. View commands
 ' (views, tables, filters, sorting, selection) keep what they are told on the active project;
-' the host draws nothing and does not schedule.
+' the host draws nothing; CalculateProject schedules in the plainest way (Schedule.vb).
 Namespace Microsoft.Office.Interop.MSProject
 
     Public Class EventInfo
@@ -116,6 +116,14 @@ Namespace Microsoft.Office.Interop.MSProject
             RaiseAssignmentNew(p, id)
         End Sub
 
+        ''' <summary>Raises the before-change events of a task, resource or assignment field set
+        ''' through the object model; False when a handler cancelled the change.</summary>
+        Friend Function OnBeforeChange(item As _FieldStore, name As String, value As Object) As Boolean
+            Dim field = FieldTable.ConstantOrZero(name, item.Entity)
+            Return field = 0 OrElse RaiseBeforeChange(item, CType(field, PjField), value)
+        End Function
+
+        Protected MustOverride Function RaiseBeforeChange(item As _FieldStore, field As PjField, value As Object) As Boolean
         Protected MustOverride Sub RaiseTaskNew(p As Project, id As Integer)
         Protected MustOverride Sub RaiseAssignmentNew(p As Project, id As Integer)
         Protected MustOverride Sub RaiseNewProject(p As Project)
@@ -160,6 +168,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Next
             Dim p As New Project(Me)
             Mspdi.Read(p, path)
+            p.RollUpSummaries()
             p.Name = IO.Path.GetFileName(path)
             p.Path = IO.Path.GetDirectoryName(path)
             p.Saved = True
@@ -246,6 +255,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 Dim t = target.Tasks.Add(IO.Path.GetFileNameWithoutExtension(path), row)
                 If TypeOf source.ProjectStart Is Date Then t.Values("Start") = source.ProjectStart
                 If TypeOf source.ProjectFinish Is Date Then t.Values("Finish") = source.ProjectFinish
+                t.Values("Duration") = MSProject.Calendar.WorkingMinutes(CDate(t.Start), CDate(t.Finish))
                 If Not Given(AttachToSources) OrElse CBool(AttachToSources) Then
                     t.Values("Subproject") = path
                     target.Subprojects.Items.Add(New Subproject With {.Index = target.Subprojects.Count + 1, .Path = path})
@@ -353,9 +363,12 @@ Namespace Microsoft.Office.Interop.MSProject
             Return MSProject.Calendar.AddWorkingMinutes(CDate(StartDate), CDbl(Duration))
         End Function
 
-        ''' <summary>Raises ProjectCalculate; the stand-in does not schedule.</summary>
+        ''' <summary>Schedules the active project (links, durations, costs, summaries; see Schedule.vb)
+        ''' and raises ProjectCalculate.</summary>
         Public Function CalculateProject() As Boolean
-            If _active IsNot Nothing Then RaiseCalculate(_active)
+            If _active Is Nothing Then Return True
+            _active.Schedule()
+            RaiseCalculate(_active)
             Return True
         End Function
 #End Region
@@ -576,6 +589,20 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Event ProjectBeforeAssignmentChange As _EProjectApp2_ProjectBeforeAssignmentChangeEventHandler
         Public Event ProjectBeforeAssignmentChange2 As _EProjectApp2_ProjectBeforeAssignmentChangeEventHandler
         Public Event ApplicationBeforeClose(Info As EventInfo)
+
+        Protected Overrides Function RaiseBeforeChange(item As _FieldStore, field As PjField, value As Object) As Boolean
+            Dim info As New EventInfo
+            If TypeOf item Is Task Then
+                RaiseEvent ProjectBeforeTaskChange(CType(item, Task), field, value, info)
+                If Not info.Cancel Then RaiseEvent ProjectBeforeTaskChange2(CType(item, Task), field, value, info)
+            ElseIf TypeOf item Is Resource Then
+                RaiseEvent ProjectBeforeResourceChange(CType(item, Resource), field, value, info)
+            ElseIf TypeOf item Is Assignment Then
+                RaiseEvent ProjectBeforeAssignmentChange(CType(item, Assignment), field, value, info)
+                If Not info.Cancel Then RaiseEvent ProjectBeforeAssignmentChange2(CType(item, Assignment), field, value, info)
+            End If
+            Return Not info.Cancel
+        End Function
 
         Protected Overrides Sub RaiseTaskNew(p As Project, id As Integer)
             RaiseEvent ProjectTaskNew(p, id)

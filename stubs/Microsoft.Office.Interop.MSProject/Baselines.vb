@@ -100,7 +100,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Next
         End Sub
 
-        ''' <summary>Raises ProjectCalculate for every open project; the stand-in does not schedule.</summary>
+        ''' <summary>Calculates every open project (CalculateProject).</summary>
         Public Function CalculateAll() As Boolean
             For Each p In Projects.Items.ToList()
                 ActiveProject = p

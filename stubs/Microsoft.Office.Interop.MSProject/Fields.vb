@@ -2470,12 +2470,19 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("SVPercent", value)
             End Set
         End Property
+        ''' <summary>The start; set on a task the host schedules, it becomes the task's "start no
+        ''' earlier than" constraint and the finish keeps the duration after it, as in the host.</summary>
         Public Property Start As Object
             Get
                 Return GetValue("Start")
             End Get
             Set(value As Object)
                 SetValue("Start", value)
+                If TypeOf value Is Date AndAlso Not CBool(Manual) Then
+                    Values("ConstraintType") = PjConstraint.pjSNET
+                    Values("ConstraintDate") = value
+                    If IsNumeric(Duration) Then Values("Finish") = MSProject.Calendar.AddWorkingMinutes(CDate(value), CDbl(Duration))
+                End If
             End Set
         End Property
         Public Property Start1 As Object
@@ -4670,9 +4677,15 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("BaselineWork", value)
             End Set
         End Property
+        ''' <summary>The cost: a cost resource's as set; a work or material resource's from its rate, as
+        ''' the host keeps it: the work in hours (a material's units) at the standard rate, plus the
+        ''' cost per use.</summary>
         Public Property Cost As Object
             Get
-                Return GetValue("Cost")
+                If Resource.Type = PjResourceTypes.pjResourceTypeCost Then Return GetValue("Cost")
+                Dim quantity = If(Resource.Type = PjResourceTypes.pjResourceTypeMaterial, Units, Work)
+                Return If(IsNumeric(quantity), CDbl(quantity), 0) / If(Resource.Type = PjResourceTypes.pjResourceTypeMaterial, 1, 60) *
+                    If(IsNumeric(Resource.StandardRate), CDbl(Resource.StandardRate), 0) + If(IsNumeric(Resource.CostPerUse), CDbl(Resource.CostPerUse), 0)
             End Get
             Set(value As Object)
                 SetValue("Cost", value)

@@ -1,7 +1,7 @@
 ' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject):
-' projects, tasks, resources, assignments and what hangs on them, kept in memory. The host does
-' not schedule: what is set is kept and given back; a material assignment's units and work go
-' together.
+' projects, tasks, resources, assignments and what hangs on them, kept in memory: what is set
+' is kept and given back (CalculateProject schedules, Schedule.vb); a material assignment's
+' units and work go together.
 Namespace Microsoft.Office.Interop.MSProject
 
     ''' <summary>A 1-based list as the host's collections are: by index, Count, For Each.</summary>
@@ -274,6 +274,11 @@ Namespace Microsoft.Office.Interop.MSProject
             End Get
         End Property
 
+        Friend Overrides ReadOnly Property Owner As _MSProject
+            Get
+                Return _project.App
+            End Get
+        End Property
 
         Public ReadOnly Property Application As Application
             Get
@@ -537,6 +542,11 @@ Namespace Microsoft.Office.Interop.MSProject
             End Get
         End Property
 
+        Friend Overrides ReadOnly Property Owner As _MSProject
+            Get
+                Return _project.App
+            End Get
+        End Property
 
         Public ReadOnly Property Application As Application
             Get
@@ -642,6 +652,11 @@ Namespace Microsoft.Office.Interop.MSProject
             End Get
         End Property
 
+        Friend Overrides ReadOnly Property Owner As _MSProject
+            Get
+                Return Task.Parent.App
+            End Get
+        End Property
 
         Public ReadOnly Property Task As Task
         Public ReadOnly Property Resource As Resource

@@ -16,11 +16,22 @@ Namespace Microsoft.Office.Interop.MSProject
             Return FieldTable.DefaultValue(name)
         End Function
 
+        ''' <summary>Sets a field as the object model does: the host's before-change events of a task,
+        ''' resource or assignment come first, and a handler may cancel the change. (The file reader
+        ''' and the host's own bookkeeping set Values directly.)</summary>
         Friend Sub SetValue(name As String, value As Object)
+            If Owner IsNot Nothing AndAlso Not Owner.OnBeforeChange(Me, name, value) Then Return
             Values(name) = value
         End Sub
 
         Friend MustOverride ReadOnly Property Entity As PjFieldType
+
+        ''' <summary>The application whose events a change raises; Nothing for a project's own fields.</summary>
+        Friend Overridable ReadOnly Property Owner As _MSProject
+            Get
+                Return Nothing
+            End Get
+        End Property
 
         ''' <summary>The value of the field, as text (the host's GetField gives text).</summary>
         Public Function GetField(FieldID As PjField) As String
@@ -118,6 +129,13 @@ Namespace Microsoft.Office.Interop.MSProject
                 id = nextEnterprise
             End If
             Add(id, entity, name)
+            Return id
+        End Function
+
+        ''' <summary>The constant of a field by its own name; 0 for a name that has none.</summary>
+        Friend Shared Function ConstantOrZero(name As String, entity As PjFieldType) As Integer
+            Dim id As Integer
+            byName.TryGetValue(Key(entity, name), id)
             Return id
         End Function
 

@@ -185,6 +185,95 @@ Public Class HostModelJobsTests
         Assert.Equal(4000, CDbl(assigned("Арматура").Units), 3)
     End Sub
 
+    ''' <summary>
+    ''' Risk analysis draws each task's duration and recalculates the project each time: the
+    ''' project's mean span is that of the three linked tasks one after another, about three times
+    ''' a task's mean (1120 min each from the triangle 480, 960, 1920).
+    ''' </summary>
+    <Fact>
+    Public Sub RiskAnalysisProjectMeanIsTheSpanOfTheLinkedTasks()
+        OpenExample(dir)
+        Dim pj = App.ActiveProject
+        Dim reserved = {"OptDuration=Duration1", "EstDuration=Duration2", "PesDuration=Duration3", "PreciseDuration=Number1", "DurationDisp=Number2",
+                        "OptCost=Cost1", "EstCost=Cost2", "PesCost=Cost3", "PreciseCost=Number3", "CostDisp=Number4", "OutlineCode=OutlineCode7"}
+        Dim rows = reserved.Select(Function(r) SM.FieldSettings.Rows.Add(Nothing, r.Split("="c)(1), Nothing, "RISK.TRM" & r.Split("="c)(0))).ToList()
+        Try
+            For Each t As MSProject.Task In pj.Tasks
+                t.Duration1 = 480 : t.Duration2 = 960 : t.Duration3 = 1920
+            Next
+
+            Run("TRM_MONTECARLO_BUTTONNAME", Sub(f) f.DialogResult = If(TypeOf f Is TurboRiscManager.TRMSettings, DialogResult.OK, DialogResult.Cancel))
+
+            Assert.InRange(CDbl(pj.ProjectSummaryTask.Number1), 3 * 1120 * 0.85, 3 * 1120 * 1.15)
+        Finally
+            rows.ForEach(Sub(r) SM.FieldSettings.Rows.Remove(r))
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Levelling links a resource's overlapping tasks and recalculates: the tasks then follow one
+    ''' another.
+    ''' </summary>
+    <Fact>
+    Public Sub LevellingMovesAResourcesTasksOneAfterAnother()
+        App.FileNew()
+        Dim pj = App.ActiveProject
+        pj.ProjectStart = #3/3/2025 8:00:00 AM#
+        Dim crane = pj.Resources.Add("Crane")
+        Dim tasks = {"Lift 1", "Lift 2", "Lift 3"}.Select(Function(n) pj.Tasks.Add(n)).ToList()
+        tasks.ForEach(Sub(t) t.Assignments.Add(ResourceID:=crane.ID))
+
+        Run("TP_BTN_RL_ADDLINKS", Sub(f) f.Close())
+
+        Assert.Equal(#3/3/2025 8:00:00 AM#, tasks(0).Start)
+        Assert.Equal(#3/4/2025 8:00:00 AM#, tasks(1).Start)
+        Assert.Equal(#3/5/2025 8:00:00 AM#, tasks(2).Start)
+    End Sub
+
+    ''' <summary>
+    ''' In a project of the solution (its summary task's Flag18), renaming a resource renames it in
+    ''' the purchase tasks that name it: the host's before-change event reaches the add-in's
+    ''' handlers as the start attaches them.
+    ''' </summary>
+    <Fact>
+    Public Sub RenamingAResourceRenamesItInThePurchaseTasksThatNameIt()
+        Dim events As New TP_Events(App)
+        Try
+            App.FileNew()
+            Dim pj = App.ActiveProject
+            Dim supplier = pj.Resources.Add("Supplier A")
+            Dim purchase = pj.Tasks.Add("Cement")
+            purchase.Text29 = "PRC"
+            purchase.Text25 = "Supplier A"
+            pj.ProjectSummaryTask.Flag18 = True
+
+            supplier.Name = "Supplier B"
+
+            Assert.Equal("Supplier B", CStr(purchase.Text25))
+        Finally
+            GetType(TP_Events).GetProperty("application", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(events, Nothing)
+        End Try
+    End Sub
+
+    ''' <summary>A WBS element of an imported Primavera project spans its activities.</summary>
+    <Fact>
+    Public Sub PrimaveraWbsSummarySpansItsActivities()
+        Dim pmxml = Path.Combine(dir, "p6.xml")
+        Dim activity = Function(id As Integer, start As String, finish As String) $"<Activity><ObjectId>{id}</ObjectId><WBSObjectId>10</WBSObjectId><Id>A{id}</Id><Name>A{id}</Name>" &
+            $"<PlannedStartDate>2025-03-{start}T08:00:00</PlannedStartDate><PlannedFinishDate>2025-03-{finish}T17:00:00</PlannedFinishDate></Activity>"
+        File.WriteAllText(pmxml,
+            "<APIBusinessObjects xmlns=""http://xmlns.oracle.com/Primavera/P6/V8.3/API/BusinessObjects""><Project><Name>Depot</Name>" &
+            "<WBS><ObjectId>10</ObjectId><ParentObjectId>1</ParentObjectId><Code>A</Code><Name>Shell</Name></WBS>" &
+            activity(100, "03", "04") & activity(101, "05", "07") & "</Project></APIBusinessObjects>")
+
+        Run("IMP_PRIMAVERA_FILE", Sub(f) ChooseFile(f, pmxml))
+
+        Dim shell = App.ActiveProject.Tasks(1)
+        Assert.Equal(#3/3/2025 8:00:00 AM#, shell.Start)
+        Assert.Equal(#3/7/2025 5:00:00 PM#, shell.Finish)
+        Assert.Equal(5 * 480, CDbl(shell.Duration))
+    End Sub
+
     ''' <summary>Runs a job with the resource module's assignment and task fields set, as its settings keep them.</summary>
     Private Shared Sub WithResourceBudgetFields(job As Action)
         Dim fields = {"cfRBAssnResKind=Text20", "cfRBFormula=Text21", "cfRBNormCode=Text22", "cfRBCalcMode=Text23", "cfRBActualMode=Text24",

@@ -1,0 +1,80 @@
+' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject): the
+' host's calculation in its plainest form, run by CalculateProject. A task with a duration that
+' the host schedules (not a manual one) starts as soon as it can: at the project's start, after
+' the finish (plus the lag) of each finish-to-start predecessor of it or of its summary tasks,
+' not before the date of a "start no earlier than" constraint and on that of a "must start on";
+' it ends that much working time after its start. A task with assignments costs theirs
+' (Fields.vb: from the resources' rates) plus its fixed cost and works theirs of work resources;
+' a summary task, and the project summary task, spans its children and sums their work and cost.
+Namespace Microsoft.Office.Interop.MSProject
+
+    Partial Public Class Project
+        Friend Sub Schedule()
+            Dim done As New HashSet(Of Task)
+            For Each t In Tasks.Items
+                ScheduleTask(t, done)
+            Next
+            RollUpSummaries()
+        End Sub
+
+        ''' <summary>Summary tasks and the project summary task span their children and sum their
+        ''' work and cost, as the host shows them (also on opening a file).</summary>
+        Friend Sub RollUpSummaries()
+            For i = Tasks.Items.Count - 1 To 0 Step -1
+                Dim children = Tasks.Items(i).OutlineChildren.Items
+                If children.Count > 0 Then RollUp(Tasks.Items(i), children)
+            Next
+            RollUp(ProjectSummaryTask, Tasks.Items.Where(Function(t) t.OutlineLevel = 1).ToList())
+            If TypeOf ProjectSummaryTask.Finish Is Date Then Values("ProjectFinish") = ProjectSummaryTask.Finish
+        End Sub
+
+        Private Sub ScheduleTask(t As Task, done As HashSet(Of Task))
+            If Not done.Add(t) Then Return
+            Dim start = CDate(ProjectStart)
+            ' A summary task's predecessors hold its subtasks too.
+            Dim outline As New List(Of Task)
+            Dim parent = t
+            While parent IsNot Nothing AndAlso parent IsNot ProjectSummaryTask
+                outline.Add(parent)
+                parent = parent.OutlineParent
+            End While
+            For Each d In outline.SelectMany(Function(o) o.TaskDependencies.Items.Where(Function(x) x.To Is o AndAlso x.Type = PjTaskLinkType.pjFinishToStart)).ToList()
+                ScheduleTask(d.From, done)
+                If Not TypeOf d.From.Finish Is Date Then Continue For
+                Dim after = MSProject.Calendar.AddWorkingMinutes(CDate(d.From.Finish), Amount(d.Lag))
+                If after > start Then start = after
+            Next
+            If TypeOf t.ConstraintDate Is Date Then
+                If CInt(t.ConstraintType) = PjConstraint.pjSNET AndAlso CDate(t.ConstraintDate) > start Then start = CDate(t.ConstraintDate)
+                If CInt(t.ConstraintType) = PjConstraint.pjMSO Then start = CDate(t.ConstraintDate)
+            End If
+            If t.Values.ContainsKey("Duration") AndAlso Not CBool(t.Manual) AndAlso Not t.Summary Then
+                Dim minutes = Amount(t.Duration)
+                ' A start at the end of a working day is the next working day's start.
+                If minutes > 0 Then start = MSProject.Calendar.AddWorkingMinutes(MSProject.Calendar.AddWorkingMinutes(start, 1), -1)
+                t.Values("Start") = start
+                t.Values("Finish") = MSProject.Calendar.AddWorkingMinutes(start, minutes)
+            End If
+            If t.Assignments.Count = 0 Then Return
+            t.Values("Cost") = t.Assignments.Items.Sum(Function(a) Amount(a.Cost)) + Amount(t.FixedCost)
+            t.Values("Work") = t.Assignments.Items.Where(Function(a) a.Resource.Type = PjResourceTypes.pjResourceTypeWork).Sum(Function(a) Amount(a.Work))
+        End Sub
+
+        Private Shared Sub RollUp(summary As Task, children As List(Of Task))
+            Dim starts = children.Select(Function(c) c.Start).OfType(Of Date)().ToList()
+            Dim finishes = children.Select(Function(c) c.Finish).OfType(Of Date)().ToList()
+            If starts.Count > 0 AndAlso finishes.Count > 0 Then
+                summary.Values("Start") = starts.Min()
+                summary.Values("Finish") = finishes.Max()
+                summary.Values("Duration") = MSProject.Calendar.WorkingMinutes(starts.Min(), finishes.Max())
+            End If
+            summary.Values("Work") = children.Sum(Function(c) Amount(c.Work))
+            summary.Values("Cost") = children.Sum(Function(c) Amount(c.Cost))
+        End Sub
+
+        Private Shared Function Amount(v As Object) As Double
+            Return If(IsNumeric(v), CDbl(v), 0)
+        End Function
+    End Class
+
+End Namespace
