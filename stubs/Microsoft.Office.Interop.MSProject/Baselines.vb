@@ -90,7 +90,7 @@ Namespace Microsoft.Office.Interop.MSProject
 
         Private Shared Sub CopyInto(item As _FieldStore, target As Integer)
             For Each n In Names(target)
-                item.SetValue(n.Target, item.GetValue(n.Source))
+                item.Values(n.Target) = item.GetValue(n.Source)
             Next
         End Sub
 
@@ -100,7 +100,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Next
         End Sub
 
-        ''' <summary>Raises ProjectCalculate for every open project; the stand-in does not schedule.</summary>
+        ''' <summary>Calculates every open project (CalculateProject).</summary>
         Public Function CalculateAll() As Boolean
             For Each p In Projects.Items.ToList()
                 ActiveProject = p

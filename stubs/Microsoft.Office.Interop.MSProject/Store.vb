@@ -16,11 +16,22 @@ Namespace Microsoft.Office.Interop.MSProject
             Return FieldTable.DefaultValue(name)
         End Function
 
+        ''' <summary>Sets a field as the object model does: the host's before-change events of a task,
+        ''' resource or assignment come first, and a handler may cancel the change. (The file reader
+        ''' and the host's own bookkeeping set Values directly.)</summary>
         Friend Sub SetValue(name As String, value As Object)
+            If Owner IsNot Nothing AndAlso Not Owner.OnBeforeChange(Me, name, value) Then Return
             Values(name) = value
         End Sub
 
         Friend MustOverride ReadOnly Property Entity As PjFieldType
+
+        ''' <summary>The application whose events a change raises; Nothing for a project's own fields.</summary>
+        Friend Overridable ReadOnly Property Owner As _MSProject
+            Get
+                Return Nothing
+            End Get
+        End Property
 
         ''' <summary>The value of the field, as text (the host's GetField gives text).</summary>
         Public Function GetField(FieldID As PjField) As String
@@ -121,25 +132,35 @@ Namespace Microsoft.Office.Interop.MSProject
             Return id
         End Function
 
+        ''' <summary>The constant of a field by its own name; 0 for a name that has none.</summary>
+        Friend Shared Function ConstantOrZero(name As String, entity As PjFieldType) As Integer
+            Dim id As Integer
+            byName.TryGetValue(Key(entity, name), id)
+            Return id
+        End Function
+
         Friend Shared Function Known(id As Integer) As Boolean
             Return byId.ContainsKey(id)
         End Function
 
-        ''' <summary>A new item's value: no date ("NA"), No flags but Active, zero amounts, empty text.</summary>
+        ''' <summary>A new item's value: no date ("NA"), No flags but Active, zero amounts and types,
+        ''' today as the current date and a new project's start, empty text.</summary>
         Friend Shared Function DefaultValue(name As String) As Object
             Select Case Kind(name)
                 Case "Start", "Finish", "Date", "ActualStart", "ActualFinish", "Deadline", "ConstraintDate", "BaselineStart", "BaselineFinish",
-                     "EarlyStart", "EarlyFinish", "LateStart", "LateFinish", "DeliverableStart", "DeliverableFinish", "ProjectStart", "ProjectFinish"
+                     "EarlyStart", "EarlyFinish", "LateStart", "LateFinish", "DeliverableStart", "DeliverableFinish", "ProjectFinish"
                     Return "NA"
                 Case "Flag", "Summary", "Milestone", "Critical", "Estimated", "Manual", "Marked", "ExternalTask", "Overallocated",
-                     "EffortDriven", "Enterprise", "EnterpriseGeneric", "CanLevel", "IsTeam", "IgnoreResourceCalendar", "SubProjectReadOnly"
+                     "EffortDriven", "Enterprise", "EnterpriseGeneric", "CanLevel", "IsTeam", "IgnoreResourceCalendar", "SubProjectReadOnly", "Budget"
                     Return False
                 Case "Active"
                     Return True
+                Case "CurrentDate", "ProjectStart"
+                    Return DateTime.Today.AddHours(8)
                 Case "Number", "Cost", "Work", "Duration"
                     Return 0
             End Select
-            If System.Text.RegularExpressions.Regex.IsMatch(name, "(Cost|Work|Duration|Units|Percent|Complete|Rate|Slack|Variance|Delay|Priority|PerDay|PerWeek|PerMonth|Digits|Accrual|ACWP|BCWP|BCWS|EAC|VAC|CPI|SPI|TCPI|CV|SV)$") Then Return 0
+            If System.Text.RegularExpressions.Regex.IsMatch(name, "(Cost|Work|Duration|Units|Percent|Complete|Rate|Slack|Variance|Delay|Priority|PerDay|PerWeek|PerMonth|Digits|Accrual|Type|ACWP|BCWP|BCWS|EAC|VAC|CPI|SPI|TCPI|CV|SV)$") Then Return 0
             Return ""
         End Function
 
