@@ -16,7 +16,7 @@ Friend Module Harness
 
     ''' <summary>
     ''' The add-in's start as the host runs it, up to the modules' registration (the steps after it
-    ''' ask for a shared folder in a dialog), once for all test classes.
+    ''' ask for a shared folder in a dialog), and the ribbon loaded, once for all test classes.
     ''' </summary>
     Friend Sub StartAddIn()
         If TPModulesRegistrator.GetRegisteredModule(GetType(ImpExp)) IsNot Nothing Then Return
@@ -29,7 +29,17 @@ Friend Module Harness
         [step]("SettingsInit")
         [step]("CreateMainToolbar")
         [step]("FunctionalModulesInit")
+        Call New Ribbon().ribbonLoaded(New LoadedRibbon())
     End Sub
+
+    ''' <summary>The host's ribbon as the add-in's onLoad callback gets it; it redraws nothing here.</summary>
+    Private Class LoadedRibbon
+        Implements Microsoft.Office.Core.IRibbonUI
+        Public Sub Invalidate() Implements Microsoft.Office.Core.IRibbonUI.Invalidate
+        End Sub
+        Public Sub InvalidateControl(ControlID As String) Implements Microsoft.Office.Core.IRibbonUI.InvalidateControl
+        End Sub
+    End Class
 
     Private Class Host
         Implements IServiceProvider

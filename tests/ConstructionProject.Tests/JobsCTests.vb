@@ -125,6 +125,53 @@ Public Class JobsCTests
         Assert.Equal({"file:notes.xml", "message:" & String.Format(ConstructionProject.My.Resources.strings.ERR_CANT_READ_CUSTOMFIELDS_LOCAL, wrong)}, seen)
     End Sub
 
+    ''' <summary>The reserved fields window lists, on its tabs, the fields reserved on tasks, assignments and resources.</summary>
+    <Fact>
+    Public Sub ReservedFieldsWindowListsTheReservedFieldsOfEachObject()
+        Dim shown As New List(Of String())
+        Run("TP_BTN_RESERVEDFIELDS", Sub(f)
+                                         Dim form = CType(f, ReservedFieldsForm)
+                                         For Each c In {form.ReservedFieldsControl1, form.ReservedFieldsControl2, form.ReservedFieldsControl3}
+                                             form.TabControl1.SelectedTab = CType(c.Parent, TabPage)
+                                             shown.Add(c.dgvReservedFields.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray())
+                                         Next
+                                         f.Close()
+                                     End Sub)
+
+        Dim reserved = {ReservedFields.TaskFields, ReservedFields.AssnFields, CType(ReservedFields.ResFields, DataTable)}
+        Assert.Equal(reserved.Select(Function(t) t.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Name"))).ToArray()), shown)
+        Assert.All(shown, Sub(names) Assert.NotEmpty(names))
+    End Sub
+
+    ''' <summary>
+    ''' A field name changed in the settings window is saved to the shared settings file, from
+    ''' which a fresh read gives it back; a name that is no field is refused and not saved.
+    ''' </summary>
+    <Fact>
+    Public Sub SettingsWindowSavesAChangedFieldAndRefusesAnUnknownOne()
+        App.FileNew()
+        Dim enter = Function(value As String) Sub(f As Form)
+                                                  f.Controls.Find("cfGroup", True).Single().Text = value
+                                                  Click(f, "bSave")
+                                                  If f.Visible Then Click(f, "bCancel")
+                                              End Sub
+        Dim readBack = Function()
+                           Dim store As New SettingsStore(ObjectStrings.settingsLocation, True, App)
+                           store.Load()
+                           Return store.GetItem("cfGroup")
+                       End Function
+        WithSharedFolder(
+            Sub()
+                Assert.Empty(Run("TP_BTN_TPSETTINGS", enter("Text6")).Except({"SettingsMain"}))
+                Assert.Equal("Text6", readBack())
+                Assert.Equal(App.FieldNameToFieldConstant("Text6"), SM.Group_FieldId)
+
+                Dim seen = Run("TP_BTN_TPSETTINGS", Sub(f) If TypeOf f Is SettingsMain Then enter("Nofield9")(f) Else f.Close())
+                Assert.Equal({"message:" & String.Format(ConstructionProject.My.Resources.messages.invalidFieldName, "Nofield9"), "SettingsMain"}, seen)
+                Assert.Equal("Text6", readBack())
+            End Sub)
+    End Sub
+
 #Region "Helpers"
     ''' <summary>Runs the action with the settings named (name, value, …) set, then puts them back.</summary>
     Private Shared Sub WithSettings(pairs As String(), action As Action)
@@ -141,6 +188,24 @@ Public Class JobsCTests
                 SM.settingsStoreManager.SetItem(names(i), saved(i))
             Next
             SM.LoadSettings()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action with a shared folder of its own chosen, as at a start, and the settings
+    ''' read from it; then goes back to the settings before.
+    ''' </summary>
+    Private Sub WithSharedFolder(action As Action)
+        Dim saved = SM.DirectorySharingPath
+        SM.DirectorySharingPath = Path.Combine(dir, "shared")
+        Try
+            SM.settingsStoreManager.Load()
+            SM.usersSettingsStoreManager.Load()
+            action()
+        Finally
+            SM.DirectorySharingPath = saved
+            SM.settingsStoreManager.Load()
+            SM.usersSettingsStoreManager.Load()
         End Try
     End Sub
 
