@@ -172,6 +172,111 @@ Public Class JobsCTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' A user added in the users window is kept and listed in the ribbon's user list; an empty
+    ''' login is refused and the adding window waits for one.
+    ''' </summary>
+    <Fact>
+    Public Sub UserManagementAddsAUserAndRefusesAnEmptyLogin()
+        Dim savedList = User.LoadList()
+        Dim savedUsers = SM.UserList
+        Try
+            Dim seen = Run("TP_BTN_USERMANAGMENT",
+                           Sub(f)
+                               If TypeOf f Is UserManagement Then
+                                   CType(f, UserManagement).tsbAddUser.PerformClick()
+                                   Click(f, "bSave")
+                               ElseIf TypeOf f Is UserСhoice Then
+                                   Click(f, "bOk")
+                                   CType(f, UserСhoice).tbLogin.Text = "prorab"
+                                   Click(f, "bOk")
+                               Else
+                                   f.Close()
+                               End If
+                           End Sub)
+
+            Assert.Equal({"message:" & ConstructionProject.My.Resources.strings.LAB_ERROR & ": " & ConstructionProject.My.Resources.messages.DataEmpty, "UserСhoice", "UserManagement"}, seen)
+            Assert.Contains("prorab", User.LoadList().Select(Function(u) u.Login))
+            Dim ribbon As New Ribbon()
+            Assert.Contains("prorab", Enumerable.Range(0, ribbon.Ribbon_GetItemCount(Nothing)).Select(Function(i) ribbon.Ribbon_GetItemLabel(Nothing, i)))
+        Finally
+            User.SaveList(savedList)
+            SM.UserList = savedUsers
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Feedback goes by mail to the support address through the SMTP server of the settings, with
+    ''' the settings and the current project zipped as attachments; a subject under ten letters is
+    ''' refused first.
+    ''' </summary>
+    <Fact>
+    Public Sub FeedbackMailWithItsAttachmentsReachesTheSmtpServer()
+        OpenExample(dir)
+        Dim listener As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Dim received = Threading.Tasks.Task.Run(Function() ReceiveOneMail(listener))
+        Dim settings = ConstructionProject.My.MySettings.Default
+        Dim saved = {settings("supSMTP"), settings("supSMTPp")}
+        settings("supSMTP") = "127.0.0.1"
+        settings("supSMTPp") = CType(listener.LocalEndpoint, System.Net.IPEndPoint).Port
+        Try
+            Dim seen = Run("TP_BTN_FEEDBACK", Sub(f)
+                                                  If TypeOf f Is FeedBack Then
+                                                      Dim fb = CType(f, FeedBack)
+                                                      fb.tb_title.Text = "Too short"
+                                                      fb.tb_message.Text = "Links vanish after the project is saved."
+                                                      fb.cbAddProject.Checked = True
+                                                      fb.rbCurrentProject.Checked = True
+                                                      Click(f, "btn_send")
+                                                      fb.tb_title.Text = "Links vanish"
+                                                      Click(f, "btn_send")
+                                                  Else
+                                                      f.Close()
+                                                  End If
+                                              End Sub)
+
+            Assert.Equal({"message:" & ConstructionProject.My.Resources.strings.FeedBack_SubjectLen, "message:" & ConstructionProject.My.Resources.messages.MailSent, "FeedBack"}, seen)
+            Dim mail = MimeKit.MimeMessage.Load(New MemoryStream(Text.Encoding.UTF8.GetBytes(received.Result)))
+            Assert.EndsWith("Links vanish", mail.Subject)
+            Assert.Equal(settings.supMailAddress, mail.To.Mailboxes.Single().Address)
+            Assert.Contains("Links vanish after the project is saved.", mail.TextBody)
+            Assert.Equal({"Settings.zip", "Project.zip"}, mail.Attachments.Select(Function(a) a.ContentDisposition.FileName))
+        Finally
+            settings("supSMTP") = saved(0)
+            settings("supSMTPp") = saved(1)
+            listener.Stop()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The autostart script of the user's settings folder, run as the start runs it, opens the
+    ''' project beside it, sets a field and checks it twice, and its lines, the checks' results
+    ''' and its echo are in the log window.
+    ''' </summary>
+    <Fact>
+    Public Sub AutostartScriptRunsItsCommandsAndLogsThem()
+        WithSharedFolder(
+            Sub()
+                Dim script = SM.LocalSettingsPath & "\autostart"
+                File.Copy(RepoFile("stubs", "ProjectHost", "example.xml"), SM.LocalSettingsPath & "\example.xml")
+                File.WriteAllLines(script, {"# checks at the start", "open example.xml", "set_task_field 2 Number1 12",
+                                            "check_task_field 2 Number1 12 0", "check_task_field 2 Number1 99 0", "echo autostart-done"})
+                Call New ScriptedTest(True).Run(script, Nothing)
+            End Sub)
+
+        Assert.Equal("example.xml", CStr(App.ActiveProject.Name))
+        Assert.Equal(12.0, CDbl(App.ActiveProject.Tasks(2).Number1))
+        Run("TP_BTN_LOG", AddressOf CloseWindow)
+        Dim log = System.Windows.Forms.Application.OpenForms.OfType(Of GlobalLogView)().Last()
+        Dim text = log.Controls.OfType(Of TextBox)().Single().Text
+        log.Close()
+        Dim at = Function(line As String) text.IndexOf(line, StringComparison.Ordinal)
+        Assert.True(0 <= at("Command: 'open' 'example.xml'"), text)
+        Assert.InRange(at("Test passed."), at("Command: 'check_task_field' '2' 'Number1' '12' '0'"), at("Test failed."))
+        Assert.InRange(at("autostart-done"), at("Command: 'check_task_field' '2' 'Number1' '99' '0'"), text.Length)
+    End Sub
+
 #Region "Helpers"
     ''' <summary>Runs the action with the settings named (name, value, …) set, then puts them back.</summary>
     Private Shared Sub WithSettings(pairs As String(), action As Action)
@@ -208,6 +313,30 @@ Public Class JobsCTests
             SM.usersSettingsStoreManager.Load()
         End Try
     End Sub
+
+    ''' <summary>Plays an SMTP server for one mail and gives back what it was sent after DATA.</summary>
+    Private Shared Function ReceiveOneMail(listener As System.Net.Sockets.TcpListener) As String
+        Using client = listener.AcceptTcpClient(), stream = client.GetStream(),
+              reader As New StreamReader(stream, Text.Encoding.ASCII), writer As New StreamWriter(stream, Text.Encoding.ASCII) With {.NewLine = vbCrLf, .AutoFlush = True}
+            writer.WriteLine("220 localhost")
+            Dim data As New Text.StringBuilder
+            Do
+                Dim line = reader.ReadLine()
+                If line Is Nothing OrElse line.StartsWith("QUIT") Then Exit Do
+                If line.StartsWith("DATA") Then
+                    writer.WriteLine("354 go on")
+                    line = reader.ReadLine()
+                    While line <> "."
+                        data.AppendLine(If(line.StartsWith(".."), line.Substring(1), line))
+                        line = reader.ReadLine()
+                    End While
+                End If
+                writer.WriteLine("250 OK")
+            Loop
+            writer.WriteLine("221 bye")
+            Return data.ToString()
+        End Using
+    End Function
 
     Private Shared Sub CloseWindow(f As Form)
         f.Close()
