@@ -1,0 +1,147 @@
+Imports System.Text
+Imports System.Windows.Forms
+Imports ConstructionProject
+Imports MSProject = Microsoft.Office.Interop.MSProject
+
+''' <summary>
+''' Jobs of the estimate group (TP_Smeta) and of the construction-works ribbon (DALREBEX) run as
+''' the program runs them, on an estimate file and a project the test makes.
+''' </summary>
+Public Class SmetaDalrebexTests
+    Implements IDisposable
+
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "SmetaDalrebexTests_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly estimate As String = Path.Combine(dir, "estimate.arp")
+    Private ReadOnly savedEstimatePath As String = SM.SmetaFilePath
+
+    Public Sub New()
+        StartAddIn()
+        ' The settings as the start reads them (the estimate settings among them).
+        SM.LoadSettings()
+        Directory.CreateDirectory(dir)
+        ' Two chapters of one position each, with the same prices and twice the volume in the
+        ' second: a worker and cement on the first position, the worker again on the second.
+        File.WriteAllLines(estimate, {
+            "1#АРПС#Prog#1.10",
+            "10#1#1#Земляные работы",
+            "20#1#E01-01#м3#Разработка грунта#19#10#5#0#4#0#0#0#3#1#0#0#0#0#0#0#0#0#0#0#1#2#0#0#0",
+            "30#1-100#чел.-ч#Рабочий#0#2#10#10#10",
+            "30#C-200#т#Цемент#2#1#85#85#85",
+            "10#1#2#Засыпка",
+            "20#2#E01-02#м3#Засыпка пазух#19#10#5#0#4#0#0#0#3#1#0#0#0#0#0#0#0#0#0#0#1#4#0#0#0",
+            "30#1-100#чел.-ч#Рабочий#0#2#10#10#10"}, Encoding.GetEncoding(Smeta.ARPS._CodePage))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        File.Delete(SM.SmetaXmlPath)
+        SM.SmetaFilePath = savedEstimatePath
+        CloseAll()
+        Directory.Delete(dir, True)
+    End Sub
+
+    ''' <summary>
+    ''' Loading all resources of the estimate into the project, once the project is the current
+    ''' one of the construction works (its calculation has been run), adds each resource of the
+    ''' estimate once, with its code, kind and price; a project holding resources without codes is
+    ''' refused.
+    ''' </summary>
+    <Fact>
+    Public Sub AllResourcesOfTheEstimateAreAddedOnceWithTheirRates()
+        SM.SmetaFilePath = estimate
+        OpenExample(dir)
+        Calculate()
+        Assert.Equal({"message:" & TP_Smeta.MsgUnableToLoad}, Run("SmetaAllRes", AddressOf CloseMessage))
+
+        App.FileNew()
+        Calculate()
+        Run("SmetaAllRes", AddressOf CloseMessage)
+
+        Dim added = App.ActiveProject.Resources.Cast(Of MSProject.Resource)().Select(Function(r) String.Join(" ", r.Name, r.Code, r.Type, CDbl(r.StandardRate)))
+        Assert.Equal({"Рабочий 1-100 pjResourceTypeWork 10", "Цемент C-200 pjResourceTypeMaterial 85"}, added)
+    End Sub
+
+    ''' <summary>
+    ''' The estimate chosen in the file dialog becomes the estimate path shown on the ribbon; a
+    ''' file that is no estimate is refused by name and the path stays.
+    ''' </summary>
+    <Fact>
+    Public Sub EstimateFileChoiceRefusesAFileThatIsNoEstimate()
+        Dim notes = Path.Combine(dir, "notes.arp")
+        File.WriteAllText(notes, "not an estimate")
+        Dim ribbon As New Ribbon()
+        Dim choose = Function(file As String)
+                         Using answerer As New DialogAnswerer(Sub(f) If FileDialogOf(f) IsNot Nothing Then ChooseFile(f, file) Else f.Close())
+                             ribbon.Ribbon_SmetaFilePath_OpenFileDialog(Nothing)
+                             Return answerer.Seen
+                         End Using
+                     End Function
+        SM.SmetaFilePath = ""
+
+        Assert.Equal({"file:notes.arp", "message:Файл '" & notes & "' не является файлом формата АРПС"}, choose(notes))
+        Assert.Equal("", ribbon.Ribbon_SmetaFilePath_getText(Nothing))
+
+        Assert.Equal({"file:estimate.arp"}, choose(estimate))
+        Assert.Equal(estimate, ribbon.Ribbon_SmetaFilePath_getText(Nothing))
+    End Sub
+
+    ''' <summary>
+    ''' The estimate type chosen in the estimate's editor is saved with the estimate's settings and
+    ''' shown when the editor opens again.
+    ''' </summary>
+    <Fact>
+    Public Sub EstimateEditorSavesTheEstimateType()
+        SM.SmetaFilePath = estimate
+        App.FileNew()
+        Dim shownType As Object = Nothing
+
+        Dim seen = Run("SmetaEdit", Sub(f)
+                                        CType(f, ARPSEdit).cbSmetaType.SelectedValue = CByte(Smeta.ESmetaType._OUT)
+                                        Click(f, "OkButton")
+                                    End Sub)
+        seen.AddRange(Run("SmetaEdit", Sub(f)
+                                           shownType = CType(f, ARPSEdit).cbSmetaType.SelectedValue
+                                           Click(f, "Cancel_Button")
+                                       End Sub))
+
+        Assert.Equal({"ARPSEdit", "ARPSEdit"}, seen)
+        Assert.Equal(CByte(Smeta.ESmetaType._OUT), shownType)
+    End Sub
+
+    ''' <summary>
+    ''' The totals window shows each chapter's cost and the estimate's, from the positions' prices
+    ''' and volumes (19 a unit, 2 and 4 units); the estimate's settings are asked for first.
+    ''' </summary>
+    <Fact>
+    Public Sub TotalsShowTheCostPerChapterAndInAll()
+        SM.SmetaFilePath = estimate
+        App.FileNew()
+        Dim shown As New List(Of String)
+
+        Dim seen = Run("SmetaTotalsView", Sub(f)
+                                              If TypeOf f Is ARPSEdit Then
+                                                  Click(f, "OkButton")
+                                                  Return
+                                              End If
+                                              Dim grid = CType(f, ARPSDocTotalsForm).ArpsDocTotals1.sGrid
+                                              Dim total = grid.Rows(0)
+                                              For Each row In {total}.Concat(total.NestedRows.Cast(Of WinFrame.WinGrid.GridRow)())
+                                                  shown.Add(row.GetCellValue(grid.Columns("Name")) & ": " & row.GetCellValue(grid.Columns("Cost")))
+                                              Next
+                                              f.Close()
+                                          End Sub)
+
+        Assert.Equal({"ARPSEdit", "ARPSDocTotalsForm"}, seen)
+        Assert.Equal({"estimate: " & (114.0).ToString("N"), "Земляные работы: " & (38.0).ToString("N"), "Засыпка: " & (76.0).ToString("N")}, shown)
+    End Sub
+
+    ''' <summary>The construction works' calculation of the active project, as its ribbon button runs it.</summary>
+    Private Shared Sub Calculate()
+        Using New DialogAnswerer(AddressOf CloseMessage)
+            Call New Ribbon().Btn1_PjCalc_Click(Nothing)
+        End Using
+    End Sub
+
+    Private Shared Sub CloseMessage(f As Form)
+        f.Close()
+    End Sub
+End Class
