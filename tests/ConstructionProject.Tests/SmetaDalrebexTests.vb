@@ -2,6 +2,8 @@ Imports System.Text
 Imports System.Windows.Forms
 Imports ConstructionProject
 Imports MSProject = Microsoft.Office.Interop.MSProject
+Imports DalrebexNames = ConstructionProject.My.Resources.DALREBEXLoc_strings
+Imports DalrebexStrings = ConstructionProject.My.Resources.DALREBEXLoc_messages
 
 ''' <summary>
 ''' Jobs of the estimate group (TP_Smeta) and of the construction-works ribbon (DALREBEX) run as
@@ -133,6 +135,70 @@ Public Class SmetaDalrebexTests
         Assert.Equal({"ARPSEdit", "ARPSDocTotalsForm"}, seen)
         Assert.Equal({"estimate: " & (114.0).ToString("N"), "Земляные работы: " & (38.0).ToString("N"), "Засыпка: " & (76.0).ToString("N")}, shown)
     End Sub
+
+    ''' <summary>
+    ''' Converting the open project to a construction project names the custom fields after the
+    ''' template's aliases, fills the work-kind and unit lists, marks the project, and, once the
+    ''' user agrees, applies the construction Gantt view.
+    ''' </summary>
+    <Fact>
+    Public Sub ConvertExistingProjectAddsTheFieldsListsAndAliases()
+        OpenExample(dir)
+        Dim pj = App.ActiveProject
+        Try
+            Dim seen As New List(Of String)
+            Using answerer As New DialogAnswerer(Sub(f) f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Yes").PerformClick())
+                Call New Ribbon().Btn11_ConvertExistingToCP_Click(Nothing)
+                seen = answerer.Seen
+            End Using
+
+            Assert.Equal({"message:" & String.Format(DalrebexStrings.ThisAddin_ConvertPj, vbCrLf)}, seen)
+            Assert.True(CBool(pj.ProjectSummaryTask.Flag18))
+            Assert.Equal(DalrebexNames.tmpl_VIEW_MainGantt, CStr(pj.CurrentView))
+            Assert.Equal(DalrebexNames.tmpl_CF_Number20, App.CustomFieldGetName(MSProject.PjCustomField.pjCustomTaskNumber20))
+            Assert.Equal(DalrebexNames.tmpl_CF_Text22, App.CustomFieldGetName(MSProject.PjCustomField.pjCustomTaskText22))
+            Assert.Superset(Of String)(New HashSet(Of String) From {DalrebexNames.SMR, DalrebexNames.Payment, DalrebexNames.Procurement}, ValueList(MSProject.PjCustomField.pjCustomTaskText29))
+            Assert.Superset(Of String)(New HashSet(Of String) From {DalrebexNames.ML_m3, DalrebexNames.ML_lh}, ValueList(MSProject.PjCustomField.pjCustomTaskText30))
+        Finally
+            For Each field In {MSProject.PjCustomField.pjCustomTaskNumber20, MSProject.PjCustomField.pjCustomTaskText22}
+                App.CustomFieldRename(field, "")
+            Next
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' In a construction project, converting the selected task marks it and its summary task as
+    ''' construction works; in a project that is not one, the task stays as it is.
+    ''' </summary>
+    <Fact>
+    Public Sub TaskConvertMarksTheTaskAndItsParentAsConstructionWorks()
+        OpenExample(dir)
+        Dim tasks = App.ActiveProject.Tasks
+        App.SelectTaskRow(2)
+        Dim ribbon As New Ribbon()
+        ribbon.Btn2_SMR_TaskConvert_Click(Nothing)
+        Assert.Equal("", CStr(tasks(2).Text29))
+
+        App.ActiveProject.ProjectSummaryTask.Flag18 = True
+        Assert.True(ribbon.IsVisibleConvert(Nothing))
+        ribbon.Btn2_SMR_TaskConvert_Click(Nothing)
+
+        Assert.Equal({DALREBEX_Constants.Text29_SMR, DALREBEX_Constants.Text29_SMR, ""}, {1, 2, 3}.Select(Function(i) CStr(tasks(i).Text29)))
+        Assert.Equal(1.0, CDbl(tasks(2).Number20))
+        Assert.False(ribbon.IsVisibleConvert(Nothing))
+    End Sub
+
+    ''' <summary>The values of a custom field's value list.</summary>
+    Private Shared Function ValueList(field As MSProject.PjCustomField) As ISet(Of String)
+        Dim values As New HashSet(Of String)
+        Try
+            Do
+                values.Add(App.CustomFieldValueListGetItem(field, MSProject.PjValueListItem.pjValueListValue, values.Count + 1))
+            Loop
+        Catch ex As ArgumentException
+        End Try
+        Return values
+    End Function
 
     ''' <summary>The construction works' calculation of the active project, as its ribbon button runs it.</summary>
     Private Shared Sub Calculate()
