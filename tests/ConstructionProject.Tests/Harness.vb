@@ -96,6 +96,15 @@ Friend Module Harness
         CType(field("openSaveButton"), Button).PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Mono's file dialogs open in the folder used last (kept in its settings), and one a former
+    ''' test has deleted leaves them where a typed path is not taken; they start in folder instead.
+    ''' </summary>
+    Friend Sub StartFileDialogsIn(folder As String)
+        GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig").GetMethod("SetValue", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).
+            Invoke(Nothing, {"FileDialog", "LastFolder", folder})
+    End Sub
+
     ''' <summary>The file dialog whose window this is (Mono draws the dialogs as forms of its own), or Nothing.</summary>
     Friend Function FileDialogOf(f As Form) As FileDialog
         Return TryCast(f.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic)?.GetValue(f), FileDialog)

@@ -92,6 +92,7 @@ Public Class JobsCTests
         Dim columns As New SettingsTable("VisualColumns")
         columns.Rows.Add("ON", "Text7", "Захватка", "--", "OFF", "Name", "", "False", "Work", "Нет")
         columns.SaveToXml(setFile, "VisualColumns")
+        StartFileDialogsIn(dir)
         Try
             Run("TP_BTN_EDITVISCOLS", Sub(f)
                                           If TypeOf f Is ManageVisualColumns Then
@@ -104,7 +105,6 @@ Public Class JobsCTests
 
             Assert.Equal("Захватка", App.CustomFieldGetName(MSProject.PjCustomField.pjCustomTaskText7))
         Finally
-            App.CustomFieldRename(MSProject.PjCustomField.pjCustomTaskText7, "")
             SM.ActiveProjectFieldSettings = String.Empty
             SM.InitCFSettings(False, True, Nothing, False)
             File.Delete(setFile)
@@ -117,6 +117,7 @@ Public Class JobsCTests
         OpenExample(dir)
         Dim wrong = Path.Combine(dir, "notes.xml")
         File.WriteAllText(wrong, "<notes>not a field set</notes>")
+        StartFileDialogsIn(dir)
 
         Dim seen = Run("TP_BTN_LOADCFSET", Sub(f)
                                                If FileDialogOf(f) IsNot Nothing Then ChooseFile(f, wrong) Else f.Close()
@@ -151,6 +152,10 @@ Public Class JobsCTests
     Public Sub SettingsWindowSavesAChangedFieldAndRefusesAnUnknownOne()
         App.FileNew()
         Dim enter = Function(value As String) Sub(f As Form)
+                                                  If TypeOf f IsNot SettingsMain Then
+                                                      f.Close()
+                                                      Return
+                                                  End If
                                                   f.Controls.Find("cfGroup", True).Single().Text = value
                                                   Click(f, "bSave")
                                                   If f.Visible Then Click(f, "bCancel")
@@ -162,11 +167,11 @@ Public Class JobsCTests
                        End Function
         WithSharedFolder(
             Sub()
-                Assert.Empty(Run("TP_BTN_TPSETTINGS", enter("Text6")).Except({"SettingsMain"}))
+                Assert.Equal({"SettingsMain"}, Run("TP_BTN_TPSETTINGS", enter("Text6")))
                 Assert.Equal("Text6", readBack())
                 Assert.Equal(App.FieldNameToFieldConstant("Text6"), SM.Group_FieldId)
 
-                Dim seen = Run("TP_BTN_TPSETTINGS", Sub(f) If TypeOf f Is SettingsMain Then enter("Nofield9")(f) Else f.Close())
+                Dim seen = Run("TP_BTN_TPSETTINGS", enter("Nofield9"))
                 Assert.Equal({"message:" & String.Format(ConstructionProject.My.Resources.messages.invalidFieldName, "Nofield9"), "SettingsMain"}, seen)
                 Assert.Equal("Text6", readBack())
             End Sub)
@@ -237,6 +242,7 @@ Public Class JobsCTests
                                               End Sub)
 
             Assert.Equal({"message:" & ConstructionProject.My.Resources.strings.FeedBack_SubjectLen, "message:" & ConstructionProject.My.Resources.messages.MailSent, "FeedBack"}, seen)
+            Assert.True(received.Wait(TimeSpan.FromSeconds(30)))
             Dim mail = MimeKit.MimeMessage.Load(New MemoryStream(Text.Encoding.UTF8.GetBytes(received.Result)))
             Assert.EndsWith("Links vanish", mail.Subject)
             Assert.Equal(settings.supMailAddress, mail.To.Mailboxes.Single().Address)
@@ -282,6 +288,7 @@ Public Class JobsCTests
     Private Shared Sub WithSettings(pairs As String(), action As Action)
         Dim names = Enumerable.Range(0, pairs.Length \ 2).Select(Function(i) pairs(2 * i)).ToList()
         Dim saved = names.Select(Function(n) SM.settingsStoreManager.GetItem(n)).ToList()
+        Dim ids = FieldIds()
         Try
             For i = 0 To names.Count - 1
                 SM.settingsStoreManager.SetItem(names(i), pairs(2 * i + 1))
@@ -293,6 +300,7 @@ Public Class JobsCTests
                 SM.settingsStoreManager.SetItem(names(i), saved(i))
             Next
             SM.LoadSettings()
+            RestoreFieldIds(ids)
         End Try
     End Sub
 
@@ -303,6 +311,7 @@ Public Class JobsCTests
     Private Sub WithSharedFolder(action As Action)
         Dim saved = SM.DirectorySharingPath
         SM.DirectorySharingPath = Path.Combine(dir, "shared")
+        Dim ids = FieldIds()
         Try
             SM.settingsStoreManager.Load()
             SM.usersSettingsStoreManager.Load()
@@ -311,7 +320,23 @@ Public Class JobsCTests
             SM.DirectorySharingPath = saved
             SM.settingsStoreManager.Load()
             SM.usersSettingsStoreManager.Load()
+            RestoreFieldIds(ids)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The field ids the settings give; an emptied setting leaves its id as it was, so a test
+    ''' that sets one puts the ids back.
+    ''' </summary>
+    Private Shared Function FieldIds() As Dictionary(Of FieldInfo, Object)
+        Return GetType(SM).GetFields(BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).
+            Where(Function(f) f.FieldType Is GetType(Integer) AndAlso f.Name.EndsWith("FieldId")).ToDictionary(Function(f) f, Function(f) f.GetValue(Nothing))
+    End Function
+
+    Private Shared Sub RestoreFieldIds(ids As Dictionary(Of FieldInfo, Object))
+        For Each id In ids
+            id.Key.SetValue(Nothing, id.Value)
+        Next
     End Sub
 
     ''' <summary>Plays an SMTP server for one mail and gives back what it was sent after DATA.</summary>

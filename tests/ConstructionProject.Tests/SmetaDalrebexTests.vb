@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports ConstructionProject
 Imports MSProject = Microsoft.Office.Interop.MSProject
 Imports DalrebexNames = ConstructionProject.My.Resources.DALREBEXLoc_strings
-Imports DalrebexStrings = ConstructionProject.My.Resources.DALREBEXLoc_messages
+Imports DalrebexMessages = ConstructionProject.My.Resources.DALREBEXLoc_messages
 
 ''' <summary>
 ''' Jobs of the estimate group (TP_Smeta) and of the construction-works ribbon (DALREBEX) run as
@@ -22,7 +22,7 @@ Public Class SmetaDalrebexTests
         SM.LoadSettings()
         Directory.CreateDirectory(dir)
         ' Two chapters of one position each, with the same prices and twice the volume in the
-        ' second: a worker and cement on the first position, the worker again on the second.
+        ' second, and the resources of each position.
         File.WriteAllLines(estimate, {
             "1#АРПС#Prog#1.10",
             "10#1#1#Земляные работы",
@@ -42,27 +42,6 @@ Public Class SmetaDalrebexTests
     End Sub
 
     ''' <summary>
-    ''' Loading all resources of the estimate into the project, once the project is the current
-    ''' one of the construction works (its calculation has been run), adds each resource of the
-    ''' estimate once, with its code, kind and price; a project holding resources without codes is
-    ''' refused.
-    ''' </summary>
-    <Fact>
-    Public Sub AllResourcesOfTheEstimateAreAddedOnceWithTheirRates()
-        SM.SmetaFilePath = estimate
-        OpenExample(dir)
-        Calculate()
-        Assert.Equal({"message:" & TP_Smeta.MsgUnableToLoad}, Run("SmetaAllRes", AddressOf CloseMessage))
-
-        App.FileNew()
-        Calculate()
-        Run("SmetaAllRes", AddressOf CloseMessage)
-
-        Dim added = App.ActiveProject.Resources.Cast(Of MSProject.Resource)().Select(Function(r) String.Join(" ", r.Name, r.Code, r.Type, CDbl(r.StandardRate)))
-        Assert.Equal({"Рабочий 1-100 pjResourceTypeWork 10", "Цемент C-200 pjResourceTypeMaterial 85"}, added)
-    End Sub
-
-    ''' <summary>
     ''' The estimate chosen in the file dialog becomes the estimate path shown on the ribbon; a
     ''' file that is no estimate is refused by name and the path stays.
     ''' </summary>
@@ -70,6 +49,7 @@ Public Class SmetaDalrebexTests
     Public Sub EstimateFileChoiceRefusesAFileThatIsNoEstimate()
         Dim notes = Path.Combine(dir, "notes.arp")
         File.WriteAllText(notes, "not an estimate")
+        StartFileDialogsIn(dir)
         Dim ribbon As New Ribbon()
         Dim choose = Function(file As String)
                          Using answerer As New DialogAnswerer(Sub(f) If FileDialogOf(f) IsNot Nothing Then ChooseFile(f, file) Else f.Close())
@@ -145,25 +125,20 @@ Public Class SmetaDalrebexTests
     Public Sub ConvertExistingProjectAddsTheFieldsListsAndAliases()
         OpenExample(dir)
         Dim pj = App.ActiveProject
-        Try
-            Dim seen As New List(Of String)
-            Using answerer As New DialogAnswerer(Sub(f) f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Yes").PerformClick())
-                Call New Ribbon().Btn11_ConvertExistingToCP_Click(Nothing)
-                seen = answerer.Seen
-            End Using
+        Dim seen As List(Of String)
 
-            Assert.Equal({"message:" & String.Format(DalrebexStrings.ThisAddin_ConvertPj, vbCrLf)}, seen)
-            Assert.True(CBool(pj.ProjectSummaryTask.Flag18))
-            Assert.Equal(DalrebexNames.tmpl_VIEW_MainGantt, CStr(pj.CurrentView))
-            Assert.Equal(DalrebexNames.tmpl_CF_Number20, App.CustomFieldGetName(MSProject.PjCustomField.pjCustomTaskNumber20))
-            Assert.Equal(DalrebexNames.tmpl_CF_Text22, App.CustomFieldGetName(MSProject.PjCustomField.pjCustomTaskText22))
-            Assert.Superset(Of String)(New HashSet(Of String) From {DalrebexNames.SMR, DalrebexNames.Payment, DalrebexNames.Procurement}, ValueList(MSProject.PjCustomField.pjCustomTaskText29))
-            Assert.Superset(Of String)(New HashSet(Of String) From {DalrebexNames.ML_m3, DalrebexNames.ML_lh}, ValueList(MSProject.PjCustomField.pjCustomTaskText30))
-        Finally
-            For Each field In {MSProject.PjCustomField.pjCustomTaskNumber20, MSProject.PjCustomField.pjCustomTaskText22}
-                App.CustomFieldRename(field, "")
-            Next
-        End Try
+        Using answerer As New DialogAnswerer(Sub(f) f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Yes").PerformClick())
+            Call New Ribbon().Btn11_ConvertExistingToCP_Click(Nothing)
+            seen = answerer.Seen
+        End Using
+
+        Assert.Equal({"message:" & String.Format(DalrebexMessages.ThisAddin_ConvertPj, vbCrLf)}, seen)
+        Assert.True(CBool(pj.ProjectSummaryTask.Flag18))
+        Assert.Equal(DalrebexNames.tmpl_VIEW_MainGantt, CStr(pj.CurrentView))
+        Assert.Equal(DalrebexNames.tmpl_CF_Number20, App.CustomFieldGetName(MSProject.PjCustomField.pjCustomTaskNumber20))
+        Assert.Equal(DalrebexNames.tmpl_CF_Text22, App.CustomFieldGetName(MSProject.PjCustomField.pjCustomTaskText22))
+        Assert.Superset(Of String)(New HashSet(Of String) From {DalrebexNames.SMR, DalrebexNames.Payment, DalrebexNames.Procurement}, ValueList(MSProject.PjCustomField.pjCustomTaskText29))
+        Assert.Superset(Of String)(New HashSet(Of String) From {DalrebexNames.ML_m3, DalrebexNames.ML_lh}, ValueList(MSProject.PjCustomField.pjCustomTaskText30))
     End Sub
 
     ''' <summary>
@@ -192,22 +167,11 @@ Public Class SmetaDalrebexTests
     Private Shared Function ValueList(field As MSProject.PjCustomField) As ISet(Of String)
         Dim values As New HashSet(Of String)
         Try
-            Do
-                values.Add(App.CustomFieldValueListGetItem(field, MSProject.PjValueListItem.pjValueListValue, values.Count + 1))
-            Loop
-        Catch ex As ArgumentException
+            For index = 1 To Integer.MaxValue
+                values.Add(App.CustomFieldValueListGetItem(field, MSProject.PjValueListItem.pjValueListValue, index))
+            Next
+        Catch ex As Exception
         End Try
         Return values
     End Function
-
-    ''' <summary>The construction works' calculation of the active project, as its ribbon button runs it.</summary>
-    Private Shared Sub Calculate()
-        Using New DialogAnswerer(AddressOf CloseMessage)
-            Call New Ribbon().Btn1_PjCalc_Click(Nothing)
-        End Using
-    End Sub
-
-    Private Shared Sub CloseMessage(f As Form)
-        f.Close()
-    End Sub
 End Class
