@@ -16,7 +16,7 @@ Friend Module Harness
 
     ''' <summary>
     ''' The add-in's start as the host runs it, up to the modules' registration (the steps after it
-    ''' ask for a shared folder in a dialog), once for all test classes.
+    ''' ask for a shared folder in a dialog), and the ribbon loaded, once for all test classes.
     ''' </summary>
     Friend Sub StartAddIn()
         If TPModulesRegistrator.GetRegisteredModule(GetType(ImpExp)) Is Nothing Then Start()
@@ -35,7 +35,17 @@ Friend Module Harness
         [step]("SettingsInit")
         [step]("CreateMainToolbar")
         [step]("FunctionalModulesInit")
+        Call New Ribbon().ribbonLoaded(New LoadedRibbon())
     End Sub
+
+    ''' <summary>The host's ribbon as the add-in's onLoad callback gets it; it redraws nothing here.</summary>
+    Private Class LoadedRibbon
+        Implements Microsoft.Office.Core.IRibbonUI
+        Public Sub Invalidate() Implements Microsoft.Office.Core.IRibbonUI.Invalidate
+        End Sub
+        Public Sub InvalidateControl(ControlID As String) Implements Microsoft.Office.Core.IRibbonUI.InvalidateControl
+        End Sub
+    End Class
 
     Friend Class Host
         Implements IServiceProvider
@@ -76,8 +86,7 @@ Friend Module Harness
     Friend Function Run(id As String, answer As Action(Of Form)) As List(Of String)
         ' Mono's file dialogs open in the folder used last, which a former test may have deleted
         ' (the dialog then stops on a message); they start in the temporary folder instead.
-        GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig")?.GetMethod("SetValue", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic)?.
-            Invoke(Nothing, {"FileDialog", "LastFolder", Path.GetTempPath()})
+        StartFileDialogsIn(Path.GetTempPath())
         Using answerer As New DialogAnswerer(answer)
             CallbackRegistrator.OnAction(id)
             Return answerer.Seen
@@ -94,6 +103,15 @@ Friend Module Harness
         Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(owner)
         CType(field("fileNameComboBox"), ComboBox).Text = fileName
         CType(field("openSaveButton"), Button).PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Mono's file dialogs open in the folder used last (kept in its settings), and one a former
+    ''' test has deleted leaves them where a typed path is not taken; they start in folder instead.
+    ''' </summary>
+    Friend Sub StartFileDialogsIn(folder As String)
+        GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig").GetMethod("SetValue", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).
+            Invoke(Nothing, {"FileDialog", "LastFolder", folder})
     End Sub
 
     ''' <summary>The file dialog whose window this is (Mono draws the dialogs as forms of its own), or Nothing.</summary>

@@ -145,8 +145,7 @@ Public Class JobsBTests
         ' Mono's file dialogs open in the folder used last (kept in its settings), which a former
         ' run may have deleted; they start in the chosen file's folder instead.
         If fileName IsNot Nothing Then
-            GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig")?.GetMethod("SetValue", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic)?.
-                Invoke(Nothing, {"FileDialog", "LastFolder", Path.GetDirectoryName(fileName)})
+            StartFileDialogsIn(Path.GetDirectoryName(fileName))
         End If
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick,
