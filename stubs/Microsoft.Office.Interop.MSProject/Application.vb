@@ -35,7 +35,8 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Property Name As String = "Project"
         Public Property Version As String = "16.0"
         Public Property Build As String = "16.0.5000"
-        Public Property LocaleID As Integer = Globalization.CultureInfo.CurrentCulture.LCID
+        ''' <summary>The UI language: the user's culture's, English (1033) when it has none.</summary>
+        Public Property LocaleID As Integer = If(Globalization.CultureInfo.CurrentCulture.LCID = Globalization.CultureInfo.InvariantCulture.LCID, 1033, Globalization.CultureInfo.CurrentCulture.LCID)
         Public Property Caption As String = "Project"
         Public Property ScreenUpdating As Boolean = True
         Public Property DisplayAlerts As Boolean = True
@@ -189,10 +190,11 @@ Namespace Microsoft.Office.Interop.MSProject
             Return FileOpenEx(Name, [ReadOnly], Merge, TaskInformation, Table, Sheet, NoAuto, UserID, DatabasePassWord, FormatID, Map, openPool)
         End Function
 
-        ''' <summary>Writes the active project to its file; an unsaved project has none and throws.</summary>
+        ''' <summary>Writes the active project to its file; a project never saved is saved as FileSaveAs
+        ''' without a name saves it (the host asks for a name).</summary>
         Public Function FileSave() As Boolean
             If _active Is Nothing Then Return False
-            If _active.Path = "" Then Throw New InvalidOperationException("The project has not been saved yet; use FileSaveAs.")
+            If _active.Path = "" Then Return FileSaveAs()
             If Not RaiseBeforeSave(_active, False) Then Return False
             Mspdi.Write(_active, _active.FullName)
             _active.Saved = True
@@ -313,8 +315,9 @@ Namespace Microsoft.Office.Interop.MSProject
             Return True
         End Function
 
-        ''' <summary>The alias of a custom field; empty when it has none.</summary>
+        ''' <summary>The alias of a custom field; empty when it has none. Any other field throws, as the host does.</summary>
         Public Function CustomFieldGetName(FieldID As PjCustomField) As String
+            If Not FieldTable.IsCustom(CInt(FieldID)) Then Throw New ArgumentException("The argument value is not valid.")
             Dim n As String = Nothing
             If Fields.Aliases.TryGetValue(CInt(FieldID), n) Then Return n
             Return ""

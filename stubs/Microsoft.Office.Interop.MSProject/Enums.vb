@@ -421,8 +421,8 @@ Namespace Microsoft.Office.Interop.MSProject
     End Enum
 
     Public Enum PjUnit
-        pjDay = 0
-        pjHour = 1
+        pjDay = 7
+        pjHour = 5
     End Enum
 
     Public Enum PjValueListItem

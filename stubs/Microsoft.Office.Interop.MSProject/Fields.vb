@@ -5043,9 +5043,10 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("Guid", value)
             End Set
         End Property
+        ''' <summary>The assignment's place in its task's assignments (1 for the first).</summary>
         Public Property Index As Object
             Get
-                Return GetValue("Index")
+                Return Task.Assignments.Items.IndexOf(Me) + 1
             End Get
             Set(value As Object)
                 SetValue("Index", value)

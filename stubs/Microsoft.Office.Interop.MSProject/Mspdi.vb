@@ -1,7 +1,8 @@
 ' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject):
 ' the host's native file format, MSPDI XML (namespace http://schemas.microsoft.com/project),
 ' read and written whatever the file's extension. Durations and work are kept in minutes, as
-' the object model gives them; the file holds them as ISO 8601 durations (PT8H0M0S).
+' the object model gives them; the file holds them as ISO 8601 durations (PT8H0M0S), a link's
+' lag in tenths of a minute and the default work units as WorkFormat (1 minutes ... 5 months).
 Imports System.Xml.Linq
 
 Namespace Microsoft.Office.Interop.MSProject
@@ -52,6 +53,7 @@ Namespace Microsoft.Office.Interop.MSProject
             p.MinutesPerDay = minutesPerDay
             p.MinutesPerWeek = Num(root.Element(ns + "MinutesPerWeek"), 2400)
             p.DaysPerMonth = Num(root.Element(ns + "DaysPerMonth"), 20)
+            If root.Element(ns + "WorkFormat") IsNot Nothing Then p.DefaultWorkUnits = CInt(Num(root.Element(ns + "WorkFormat"), 2)) * 2 + 1
 
             Dim fieldIds As New Dictionary(Of String, Integer)
             For Each ea In root.Elements(ns + "ExtendedAttributes").Elements(ns + "ExtendedAttribute")
@@ -79,14 +81,14 @@ Namespace Microsoft.Office.Interop.MSProject
                 t.OutlineLevel = CShort(Num(x.Element(ns + "OutlineLevel"), 1))
                 ReadItem(x, t, taskText, taskDates, taskDurations, taskNumbers, taskFlags)
                 For Each link In x.Elements(ns + "PredecessorLink")
-                    t.Values("~pred" & CStr(link.Element(ns + "PredecessorUID"))) = CInt(Num(link.Element(ns + "Type"), 1))
+                    t.Values("~pred" & CStr(link.Element(ns + "PredecessorUID"))) = {CInt(Num(link.Element(ns + "Type"), 1)), Num(link.Element(ns + "LinkLag"), 0) / 10}
                 Next
             Next
             p.Tasks.Renumber()
             For Each t In p.Tasks.Items
                 For Each k In t.Values.Keys.Where(Function(key) key.StartsWith("~pred")).ToList()
                     Dim from = p.Tasks.Items.FirstOrDefault(Function(o) o.UniqueID = CInt(k.Substring(5)))
-                    If from IsNot Nothing Then t.TaskDependencies.Items.Add(New TaskDependency With {.From = from, .[To] = t, .Type = CType(t.Values(k), PjTaskLinkType), .Lag = 0})
+                    If from IsNot Nothing Then t.TaskDependencies.Items.Add(New TaskDependency With {.From = from, .[To] = t, .Type = CType(t.Values(k)(0), PjTaskLinkType), .Lag = t.Values(k)(1)})
                     t.Values.Remove(k)
                 Next
             Next
@@ -183,7 +185,8 @@ Namespace Microsoft.Office.Interop.MSProject
             Next
             root.Add(New XElement(ns + "MinutesPerDay", CInt(If(IsNumeric(p.MinutesPerDay) AndAlso CDbl(p.MinutesPerDay) > 0, p.MinutesPerDay, 480))),
                      New XElement(ns + "MinutesPerWeek", CInt(If(IsNumeric(p.MinutesPerWeek) AndAlso CDbl(p.MinutesPerWeek) > 0, p.MinutesPerWeek, 2400))),
-                     New XElement(ns + "DaysPerMonth", CInt(If(IsNumeric(p.DaysPerMonth) AndAlso CDbl(p.DaysPerMonth) > 0, p.DaysPerMonth, 20))))
+                     New XElement(ns + "DaysPerMonth", CInt(If(IsNumeric(p.DaysPerMonth) AndAlso CDbl(p.DaysPerMonth) > 0, p.DaysPerMonth, 20))),
+                     New XElement(ns + "WorkFormat", (CInt(p.DefaultWorkUnits) - 1) \ 2))
 
             Dim used As New SortedSet(Of Integer)
             Dim items As New List(Of _FieldStore)(p.Tasks.Items)
@@ -219,7 +222,8 @@ Namespace Microsoft.Office.Interop.MSProject
                     New XElement(ns + "Summary", If(t.Summary, 1, 0)))
                 WriteItem(x, t, taskText, taskDates, taskDurations, taskNumbers, taskFlags)
                 For Each d In t.TaskDependencies.Items
-                    x.Add(New XElement(ns + "PredecessorLink", New XElement(ns + "PredecessorUID", d.From.UniqueID), New XElement(ns + "Type", CInt(d.Type))))
+                    x.Add(New XElement(ns + "PredecessorLink", New XElement(ns + "PredecessorUID", d.From.UniqueID), New XElement(ns + "Type", CInt(d.Type)),
+                                         New XElement(ns + "LinkLag", CDbl(If(IsNumeric(d.Lag), d.Lag, 0)) * 10)))
                 Next
                 tasks.Add(x)
             Next

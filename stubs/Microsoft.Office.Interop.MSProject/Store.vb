@@ -60,6 +60,7 @@ Namespace Microsoft.Office.Interop.MSProject
         Private Shared ReadOnly byId As New Dictionary(Of Integer, String)
         Private Shared ReadOnly byName As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
         Private Shared nextEnterprise As Integer = 190000000
+        Private Shared ReadOnly declared As New HashSet(Of Integer)
         Private Const TaskBase As Integer = 188743680
         Private Const ResourceBase As Integer = 205520896
         Private Const AssignmentBase As Integer = 255852544
@@ -129,7 +130,13 @@ Namespace Microsoft.Office.Interop.MSProject
                 id = nextEnterprise
             End If
             Add(id, entity, name)
+            declared.Add(id)
             Return id
+        End Function
+
+        ''' <summary>True for a custom field: Text1, Number5... or one the project file declares.</summary>
+        Friend Shared Function IsCustom(id As Integer) As Boolean
+            Return declared.Contains(id) OrElse (Known(id) AndAlso System.Text.RegularExpressions.Regex.IsMatch(byId(id), "^(Text|Number|Flag|OutlineCode|Cost|Date|Duration|Start|Finish)\d+$"))
         End Function
 
         ''' <summary>The constant of a field by its own name; 0 for a name that has none.</summary>
@@ -143,7 +150,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Return byId.ContainsKey(id)
         End Function
 
-        ''' <summary>A new item's value: no date ("NA"), No flags but Active, zero amounts and types,
+        ''' <summary>A new item's value: no date ("NA"), No flags but Active (and a project scheduled from its start), zero amounts and types,
         ''' today as the current date and a new project's start, empty text.</summary>
         Friend Shared Function DefaultValue(name As String) As Object
             Select Case Kind(name)
@@ -153,8 +160,10 @@ Namespace Microsoft.Office.Interop.MSProject
                 Case "Flag", "Summary", "Milestone", "Critical", "Estimated", "Manual", "Marked", "ExternalTask", "Overallocated",
                      "EffortDriven", "Enterprise", "EnterpriseGeneric", "CanLevel", "IsTeam", "IgnoreResourceCalendar", "SubProjectReadOnly", "Budget"
                     Return False
-                Case "Active"
+                Case "Active", "ScheduleFromStart"
                     Return True
+                Case "DefaultWorkUnits"
+                    Return PjUnit.pjHour
                 Case "CurrentDate", "ProjectStart"
                     Return DateTime.Today.AddHours(8)
                 Case "Number", "Cost", "Work", "Duration"

@@ -64,6 +64,71 @@ Public Class HostModelJobsTests
             If saved Is Nothing Then File.Delete(schemas) Else File.WriteAllText(schemas, saved)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Exporting a project never saved, the user says Yes to saving it first: the host saves it as
+    ''' it does a Save As, and the project has its file.
+    ''' </summary>
+    <Fact>
+    Public Sub ExportOfANewProjectSavesItWhenTheUserAgrees()
+        App.FileNew()
+        Dim seen = Run("Excel_ExportToFile",
+            Sub(f)
+                If TypeOf f Is SelectSchema Then CType(f, SelectSchema).tsbSendSchema.PerformClick() Else f.DialogResult = DialogResult.Yes
+            End Sub)
+        Dim saved = App.ActiveProject.FullName
+        Try
+            Assert.True(File.Exists(saved), String.Join("; ", seen))
+        Finally
+            If File.Exists(saved) Then File.Delete(saved)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The works of the demo project's task open from its file; the user removes the task's
+    ''' resource through the resource row's context menu, and its assignment is gone.
+    ''' </summary>
+    <Fact>
+    Public Sub WorksFormRemovesAResourceThroughItsContextMenu()
+        OpenSample("")
+        App.SelectTaskRow(2)
+        Using New DialogAnswerer(Sub(f) f.DialogResult = DialogResult.No)
+            Call New Ribbon().Btn2_SMR_TaskData_Click(Nothing)
+            System.Windows.Forms.Application.DoEvents()
+        End Using
+        Dim works = System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().Single()
+        Try
+            Dim resources = works.SGrid_SMR.Rows(0).NestedRows.OfType(Of WinFrame.WinGrid.NestedGridRow)().Single().NestedGrid
+            resources.SelectElement(resources.Rows(0).Cells(resources.Columns("Resource_Nested").Index))
+            Using New DialogAnswerer(Sub(f) f.DialogResult = DialogResult.Yes)
+                works.ContextMenuStrip1.Show(works.SGrid_SMR, Drawing.Point.Empty)
+                works.TSMI4_DeleteResource.PerformClick()
+            End Using
+            Assert.Equal(0, App.ActiveProject.Tasks(2).Assignments.Count)
+        Finally
+            works.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A construction project whose work is entered in minutes: on opening it the add-in asks for
+    ''' hours or days, and the user's hours become the project's default work units.
+    ''' </summary>
+    <Fact>
+    Public Sub OpeningAProjectWithWorkInMinutesAsksForItsWorkUnits()
+        Using answerer As New DialogAnswerer(Sub(f)
+                                                 Try
+                                                     If TypeOf f Is SetWorkUnits Then Click(f, "Button1_OK")
+                                                 Finally
+                                                     f.Close() ' a failing OK then fails the test instead of leaving the window open
+                                                 End Try
+                                             End Sub)
+            OpenSample("<WorkFormat>1</WorkFormat>")
+            Assert.Equal({"SetWorkUnits"}, answerer.Seen)
+        End Using
+        Assert.Equal(MSProject.PjUnit.pjHour, CType(App.ActiveProject.DefaultWorkUnits, MSProject.PjUnit))
+    End Sub
+
     ''' <summary>
     ''' A task group is made from the template its task names: the template's tasks, in their
     ''' outline, come in under the task, whose other rows stay as they were.
@@ -272,6 +337,13 @@ Public Class HostModelJobsTests
         Assert.Equal(#3/3/2025 8:00:00 AM#, shell.Start)
         Assert.Equal(#3/7/2025 5:00:00 PM#, shell.Finish)
         Assert.Equal(5 * 480, CDbl(shell.Duration))
+    End Sub
+
+    ''' <summary>Opens a copy of the demo project, with the project elements given added to its file.</summary>
+    Private Sub OpenSample(projectElements As String)
+        Dim copy = Path.Combine(dir, "SampleProject.mpp")
+        File.WriteAllText(copy, File.ReadAllText(RepoFile("002_ConstructionProject", "Help", "SampleProject.mpp")).Replace("<ExtendedAttributes>", projectElements & "<ExtendedAttributes>"))
+        App.FileOpenEx(copy)
     End Sub
 
     ''' <summary>Runs a job with the resource module's assignment and task fields set, as its settings keep them.</summary>
