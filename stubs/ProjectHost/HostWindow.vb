@@ -1,10 +1,11 @@
 ' The host: its window. The add-in's ribbons on top (their tabs side by side), the active
 ' project's view under it: its task list, or its resource sheet when the view applied (from the
 ' View menu or by ViewApply) is a resource view; the host's own file commands (open, save, save
-' as) in its menu. Moving the selection makes the ribbons ask their callbacks again, as the
-' controls that follow the active cell need; a right click on a row shows the host's context
-' menu of a task or a resource with the add-in's entries. Closing the window raises the
-' application's ApplicationBeforeClose and then the add-in's Shutdown.
+' as) in its menu. The row of the active cell is shown selected; moving the selection makes the
+' ribbons ask their callbacks again, as the controls that follow the active cell need; a right
+' click on a row shows the host's context menu of a task or a resource with the add-in's entries.
+' Closing the window raises the application's ApplicationBeforeClose and then the add-in's
+' Shutdown.
 Imports MSProject = Microsoft.Office.Interop.MSProject
 
 Friend Class HostWindow
@@ -16,6 +17,8 @@ Friend Class HostWindow
     Private ReadOnly taskList As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True, .HideSelection = False, .MultiSelect = False}
     Private ReadOnly status As New StatusStrip()
     Private ReadOnly statusText As New ToolStripStatusLabel()
+    ''' <summary>While the view is drawn anew: its selection is the active cell's, not the user's choice.</summary>
+    Private showing As Boolean
 
     Friend Sub New(app As MSProject.Application, addIn As AddInHost)
         Me.app = app
@@ -77,9 +80,11 @@ Friend Class HostWindow
         MyBase.OnFormClosed(e)
     End Sub
 
-    ''' <summary>The active view of the active project: its resources in a resource view, else its tasks, indented by outline level.</summary>
+    ''' <summary>The active view of the active project: its resources in a resource view, else its tasks, indented by outline level;
+    ''' the row of the active cell selected.</summary>
     Private Sub ShowProject()
         Dim p = app.ActiveProject
+        showing = True
         taskList.BeginUpdate()
         taskList.Items.Clear()
         Dim headers = If(OnResources(), {"ID", "Name", "Type", "Material Label", "Initials"}, {"ID", "Name", "Duration", "Start", "Finish", "Resource Names"})
@@ -102,6 +107,7 @@ Friend Class HostWindow
                     row.SubItems.Add(r.Type.ToString().Replace("pjResourceType", ""))
                     row.SubItems.Add(CStr(r.MaterialLabel))
                     row.SubItems.Add(CStr(r.Initials))
+                    row.Tag = r
                     taskList.Items.Add(row)
                 Next
             Else
@@ -119,8 +125,13 @@ Friend Class HostWindow
             End If
             statusText.Text = p.FullName & "  |  " & p.Tasks.Count & " tasks, " & p.Resources.Count & " resources" &
                 If(addIn Is Nothing, "  |  no add-in", "")
+            Dim current = If(OnResources(), CObj(app.ActiveCell.Resource), app.ActiveCell.Task)
+            For Each row As ListViewItem In taskList.Items
+                row.Selected = current IsNot Nothing AndAlso row.Tag Is current
+            Next
         End If
         taskList.EndUpdate()
+        showing = False
     End Sub
 
     ''' <summary>Whether the active project's view lists resources (Resource Sheet, Resource Usage...).</summary>
@@ -130,7 +141,7 @@ Friend Class HostWindow
 
     ''' <summary>Moves the active cell to the row chosen; the ribbons ask their callbacks again.</summary>
     Private Sub TaskSelected(sender As Object, e As EventArgs)
-        If taskList.SelectedItems.Count = 0 Then Return
+        If showing OrElse taskList.SelectedItems.Count = 0 Then Return
         If OnResources() Then
             app.SelectRow(taskList.SelectedIndices(0) + 1, False)
         Else

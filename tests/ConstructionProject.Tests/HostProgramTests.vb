@@ -234,10 +234,47 @@ Public Class HostProgramTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The works' dialogs whose window is made as wide as their list and button panel open with
+    ''' their buttons wholly shown: the subcontractor choice, the acts, the procurement manager
+    ''' and the main-task choice.
+    ''' </summary>
+    <Theory>
+    <InlineData(GetType(ChooseSubcontractor))>
+    <InlineData(GetType(ActsManager))>
+    <InlineData(GetType(ProcManager))>
+    <InlineData(GetType(SetMainTask))>
+    Public Sub WorksDialogsShowTheirButtons(dialog As Type)
+        OpenExample(dir)
+        Using f = CType(Activator.CreateInstance(dialog), Form)
+            If TypeOf f Is ChooseSubcontractor Then CType(f, ChooseSubcontractor).pj = App.ActiveProject
+            If TypeOf f Is SetMainTask Then CType(f, SetMainTask).SummaryTask = App.ActiveProject.Tasks(1)
+            f.Show()
+            System.Windows.Forms.Application.DoEvents()
+
+            Assert.Empty(Descendants(f).OfType(Of Button)().Where(Function(b) Not Shown(b)).Select(Function(b) b.Name))
+        End Using
+    End Sub
+
 #Region "Helpers"
     ''' <summary>The id the markup gives a ribbon or menu entry.</summary>
     Private Shared Function Id(item As ToolStripItem) As String
         Return CType(item.Tag, XElement).Attribute("id").Value
+    End Function
+
+    Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Descendants(x)))
+    End Function
+
+    ''' <summary>Whether the control lies wholly inside each of its containers.</summary>
+    Private Shared Function Shown(c As Control) As Boolean
+        Dim area = c.RectangleToScreen(c.ClientRectangle)
+        Dim p = c.Parent
+        While p IsNot Nothing
+            If Not p.RectangleToScreen(p.ClientRectangle).Contains(area) Then Return False
+            p = p.Parent
+        End While
+        Return True
     End Function
 
     ''' <summary>The buttons the ribbon shows on its tabs.</summary>
