@@ -649,9 +649,10 @@ Friend Class SaveAsExcelXML
 
                                 ' Folders are rebuilt from the local path below the temp folder,
                                 ' starting again at the exchange root. Example: temp C:\Temp\ and
-                                ' document C:\Temp\Block A\x.xlsx give Block A. RootFolder and
+                                ' document C:\Temp\Block A\x.xlsx give Block A; a document in the
+                                ' temp folder itself stays at the root. RootFolder and
                                 ' SubfolderName are not applied on this path.
-                                Dim mFolders = IO.Path.GetDirectoryName(infDoc.Name).Substring(Path.GetTempPath.Length).Split(System.IO.Path.DirectorySeparatorChar)
+                                Dim mFolders = IO.Path.GetDirectoryName(infDoc.Name).Substring(Path.GetTempPath.Length - 1).Split(System.IO.Path.DirectorySeparatorChar)
                                 For Each fld As String In mFolders
                                     If Not String.IsNullOrEmpty(fld) Then
                                         resultFolder = _client.CreateFolder(resultFolder, fld)
@@ -850,7 +851,7 @@ Friend Class SaveAsExcelXML
                             If (SM.exportType = ExcelExportType.WBS) Then 'WBS
                                 resultFolder = rootKou
 
-                                Dim mFolders = IO.Path.GetDirectoryName(infDoc.Name).Substring(Path.GetTempPath.Length).Split(System.IO.Path.DirectorySeparatorChar)
+                                Dim mFolders = IO.Path.GetDirectoryName(infDoc.Name).Substring(Path.GetTempPath.Length - 1).Split(System.IO.Path.DirectorySeparatorChar)
                                 For Each fld As String In mFolders
                                     If Not String.IsNullOrEmpty(fld) Then
                                         resultFolder = _client.CreateFolder(resultFolder, fld)

@@ -1820,7 +1820,7 @@ FunctionExit:
                 ' при обходе начинаем сначала
                 CType(PPInterop.application, MSP._MSProject).SelectBeginning()
 
-                DoEPS(PPInterop.application.ActiveProject.Name, cfList)
+                DoEPS(IO.Path.GetFileNameWithoutExtension(PPInterop.application.ActiveProject.Name), cfList)
             Catch ex As Exception
                 Misc.ShowExtError("", ex.ToString)
             End Try

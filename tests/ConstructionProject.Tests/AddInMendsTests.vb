@@ -1,11 +1,14 @@
+Imports System.Text
 Imports System.Windows.Forms
+Imports System.Xml.Linq
 Imports ConstructionProject
 Imports MSProject = Microsoft.Office.Interop.MSProject
 
 ''' <summary>
 ''' Jobs of the add-in that nothing started or that a slip stopped: the DALREBEX project matching,
 ''' the autostart script's field settings, the Excel exports by schema, the act file of the
-''' estimate, the project cards and the DALREBEX value check.
+''' estimate, the project cards and the DALREBEX value check; the estimate, subproject and
+''' subtask jobs with the installer's settings.
 ''' </summary>
 Public Class AddInMendsTests
     Implements IDisposable
@@ -188,7 +191,148 @@ Public Class AddInMendsTests
         Assert.DoesNotContain("Excavation", message)
     End Sub
 
-#Region "Harness"
+    ''' <summary>
+    ''' With the installer's resource-budget fields, loading an estimate into the resource budget
+    ''' adds its chapters and positions, each position's volume and the work and materials its
+    ''' norms give: 5 m3 of concrete work at 3 h/m3 of a worker and 1 m3/m3 of concrete.
+    ''' </summary>
+    <Fact>
+    Public Sub EstimateLoadedIntoTheResourceBudgetGivesTheNormsAssignments()
+        OpenExample(dir)
+        Dim estimate = Path.Combine(dir, "est.arp")
+        File.WriteAllLines(estimate, {
+            "1#АРПС#Prog#1.10", "10#1#1#Земляные работы",
+            "20#1#E01-01#м3#Разработка грунта#0#10#5#0#4#0#0#0#3#1#0#0#0#0#0#0#0#0#0#0#1#2#0#0#0",
+            "30#1-100#чел.-ч#Рабочий#0#2#10#10#10", "10#1#2#Бетонные работы",
+            "20#2#E06-01#м3#Бетонирование#0#10#5#0#4#0#0#0#3#1#0#0#0#0#0#0#0#0#0#0#1#5#0#0#0",
+            "30#1-100#чел.-ч#Рабочий#0#3#10#10#10", "30#401-0001#м3#Бетон#2#1#500#500#500"}, Encoding.GetEncoding(866))
+        Dim savedPath = SM.SmetaFilePath
+        Try
+            SM.SmetaFilePath = estimate
+            WithShippedSettings({"cfRBNormCode", "cfRBFormula", "cfRBActualMode", "cfRBCalcMode", "cfRBAssnResKind", "cfRBFixedExpense",
+                                 "cfRBProductivity", "cfRBRate", "cfRBQuantity", "cfRBUtilization", "cfRBCorrection"},
+                                Sub() Run("SmetaLoadRBProj", Sub(f) ChooseFile(f, If(FileDialogOf(f) Is Nothing, Nothing, Path.Combine(dir, "norms.xml")))))
+        Finally
+            SM.SmetaFilePath = savedPath
+        End Try
+
+        Dim tasks = App.ActiveProject.Tasks.Cast(Of MSProject.Task)().ToDictionary(Function(t) CStr(t.Name))
+        Assert.True(tasks("Бетонные работы").Summary)
+        Dim concrete = tasks("Бетонирование").Assignments.Cast(Of MSProject.Assignment)().ToDictionary(Function(a) CStr(a.ResourceName))
+        Assert.Equal(5, CDbl(concrete("Бетонирование").Units), 3)
+        Assert.Equal(15 * 60, CDbl(concrete("Рабочий").Work), 3)
+        Assert.Equal(5, CDbl(concrete("Бетон").Units), 3)
+        Assert.Equal(4 * 60, CDbl(tasks("Разработка грунта").Assignments.Cast(Of MSProject.Assignment)().Single(Function(a) a.ResourceName = "Рабочий").Work), 3)
+    End Sub
+
+    ''' <summary>
+    ''' With the installer's settings, recalculating a summary's subtasks rounds their durations
+    ''' to whole hours when rounding is on: 150 minutes become 120.
+    ''' </summary>
+    <Fact>
+    Public Sub RecalculatingSubtasksRoundsTheirDurationsToWholeHours()
+        OpenExample(dir)
+        App.ActiveProject.Tasks(2).Duration = 150
+        App.SelectTaskRow(1)
+        Dim saved = SM.settingsStoreManager.GetItem("needRound")
+        Try
+            SM.settingsStoreManager.SetItem("needRound", "True")
+            WithShippedSettings({"cfWeightKoeff"}, Sub() Run("TP_BTN_RECALCSUBTASKS", Sub(f) f.Close()))
+        Finally
+            SM.settingsStoreManager.SetItem("needRound", saved)
+        End Try
+
+        Assert.Equal(120, CDbl(App.ActiveProject.Tasks(2).Duration))
+    End Sub
+
+    ''' <summary>
+    ''' With the installer's settings, undoing a subproject puts a task of the subproject's name in
+    ''' its place and deletes the subproject's file.
+    ''' </summary>
+    <Fact>
+    Public Sub UndoingASubprojectPutsATaskInItsPlaceAndDeletesItsFile()
+        Dim subproject = Path.Combine(dir, "Steel frame - example.mpp")
+        File.Copy(RepoFile("stubs", "ProjectHost", "example.xml"), subproject)
+        OpenExample(dir)
+        App.ActiveProject.Tasks(4).Subproject = subproject
+        App.SelectTaskRow(4)
+
+        Dim seen As List(Of String) = Nothing
+        WithShippedSettings({"cfCost"}, Sub() seen = Run("TP_BTN_UNDOSUBPROJ", Sub(f) If f.AcceptButton IsNot Nothing Then f.AcceptButton.PerformClick() Else f.Close()))
+
+        Assert.Equal({"message:" & ConstructionProject.My.Resources.messages.Delete_subproject}, seen)
+        Assert.Equal("", CStr(App.ActiveProject.Tasks(4).Subproject))
+        Assert.False(File.Exists(subproject))
+    End Sub
+
+    ''' <summary>
+    ''' Updating the project cards of a saved master project gives its subproject task the value
+    ''' of the task field paired with each project field.
+    ''' </summary>
+    <Fact>
+    Public Sub ProjectCardsGiveTheSubprojectTaskThePairedFieldsValue()
+        OpenExample(dir)
+        Dim task = App.ActiveProject.Tasks(4)
+        task.Subproject = Path.Combine(dir, "Steel frame - example.mpp")
+        task.Text3 = "Card"
+        Dim saved = {SM.CustomFields, SM.TaskCustomFields}
+        Try
+            SM.CustomFields = "Text4"
+            SM.TaskCustomFields = "Text3"
+
+            Assert.Empty(Run("TP_BTN_UPDPRJCARD", Sub(f) f.Close()))
+        Finally
+            SM.CustomFields = saved(0)
+            SM.TaskCustomFields = saved(1)
+        End Try
+
+        Assert.Equal("Card", task.Text4)
+    End Sub
+
+    ''' <summary>
+    ''' The export by WBS with the shipped task form, which groups by no field, puts its one
+    ''' document in the local exchange folder itself.
+    ''' </summary>
+    <Fact>
+    Public Sub WbsExportWithTheShippedTaskFormPutsTheFormInTheExchangeFolder()
+        OpenExample(dir)
+        Using zip = Ionic.Zip.ZipFile.Read(RepoFile("002_ConstructionProject", "Help", "SampleExchangeForm.xlsx"))
+            zip("ExcelSchemas.xml").Extract(Path.GetDirectoryName(SM.ExcelSchemasPath), Ionic.Zip.ExtractExistingFileAction.OverwriteSilently)
+        End Using
+        Dim saved = SM.settingsStoreManager.GetItem("LFExFormFolder")
+        Dim seen As List(Of String)
+        Try
+            SM.settingsStoreManager.SetItem("LFExFormFolder", dir)
+            SM.LoadSettings()
+            seen = Run("Excel_ExportByWBS", AddressOf ChooseSchemaAndFile)
+        Finally
+            SM.settingsStoreManager.SetItem("LFExFormFolder", saved)
+        End Try
+
+        Assert.True(File.Exists(Path.Combine(dir, "Форма задач_example.xlsx")), String.Join("; ", seen))
+    End Sub
+
+    #Region "Harness"
+    ''' <summary>Runs the job with these settings as the installer ships them (InitalTPSettings), then puts the former values back.</summary>
+    Private Shared Sub WithShippedSettings(names As String(), job As Action)
+        Dim ns = XNamespace.Get("http://schemas.microsoft.com/office/project/server/webservices/LookupTableDataSet/")
+        Dim shipped = XDocument.Load(RepoFile("002_ConstructionProject", "InitalTPSettings", "Settings_SyneVik")).Root.Elements(ns + "LookupTableTrees").
+            ToDictionary(Function(e) e.Element(ns + "LT_VALUE_TEXT").Value, Function(e) CStr(e.Element(ns + "LT_VALUE_DESC")))
+        Dim saved = names.Select(Function(n) SM.settingsStoreManager.GetItem(n)).ToList()
+        Try
+            For Each n In names
+                SM.settingsStoreManager.SetItem(n, If(shipped.ContainsKey(n), shipped(n), ""))
+            Next
+            SM.LoadSettings()
+            job()
+        Finally
+            For i = 0 To names.Length - 1
+                SM.settingsStoreManager.SetItem(names(i), saved(i))
+            Next
+            SM.LoadSettings()
+        End Try
+    End Sub
+
     ''' <summary>
     ''' The schema file as the schema editor writes it, with one schema: the task names grouped
     ''' into documents by the crew in Text5, one document a summary task.
