@@ -133,6 +133,7 @@ Friend Module Harness
         Public ReadOnly Seen As New List(Of String)
         Private ReadOnly answer As Action(Of Form)
         Private ReadOnly handled As New HashSet(Of Form)
+        Private pending As Form
         Private WithEvents timer As New Timer With {.Interval = 50}
 
         Public Sub New(answer As Action(Of Form))
@@ -143,6 +144,9 @@ Friend Module Harness
         Private Sub Tick(sender As Object, e As EventArgs) Handles timer.Tick
             Dim f = System.Windows.Forms.Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso x.Modal AndAlso Not handled.Contains(x))
             If f Is Nothing Then Return
+            ' Answered on the tick after the one that first sees it: a close sent while Mono still
+            ' starts the window's modal loop is lost, and the job would wait on it.
+            If f IsNot pending Then pending = f : Return
             handled.Add(f)
             ' Answered from the form's own queue, so that windows the answer opens are answered in turn.
             f.BeginInvoke(Sub()
