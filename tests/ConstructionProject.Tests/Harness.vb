@@ -85,8 +85,9 @@ Friend Module Harness
     ''' <summary>Runs the command by its id as a click does; each modal window it opens is handed to answer.</summary>
     Friend Function Run(id As String, answer As Action(Of Form)) As List(Of String)
         ' Mono's file dialogs open in the folder used last, which a former test may have deleted
-        ' (the dialog then stops on a message); they start in the temporary folder instead.
-        StartFileDialogsIn(Path.GetTempPath())
+        ' (the dialog then stops on a message); they start in an empty folder instead (one that
+        ' lists many files is drawn past what the X server allocates, and the dialog fails).
+        StartFileDialogsIn(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "ConstructionProject.Tests.Dialogs")).FullName)
         Using answerer As New DialogAnswerer(answer)
             CallbackRegistrator.OnAction(id)
             Return answerer.Seen
