@@ -116,9 +116,9 @@ Public Class TemplatesStandardFragmentsWorksControl
             SM.settingsStoreManager.SetItem("cfSrcCost", cfSrcCost.Text)
             SM.settingsStoreManager.SetItem("cfCost", cfCost.Text)
 
-            SM.settingsStoreManager.GetBool("needRound", needRound.Checked)
-            SM.settingsStoreManager.GetBool("showClosingWarning", showClosingWarning.Checked)
-            SM.settingsStoreManager.GetBool("woTempl", woTempl.Checked)
+            SM.settingsStoreManager.SetItem("needRound", needRound.Checked)
+            SM.settingsStoreManager.SetItem("showClosingWarning", showClosingWarning.Checked)
+            SM.settingsStoreManager.SetItem("woTempl", woTempl.Checked)
 
             SM.settingsStoreManager.SetItem("cfTaskType", cfTaskType.Text)
             SM.settingsStoreManager.SetItem("cfSupervisor", cfSupervisor.Text)

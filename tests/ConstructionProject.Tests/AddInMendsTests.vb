@@ -312,6 +312,22 @@ Public Class AddInMendsTests
         Assert.True(File.Exists(Path.Combine(dir, "Форма задач_example.xlsx")), String.Join("; ", seen))
     End Sub
 
+    ''' <summary>"Сохранить" of the settings window keeps the template panel's "Округлять" tick.</summary>
+    <Fact>
+    Public Sub TemplatePanelSavesTheRoundingTick()
+        Dim saved = SM.settingsStoreManager.GetItem("needRound")
+        Try
+            Dim panel As New TemplatesStandardFragmentsWorksControl()
+            panel.LoadSettings()
+            panel.needRound.Checked = Not panel.needRound.Checked
+            panel.SaveSettings()
+
+            Assert.Equal(panel.needRound.Checked, SM.settingsStoreManager.GetBool("needRound"))
+        Finally
+            SM.settingsStoreManager.SetItem("needRound", saved)
+        End Try
+    End Sub
+
     #Region "Harness"
     ''' <summary>Runs the job with these settings as the installer ships them (InitalTPSettings), then puts the former values back.</summary>
     Private Shared Sub WithShippedSettings(names As String(), job As Action)
