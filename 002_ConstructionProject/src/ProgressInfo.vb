@@ -4,7 +4,9 @@ Imports System.Threading
 
 Public Class ProgressInfo
     ''' <summary>
-    ''' Polls the shared reporter every 1000 ms, starting at once.
+    ''' Polls the shared reporter every 1000 ms, starting once the window is shown: a close from
+    ''' the timer before the window is up (a job that ends at once) would dispose the form that
+    ''' Application.Run is about to show.
     ''' </summary>
     Private WithEvents updTimer As System.Threading.Timer
     Dim logPath As String
@@ -26,7 +28,7 @@ Public Class ProgressInfo
         ' Добавьте все инициализирующие действия после вызова InitializeComponent().
         Me.Text = worker.WorkName
 
-        updTimer = New System.Threading.Timer(AddressOf updateProgress, worker, 0, 1000)
+        updTimer = New System.Threading.Timer(AddressOf updateProgress, worker, Timeout.Infinite, 1000)
         Try
             Dim path As String = IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location)
             logPath = path & "\Log\Progress.txt"
@@ -36,6 +38,10 @@ Public Class ProgressInfo
         Catch ex As Exception
 
         End Try
+    End Sub
+
+    Private Sub ProgressInfo_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
+        updTimer.Change(0, 1000)
     End Sub
 
     Private Sub updateProgress(ByVal stateInfo As Object)

@@ -87,7 +87,7 @@ Friend Class HostWindow
         showing = True
         taskList.BeginUpdate()
         taskList.Items.Clear()
-        Dim headers = If(OnResources(), {"ID", "Name", "Type", "Material Label", "Initials"}, {"ID", "Name", "Duration", "Start", "Finish", "Resource Names"})
+        Dim headers = If(OnResources(), {"ID", "Name", "Type", "Material Label", "Initials", "Std. Rate", "Code"}, {"ID", "Name", "Duration", "Start", "Finish", "Resource Names"})
         If Not taskList.Columns.Cast(Of ColumnHeader)().Select(Function(c) c.Text).SequenceEqual(headers) Then
             taskList.Columns.Clear()
             For Each header In headers
@@ -107,6 +107,8 @@ Friend Class HostWindow
                     row.SubItems.Add(r.Type.ToString().Replace("pjResourceType", ""))
                     row.SubItems.Add(CStr(r.MaterialLabel))
                     row.SubItems.Add(CStr(r.Initials))
+                    row.SubItems.Add(CStr(r.StandardRate))
+                    row.SubItems.Add(CStr(r.Code))
                     row.Tag = r
                     taskList.Items.Add(row)
                 Next

@@ -42,6 +42,27 @@ Public Class SmetaDalrebexTests
     End Sub
 
     ''' <summary>
+    ''' Loading all resources of the estimate into the project, once the project is the current
+    ''' one of the construction works (its calculation has been run), adds each resource of the
+    ''' estimate once, with its code, kind and price; a project holding resources without codes is
+    ''' refused.
+    ''' </summary>
+    <Fact>
+    Public Sub AllResourcesOfTheEstimateAreAddedOnceWithTheirRates()
+        SM.SmetaFilePath = estimate
+        OpenExample(dir)
+        Calculate()
+        Assert.Equal({"message:" & TP_Smeta.MsgUnableToLoad}, Run("SmetaAllRes", AddressOf CloseMessage))
+
+        App.FileNew()
+        Calculate()
+        Run("SmetaAllRes", AddressOf CloseMessage)
+
+        Dim added = App.ActiveProject.Resources.Cast(Of MSProject.Resource)().Select(Function(r) String.Join(" ", r.Name, r.Code, r.Type, CDbl(r.StandardRate)))
+        Assert.Equal({"Рабочий 1-100 pjResourceTypeWork 10", "Цемент C-200 pjResourceTypeMaterial 85"}, added)
+    End Sub
+
+    ''' <summary>
     ''' The estimate chosen in the file dialog becomes the estimate path shown on the ribbon; a
     ''' file that is no estimate is refused by name and the path stays.
     ''' </summary>
@@ -174,4 +195,15 @@ Public Class SmetaDalrebexTests
         End Try
         Return values
     End Function
+
+    ''' <summary>The construction works' calculation of the active project, as its ribbon button runs it.</summary>
+    Private Shared Sub Calculate()
+        Using New DialogAnswerer(AddressOf CloseMessage)
+            Call New Ribbon().Btn1_PjCalc_Click(Nothing)
+        End Using
+    End Sub
+
+    Private Shared Sub CloseMessage(f As Form)
+        f.Close()
+    End Sub
 End Class
