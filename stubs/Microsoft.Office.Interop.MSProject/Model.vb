@@ -346,6 +346,12 @@ Namespace Microsoft.Office.Interop.MSProject
             End Get
         End Property
 
+        Friend Overrides ReadOnly Property MinutesPerDay As Double
+            Get
+                Return 60 * If(IsNumeric(_project.HoursPerDay) AndAlso CDbl(_project.HoursPerDay) > 0, CDbl(_project.HoursPerDay), 8)
+            End Get
+        End Property
+
         ''' <summary>True for a task with deeper tasks below it and for a subproject's task.</summary>
         Public Property Summary As Boolean
             Get

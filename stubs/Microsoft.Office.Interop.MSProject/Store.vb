@@ -20,11 +20,19 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' resource or assignment come first, and a handler may cancel the change. (The file reader
         ''' and the host's own bookkeeping set Values directly.)</summary>
         Friend Sub SetValue(name As String, value As Object)
+            If TypeOf value Is String AndAlso {"Start", "Finish", "Date", "Duration"}.Contains(FieldTable.Kind(name)) Then value = FieldTable.FromText(name, CStr(value), MinutesPerDay)
             If Owner IsNot Nothing AndAlso Not Owner.OnBeforeChange(Me, name, value) Then Return
             Values(name) = value
         End Sub
 
         Friend MustOverride ReadOnly Property Entity As PjFieldType
+
+        ''' <summary>The minutes of a working day, in which the host reads a duration typed in days.</summary>
+        Friend Overridable ReadOnly Property MinutesPerDay As Double
+            Get
+                Return 480
+            End Get
+        End Property
 
         ''' <summary>The application whose events a change raises; Nothing for a project's own fields.</summary>
         Friend Overridable ReadOnly Property Owner As _MSProject
@@ -182,6 +190,29 @@ Namespace Microsoft.Office.Interop.MSProject
             Next
             If n = "BaselineStart" OrElse n = "BaselineFinish" Then Return n
             Return n
+        End Function
+
+        ''' <summary>Text set on a date or duration field, read as the host reads typed text: a date,
+        ''' or a number of minutes, hours ("h"), days ("d", "days", "дн") or weeks; "NA" or nothing
+        ''' clears it. Other text the host refuses.</summary>
+        Friend Shared Function FromText(name As String, value As String, minutesPerDay As Double) As Object
+            If value = "" OrElse value = "NA" Then Return value
+            Dim dt As DateTime, n As Double
+            If Kind(name) <> "Duration" Then
+                If DateTime.TryParse(value, dt) Then Return dt
+            Else
+                Dim m = System.Text.RegularExpressions.Regex.Match(value, "^\s*([\d.,]+)\s*(\p{L}*)\.?\s*$")
+                If m.Success AndAlso (Double.TryParse(m.Groups(1).Value, Globalization.NumberStyles.Float, Globalization.CultureInfo.CurrentCulture, n) OrElse
+                                      Double.TryParse(m.Groups(1).Value, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, n)) Then
+                    Select Case m.Groups(2).Value.ToLowerInvariant()
+                        Case "", "m", "min", "mins", "minute", "minutes", "мин" : Return n
+                        Case "h", "hr", "hrs", "hour", "hours", "ч" : Return n * 60
+                        Case "d", "day", "days", "дн", "день", "дня", "дней" : Return n * minutesPerDay
+                        Case "w", "wk", "wks", "week", "weeks", "нед" : Return n * minutesPerDay * 5
+                    End Select
+                End If
+            End If
+            Throw New System.Runtime.InteropServices.COMException("The argument value is not valid.")
         End Function
 
         ''' <summary>Text handed to SetField, as the field keeps it.</summary>

@@ -64,24 +64,31 @@ Public Class ExcelImportTests
 
     ''' <summary>
     ''' Export to the local folders, the user changes the form there and saves it later, import
-    ''' from the local folders: the document is found changed and its values reach the project.
+    ''' from the local folders: the document is found changed and its values reach the project,
+    ''' also for a user whose decimal separator is a comma (the time of saving is a number).
     ''' </summary>
     <Fact>
     Public Sub LocalFoldersImportLoadsTheChangedTrackedForm()
-        OpenExample(dir)
-        App.ActiveProject.CurrentDate = Date.Today
-        Keep(SM.LocalFoldersTrackingPath, Nothing)
-        Dim seen = Run("Excel_ExportToLocalFolders", Answer(Nothing))
-        Dim tracking As New SkyDriveIntegration.DocumentTrackingManager(SM.LocalFoldersTrackingPath, "LocalFoldersTracking")
-        Dim written = PPInterop.GetFullPath(CStr(tracking.DocumentsTable.Rows.Cast(Of DataRow)().Single()("FullPath")))
-        Edit(written, "Excavation", "Trenching", "Ground", 4)
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
+        Try
+            OpenExample(dir)
+            App.ActiveProject.CurrentDate = Date.Today
+            Keep(SM.LocalFoldersTrackingPath, Nothing)
+            Dim seen = Run("Excel_ExportToLocalFolders", Answer(Nothing))
+            Dim tracking As New SkyDriveIntegration.DocumentTrackingManager(SM.LocalFoldersTrackingPath, "LocalFoldersTracking")
+            Dim written = PPInterop.GetFullPath(CStr(tracking.DocumentsTable.Rows.Cast(Of DataRow)().Single()("FullPath")))
+            Edit(written, "Excavation", "Trenching", "Ground", 4)
 
-        seen.AddRange(Run("Excel_ImportFromLocalFolders", Answer(Nothing)))
+            seen.AddRange(Run("Excel_ImportFromLocalFolders", Answer(Nothing)))
 
-        Dim t = App.ActiveProject.Tasks.Item(2)
-        Assert.True("Trenching" = CStr(t.Name), String.Join("; ", seen))
-        Assert.Equal("Ground", CStr(t.Text1))
-        Assert.Equal(4 * 480.0, CDbl(t.Duration))
+            Dim t = App.ActiveProject.Tasks.Item(2)
+            Assert.True("Trenching" = CStr(t.Name), String.Join("; ", seen))
+            Assert.Equal("Ground", CStr(t.Text1))
+            Assert.Equal(4 * 480.0, CDbl(t.Duration))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     ''' <summary>

@@ -887,7 +887,9 @@ Partial Public Class OpenXmlCreator
                         value = Date.FromOADate(value)
                         dataType = "DateTime"
                     Else
-                        value = CDbl(value)
+                        ' The file holds culture-independent text, as XmlConvert writes it;
+                        ' "0.25" is 0.25 whatever the thread culture.
+                        value = System.Xml.XmlConvert.ToDouble(value)
                         If Not style Is Nothing AndAlso style.NumberFormat = "0%" Then
                             ' This mirrors the write path: a stored 0.15 under "0%" becomes 15.
                             value = value * 100
