@@ -83,6 +83,7 @@ Namespace Microsoft.Office.Interop.MSProject
     End Enum
 
     Public Enum PjCustomField
+        pjCustomResourceFlag17 = 205522993
         pjCustomResourceOutlineCode1 = 205523017
         pjCustomResourceOutlineCode10 = 205523026
         pjCustomResourceOutlineCode2 = 205523018

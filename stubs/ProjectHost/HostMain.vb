@@ -1,7 +1,8 @@
 ' The host: the start of ProjectHost, a small program that plays the scheduling host. It creates
-' the application object, opens the project file named on its command line (or a new empty
-' project), loads the add-in ConstructionProject.Connect through the VSTO stand-in when
-' ConstructionProject.dll is found, and shows its window.
+' the application object (with a new empty project when no file is named), loads the add-in
+' ConstructionProject.Connect through the VSTO stand-in when ConstructionProject.dll is found,
+' then opens the project file named on its command line, as the host does, so the add-in's open
+' handling runs for it, and shows its window.
 '
 '   ProjectHost.exe [project.xml|project.mpp] [--addin path\ConstructionProject.dll]
 '
@@ -36,11 +37,7 @@ Friend Module HostMain
         End While
 
         Dim app As New MSProject.Application()
-        If projectFile IsNot Nothing Then
-            app.FileOpenEx(projectFile)
-        Else
-            app.FileNew()
-        End If
+        If projectFile Is Nothing Then app.FileNew()
 
         Dim addIn As AddInHost = Nothing
         Dim found = FindAddIn(addInPath)
@@ -58,6 +55,7 @@ Friend Module HostMain
         Else
             Console.Error.WriteLine("No add-in: " & AddInFile & " was not found.")
         End If
+        If projectFile IsNot Nothing Then app.FileOpenEx(projectFile)
 
         Application.Run(New HostWindow(app, addIn))
     End Sub

@@ -1,9 +1,11 @@
 ' The host: its window. The add-in's ribbons on top (their tabs side by side), the active
 ' project's view under it: its task list, or its resource sheet when the view applied (from the
 ' View menu or by ViewApply) is a resource view; the host's own file commands (open, save, save
-' as) in its menu. The row of the active cell is shown selected; moving the selection makes the
-' ribbons ask their callbacks again, as the controls that follow the active cell need; a right
-' click on a row shows the host's context menu of a task or a resource with the add-in's entries.
+' as) in its menu. The row of the active cell is shown selected; moving the selection, a host
+' command (a view switch) or a ribbon's action (which may change the view, the active cell or its
+' task) makes the ribbons ask their callbacks again, as the controls that follow the active cell
+' need; a right click on a row shows the host's context menu of a task or a resource with the
+' add-in's entries.
 ' Closing the window raises the application's ApplicationBeforeClose and then the add-in's
 ' Shutdown.
 Imports MSProject = Microsoft.Office.Interop.MSProject
@@ -60,7 +62,7 @@ Friend Class HostWindow
         MyBase.OnLoad(e)
         If addIn IsNot Nothing Then
             For Each view In addIn.Ribbons
-                AddHandler view.ActionDone, AddressOf ShowProject
+                AddHandler view.ActionDone, AddressOf ShowAgain
                 view.Show(tabs, Me)
             Next
         End If
@@ -182,6 +184,12 @@ Friend Class HostWindow
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, "Project", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
+        ShowAgain()
+    End Sub
+
+    ''' <summary>The view drawn anew and the ribbons asked again: the view, the active cell or the task under it may have changed.</summary>
+    Private Sub ShowAgain()
         ShowProject()
+        If addIn IsNot Nothing Then addIn.Ribbons.ForEach(Sub(v) v.Invalidate())
     End Sub
 End Class

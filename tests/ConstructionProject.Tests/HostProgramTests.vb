@@ -197,6 +197,20 @@ Public Class HostProgramTests
         End Using
     End Sub
 
+    ''' <summary>Converting the open project names the resources' contractor flag too, so it is found by that name.</summary>
+    <Fact>
+    Public Sub ConvertExistingProjectNamesTheResourcesContractorFlag()
+        OpenExample(dir)
+        Dim resource = App.ActiveProject.Resources(1)
+        resource.Flag17 = True
+        Using New DialogAnswerer(Sub(f) f.DialogResult = DialogResult.No)
+            Call New Ribbon().Btn11_ConvertExistingToCP_Click(Nothing)
+        End Using
+
+        Dim flag = App.FieldNameToFieldConstant(ConstructionProject.My.Resources.DALREBEXLoc_strings.tmpl_CF_Flag17_Res, MSProject.PjFieldType.pjResource)
+        Assert.Equal("Yes", resource.GetField(flag))
+    End Sub
+
     ''' <summary>
     ''' In the resource sheet the unit button shows for a material resource under the cursor, not for
     ''' a work resource; OK in its window keeps the chosen unit in the resource and closes the window
