@@ -57,6 +57,10 @@ Public Class SmetaDalrebexTests
         App.FileNew()
         Calculate()
         Run("SmetaAllRes", AddressOf CloseMessage)
+        ' The job's progress window runs on a thread of its own: it is let come and go, as a
+        ' window still starting when the test run ends takes the whole run down.
+        Threading.SpinWait.SpinUntil(AddressOf ProgressOpen, 5000)
+        Threading.SpinWait.SpinUntil(Function() Not ProgressOpen(), 5000)
 
         Dim added = App.ActiveProject.Resources.Cast(Of MSProject.Resource)().Select(Function(r) String.Join(" ", r.Name, r.Code, r.Type, CDbl(r.StandardRate)))
         Assert.Equal({"Рабочий 1-100 pjResourceTypeWork 10", "Цемент C-200 pjResourceTypeMaterial 85"}, added)
@@ -202,6 +206,14 @@ Public Class SmetaDalrebexTests
             Call New Ribbon().Btn1_PjCalc_Click(Nothing)
         End Using
     End Sub
+
+    Private Shared Function ProgressOpen() As Boolean
+        Try
+            Return System.Windows.Forms.Application.OpenForms.OfType(Of ProgressInfo)().Any()
+        Catch ex As InvalidOperationException ' the list changed while read
+            Return True
+        End Try
+    End Function
 
     Private Shared Sub CloseMessage(f As Form)
         f.Close()
