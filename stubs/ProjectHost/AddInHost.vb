@@ -23,6 +23,8 @@ Friend Class AddInHost
 
     ''' <summary>The first start object (the add-in's Connect).</summary>
     Friend Property AddIn As AddInBase
+    ''' <summary>The add-in's assembly.</summary>
+    Friend Property Assembly As Assembly
     ''' <summary>The ribbons of the start objects, in their order.</summary>
     Friend ReadOnly Property Ribbons As New List(Of RibbonView)
 
@@ -33,7 +35,8 @@ Friend Class AddInHost
     End Function
 
     Friend Sub Load(path As String)
-        Dim asm = Assembly.LoadFrom(path)
+        Dim asm = System.Reflection.Assembly.LoadFrom(path)
+        Assembly = asm
         Dim types As Type()
         Try
             types = asm.GetTypes()

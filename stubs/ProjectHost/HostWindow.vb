@@ -5,7 +5,7 @@
 ' ribbons ask their callbacks again, as the controls that follow the active cell need; a right
 ' click on a row shows the host's context menu of a task or a resource with the add-in's entries.
 ' Closing the window raises the application's ApplicationBeforeClose and then the add-in's
-' Shutdown.
+' Shutdown; the add-in's code, whose forms are not the host's window, does not close it.
 Imports MSProject = Microsoft.Office.Interop.MSProject
 
 Friend Class HostWindow
@@ -68,6 +68,12 @@ Friend Class HostWindow
     End Sub
 
     Protected Overrides Sub OnFormClosing(e As FormClosingEventArgs)
+        ' The host's window is no form of the add-in's: a Close from the add-in's code (as when it
+        ' closes its open forms with a project) leaves it open.
+        If addIn IsNot Nothing AndAlso New StackTrace().GetFrames().Any(Function(f) f.GetMethod()?.DeclaringType?.Assembly Is addIn.Assembly) Then
+            e.Cancel = True
+            Return
+        End If
         If Not app.Quit() Then
             e.Cancel = True
             Return

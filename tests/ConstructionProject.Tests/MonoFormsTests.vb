@@ -112,6 +112,21 @@ Public Class MonoFormsTests
         Assert.Equal("Excavator crew", resourceRows.Single().Cells(0).Text)
     End Sub
 
+    ''' <summary>A task of the procurement kind (as the field's value list names it) opens its procurements from the DALREBEX tab.</summary>
+    <Fact>
+    Public Sub ProcurementTaskOpensItsProcurements()
+        Dim dalrebex As New DALREBEX_Ribbon()
+        Using New DialogAnswerer(AddressOf Answer)
+            Call New Ribbon().Btn11_ConvertExistingToCP_Click(Nothing)
+            App.ActiveProject.Tasks(4).Text29 = DALREBEX_Constants.Text29_Procurement
+            App.SelectTaskRow(4)
+
+            dalrebex.Btn5_Proc_TaskData_Click(Nothing)
+        End Using
+
+        Assert.Equal("Steel frame", Opened(Of DALREBEX_Grid_Procure)().Text)
+    End Sub
+
     ''' <summary>
     ''' A user typed into the users grid's empty row is saved to the users list; a row given a
     ''' folder but no name is refused when the list is saved.
