@@ -162,6 +162,10 @@ Partial Public Class CreateExcelSchema
 
         selectedFieldsView.Table = _selectedFields
         selectedFieldsView.Sort = "Ord"
+        ' Mono's grids map their columns to the view's fields when bound, not when the view gets
+        ' its table later: both are bound again to their views, which have their tables now.
+        selectedFieldsGridView.DataSource = Nothing : selectedFieldsGridView.DataSource = selectedFieldsView
+        fieldsGridView.DataSource = Nothing : fieldsGridView.DataSource = fieldsView
 
         synchCodeView.Table = _selectedFields
         synchCodeView.Sort = "Alias"

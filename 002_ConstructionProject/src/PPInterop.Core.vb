@@ -146,8 +146,9 @@ Partial Friend Module PPInterop
     ''' <summary>
     ''' The task fields the settings and exchange forms offer: Name (as the host names it in
     ''' English), LocalName (Russian), LocalNameUA (Ukrainian), Type (Text, Number, Cost, Date,
-    ''' Start, Finish, Duration, Flag, Work, Percent, OutlineCode, Notes) and Access ("R/W", or "R"
-    ''' for the fields the host computes).
+    ''' Start, Finish, Duration, Flag, Work, Percent, OutlineCode, Notes), Access ("R/W", or "R/O"
+    ''' for the fields the host computes), Style (the type, which the schema editors format by) and
+    ''' Enterprize ("No": none is a server's enterprise field).
     ''' </summary>
     Friend ReadOnly Property PjTaskFields As DataTable
         Get
@@ -161,9 +162,11 @@ Partial Friend Module PPInterop
         For Each c In {"Name", "LocalName", "LocalNameUA", "Type", "Access"}
             t.Columns.Add(c, GetType(String))
         Next
+        t.Columns.Add("Style", GetType(String), "Type")
+        t.Columns.Add("Enterprize", GetType(String)).DefaultValue = "No"
         t.PrimaryKey = {t.Columns("Name")}
-        For Each f In {({"Unique ID", "Уникальный идентификатор", "Унікальний ідентифікатор", "Number", "R"}),
-                       ({"ID", "Ид.", "Ід.", "Number", "R"}),
+        For Each f In {({"Unique ID", "Уникальный идентификатор", "Унікальний ідентифікатор", "Number", "R/O"}),
+                       ({"ID", "Ид.", "Ід.", "Number", "R/O"}),
                        ({"Name", "Название", "Назва", "Text", "R/W"}),
                        ({"WBS", "СДР", "СДР", "Text", "R/W"}),
                        ({"Outline Level", "Уровень структуры", "Рівень структури", "Number", "R/W"}),
@@ -177,9 +180,9 @@ Partial Friend Module PPInterop
                        ({"Actual Work", "Фактические трудозатраты", "Фактичні трудовитрати", "Work", "R/W"}),
                        ({"Remaining Work", "Оставшиеся трудозатраты", "Залишкові трудовитрати", "Work", "R/W"}),
                        ({"Baseline Work", "Базовые трудозатраты", "Базові трудовитрати", "Work", "R/W"}),
-                       ({"Cost", "Затраты", "Витрати", "Cost", "R"}),
+                       ({"Cost", "Затраты", "Витрати", "Cost", "R/O"}),
                        ({"Fixed Cost", "Фиксированные затраты", "Фіксовані витрати", "Cost", "R/W"}),
-                       ({"Actual Cost", "Фактические затраты", "Фактичні витрати", "Cost", "R"}),
+                       ({"Actual Cost", "Фактические затраты", "Фактичні витрати", "Cost", "R/O"}),
                        ({"Baseline Cost", "Базовые затраты", "Базові витрати", "Cost", "R/W"}),
                        ({"% Complete", "% завершения", "% завершення", "Percent", "R/W"}),
                        ({"% Work Complete", "% завершения по трудозатратам", "% завершення за трудовитратами", "Percent", "R/W"}),

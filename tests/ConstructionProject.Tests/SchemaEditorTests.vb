@@ -1,0 +1,114 @@
+Imports System.Windows.Forms
+Imports ConstructionProject
+Imports DocumentFormat.OpenXml.Packaging
+Imports OX = DocumentFormat.OpenXml.Spreadsheet
+
+''' <summary>
+''' The exchange-schema editor ("Создать схему" in the schema list of the Excel export): the schema
+''' it saves is listed, an export with it writes the chosen fields and an import reads them back.
+''' </summary>
+Public Class SchemaEditorTests
+    Implements IDisposable
+
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "SchemaEditorTests_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly saved As New Dictionary(Of String, String)
+
+    Public Sub New()
+        StartAddIn()
+        Directory.CreateDirectory(dir)
+        ' No schema yet, and an open period; the user's own files are put back afterwards.
+        For Each kept In {(SM.ExcelSchemasPath, "<Schemas></Schemas>"), (SM.TimesheetPeriodsFile, "<Periods><Periods><Guid>" & Guid.NewGuid().ToString() & "</Guid><PeriodLabel>1</PeriodLabel>" &
+                $"<StartDate>{Date.Today.AddDays(-10):s}</StartDate><EndDate>{Date.Today.AddDays(20):s}</EndDate><Closed>false</Closed></Periods></Periods>")}
+            saved(kept.Item1) = If(File.Exists(kept.Item1), File.ReadAllText(kept.Item1), Nothing)
+            File.WriteAllText(kept.Item1, kept.Item2)
+        Next
+        BulkOfPeriods.Reload()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+        For Each kept In saved
+            If kept.Value Is Nothing Then File.Delete(kept.Key) Else File.WriteAllText(kept.Key, kept.Value)
+        Next
+        BulkOfPeriods.Reload()
+        Directory.Delete(dir, True)
+    End Sub
+
+    ''' <summary>
+    ''' The user creates a schema with Name and Text1 (alias "Section"), exports the example project
+    ''' with it, changes a task's Section in the workbook and imports it: the task takes the value.
+    ''' </summary>
+    <Fact>
+    Public Sub CreatedSchemaExportsAndImportsItsChosenFields()
+        OpenExample(dir)
+        App.ActiveProject.CurrentDate = Date.Today
+        Dim listed As New List(Of String)
+        ' "Создать схему" in the schema list; then the list again: the schema is there, is opened
+        ' in the editor and saved as it is ("Изменить схему"), and the export uses it.
+        Dim seen = Run("Excel_ExportToFile",
+            Sub(f)
+                If TypeOf f Is SelectSchema Then
+                    CType(f, SelectSchema).tsbCreateSchema.PerformClick()
+                    f.Close()
+                Else
+                    Answer(f, Nothing)
+                End If
+            End Sub)
+        Dim target = Path.Combine(dir, "out.xlsx")
+        seen.AddRange(Run("Excel_ExportToFile",
+            Sub(f)
+                If TypeOf f Is SelectSchema Then
+                    With CType(f, SelectSchema)
+                        listed.AddRange(.dgvShemas.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("ID").Value)))
+                        .tsbEditSchema.PerformClick()
+                        .tsbSendSchema.PerformClick()
+                    End With
+                Else
+                    Answer(f, target)
+                End If
+            End Sub))
+        Assert.True(listed.Count = 1 AndAlso listed(0).EndsWith("1"), String.Join("; ", seen))
+        Dim written = Directory.GetFiles(dir, "*.xlsx").Single()
+        Using pkg As SpreadsheetDocument = SpreadsheetDocument.Open(written, True)
+            Dim strings = pkg.WorkbookPart.SharedStringTablePart.SharedStringTable
+            Dim cells = pkg.WorkbookPart.WorksheetParts.Single().Worksheet.Descendants(Of OX.Cell)().ToList()
+            Dim textOf = Function(c As OX.Cell) If(c.DataType Is Nothing, c.CellValue?.Text, strings.ChildElements(CInt(c.CellValue.Text)).InnerText)
+            Assert.Contains("Section", cells.Select(textOf))
+            Dim cell = cells.Single(Function(c) textOf(c) = "Earthworks")
+            strings.AppendChild(New OX.SharedStringItem(New OX.Text("Ground")))
+            cell.DataType = OX.CellValues.SharedString
+            cell.CellValue = New OX.CellValue(CStr(strings.ChildElements.Count - 1))
+        End Using
+
+        seen.AddRange(Run("Excel_ImportFromFile",
+            Sub(f)
+                If TypeOf f Is SelectSchema Then CType(f, SelectSchema).tsbSendSchema.PerformClick() Else Answer(f, written)
+            End Sub))
+
+        Assert.True("Ground" = CStr(App.ActiveProject.Tasks.Item(2).Text1), String.Join("; ", seen))
+    End Sub
+
+    ''' <summary>The user's part in the other windows: the editor's fields, the file, OK to messages and the import preview.</summary>
+    Private Shared Sub Answer(f As Form, fileName As String)
+        If TypeOf f Is CreateExcelSchema Then
+            ' The fields tab: Name and Text1 are picked (again, when editing: they stay once) and added.
+            With CType(f, CreateExcelSchema)
+                .TabControl1.SelectedTab = .TabControl1.TabPages.Cast(Of TabPage)().Single(Function(p) p.Contains(.fieldsGridView))
+                For Each row As DataGridViewRow In .fieldsGridView.Rows
+                    row.Cells(0).Selected = {"Name", "Text1"}.Contains(CStr(row.Cells("FieldName").Value))
+                Next
+                .addFieldButton.PerformClick()
+            End With
+            Click(f, "OK_Button")
+        ElseIf TypeOf f Is LoadFromExcelXML Then
+            Click(f, "OK_Button")
+        ElseIf FileDialogOf(f) IsNot Nothing Then
+            ChooseFile(f, fileName)
+        ElseIf f.GetType().Name = "MessageBoxForm" Then
+            f.DialogResult = DialogResult.OK
+        Else
+            If TypeOf f Is FeedBack Then Console.WriteLine(Bugs.LastException)
+            f.DialogResult = DialogResult.Cancel
+        End If
+    End Sub
+End Class
