@@ -158,7 +158,7 @@ Public Class ExcelImportTests
     Private Shared Function Answer(fileName As String) As Action(Of Form)
         Return Sub(f)
                    If TypeOf f Is SelectSchema Then
-                       CType(f, SelectSchema).tsbSendSchema.PerformClick()
+                       ClickExchangeForm(f).tsbSendSchema.PerformClick()
                    ElseIf TypeOf f Is LoadFromDocServices Then
                        CType(f, LoadFromDocServices).tsb_Load.PerformClick()
                        f.Close()

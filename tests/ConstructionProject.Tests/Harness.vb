@@ -120,6 +120,19 @@ Friend Module Harness
         Return TryCast(f.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic)?.GetValue(f), FileDialog)
     End Function
 
+    ''' <summary>
+    ''' Clicks the exchange form's row (the chosen one, else the first, if any) in the schema list, as a
+    ''' user does before a toolbar button: that makes the forms' grid the one the buttons act on.
+    ''' </summary>
+    Friend Function ClickExchangeForm(f As Form) As SelectSchema
+        Dim list = CType(f, SelectSchema)
+        Dim row = If(list.dgvShemas.CurrentRow, list.dgvShemas.Rows.Cast(Of DataGridViewRow)().FirstOrDefault())
+        If row Is Nothing Then Return list
+        list.dgvShemas.ClearSelection()
+        row.Selected = True
+        Return list
+    End Function
+
     Friend Sub Click(f As Form, button As String)
         CType(f.Controls.Find(button, True).Single(), Button).PerformClick()
     End Sub

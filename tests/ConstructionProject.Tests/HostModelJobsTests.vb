@@ -42,7 +42,7 @@ Public Class HostModelJobsTests
             Dim seen = Run("Excel_ExportToFile",
                 Sub(f)
                     If TypeOf f Is SelectSchema Then
-                        With CType(f, SelectSchema)
+                        With ClickExchangeForm(f)
                             .dgvShemas.CurrentCell = .dgvShemas.Rows(0).Cells(0)
                             .tsbSendSchema.PerformClick()
                         End With
@@ -74,7 +74,7 @@ Public Class HostModelJobsTests
         App.FileNew()
         Dim seen = Run("Excel_ExportToFile",
             Sub(f)
-                If TypeOf f Is SelectSchema Then CType(f, SelectSchema).tsbSendSchema.PerformClick() Else f.DialogResult = DialogResult.Yes
+                If TypeOf f Is SelectSchema Then ClickExchangeForm(f).tsbSendSchema.PerformClick() Else f.DialogResult = DialogResult.Yes
             End Sub)
         Dim saved = App.ActiveProject.FullName
         Try

@@ -102,7 +102,7 @@ Public Class HostProgramTests
             SM.settingsStoreManager.SetItem("smtpEmail", "planner@example.test")
 
             Dim seen = Run("Excel_ExportByEmail", Sub(f)
-                                                      If TypeOf f Is SelectSchema Then CType(f, SelectSchema).tsbSendSchema.PerformClick() Else f.DialogResult = DialogResult.OK
+                                                      If TypeOf f Is SelectSchema Then ClickExchangeForm(f).tsbSendSchema.PerformClick() Else f.DialogResult = DialogResult.OK
                                                   End Sub)
 
             server.Join(15000)

@@ -118,7 +118,7 @@ Public Class InstallerFilesTests
             Dim seen = Run("Excel_ExportToFile",
                            Sub(f)
                                If TypeOf f Is SelectSchema Then
-                                   CType(f, SelectSchema).tsbSendSchema.PerformClick()
+                                   ClickExchangeForm(f).tsbSendSchema.PerformClick()
                                ElseIf FileDialogOf(f) IsNot Nothing Then
                                    ChooseFile(f, Path.Combine(dir, "demo.xlsx"))
                                ElseIf Not TypeOf f Is ProgressControlForm Then

@@ -58,7 +58,7 @@ Public Class SchemaEditorTests
         seen.AddRange(Run("Excel_ExportToFile",
             Sub(f)
                 If TypeOf f Is SelectSchema Then
-                    With CType(f, SelectSchema)
+                    With ClickExchangeForm(f)
                         listed.AddRange(.dgvShemas.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("ID").Value)))
                         .tsbEditSchema.PerformClick()
                         .tsbSendSchema.PerformClick()
@@ -82,7 +82,7 @@ Public Class SchemaEditorTests
 
         seen.AddRange(Run("Excel_ImportFromFile",
             Sub(f)
-                If TypeOf f Is SelectSchema Then CType(f, SelectSchema).tsbSendSchema.PerformClick() Else Answer(f, written)
+                If TypeOf f Is SelectSchema Then ClickExchangeForm(f).tsbSendSchema.PerformClick() Else Answer(f, written)
             End Sub))
 
         Assert.True("Ground" = CStr(App.ActiveProject.Tasks.Item(2).Text1), String.Join("; ", seen))
