@@ -155,7 +155,7 @@ Public Class ExcelImportTests
     End Sub
 
     ''' <summary>The user's part: the schema "Tasks", the file, OK to messages and the import preview.</summary>
-    Private Shared Function Answer(fileName As String) As Action(Of Form)
+    Friend Shared Function Answer(fileName As String) As Action(Of Form)
         Return Sub(f)
                    If TypeOf f Is SelectSchema Then
                        ClickExchangeForm(f).tsbSendSchema.PerformClick()

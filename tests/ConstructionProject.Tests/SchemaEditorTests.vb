@@ -100,15 +100,8 @@ Public Class SchemaEditorTests
                 .addFieldButton.PerformClick()
             End With
             Click(f, "OK_Button")
-        ElseIf TypeOf f Is LoadFromExcelXML Then
-            Click(f, "OK_Button")
-        ElseIf FileDialogOf(f) IsNot Nothing Then
-            ChooseFile(f, fileName)
-        ElseIf f.GetType().Name = "MessageBoxForm" Then
-            f.DialogResult = DialogResult.OK
         Else
-            If TypeOf f Is FeedBack Then Console.WriteLine(Bugs.LastException)
-            f.DialogResult = DialogResult.Cancel
+            ExcelImportTests.Answer(fileName)(f)
         End If
     End Sub
 End Class
