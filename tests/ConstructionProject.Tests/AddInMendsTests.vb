@@ -122,6 +122,18 @@ Public Class AddInMendsTests
         Assert.True(File.Exists(Path.Combine(dir, crew, "EXAMPLE_Foundation_Crews.xlsx")), String.Join("; ", seen))
     End Sub
 
+    ''' <summary>Runs the WBS export with the exchange forms' folder set to the test's folder.</summary>
+    Private Function ExportByWbs() As List(Of String)
+        Dim saved = SM.settingsStoreManager.GetItem("LFExFormFolder")
+        Try
+            SM.settingsStoreManager.SetItem("LFExFormFolder", dir)
+            SM.LoadSettings()
+            Return Run("Excel_ExportByWBS", AddressOf ChooseSchemaAndFile)
+        Finally
+            SM.settingsStoreManager.SetItem("LFExFormFolder", saved)
+        End Try
+    End Function
+
     ''' <summary>
     ''' The export by WBS asks for its schema, then puts one document per crew marked in a summary
     ''' task in the crew's folder of the local exchange folder.
@@ -132,15 +144,7 @@ Public Class AddInMendsTests
         WriteSchemas()
         MarkCrew()
 
-        Dim saved = SM.settingsStoreManager.GetItem("LFExFormFolder")
-        Dim seen As List(Of String)
-        Try
-            SM.settingsStoreManager.SetItem("LFExFormFolder", dir)
-            SM.LoadSettings()
-            seen = Run("Excel_ExportByWBS", AddressOf ChooseSchemaAndFile)
-        Finally
-            SM.settingsStoreManager.SetItem("LFExFormFolder", saved)
-        End Try
+        Dim seen = ExportByWbs()
 
         Assert.Equal("SelectSchema", seen(0))
         Assert.True(File.Exists(Path.Combine(dir, crew, "EXAMPLE_Foundation_Crews.xlsx")), String.Join("; ", seen))
@@ -299,15 +303,7 @@ Public Class AddInMendsTests
         Using zip = Ionic.Zip.ZipFile.Read(RepoFile("002_ConstructionProject", "Help", "SampleExchangeForm.xlsx"))
             zip("ExcelSchemas.xml").Extract(Path.GetDirectoryName(SM.ExcelSchemasPath), Ionic.Zip.ExtractExistingFileAction.OverwriteSilently)
         End Using
-        Dim saved = SM.settingsStoreManager.GetItem("LFExFormFolder")
-        Dim seen As List(Of String)
-        Try
-            SM.settingsStoreManager.SetItem("LFExFormFolder", dir)
-            SM.LoadSettings()
-            seen = Run("Excel_ExportByWBS", AddressOf ChooseSchemaAndFile)
-        Finally
-            SM.settingsStoreManager.SetItem("LFExFormFolder", saved)
-        End Try
+        Dim seen = ExportByWbs()
 
         Assert.True(File.Exists(Path.Combine(dir, "Форма задач_example.xlsx")), String.Join("; ", seen))
     End Sub
