@@ -247,8 +247,9 @@ Public Class FilterBuilder
   Private Sub StartEdit(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SelectionChanged
     If Me.DesignMode Then Return
     ' InitMode stops the editor from opening on each selection change, for example while rows are
-    ' set up in code.
-    If InitMode Then Exit Sub
+    ' set up in code; so does a grid without the focus, as while its form is still loading (Mono
+    ' would drop the list outside the window and leave it open after the form closes).
+    If InitMode Or Not ContainsFocus Then Exit Sub
     BeginEdit(False)
     ' Only combo box editors are dropped down; the value column opens as plain text.
     If TypeOf Me.EditingControl Is ComboBox Then

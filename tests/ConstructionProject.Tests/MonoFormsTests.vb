@@ -70,18 +70,24 @@ Public Class MonoFormsTests
                      totals.dgv_Totals.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)))
     End Sub
 
-    ''' <summary>The key resources dialog opens with the estimate's resources and positions, unfiltered.</summary>
+    ''' <summary>
+    ''' The key resources dialog opens with the estimate's resources and positions, unfiltered, and
+    ''' leaves no list of its filter open once it is closed.
+    ''' </summary>
     <Fact>
     Public Sub SmetaFavouriteResOpensTheResourceChoice()
         Dim codes As String() = Nothing
+        Dim filterList As ComboBox = Nothing
         Dim seen = Run("SmetaFavouriteRes", Sub(f)
                                                 Dim d = TryCast(f, Smeta.LoadFavoriteResources)
                                                 If d IsNot Nothing Then codes = d.ResourcesView.Cast(Of DataRowView)().Select(Function(r) CStr(r("Code"))).ToArray()
+                                                If d IsNot Nothing Then filterList = TryCast(d.FilterBuilder1.EditingControl, ComboBox)
                                                 Answer(f)
                                             End Sub)
 
         Assert.Equal({"LoadFavoriteResources"}, seen.Except({"ARPSEdit"}))
         Assert.Equal({"1-100", "E01-01"}, codes)
+        Assert.False(filterList IsNot Nothing AndAlso filterList.DroppedDown)
     End Sub
 
     ''' <summary>
