@@ -243,10 +243,18 @@ Namespace WinFrame.WinGrid
             Return "GridRow: {" & String.Join(", ", _cells.Select(Function(c) c.Text)) & "}"
         End Function
 
+        ''' <summary>Selected, or in a row-select grid holding the selected cell.</summary>
+        Private ReadOnly Property Highlighted As Boolean
+            Get
+                Dim g = Grid
+                Return Selected OrElse (g IsNot Nothing AndAlso g.SelectionGranularity = SelectionGranularity.Row AndAlso _cells.Any(Function(c) c.Selected))
+            End Get
+        End Property
+
         ''' <summary>Paints the row's background over Bounds.</summary>
         Protected Overridable Sub DrawRowBackground(ByVal context As RenderingContext)
             Dim color As Color = context.BackColor
-            If Selected Then color = context.SelectionBackColor
+            If Highlighted Then color = context.SelectionBackColor
             Using b As New SolidBrush(color)
                 context.Graphics.FillRectangle(b, Bounds)
             End Using
@@ -268,7 +276,7 @@ Namespace WinFrame.WinGrid
         ''' <summary>Draws the row: background, then each visible column's cell.</summary>
         Friend Sub Paint(ByVal context As RenderingContext, ByVal g As WinGridBase, ByVal treeColumn As GridColumn, ByVal level As Integer)
             DrawRowBackground(context)
-            Dim rowSelected As Boolean = Selected
+            Dim rowSelected As Boolean = Highlighted
             Dim font As Font = If(_font, g.Font)
             For Each col As GridColumn In g.Columns
                 If Not col.Visible OrElse col._actualWidth <= 0 Then Continue For

@@ -525,9 +525,12 @@ Namespace WinFrame.WinGrid
             OnSelectionChanged(New SelectionChangedEventArgs())
         End Sub
 
-        Private Sub SelectAt(ByVal line As LayoutLine, ByVal col As GridColumn, ByVal modifiers As Keys)
+        ''' <summary>Selects the clicked cell in a cell-select grid, else its row; a right click in a
+        ''' row-select grid selects the cell too, and its row shows highlighted.</summary>
+        Private Sub SelectAt(ByVal line As LayoutLine, ByVal col As GridColumn, ByVal modifiers As Keys, ByVal button As MouseButtons)
             Dim el As GridElement = line.Row
-            If col IsNot Nothing AndAlso line.Grid.SelectionGranularity = SelectionGranularity.Cell AndAlso col.Index < line.Row.Cells.Count Then
+            Dim granularity = line.Grid.SelectionGranularity
+            If col IsNot Nothing AndAlso (granularity = SelectionGranularity.Cell OrElse (granularity = SelectionGranularity.Row AndAlso button = MouseButtons.Right)) AndAlso col.Index < line.Row.Cells.Count Then
                 el = line.Row.Cells(col.Index)
             End If
             Dim multi As Boolean = AllowMultipleSelection AndAlso (modifiers And (Keys.Control Or Keys.Shift)) <> 0
@@ -574,8 +577,8 @@ Namespace WinFrame.WinGrid
                 End Select
             End If
             Dim wasFocused As Boolean = _focused IsNot Nothing AndAlso (_focused Is row OrElse (TypeOf _focused Is GridCell AndAlso CType(_focused, GridCell).ParentRow Is row))
-            If e.Button = MouseButtons.Right AndAlso row.Selected Then Return
-            SelectAt(line, col, ModifierKeys)
+            If e.Button = MouseButtons.Right AndAlso row.Selected AndAlso g.SelectedElementCount > 1 Then Return
+            SelectAt(line, col, ModifierKeys, e.Button)
             _downOnRow = e.Button = MouseButtons.Left
             If e.Button <> MouseButtons.Left OrElse col Is Nothing Then Return
             If col.TogglesOnClick OrElse TypeOf col Is Specialized.GridButtonColumn Then

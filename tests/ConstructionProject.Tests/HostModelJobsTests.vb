@@ -85,8 +85,8 @@ Public Class HostModelJobsTests
     End Sub
 
     ''' <summary>
-    ''' The works of the demo project's task open from its file; the user removes the task's
-    ''' resource through the resource row's context menu, and its assignment is gone.
+    ''' The works of the demo project's task open from its file; the user right-clicks the task's
+    ''' resource row and removes the resource through its context menu, and its assignment is gone.
     ''' </summary>
     <Fact>
     Public Sub WorksFormRemovesAResourceThroughItsContextMenu()
@@ -99,9 +99,12 @@ Public Class HostModelJobsTests
         Dim works = System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().Single()
         Try
             Dim resources = works.SGrid_SMR.Rows(0).NestedRows.OfType(Of WinFrame.WinGrid.NestedGridRow)().Single().NestedGrid
-            resources.SelectElement(resources.Rows(0).Cells(resources.Columns("Resource_Nested").Index))
+            works.SGrid_SMR.Refresh()
+            Dim cell = resources.Rows(0).Cells(resources.Columns("Resource_Nested").Index).Bounds
+            Dim at As New Drawing.Point(cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2)
+            GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(works.SGrid_SMR, {New MouseEventArgs(MouseButtons.Right, 1, at.X, at.Y, 0)})
             Using New DialogAnswerer(Sub(f) f.DialogResult = DialogResult.Yes)
-                works.ContextMenuStrip1.Show(works.SGrid_SMR, Drawing.Point.Empty)
+                works.ContextMenuStrip1.Show(works.SGrid_SMR, at)
                 works.TSMI4_DeleteResource.PerformClick()
             End Using
             Assert.Equal(0, App.ActiveProject.Tasks(2).Assignments.Count)
