@@ -170,6 +170,9 @@ Friend Class RibbonView
 #End Region
 
 #Region "Building"
+    ''' <summary>The width of a group's rows when none of its controls is wider.</summary>
+    Private Const GroupWidth As Integer = 196
+
     Private Shared Function Named(e As XElement, name As String) As IEnumerable(Of XElement)
         Return e.Elements().Where(Function(x) x.Name.LocalName = name)
     End Function
@@ -203,12 +206,20 @@ Friend Class RibbonView
                 Dim flow As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = True}
                 For Each group In Named(tabNode, "group")
                     If Not Flag(group, "visible", "getVisible", True) Then Continue For
-                    Dim box As New GroupBox With {.Text = Label(group), .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Padding = New Padding(2, 2, 2, 2)}
-                    Dim strip As New ToolStrip With {.Font = box.Font, .GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.Fill, .LayoutStyle = ToolStripLayoutStyle.Flow, .AutoSize = True, .CanOverflow = False}
+                    Dim box As New GroupBox With {.Text = Label(group), .Padding = New Padding(2, 2, 2, 2)}
+                    Dim strip As New ToolStrip With {.Font = box.Font, .GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.None, .LayoutStyle = ToolStripLayoutStyle.Flow, .AutoSize = False, .CanOverflow = False}
                     For Each c In group.Elements()
                         AddControl(strip.Items, c)
                     Next
+                    ' The group is sized from its own controls, laid out in rows at the width of the
+                    ' widest (or GroupWidth): a flowing strip's preferred size leaves its items out,
+                    ' so sizing to fit it gave heights that were left from the layout before.
+                    strip.Width = Math.Max(GroupWidth, strip.Items.Cast(Of ToolStripItem)().Select(Function(i) i.GetPreferredSize(Size.Empty).Width + i.Margin.Horizontal).DefaultIfEmpty(0).Max() + strip.Padding.Horizontal)
+                    strip.PerformLayout()
+                    strip.Height = strip.Items.Cast(Of ToolStripItem)().Where(Function(i) i.Available).Select(Function(i) i.Bounds.Bottom + i.Margin.Bottom).DefaultIfEmpty(0).Max() + strip.Padding.Bottom
                     box.Controls.Add(strip)
+                    strip.Location = box.DisplayRectangle.Location
+                    box.Size = strip.Size + (box.Size - box.DisplayRectangle.Size)
                     flow.Controls.Add(box)
                 Next
                 page.Controls.Add(flow)
