@@ -30,7 +30,7 @@ Friend Class RBImport
     ''' Reads the estimate to its end. Resources whose type id is in productiveNorms get a norm of
     ''' productivity (volume per unit of the resource's work) instead of a rate; materials always
     ''' get a rate. With createOthersNorm the part of a position's material cost per unit that its
-    ''' listed materials do not cover becomes a cost norm of "Прочие материалы".
+    ''' listed materials do not cover becomes a norm of the material "Прочие материалы", priced 1.
     ''' </summary>
     Public Function LoadNormPool(ByVal mdl As Smeta.ARPS, ByVal productiveNorms As List(Of Integer)) As RB.NormPool
         Dim pool As New RB.NormPool
@@ -113,9 +113,10 @@ Friend Class RBImport
         If cr Is Nothing OrElse Not SM.Smeta.createOthersNorm Then Exit Sub
         Dim rest As Double = pos.MaterialCost - listedMaterialCost
         If rest <= 0 Then Exit Sub
-        Dim item As New RB.ResProperties(RB.ResProperties.ResKind_Item)
+        Dim item As New RB.ResProperties(RB.ResProperties.ResKind_Material)
         item.Name = "Прочие материалы"
         item.Code = "ПРОЧ"
+        item.StandardRate = 1
         addNorm(cr, item, rest, False)
     End Sub
 End Class

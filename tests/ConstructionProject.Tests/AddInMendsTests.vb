@@ -198,7 +198,8 @@ Public Class AddInMendsTests
     ''' <summary>
     ''' With the installer's resource-budget fields, loading an estimate into the resource budget
     ''' adds its chapters and positions, each position's volume and the work and materials its
-    ''' norms give: 5 m3 of concrete work at 3 h/m3 of a worker and 1 m3/m3 of concrete.
+    ''' norms give: 5 m3 of concrete work at 3 h/m3 of a worker and 1 m3/m3 of concrete, and the
+    ''' position's materials of 600 per m3 that the concrete (500) leaves unlisted cost their 500.
     ''' </summary>
     <Fact>
     Public Sub EstimateLoadedIntoTheResourceBudgetGivesTheNormsAssignments()
@@ -208,7 +209,7 @@ Public Class AddInMendsTests
             "1#АРПС#Prog#1.10", "10#1#1#Земляные работы",
             "20#1#E01-01#м3#Разработка грунта#0#10#5#0#4#0#0#0#3#1#0#0#0#0#0#0#0#0#0#0#1#2#0#0#0",
             "30#1-100#чел.-ч#Рабочий#0#2#10#10#10", "10#1#2#Бетонные работы",
-            "20#2#E06-01#м3#Бетонирование#0#10#5#0#4#0#0#0#3#1#0#0#0#0#0#0#0#0#0#0#1#5#0#0#0",
+            "20#2#E06-01#м3#Бетонирование#0#10#5#0#600#0#0#0#3#1#0#0#0#0#0#0#0#0#0#0#1#5#0#0#0",
             "30#1-100#чел.-ч#Рабочий#0#3#10#10#10", "30#401-0001#м3#Бетон#2#1#500#500#500"}, Encoding.GetEncoding(866))
         Dim savedPath = SM.SmetaFilePath
         Try
@@ -226,6 +227,7 @@ Public Class AddInMendsTests
         Assert.Equal(5, CDbl(concrete("Бетонирование").Units), 3)
         Assert.Equal(15 * 60, CDbl(concrete("Рабочий").Work), 3)
         Assert.Equal(5, CDbl(concrete("Бетон").Units), 3)
+        Assert.Equal(500, CDbl(concrete("Прочие материалы").Cost), 3)
         Assert.Equal(4 * 60, CDbl(tasks("Разработка грунта").Assignments.Cast(Of MSProject.Assignment)().Single(Function(a) a.ResourceName = "Рабочий").Work), 3)
     End Sub
 
