@@ -65,12 +65,21 @@ Public Class ExcelImportTests
     ''' <summary>
     ''' Export to the local folders, the user changes the form there and saves it later, import
     ''' from the local folders: the document is found changed and its values reach the project,
-    ''' also for a user whose decimal separator is a comma (the time of saving is a number).
+    ''' also for a user whose decimal separator is a comma (the time of saving is a number), in a
+    ''' Russian session, whose form's headers are the host's Russian field names: its duration
+    ''' and its start are read as such.
     ''' </summary>
     <Fact>
     Public Sub LocalFoldersImportLoadsTheChangedTrackedForm()
         Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Dim language = Threading.Thread.CurrentThread.CurrentUICulture, locale = App.LocaleID
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
+        ' The host's language and the add-in's, as the start sets them for a Russian user.
+        App.LocaleID = 1049
+        Connect.SetCulture(1049)
+        Keep(SM.ExcelSchemasPath, SchemaXml.Replace("name=""Name""", "name=""Название""").Replace("name=""Text1""", "name=""Текст1""").
+             Replace("name=""Duration""", "name=""Длительность""").Replace("</Fields>", "<Field name=""Начало"" cfName=""Start"" type=""DateTime"" " &
+             "style=""sDATE"" toLoad=""True"" SummaryRows=""True"" Enterprize=""False"" /></Fields>"))
         Try
             OpenExample(dir)
             App.ActiveProject.CurrentDate = Date.Today
@@ -78,7 +87,7 @@ Public Class ExcelImportTests
             Dim seen = Run("Excel_ExportToLocalFolders", Answer(Nothing))
             Dim tracking As New SkyDriveIntegration.DocumentTrackingManager(SM.LocalFoldersTrackingPath, "LocalFoldersTracking")
             Dim written = PPInterop.GetFullPath(CStr(tracking.DocumentsTable.Rows.Cast(Of DataRow)().Single()("FullPath")))
-            Edit(written, "Excavation", "Trenching", "Ground", 4)
+            Edit(written, "Excavation", "Trenching", "Ground", 4, {"Название", "Текст1", "Длительность", "Начало"}, #3/10/2025#)
 
             seen.AddRange(Run("Excel_ImportFromLocalFolders", Answer(Nothing)))
 
@@ -86,8 +95,13 @@ Public Class ExcelImportTests
             Assert.True("Trenching" = CStr(t.Name), String.Join("; ", seen))
             Assert.Equal("Ground", CStr(t.Text1))
             Assert.Equal(4 * 480.0, CDbl(t.Duration))
+            Assert.Equal(#3/10/2025#, CDate(t.Start).Date)
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = culture
+            App.LocaleID = locale
+            ' The add-in's language back to the host's, as the start sets it.
+            Connect.SetCulture(locale)
+            Threading.Thread.CurrentThread.CurrentUICulture = language
         End Try
     End Sub
 
@@ -176,17 +190,21 @@ Public Class ExcelImportTests
     End Function
 
     ''' <summary>
-    ''' Changes the name, Text1 and duration (days) in the row of the task named taskName, as a
-    ''' user does in the spreadsheet: new texts go to the shared strings.
+    ''' Changes the name, Text1 and duration (days), and the start when given, in the row of the
+    ''' task named taskName, as a user does in the spreadsheet: new texts go to the shared
+    ''' strings. The columns are found by their titles, the English ones unless given.
     ''' </summary>
-    Private Shared Sub Edit(workbook As String, taskName As String, newName As String, newText As String, days As Double)
+    Private Shared Sub Edit(workbook As String, taskName As String, newName As String, newText As String, days As Double,
+                            Optional titles As String() = Nothing, Optional start As Date = Nothing)
+        titles = If(titles, {"Name", "Text1", "Duration"})
         Using pkg As SpreadsheetDocument = SpreadsheetDocument.Open(workbook, True)
             Dim strings = pkg.WorkbookPart.SharedStringTablePart.SharedStringTable
             Dim cells = pkg.WorkbookPart.WorksheetParts.Single().Worksheet.Descendants(Of OX.Cell)().ToList()
             Dim textOf = Function(c As OX.Cell) If(c.DataType Is Nothing, c.CellValue?.Text, strings.ChildElements(CInt(c.CellValue.Text)).InnerText)
             Dim row = cells.First(Function(c) textOf(c) = taskName).CellReference.Value.TrimStart("ABCDEFGHIJKLMNOPQRSTUVWXYZ".ToCharArray())
-            Dim cellOf = Function(title As String) cells.First(Function(c) c.CellReference.Value = cells.First(Function(h) textOf(h) = title).CellReference.Value.TrimEnd("0123456789".ToCharArray()) & row)
-            For Each change In {("Name", newName), ("Text1", newText)}
+            ' The column of the title in the table's head (the form's head above it names the project's start too).
+            Dim cellOf = Function(title As String) cells.First(Function(c) c.CellReference.Value = cells.Last(Function(h) textOf(h) = title).CellReference.Value.TrimEnd("0123456789".ToCharArray()) & row)
+            For Each change In {(titles(0), newName), (titles(1), newText)}
                 strings.AppendChild(New OX.SharedStringItem(New OX.Text(change.Item2)))
                 cellOf(change.Item1).DataType = OX.CellValues.SharedString
                 cellOf(change.Item1).CellValue = New OX.CellValue(CStr(strings.ChildElements.Count - 1))
@@ -196,8 +214,11 @@ Public Class ExcelImportTests
             For Each c In cells.Where(Function(x) x.CellFormula?.Text = "NOW()")
                 c.CellValue = New OX.CellValue(Date.Now.AddMinutes(10).ToOADate().ToString(Globalization.CultureInfo.InvariantCulture))
             Next
-            cellOf("Duration").DataType = Nothing
-            cellOf("Duration").CellValue = New OX.CellValue(days.ToString(Globalization.CultureInfo.InvariantCulture))
+            For Each title In titles.Skip(2)
+                cellOf(title).DataType = Nothing
+            Next
+            cellOf(titles(2)).CellValue = New OX.CellValue(days.ToString(Globalization.CultureInfo.InvariantCulture))
+            If start <> Nothing Then cellOf(titles(3)).CellValue = New OX.CellValue(start.ToOADate().ToString(Globalization.CultureInfo.InvariantCulture))
         End Using
     End Sub
 #End Region
