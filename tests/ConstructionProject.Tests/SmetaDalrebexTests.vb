@@ -44,8 +44,9 @@ Public Class SmetaDalrebexTests
     ''' <summary>
     ''' Loading all resources of the estimate into the project, once the project is the current
     ''' one of the construction works (its calculation has been run), adds each resource of the
-    ''' estimate once, with its code, kind and price; a project holding resources without codes is
-    ''' refused.
+    ''' estimate once, with its code, kind and price, and a material with its unit also in a
+    ''' construction project, whose resource handler refuses the user a unit; a project holding
+    ''' resources without codes is refused.
     ''' </summary>
     <Fact>
     Public Sub AllResourcesOfTheEstimateAreAddedOnceWithTheirRates()
@@ -55,6 +56,7 @@ Public Class SmetaDalrebexTests
         Assert.Equal({"message:" & TP_Smeta.MsgUnableToLoad}, Run("SmetaAllRes", AddressOf CloseMessage))
 
         App.FileNew()
+        App.ActiveProject.ProjectSummaryTask.Flag18 = True
         Calculate()
         Run("SmetaAllRes", AddressOf CloseMessage)
         ' The job's progress window runs on a thread of its own: it is let come and go, as a
@@ -64,6 +66,7 @@ Public Class SmetaDalrebexTests
 
         Dim added = App.ActiveProject.Resources.Cast(Of MSProject.Resource)().Select(Function(r) String.Join(" ", r.Name, r.Code, r.Type, CDbl(r.StandardRate)))
         Assert.Equal({"Рабочий 1-100 pjResourceTypeWork 10", "Цемент C-200 pjResourceTypeMaterial 85"}, added)
+        Assert.Equal("т", CStr(App.ActiveProject.Resources("Цемент").MaterialLabel))
     End Sub
 
     ''' <summary>

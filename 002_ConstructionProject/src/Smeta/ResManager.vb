@@ -102,10 +102,13 @@ Class ResManager
                     measure = measure.Replace("[", "(") : measure = measure.Replace("]", ")")
                     measure = measure.Replace(PpCulture.TextInfo.ListSeparator, "_")
                     ' A rejected label is ignored and the resource is kept without one.
+                    Dim tmp As Boolean = DALREBEX_Handlers.ResBeforeChangeEventAllow
+                    DALREBEX_Handlers.ResBeforeChangeEventAllow = False
                     Try
                         res.MaterialLabel = measure
                     Catch
                     End Try
+                    DALREBEX_Handlers.ResBeforeChangeEventAllow = tmp
                 End If
                 If serverMode Then
                     Dim i As Integer = 0
