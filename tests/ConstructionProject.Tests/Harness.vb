@@ -16,7 +16,8 @@ Friend Module Harness
 
     ''' <summary>
     ''' The add-in's start as the host runs it, up to the modules' registration (the steps after it
-    ''' ask for a shared folder in a dialog), and the ribbon loaded, once for all test classes.
+    ''' ask for a shared folder in a dialog: the run's own is chosen in it first), and the ribbon
+    ''' loaded, once for all test classes.
     ''' </summary>
     Friend Sub StartAddIn()
         If TPModulesRegistrator.GetRegisteredModule(GetType(ImpExp)) Is Nothing Then Start()
@@ -26,6 +27,15 @@ Friend Module Harness
     End Sub
 
     Private Sub Start()
+        ' A user's add-in always has the shared folder chosen at the first start; without one the
+        ' exchange folders would lie at the file-system root, shared with every other run.
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "cp-shared-" & Guid.NewGuid().ToString("N"))).FullName
+        Using answerer As New DialogAnswerer(Sub(f)
+                                                 CType(f, DirectorySharing).tbDirectorySharing.Text = folder
+                                                 Click(f, "bSelect")
+                                             End Sub)
+            Call New DirectorySharing().ShowDialog()
+        End Using
         Dim addIn As New Connect(New Microsoft.Office.Tools.Factory(), New Host(New MSProject.Application()))
         CType(addIn, Microsoft.VisualStudio.Tools.Applications.Runtime.IEntryPoint).Initialize()
         Dim [step] = Sub(name As String) GetType(Connect).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(addIn, Nothing)

@@ -3,7 +3,6 @@ Imports System.Xml.Linq
 Imports Microsoft.Office.Core
 Imports ConstructionProject
 Imports ProjectStrings = ConstructionProject.My.Resources.strings
-Imports MSProject = Microsoft.Office.Interop.MSProject
 
 ''' <summary>
 ''' The ribbon markup against the commands the modules register and the callbacks the ribbon
@@ -82,38 +81,12 @@ Public Class RibbonTests
         Return registration.Value
     End Function
 
-    ''' <summary>
-    ''' The add-in's start as the host runs it, up to the modules' registration: Initialize takes the
-    ''' host's Application, then ThisAddIn_Startup's steps in its order through
-    ''' FunctionalModulesInit (the steps after it ask for a shared folder in a dialog). Then the ids
-    ''' in CallbackRegistrator's table.
-    ''' </summary>
+    ''' <summary>The ids in CallbackRegistrator's table once the add-in has started as the host starts it.</summary>
     Private Shared Function RunRegistration() As List(Of String)
-        If TPModulesRegistrator.GetRegisteredModule(GetType(TurboMaster)) Is Nothing Then
-            Dim addIn As New Connect(New Microsoft.Office.Tools.Factory(), New Host(New MSProject.Application()))
-            CType(addIn, Microsoft.VisualStudio.Tools.Applications.Runtime.IEntryPoint).Initialize()
-            Dim [step] = Sub(name As String) GetType(Connect).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(addIn, Nothing)
-            [step]("ProjectServerInit")
-            PPInterop.Init(addIn.Application)
-            [step]("CultureInit")
-            [step]("SettingsInit")
-            [step]("CreateMainToolbar")
-            [step]("FunctionalModulesInit")
-        End If
+        StartAddIn()
         Dim table = CType(GetType(CallbackRegistrator).GetField("callbacks", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing),
                           Dictionary(Of String, CallbackRegistrator.CallbackDescr))
         Return table.Keys.ToList()
     End Function
-
-    Private Class Host
-        Implements IServiceProvider
-        Private ReadOnly app As MSProject.Application
-        Public Sub New(app As MSProject.Application)
-            Me.app = app
-        End Sub
-        Public Function GetService(serviceType As Type) As Object Implements IServiceProvider.GetService
-            Return If(serviceType.IsInstanceOfType(app), app, Nothing)
-        End Function
-    End Class
 
 End Class
