@@ -131,6 +131,8 @@ Public Class AddInMendsTests
             Return Run("Excel_ExportByWBS", AddressOf ChooseSchemaAndFile)
         Finally
             SM.settingsStoreManager.SetItem("LFExFormFolder", saved)
+            ' The export saves the settings (its exchange folders), this folder with them.
+            SM.settingsStoreManager.Save()
         End Try
     End Function
 

@@ -35,6 +35,8 @@ Public Class ExcelImportTests
         For Each kept In settings
             SM.settingsStoreManager.SetItem(kept.Key, kept.Value)
         Next
+        ' An export saves the settings (its exchange folders), the test's with them.
+        If settings.Count > 0 Then SM.settingsStoreManager.Save()
         BulkOfPeriods.Reload()
         Directory.Delete(dir, True)
     End Sub
