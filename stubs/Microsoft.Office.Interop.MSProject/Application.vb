@@ -40,7 +40,7 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Property Caption As String = "Project"
         Public Property ScreenUpdating As Boolean = True
         Public Property DisplayAlerts As Boolean = True
-        Public Property Calculation As PjCalculation = PjCalculation.pjAutomatic
+        Private _calculation As PjCalculation = PjCalculation.pjAutomatic
         Public Property StatusBar As Object = False
         Public Property IsOffline As Boolean = True
         Public Property DefaultView As String = "Gantt Chart"
@@ -53,6 +53,23 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Property Top As Double
         Public Property Width As Double = 800
         Public Property Height As Double = 600
+
+        ''' <summary>Automatic (the default): a change schedules its project at once (Schedule.vb);
+        ''' manual: CalculateProject does. Set back to automatic, it calculates the open projects.</summary>
+        Public Property Calculation As PjCalculation
+            Get
+                Return _calculation
+            End Get
+            Set(value As PjCalculation)
+                Dim was = _calculation
+                _calculation = value
+                If value = PjCalculation.pjAutomatic AndAlso was <> value Then
+                    For Each p In Projects.Items.ToList()
+                        p.Calculate()
+                    Next
+                End If
+            End Set
+        End Property
 
         ''' <summary>The project the user works in; Nothing when none is open. Each project's window
         ''' keeps its own cursor row.</summary>
@@ -122,6 +139,10 @@ Namespace Microsoft.Office.Interop.MSProject
             RaiseAssignmentNew(p, id)
         End Sub
 
+        Friend Sub OnCalculate(p As Project)
+            RaiseCalculate(p)
+        End Sub
+
         ''' <summary>Raises the before-change events of a task, resource or assignment field set
         ''' through the object model; False when a handler cancelled the change.</summary>
         Friend Function OnBeforeChange(item As _FieldStore, name As String, value As Object) As Boolean
@@ -147,6 +168,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Dim p As New Project(Me)
             If Template IsNot Nothing AndAlso Not TypeOf Template Is System.Reflection.Missing AndAlso CStr(Template) <> "" Then
                 Mspdi.Read(p, CStr(Template))
+                p.RollUpSummaries()
                 p.Name = "Project" & (Projects.Count + 1)
                 p.Path = Nothing
             End If
@@ -242,9 +264,9 @@ Namespace Microsoft.Office.Interop.MSProject
 
         ''' <summary>Inserts each file into the active project ahead of the selected task (into a
         ''' new project when NewWindow is True), at that task's outline level, and selects the
-        ''' inserted row: linked (AttachToSources True or left out), a subproject task that names
-        ''' the file; otherwise a summary task with a copy of the file's tasks, their assignments
-        ''' and resources below it. A name without extension is taken as the default .mpp file.</summary>
+        ''' inserted row: linked (AttachToSources True or left out), the subproject's summary task,
+        ''' which names the file (Subproject in Model.vb); otherwise a summary task with a copy of
+        ''' the file's tasks, their assignments and resources below it. A name without extension is taken as the default .mpp file.</summary>
         Public Function ConsolidateProjects(Filenames As String, Optional NewWindow As Object = Nothing, Optional AttachToSources As Object = Nothing,
                                             Optional PoolResources As Object = Nothing, Optional HideSubtasks As Object = Nothing) As Boolean
             Dim target = _active
@@ -260,12 +282,15 @@ Namespace Microsoft.Office.Interop.MSProject
                 Dim source As New Project(Me)
                 Mspdi.Read(source, path)
                 Dim t = target.Tasks.Add(IO.Path.GetFileNameWithoutExtension(path), row)
+                For Each kv In source.ProjectSummaryTask.Values.Where(Function(v) v.Key <> "Name" AndAlso v.Key <> "Guid")
+                    t.Values(kv.Key) = kv.Value
+                Next
                 If TypeOf source.ProjectStart Is Date Then t.Values("Start") = source.ProjectStart
                 If TypeOf source.ProjectFinish Is Date Then t.Values("Finish") = source.ProjectFinish
                 t.Values("Duration") = MSProject.Calendar.WorkingMinutes(CDate(t.Start), CDate(t.Finish))
                 If Not Given(AttachToSources) OrElse CBool(AttachToSources) Then
                     t.Values("Subproject") = path
-                    target.Subprojects.Items.Add(New Subproject With {.Index = target.Subprojects.Count + 1, .Path = path})
+                    target.AddSubproject(t)
                 Else
                     row += target.Tasks.InsertCopies(source, row, t.OutlineLevel)
                 End If
@@ -374,9 +399,7 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' <summary>Schedules the active project (links, durations, costs, summaries; see Schedule.vb)
         ''' and raises ProjectCalculate.</summary>
         Public Function CalculateProject() As Boolean
-            If _active Is Nothing Then Return True
-            _active.Schedule()
-            RaiseCalculate(_active)
+            If _active IsNot Nothing Then _active.Calculate()
             Return True
         End Function
 #End Region

@@ -2471,18 +2471,13 @@ Namespace Microsoft.Office.Interop.MSProject
             End Set
         End Property
         ''' <summary>The start; set on a task the host schedules, it becomes the task's "start no
-        ''' earlier than" constraint and the finish keeps the duration after it, as in the host.</summary>
+        ''' earlier than" constraint (Schedule.vb, Task.Changed).</summary>
         Public Property Start As Object
             Get
                 Return GetValue("Start")
             End Get
             Set(value As Object)
                 SetValue("Start", value)
-                If TypeOf value Is Date AndAlso Not CBool(Manual) Then
-                    Values("ConstraintType") = PjConstraint.pjSNET
-                    Values("ConstraintDate") = value
-                    If IsNumeric(Duration) Then Values("Finish") = MSProject.Calendar.AddWorkingMinutes(CDate(value), CDbl(Duration))
-                End If
             End Set
         End Property
         Public Property Start1 As Object

@@ -1,6 +1,6 @@
 ' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject):
 ' projects, tasks, resources, assignments and what hangs on them, kept in memory: what is set
-' is kept and given back (CalculateProject schedules, Schedule.vb); a material assignment's
+' is kept and given back (scheduling: Schedule.vb); a material assignment's
 ' units and work go together.
 Namespace Microsoft.Office.Interop.MSProject
 
@@ -130,6 +130,11 @@ Namespace Microsoft.Office.Interop.MSProject
 
         Public Sub Activate()
             App.ActiveProject = Me
+        End Sub
+
+        ''' <summary>Makes the row, which names the subproject's file, an inserted project's row.</summary>
+        Friend Sub AddSubproject(row As Task)
+            Subprojects.Items.Add(New Subproject With {.Index = Subprojects.Count + 1, .Path = CStr(row.Subproject), .Row = row})
         End Sub
 
         ''' <summary>Writes the project as MSPDI XML; with no name, under its own file, or (never
@@ -414,7 +419,20 @@ Namespace Microsoft.Office.Interop.MSProject
             Return all.Skip(i).TakeWhile(Function(t, k) k = 0 OrElse t.OutlineLevel > OutlineLevel).ToList()
         End Function
 
+        ''' <summary>Shows the tasks under it; under an inserted project's row, the subproject's
+        ''' tasks from its file, as tasks of that project.</summary>
         Public Sub OutlineShowSubTasks()
+            Dim s = _project.Subprojects.Items.FirstOrDefault(Function(x) x.Row Is Me)
+            If s Is Nothing OrElse s.Shown IsNot Nothing OrElse Not IO.File.Exists(s.Path) Then Return
+            Dim source As New Project(_project.App) With {.Name = IO.Path.GetFileName(s.Path)}
+            Mspdi.Read(source, s.Path)
+            _project.Tasks.InsertCopies(source, Index, OutlineLevel)
+            s.Shown = New Dictionary(Of Task, Integer)
+            For i = 0 To source.Tasks.Count - 1
+                Dim t = _project.Tasks.Items(Index + i)
+                t.Values("Project") = source.Project
+                s.Shown(t) = source.Tasks.Items(i).UniqueID
+            Next
         End Sub
 
         Public Sub OutlineHideSubTasks()
@@ -424,12 +442,14 @@ Namespace Microsoft.Office.Interop.MSProject
             For Each t As Task In If(TypeOf Tasks Is Task, {Tasks}, CType(Tasks, IEnumerable))
                 TaskDependencies.Items.Add(New TaskDependency With {.From = t, .[To] = Me, .Type = Link, .Lag = If(Lag Is Nothing, 0, Lag)})
             Next
+            _project.Recalculate()
         End Sub
 
         Public Sub UnlinkPredecessors(Tasks As Object)
             For Each t As Task In If(TypeOf Tasks Is Task, {Tasks}, CType(Tasks, IEnumerable))
                 TaskDependencies.Items.RemoveAll(Function(d) d.From Is t)
             Next
+            _project.Recalculate()
         End Sub
 
         ''' <summary>The tasks this task is linked to as their successor.</summary>
@@ -457,6 +477,7 @@ Namespace Microsoft.Office.Interop.MSProject
                     Dim link = If(m.Groups(2).Success, CType(Array.IndexOf({"FF", "FS", "SF", "SS"}, m.Groups(2).Value.ToUpperInvariant()), PjTaskLinkType), PjTaskLinkType.pjFinishToStart)
                     LinkPredecessors(_project.Tasks.Item(CInt(m.Groups(1).Value)), link)
                 Next
+                _project.Recalculate()
             End Set
         End Property
 
@@ -767,6 +788,7 @@ Namespace Microsoft.Office.Interop.MSProject
 
         Public Sub Delete()
             [To].TaskDependencies.Items.Remove(Me)
+            [To].Parent.Recalculate()
         End Sub
     End Class
 
@@ -802,10 +824,39 @@ Namespace Microsoft.Office.Interop.MSProject
         End Property
     End Class
 
+    ''' <summary>A project inserted in its master: its file and the master's row that is its
+    ''' summary task, with the subproject's tasks shown under it (by their tasks' unique IDs in
+    ''' the file) once the row is expanded.</summary>
     Public Class Subproject
         Public Property Index As Integer
         Public Property Path As String
         Public Property SourceProject As Project
+        Friend Row As Task
+        Friend Shown As Dictionary(Of Task, Integer)
+
+        ''' <summary>Saved with its master, as the host saves an inserted project: what is set on
+        ''' the row goes to the subproject's summary task, what is set on its tasks shown in the
+        ''' master to those tasks, and the subproject is written to its file.</summary>
+        Friend Sub Save()
+            If Row.Index = 0 OrElse Not IO.File.Exists(Path) Then Return
+            Dim app = Row.Parent.App
+            Dim p = app.Projects.Items.FirstOrDefault(Function(o) String.Equals(o.FullName, Path, StringComparison.OrdinalIgnoreCase))
+            If p Is Nothing Then
+                p = New Project(app) With {.Name = IO.Path.GetFileName(Path)}
+                Mspdi.Read(p, Path)
+            End If
+            Dim pairs = {New KeyValuePair(Of Task, Task)(Row, p.ProjectSummaryTask)}.ToList()
+            For Each kv In If(Shown, New Dictionary(Of Task, Integer)).Where(Function(x) x.Key.Index > 0)
+                Dim t = p.Tasks.Items.FirstOrDefault(Function(o) o.UniqueID = kv.Value)
+                If t IsNot Nothing Then pairs.Add(New KeyValuePair(Of Task, Task)(kv.Key, t))
+            Next
+            For Each pair In pairs
+                For Each v In pair.Key.Values.Where(Function(x) Not {"Subproject", "Project", "Guid"}.Contains(x.Key, StringComparer.OrdinalIgnoreCase)).ToList()
+                    pair.Value.Values(v.Key) = v.Value
+                Next
+            Next
+            Mspdi.Write(p, Path)
+        End Sub
     End Class
 
     Public Class CostRateTables

@@ -85,6 +85,9 @@ Namespace Microsoft.Office.Interop.MSProject
                 Next
             Next
             p.Tasks.Renumber()
+            For Each t In p.Tasks.Items.Where(Function(o) CStr(o.Subproject) <> "")
+                p.AddSubproject(t)
+            Next
             For Each t In p.Tasks.Items
                 For Each k In t.Values.Keys.Where(Function(key) key.StartsWith("~pred")).ToList()
                     Dim from = p.Tasks.Items.FirstOrDefault(Function(o) o.UniqueID = CInt(k.Substring(5)))
@@ -173,7 +176,11 @@ Namespace Microsoft.Office.Interop.MSProject
 #End Region
 
 #Region "Write"
+        ''' <summary>Writes the project without the subprojects' tasks shown in it, and then each
+        ''' subproject it holds into the subproject's own file (Subproject.Save).</summary>
         Friend Shared Sub Write(p As Project, path As String)
+            Dim shown = p.Subprojects.Items.Where(Function(s) s.Shown IsNot Nothing).SelectMany(Function(s) s.Shown.Keys).ToList()
+            Dim own = p.Tasks.Items.Except(shown).ToList()
             Dim root As New XElement(ns + "Project",
                 New XElement(ns + "SaveVersion", 14),
                 New XElement(ns + "Name", p.Name))
@@ -189,9 +196,9 @@ Namespace Microsoft.Office.Interop.MSProject
                      New XElement(ns + "WorkFormat", (CInt(p.DefaultWorkUnits) - 1) \ 2))
 
             Dim used As New SortedSet(Of Integer)
-            Dim items As New List(Of _FieldStore)(p.Tasks.Items)
+            Dim items As New List(Of _FieldStore)(own)
             items.AddRange(p.Resources.Items)
-            items.AddRange(p.AllAssignments())
+            items.AddRange(own.SelectMany(Function(t) t.Assignments.Items))
             For Each it In items
                 For Each k In it.Values.Keys
                     Dim id = CustomId(k, it.Entity)
@@ -214,7 +221,7 @@ Namespace Microsoft.Office.Interop.MSProject
             root.Add(eas)
 
             Dim tasks As New XElement(ns + "Tasks")
-            For Each t In {p.ProjectSummaryTask}.Concat(p.Tasks.Items)
+            For Each t In {p.ProjectSummaryTask}.Concat(own)
                 Dim x As New XElement(ns + "Task",
                     New XElement(ns + "UID", t.UniqueID),
                     New XElement(ns + "ID", t.ID),
@@ -242,7 +249,7 @@ Namespace Microsoft.Office.Interop.MSProject
             root.Add(resources)
 
             Dim assignments As New XElement(ns + "Assignments")
-            For Each a In p.AllAssignments()
+            For Each a In own.SelectMany(Function(t) t.Assignments.Items)
                 Dim x As New XElement(ns + "Assignment",
                     New XElement(ns + "UID", a.UniqueID),
                     New XElement(ns + "TaskUID", a.Task.UniqueID),
@@ -255,6 +262,9 @@ Namespace Microsoft.Office.Interop.MSProject
             Dim dir = IO.Path.GetDirectoryName(IO.Path.GetFullPath(path))
             If Not IO.Directory.Exists(dir) Then IO.Directory.CreateDirectory(dir)
             Call New XDocument(New XDeclaration("1.0", "UTF-8", "yes"), root).Save(path)
+            For Each s In p.Subprojects.Items
+                s.Save()
+            Next
         End Sub
 
         ''' <summary>The constant of a custom field (Text1, Number5, an enterprise field...) by its

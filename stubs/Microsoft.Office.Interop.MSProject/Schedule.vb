@@ -6,9 +6,59 @@
 ' it ends that much working time after its start. A task with assignments costs theirs
 ' (Fields.vb: from the resources' rates) plus its fixed cost and works theirs of work resources;
 ' a summary task, and the project summary task, spans its children and sums their work and cost.
+' With automatic calculation (the host's default) a change of a task's dates, duration,
+' constraint or links, or of the project's start, does the same at once (Recalculate).
 Namespace Microsoft.Office.Interop.MSProject
 
+    Partial Class _FieldStore
+        ''' <summary>Follows each field set through the object model (SetValue).</summary>
+        Friend Overridable Sub Changed(name As String)
+        End Sub
+    End Class
+
+    Partial Public Class Task
+        ''' <summary>As in the host: a start set on a task it schedules becomes the task's "start no
+        ''' earlier than" constraint, with the finish its duration after it; a finish set gives the
+        ''' duration up to it; and the project is calculated again.</summary>
+        Friend Overrides Sub Changed(name As String)
+            If Not {"Start", "Finish", "Duration", "ConstraintType", "ConstraintDate", "Manual"}.Contains(name, StringComparer.OrdinalIgnoreCase) Then Return
+            If name.Equals("Start", StringComparison.OrdinalIgnoreCase) AndAlso TypeOf Start Is Date AndAlso Not CBool(Manual) Then
+                Values("ConstraintType") = PjConstraint.pjSNET
+                Values("ConstraintDate") = Start
+                If IsNumeric(Duration) Then Values("Finish") = MSProject.Calendar.AddWorkingMinutes(CDate(Start), CDbl(Duration))
+            ElseIf name.Equals("Finish", StringComparison.OrdinalIgnoreCase) AndAlso TypeOf Start Is Date AndAlso TypeOf Finish Is Date AndAlso Not Summary AndAlso CDate(Finish) >= CDate(Start) Then
+                Values("Duration") = MSProject.Calendar.WorkingMinutes(CDate(Start), CDate(Finish))
+            End If
+            Parent.Recalculate()
+        End Sub
+    End Class
+
     Partial Public Class Project
+        Private calculating As Boolean
+
+        Friend Overrides Sub Changed(name As String)
+            If name.Equals("ProjectStart", StringComparison.OrdinalIgnoreCase) Then Recalculate()
+        End Sub
+
+        ''' <summary>The host's automatic calculation: with Calculation automatic, a change schedules
+        ''' the project at once; with it manual, only CalculateProject does.</summary>
+        Friend Sub Recalculate()
+            If App.Calculation = PjCalculation.pjAutomatic Then Calculate()
+        End Sub
+
+        ''' <summary>Schedules the project and raises ProjectCalculate; what its handlers change
+        ''' meanwhile is not calculated again.</summary>
+        Friend Sub Calculate()
+            If calculating Then Return
+            calculating = True
+            Try
+                Schedule()
+                App.OnCalculate(Me)
+            Finally
+                calculating = False
+            End Try
+        End Sub
+
         Friend Sub Schedule()
             Dim done As New HashSet(Of Task)
             For Each t In Tasks.Items

@@ -23,6 +23,7 @@ Namespace Microsoft.Office.Interop.MSProject
             If TypeOf value Is String AndAlso {"Start", "Finish", "Date", "Duration"}.Contains(FieldTable.Kind(name)) Then value = FieldTable.FromText(name, CStr(value), MinutesPerDay)
             If Owner IsNot Nothing AndAlso Not Owner.OnBeforeChange(Me, name, value) Then Return
             Values(name) = value
+            Changed(name)
         End Sub
 
         Friend MustOverride ReadOnly Property Entity As PjFieldType

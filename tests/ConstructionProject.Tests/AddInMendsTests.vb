@@ -270,14 +270,18 @@ Public Class AddInMendsTests
     End Sub
 
     ''' <summary>
-    ''' Updating the project cards of a saved master project gives its subproject task the value
-    ''' of the task field paired with each project field.
+    ''' Updating the project cards of a saved master project gives its inserted project's row the
+    ''' value of the task field paired with each project field; saved with the master, it reaches
+    ''' the subproject's file.
     ''' </summary>
     <Fact>
     Public Sub ProjectCardsGiveTheSubprojectTaskThePairedFieldsValue()
+        Dim subproject = Path.Combine(dir, "Steel frame - example.mpp")
+        File.Copy(RepoFile("stubs", "ProjectHost", "example.xml"), subproject)
         OpenExample(dir)
+        App.SelectTaskRow(4)
+        App.ConsolidateProjects(subproject, AttachToSources:=True, HideSubtasks:=True)
         Dim task = App.ActiveProject.Tasks(4)
-        task.Subproject = Path.Combine(dir, "Steel frame - example.mpp")
         task.Text3 = "Card"
         Dim saved = {SM.CustomFields, SM.TaskCustomFields}
         Try
@@ -291,6 +295,9 @@ Public Class AddInMendsTests
         End Try
 
         Assert.Equal("Card", task.Text4)
+        App.FileSave()
+        App.FileOpenEx(subproject)
+        Assert.Equal("Card", CStr(App.ActiveProject.ProjectSummaryTask.Text4))
     End Sub
 
     ''' <summary>

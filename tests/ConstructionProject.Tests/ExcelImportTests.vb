@@ -41,7 +41,7 @@ Public Class ExcelImportTests
 
     ''' <summary>
     ''' Export to a file, change a task's name, Text1 and duration in the workbook, import the
-    ''' file: the open project's task takes the three values.
+    ''' file: the open project's task takes the three values, and its finish moves with its duration.
     ''' </summary>
     <Fact>
     Public Sub FileImportChangesTheTaskValuesEditedInTheExportedWorkbook()
@@ -58,6 +58,7 @@ Public Class ExcelImportTests
         Assert.True("Trenching" = CStr(t.Name), String.Join("; ", seen))
         Assert.Equal("Ground", CStr(t.Text1))
         Assert.Equal(4 * 480.0, CDbl(t.Duration))
+        Assert.Equal(#3/6/2025 5:00:00 PM#, CDate(t.Finish))
         ' The rows the user left as they were leave their tasks as they were.
         Assert.Equal({"Concrete footings", "2400"}, {CStr(App.ActiveProject.Tasks.Item(3).Name), CStr(App.ActiveProject.Tasks.Item(3).Duration)})
     End Sub

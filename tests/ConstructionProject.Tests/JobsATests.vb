@@ -31,6 +31,8 @@ Public Class JobsATests
     <Fact>
     Public Sub LevellingLinksOverlappingTasksOfOneResourceAndRemovesOnlyItsOwnLinks()
         Dim tasks = App.ActiveProject.Tasks
+        ' Manually scheduled, so that its link does not move it after its predecessor, as the host does.
+        tasks(4).Manual = True
         tasks(4).Start = #3/4/2025 8:00:00 AM#
         tasks(4).Assignments.Add(4, 1)
 
