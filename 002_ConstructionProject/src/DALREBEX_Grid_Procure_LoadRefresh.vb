@@ -195,14 +195,14 @@ Public Class DALREBEX_Grid_Procure_LoadRefresh
             newRow.SetCellValue(SGrid.Columns("ContractsIN"), task_.OutlineCode10)
 
             For Each oAsg As Assignment In task_.Assignments
-                ' Flag20 marks the procurement assignment. Its Work and ActualWork, rounded to 4
-                ' places (12.345678 becomes 12.3457), are copied into Number20 and Number16. With
+                ' Flag20 marks the procurement assignment. Its Work and ActualWork over WorkScaler,
+                ' rounded to 4 places (12.345678 becomes 12.3457), go into Number20 and Number16. With
                 ' several flagged assignments each overwrites the same cells and fields, so the
                 ' last one is what remains.
                 If oAsg.Flag20 Then
 
-                    task_.Number20 = Math.Round(oAsg.Work, 4)
-                    task_.Number16 = Math.Round(oAsg.ActualWork, 4)
+                    task_.Number20 = Math.Round(oAsg.Work / DALREBEX_Main.WorkScaler, 4)
+                    task_.Number16 = Math.Round(oAsg.ActualWork / DALREBEX_Main.WorkScaler, 4)
                     newRow.SetCellValue(SGrid.Columns("FValue"), task_.Number20)
                     If task_.Number16 <> 0 Then newRow.SetCellValue(SGrid.Columns("FactFValue"), String.Format("{0:F2} {1}", task_.Number16, task_.Text30))
 

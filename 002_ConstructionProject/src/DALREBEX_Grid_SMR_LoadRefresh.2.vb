@@ -53,14 +53,14 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
             For Each ass In task_.Assignments
                 If ass.Flag20 AndAlso ass.ResourceType = MSProject.PjResourceTypes.pjResourceTypeMaterial Then
                     ' These values are written back into the project, not only shown.
-                    task_.Number20 = Math.Round(ass.Work, 6) 'Work exp with Fixed Value
-                    task_.Number16 = Math.Round(ass.ActualWork, 6) 'Actual Work
+                    task_.Number20 = Math.Round(ass.Work / DALREBEX_Main.WorkScaler, 6) 'Work exp with Fixed Value
+                    task_.Number16 = Math.Round(ass.ActualWork / DALREBEX_Main.WorkScaler, 6) 'Actual Work
                     Row.SetCellValue(SGrid.Columns("FValue"), Format(task_.Number20, "#,###,##0.0###"))
                     If task_.Number16 <> 0 Then Row.SetCellValue(SGrid.Columns("FactFValue"), String.Format("{0} {1}", Format(task_.Number16, "#,###,##0.0###"), task_.Text30))
                     If Not task_.Duration = 0 Then
-                        ' Zero duration gives 0 instead of dividing. Work 200 over 4800 min at 8
-                        ' h/day gives 480 * 200 / 4800 = 20 per day.
-                        perMinute = Math.Round((DALREBEX_Main.CurPj.HoursPerDay * 60 * ass.Work) / (task_.Duration), 4)
+                        ' Zero duration gives 0 instead of dividing. Work 12000 (quantity 200) over
+                        ' 4800 min at 8 h/day gives 480 * 12000 / (60 * 4800) = 20 per day.
+                        perMinute = Math.Round((DALREBEX_Main.CurPj.HoursPerDay * 60 * ass.Work) / (DALREBEX_Main.WorkScaler * task_.Duration), 4)
                     Else
                         perMinute = 0
                     End If

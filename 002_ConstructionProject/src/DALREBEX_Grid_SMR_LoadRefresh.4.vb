@@ -67,11 +67,11 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
 
         ElseIf Assg_.ResourceType = MSP.PjResourceTypes.pjResourceTypeMaterial Then
             AsgRow.SetCellValue(NGridRow.NestedGrid.Columns("Measure_Nested"), Assg_.Resource.MaterialLabel)
-            AsgRow.SetCellValue(NGridRow.NestedGrid.Columns("FValue_Nested"), Format(Math.Round(Assg_.Work, 4), "#,###,##0.0###"))
-            AsgRow.SetCellValue(NGridRow.NestedGrid.Columns("FactFValue_Nested"), Math.Round(Assg_.ActualWork, 4))
+            AsgRow.SetCellValue(NGridRow.NestedGrid.Columns("FValue_Nested"), Format(Math.Round(Assg_.Work / DALREBEX_Main.WorkScaler, 4), "#,###,##0.0###"))
+            AsgRow.SetCellValue(NGridRow.NestedGrid.Columns("FactFValue_Nested"), Math.Round(Assg_.ActualWork / DALREBEX_Main.WorkScaler, 4))
 
             If DD <> 0 Then
-                НратаПроизводительности = Math.Round(DALREBEX_Main.CurPj.HoursPerDay * 60 * Assg_.Work / DD, 4)
+                НратаПроизводительности = Math.Round(60 * DALREBEX_Main.CurPj.HoursPerDay * Assg_.Work / (DALREBEX_Main.WorkScaler * DD), 4)
             Else
                 НратаПроизводительности = 0
             End If

@@ -112,19 +112,26 @@ Public Class MonoFormsTests
         Assert.Equal("Excavator crew", resourceRows.Single().Cells(0).Text)
     End Sub
 
-    ''' <summary>A task of the procurement kind (as the field's value list names it) opens its procurements from the DALREBEX tab.</summary>
+    ''' <summary>
+    ''' A task of the procurement kind (as the field's value list names it) opens its procurements
+    ''' from the DALREBEX tab, with the volume its procurement assignment keeps (500 m3).
+    ''' </summary>
     <Fact>
     Public Sub ProcurementTaskOpensItsProcurements()
         Dim dalrebex As New DALREBEX_Ribbon()
+        Dim task = App.ActiveProject.Tasks(3)
         Using New DialogAnswerer(AddressOf Answer)
             Call New Ribbon().Btn11_ConvertExistingToCP_Click(Nothing)
-            App.ActiveProject.Tasks(4).Text29 = DALREBEX_Constants.Text29_Procurement
-            App.SelectTaskRow(4)
+            task.Text29 = DALREBEX_Constants.Text29_Procurement
+            task.Assignments(1).Flag20 = True
+            task.Assignments(1).Work = 500 * DALREBEX_Constants.WorkScaler ' as the form writes a volume of 500
+            App.SelectTaskRow(3)
 
             dalrebex.Btn5_Proc_TaskData_Click(Nothing)
         End Using
 
-        Assert.Equal("Steel frame", Opened(Of DALREBEX_Grid_Procure)().Text)
+        Assert.Equal("Concrete footings", Opened(Of DALREBEX_Grid_Procure)().Text)
+        Assert.Equal(500.0, CDbl(task.Number20))
     End Sub
 
     ''' <summary>
