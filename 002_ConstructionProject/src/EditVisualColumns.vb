@@ -186,7 +186,8 @@ Public Class EditVisualColumns
             curFieldAlias = CStr(rowValue.Item("FieldAlias"))
             fieldAliasBox.Text = curFieldAlias
             setVCMode(CStr(rowValue.Item("LinkWithAssn")))
-            Dim LinkMethod As Boolean = rowValue.Item("LinkMethod")
+            Dim LinkMethod As Boolean = False
+            If Not IsDBNull(rowValue.Item("LinkMethod")) AndAlso Not Boolean.TryParse(rowValue.Item("LinkMethod"), LinkMethod) Then LinkMethod = rowValue.Item("LinkMethod") <> "Name"
 
             ' A saved data type that no longer exists leaves the box empty.
             If dataTypeTable.Rows.Contains(rowValue.Item("DataType")) Then

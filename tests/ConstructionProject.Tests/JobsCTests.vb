@@ -82,7 +82,8 @@ Public Class JobsCTests
 
     ''' <summary>
     ''' A column set bound to the project in the visual columns window gives its aliases to the
-    ''' custom fields once the window is closed.
+    ''' custom fields once the window is closed; "Применить" opens its column (linked by name, as
+    ''' the set stores it) in the column's editor.
     ''' </summary>
     <Fact>
     Public Sub EditVisualColumnsAppliesTheAliasesOfTheBoundColumnSet()
@@ -94,9 +95,18 @@ Public Class JobsCTests
         columns.SaveToXml(setFile, "VisualColumns")
         StartFileDialogsIn(dir)
         Try
+            Dim [alias] As String = Nothing
             Run("TP_BTN_EDITVISCOLS", Sub(f)
                                           If TypeOf f Is ManageVisualColumns Then
-                                              CType(f, ManageVisualColumns).tsbBind.PerformClick()
+                                              Try
+                                                  CType(f, ManageVisualColumns).tsbBind.PerformClick()
+                                                  CType(f, ManageVisualColumns).SettingsGridView.Rows(0).Selected = True
+                                                  Click(f, "Button1") ' "Применить" opens the column's editor
+                                              Finally
+                                                  f.Close()
+                                              End Try
+                                          ElseIf TypeOf f Is EditVisualColumns Then
+                                              [alias] = CType(f, EditVisualColumns).fieldAliasBox.Text
                                               f.Close()
                                           Else
                                               ChooseFile(f, setFile.Replace("\", "/"))
@@ -104,6 +114,7 @@ Public Class JobsCTests
                                       End Sub)
 
             Assert.Equal("Захватка", App.CustomFieldGetName(MSProject.PjCustomField.pjCustomTaskText7))
+            Assert.Equal("Захватка", [alias])
         Finally
             SM.ActiveProjectFieldSettings = String.Empty
             SM.InitCFSettings(False, True, Nothing, False)
