@@ -253,7 +253,7 @@ Public Class HostModelJobsTests
     ''' <summary>
     ''' Risk analysis draws each task's duration and recalculates the project each time: the
     ''' project's mean span is that of the three linked tasks one after another, about three times
-    ''' a task's mean (1120 min each from the triangle 480, 960, 1920).
+    ''' a task's mean (1120 min each from the triangle 480, 960, 1920), and its σ their spread.
     ''' </summary>
     <Fact>
     Public Sub RiskAnalysisProjectMeanIsTheSpanOfTheLinkedTasks()
@@ -270,6 +270,8 @@ Public Class HostModelJobsTests
             Run("TRM_MONTECARLO_BUTTONNAME", Sub(f) f.DialogResult = If(TypeOf f Is TurboRiscManager.TRMSettings, DialogResult.OK, DialogResult.Cancel))
 
             Assert.InRange(CDbl(pj.ProjectSummaryTask.Number1), 3 * 1120 * 0.85, 3 * 1120 * 1.15)
+            ' Its σ is the spread of the drawn spans, √3 × 299 ≈ 518, taken from the PERT span 3 × 1040 (≈ 571).
+            Assert.InRange(CDbl(pj.ProjectSummaryTask.Number2), 518 * 0.85, 571 * 1.15)
         Finally
             rows.ForEach(Sub(r) SM.FieldSettings.Rows.Remove(r))
         End Try

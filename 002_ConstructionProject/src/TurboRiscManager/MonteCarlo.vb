@@ -314,6 +314,9 @@ Class MonteCarlo
                     tmp(CurrTask.Index).tmpCost6 = CurrTask.Cost
                 End If
             Next
+            checkTmp(tmp_pmc)
+            tmp(tmp_pmc.Index).tmpDuration6 = tmp_pmc.Duration
+            tmp(tmp_pmc.Index).tmpCost6 = tmp_pmc.Cost
             NumTasks = 0
             'setting all tasks' means to the value of initial means and for
             'all tasks except summary adding 1 to number of tasks
