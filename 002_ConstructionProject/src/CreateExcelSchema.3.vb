@@ -19,11 +19,11 @@ Partial Public Class CreateExcelSchema
 
         Dim dRow As DataRow = fieldTable.Rows.Find(fName)
         ' The English name is used when the language is "EN", otherwise the local name. A
-        ' non-Nothing alias from TaskHelper overrides either.
+        ' non-empty alias from TaskHelper overrides either.
         Dim alias_ As String = dRow.Item(IIf(SM.Language = "EN", "Name", "LocalName"))
 
         Dim name As String = TaskHelper.GetFieldAlias(fName)
-        If name IsNot Nothing Then
+        If Not String.IsNullOrEmpty(name) Then
             alias_ = name
         End If
 

@@ -35,8 +35,9 @@ Public Class SchemaEditorTests
     End Sub
 
     ''' <summary>
-    ''' The user creates a schema with Name and Text1 (alias "Section"), exports the example project
-    ''' with it, changes a task's Section in the workbook and imports it: the task takes the value.
+    ''' The user creates a schema with Name, Text1 (alias "Section") and Text2 and Text3 (no alias:
+    ''' they keep their names), exports the example project with it, changes a task's Section in
+    ''' the workbook and imports it: the task takes the value.
     ''' </summary>
     <Fact>
     Public Sub CreatedSchemaExportsAndImportsItsChosenFields()
@@ -73,7 +74,7 @@ Public Class SchemaEditorTests
             Dim strings = pkg.WorkbookPart.SharedStringTablePart.SharedStringTable
             Dim cells = pkg.WorkbookPart.WorksheetParts.Single().Worksheet.Descendants(Of OX.Cell)().ToList()
             Dim textOf = Function(c As OX.Cell) If(c.DataType Is Nothing, c.CellValue?.Text, strings.ChildElements(CInt(c.CellValue.Text)).InnerText)
-            Assert.Contains("Section", cells.Select(textOf))
+            Assert.Superset(New HashSet(Of String) From {"Section", "Text2", "Text3"}, New HashSet(Of String)(cells.Select(textOf)))
             Dim cell = cells.Single(Function(c) textOf(c) = "Earthworks")
             strings.AppendChild(New OX.SharedStringItem(New OX.Text("Ground")))
             cell.DataType = OX.CellValues.SharedString
@@ -91,15 +92,19 @@ Public Class SchemaEditorTests
     ''' <summary>The user's part in the other windows: the editor's fields, the file, OK to messages and the import preview.</summary>
     Private Shared Sub Answer(f As Form, fileName As String)
         If TypeOf f Is CreateExcelSchema Then
-            ' The fields tab: Name and Text1 are picked (again, when editing: they stay once) and added.
+            ' The fields tab: Name, Text1 and the alias-less Text2 and Text3 are picked (again, when editing: they stay once) and added.
             With CType(f, CreateExcelSchema)
                 .TabControl1.SelectedTab = .TabControl1.TabPages.Cast(Of TabPage)().Single(Function(p) p.Contains(.fieldsGridView))
                 For Each row As DataGridViewRow In .fieldsGridView.Rows
-                    row.Cells(0).Selected = {"Name", "Text1"}.Contains(CStr(row.Cells("FieldName").Value))
+                    row.Cells(0).Selected = {"Name", "Text1", "Text2", "Text3"}.Contains(CStr(row.Cells("FieldName").Value))
                 Next
                 .addFieldButton.PerformClick()
             End With
-            Click(f, "OK_Button")
+            Try
+                Click(f, "OK_Button")
+            Finally
+                If f.DialogResult <> DialogResult.OK Then f.Close() ' a failing OK then fails the test instead of leaving the editor open
+            End Try
         Else
             ExcelImportTests.Answer(fileName)(f)
         End If
