@@ -2,8 +2,9 @@
 ' the application object, kept in memory. _MSProject holds its members (the code reaches them
 ' through both names); Application adds the events the host raises. Its file format is MSPDI
 ' XML whatever the extension: FileOpenEx reads it, FileSave/FileSaveAs write it. View commands
-' (views, tables, filters, sorting, selection) keep what they are told on the active project;
-' the host draws nothing; CalculateProject schedules in the plainest way (Schedule.vb).
+' (views, tables, filters, sorting, selection) keep what they are told on the active project
+' (SelectAll selects the tasks the applied filter shows); the host draws nothing;
+' CalculateProject schedules in the plainest way (Schedule.vb).
 Namespace Microsoft.Office.Interop.MSProject
 
     Public Class EventInfo
@@ -95,7 +96,9 @@ Namespace Microsoft.Office.Interop.MSProject
                 If _active IsNot Nothing Then
                     s.Tasks = New Tasks(_active)
                     If allSelected Then
-                        s.Tasks.Items.AddRange(_active.Tasks.Items)
+                        ' The tasks the applied filter shows (every task without one).
+                        Dim filter = _active.TaskFilters(CStr(_active.CurrentFilter))
+                        s.Tasks.Items.AddRange(If(filter Is Nothing, _active.Tasks.Items, filter.Shown(_active)))
                     Else
                         For row = Math.Min(cursorRow, cursorRow + extendRows) To Math.Max(cursorRow, cursorRow + extendRows)
                             If row >= 1 AndAlso row <= _active.Tasks.Count Then s.Tasks.Items.Add(_active.Tasks.Items(row - 1))
@@ -417,10 +420,36 @@ Namespace Microsoft.Office.Interop.MSProject
             Return True
         End Function
 
+        ''' <summary>Creates a filter (Create; with NewName a copy of the filter Name) or adds to one a
+        ''' condition: field (NewFieldName, else FieldName), test, value, and the operation that joins
+        ''' it to the conditions before it.</summary>
         Public Function FilterEdit(Name As String, TaskFilter As Boolean, Optional Create As Object = Nothing, Optional OverwriteExisting As Object = Nothing,
                                    Optional Parenthesis As Object = Nothing, Optional NewName As Object = Nothing, Optional FieldName As Object = Nothing,
                                    Optional NewFieldName As Object = Nothing, Optional Test As Object = Nothing, Optional Value As Object = Nothing,
                                    Optional Operation As Object = Nothing, Optional ShowInMenu As Object = Nothing, Optional ShowSummaryTasks As Object = Nothing) As Boolean
+            If _active Is Nothing Then Return False
+            Dim list = If(TaskFilter, _active.TaskFilters, _active.ResourceFilters)
+            Dim f = list(Name)
+            If Given(Create) AndAlso CBool(Create) Then
+                ' A new filter, or with NewName a copy of this one under that name.
+                Dim source = f
+                f = list.GetOrAdd(If(Given(NewName) AndAlso CStr(NewName) <> "", CStr(NewName), Name))
+                f.Conditions.Clear()
+                If source IsNot Nothing AndAlso source IsNot f Then
+                    f.Conditions.AddRange(source.Conditions)
+                    f.ShowSummaryTasks = source.ShowSummaryTasks
+                End If
+            ElseIf f Is Nothing Then
+                Throw New ArgumentException("There is no filter named " & Name)
+            End If
+            ' A condition on the field (NewFieldName adds one after the others).
+            Dim field = If(Given(NewFieldName) AndAlso CStr(NewFieldName) <> "", NewFieldName, FieldName)
+            If Given(field) AndAlso CStr(field) <> "" Then
+                Dim condition = {CStr(field), If(Given(Test), CStr(Test), "equals"), If(Given(Value), CStr(Value), ""), If(Given(Operation), CStr(Operation), "And")}
+                FilterDefinition.Test("", condition(1), "")
+                f.Conditions.Add(condition)
+            End If
+            If Given(ShowSummaryTasks) Then f.ShowSummaryTasks = CBool(ShowSummaryTasks)
             Return True
         End Function
 

@@ -1,6 +1,6 @@
 ' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject):
-' the project's tables (their columns) and filters, kept by name as they are set. The stand-in
-' draws no view.
+' the project's tables (their columns) and filters, kept by name as they are set; a filter tells
+' the tasks it shows. The stand-in draws no view.
 Namespace Microsoft.Office.Interop.MSProject
 
     Public Class Tables
@@ -88,10 +88,69 @@ Namespace Microsoft.Office.Interop.MSProject
         End Sub
 
         Public Property Name As String
+        ''' <summary>The conditions in their order: field name (or alias), test, value and the
+        ''' operation (And, Or) that joins each to those before it.</summary>
+        Friend ReadOnly Conditions As New List(Of String())
+        ''' <summary>Shows the summary tasks of the tasks that pass.</summary>
+        Friend ShowSummaryTasks As Boolean
 
         Public Sub Delete()
             owner.Items.Remove(Me)
         End Sub
+
+        ''' <summary>The project's tasks the filter shows, in their order: those that pass its
+        ''' conditions (taken in turn, each joined to the ones before by its operation) and, with
+        ''' ShowSummaryTasks, the summary tasks above them.</summary>
+        Friend Function Shown(p As Project) As List(Of Task)
+            Dim passing As New HashSet(Of Task)(p.Tasks.Items.Where(Function(t) Passes(t, p)))
+            If ShowSummaryTasks Then
+                For Each t In passing.ToList()
+                    Dim parent = t.OutlineParent
+                    While parent IsNot Nothing AndAlso parent IsNot p.ProjectSummaryTask
+                        passing.Add(parent)
+                        parent = parent.OutlineParent
+                    End While
+                Next
+            End If
+            Return p.Tasks.Items.Where(Function(t) passing.Contains(t)).ToList()
+        End Function
+
+        Private Function Passes(t As Task, p As Project) As Boolean
+            Dim result = True
+            For i = 0 To Conditions.Count - 1
+                Dim c = Conditions(i)
+                Dim field = FieldTable.ConstantOf(c(0).Replace("%", "Percent"), PjFieldType.pjTask, p.Aliases)
+                Dim ok = Test(t.GetField(CType(field, PjField)), c(1), c(2))
+                result = If(i = 0, ok, If(c(3).Equals("Or", StringComparison.OrdinalIgnoreCase), result OrElse ok, result AndAlso ok))
+            Next
+            Return result
+        End Function
+
+        ''' <summary>The host's tests, by name or sign; an unknown test throws, as the host does.
+        ''' Numbers ("100%" too) and dates compare as such, other text without regard to case;
+        ''' "contains exactly" looks for the value as one item of a list such as Resource Names.</summary>
+        Friend Shared Function Test(text As String, name As String, value As String) As Boolean
+            Dim order = Compare(text, value)
+            Select Case name.ToLowerInvariant()
+                Case "equals", "=" : Return order = 0
+                Case "does not equal", "<>" : Return order <> 0
+                Case "is greater than", ">" : Return order > 0
+                Case "is greater than or equal to", ">=" : Return order >= 0
+                Case "is less than", "<" : Return order < 0
+                Case "is less than or equal to", "<=" : Return order <= 0
+                Case "contains" : Return text.IndexOf(value, StringComparison.CurrentCultureIgnoreCase) >= 0
+                Case "does not contain" : Return text.IndexOf(value, StringComparison.CurrentCultureIgnoreCase) < 0
+                Case "contains exactly" : Return text.Split(","c, ";"c).Any(Function(item) String.Equals(item.Trim(), value, StringComparison.CurrentCultureIgnoreCase))
+            End Select
+            Throw New ArgumentException("The test " & name & " is not valid.")
+        End Function
+
+        Private Shared Function Compare(a As String, b As String) As Integer
+            Dim x, y As Double, d, e As Date
+            If Double.TryParse(a.TrimEnd("%"c), x) AndAlso Double.TryParse(b.TrimEnd("%"c), y) Then Return x.CompareTo(y)
+            If Date.TryParse(a, d) AndAlso Date.TryParse(b, e) Then Return d.CompareTo(e)
+            Return String.Compare(a, b, StringComparison.CurrentCultureIgnoreCase)
+        End Function
     End Class
 
 End Namespace
