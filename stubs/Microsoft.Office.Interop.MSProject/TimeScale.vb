@@ -1,6 +1,10 @@
 ' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject):
 ' timephased values. A range is cut into periods of the unit asked for; each period's value is
-' kept on its task, resource or assignment by data type and period start.
+' kept on its task, resource or assignment by data type and period start. Work and actual work
+' not set so are computed as the host computes them: an assignment's work spread evenly over the
+' working time from its start to its finish, its actual work at that rate from its actual start;
+' a task's and a resource's the sums of their assignments' (a task's of its work resources').
+' A period without work is empty.
 Namespace Microsoft.Office.Interop.MSProject
 
     Public Class TimeScaleValues
@@ -63,28 +67,50 @@ Namespace Microsoft.Office.Interop.MSProject
     Public Class TimeScaleValue
         Private ReadOnly owner As _FieldStore
         Private ReadOnly key As String
+        Private ReadOnly type As String
 
         Friend Sub New(owner As _FieldStore, type As String, startDate As Date, endDate As Date)
             Me.owner = owner
             Me.StartDate = startDate
             Me.EndDate = endDate
+            Me.type = type
             key = "~" & type & "@" & startDate.ToString("o") & "/" & endDate.ToString("o")
         End Sub
 
         Public ReadOnly Property StartDate As Date
         Public ReadOnly Property EndDate As Date
 
-        ''' <summary>The period's value; empty when none was set.</summary>
+        ''' <summary>The period's value: as set, else the work or actual work in it (minutes); empty when there is none.</summary>
         Public Property Value As Object
             Get
                 Dim v As Object = Nothing
                 If owner.Values.TryGetValue(key, v) Then Return v
-                Return ""
+                If Not type.EndsWith("TimescaledWork") AndAlso Not type.EndsWith("TimescaledActualWork") Then Return ""
+                Dim assignments = If(TypeOf owner Is Assignment, {CType(owner, Assignment)}, If(TypeOf owner Is Task,
+                    CType(owner, Task).Assignments.Items.Where(Function(a) a.Resource.Type = PjResourceTypes.pjResourceTypeWork), CType(owner, Resource).Assignments.Items))
+                Dim work = assignments.Sum(Function(a) Spread(a, type.EndsWith("ActualWork")))
+                Return If(work = 0, "", CObj(work))
             End Get
             Set(value As Object)
                 owner.Values(key) = value
             End Set
         End Property
+
+        ''' <summary>The assignment's work (or actual work) that falls in this period.</summary>
+        Private Function Spread(a As Assignment, actual As Boolean) As Double
+            Dim start = If(TypeOf a.Start Is Date, a.Start, a.Task.Start), finish = If(TypeOf a.Finish Is Date, a.Finish, a.Task.Finish)
+            If Not TypeOf start Is Date OrElse Not TypeOf finish Is Date OrElse Not IsNumeric(a.Work) Then Return 0
+            Dim span = Calendar.WorkingMinutes(CDate(start), CDate(finish))
+            If span <= 0 Then Return 0
+            Dim rate = CDbl(a.Work) / span, amount = CDbl(a.Work)
+            If actual Then
+                amount = If(IsNumeric(a.ActualWork), CDbl(a.ActualWork), 0)
+                If TypeOf a.ActualStart Is Date Then start = a.ActualStart
+            End If
+            ' The work done from the start up to a moment.
+            Dim upTo = Function(t As Date) If(t <= CDate(start), 0, Math.Min(amount, rate * Calendar.WorkingMinutes(CDate(start), t)))
+            Return upTo(EndDate) - upTo(StartDate)
+        End Function
 
         Public Sub Clear()
             owner.Values.Remove(key)
