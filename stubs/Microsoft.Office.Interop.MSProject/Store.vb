@@ -16,11 +16,13 @@ Namespace Microsoft.Office.Interop.MSProject
             Return FieldTable.DefaultValue(name)
         End Function
 
-        ''' <summary>Sets a field as the object model does: the host's before-change events of a task,
-        ''' resource or assignment come first, and a handler may cancel the change. (The file reader
-        ''' and the host's own bookkeeping set Values directly.)</summary>
+        ''' <summary>Sets a field as the object model does: text on a date, duration, number, cost or
+        ''' work field is read as the host reads it ("60" is the number 60); the host's before-change
+        ''' events of a task, resource or assignment come first, and a handler may cancel the change.
+        ''' (The file reader and the host's own bookkeeping set Values directly.)</summary>
         Friend Sub SetValue(name As String, value As Object)
             If TypeOf value Is String AndAlso {"Start", "Finish", "Date", "Duration"}.Contains(FieldTable.Kind(name)) Then value = FieldTable.FromText(name, CStr(value), MinutesPerDay)
+            If TypeOf value Is String AndAlso {"Number", "Cost", "Work"}.Contains(FieldTable.Kind(name)) Then value = FieldTable.Convert(name, CStr(value))
             If Owner IsNot Nothing AndAlso Not Owner.OnBeforeChange(Me, name, value) Then Return
             Values(name) = value
         End Sub
@@ -158,7 +160,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Return byId.ContainsKey(id)
         End Function
 
-        ''' <summary>A new item's value: no date ("NA"), No flags but Active (and a project scheduled from its start), zero amounts and types,
+        ''' <summary>A new item's value: no date ("NA"), No flags but Active (and a project scheduled from its start), zero amounts, types and earned value methods (% Complete),
         ''' today as the current date and a new project's start, empty text.</summary>
         Friend Shared Function DefaultValue(name As String) As Object
             Select Case Kind(name)
@@ -177,7 +179,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 Case "Number", "Cost", "Work", "Duration"
                     Return 0
             End Select
-            If System.Text.RegularExpressions.Regex.IsMatch(name, "(Cost|Work|Duration|Units|Percent|Complete|Rate|Slack|Variance|Delay|Priority|PerDay|PerWeek|PerMonth|Digits|Accrual|Type|ACWP|BCWP|BCWS|EAC|VAC|CPI|SPI|TCPI|CV|SV)$") Then Return 0
+            If System.Text.RegularExpressions.Regex.IsMatch(name, "(Cost|Work|Duration|Units|Percent|Complete|Rate|Slack|Variance|Delay|Priority|PerDay|PerWeek|PerMonth|Digits|Accrual|Type|EarnedValueMethod|ACWP|BCWP|BCWS|EAC|VAC|CPI|SPI|TCPI|CV|SV)$") Then Return 0
             Return ""
         End Function
 
