@@ -62,6 +62,8 @@ Namespace Microsoft.Office.Interop.MSProject
                 Dim [alias] = CStr(ea.Element(ns + "Alias"))
                 Dim entity = If(id >= 205520896 AndAlso id < 255852544, PjFieldType.pjResource, PjFieldType.pjTask)
                 If id = 0 OrElse Not FieldTable.Known(id) Then id = FieldTable.DeclareField(id, entity, If(name, [alias]))
+                ' A field the file names (Text2, Number1...) keeps its alias and list under the object model's own constant.
+                If name IsNot Nothing AndAlso FieldTable.ConstantOrZero(name, entity) <> 0 Then id = FieldTable.ConstantOrZero(name, entity)
                 If Not String.IsNullOrEmpty([alias]) Then p.Aliases(id) = [alias]
                 Dim values = ea.Elements(ns + "ValueList").Elements(ns + "Value").ToList()
                 If values.Count > 0 Then
