@@ -63,7 +63,8 @@ Public Class AddInMendsTests
 
     ''' <summary>
     ''' The act of an estimate is written beside the estimate's file, named after the estimate's
-    ''' task and today's date, whatever the culture's date separator.
+    ''' task and today's date, whatever the culture's date separator; it carries the actual work
+    ''' of its position per day (Excavation: 48 h over three days, 24 h of it done).
     ''' </summary>
     <Fact>
     Public Sub ActualsOfAnEstimateGoToAnActFileBesideTheEstimate()
@@ -71,12 +72,18 @@ Public Class AddInMendsTests
         Dim estimate = App.ActiveProject.Tasks(1)
         estimate.Text18 = dir & "\smeta.xml"
         estimate.Text19 = Guid.NewGuid().ToString()
+        Dim position = App.ActiveProject.Tasks(2)
+        position.Text19 = Guid.NewGuid().ToString()
+        position.Assignments(1).Flag20 = True
+        position.Assignments(1).ActualWork = 24 * 60
 
         Dim seen = Run("SmetaSendActual", Sub(f) f.DialogResult = DialogResult.Yes)
 
         Dim act = Path.Combine(dir, "Foundation_FACT(" & Date.Today.ToString("dd.MM.yyyy") & ").xml")
         Assert.True(File.Exists(act), String.Join("; ", seen))
         Assert.Contains(estimate.Text19, File.ReadAllText(act))
+        Dim days = XDocument.Load(act).Descendants("TIMEPHASED").Select(Function(d) d.@ST & " " & d.@FACT)
+        Assert.Equal({"2025.03.03 960", "2025.03.04 480", "2025.03.05 0"}, days)
     End Sub
 
     ''' <summary>"Экспорт" in the schema list packs the ticked schemas into an archive.</summary>

@@ -122,7 +122,7 @@ Public Class ExcelImportTests
     End Sub
 
 #Region "Harness"
-    Private Const SchemaXml As String =
+    Friend Const SchemaXml As String =
         "<Schemas><Schema ID=""Tasks""><Entity type=""Task"" name=""TS""><Fields>" &
         "<Field name=""Unique ID"" cfName=""Unique ID"" type=""Number"" style=""sROsNUM"" toLoad=""False"" SummaryRows=""True"" Enterprize=""False"" />" &
         "<Field name=""Name"" cfName=""Name"" type=""String"" style=""sTXT"" toLoad=""True"" SummaryRows=""True"" Enterprize=""False"" />" &

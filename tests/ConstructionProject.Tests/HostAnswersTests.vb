@@ -1,0 +1,158 @@
+Imports System.Windows.Forms
+Imports ConstructionProject
+
+''' <summary>
+''' Jobs whose result rests on what the host answers: a filter's tasks, field defaults, text set
+''' on a number field and the aliases a project file gives its fields.
+''' </summary>
+Public Class HostAnswersTests
+    Implements IDisposable
+
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "HostAnswersTests_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly saved As New Dictionary(Of String, Byte())
+
+    Public Sub New()
+        StartAddIn()
+        SM.LoadSettings()
+        Directory.CreateDirectory(dir)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().ToList()
+            f.Close()
+        Next
+        CloseAll()
+        For Each kept In saved
+            If kept.Value Is Nothing Then File.Delete(kept.Key) Else File.WriteAllBytes(kept.Key, kept.Value)
+        Next
+        Directory.Delete(dir, True)
+    End Sub
+
+    ''' <summary>
+    ''' A schema that makes a document per value of Text1 (a document per responsible): the local
+    ''' folders export writes one for each value, holding only the tasks of that value.
+    ''' </summary>
+    <Fact>
+    Public Sub DocumentPerResponsibleHoldsOnlyTheirTasks()
+        OpenExample(dir)
+        App.ActiveProject.CurrentDate = Date.Today
+        App.ActiveProject.Tasks(4).Text1 = "Steelworks"
+        Keep(SM.LocalFoldersTrackingPath, Nothing)
+        Keep(SM.ExcelSchemasPath, ExcelImportTests.SchemaXml.Replace("<FileFormat", "<GroupReport><Field Name=""Text1"" /></GroupReport><FileFormat"))
+
+        Dim seen = Run("Excel_ExportToLocalFolders", ExcelImportTests.Answer(Nothing))
+
+        Dim documents = New SkyDriveIntegration.DocumentTrackingManager(SM.LocalFoldersTrackingPath, "LocalFoldersTracking").DocumentsTable.Rows.Cast(Of DataRow)().
+            Select(Function(r) PPInterop.GetFullPath(CStr(r("FullPath")))).ToList()
+        Dim tasksOf = Function(responsible As String)
+                          Using book As New OfficeOpenXml.ExcelPackage(New FileInfo(documents.Single(Function(d) d.ToLower().Contains(responsible))))
+                              Return {"Excavation", "Concrete footings", "Steel frame"}.Intersect(book.Workbook.Worksheets(1).Cells.Select(Function(c) CStr(c.Value))).ToList()
+                          End Using
+                      End Function
+        Assert.True(documents.Count = 2, String.Join("; ", seen))
+        Assert.Equal({"Excavation"}, tasksOf("earthworks"))
+        Assert.Equal({"Steel frame"}, tasksOf("steelworks"))
+    End Sub
+
+    ''' <summary>
+    ''' "Расчет проекта" of the demo construction project runs through: the excavator's output and
+    ''' the task's baseline of the calculation are written.
+    ''' </summary>
+    <Fact>
+    Public Sub ProjectCalculationWritesItsFigures()
+        OpenSample()
+
+        Using New DialogAnswerer(Sub(f) f.Close())
+            Call New DALREBEX_Ribbon().Btn1_PjCalc_Click(Nothing)
+        End Using
+
+        Dim excavation = App.ActiveProject.Tasks(2)
+        Assert.Equal({1.0, 1440.0}, {CDbl(excavation.Assignments(1).Number19), CDbl(excavation.Baseline5Work)})
+    End Sub
+
+    ''' <summary>
+    ''' The works of a task without a volume: the user assigns a subcontractor when the form asks;
+    ''' opened again, the form lists the task with its subcontractor.
+    ''' </summary>
+    <Fact>
+    Public Sub ReopenedWorksListTheTasksSubcontractor()
+        OpenSample()
+        App.ActiveProject.Tasks(2).Number20 = 0
+        App.ActiveProject.Resources("Бетон").Flag17 = True ' a subcontractor
+        App.SelectTaskRow(2)
+        Dim seen = OpenWorks(Sub(f)
+                                 If TypeOf f Is ChooseSubcontractor Then CType(f, ChooseSubcontractor).ResSelected = App.ActiveProject.Resources("Бетон")
+                                 If f.GetType().Name = "MessageBoxForm" Then f.DialogResult = DialogResult.Yes Else f.Close()
+                             End Sub)
+        System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().SingleOrDefault()?.Close()
+
+        seen.AddRange(OpenWorks(Sub(f) f.Close()))
+
+        Dim works = System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().SingleOrDefault()
+        Assert.True(works IsNot Nothing, String.Join("; ", seen))
+        Dim row = works.SGrid_SMR.Rows.Single()
+        Assert.Equal({"Разработка котлована", "Бетон"}, {row.Cells(0).Text, row.Cells(works.SGrid_SMR.Columns("Subcontractor").Index).Text})
+    End Sub
+
+    ''' <summary>
+    ''' A project file gives Text2 and Number1 aliases (the host's field numbers): the schema editor
+    ''' lists the fields picked under them.
+    ''' </summary>
+    <Fact>
+    Public Sub SchemaEditorListsTheAliasesOfTheFile()
+        Dim aliases = String.Concat({("188743734", "Text2", "Mail"), ("188743767", "Number1", "Volume")}.Select(
+            Function(a) $"<ExtendedAttribute><FieldID>{a.Item1}</FieldID><FieldName>{a.Item2}</FieldName><Alias>{a.Item3}</Alias></ExtendedAttribute>"))
+        File.WriteAllText(Path.Combine(dir, "aliases.xml"), File.ReadAllText(RepoFile("stubs", "ProjectHost", "example.xml")).Replace("<ExtendedAttributes>", "<ExtendedAttributes>" & aliases))
+        App.FileOpenEx(Path.Combine(dir, "aliases.xml"))
+        Keep(SM.ExcelSchemasPath, "<Schemas></Schemas>")
+        Dim listed As New List(Of String)
+
+        Run("Excel_ExportToFile",
+            Sub(f)
+                Try
+                    If TypeOf f Is SelectSchema Then
+                        CType(f, SelectSchema).tsbCreateSchema.PerformClick()
+                    ElseIf TypeOf f Is CreateExcelSchema Then
+                        With CType(f, CreateExcelSchema)
+                            .TabControl1.SelectedTab = .TabControl1.TabPages.Cast(Of TabPage)().Single(Function(p) p.Contains(.fieldsGridView))
+                            For Each row As DataGridViewRow In .fieldsGridView.Rows
+                                row.Cells(0).Selected = {"Text1", "Text2", "Number1"}.Contains(CStr(row.Cells("FieldName").Value))
+                            Next
+                            .addFieldButton.PerformClick()
+                            listed.AddRange(.selectedFieldsGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(.FieldAlias.Name).Value)))
+                        End With
+                    End If
+                Finally
+                    f.Close()
+                End Try
+            End Sub)
+
+        Assert.Equal({"Unique ID", "Volume", "Section", "Mail"}, listed)
+    End Sub
+
+    ''' <summary>Writes the file (deletes it for Nothing); Dispose puts back what was there.</summary>
+    Private Sub Keep(file As String, text As String)
+        saved(file) = If(IO.File.Exists(file), IO.File.ReadAllBytes(file), Nothing)
+        If text Is Nothing Then IO.File.Delete(file) Else IO.File.WriteAllText(file, text)
+    End Sub
+
+    ''' <summary>Opens a copy of the demo construction project the installer ships.</summary>
+    Private Sub OpenSample()
+        Dim copy = Path.Combine(dir, "SampleProject.mpp")
+        File.Copy(RepoFile("002_ConstructionProject", "Help", "SampleProject.mpp"), copy)
+        App.FileOpenEx(copy)
+    End Sub
+
+    ''' <summary>The works of the selected task from the DALREBEX tab, left open once the windows they ask in are answered.</summary>
+    Private Shared Function OpenWorks(answer As Action(Of Form)) As List(Of String)
+        Using answerer As New DialogAnswerer(answer)
+            Call New DALREBEX_Ribbon().Btn2_SMR_TaskData_Click(Nothing)
+            Dim deadline = Date.Now.AddSeconds(3)
+            While Date.Now < deadline
+                System.Windows.Forms.Application.DoEvents()
+                Threading.Thread.Sleep(10)
+            End While
+            Return answerer.Seen
+        End Using
+    End Function
+End Class
