@@ -382,9 +382,9 @@ Partial Public Class DALREBEX_Grid_SMR
                 Dim CoEf As Double = 0
                 If ResToAssign.Type = MPJ.PjResourceTypes.pjResourceTypeMaterial Then ' Если назначение сделано на материал
 
-                    ' For a material resource, Work already holds the quantity in material units,
-                    ' so it is stored unconverted, rounded to 4 places.
-                    newasg.Number20 = Math.Round(newasg.Work, 4)
+                    ' For a material resource, Work over WorkScaler is the quantity in material
+                    ' units, rounded to 4 places.
+                    newasg.Number20 = Math.Round(newasg.Work / WorkScaler, 4)
 
                     ' - - проходим по всем назначениям, чтобы найти созданное...
                     For Each asgbuf As MPJ.Assignment In SelTask.Assignments

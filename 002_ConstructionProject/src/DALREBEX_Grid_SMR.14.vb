@@ -40,9 +40,9 @@ Partial Public Class DALREBEX_Grid_SMR
             CurAss.Cost3 = CurTask.Cost3
             CurAss.Number20 = CDec(SelRow.Cells(FValue.Index).GetValue)
             If Not CurTask.Duration.Equals(0) Then
-                ' Rate against the task duration, e.g. 8 h/day × 60 × 20 / 2400 = 4; a zero
-                ' duration gives 0.
-                CurAss.Number17 = Math.Round((pj.HoursPerDay * 60 * CurAss.Work) / CurTask.Duration, 4)
+                ' Rate against the task duration, e.g. 8 h/day × 60 × 1200 / (60 × 2400) = 4; a
+                ' zero duration gives 0.
+                CurAss.Number17 = Math.Round((pj.HoursPerDay * 60 * CurAss.Work) / (WorkScaler * CurTask.Duration), 4)
             Else
                 CurAss.Number17 = 0
             End If
@@ -101,12 +101,12 @@ Partial Public Class DALREBEX_Grid_SMR
                         End If
                     ElseIf tAss.ResourceType = MSProject.PjResourceTypes.pjResourceTypeMaterial Then
                         tAss.Text30 = tAss.Resource.MaterialLabel
-                        tAss.Number20 = Math.Round(tAss.Work, 4)
-                        tAss.Number16 = Math.Round(tAss.ActualWork, 4)
+                        tAss.Number20 = Math.Round(tAss.Work / DALREBEX_Main.WorkScaler, 4)
+                        tAss.Number16 = Math.Round(tAss.ActualWork / DALREBEX_Main.WorkScaler, 4)
                         If Not CurTask.Number20 = 0 Then tNew19 = Math.Round(tAss.Number20 / CurTask.Number20, 4)
                         tAss.Text23 = String.Format("{0} {1}/{2}", tNew19, tAss.Text30, CurTask.Text30)
                         If Not TSpan = 0 Then
-                            tNew = Math.Round(DALREBEX_Main.CurPj.HoursPerDay * 60 * tAss.Work / TSpan, 4)
+                            tNew = Math.Round(60 * DALREBEX_Main.CurPj.HoursPerDay * tAss.Work / (DALREBEX_Main.WorkScaler * TSpan), 4)
                         Else
                             tNew = 0
                         End If

@@ -59,11 +59,11 @@ Partial Public Class DALREBEX_Grid_SMR
                                                 val = FvalueNew / subasg.Work
 
                                                 ' Durations are in minutes, so this tests for more
-                                                ' than one working day. The rate is work per day:
-                                                ' with 8 h/day, Work 960 and Duration 1440, TR = 480
-                                                ' * 960 / 1440 = 320.
+                                                ' than one working day. The rate is volume per day:
+                                                ' with 8 h/day, Work 960 (volume 16) and Duration
+                                                ' 1440, TR = 480 * 960 / (60 * 1440) = 5.3333.
                                                 If stsk.Duration / (pj.HoursPerDay * 60) > 1 Then
-                                                    TR = Math.Round(pj.HoursPerDay * 60 * subasg.Work / stsk.Duration, 4)
+                                                    TR = Math.Round(pj.HoursPerDay * 60 * subasg.Work / (WorkScaler * stsk.Duration), 4)
                                                 Else
                                                     TR = FvalueNew
                                                 End If
@@ -102,7 +102,7 @@ Partial Public Class DALREBEX_Grid_SMR
 
                                                         If Not (stsk.Duration = 0) Then
                                                             If stsk.Duration / (pj.HoursPerDay * 60) > 1 Then
-                                                                TR = Math.Round(pj.HoursPerDay * 60 * subasg.Work / stsk.Duration, 4)
+                                                                TR = Math.Round(pj.HoursPerDay * 60 * subasg.Work / (WorkScaler * stsk.Duration), 4)
                                                             Else
                                                                 TR = FvalueNew
                                                             End If
@@ -164,7 +164,7 @@ Partial Public Class DALREBEX_Grid_SMR
                                     ' working day uses the whole quantity. Shorter durations still
                                     ' get a computed rate.
                                     If Not (tsk.Duration / (pj.HoursPerDay * 60) = 1) Then
-                                        TR = Math.Round(pj.HoursPerDay * 60 * Fasg.Work / tsk.Duration, 4)
+                                        TR = Math.Round(pj.HoursPerDay * 60 * Fasg.Work / (WorkScaler * tsk.Duration), 4)
                                     Else
                                         TR = FvalueNew
                                     End If
@@ -298,30 +298,30 @@ Partial Public Class DALREBEX_Grid_SMR
                         cancel = True
                     End If
                 Else
-                    If (Math.Round(assg.ActualWork - FvalueNew, 4)) <= 0 Then
+                    If (Math.Round(assg.ActualWork - FvalueNew * WorkScaler, 4)) <= 0 Then
                         assg.Task.Type = Microsoft.Office.Interop.MSProject.PjTaskFixedType.pjFixedWork
                         If assg.PercentWorkComplete = 100 Then assg.ActualWork = Math.Round(FvalueNew * WorkScaler, 4) Else assg.Work = Math.Round(FvalueNew * WorkScaler, 4)
                         If pj.ScheduleFromStart Then assg.Finish = Nfinish Else assg.Start = nstart
 
-                        If Not Math.Round(assg.Work - FvalueNew, 2).Equals(0.0) Then
-                            assg.Work = Math.Round(assg.Work * WorkScaler, 2)
-                            MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.SMR_FValueNestChng_Mat, FvalueNew, vbCrLf, assg.ResourceName, assg.Resource.MaterialLabel, Format(assg.Work, "#,###,##0.00##")), MsgBoxStyle.Information, My.Resources.DALREBEXLoc_messages.SMR_FValueNestChng_title)
+                        If Not Math.Round(assg.Work - FvalueNew * WorkScaler, 2).Equals(0.0) Then
+                            assg.Work = Math.Round(assg.Work, 2)
+                            MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.SMR_FValueNestChng_Mat, FvalueNew, vbCrLf, assg.ResourceName, assg.Resource.MaterialLabel, Format(assg.Work / WorkScaler, "#,###,##0.00##")), MsgBoxStyle.Information, My.Resources.DALREBEXLoc_messages.SMR_FValueNestChng_title)
                         End If
 
-                        assg.Number20 = Math.Round(assg.Work, 4)
+                        assg.Number20 = Math.Round(assg.Work / WorkScaler, 4)
 
                         assg.Text30 = assg.Resource.MaterialLabel
                         tdf = pj.Application.DateDifference(assg.Start, assg.Finish, assg.Resource.Calendar)
-                        If Not tdf = 0 Then newdur = Math.Round((pj.HoursPerDay * 60 * assg.Work) / tdf, 4) Else newdur = 0.0
+                        If Not tdf = 0 Then newdur = Math.Round((pj.HoursPerDay * 60 * assg.Work) / (WorkScaler * tdf), 4) Else newdur = 0.0
                         assg.Number17 = newdur
 
                         Dim Perf As Double = 0.0
-                        If Not assg.Task.Number20 = 0.0 Then Perf = Math.Round(assg.Work / assg.Task.Number20, 4)
+                        If Not assg.Task.Number20 = 0.0 Then Perf = Math.Round(assg.Work / (WorkScaler * assg.Task.Number20), 4)
                         assg.Text23 = String.Format("{0} {1}/{2}", Perf.ToString, assg.Text30, assg.Task.Text30)
 
                         Call DALREBEX_Main.ResProcureValueCorrect(assg, True)
                     Else
-                        MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.SMR_FValueNestChng_Mat_ex, assg.ResourceName, Math.Round(assg.ActualWork, 2), assg.Text30, FvalueNew, vbCrLf), MsgBoxStyle.Exclamation, assg.TaskName)
+                        MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.SMR_FValueNestChng_Mat_ex, assg.ResourceName, Math.Round(assg.ActualWork / WorkScaler, 2), assg.Text30, FvalueNew, vbCrLf), MsgBoxStyle.Exclamation, assg.TaskName)
                         cancel = True
                     End If
                 End If

@@ -157,7 +157,7 @@ Partial Public Class DALREBEX_Grid_SMR
                             End Try
                         End If
                         Dim dCoef As Double = FValue
-                        If Not Assg_.Work.Equals(0) Then dCoef = dCoef / Assg_.Work
+                        If Not Assg_.Work.Equals(0) Then dCoef = dCoef * WorkScaler / Assg_.Work
 
                         Dim Ttype As PjTaskFixedType = CType(Task.Type, PjTaskFixedType)
                         ' Fixed work keeps the Work set below while Duration changes; the saved
@@ -234,7 +234,7 @@ Partial Public Class DALREBEX_Grid_SMR
                                     dCostP = Round(assg.Work * assg.Cost3 / WorkScaler, 4)
 
                                 ElseIf assg.ResourceType = PjResourceTypes.pjResourceTypeMaterial Then
-                                    assg.Work = Math.Round(assg.Work * dCoef * WorkScaler, 5)
+                                    assg.Work = Math.Round(assg.Work * dCoef, 5)
                                     If pj.ScheduleFromStart Then
                                         ' Material assignments are only clamped to the task span,
                                         ' not stretched to it.
@@ -243,14 +243,14 @@ Partial Public Class DALREBEX_Grid_SMR
                                         If assg.Start < Tstart Then assg.Start = Tstart
                                     End If
                                     System.Windows.Forms.Application.DoEvents()
-                                    assg.Number20 = Math.Round(assg.Work, 5)
-                                    assg.Number17 = Math.Round((60 * pj.HoursPerDay * assg.Work) / assg.Task.Duration, 5)
-                                    dCostFact = Round(assg.Work * assg.Cost2, 4)
+                                    assg.Number20 = Math.Round(assg.Work / WorkScaler, 5)
+                                    assg.Number17 = Math.Round((60 * pj.HoursPerDay * assg.Work) / (WorkScaler * assg.Task.Duration), 5)
+                                    dCostFact = Round(assg.Work * assg.Cost2 / WorkScaler, 4)
 
                                     If Assg_.Task.PercentComplete > 0 OrElse Assg_.Task.Flag19 Then
-                                        assg.Cost3 = Math.Round(assg.Cost8 / assg.Work, 8)
+                                        assg.Cost3 = Math.Round(assg.Cost8 * WorkScaler / assg.Work, 8)
                                     End If
-                                    dCostP = Round(assg.Work * assg.Cost3, 4)
+                                    dCostP = Round(assg.Work * assg.Cost3 / WorkScaler, 4)
                                 End If
 
                                 DALREBEX_Main.ResProcureValueCorrect(assg, False) 'для материалов и работ

@@ -105,10 +105,10 @@ Partial Public Class DALREBEX_Grid_SMR
                     ' The edited assignment's rate is already set above.
                     If Not Assg_2.Index = Assg_.Index Then
                         If Assg_2.ResourceType = PjResourceTypes.pjResourceTypeWork Then
-                            ' Only work resources are also divided by WorkScaler.
+                            ' Work over WorkScaler is the quantity, for work and material resources alike.
                             Assg_2.Number17 = Math.Round((60 * pj.HoursPerDay) * Assg_2.Work / (WorkScaler * Assg_.Task.Duration), 4)  '' 1e-4
                         ElseIf Assg_2.ResourceType = PjResourceTypes.pjResourceTypeMaterial Then
-                            Assg_2.Number17 = Math.Round((60 * pj.HoursPerDay) * Assg_2.Work / Assg_.Task.Duration, 4)  '' 1e-4
+                            Assg_2.Number17 = Math.Round((60 * pj.HoursPerDay) * Assg_2.Work / (WorkScaler * Assg_.Task.Duration), 4)  '' 1e-4
                         End If
                     End If
                 Next

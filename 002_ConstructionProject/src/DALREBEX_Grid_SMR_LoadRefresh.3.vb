@@ -96,8 +96,8 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
                     If loopAssignment.Flag20 Then 'Это назначение подсчитывающее количество по субсмете
                         'Коррекция ошибок проекта
                         'add (20160105): округление для всех назначений
-                        asg.Number20 = Math.Round(loopAssignment.Work, 4)
-                        asg.Number16 = Math.Round(loopAssignment.ActualWork, 4)
+                        asg.Number20 = Math.Round(loopAssignment.Work / WorkScaler, 4)
+                        asg.Number16 = Math.Round(loopAssignment.ActualWork / WorkScaler, 4)
                         'Выводим таблицу объемов субподрядных работ
                         subRowContents.SetCellValue(SGrid.Columns("FValue"), asg.Number20)
                         If Not asg.Number16 = 0 Then
@@ -108,9 +108,9 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
 
                         If Not (asg.Duration = 0) Then
                             ' Output per day = minutes per day * volume / duration in minutes.
-                            ' For example, 8 h/day, Work 1000 and Duration 4800 give 480 *
-                            ' 1000 / 4800 = 100 per day.
-                            d = Math.Round(CurPj.HoursPerDay * 60 * loopAssignment.Work / asg.Duration, 4)
+                            ' For example, 8 h/day, Work 60000 (volume 1000) and Duration 4800
+                            ' give 480 * 60000 / (60 * 4800) = 100 per day.
+                            d = Math.Round(CurPj.HoursPerDay * 60 * loopAssignment.Work / (WorkScaler * asg.Duration), 4)
                         Else
                             ' Nothing assigned to a Double is 0, so a zero-duration task
                             ' stores and shows 0 output per day.
@@ -121,17 +121,17 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
                         asg.Number17 = d
                         'Если задание с активными субресурсами то производим суммирование объемов
                         If loopAssignment.Task.Flag20 Then 'Если мы суммарную строку добавляем при разворачивании
-                            task_.Number20 = Math.Round(loopAssignment.Work, 4)
+                            task_.Number20 = Math.Round(loopAssignment.Work / WorkScaler, 4)
                             MultiContractSMR_GridSummary.SetCellValue(SGrid.Columns("FValue"),
                                                                       task_.Number20)
-                            task_.Number17 = Math.Round(CurPj.HoursPerDay * 60 * loopAssignment.Work / task_.Duration,
+                            task_.Number17 = Math.Round(CurPj.HoursPerDay * 60 * loopAssignment.Work / (WorkScaler * task_.Duration),
                                                         4)
                             task_.Text30 = asg.Text30
 
                             MultiContractSMR_GridSummary.SetCellValue(SGrid.Columns("Performance"),
                                                                       $"{task_.Number17} {task_.Text30}/{_dayid}")
 
-                            task_.Number16 = Math.Round(loopAssignment.ActualWork, 4)
+                            task_.Number16 = Math.Round(loopAssignment.ActualWork / WorkScaler, 4)
 
                             If Not task_.Number16 = 0 Then
                                 MultiContractSMR_GridSummary.SetCellValue(SGrid.Columns("FactFValue"),

@@ -87,11 +87,9 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
         If Assg_.Number12 > 5 OrElse Assg_.Number12 < 0 Then Assg_.Number12 = 0
         AsgRow.SetCellValue(NGridRow.NestedGrid.Columns("CostRateTableIN"), CType(Assg_.Number12, DALREBEX_Constants.RateTablesApplied))
         AsgRow.SetCellValue(NGridRow.NestedGrid.Columns("ItemCostIN_Res"), String.Format("{0}/{1}", Format(CDbl(Assg_.Cost2), PPInterop.FormatCurrency), Measure))
-        ' Ac is the quantity that both the IN and OUT totals multiply by. Work resources are
-        ' rescaled by WorkScaler, while other types use Work as it stands. Ac must be set before
-        ' the OUT total is computed.
-        Ac = Assg_.Work
-        If Assg_.ResourceType = MSP.PjResourceTypes.pjResourceTypeWork Then Ac = Ac / DALREBEX_Main.WorkScaler
+        ' Ac is the quantity that both the IN and OUT totals multiply by: Work over WorkScaler,
+        ' for work and material resources alike. Ac must be set before the OUT total is computed.
+        Ac = Assg_.Work / DALREBEX_Main.WorkScaler
         AsgRow.SetCellValue(NGridRow.NestedGrid.Columns("CostIN_Res"), Format(CDbl(Assg_.Cost2) * Ac, PPInterop.FormatCurrency))
         ' Greying here changes only cell colours; the IN cells stay editable. It applies when the
         ' task has Flag14 off or the assignment has Flag14 on.

@@ -87,7 +87,7 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
                             FixedAsg = asg
                             ' Flag20 marks the assignment that carries the task's fixed volume; if
                             ' several are flagged, the last one wins.
-                            tskFixAsgPerformance = Math.Round(asg.Work, 5)
+                            tskFixAsgPerformance = Math.Round(asg.Work / DALREBEX_Main.WorkScaler, 5)
                         End If
                     Next
 
@@ -97,7 +97,7 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
                         If Not FixedAsg.Number20.Equals(tskFixAsgPerformance) Then FixedAsg.Number20 = tskFixAsgPerformance
                         If Not tsk.Number20.Equals(tskFixAsgPerformance) Then tsk.Number20 = tskFixAsgPerformance
 
-                        ' Duration is in minutes, so 60 * HoursPerDay converts it to days. Work
+                        ' Duration is in minutes, so 60 * HoursPerDay converts it to days. Volume
                         ' 4800, 8 h/day and duration 2400 give 60*8*4800/2400 = 960 per day.
                         ' Duration is never zero here.
                         Dim tskFixAsgPerformanceTotal = Math.Round(60 * theProject.HoursPerDay * tskFixAsgPerformance / tsk.Duration, 4)

@@ -92,17 +92,35 @@ Public Class MonoFormsTests
 
     ''' <summary>
     ''' The works of a construction task (the project made one, the task typed as such) open below
-    ''' the task list with the details panel at its full height, listing the task and its resource.
+    ''' the task list with the details panel at its full height, listing the task and its resource;
+    ''' the user assigns the subcontractor they ask for (a volume of 1 in the task's 3 days), then
+    ''' types a volume of 50 at a price of 1000 and later a volume of 40: the row shows each volume,
+    ''' its cost, and the rate of 1/3 a day it keeps, over 120 days for 40.
     ''' </summary>
     <Fact>
     Public Sub SmrTaskDataOpensWithItsDetailsPanel()
         Dim ribbon As New Ribbon()
-        Using New DialogAnswerer(AddressOf Answer)
+        Dim subcontractor = App.ActiveProject.Resources.Add("Earthworks Ltd")
+        subcontractor.Type = MSProject.PjResourceTypes.pjResourceTypeMaterial
+        subcontractor.MaterialLabel = "m3"
+        subcontractor.Flag17 = True ' a subcontractor, as the resource form marks one
+        Dim assign = False
+        Using New DialogAnswerer(Sub(f)
+                                     Dim yes = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Yes")
+                                     If TypeOf f Is ChooseSubcontractor Then
+                                         GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(CType(f, ChooseSubcontractor).DataGridView1_ResList, {New DataGridViewCellEventArgs(0, 0)})
+                                     ElseIf assign AndAlso yes IsNot Nothing Then
+                                         yes.PerformClick()
+                                     Else
+                                         Answer(f)
+                                     End If
+                                 End Sub)
             ribbon.Btn11_ConvertExistingToCP_Click(Nothing)
             App.ActiveProject.ScheduleFromStart = True ' as the project information has it
             App.ActiveProject.Tasks(2).Text29 = "СМР"
             App.SelectTaskRow(2)
 
+            assign = True
             ribbon.Btn2_SMR_TaskData_Click(Nothing)
         End Using
 
@@ -116,6 +134,25 @@ Public Class MonoFormsTests
         Assert.Equal("Excavation", taskRow.Cells(0).Text)
         Dim resourceRows = taskRow.NestedRows.OfType(Of WinFrame.WinGrid.NestedGridRow)().Single().NestedGrid.Rows
         Assert.Equal("Excavator crew", resourceRows.Single().Cells(0).Text)
+
+        Dim type = Sub(column As String, text As String)
+                       grid.SelectElement(taskRow.Cells(grid.Columns(column).Index))
+                       GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New KeyPressEventArgs(text(0))})
+                       Dim editor = grid.Controls.OfType(Of TextBox)().Single()
+                       editor.Text = text
+                       GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(editor, {New KeyEventArgs(Keys.Enter)})
+                   End Sub
+        Dim cell = Function(column As String) CStr(taskRow.GetCellValue(grid.Columns(column)))
+        Assert.Equal("Earthworks Ltd", cell("Subcontractor"))
+        type("FValue", "50")
+        type("ItemCostIN", "1000")
+        Assert.Equal("50", cell("FValue"))
+        Assert.Equal(Format(50000, PPInterop.FormatCurrency()), cell("CostIN"))
+        Assert.StartsWith($"{0.3333} ", cell("Performance"))
+        type("FValue", "40")
+        Assert.Equal(Format(40000, PPInterop.FormatCurrency()), cell("CostIN"))
+        Assert.StartsWith($"{0.3333} ", cell("Performance"))
+        Assert.Equal(120, App.ActiveProject.Tasks(2).Duration / (8 * 60), 1)
     End Sub
 
     ''' <summary>
