@@ -369,8 +369,8 @@ Namespace Microsoft.Office.Interop.MSProject
 
     Public Enum PjResourceTypes
         pjResourceTypeCost = 2
-        pjResourceTypeMaterial = 0
-        pjResourceTypeWork = 1
+        pjResourceTypeMaterial = 1
+        pjResourceTypeWork = 0
     End Enum
 
     Public Enum PjSaveType

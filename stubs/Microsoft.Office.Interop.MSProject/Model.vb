@@ -698,6 +698,12 @@ Namespace Microsoft.Office.Interop.MSProject
         Public ReadOnly Property Resource As Resource
         Public Property UniqueID As Integer
 
+        ''' <summary>An assignment without dates of its own spans its task, as the host's new one does.</summary>
+        Friend Overrides Function GetValue(name As String) As Object
+            If (name = "Start" OrElse name = "Finish") AndAlso Not Values.ContainsKey(name) Then Return Task.GetValue(name)
+            Return MyBase.GetValue(name)
+        End Function
+
         Public ReadOnly Property Application As Application
             Get
                 Return Task.Application
