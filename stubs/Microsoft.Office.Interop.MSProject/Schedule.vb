@@ -7,12 +7,13 @@
 ' (Fields.vb: from the resources' rates) plus its fixed cost and works theirs of work resources;
 ' a summary task, and the project summary task, spans its children and sums their work and cost.
 ' With automatic calculation (the host's default) a change of a task's dates, duration,
-' constraint or links, or of the project's start, does the same at once (Recalculate).
+' constraint or links, or of the project's start, does the same at once (Recalculate); a task's
+' assignments move with it (MoveAssignments).
 Namespace Microsoft.Office.Interop.MSProject
 
     Partial Class _FieldStore
-        ''' <summary>Follows each field set through the object model (SetValue).</summary>
-        Friend Overridable Sub Changed(name As String)
+        ''' <summary>Follows each field set through the object model (SetValue), with the value it had.</summary>
+        Friend Overridable Sub Changed(name As String, was As Object)
         End Sub
     End Class
 
@@ -20,23 +21,41 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' <summary>As in the host: a start set on a task it schedules becomes the task's "start no
         ''' earlier than" constraint, with the finish its duration after it; a finish set gives the
         ''' duration up to it; and the project is calculated again.</summary>
-        Friend Overrides Sub Changed(name As String)
+        Friend Overrides Sub Changed(name As String, was As Object)
             If Not {"Start", "Finish", "Duration", "ConstraintType", "ConstraintDate", "Manual"}.Contains(name, StringComparer.OrdinalIgnoreCase) Then Return
             If name.Equals("Start", StringComparison.OrdinalIgnoreCase) AndAlso TypeOf Start Is Date AndAlso Not CBool(Manual) Then
+                Dim wasFinish = Finish
                 Values("ConstraintType") = PjConstraint.pjSNET
                 Values("ConstraintDate") = Start
                 If IsNumeric(Duration) Then Values("Finish") = MSProject.Calendar.AddWorkingMinutes(CDate(Start), CDbl(Duration))
+                MoveAssignments(was, wasFinish)
             ElseIf name.Equals("Finish", StringComparison.OrdinalIgnoreCase) AndAlso TypeOf Start Is Date AndAlso TypeOf Finish Is Date AndAlso Not Summary AndAlso CDate(Finish) >= CDate(Start) Then
                 Values("Duration") = MSProject.Calendar.WorkingMinutes(CDate(Start), CDate(Finish))
+                MoveAssignments(Start, was)
             End If
             Parent.Recalculate()
+        End Sub
+
+        ''' <summary>As in the host, an assignment that keeps dates of its own moves with its task:
+        ''' as much working time as the task's start moved; one that ended with the task still ends
+        ''' with it. So its timephased work follows the task.</summary>
+        Friend Sub MoveAssignments(wasStart As Object, wasFinish As Object)
+            If Not TypeOf wasStart Is Date OrElse Not TypeOf Start Is Date OrElse (Equals(wasStart, Start) AndAlso Equals(wasFinish, Finish)) Then Return
+            For Each a In Assignments.Items
+                Dim s As Object = Nothing, f As Object = Nothing
+                If Not a.Values.TryGetValue("Start", s) OrElse Not a.Values.TryGetValue("Finish", f) OrElse Not TypeOf s Is Date OrElse Not TypeOf f Is Date Then Continue For
+                ' A start at the end of a working day is the next working day's start.
+                Dim moved = MSProject.Calendar.AddWorkingMinutes(MSProject.Calendar.AddWorkingMinutes(CDate(Start), MSProject.Calendar.WorkingMinutes(CDate(wasStart), CDate(s)) + 1), -1)
+                a.Values("Start") = moved
+                a.Values("Finish") = If(Equals(f, wasFinish), Finish, MSProject.Calendar.AddWorkingMinutes(moved, MSProject.Calendar.WorkingMinutes(CDate(s), CDate(f))))
+            Next
         End Sub
     End Class
 
     Partial Public Class Project
         Private calculating As Boolean
 
-        Friend Overrides Sub Changed(name As String)
+        Friend Overrides Sub Changed(name As String, was As Object)
             If name.Equals("ProjectStart", StringComparison.OrdinalIgnoreCase) Then Recalculate()
         End Sub
 
@@ -102,8 +121,10 @@ Namespace Microsoft.Office.Interop.MSProject
                 Dim minutes = Amount(t.Duration)
                 ' A start at the end of a working day is the next working day's start.
                 If minutes > 0 Then start = MSProject.Calendar.AddWorkingMinutes(MSProject.Calendar.AddWorkingMinutes(start, 1), -1)
+                Dim wasStart = t.Start, wasFinish = t.Finish
                 t.Values("Start") = start
                 t.Values("Finish") = MSProject.Calendar.AddWorkingMinutes(start, minutes)
+                t.MoveAssignments(wasStart, wasFinish)
             End If
             If t.Assignments.Count = 0 Then Return
             t.Values("Cost") = t.Assignments.Items.Sum(Function(a) Amount(a.Cost)) + Amount(t.FixedCost)

@@ -24,8 +24,9 @@ Namespace Microsoft.Office.Interop.MSProject
             If TypeOf value Is String AndAlso {"Start", "Finish", "Date", "Duration"}.Contains(FieldTable.Kind(name)) Then value = FieldTable.FromText(name, CStr(value), MinutesPerDay)
             If TypeOf value Is String AndAlso {"Number", "Cost", "Work"}.Contains(FieldTable.Kind(name)) Then value = FieldTable.Convert(name, CStr(value))
             If Owner IsNot Nothing AndAlso Not Owner.OnBeforeChange(Me, name, value) Then Return
+            Dim was = GetValue(name)
             Values(name) = value
-            Changed(name)
+            Changed(name, was)
         End Sub
 
         Friend MustOverride ReadOnly Property Entity As PjFieldType

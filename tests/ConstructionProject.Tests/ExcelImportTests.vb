@@ -43,7 +43,8 @@ Public Class ExcelImportTests
 
     ''' <summary>
     ''' Export to a file, change a task's name, Text1 and duration in the workbook, import the
-    ''' file: the open project's task takes the three values, and its finish moves with its duration.
+    ''' file: the open project's task takes the three values, and its finish (and its successors,
+    ''' with their work) moves with its duration.
     ''' </summary>
     <Fact>
     Public Sub FileImportChangesTheTaskValuesEditedInTheExportedWorkbook()
@@ -61,6 +62,9 @@ Public Class ExcelImportTests
         Assert.Equal("Ground", CStr(t.Text1))
         Assert.Equal(4 * 480.0, CDbl(t.Duration))
         Assert.Equal(#3/6/2025 5:00:00 PM#, CDate(t.Finish))
+        ' Its successors move, with their work: the steel erectors' last day is now the 24th.
+        Dim steel = App.ActiveProject.Tasks.Item(4).Assignments(1)
+        Assert.Equal("480", CStr(steel.TimeScaleData(#3/24/2025#, #3/24/2025#, TimeScaleUnit:=MSProject.PjTimescaleUnit.pjTimescaleDays)(1).Value))
         ' The rows the user left as they were leave their tasks as they were.
         Assert.Equal({"Concrete footings", "2400"}, {CStr(App.ActiveProject.Tasks.Item(3).Name), CStr(App.ActiveProject.Tasks.Item(3).Duration)})
     End Sub
