@@ -698,6 +698,13 @@ Namespace Microsoft.Office.Interop.MSProject
         Public ReadOnly Property Resource As Resource
         Public Property UniqueID As Integer
 
+        ''' <summary>As the host gives them, an assignment's start and finish are its task's until
+        ''' set apart (never "NA" on a scheduled task).</summary>
+        Friend Overrides Function GetValue(name As String) As Object
+            If Not Values.ContainsKey(name) AndAlso {"Start", "Finish"}.Contains(name, StringComparer.OrdinalIgnoreCase) Then Return Task.GetValue(name)
+            Return MyBase.GetValue(name)
+        End Function
+
         Public ReadOnly Property Application As Application
             Get
                 Return Task.Application

@@ -10,7 +10,7 @@ Namespace Microsoft.Office.Interop.MSProject
     Public MustInherit Class _FieldStore
         Friend ReadOnly Values As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
 
-        Friend Function GetValue(name As String) As Object
+        Friend Overridable Function GetValue(name As String) As Object
             Dim v As Object = Nothing
             If Values.TryGetValue(name, v) Then Return v
             Return FieldTable.DefaultValue(name)

@@ -98,7 +98,7 @@ Namespace Microsoft.Office.Interop.MSProject
 
         ''' <summary>The assignment's work (or actual work) that falls in this period.</summary>
         Private Function Spread(a As Assignment, actual As Boolean) As Double
-            Dim start = If(TypeOf a.Start Is Date, a.Start, a.Task.Start), finish = If(TypeOf a.Finish Is Date, a.Finish, a.Task.Finish)
+            Dim start = a.Start, finish = a.Finish
             If Not TypeOf start Is Date OrElse Not TypeOf finish Is Date OrElse Not IsNumeric(a.Work) Then Return 0
             Dim span = Calendar.WorkingMinutes(CDate(start), CDate(finish))
             If span <= 0 Then Return 0

@@ -101,6 +101,9 @@ Public Class MonoFormsTests
             ribbon.Btn11_ConvertExistingToCP_Click(Nothing)
             App.ActiveProject.ScheduleFromStart = True ' as the project information has it
             App.ActiveProject.Tasks(2).Text29 = "СМР"
+            ' Its crew assigned again as a user assigns it: the assignment keeps no dates of its own.
+            App.ActiveProject.Tasks(2).Assignments(1).Delete()
+            App.ActiveProject.Tasks(2).Assignments.Add(ResourceID:=1)
             App.SelectTaskRow(2)
 
             ribbon.Btn2_SMR_TaskData_Click(Nothing)
