@@ -698,9 +698,10 @@ Namespace Microsoft.Office.Interop.MSProject
         Public ReadOnly Property Resource As Resource
         Public Property UniqueID As Integer
 
-        ''' <summary>An assignment without dates of its own spans its task, as the host's new one does.</summary>
+        ''' <summary>As the host gives them, an assignment's start and finish are its task's until
+        ''' set apart (never "NA" on a scheduled task).</summary>
         Friend Overrides Function GetValue(name As String) As Object
-            If (name = "Start" OrElse name = "Finish") AndAlso Not Values.ContainsKey(name) Then Return Task.GetValue(name)
+            If Not Values.ContainsKey(name) AndAlso {"Start", "Finish"}.Contains(name, StringComparer.OrdinalIgnoreCase) Then Return Task.GetValue(name)
             Return MyBase.GetValue(name)
         End Function
 
