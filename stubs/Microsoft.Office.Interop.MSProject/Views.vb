@@ -126,20 +126,16 @@ Namespace Microsoft.Office.Interop.MSProject
             Return result
         End Function
 
-        ''' <summary>The host's tests, by name or sign; an unknown test throws, as the host does.
+        ''' <summary>The host's tests the add-in names; an unknown test throws, as the host does.
         ''' Numbers ("100%" too) and dates compare as such, other text without regard to case;
         ''' "contains exactly" looks for the value as one item of a list such as Resource Names.</summary>
         Friend Shared Function Test(text As String, name As String, value As String) As Boolean
             Dim order = Compare(text, value)
             Select Case name.ToLowerInvariant()
-                Case "equals", "=" : Return order = 0
-                Case "does not equal", "<>" : Return order <> 0
-                Case "is greater than", ">" : Return order > 0
-                Case "is greater than or equal to", ">=" : Return order >= 0
-                Case "is less than", "<" : Return order < 0
-                Case "is less than or equal to", "<=" : Return order <= 0
-                Case "contains" : Return text.IndexOf(value, StringComparison.CurrentCultureIgnoreCase) >= 0
-                Case "does not contain" : Return text.IndexOf(value, StringComparison.CurrentCultureIgnoreCase) < 0
+                Case "equals" : Return order = 0
+                Case "does not equal" : Return order <> 0
+                Case "is greater than or equal to" : Return order >= 0
+                Case "is less than or equal to" : Return order <= 0
                 Case "contains exactly" : Return text.Split(","c, ";"c).Any(Function(item) String.Equals(item.Trim(), value, StringComparison.CurrentCultureIgnoreCase))
             End Select
             Throw New ArgumentException("The test " & name & " is not valid.")
