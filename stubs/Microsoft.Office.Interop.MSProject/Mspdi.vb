@@ -20,6 +20,7 @@ Namespace Microsoft.Office.Interop.MSProject
         Private Shared ReadOnly taskFlags As String() = {"Milestone", "Manual", "Estimated", "EffortDriven", "Active"}
         Private Shared ReadOnly resourceText As String() = {"Name", "GUID:Guid", "Code", "Group", "MaterialLabel", "Initials", "EmailAddress:EMailAddress", "Notes"}
         Private Shared ReadOnly resourceNumbers As String() = {"StandardRate", "OvertimeRate", "CostPerUse", "MaxUnits", "Cost"}
+        Private Shared ReadOnly assignmentText As String() = {"Notes"}
         Private Shared ReadOnly assignmentDates As String() = {"Start", "Finish", "ActualStart", "ActualFinish"}
         Private Shared ReadOnly assignmentNumbers As String() = {"Units", "Cost", "ActualCost"}
         Private Shared ReadOnly assignmentDurations As String() = {"Work", "ActualWork", "RemainingWork"}
@@ -120,7 +121,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 Dim r = p.Resources.Items.FirstOrDefault(Function(o) o.UniqueID = resUid)
                 If t Is Nothing OrElse r Is Nothing Then Continue For
                 Dim a As New Assignment(t, r) With {.UniqueID = CInt(Num(x.Element(ns + "UID"), 0))}
-                ReadItem(x, a, {}, assignmentDates, assignmentDurations, assignmentNumbers, {})
+                ReadItem(x, a, assignmentText, assignmentDates, assignmentDurations, assignmentNumbers, {})
                 t.Assignments.Items.Add(a)
                 If a.UniqueID >= p.nextAssignmentUid Then p.nextAssignmentUid = a.UniqueID + 1
             Next
@@ -256,7 +257,7 @@ Namespace Microsoft.Office.Interop.MSProject
                     New XElement(ns + "UID", a.UniqueID),
                     New XElement(ns + "TaskUID", a.Task.UniqueID),
                     New XElement(ns + "ResourceUID", a.Resource.UniqueID))
-                WriteItem(x, a, {}, assignmentDates, assignmentDurations, assignmentNumbers, {})
+                WriteItem(x, a, assignmentText, assignmentDates, assignmentDurations, assignmentNumbers, {})
                 assignments.Add(x)
             Next
             root.Add(assignments)

@@ -28,6 +28,8 @@ Namespace net.sf.mpxj.mspdi
             props.Fields("Name") = If(root.Element(ns + "Name")?.Value, IO.Path.GetFileName(fileName))
             Dim title = root.Element(ns + "Title")?.Value
             If Not String.IsNullOrEmpty(title) Then props.Fields("Title") = title
+            Dim startDate = FromXml(net.sf.mpxj.Kind.Date, root.Element(ns + "StartDate")?.Value, props)
+            If startDate IsNot Nothing Then props.Fields("StartDate") = startDate
             For Each name In {"MinutesPerDay", "MinutesPerWeek"}
                 Dim v = root.Element(ns + name)?.Value
                 If Not String.IsNullOrEmpty(v) Then props.Fields(name) = New java.lang.Integer(CInt(v))
@@ -210,10 +212,12 @@ Namespace net.sf.mpxj.mspdi
 
         Friend Function ToXml(file As ProjectFile) As XDocument
             Dim props = file.getProjectProperties
+            Dim start = StartDate(file)
             Dim root = New XElement(Ns + "Project",
                 New XElement(Ns + "SaveVersion", 14),
                 New XElement(Ns + "Name", If(props.getName, "")),
                 New XElement(Ns + "Title", If(props.getProjectTitle, "")),
+                If(start Is Nothing, Nothing, New XElement(Ns + "StartDate", FieldKinds.ToXml(start, props))),
                 New XElement(Ns + "CalendarUID", 1),
                 New XElement(Ns + "MinutesPerDay", props.getMinutesPerDay.intValue),
                 New XElement(Ns + "MinutesPerWeek", props.getMinutesPerWeek.intValue),
@@ -258,6 +262,13 @@ Namespace net.sf.mpxj.mspdi
             root.Add(New XElement(Ns + "Resources", resources.Select(Function(r) EntityXml("Resource", r, ResourceFields, FieldTypeClass.RESOURCE))))
             root.Add(New XElement(Ns + "Assignments", assignments.Select(Function(a) AssignmentXml(a))))
             Return New XDocument(root)
+        End Function
+
+        ''' <summary>The project's start: the one its source names, else its earliest task's start (as MPXJ's getStartDate); Nothing without either.</summary>
+        Private Shared Function StartDate(file As ProjectFile) As java.util.Date
+            Dim named As Object = Nothing
+            If file.getProjectProperties.Fields.TryGetValue("StartDate", named) Then Return DirectCast(named, java.util.Date)
+            Return file.getTasks.Cast(Of Task).Where(Function(t) If(t.getUniqueID?.intValue, -1) <> 0).Select(Function(t) If(t.getActualStart, t.getStart)).Where(Function(d) d IsNot Nothing).DefaultIfEmpty.Min
         End Function
 
         Private Shared Function FieldID(fieldClass As FieldTypeClass, name As String) As Integer

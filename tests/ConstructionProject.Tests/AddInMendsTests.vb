@@ -64,7 +64,8 @@ Public Class AddInMendsTests
     ''' <summary>
     ''' The act of an estimate is written beside the estimate's file, named after the estimate's
     ''' task and today's date, whatever the culture's date separator; it carries the actual work
-    ''' of its position per day (Excavation: 48 h over three days, 24 h of it done).
+    ''' of its position per day (Excavation: 48 h over three days, 24 h of it done) and a row
+    ''' for the estimate row its assignment's notes link, also after the file is saved and opened.
     ''' </summary>
     <Fact>
     Public Sub ActualsOfAnEstimateGoToAnActFileBesideTheEstimate()
@@ -76,6 +77,11 @@ Public Class AddInMendsTests
         position.Text19 = Guid.NewGuid().ToString()
         position.Assignments(1).Flag20 = True
         position.Assignments(1).ActualWork = 24 * 60
+        Dim linked = Guid.NewGuid().ToString().ToUpper()
+        position.Assignments(1).Notes = linked & "," & vbNewLine
+        App.FileSave()
+        CloseAll()
+        App.FileOpenEx(Path.Combine(dir, "example.xml"))
 
         Dim seen = Run("SmetaSendActual", Sub(f) f.DialogResult = DialogResult.Yes)
 
@@ -84,6 +90,7 @@ Public Class AddInMendsTests
         Assert.Contains(estimate.Text19, File.ReadAllText(act))
         Dim days = XDocument.Load(act).Descendants("TIMEPHASED").Select(Function(d) d.@ST & " " & d.@FACT)
         Assert.Equal({"2025.03.03 960", "2025.03.04 480", "2025.03.05 0"}, days)
+        Assert.Contains(XDocument.Load(act).Descendants("RASCENKA"), Function(r) r.@ID = linked AndAlso r.@LINKEDR = position.Text19.ToUpper())
     End Sub
 
     ''' <summary>"Экспорт" in the schema list packs the ticked schemas into an archive.</summary>

@@ -48,6 +48,9 @@ Public Class ImportExportTests
         Assert.Contains("Excavation=Earthworks", expected)
         Assert.Contains("Excavation/Excavator crew 2880", expected)
         Assert.Empty(seen.Where(Function(s) Not s.StartsWith("file:")))
+        ' The project starts where its tasks do: a change to one task leaves the others on their dates.
+        App.ActiveProject.Tasks(3).Duration = 8 * 60
+        Assert.Equal(#3/3/2025 8:00#, CDate(App.ActiveProject.Tasks(2).Start))
     End Sub
 
     <Fact>
@@ -71,6 +74,7 @@ Public Class ImportExportTests
         Assert.Equal({"Shell", "Lift roof"}, Names(p))
         Assert.True(p.Tasks.Item(1).Summary)
         Assert.Equal(2, p.Tasks.Item(2).OutlineLevel)
+        Assert.Equal(#3/3/2025 8:00#, CDate(p.ProjectStart))
         Assert.Equal({"Lift roof/Crane 960"}, Summary(p).Where(Function(s) s.Contains("/")))
     End Sub
 
