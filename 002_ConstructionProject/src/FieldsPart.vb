@@ -27,11 +27,16 @@ Public Class FieldsPart
         _formulas = formulas
     End Sub
 
-    ''' <summary>Keeps the schema's fields that name a field of the host.</summary>
+    ''' <summary>
+    ''' Keeps the schema's fields that name a field of the host, each named after the task's
+    ''' property that FieldDesc reads ("% Complete" becomes "PercentComplete").
+    ''' </summary>
     Public Sub Init()
         _fields.Clear()
         For Each f In _schema.Fields
-            If f.IsValid Then _fields.Add(f)
+            If Not f.IsValid Then Continue For
+            f.Name = f.Name.Replace(" ", "").Replace("%", "Percent")
+            _fields.Add(f)
         Next
     End Sub
 
@@ -72,10 +77,11 @@ Public Class FieldsPart
 
     ''' <summary>
     ''' One row per task (plus its entry and resource rows); coors ends on the last field column,
-    ''' one row below the table.
+    ''' one row below the table. With one row per assignment, coors comes and goes one column left
+    ''' (TaskPart ends on the task name, before its "Ресурс" column), as the caller allows for.
     ''' </summary>
     Public Sub InsertInto(ByVal sheet As XSheet, ByRef coors As Coordinates)
-        Dim x As Integer = coors.x
+        Dim x As Integer = coors.x + IIf(IsMultiResource, 1, 0)
         Dim ranges = fieldRanges(sheet)
         For Each t In _exportedTasks
             Dim sfx As String = IIf(t.Summary, "sSUM", "")
@@ -96,7 +102,7 @@ Public Class FieldsPart
             coors.y += 1
             If IsMultiResource AndAlso _resRows.ContainsKey(t.UniqueID) Then coors.y += _resRows(t.UniqueID)
         Next
-        coors.x = x + Math.Max(_fields.Count - 1, 0)
+        coors.x = x + Math.Max(_fields.Count - 1, 0) - IIf(IsMultiResource, 1, 0)
     End Sub
 
     ''' <summary>

@@ -123,13 +123,13 @@ Namespace Microsoft.Office.Interop.MSProject
             Throw New ArgumentException("The field constant " & id & " is not valid.")
         End Function
 
-        ''' <summary>The constant of a field by its name or its alias in the project; an unknown name throws.</summary>
+        ''' <summary>The constant of a field by its name ("% Complete" or "PercentComplete") or its alias in the project; an unknown name throws.</summary>
         Friend Shared Function ConstantOf(name As String, entity As PjFieldType, Optional aliases As Dictionary(Of Integer, String) = Nothing) As Integer
             For Each a In If(aliases, New Dictionary(Of Integer, String))
                 If String.Equals(a.Value, name, StringComparison.OrdinalIgnoreCase) AndAlso byName.ContainsKey(Key(entity, byId(a.Key))) AndAlso byName(Key(entity, byId(a.Key))) = a.Key Then Return a.Key
             Next
             Dim id As Integer
-            If byName.TryGetValue(Key(entity, name.Replace(" ", "")), id) Then Return id
+            If byName.TryGetValue(Key(entity, name.Replace(" ", "").Replace("%", "Percent")), id) Then Return id
             Throw New ArgumentException("The field " & name & " does not exist.")
         End Function
 

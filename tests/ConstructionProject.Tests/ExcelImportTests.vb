@@ -69,6 +69,20 @@ Public Class ExcelImportTests
         Assert.Equal({"Concrete footings", "2400"}, {CStr(App.ActiveProject.Tasks.Item(3).Name), CStr(App.ActiveProject.Tasks.Item(3).Duration)})
     End Sub
 
+    ''' <summary>A per-day export with one row per assignment writes each field value under its header.</summary>
+    <Fact>
+    Public Sub PerDayFormWithOneRowPerAssignmentWritesEachValueUnderItsHeader()
+        Keep(SM.ExcelSchemasPath, SchemaXml.Replace("<ShowTSData>False", "<ShowTSData>True").Replace("Week", "Day").Replace("<Template", "<ResourceColumns HeaderType=""0"" DuringPeriodEntire=""False"" /><Template"))
+        OpenExample(dir)
+        Dim seen = Run("Excel_ExportToFile", Answer(Path.Combine(dir, "out.xlsx")))
+
+        Using book As New OfficeOpenXml.ExcelPackage(New FileInfo(Directory.GetFiles(dir, "*.xlsx").Single()))
+            Dim cells = book.Workbook.Worksheets(1).Cells
+            Dim column = cells.Last(Function(c) CStr(c.Value) = "Name").Start.Column
+            Assert.True(cells.Any(Function(c) c.Start.Column = column AndAlso CStr(c.Value) = "Excavation"), String.Join("; ", seen))
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Export to the local folders, the user changes the form there and saves it later, import
     ''' from the local folders: the document is found changed and its values reach the project,

@@ -92,7 +92,7 @@ Public Class InstallerFilesTests
 
     ''' <summary>
     ''' The demo project exported to a file with the exchange form of Help/SampleExchangeForm.xlsx,
-    ''' imported in the schema dialog, holds each of its tasks.
+    ''' imported in the schema dialog, holds each of its tasks with its percent complete.
     ''' </summary>
     <Fact>
     Public Sub ExportWithTheShippedExchangeFormWritesTheProjectsTasks()
@@ -105,6 +105,7 @@ Public Class InstallerFilesTests
             Dim demo = Path.Combine(dir, "demo.mpp")
             File.Copy(DALREBEX_Help.GetHelpPath(ConstructionProject.My.Resources.strings.CP_SampleLocation), demo)
             App.FileOpenEx(demo)
+            App.ActiveProject.Tasks(3).PercentComplete = 40
 
             Run("Excel_ExportToFile",
                 Sub(f)
@@ -133,6 +134,9 @@ Public Class InstallerFilesTests
                 For Each t As MSProject.Task In App.ActiveProject.Tasks
                     Assert.Contains(t.Name, texts)
                 Next
+                Dim cells = book.Workbook.Worksheets(1).Cells
+                Dim row = cells.First(Function(c) Trim(CStr(c.Value)) = App.ActiveProject.Tasks(3).Name).Start.Row
+                Assert.Equal(40.0, cells(row, cells.First(Function(c) CStr(c.Value) = "% завершения").Start.Column).Value)
             End Using
         Finally
             CloseAll()
