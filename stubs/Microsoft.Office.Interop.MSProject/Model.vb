@@ -420,7 +420,7 @@ Namespace Microsoft.Office.Interop.MSProject
         End Function
 
         ''' <summary>Shows the tasks under it; under an inserted project's row, the subproject's
-        ''' tasks from its file, as tasks of that project.</summary>
+        ''' tasks from its file, as tasks of that project, scheduled from its start.</summary>
         Public Sub OutlineShowSubTasks()
             Dim s = _project.Subprojects.Items.FirstOrDefault(Function(x) x.Row Is Me)
             If s Is Nothing OrElse s.Shown IsNot Nothing OrElse Not IO.File.Exists(s.Path) Then Return
@@ -428,6 +428,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Mspdi.Read(source, s.Path)
             _project.Tasks.InsertCopies(source, Index, OutlineLevel)
             s.Shown = New Dictionary(Of Task, Integer)
+            s.Start = CDate(source.ProjectStart)
             For i = 0 To source.Tasks.Count - 1
                 Dim t = _project.Tasks.Items(Index + i)
                 t.Values("Project") = source.Project
@@ -833,17 +834,19 @@ Namespace Microsoft.Office.Interop.MSProject
 
     ''' <summary>A project inserted in its master: its file and the master's row that is its
     ''' summary task, with the subproject's tasks shown under it (by their tasks' unique IDs in
-    ''' the file) once the row is expanded.</summary>
+    ''' the file) and its project's start once the row is expanded.</summary>
     Public Class Subproject
         Public Property Index As Integer
         Public Property Path As String
         Public Property SourceProject As Project
         Friend Row As Task
         Friend Shown As Dictionary(Of Task, Integer)
+        Friend Start As Date
 
         ''' <summary>Saved with its master, as the host saves an inserted project: what is set on
         ''' the row goes to the subproject's summary task, what is set on its tasks shown in the
-        ''' master to those tasks, and the subproject is written to its file.</summary>
+        ''' master and their assignments to those tasks and theirs (by resource), and the
+        ''' subproject is written to its file.</summary>
         Friend Sub Save()
             If Row.Index = 0 OrElse Not IO.File.Exists(Path) Then Return
             Dim app = Row.Parent.App
@@ -860,6 +863,13 @@ Namespace Microsoft.Office.Interop.MSProject
             For Each pair In pairs
                 For Each v In pair.Key.Values.Where(Function(x) Not {"Subproject", "Project", "Guid"}.Contains(x.Key, StringComparer.OrdinalIgnoreCase)).ToList()
                     pair.Value.Values(v.Key) = v.Value
+                Next
+                For Each a In pair.Key.Assignments.Items
+                    Dim b = pair.Value.Assignments.Items.FirstOrDefault(Function(o) String.Equals(o.ResourceName, a.ResourceName, StringComparison.OrdinalIgnoreCase))
+                    If b Is Nothing Then Continue For
+                    For Each v In a.Values.ToList()
+                        b.Values(v.Key) = v.Value
+                    Next
                 Next
             Next
             Mspdi.Write(p, Path)

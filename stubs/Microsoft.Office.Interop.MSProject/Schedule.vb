@@ -1,14 +1,16 @@
 ' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject): the
 ' host's calculation in its plainest form, run by CalculateProject. A task with a duration that
-' the host schedules (not a manual one) starts as soon as it can: at the project's start, after
-' the finish (plus the lag) of each finish-to-start predecessor of it or of its summary tasks,
-' not before the date of a "start no earlier than" constraint and on that of a "must start on";
-' it ends that much working time after its start. A task with assignments costs theirs
-' (Fields.vb: from the resources' rates) plus its fixed cost and works theirs of work resources;
-' a summary task, and the project summary task, spans its children and sums their work and cost.
-' With automatic calculation (the host's default) a change of a task's dates, duration,
-' constraint or links, or of the project's start, does the same at once (Recalculate); a task's
-' assignments move with it (MoveAssignments).
+' the host schedules (not a manual one) starts as soon as it can: at its project's start (a
+' subproject's task shown in its master at the subproject's), after the finish (plus the lag) of
+' each finish-to-start predecessor of it or of its summary tasks, not before the date of a "start
+' no earlier than" constraint of it or of its summary tasks and on that of its "must start on"; a
+' started task stays at its actual start. It ends that much working time after its start. A task
+' with assignments costs theirs (Fields.vb: from the resources' rates) plus its fixed cost and
+' works theirs of work resources; a summary task, and the project summary task, spans its children
+' and sums their work and cost. With automatic calculation (the host's default) a change of a
+' task's dates, duration, constraint or links, or of the project's start, does the same at once
+' (Recalculate); a task's assignments, a summary's too, move with it (MoveAssignments), and when
+' its duration changes their work follows it (WorkFollowsDuration).
 Namespace Microsoft.Office.Interop.MSProject
 
     Partial Class _FieldStore
@@ -31,9 +33,33 @@ Namespace Microsoft.Office.Interop.MSProject
                 MoveAssignments(was, wasFinish)
             ElseIf name.Equals("Finish", StringComparison.OrdinalIgnoreCase) AndAlso TypeOf Start Is Date AndAlso TypeOf Finish Is Date AndAlso Not Summary AndAlso CDate(Finish) >= CDate(Start) Then
                 Values("Duration") = MSProject.Calendar.WorkingMinutes(CDate(Start), CDate(Finish))
+                WorkFollowsDuration(was)
                 MoveAssignments(Start, was)
+            ElseIf name.Equals("Duration", StringComparison.OrdinalIgnoreCase) AndAlso Not Equals(was, Duration) Then
+                WorkFollowsDuration(Finish)
             End If
             Parent.Recalculate()
+        End Sub
+
+        ''' <summary>As in the host, when the duration of a task that is not fixed-work changes, each
+        ''' work resource's assignment that spans the task (it ended with the task, whose finish was
+        ''' wasFinish) keeps its units and works them over the new duration, so its cost follows; a
+        ''' fixed-work task keeps its work.</summary>
+        Private Sub WorkFollowsDuration(wasFinish As Object)
+            If CInt(Type) = PjTaskFixedType.pjFixedWork OrElse Summary OrElse Not IsNumeric(Duration) Then Return
+            For Each a In Assignments.Items.Where(Function(x) x.Resource.Type = PjResourceTypes.pjResourceTypeWork AndAlso x.Values.ContainsKey("Units"))
+                Dim s As Object = Nothing, f As Object = Nothing
+                If (a.Values.TryGetValue("Start", s) AndAlso Not Equals(s, Start)) OrElse (a.Values.TryGetValue("Finish", f) AndAlso Not Equals(f, wasFinish)) Then Continue For
+                a.Values("Work") = CDbl(a.Units) * CDbl(Duration)
+            Next
+            SumAssignments()
+        End Sub
+
+        ''' <summary>A task with assignments costs theirs plus its fixed cost and works theirs of work resources.</summary>
+        Friend Sub SumAssignments()
+            If Assignments.Count = 0 Then Return
+            Values("Cost") = Assignments.Items.Sum(Function(a) MSProject.Project.Amount(a.Cost)) + MSProject.Project.Amount(FixedCost)
+            Values("Work") = Assignments.Items.Where(Function(a) a.Resource.Type = PjResourceTypes.pjResourceTypeWork).Sum(Function(a) MSProject.Project.Amount(a.Work))
         End Sub
 
         ''' <summary>As in the host, an assignment that keeps dates of its own moves with its task:
@@ -99,7 +125,8 @@ Namespace Microsoft.Office.Interop.MSProject
 
         Private Sub ScheduleTask(t As Task, done As HashSet(Of Task))
             If Not done.Add(t) Then Return
-            Dim start = CDate(ProjectStart)
+            Dim shownIn = Subprojects.Items.FirstOrDefault(Function(s) s.Shown IsNot Nothing AndAlso s.Shown.ContainsKey(t))
+            Dim start = If(shownIn IsNot Nothing, shownIn.Start, CDate(ProjectStart))
             ' A summary task's predecessors hold its subtasks too.
             Dim outline As New List(Of Task)
             Dim parent = t
@@ -113,10 +140,12 @@ Namespace Microsoft.Office.Interop.MSProject
                 Dim after = MSProject.Calendar.AddWorkingMinutes(CDate(d.From.Finish), Amount(d.Lag))
                 If after > start Then start = after
             Next
-            If TypeOf t.ConstraintDate Is Date Then
-                If CInt(t.ConstraintType) = PjConstraint.pjSNET AndAlso CDate(t.ConstraintDate) > start Then start = CDate(t.ConstraintDate)
-                If CInt(t.ConstraintType) = PjConstraint.pjMSO Then start = CDate(t.ConstraintDate)
-            End If
+            ' So do their "start no earlier than" constraints.
+            For Each o In outline.Where(Function(x) TypeOf x.ConstraintDate Is Date AndAlso CInt(x.ConstraintType) = PjConstraint.pjSNET)
+                If CDate(o.ConstraintDate) > start Then start = CDate(o.ConstraintDate)
+            Next
+            If TypeOf t.ConstraintDate Is Date AndAlso CInt(t.ConstraintType) = PjConstraint.pjMSO Then start = CDate(t.ConstraintDate)
+            If TypeOf t.ActualStart Is Date Then start = CDate(t.ActualStart)
             If t.Values.ContainsKey("Duration") AndAlso Not CBool(t.Manual) AndAlso Not t.Summary Then
                 Dim minutes = Amount(t.Duration)
                 ' A start at the end of a working day is the next working day's start.
@@ -126,24 +155,24 @@ Namespace Microsoft.Office.Interop.MSProject
                 t.Values("Finish") = MSProject.Calendar.AddWorkingMinutes(start, minutes)
                 t.MoveAssignments(wasStart, wasFinish)
             End If
-            If t.Assignments.Count = 0 Then Return
-            t.Values("Cost") = t.Assignments.Items.Sum(Function(a) Amount(a.Cost)) + Amount(t.FixedCost)
-            t.Values("Work") = t.Assignments.Items.Where(Function(a) a.Resource.Type = PjResourceTypes.pjResourceTypeWork).Sum(Function(a) Amount(a.Work))
+            t.SumAssignments()
         End Sub
 
         Private Shared Sub RollUp(summary As Task, children As List(Of Task))
             Dim starts = children.Select(Function(c) c.Start).OfType(Of Date)().ToList()
             Dim finishes = children.Select(Function(c) c.Finish).OfType(Of Date)().ToList()
             If starts.Count > 0 AndAlso finishes.Count > 0 Then
+                Dim wasStart = summary.Start, wasFinish = summary.Finish
                 summary.Values("Start") = starts.Min()
                 summary.Values("Finish") = finishes.Max()
                 summary.Values("Duration") = MSProject.Calendar.WorkingMinutes(starts.Min(), finishes.Max())
+                summary.MoveAssignments(wasStart, wasFinish)
             End If
             summary.Values("Work") = children.Sum(Function(c) Amount(c.Work))
             summary.Values("Cost") = children.Sum(Function(c) Amount(c.Cost))
         End Sub
 
-        Private Shared Function Amount(v As Object) As Double
+        Friend Shared Function Amount(v As Object) As Double
             Return If(IsNumeric(v), CDbl(v), 0)
         End Function
     End Class

@@ -64,11 +64,16 @@ Public Class AddInMendsTests
     ''' <summary>
     ''' The act of an estimate is written beside the estimate's file, named after the estimate's
     ''' task and today's date, whatever the culture's date separator; it carries the actual work
-    ''' of its position per day (Excavation: 48 h over three days, 24 h of it done).
+    ''' of its position per day (Excavation: 48 h over three days, 24 h of it done, started a day
+    ''' after the project's start, where it stays when the project is calculated).
     ''' </summary>
     <Fact>
     Public Sub ActualsOfAnEstimateGoToAnActFileBesideTheEstimate()
-        OpenExample(dir)
+        Dim example = Path.Combine(dir, "example.xml")
+        File.WriteAllText(example, File.ReadAllText(RepoFile("stubs", "ProjectHost", "example.xml")).Replace(
+            "<Start>2025-03-03T08:00:00</Start>" & vbLf & "      <Finish>2025-03-05T17:00:00</Finish>",
+            "<Start>2025-03-04T08:00:00</Start><ActualStart>2025-03-04T08:00:00</ActualStart><Finish>2025-03-06T17:00:00</Finish>"))
+        App.FileOpenEx(example)
         Dim estimate = App.ActiveProject.Tasks(1)
         estimate.Text18 = dir & "\smeta.xml"
         estimate.Text19 = Guid.NewGuid().ToString()
@@ -76,6 +81,7 @@ Public Class AddInMendsTests
         position.Text19 = Guid.NewGuid().ToString()
         position.Assignments(1).Flag20 = True
         position.Assignments(1).ActualWork = 24 * 60
+        App.CalculateProject()
 
         Dim seen = Run("SmetaSendActual", Sub(f) f.DialogResult = DialogResult.Yes)
 
@@ -83,7 +89,7 @@ Public Class AddInMendsTests
         Assert.True(File.Exists(act), String.Join("; ", seen))
         Assert.Contains(estimate.Text19, File.ReadAllText(act))
         Dim days = XDocument.Load(act).Descendants("TIMEPHASED").Select(Function(d) d.@ST & " " & d.@FACT)
-        Assert.Equal({"2025.03.03 960", "2025.03.04 480", "2025.03.05 0"}, days)
+        Assert.Equal({"2025.03.04 960", "2025.03.05 480", "2025.03.06 0"}, days)
     End Sub
 
     ''' <summary>"Экспорт" in the schema list packs the ticked schemas into an archive.</summary>

@@ -134,7 +134,8 @@ Public Class HostModelJobsTests
 
     ''' <summary>
     ''' A task group is made from the template its task names: the template's tasks, in their
-    ''' outline, come in under the task, whose other rows stay as they were.
+    ''' outline, come in under the task, whose other rows stay as they were; scaled to the task's
+    ''' seven days, a task's crew keeps its units and works them over its new duration.
     ''' </summary>
     <Fact>
     Public Sub CreateTaskGroupPutsTheTemplatesTasksUnderTheTask()
@@ -151,6 +152,8 @@ Public Class HostModelJobsTests
             Dim rows = App.ActiveProject.Tasks.Cast(Of MSProject.Task)().Select(Function(t) t.OutlineLevel & " " & CStr(t.Name)).ToArray()
             Assert.Equal({"1 Foundation", "2 Excavation", "2 Concrete footings", "1 Steel frame", "2 Masonry", "3 Bricks", "3 Mortar", "2 Plaster"}, rows)
             Assert.Empty(seen)
+            Dim bricks = App.ActiveProject.Tasks("Bricks").Assignments(1)
+            Assert.Equal({56 * 60, 56 * 10}, {CDbl(bricks.Work), CDbl(bricks.Cost)})
         Finally
             SM.settingsStoreManager.SetItem("cfTemplate", saved)
             SM.LoadSettings()
@@ -375,10 +378,11 @@ Public Class HostModelJobsTests
         File.WriteAllText(template,
             "<Project xmlns='http://schemas.microsoft.com/project'><Tasks>" &
             "<Task><UID>1</UID><Name>Masonry</Name><OutlineLevel>1</OutlineLevel><Duration>PT16H0M0S</Duration></Task>" &
-            "<Task><UID>2</UID><Name>Bricks</Name><OutlineLevel>2</OutlineLevel><Duration>PT8H0M0S</Duration></Task>" &
-            "<Task><UID>3</UID><Name>Mortar</Name><OutlineLevel>2</OutlineLevel><Duration>PT8H0M0S</Duration></Task>" &
-            "<Task><UID>4</UID><Name>Plaster</Name><OutlineLevel>1</OutlineLevel><Duration>PT8H0M0S</Duration></Task>" &
-            "</Tasks></Project>")
+            "<Task><UID>2</UID><Name>Bricks</Name><OutlineLevel>2</OutlineLevel><Start>2025-03-03T08:00:00</Start><Finish>2025-03-03T17:00:00</Finish><Duration>PT8H0M0S</Duration></Task>" &
+            "<Task><UID>3</UID><Name>Mortar</Name><OutlineLevel>2</OutlineLevel><Start>2025-03-03T08:00:00</Start><Finish>2025-03-03T17:00:00</Finish><Duration>PT8H0M0S</Duration></Task>" &
+            "<Task><UID>4</UID><Name>Plaster</Name><OutlineLevel>1</OutlineLevel><Start>2025-03-03T08:00:00</Start><Finish>2025-03-03T17:00:00</Finish><Duration>PT8H0M0S</Duration></Task>" &
+            "</Tasks><Resources><Resource><UID>1</UID><Name>Masons</Name><StandardRate>10</StandardRate></Resource></Resources>" &
+            "<Assignments><Assignment><TaskUID>2</TaskUID><ResourceUID>1</ResourceUID><Units>1</Units><Work>PT8H0M0S</Work></Assignment></Assignments></Project>")
         Return template
     End Function
 End Class
