@@ -64,12 +64,17 @@ Public Class AddInMendsTests
     ''' <summary>
     ''' The act of an estimate is written beside the estimate's file, named after the estimate's
     ''' task and today's date, whatever the culture's date separator; it carries the actual work
-    ''' of its position per day (Excavation: 48 h over three days, 24 h of it done) and a row
-    ''' for the estimate row its assignment's notes link, also after the file is saved and opened.
+    ''' of its position per day (Excavation: 48 h over three days, 24 h of it done, started a day
+    ''' after the project's start, where it stays when the project is calculated) and a row for
+    ''' the estimate row its assignment's notes link, also after the file is saved and opened.
     ''' </summary>
     <Fact>
     Public Sub ActualsOfAnEstimateGoToAnActFileBesideTheEstimate()
-        OpenExample(dir)
+        Dim example = Path.Combine(dir, "example.xml")
+        File.WriteAllText(example, File.ReadAllText(RepoFile("stubs", "ProjectHost", "example.xml")).Replace(
+            "<Start>2025-03-03T08:00:00</Start>" & vbLf & "      <Finish>2025-03-05T17:00:00</Finish>",
+            "<Start>2025-03-04T08:00:00</Start><ActualStart>2025-03-04T08:00:00</ActualStart><Finish>2025-03-06T17:00:00</Finish>"))
+        App.FileOpenEx(example)
         Dim estimate = App.ActiveProject.Tasks(1)
         estimate.Text18 = dir & "\smeta.xml"
         estimate.Text19 = Guid.NewGuid().ToString()
@@ -81,7 +86,8 @@ Public Class AddInMendsTests
         position.Assignments(1).Notes = linked & "," & vbNewLine
         App.FileSave()
         CloseAll()
-        App.FileOpenEx(Path.Combine(dir, "example.xml"))
+        App.FileOpenEx(example)
+        App.CalculateProject()
 
         Dim seen = Run("SmetaSendActual", Sub(f) f.DialogResult = DialogResult.Yes)
 
@@ -89,7 +95,7 @@ Public Class AddInMendsTests
         Assert.True(File.Exists(act), String.Join("; ", seen))
         Assert.Contains(estimate.Text19, File.ReadAllText(act))
         Dim days = XDocument.Load(act).Descendants("TIMEPHASED").Select(Function(d) d.@ST & " " & d.@FACT)
-        Assert.Equal({"2025.03.03 960", "2025.03.04 480", "2025.03.05 0"}, days)
+        Assert.Equal({"2025.03.04 960", "2025.03.05 480", "2025.03.06 0"}, days)
         Assert.Contains(XDocument.Load(act).Descendants("RASCENKA"), Function(r) r.@ID = linked AndAlso r.@LINKEDR = position.Text19.ToUpper())
     End Sub
 
