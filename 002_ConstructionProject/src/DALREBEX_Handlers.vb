@@ -696,9 +696,9 @@ Partial Public Class DALREBEX_Handlers
                                             If asg.Text30 <> asg.Resource.MaterialLabel Then
                                                 asg.Text30 = asg.Resource.MaterialLabel
                                                 asg.Text28 = asg.Resource.MaterialLabel
-                                                ' Material volume is the assignment's Work rounded
-                                                ' to 4 places.
-                                                asg.Number20 = Math.Round(asg.Work, 4)
+                                                ' Material volume is the assignment's Work over
+                                                ' WorkScaler, rounded to 4 places.
+                                                asg.Number20 = Math.Round(asg.Work / DALREBEX_Constants.WorkScaler, 4)
                                             End If
                                         ElseIf asg.Resource.Type = PjResourceTypes.pjResourceTypeWork Then
                                             asg.Text30 = DALREBEX_Main.WorkUnits

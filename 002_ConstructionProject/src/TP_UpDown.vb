@@ -1855,7 +1855,7 @@ FunctionExit:
             If tsk.Subproject <> "" Then
                 'Рассматриваем выделенную задачу как подпроект
                 'Переходим в подпроект
-                tskPrj = tsk.Name
+                tskPrj = IO.Path.GetFileNameWithoutExtension(tsk.Subproject)
                 tskEPS = eps
                 tskResp = resp
 

@@ -23,11 +23,12 @@ Partial Public NotInheritable Class DALREBEX_Main
                 ' Cost resources are skipped entirely, so the ByRef outputs keep the values the
                 ' caller passed in.
                 If assg_.ResourceType <> PjResourceTypes.pjResourceTypeCost Then    'Если в назначении НЕ затратный ресурс то выполняем изменения
-                    ' The values are read before any field is written. Several branches later
-                    ' replace these copies with recalculated values.
+                    ' The values are read before any field is written, a material's Work and
+                    ' ActualWork over WorkScaler (its volumes). Several branches later replace
+                    ' these copies with recalculated values.
                     SyncLock assg_
-                        Assg_Work_Value = assg_.Work
-                        Assg_ActualWork_Value = assg_.ActualWork
+                        Assg_Work_Value = If(assg_.ResourceType = PjResourceTypes.pjResourceTypeMaterial, assg_.Work / WorkScaler, assg_.Work)
+                        Assg_ActualWork_Value = If(assg_.ResourceType = PjResourceTypes.pjResourceTypeMaterial, assg_.ActualWork / WorkScaler, assg_.ActualWork)
                         Assg_Cost4_Value = assg_.Cost4
                         Assg_Cost5_Value = assg_.Cost5
                         Assg_Cost7_Value = assg_.Cost7
@@ -46,9 +47,9 @@ Partial Public NotInheritable Class DALREBEX_Main
                             If assg_.Flag20 Then 'Если назначение через Изменение Факта стоимости
                                 If assg_.Flag19 Or tsk.PercentComplete > 0 Then 'Или работы выполнены или в задании указан процент выполнения то сразу расчитываем стоимость по Изменению прогресса
 
-                                    ' The actual-cost rate is derived as Cost8 / Work, e.g. 1200 /
-                                    ' 60 = 20. When Work is 0 the rate stays 0 and Cost3 is
-                                    ' overwritten with 0.
+                                    ' The actual-cost rate is derived as Cost8 / volume, e.g. 24000
+                                    ' / 20 = 1200. When the volume is 0 the rate stays 0 and Cost3
+                                    ' is overwritten with 0.
                                     If Assg_Work_Value <> 0 Then _Factor_Value = Assg_Cost8_Value / Assg_Work_Value
                                     If Not assg_.Cost3.Equals(_Factor_Value) Then assg_.Cost3 = _Factor_Value 'Единичная Расценка Стоимости Факта, если её удалось расчитать
                                 Else 'Иначе сразу расчитываем Стоимость по Изменению Factor
@@ -182,8 +183,8 @@ Partial Public NotInheritable Class DALREBEX_Main
                                         End If
                                     End If
 
-                                    ' Material work is stored as is, with no WorkScaler division,
-                                    ' unlike the labour branch.
+                                    ' The material's volume (its Work over WorkScaler, read above)
+                                    ' is stored as is.
                                     If Not assg_.Number20.Equals(Assg_Work_Value) Then assg_.Number20 = Assg_Work_Value
                                     If assg_.Task.Number20 <> 0 Then tmp_No20 = Math.Round(Assg_Work_Value / tsk.Number20, 4)
                                     Dim _Text23 As String = String.Format("{0} {1}/{2}", tmp_No20, assg_.Text30, tsk.Text30)

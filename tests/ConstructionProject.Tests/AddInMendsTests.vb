@@ -283,17 +283,22 @@ Public Class AddInMendsTests
     ''' <summary>
     ''' Updating the project cards of a saved master project gives its inserted project's row the
     ''' value of the task field paired with each project field; saved with the master, it reaches
-    ''' the subproject's file.
+    ''' the subproject's file, and the second subproject's (after a first whose row is named apart
+    ''' from its file).
     ''' </summary>
     <Fact>
     Public Sub ProjectCardsGiveTheSubprojectTaskThePairedFieldsValue()
         Dim subproject = Path.Combine(dir, "Steel frame - example.mpp")
+        Dim second = Path.Combine(dir, "Roof - example.mpp")
         File.Copy(RepoFile("stubs", "ProjectHost", "example.xml"), subproject)
+        File.Copy(subproject, second)
         OpenExample(dir)
         App.SelectTaskRow(4)
-        App.ConsolidateProjects(subproject, AttachToSources:=True, HideSubtasks:=True)
+        App.ConsolidateProjects(subproject & "," & second, AttachToSources:=True, HideSubtasks:=True)
         Dim task = App.ActiveProject.Tasks(4)
+        task.Name = "Steel frame"
         task.Text3 = "Card"
+        App.ActiveProject.Tasks(5).Text3 = "Roof card"
         Dim saved = {SM.CustomFields, SM.TaskCustomFields}
         Try
             SM.CustomFields = "Text4"
@@ -309,6 +314,8 @@ Public Class AddInMendsTests
         App.FileSave()
         App.FileOpenEx(subproject)
         Assert.Equal("Card", CStr(App.ActiveProject.ProjectSummaryTask.Text4))
+        App.FileOpenEx(second)
+        Assert.Equal("Roof card", CStr(App.ActiveProject.ProjectSummaryTask.Text4))
     End Sub
 
     ''' <summary>

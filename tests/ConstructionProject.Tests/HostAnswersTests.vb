@@ -56,11 +56,21 @@ Public Class HostAnswersTests
 
     ''' <summary>
     ''' "Расчет проекта" of the demo construction project runs through: the excavator's output and
-    ''' the task's baseline of the calculation are written.
+    ''' the task's baseline of the calculation are written; 10 м3 of concrete at 5 and a
+    ''' subcontractor's 20 м3 at 1000 in / 1200 out keep their volumes, each cost volume × price.
     ''' </summary>
     <Fact>
     Public Sub ProjectCalculationWritesItsFigures()
         OpenSample()
+        Dim concrete = App.ActiveProject.Tasks(3).Assignments(1)
+        concrete.Units = 10
+        concrete.Cost2 = 5
+        Dim monolit = App.ActiveProject.Resources.Add("ООО Монолит")
+        monolit.Type = Microsoft.Office.Interop.MSProject.PjResourceTypes.pjResourceTypeMaterial
+        Dim subcontract = App.ActiveProject.Tasks(3).Assignments.Add(ResourceID:=monolit.ID, Units:=20)
+        subcontract.Flag20 = True
+        subcontract.Cost2 = 1000
+        subcontract.Cost3 = 1200
 
         Using New DialogAnswerer(Sub(f) f.Close())
             Call New DALREBEX_Ribbon().Btn1_PjCalc_Click(Nothing)
@@ -68,6 +78,7 @@ Public Class HostAnswersTests
 
         Dim excavation = App.ActiveProject.Tasks(2)
         Assert.Equal({1.0, 1440.0}, {CDbl(excavation.Assignments(1).Number19), CDbl(excavation.Baseline5Work)})
+        Assert.Equal({10.0, 50.0, 20.0, 20000.0, 24000.0}, {CDbl(concrete.Number20), CDbl(concrete.Cost5), CDbl(subcontract.Number20), CDbl(subcontract.Cost5), CDbl(subcontract.Cost8)})
     End Sub
 
     ''' <summary>
