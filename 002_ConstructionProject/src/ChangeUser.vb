@@ -72,7 +72,16 @@ Public Class ChangeUser
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
         ' The list is saved before selecting, so users added in this dialog reach the file even
         ' when no row is selected.
-        SaveUsers()
+        Try
+            SaveUsers()
+        Catch ex As ConstraintException
+            ' Where the constraints wait for the save (Mono), a row they refuse (a login twice, a
+            ' row without one) carries their message: it is shown and the dialog stays open to
+            ' correct it; the messages are cleared so the next save gives its own.
+            MsgBox(usersTable.GetErrors()(0).RowError)
+            For Each row As DataRow In usersTable.GetErrors() : row.ClearErrors() : Next
+            Exit Sub
+        End Try
         SelectUser()
         DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()

@@ -188,6 +188,9 @@ Public Class EditVisualColumns
             setVCMode(CStr(rowValue.Item("LinkWithAssn")))
             Dim LinkMethod As Boolean = False
             If Not IsDBNull(rowValue.Item("LinkMethod")) AndAlso Not Boolean.TryParse(rowValue.Item("LinkMethod"), LinkMethod) Then LinkMethod = rowValue.Item("LinkMethod") <> "Name"
+            ' The list is loaded for the stored method first, then its resource or group is chosen.
+            If LinkMethod Then groupResButton.Checked = True Else resButton.Checked = True
+            resourceList.SelectedValue = rowValue.Item("LinkParam").ToString
 
             ' A saved data type that no longer exists leaves the box empty.
             If dataTypeTable.Rows.Contains(rowValue.Item("DataType")) Then

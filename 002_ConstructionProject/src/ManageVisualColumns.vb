@@ -174,6 +174,9 @@ Public Class ManageVisualColumns
 
     Private Sub SettingsGridView_CellDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) _
         Handles SettingsGridView.CellDoubleClick
+        ' A double click on a row edits it as "Применить" does; on the header (RowIndex -1) or the
+        ' field picker's button it does not.
+        If e.RowIndex >= 0 And e.ColumnIndex <> selectFieldButton.Index Then editSelectedSetting()
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

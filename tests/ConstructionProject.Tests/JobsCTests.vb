@@ -82,31 +82,34 @@ Public Class JobsCTests
 
     ''' <summary>
     ''' A column set bound to the project in the visual columns window gives its aliases to the
-    ''' custom fields once the window is closed; "Применить" opens its column (linked by name, as
-    ''' the set stores it) in the column's editor.
+    ''' custom fields once the window is closed; "Применить", as a double click on the row, opens
+    ''' its column in the column's editor with its alias and the resource group it is linked to.
     ''' </summary>
     <Fact>
     Public Sub EditVisualColumnsAppliesTheAliasesOfTheBoundColumnSet()
         OpenExample(dir)
+        App.ActiveProject.Resources(1).Group = "Машины и механизмы"
         Directory.CreateDirectory(SM.LocalFieldSettingsPath)
         Dim setFile = Path.Combine(SM.LocalFieldSettingsPath, "columns-" & Guid.NewGuid().ToString("N") & ".xml")
         Dim columns As New SettingsTable("VisualColumns")
-        columns.Rows.Add("ON", "Text7", "Захватка", "--", "OFF", "Name", "", "False", "Work", "Нет")
+        columns.Rows.Add("ON", "Text7", "Захватка", "--", "OFF", "Group", "Машины и механизмы", "False", "Work", "Нет")
         columns.SaveToXml(setFile, "VisualColumns")
         StartFileDialogsIn(dir)
         Try
-            Dim [alias] As String = Nothing
+            Dim shown As New List(Of String)
             Run("TP_BTN_EDITVISCOLS", Sub(f)
                                           If TypeOf f Is ManageVisualColumns Then
                                               Try
                                                   CType(f, ManageVisualColumns).tsbBind.PerformClick()
                                                   CType(f, ManageVisualColumns).SettingsGridView.Rows(0).Selected = True
                                                   Click(f, "Button1") ' "Применить" opens the column's editor
+                                                  GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).
+                                                      Invoke(CType(f, ManageVisualColumns).SettingsGridView, {New DataGridViewCellEventArgs(0, 0)})
                                               Finally
                                                   f.Close()
                                               End Try
                                           ElseIf TypeOf f Is EditVisualColumns Then
-                                              [alias] = CType(f, EditVisualColumns).fieldAliasBox.Text
+                                              shown.Add(CType(f, EditVisualColumns).fieldAliasBox.Text & ": " & CType(f, EditVisualColumns).resourceList.SelectedValue)
                                               f.Close()
                                           Else
                                               ChooseFile(f, setFile.Replace("\", "/"))
@@ -114,7 +117,7 @@ Public Class JobsCTests
                                       End Sub)
 
             Assert.Equal("Захватка", App.CustomFieldGetName(MSProject.PjCustomField.pjCustomTaskText7))
-            Assert.Equal("Захватка", [alias])
+            Assert.Equal({"Захватка: Машины и механизмы", "Захватка: Машины и механизмы"}, shown)
         Finally
             SM.ActiveProjectFieldSettings = String.Empty
             SM.InitCFSettings(False, True, Nothing, False)

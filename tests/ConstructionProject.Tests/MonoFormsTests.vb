@@ -181,16 +181,17 @@ Public Class MonoFormsTests
     End Sub
 
     ''' <summary>
-    ''' A user typed into the users grid's empty row is saved to the users list; a row given a
-    ''' folder but no name is refused when the list is saved.
+    ''' A user typed into the users grid's empty row is saved to the users list; a second row with
+    ''' the same login is refused, when the list is saved, with the list's message and the dialog
+    ''' left open.
     ''' </summary>
     <Fact>
     Public Sub ChangeUserSavesAUserTypedIntoTheGrid()
         Dim usersFile = Path.Combine(SM.SharedLocalSettingsPath, "Users.xml")
         Dim saved = If(File.Exists(usersFile), File.ReadAllText(usersFile), Nothing)
-        Dim type = Sub(f As Form, column As Integer, text As String)
+        Dim type = Sub(f As Form, text As String)
                        Dim grid = CType(f, ChangeUser).usersGridView
-                       grid.CurrentCell = grid.Rows(grid.Rows.Count - 1).Cells(column)
+                       grid.CurrentCell = grid.Rows(grid.Rows.Count - 1).Cells(0)
                        grid.BeginEdit(True)
                        grid.EditingControl.Text = text
                        grid.EndEdit()
@@ -198,18 +199,15 @@ Public Class MonoFormsTests
                    End Sub
         Try
             If saved IsNot Nothing Then File.Delete(usersFile)
-            Dim refused As Exception = Nothing
-            Run("TP_BTN_CHANGEUSER", Sub(f)
-                                         Try
-                                             If TypeOf f Is ChangeUser Then type(f, 1, Path.Combine(dir, "nobody"))
-                                         Catch ex As DataException
-                                             refused = ex
-                                         End Try
-                                         f.Close()
-                                     End Sub)
-            Assert.IsType(Of ConstraintException)(refused)
+            Run("TP_BTN_CHANGEUSER", Sub(f) If TypeOf f Is ChangeUser Then type(f, "Иван") Else f.Close())
 
-            Run("TP_BTN_CHANGEUSER", Sub(f) If TypeOf f Is ChangeUser Then type(f, 0, "Иван") Else f.Close())
+            Dim result As DialogResult
+            Dim seen = Run("TP_BTN_CHANGEUSER", Sub(f)
+                                                    If TypeOf f Is ChangeUser Then type(f, "Иван") : result = f.DialogResult
+                                                    f.Close()
+                                                End Sub)
+            Assert.Equal({"message:Column 'userName' is constrained to be unique.  Value 'Иван' is already present.", "ChangeUser"}, seen)
+            Assert.Equal(DialogResult.None, result)
 
             Dim users As New DataSet()
             users.ReadXml(usersFile)
