@@ -257,6 +257,13 @@ Public Class FilterBuilder
     End If
   End Sub
 
+  Private Sub CloseList(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.CellValidating, Me.Leave, Me.HandleDestroyed
+    ' Mono closes no dropped list when its edit ends, the grid loses the focus or its form closes:
+    ' the list stayed on screen, even after the form. Leaving the grid ends the edit and then,
+    ' the grid still having the focus, drops the list of the row it adds.
+    If TypeOf Me.EditingControl Is ComboBox Then DirectCast(EditingControl, ComboBox).DroppedDown = False
+  End Sub
+
   Private m_FilterBuilder_AndOr As String
   ''' <summary>
   ''' Column name of the And/Or combo box column, used to find it in Columns.

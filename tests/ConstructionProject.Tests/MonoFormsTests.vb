@@ -71,23 +71,37 @@ Public Class MonoFormsTests
     End Sub
 
     ''' <summary>
-    ''' The key resources dialog opens with the estimate's resources and positions, unfiltered, and
-    ''' leaves no list of its filter open once it is closed.
+    ''' The key resources dialog opens with the estimate's resources and positions, unfiltered; the
+    ''' user opens the field list of the filter and moves to "Применить фильтр" (the filter adds a
+    ''' row), then opens the list again and closes the dialog: no list is left open either time.
     ''' </summary>
     <Fact>
     Public Sub SmetaFavouriteResOpensTheResourceChoice()
         Dim codes As String() = Nothing
-        Dim filterList As ComboBox = Nothing
+        Dim lists As New List(Of ComboBox)
+        Dim openAfterLeave = True
         Dim seen = Run("SmetaFavouriteRes", Sub(f)
                                                 Dim d = TryCast(f, Smeta.LoadFavoriteResources)
-                                                If d IsNot Nothing Then codes = d.ResourcesView.Cast(Of DataRowView)().Select(Function(r) CStr(r("Code"))).ToArray()
-                                                If d IsNot Nothing Then filterList = TryCast(d.FilterBuilder1.EditingControl, ComboBox)
+                                                If d IsNot Nothing Then
+                                                    codes = d.ResourcesView.Cast(Of DataRowView)().Select(Function(r) CStr(r("Code"))).ToArray()
+                                                    Dim dropList = Sub()
+                                                                       d.FilterBuilder1.Focus()
+                                                                       d.FilterBuilder1.CurrentCell = d.FilterBuilder1.Rows(0).Cells(1)
+                                                                       lists.Add(CType(d.FilterBuilder1.EditingControl, ComboBox))
+                                                                   End Sub
+                                                    dropList()
+                                                    d.ApplyFilterButton.Focus()
+                                                    lists.Add(CType(d.FilterBuilder1.EditingControl, ComboBox))
+                                                    openAfterLeave = lists.Any(Function(l) l.DroppedDown)
+                                                    dropList()
+                                                End If
                                                 Answer(f)
                                             End Sub)
 
         Assert.Equal({"LoadFavoriteResources"}, seen.Except({"ARPSEdit"}))
         Assert.Equal({"1-100", "E01-01"}, codes)
-        Assert.False(filterList IsNot Nothing AndAlso filterList.DroppedDown)
+        Assert.False(openAfterLeave)
+        Assert.DoesNotContain(lists, Function(l) l.DroppedDown)
     End Sub
 
     ''' <summary>
