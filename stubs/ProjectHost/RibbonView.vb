@@ -184,6 +184,7 @@ Friend Class RibbonView
         rebuilding = True
         Try
             tabs.SuspendLayout()
+            Dim scrolled As New Dictionary(Of FlowLayoutPanel, Point)
             Dim at = If(pages.Count > 0, tabs.TabPages.IndexOf(pages(0)), tabs.TabCount)
             Dim shown = Named(markup, "ribbon").SelectMany(Function(r) Named(r, "tabs")).SelectMany(Function(t) Named(t, "tab")).
                 Where(Function(t) Flag(t, "visible", "getVisible", True)).ToList()
@@ -200,6 +201,7 @@ Friend Class RibbonView
                     pages.Insert(shown.IndexOf(tabNode), page)
                 End If
                 page.Text = Label(tabNode)
+                Dim was = page.Controls.OfType(Of FlowLayoutPanel)().Select(Function(f) f.AutoScrollPosition).FirstOrDefault()
                 For Each old In page.Controls.Cast(Of Windows.Forms.Control)().ToList()
                     old.Dispose()
                 Next
@@ -223,8 +225,14 @@ Friend Class RibbonView
                     flow.Controls.Add(box)
                 Next
                 page.Controls.Add(flow)
+                scrolled(flow) = New Point(-was.X, -was.Y)
             Next
             tabs.ResumeLayout()
+            ' Each page stays scrolled where it was, as the host's ribbon stays put after an action.
+            For Each pair In scrolled
+                pair.Key.PerformLayout()
+                pair.Key.AutoScrollPosition = pair.Value
+            Next
         Finally
             rebuilding = False
         End Try
