@@ -571,6 +571,7 @@ Namespace Microsoft.Office.Interop.MSProject
         Friend Sub New(project As Project)
             _project = project
             Type = PjResourceTypes.pjResourceTypeWork
+            CostRateTables = New CostRateTables(Me)
         End Sub
 
         Friend Overrides ReadOnly Property Entity As PjFieldType
@@ -612,7 +613,7 @@ Namespace Microsoft.Office.Interop.MSProject
             End Get
         End Property
 
-        Public ReadOnly Property CostRateTables As New CostRateTables()
+        Public ReadOnly Property CostRateTables As CostRateTables
         Public ReadOnly Property Availabilities As New Availabilities()
 
         ''' <summary>Removes the resource and its assignments.</summary>
@@ -667,7 +668,10 @@ Namespace Microsoft.Office.Interop.MSProject
             Dim a As New Assignment(t, r) With {.UniqueID = p.nextAssignmentUid}
             p.nextAssignmentUid += 1
             If Units IsNot Nothing AndAlso Not TypeOf Units Is System.Reflection.Missing Then a.Units = Units Else a.Units = 1
+            ' As in the host, a work resource works its units over the task's duration (its cost follows from its rate).
+            If r.Type = PjResourceTypes.pjResourceTypeWork AndAlso IsNumeric(t.Duration) AndAlso IsNumeric(a.Units) Then a.Values("Work") = CDbl(a.Units) * CDbl(t.Duration)
             t.Assignments.Items.Add(a)
+            t.SumAssignments()
             If task Is Nothing Then Items.Add(a)
             p.Saved = False
             p.App.OnAssignmentNew(p, a.UniqueID)
@@ -700,9 +704,10 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Property UniqueID As Integer
 
         ''' <summary>As the host gives them, an assignment's start and finish are its task's until
-        ''' set apart (never "NA" on a scheduled task).</summary>
+        ''' set apart (never "NA" on a scheduled task), and its cost is the one its rates give (Cost).</summary>
         Friend Overrides Function GetValue(name As String) As Object
             If Not Values.ContainsKey(name) AndAlso {"Start", "Finish"}.Contains(name, StringComparer.OrdinalIgnoreCase) Then Return Task.GetValue(name)
+            If name.Equals("Cost", StringComparison.OrdinalIgnoreCase) AndAlso Resource.Type <> PjResourceTypes.pjResourceTypeCost Then Return Cost
             Return MyBase.GetValue(name)
         End Function
 
@@ -879,9 +884,10 @@ Namespace Microsoft.Office.Interop.MSProject
     Public Class CostRateTables
         Inherits _Collection(Of CostRateTable)
 
-        Public Sub New()
+        ''' <summary>Tables A to E; as in the host, table A's first pay rate is the resource's StandardRate.</summary>
+        Friend Sub New(resource As Resource)
             For Each n In {"A", "B", "C", "D", "E"}
-                Items.Add(New CostRateTable With {.Name = n})
+                Items.Add(New CostRateTable(If(n = "A", resource, Nothing)) With {.Name = n})
             Next
         End Sub
 
@@ -894,15 +900,19 @@ Namespace Microsoft.Office.Interop.MSProject
     End Class
 
     Public Class CostRateTable
+        Friend Sub New(resource As Resource)
+            PayRates = New PayRates(resource)
+        End Sub
+
         Public Property Name As String
-        Public ReadOnly Property PayRates As New PayRates()
+        Public ReadOnly Property PayRates As PayRates
     End Class
 
     Public Class PayRates
         Inherits _Collection(Of PayRate)
 
-        Public Sub New()
-            Items.Add(New PayRate(Me) With {.EffectiveDate = DateTime.MinValue})
+        Friend Sub New(resource As Resource)
+            Items.Add(New PayRate(Me) With {.EffectiveDate = DateTime.MinValue, .Resource = resource})
         End Sub
 
         Default Public ReadOnly Property Item(Index As Object) As PayRate
@@ -930,7 +940,18 @@ Namespace Microsoft.Office.Interop.MSProject
         End Sub
 
         Public Property EffectiveDate As Object
-        Public Property StandardRate As Object = 0
+        Friend Resource As Resource
+        Private rate As Object = 0
+
+        ''' <summary>The standard rate; that of a resource's table A's first pay rate is the resource's StandardRate.</summary>
+        Public Property StandardRate As Object
+            Get
+                Return If(Resource Is Nothing, rate, Resource.GetValue("StandardRate"))
+            End Get
+            Set(value As Object)
+                If Resource Is Nothing Then rate = value Else Resource.Values("StandardRate") = value
+            End Set
+        End Property
         Public Property OvertimeRate As Object = 0
         Public Property CostPerUse As Object = 0
     End Class

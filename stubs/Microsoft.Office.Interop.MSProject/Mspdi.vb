@@ -184,6 +184,8 @@ Namespace Microsoft.Office.Interop.MSProject
         Friend Shared Sub Write(p As Project, path As String)
             Dim shown = p.Subprojects.Items.Where(Function(s) s.Shown IsNot Nothing).SelectMany(Function(s) s.Shown.Keys).ToList()
             Dim own = p.Tasks.Items.Except(shown).ToList()
+            ' As the host's file, a task with assignments carries their work and cost.
+            own.ForEach(Sub(t) t.SumAssignments())
             Dim root As New XElement(ns + "Project",
                 New XElement(ns + "SaveVersion", 14),
                 New XElement(ns + "Name", p.Name))

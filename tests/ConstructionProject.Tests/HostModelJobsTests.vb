@@ -85,19 +85,23 @@ Public Class HostModelJobsTests
     End Sub
 
     ''' <summary>
-    ''' The works of the demo project's task open from its file; the user right-clicks the task's
-    ''' resource row and removes the resource through its context menu, and its assignment is gone.
+    ''' The works of the demo project's task open from its file, its excavator priced IN from rate
+    ''' table A (its standard rate); the user right-clicks the task's resource row, assigns the
+    ''' fitters, who work the task's three days, and removes the excavator through the context menu.
     ''' </summary>
     <Fact>
     Public Sub WorksFormRemovesAResourceThroughItsContextMenu()
         OpenSample("")
         App.SelectTaskRow(2)
+        Dim excavator = App.ActiveProject.Tasks(2).Assignments(1)
+        excavator.Number12 = 1
         Using New DialogAnswerer(Sub(f) f.DialogResult = DialogResult.No)
             Call New Ribbon().Btn2_SMR_TaskData_Click(Nothing)
             System.Windows.Forms.Application.DoEvents()
         End Using
         Dim works = System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().Single()
         Try
+            Assert.Equal(60.0, CDbl(excavator.Cost2))
             Dim resources = works.SGrid_SMR.Rows(0).NestedRows.OfType(Of WinFrame.WinGrid.NestedGridRow)().Single().NestedGrid
             works.SGrid_SMR.Refresh()
             Dim cell = resources.Rows(0).Cells(resources.Columns("Resource_Nested").Index).Bounds
@@ -105,9 +109,11 @@ Public Class HostModelJobsTests
             GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(works.SGrid_SMR, {New MouseEventArgs(MouseButtons.Right, 1, at.X, at.Y, 0)})
             Using New DialogAnswerer(Sub(f) f.DialogResult = DialogResult.Yes)
                 works.ContextMenuStrip1.Show(works.SGrid_SMR, at)
+                works.TSMI32_FromResList.DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "Монтажники").PerformClick()
+                works.ContextMenuStrip1.Show(works.SGrid_SMR, at)
                 works.TSMI4_DeleteResource.PerformClick()
             End Using
-            Assert.Equal(0, App.ActiveProject.Tasks(2).Assignments.Count)
+            Assert.Equal("Монтажники 1440", String.Join(";", App.ActiveProject.Tasks(2).Assignments.Cast(Of MSProject.Assignment)().Select(Function(a) a.ResourceName & " " & CStr(a.Work))))
         Finally
             works.Close()
         End Try
