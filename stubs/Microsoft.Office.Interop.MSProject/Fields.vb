@@ -1,6 +1,7 @@
 ' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject):
 ' the fields of tasks, resources, assignments and projects that the code reads and sets. Each
-' keeps what is set and gives it back (GetField/SetField reach the same values).
+' keeps what is set and gives it back (GetField/SetField reach the same values); the number
+' custom fields (Number1-20) are Doubles, as the host declares them.
 Namespace Microsoft.Office.Interop.MSProject
 
     Partial Public Class Project
@@ -2119,163 +2120,163 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("Notes", value)
             End Set
         End Property
-        Public Property Number1 As Object
+        Public Property Number1 As Double
             Get
-                Return GetValue("Number1")
+                Return CDbl(GetValue("Number1"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number1", value)
             End Set
         End Property
-        Public Property Number10 As Object
+        Public Property Number10 As Double
             Get
-                Return GetValue("Number10")
+                Return CDbl(GetValue("Number10"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number10", value)
             End Set
         End Property
-        Public Property Number11 As Object
+        Public Property Number11 As Double
             Get
-                Return GetValue("Number11")
+                Return CDbl(GetValue("Number11"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number11", value)
             End Set
         End Property
-        Public Property Number12 As Object
+        Public Property Number12 As Double
             Get
-                Return GetValue("Number12")
+                Return CDbl(GetValue("Number12"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number12", value)
             End Set
         End Property
-        Public Property Number13 As Object
+        Public Property Number13 As Double
             Get
-                Return GetValue("Number13")
+                Return CDbl(GetValue("Number13"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number13", value)
             End Set
         End Property
-        Public Property Number14 As Object
+        Public Property Number14 As Double
             Get
-                Return GetValue("Number14")
+                Return CDbl(GetValue("Number14"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number14", value)
             End Set
         End Property
-        Public Property Number15 As Object
+        Public Property Number15 As Double
             Get
-                Return GetValue("Number15")
+                Return CDbl(GetValue("Number15"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number15", value)
             End Set
         End Property
-        Public Property Number16 As Object
+        Public Property Number16 As Double
             Get
-                Return GetValue("Number16")
+                Return CDbl(GetValue("Number16"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number16", value)
             End Set
         End Property
-        Public Property Number17 As Object
+        Public Property Number17 As Double
             Get
-                Return GetValue("Number17")
+                Return CDbl(GetValue("Number17"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number17", value)
             End Set
         End Property
-        Public Property Number18 As Object
+        Public Property Number18 As Double
             Get
-                Return GetValue("Number18")
+                Return CDbl(GetValue("Number18"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number18", value)
             End Set
         End Property
-        Public Property Number19 As Object
+        Public Property Number19 As Double
             Get
-                Return GetValue("Number19")
+                Return CDbl(GetValue("Number19"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number19", value)
             End Set
         End Property
-        Public Property Number2 As Object
+        Public Property Number2 As Double
             Get
-                Return GetValue("Number2")
+                Return CDbl(GetValue("Number2"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number2", value)
             End Set
         End Property
-        Public Property Number20 As Object
+        Public Property Number20 As Double
             Get
-                Return GetValue("Number20")
+                Return CDbl(GetValue("Number20"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number20", value)
             End Set
         End Property
-        Public Property Number3 As Object
+        Public Property Number3 As Double
             Get
-                Return GetValue("Number3")
+                Return CDbl(GetValue("Number3"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number3", value)
             End Set
         End Property
-        Public Property Number4 As Object
+        Public Property Number4 As Double
             Get
-                Return GetValue("Number4")
+                Return CDbl(GetValue("Number4"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number4", value)
             End Set
         End Property
-        Public Property Number5 As Object
+        Public Property Number5 As Double
             Get
-                Return GetValue("Number5")
+                Return CDbl(GetValue("Number5"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number5", value)
             End Set
         End Property
-        Public Property Number6 As Object
+        Public Property Number6 As Double
             Get
-                Return GetValue("Number6")
+                Return CDbl(GetValue("Number6"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number6", value)
             End Set
         End Property
-        Public Property Number7 As Object
+        Public Property Number7 As Double
             Get
-                Return GetValue("Number7")
+                Return CDbl(GetValue("Number7"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number7", value)
             End Set
         End Property
-        Public Property Number8 As Object
+        Public Property Number8 As Double
             Get
-                Return GetValue("Number8")
+                Return CDbl(GetValue("Number8"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number8", value)
             End Set
         End Property
-        Public Property Number9 As Object
+        Public Property Number9 As Double
             Get
-                Return GetValue("Number9")
+                Return CDbl(GetValue("Number9"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number9", value)
             End Set
         End Property
@@ -3837,163 +3838,163 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("Notes", value)
             End Set
         End Property
-        Public Property Number1 As Object
+        Public Property Number1 As Double
             Get
-                Return GetValue("Number1")
+                Return CDbl(GetValue("Number1"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number1", value)
             End Set
         End Property
-        Public Property Number10 As Object
+        Public Property Number10 As Double
             Get
-                Return GetValue("Number10")
+                Return CDbl(GetValue("Number10"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number10", value)
             End Set
         End Property
-        Public Property Number11 As Object
+        Public Property Number11 As Double
             Get
-                Return GetValue("Number11")
+                Return CDbl(GetValue("Number11"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number11", value)
             End Set
         End Property
-        Public Property Number12 As Object
+        Public Property Number12 As Double
             Get
-                Return GetValue("Number12")
+                Return CDbl(GetValue("Number12"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number12", value)
             End Set
         End Property
-        Public Property Number13 As Object
+        Public Property Number13 As Double
             Get
-                Return GetValue("Number13")
+                Return CDbl(GetValue("Number13"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number13", value)
             End Set
         End Property
-        Public Property Number14 As Object
+        Public Property Number14 As Double
             Get
-                Return GetValue("Number14")
+                Return CDbl(GetValue("Number14"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number14", value)
             End Set
         End Property
-        Public Property Number15 As Object
+        Public Property Number15 As Double
             Get
-                Return GetValue("Number15")
+                Return CDbl(GetValue("Number15"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number15", value)
             End Set
         End Property
-        Public Property Number16 As Object
+        Public Property Number16 As Double
             Get
-                Return GetValue("Number16")
+                Return CDbl(GetValue("Number16"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number16", value)
             End Set
         End Property
-        Public Property Number17 As Object
+        Public Property Number17 As Double
             Get
-                Return GetValue("Number17")
+                Return CDbl(GetValue("Number17"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number17", value)
             End Set
         End Property
-        Public Property Number18 As Object
+        Public Property Number18 As Double
             Get
-                Return GetValue("Number18")
+                Return CDbl(GetValue("Number18"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number18", value)
             End Set
         End Property
-        Public Property Number19 As Object
+        Public Property Number19 As Double
             Get
-                Return GetValue("Number19")
+                Return CDbl(GetValue("Number19"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number19", value)
             End Set
         End Property
-        Public Property Number2 As Object
+        Public Property Number2 As Double
             Get
-                Return GetValue("Number2")
+                Return CDbl(GetValue("Number2"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number2", value)
             End Set
         End Property
-        Public Property Number20 As Object
+        Public Property Number20 As Double
             Get
-                Return GetValue("Number20")
+                Return CDbl(GetValue("Number20"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number20", value)
             End Set
         End Property
-        Public Property Number3 As Object
+        Public Property Number3 As Double
             Get
-                Return GetValue("Number3")
+                Return CDbl(GetValue("Number3"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number3", value)
             End Set
         End Property
-        Public Property Number4 As Object
+        Public Property Number4 As Double
             Get
-                Return GetValue("Number4")
+                Return CDbl(GetValue("Number4"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number4", value)
             End Set
         End Property
-        Public Property Number5 As Object
+        Public Property Number5 As Double
             Get
-                Return GetValue("Number5")
+                Return CDbl(GetValue("Number5"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number5", value)
             End Set
         End Property
-        Public Property Number6 As Object
+        Public Property Number6 As Double
             Get
-                Return GetValue("Number6")
+                Return CDbl(GetValue("Number6"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number6", value)
             End Set
         End Property
-        Public Property Number7 As Object
+        Public Property Number7 As Double
             Get
-                Return GetValue("Number7")
+                Return CDbl(GetValue("Number7"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number7", value)
             End Set
         End Property
-        Public Property Number8 As Object
+        Public Property Number8 As Double
             Get
-                Return GetValue("Number8")
+                Return CDbl(GetValue("Number8"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number8", value)
             End Set
         End Property
-        Public Property Number9 As Object
+        Public Property Number9 As Double
             Get
-                Return GetValue("Number9")
+                Return CDbl(GetValue("Number9"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number9", value)
             End Set
         End Property
@@ -4673,14 +4674,15 @@ Namespace Microsoft.Office.Interop.MSProject
             End Set
         End Property
         ''' <summary>The cost: a cost resource's as set; a work or material resource's from its rate, as
-        ''' the host keeps it: the work in hours (a material's units) at the standard rate, plus the
-        ''' cost per use.</summary>
+        ''' the host keeps it: the work in hours (a material's units) at the standard rate of its cost
+        ''' rate table (A, the resource's own, unless CostRateTable names another), plus the cost per use.</summary>
         Public Property Cost As Object
             Get
                 If Resource.Type = PjResourceTypes.pjResourceTypeCost Then Return GetValue("Cost")
                 Dim quantity = If(Resource.Type = PjResourceTypes.pjResourceTypeMaterial, Units, Work)
+                Dim rate = Resource.CostRateTables(If(IsNumeric(CostRateTable), CInt(CostRateTable), 0) + 1).PayRates(1).StandardRate
                 Return If(IsNumeric(quantity), CDbl(quantity), 0) / If(Resource.Type = PjResourceTypes.pjResourceTypeMaterial, 1, 60) *
-                    If(IsNumeric(Resource.StandardRate), CDbl(Resource.StandardRate), 0) + If(IsNumeric(Resource.CostPerUse), CDbl(Resource.CostPerUse), 0)
+                    If(IsNumeric(rate), CDbl(rate), 0) + If(IsNumeric(Resource.CostPerUse), CDbl(Resource.CostPerUse), 0)
             End Get
             Set(value As Object)
                 SetValue("Cost", value)
@@ -5055,163 +5057,163 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("Notes", value)
             End Set
         End Property
-        Public Property Number1 As Object
+        Public Property Number1 As Double
             Get
-                Return GetValue("Number1")
+                Return CDbl(GetValue("Number1"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number1", value)
             End Set
         End Property
-        Public Property Number10 As Object
+        Public Property Number10 As Double
             Get
-                Return GetValue("Number10")
+                Return CDbl(GetValue("Number10"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number10", value)
             End Set
         End Property
-        Public Property Number11 As Object
+        Public Property Number11 As Double
             Get
-                Return GetValue("Number11")
+                Return CDbl(GetValue("Number11"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number11", value)
             End Set
         End Property
-        Public Property Number12 As Object
+        Public Property Number12 As Double
             Get
-                Return GetValue("Number12")
+                Return CDbl(GetValue("Number12"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number12", value)
             End Set
         End Property
-        Public Property Number13 As Object
+        Public Property Number13 As Double
             Get
-                Return GetValue("Number13")
+                Return CDbl(GetValue("Number13"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number13", value)
             End Set
         End Property
-        Public Property Number14 As Object
+        Public Property Number14 As Double
             Get
-                Return GetValue("Number14")
+                Return CDbl(GetValue("Number14"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number14", value)
             End Set
         End Property
-        Public Property Number15 As Object
+        Public Property Number15 As Double
             Get
-                Return GetValue("Number15")
+                Return CDbl(GetValue("Number15"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number15", value)
             End Set
         End Property
-        Public Property Number16 As Object
+        Public Property Number16 As Double
             Get
-                Return GetValue("Number16")
+                Return CDbl(GetValue("Number16"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number16", value)
             End Set
         End Property
-        Public Property Number17 As Object
+        Public Property Number17 As Double
             Get
-                Return GetValue("Number17")
+                Return CDbl(GetValue("Number17"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number17", value)
             End Set
         End Property
-        Public Property Number18 As Object
+        Public Property Number18 As Double
             Get
-                Return GetValue("Number18")
+                Return CDbl(GetValue("Number18"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number18", value)
             End Set
         End Property
-        Public Property Number19 As Object
+        Public Property Number19 As Double
             Get
-                Return GetValue("Number19")
+                Return CDbl(GetValue("Number19"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number19", value)
             End Set
         End Property
-        Public Property Number2 As Object
+        Public Property Number2 As Double
             Get
-                Return GetValue("Number2")
+                Return CDbl(GetValue("Number2"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number2", value)
             End Set
         End Property
-        Public Property Number20 As Object
+        Public Property Number20 As Double
             Get
-                Return GetValue("Number20")
+                Return CDbl(GetValue("Number20"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number20", value)
             End Set
         End Property
-        Public Property Number3 As Object
+        Public Property Number3 As Double
             Get
-                Return GetValue("Number3")
+                Return CDbl(GetValue("Number3"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number3", value)
             End Set
         End Property
-        Public Property Number4 As Object
+        Public Property Number4 As Double
             Get
-                Return GetValue("Number4")
+                Return CDbl(GetValue("Number4"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number4", value)
             End Set
         End Property
-        Public Property Number5 As Object
+        Public Property Number5 As Double
             Get
-                Return GetValue("Number5")
+                Return CDbl(GetValue("Number5"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number5", value)
             End Set
         End Property
-        Public Property Number6 As Object
+        Public Property Number6 As Double
             Get
-                Return GetValue("Number6")
+                Return CDbl(GetValue("Number6"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number6", value)
             End Set
         End Property
-        Public Property Number7 As Object
+        Public Property Number7 As Double
             Get
-                Return GetValue("Number7")
+                Return CDbl(GetValue("Number7"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number7", value)
             End Set
         End Property
-        Public Property Number8 As Object
+        Public Property Number8 As Double
             Get
-                Return GetValue("Number8")
+                Return CDbl(GetValue("Number8"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number8", value)
             End Set
         End Property
-        Public Property Number9 As Object
+        Public Property Number9 As Double
             Get
-                Return GetValue("Number9")
+                Return CDbl(GetValue("Number9"))
             End Get
-            Set(value As Object)
+            Set(value As Double)
                 SetValue("Number9", value)
             End Set
         End Property

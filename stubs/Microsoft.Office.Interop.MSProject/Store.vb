@@ -5,8 +5,94 @@ Imports System.ComponentModel
 
 Namespace Microsoft.Office.Interop.MSProject
 
+    ''' <summary>
+    ''' As the host's objects, whose properties are reached through IDispatch, a property set by its
+    ''' descriptor takes a value of another type converted to the property's (the text "12" on a
+    ''' number field is 12).
+    ''' </summary>
+    Friend Class DispatchLikeProvider
+        Inherits TypeDescriptionProvider
+
+        Public Sub New()
+            MyBase.New(TypeDescriptor.GetProvider(GetType(Object)))
+        End Sub
+
+        Public Overrides Function GetTypeDescriptor(objectType As Type, instance As Object) As ICustomTypeDescriptor
+            Return New Descriptor(MyBase.GetTypeDescriptor(objectType, instance))
+        End Function
+
+        Private Class Descriptor
+            Inherits CustomTypeDescriptor
+
+            Public Sub New(parent As ICustomTypeDescriptor)
+                MyBase.New(parent)
+            End Sub
+
+            Public Overrides Function GetProperties() As PropertyDescriptorCollection
+                Return Converting(MyBase.GetProperties())
+            End Function
+
+            Public Overrides Function GetProperties(attributes As Attribute()) As PropertyDescriptorCollection
+                Return Converting(MyBase.GetProperties(attributes))
+            End Function
+
+            Private Shared Function Converting(properties As PropertyDescriptorCollection) As PropertyDescriptorCollection
+                Return New PropertyDescriptorCollection(properties.Cast(Of PropertyDescriptor)().Select(Function(p) CType(New ConvertingProperty(p), PropertyDescriptor)).ToArray())
+            End Function
+        End Class
+
+        Private Class ConvertingProperty
+            Inherits PropertyDescriptor
+            Private ReadOnly inner As PropertyDescriptor
+
+            Public Sub New(inner As PropertyDescriptor)
+                MyBase.New(inner)
+                Me.inner = inner
+            End Sub
+
+            Public Overrides Sub SetValue(component As Object, value As Object)
+                If value IsNot Nothing AndAlso Not PropertyType.IsInstanceOfType(value) Then value = Convert.ChangeType(value, PropertyType)
+                inner.SetValue(component, value)
+            End Sub
+
+            Public Overrides Function GetValue(component As Object) As Object
+                Return inner.GetValue(component)
+            End Function
+
+            Public Overrides ReadOnly Property ComponentType As Type
+                Get
+                    Return inner.ComponentType
+                End Get
+            End Property
+
+            Public Overrides ReadOnly Property IsReadOnly As Boolean
+                Get
+                    Return inner.IsReadOnly
+                End Get
+            End Property
+
+            Public Overrides ReadOnly Property PropertyType As Type
+                Get
+                    Return inner.PropertyType
+                End Get
+            End Property
+
+            Public Overrides Function CanResetValue(component As Object) As Boolean
+                Return inner.CanResetValue(component)
+            End Function
+
+            Public Overrides Sub ResetValue(component As Object)
+                inner.ResetValue(component)
+            End Sub
+
+            Public Overrides Function ShouldSerializeValue(component As Object) As Boolean
+                Return inner.ShouldSerializeValue(component)
+            End Function
+        End Class
+    End Class
+
     ''' <summary>Values by field name, with the defaults a new item shows.</summary>
-    <EditorBrowsable(EditorBrowsableState.Never)>
+    <EditorBrowsable(EditorBrowsableState.Never), TypeDescriptionProvider(GetType(DispatchLikeProvider))>
     Public MustInherit Class _FieldStore
         Friend ReadOnly Values As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
 
@@ -162,7 +248,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Return byId.ContainsKey(id)
         End Function
 
-        ''' <summary>A new item's value: no date ("NA"), No flags but Active (and a project scheduled from its start), zero amounts, types and earned value methods (% Complete),
+        ''' <summary>A new item's value: no date ("NA"), No flags but Active (and a project scheduled from its start), zero amounts, types, cost rate tables (A) and earned value methods (% Complete),
         ''' today as the current date and a new project's start, empty text.</summary>
         Friend Shared Function DefaultValue(name As String) As Object
             Select Case Kind(name)
@@ -181,7 +267,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 Case "Number", "Cost", "Work", "Duration"
                     Return 0
             End Select
-            If System.Text.RegularExpressions.Regex.IsMatch(name, "(Cost|Work|Duration|Units|Percent|Complete|Rate|Slack|Variance|Delay|Priority|PerDay|PerWeek|PerMonth|Digits|Accrual|Type|EarnedValueMethod|ACWP|BCWP|BCWS|EAC|VAC|CPI|SPI|TCPI|CV|SV)$") Then Return 0
+            If System.Text.RegularExpressions.Regex.IsMatch(name, "(Cost|Work|Duration|Units|Percent|Complete|Rate|Slack|Variance|Delay|Priority|PerDay|PerWeek|PerMonth|Digits|Accrual|Type|CostRateTable|EarnedValueMethod|ACWP|BCWP|BCWS|EAC|VAC|CPI|SPI|TCPI|CV|SV)$") Then Return 0
             Return ""
         End Function
 

@@ -86,7 +86,7 @@ Public Class HostModelJobsTests
 
     ''' <summary>
     ''' The works of the demo project's task open from its file, its excavator priced IN from rate
-    ''' table A (its standard rate); the user right-clicks the task's resource row, assigns the
+    ''' table A (its standard rate), then from table B as the user chooses it; the user right-clicks the task's resource row, assigns the
     ''' fitters, who work the task's three days, and removes the excavator through the context menu.
     ''' </summary>
     <Fact>
@@ -104,6 +104,18 @@ Public Class HostModelJobsTests
             Assert.Equal(60.0, CDbl(excavator.Cost2))
             Dim resources = works.SGrid_SMR.Rows(0).NestedRows.OfType(Of WinFrame.WinGrid.NestedGridRow)().Single().NestedGrid
             works.SGrid_SMR.Refresh()
+            ' Rate table B chosen in the IN column prices the excavator's 24 hours at that table's rate.
+            excavator.Number20 = 24
+            excavator.Resource.CostRateTables("B").PayRates(1).StandardRate = 90
+            Dim edit = Sub(name As String, args As Object()) GetType(WinFrame.WinGrid.WinGrid).GetMethods(BindingFlags.Instance Or BindingFlags.NonPublic).Single(Function(m) m.Name = name AndAlso m.GetParameters().Length = args.Length).Invoke(works.SGrid_SMR, args)
+            edit("BeginEdit", {resources, resources.Rows(0), resources.Columns("CostRateTableIN"), Nothing})
+            Dim combo = works.SGrid_SMR.Controls.OfType(Of WinFrame.WinGrid.GridComboBoxEditor)().Single()
+            combo.SelectedItem = combo.Items.Cast(Of WinFrame.WinGrid.NameValuePair)().Single(Function(i) i.Name = "B")
+            Using answerer As New DialogAnswerer(Sub(f) f.Close())
+                edit("EndEdit", {True})
+                Assert.Empty(answerer.Seen)
+            End Using
+            Assert.Equal({2.0, 90.0}, {excavator.Number12, CDbl(excavator.Cost2)})
             Dim cell = resources.Rows(0).Cells(resources.Columns("Resource_Nested").Index).Bounds
             Dim at As New Drawing.Point(cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2)
             GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(works.SGrid_SMR, {New MouseEventArgs(MouseButtons.Right, 1, at.X, at.Y, 0)})
