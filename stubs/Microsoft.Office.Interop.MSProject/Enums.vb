@@ -1,7 +1,8 @@
 ' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject):
 ' the enumerations, with the members that the code names. Field constants keep the host's
-' numbering where the code relies on a number (Notes, Hyperlink, Cost/Date/Duration); the
-' others are numbered by kind and index so each field has its own constant.
+' numbering where the code or a file relies on a number (Notes, Hyperlink, Cost/Date/Duration,
+' an assignment's Number20 and Text30); the others are numbered by kind and index so each
+' field has its own constant.
 Namespace Microsoft.Office.Interop.MSProject
 
     Public Enum PjAlignment
@@ -16,7 +17,9 @@ Namespace Microsoft.Office.Interop.MSProject
         pjAssignmentActualOvertimeWork = 255855548
         pjAssignmentActualStart = 255855549
         pjAssignmentActualWork = 255855550
+        pjAssignmentNumber20 = 255852756
         pjAssignmentResourceID = 205523903
+        pjAssignmentText30 = 255852781
         pjAssignmentTaskID = 188746688
     End Enum
 

@@ -105,7 +105,6 @@ Public Class HostModelJobsTests
             Dim resources = works.SGrid_SMR.Rows(0).NestedRows.OfType(Of WinFrame.WinGrid.NestedGridRow)().Single().NestedGrid
             works.SGrid_SMR.Refresh()
             ' Rate table B chosen in the IN column prices the excavator's 24 hours at that table's rate.
-            excavator.Number20 = 24
             excavator.Resource.CostRateTables("B").PayRates(1).StandardRate = 90
             Dim edit = Sub(name As String, args As Object()) GetType(WinFrame.WinGrid.WinGrid).GetMethods(BindingFlags.Instance Or BindingFlags.NonPublic).Single(Function(m) m.Name = name AndAlso m.GetParameters().Length = args.Length).Invoke(works.SGrid_SMR, args)
             edit("BeginEdit", {resources, resources.Rows(0), resources.Columns("CostRateTableIN"), Nothing})
@@ -116,6 +115,7 @@ Public Class HostModelJobsTests
                 Assert.Empty(answerer.Seen)
             End Using
             Assert.Equal({2.0, 90.0}, {excavator.Number12, CDbl(excavator.Cost2)})
+            Assert.Equal($"{24.0:0.0} часы", resources.Rows(0).GetCellValue(resources.Columns("FValue_Nested")) & " " & resources.Rows(0).GetCellValue(resources.Columns("Measure_Nested")))
             Dim cell = resources.Rows(0).Cells(resources.Columns("Resource_Nested").Index).Bounds
             Dim at As New Drawing.Point(cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2)
             GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(works.SGrid_SMR, {New MouseEventArgs(MouseButtons.Right, 1, at.X, at.Y, 0)})
