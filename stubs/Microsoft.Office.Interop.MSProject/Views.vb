@@ -119,7 +119,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Dim result = True
             For i = 0 To Conditions.Count - 1
                 Dim c = Conditions(i)
-                Dim field = FieldTable.ConstantOf(c(0).Replace("%", "Percent"), PjFieldType.pjTask, p.Aliases)
+                Dim field = FieldTable.ConstantOf(c(0), PjFieldType.pjTask, p.Aliases)
                 Dim ok = Test(t.GetField(CType(field, PjField)), c(1), c(2))
                 result = If(i = 0, ok, If(c(3).Equals("Or", StringComparison.OrdinalIgnoreCase), result OrElse ok, result AndAlso ok))
             Next
