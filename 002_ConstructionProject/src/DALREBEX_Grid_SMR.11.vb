@@ -511,7 +511,12 @@ Partial Public Class DALREBEX_Grid_SMR
 
                     ' The assignment is deleted before the row is removed and both cost totals are
                     ' recalculated. The recalculation must see the task without it.
+                    Dim DelIndex As Long = SelAssignment.Index
                     SelAssignment.Delete()  ' Удаляем назначение
+                    ' The host renumbers the task's later assignments, so their rows take the new Index as the load gives it.
+                    For Each r As WinFrame.WinGrid.GridRow In SelCell.Grid.Rows
+                        If CLng(r.GetCellValue(r.Grid.Columns("AssgID_Nested"))) > DelIndex Then r.SetCellValue(r.Grid.Columns("AssgID_Nested"), CLng(r.GetCellValue(r.Grid.Columns("AssgID_Nested"))) - 1)
+                    Next
                     SelCell.ParentRow.Remove()  ' и соответствующую строку из ресурсной таблицы
                     DALREBEX_Grid_SMR_LoadRefresh.ItemCostInRecalculate(SelTask)
                     DALREBEX_Grid_SMR_LoadRefresh.ItemCostOUTRecalculate(SelTask)

@@ -87,7 +87,8 @@ Public Class HostModelJobsTests
     ''' <summary>
     ''' The works of the demo project's task open from its file, its excavator priced IN from rate
     ''' table A (its standard rate), then from table B as the user chooses it; the user right-clicks the task's resource row, assigns the
-    ''' fitters, who work the task's three days, and removes the excavator through the context menu.
+    ''' fitters, who work the task's three days, and the concrete, removes the excavator through the context menu and types 30 hours
+    ''' into the fitters' row, which still edits their own assignment.
     ''' </summary>
     <Fact>
     Public Sub WorksFormRemovesAResourceThroughItsContextMenu()
@@ -121,11 +122,16 @@ Public Class HostModelJobsTests
             GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(works.SGrid_SMR, {New MouseEventArgs(MouseButtons.Right, 1, at.X, at.Y, 0)})
             Using New DialogAnswerer(Sub(f) f.DialogResult = DialogResult.Yes)
                 works.ContextMenuStrip1.Show(works.SGrid_SMR, at)
-                works.TSMI32_FromResList.DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "Монтажники").PerformClick()
-                works.ContextMenuStrip1.Show(works.SGrid_SMR, at)
+                For Each name In {"Монтажники", "Бетон"}
+                    works.TSMI32_FromResList.DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = name).PerformClick()
+                    works.ContextMenuStrip1.Show(works.SGrid_SMR, at)
+                Next
                 works.TSMI4_DeleteResource.PerformClick()
             End Using
-            Assert.Equal("Монтажники 1440", String.Join(";", App.ActiveProject.Tasks(2).Assignments.Cast(Of MSProject.Assignment)().Select(Function(a) a.ResourceName & " " & CStr(a.Work))))
+            Assert.Equal("Монтажники 1440;Бетон 60", String.Join(";", App.ActiveProject.Tasks(2).Assignments.Cast(Of MSProject.Assignment)().Select(Function(a) a.ResourceName & " " & CStr(a.Work))))
+            edit("BeginEdit", {resources, resources.Rows(0), resources.Columns("FValue_Nested"), "30"})
+            edit("EndEdit", {True})
+            Assert.Equal({1800.0, 60.0}, App.ActiveProject.Tasks(2).Assignments.Cast(Of MSProject.Assignment)().Select(Function(a) CDbl(a.Work)))
         Finally
             works.Close()
         End Try
