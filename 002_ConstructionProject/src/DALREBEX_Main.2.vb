@@ -74,14 +74,16 @@ Partial Public NotInheritable Class DALREBEX_Main
                                     workTsv = mainAssg.TimeScaleData(assg.Start, assg.Finish, MSProject.PjAssignmentTimescaledData.pjAssignmentTimescaledWork, MSProject.PjTimescaleUnit.pjTimescaleDays, 1)
                                     startDate = CDate(assg.Start)
                                     finishDate = CDate(assg.Finish)
-                                    ' When the lead's work differs from Number20, the followers
-                                    ' are scaled by Work / Number20. For example, 120 / 100 gives
-                                    ' a ratio of 1.2, so a 50 h follower becomes 60 h. A zero
-                                    ' Number20 leaves the ratio at 1.
-                                    If Math.Abs(assg.Work - assg.Number20) > 0.00001 Then
+                                    ' When the lead's volume (a material's Work over WorkScaler)
+                                    ' differs from Number20, the followers are scaled by volume /
+                                    ' Number20. For example, 120 / 100 gives a ratio of 1.2, so a
+                                    ' 50 h follower becomes 60 h. A zero Number20 leaves the ratio
+                                    ' at 1.
+                                    Dim volume As Double = If(assg.ResourceType = MSProject.PjResourceTypes.pjResourceTypeMaterial, assg.Work / DALREBEX_Constants.WorkScaler, assg.Work)
+                                    If Math.Abs(volume - assg.Number20) > 0.00001 Then
                                         num = assg.Number20
                                         If Not num.Equals(0.0) Then
-                                            ratio = CDbl(assg.Work / assg.Number20)
+                                            ratio = CDbl(volume / assg.Number20)
                                         End If
                                     End If
                                     Exit For
@@ -109,12 +111,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                                         ' lead itself or to cost resources.
                                         If ar.Flag16 AndAlso Not ar.Flag20 AndAlso ar.ResourceType <> MSProject.PjResourceTypes.pjResourceTypeCost Then
                                             If Not ratio.Equals(1.0) Then
-                                                If ar.ResourceType = MSProject.PjResourceTypes.pjResourceTypeMaterial Then
-                                                    ' Material work is written with WorkScaler applied.
-                                                    ar.Work = ar.Work * DALREBEX_Constants.WorkScaler * ratio
-                                                Else
-                                                    ar.Work = ar.Work * ratio
-                                                End If
+                                                ar.Work = ar.Work * ratio
                                             End If
                                             ' Share is this assignment's part of the lead's work.
                                             ' For example, with the lead at 80 h and this one at
@@ -137,11 +134,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                                                     ar.Work = 0
                                                     ar.PercentWorkComplete = 0
                                                     ar.ActualStart = mainAssg.ActualStart
-                                                    If ar.ResourceType = MSProject.PjResourceTypes.pjResourceTypeMaterial Then
-                                                        ar.Work = origWork * DALREBEX_Constants.WorkScaler
-                                                    Else
-                                                        ar.Work = origWork
-                                                    End If
+                                                    ar.Work = origWork
                                                     If Not ar.Finish.Equals(mainAssg.ActualFinish) Then
                                                         ar.Finish = mainAssg.ActualFinish
                                                     End If
@@ -194,26 +187,15 @@ Partial Public NotInheritable Class DALREBEX_Main
                                             ' lead actual × share by more than 0.2, which avoids
                                             ' rewriting small rounding differences.
                                             If Not expectedActual.Equals(0.0) AndAlso Math.Abs(ar.ActualWork - expectedActual) > 0.2 Then
-                                                If ar.ResourceType = MSProject.PjResourceTypes.pjResourceTypeMaterial Then
-                                                    ar.ActualWork = expectedActual * DALREBEX_Constants.WorkScaler
-                                                Else
-                                                    ar.ActualWork = expectedActual
-                                                End If
+                                                ar.ActualWork = expectedActual
                                             End If
                                             ' When the lead is 100% complete, the follower's
                                             ' actual is forced to equal its work and it is marked
                                             ' complete.
                                             If mainAssg.PercentWorkComplete = 100 AndAlso Not ar.Work.Equals(ar.ActualWork) Then
-                                                If ar.ResourceType = MSProject.PjResourceTypes.pjResourceTypeMaterial Then
-                                                    ar.ActualWork = ar.Work * DALREBEX_Constants.WorkScaler
-                                                    If Not ar.Work.Equals(ar.ActualWork) Then
-                                                        ar.Work = ar.ActualWork * DALREBEX_Constants.WorkScaler
-                                                    End If
-                                                Else
-                                                    ar.ActualWork = ar.Work
-                                                    If Not ar.Work.Equals(ar.ActualWork) Then
-                                                        ar.Work = ar.ActualWork
-                                                    End If
+                                                ar.ActualWork = ar.Work
+                                                If Not ar.Work.Equals(ar.ActualWork) Then
+                                                    ar.Work = ar.ActualWork
                                                 End If
                                                 ar.PercentWorkComplete = 100
                                             End If

@@ -57,7 +57,8 @@ Public Class HostAnswersTests
     ''' <summary>
     ''' "Расчет проекта" of the demo construction project runs through: the excavator's output and
     ''' the task's baseline of the calculation are written; 10 м3 of concrete at 5 and a
-    ''' subcontractor's 20 м3 at 1000 in / 1200 out keep their volumes, each cost volume × price.
+    ''' subcontractor's 20 м3 at 1000 in / 1200 out keep their volumes, each cost volume × price;
+    ''' half done, its followers (a crew and a material) keep their volumes and earn half their costs.
     ''' </summary>
     <Fact>
     Public Sub ProjectCalculationWritesItsFigures()
@@ -79,6 +80,29 @@ Public Class HostAnswersTests
         Dim excavation = App.ActiveProject.Tasks(2)
         Assert.Equal({1.0, 1440.0}, {CDbl(excavation.Assignments(1).Number19), CDbl(excavation.Baseline5Work)})
         Assert.Equal({10.0, 50.0, 20.0, 20000.0, 24000.0}, {CDbl(concrete.Number20), CDbl(concrete.Cost5), CDbl(subcontract.Number20), CDbl(subcontract.Cost5), CDbl(subcontract.Cost8)})
+
+        ' Half done, with a crew and a material the works form added as followers (Flag16).
+        Dim masons = App.ActiveProject.Resources.Add("Каменщики")
+        Dim crew = App.ActiveProject.Tasks(3).Assignments.Add(ResourceID:=masons.ID)
+        crew.Work = 1600 * 60
+        Dim cementResource = App.ActiveProject.Resources.Add("Цемент")
+        cementResource.Type = Microsoft.Office.Interop.MSProject.PjResourceTypes.pjResourceTypeMaterial
+        Dim cement = App.ActiveProject.Tasks(3).Assignments.Add(ResourceID:=cementResource.ID, Units:=10000)
+        For Each follower In {crew, cement}
+            follower.Flag16 = True
+            follower.Cost2 = 500
+            follower.Cost3 = 600
+        Next
+        subcontract.ActualWork = CDbl(subcontract.Work) / 2
+        App.ActiveProject.Tasks(3).PercentComplete = 50
+        Using New DialogAnswerer(Sub(f) f.Close())
+            Call New DALREBEX_Ribbon().Btn1_PjCalc_Click(Nothing)
+        End Using
+
+        Assert.Equal({20.0, 10000.0, 1600.0}, {CDbl(subcontract.Number20), CDbl(cement.Number20), CDbl(crew.Number20)})
+        For Each follower In {crew, cement}
+            Assert.Equal({CDbl(follower.Cost5) / 2, CDbl(follower.Cost8) / 2}, {CDbl(follower.Cost4), CDbl(follower.Cost7)})
+        Next
     End Sub
 
     ''' <summary>
