@@ -284,7 +284,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 Dim path = FileOf(f.Trim())
                 Dim source As New Project(Me)
                 Mspdi.Read(source, path)
-                Dim t = target.Tasks.Add(IO.Path.GetFileNameWithoutExtension(path), row)
+                Dim t = target.Tasks.AddAt(IO.Path.GetFileNameWithoutExtension(path), row)
                 For Each kv In source.ProjectSummaryTask.Values.Where(Function(v) v.Key <> "Name" AndAlso v.Key <> "Guid")
                     t.Values(kv.Key) = kv.Value
                 Next
@@ -541,7 +541,7 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' <summary>Inserts a blank task at the cursor row.</summary>
         Public Function EditInsert() As Boolean
             If _active Is Nothing Then Return False
-            _active.Tasks.Add(Nothing, cursorRow)
+            _active.Tasks.AddAt(Nothing, cursorRow)
             Return True
         End Function
 
@@ -610,10 +610,11 @@ Namespace Microsoft.Office.Interop.MSProject
             extendRows = 0
         End Sub
 
-        ''' <summary>Selects the task of the given ID in the active project (the host's own way to
-        ''' move the cursor, used by the ProjectHost window).</summary>
-        Public Sub SelectTaskRow(id As Integer)
-            cursorRow = id
+        ''' <summary>Selects the task on the given row of the active project, its ID where no
+        ''' subproject's tasks are shown (the host's own way to move the cursor, used by the
+        ''' ProjectHost window).</summary>
+        Public Sub SelectTaskRow(row As Integer)
+            cursorRow = row
             allSelected = False
             extendRows = 0
         End Sub

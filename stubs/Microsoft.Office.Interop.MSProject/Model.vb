@@ -164,7 +164,8 @@ Namespace Microsoft.Office.Interop.MSProject
             End Get
         End Property
 
-        ''' <summary>A task by its ID (its 1-based row) or its name.</summary>
+        ''' <summary>A task by its name, or by its ID: in a project's tasks, its 1-based row among the
+        ''' project's own tasks (Own); in other collections, its row.</summary>
         Default Public ReadOnly Property Item(Index As Object) As Task
             Get
                 If TypeOf Index Is String AndAlso Not IsNumeric(Index) Then
@@ -173,7 +174,7 @@ Namespace Microsoft.Office.Interop.MSProject
                     Next
                     Throw New ArgumentException("No task named " & CStr(Index))
                 End If
-                Return Items(CInt(Index) - 1)
+                Return If(Me Is project.Tasks, Own(), Items)(CInt(Index) - 1)
             End Get
         End Property
 
@@ -187,9 +188,15 @@ Namespace Microsoft.Office.Interop.MSProject
             End Get
         End Property
 
+        ''' <summary>A new task at the end, or ahead of the project's own task of ID Before.</summary>
+        Public Function Add(Optional Name As Object = Nothing, Optional Before As Object = Nothing) As Task
+            Dim mine = Own()
+            Return AddAt(Name, If(Before IsNot Nothing AndAlso Not TypeOf Before Is System.Reflection.Missing AndAlso CInt(Before) >= 1 AndAlso CInt(Before) <= mine.Count, mine(CInt(Before) - 1).Index, 0))
+        End Function
+
         ''' <summary>A new task at the end, or ahead of the row Before, starting at the project's start
         ''' with an estimated day's duration; the project's ProjectTaskNew follows.</summary>
-        Public Function Add(Optional Name As Object = Nothing, Optional Before As Object = Nothing) As Task
+        Friend Function AddAt(Name As Object, Before As Integer) As Task
             Dim t As New Task(project) With {.UniqueID = project.nextTaskUid}
             t.Values("Start") = CDate(project.ProjectStart)
             t.Values("Duration") = 480
@@ -197,9 +204,9 @@ Namespace Microsoft.Office.Interop.MSProject
             t.Values("Estimated") = True
             project.nextTaskUid += 1
             If Name IsNot Nothing AndAlso Not TypeOf Name Is System.Reflection.Missing Then t.Values("Name") = CStr(Name)
-            If Before IsNot Nothing AndAlso Not TypeOf Before Is System.Reflection.Missing AndAlso CInt(Before) >= 1 AndAlso CInt(Before) <= Items.Count Then
-                t.OutlineLevel = Items(CInt(Before) - 1).OutlineLevel
-                Items.Insert(CInt(Before) - 1, t)
+            If Before >= 1 AndAlso Before <= Items.Count Then
+                t.OutlineLevel = Items(Before - 1).OutlineLevel
+                Items.Insert(Before - 1, t)
             Else
                 If Items.Count > 0 Then t.OutlineLevel = Math.Max(1, Items(Items.Count - 1).OutlineLevel)
                 Items.Add(t)
@@ -256,9 +263,16 @@ Namespace Microsoft.Office.Interop.MSProject
             Return copies.Count
         End Function
 
+        ''' <summary>The project's own tasks, numbered 1 to n: without the tasks of the subprojects
+        ''' shown in it, which keep the IDs of their own file, as the host numbers them.</summary>
+        Friend Function Own() As List(Of Task)
+            Return Items.Except(project.Subprojects.Items.Where(Function(s) s.Shown IsNot Nothing).SelectMany(Function(s) s.Shown.Keys)).ToList()
+        End Function
+
         Friend Sub Renumber()
-            For i = 0 To Items.Count - 1
-                Items(i).ID = i + 1
+            Dim mine = Own()
+            For i = 0 To mine.Count - 1
+                mine(i).ID = i + 1
             Next
         End Sub
     End Class
@@ -420,7 +434,7 @@ Namespace Microsoft.Office.Interop.MSProject
         End Function
 
         ''' <summary>Shows the tasks under it; under an inserted project's row, the subproject's
-        ''' tasks from its file, as tasks of that project, scheduled from its start.</summary>
+        ''' tasks from its file, as tasks of that project with their IDs in it, scheduled from its start.</summary>
         Public Sub OutlineShowSubTasks()
             Dim s = _project.Subprojects.Items.FirstOrDefault(Function(x) x.Row Is Me)
             If s Is Nothing OrElse s.Shown IsNot Nothing OrElse Not IO.File.Exists(s.Path) Then Return
@@ -432,8 +446,10 @@ Namespace Microsoft.Office.Interop.MSProject
             For i = 0 To source.Tasks.Count - 1
                 Dim t = _project.Tasks.Items(Index + i)
                 t.Values("Project") = source.Project
+                t.ID = source.Tasks.Items(i).ID
                 s.Shown(t) = source.Tasks.Items(i).UniqueID
             Next
+            _project.Tasks.Renumber()
         End Sub
 
         Public Sub OutlineHideSubTasks()
@@ -482,7 +498,8 @@ Namespace Microsoft.Office.Interop.MSProject
             End Set
         End Property
 
-        ''' <summary>Removes the task, its assignments and the tasks under it.</summary>
+        ''' <summary>Removes the task, its assignments, the tasks under it and, as the host does,
+        ''' the other tasks' links to them.</summary>
         Public Sub Delete()
             Dim all = _project.Tasks.Items
             Dim i = all.IndexOf(Me)
@@ -491,7 +508,11 @@ Namespace Microsoft.Office.Interop.MSProject
             While i + n < all.Count AndAlso all(i + n).OutlineLevel > OutlineLevel
                 n += 1
             End While
+            Dim gone = all.GetRange(i, n)
             all.RemoveRange(i, n)
+            For Each t In all
+                t.TaskDependencies.Items.RemoveAll(Function(d) gone.Contains(d.From))
+            Next
             _project.Tasks.Renumber()
             _project.Saved = False
         End Sub

@@ -27,7 +27,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Next
         End Sub
 
-        ''' <summary>What puts the tasks, resources and their values back as they are now.</summary>
+        ''' <summary>What puts the tasks, their links, resources and their values back as they are now.</summary>
         Private Function Snapshot() As Action
             Dim tasks = Me.Tasks.Items.ToList()
             Dim resources = Me.Resources.Items.ToList()
@@ -39,6 +39,7 @@ Namespace Microsoft.Office.Interop.MSProject
             stores.AddRange(assignments.Values.SelectMany(Function(l) l))
             Dim values = stores.ToDictionary(Function(s) s, Function(s) New Dictionary(Of String, Object)(s.Values, StringComparer.OrdinalIgnoreCase))
             Dim levels = tasks.ToDictionary(Function(t) t, Function(t) t.OutlineLevel)
+            Dim links = tasks.ToDictionary(Function(t) t, Function(t) t.TaskDependencies.Items.ToList())
             Return Sub()
                        Me.Tasks.Items.Clear()
                        Me.Tasks.Items.AddRange(tasks)
@@ -50,6 +51,8 @@ Namespace Microsoft.Office.Interop.MSProject
                            kv.Key.Assignments.Items.Clear()
                            kv.Key.Assignments.Items.AddRange(kv.Value)
                            kv.Key.OutlineLevel = levels(kv.Key)
+                           kv.Key.TaskDependencies.Items.Clear()
+                           kv.Key.TaskDependencies.Items.AddRange(links(kv.Key))
                        Next
                        For Each kv In values
                            kv.Key.Values.Clear()

@@ -274,22 +274,30 @@ Public Class AddInMendsTests
     End Sub
 
     ''' <summary>
-    ''' With the installer's settings, undoing a subproject puts a task of the subproject's name in
-    ''' its place and deletes the subproject's file.
+    ''' With the installer's settings, undoing a subproject, after the project cards' update has
+    ''' shown both subprojects' tasks, puts a task of the subproject's name in its place, keeps the
+    ''' later tasks' links and deletes the subproject's file.
     ''' </summary>
     <Fact>
     Public Sub UndoingASubprojectPutsATaskInItsPlaceAndDeletesItsFile()
+        Dim first = Path.Combine(dir, "Roof - example.mpp")
         Dim subproject = Path.Combine(dir, "Steel frame - example.mpp")
-        File.Copy(RepoFile("stubs", "ProjectHost", "example.xml"), subproject)
+        File.Copy(RepoFile("stubs", "ProjectHost", "example.xml"), first)
+        File.Copy(first, subproject)
         OpenExample(dir)
-        App.ActiveProject.Tasks(4).Subproject = subproject
-        App.SelectTaskRow(4)
+        App.SelectTaskRow(5)
+        App.ConsolidateProjects(first & "," & subproject, AttachToSources:=True, HideSubtasks:=True)
+        App.ActiveProject.Tasks.Add("Finish works").Predecessors = "6"
+        App.ActiveProject.Tasks.Add("Inspect").Predecessors = "5"
+        Run("TP_BTN_UPDPRJCARD", Sub(f) f.Close())
+        App.SelectTaskRow(App.ActiveProject.Tasks(6).Index)
 
         Dim seen As List(Of String) = Nothing
         WithShippedSettings({"cfCost"}, Sub() seen = Run("TP_BTN_UNDOSUBPROJ", Sub(f) If f.AcceptButton IsNot Nothing Then f.AcceptButton.PerformClick() Else f.Close()))
 
         Assert.Equal({"message:" & ConstructionProject.My.Resources.messages.Delete_subproject}, seen)
-        Assert.Equal("", CStr(App.ActiveProject.Tasks(4).Subproject))
+        Assert.Equal("", CStr(App.ActiveProject.Tasks(6).Subproject))
+        Assert.Equal({"6", "5"}, {CStr(App.ActiveProject.Tasks("Finish works").Predecessors), CStr(App.ActiveProject.Tasks("Inspect").Predecessors)})
         Assert.False(File.Exists(subproject))
     End Sub
 

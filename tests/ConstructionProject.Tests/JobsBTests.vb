@@ -60,20 +60,24 @@ Public Class JobsBTests
 
     ''' <summary>
     ''' Undoing a group, once the user agrees, puts one task of the group's name in place of the
-    ''' summary task and the tasks under it.
+    ''' summary task and the tasks under it; a later task's link to a task deleted goes with it.
     ''' </summary>
     <Fact>
     Public Sub UndoGroupLeavesOneTaskInPlaceOfTheSummary()
         OpenExample(dir)
         Dim names = App.ActiveProject.Tasks.Cast(Of MSProject.Task)().Select(Function(t) CStr(t.Name)).ToArray()
         App.ActiveProject.Tasks.Add("Монтаж").OutlineIndent()
+        Dim roof = App.ActiveProject.Tasks.Add("Кровля")
+        roof.OutlineOutdent()
+        roof.Predecessors = CStr(names.Length + 1)
         App.SelectTaskRow(names.Length)
 
         Dim seen = Run("TP_BTN_UNDOSUBPROJ", Nothing, "Yes")
 
         Assert.Empty(seen)
-        Assert.Equal(names, App.ActiveProject.Tasks.Cast(Of MSProject.Task)().Select(Function(t) CStr(t.Name)).ToArray())
+        Assert.Equal(names.Concat({"Кровля"}), App.ActiveProject.Tasks.Cast(Of MSProject.Task)().Select(Function(t) CStr(t.Name)))
         Assert.False(App.ActiveProject.Tasks(names.Length).Summary)
+        Assert.Equal("", CStr(roof.Predecessors))
     End Sub
 
     ''' <summary>The Primavera export writes the chosen .xer file with a TASK row for each task.</summary>
