@@ -395,6 +395,8 @@ Namespace Microsoft.Office.Interop.MSProject
     Public Enum PjTaskLinkType
         pjFinishToFinish = 0
         pjFinishToStart = 1
+        pjStartToFinish = 2
+        pjStartToStart = 3
     End Enum
 
     Public Enum PjTaskTimescaledData

@@ -1,9 +1,10 @@
 ' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject): the
 ' host's calculation in its plainest form, run by CalculateProject. A task with a duration that
 ' the host schedules (not a manual one) starts as soon as it can: at its project's start (a
-' subproject's task shown in its master at the subproject's), after the finish (plus the lag) of
-' each finish-to-start predecessor of it or of its summary tasks, not before the date of a "start
-' no earlier than" constraint of it or of its summary tasks and on that of its "must start on"; a
+' subproject's task shown in its master at the subproject's), as its and its summary tasks' links
+' to predecessors allow (finish-to-start, start-to-start, finish-to-finish and start-to-finish,
+' each with its lag), not before the date of a "start no earlier than" constraint of it or of its
+' summary tasks and on that of its "must start on"; a
 ' started task stays at its actual start. It ends that much working time after its start. A task
 ' with assignments costs theirs (Fields.vb: from the resources' rates) plus its fixed cost and
 ' works theirs of work resources; a summary task, and the project summary task, spans its children
@@ -134,10 +135,14 @@ Namespace Microsoft.Office.Interop.MSProject
                 outline.Add(parent)
                 parent = parent.OutlineParent
             End While
-            For Each d In outline.SelectMany(Function(o) o.TaskDependencies.Items.Where(Function(x) x.To Is o AndAlso x.Type = PjTaskLinkType.pjFinishToStart)).ToList()
+            ' A link holds it from its predecessor's start (SS, SF) or finish (FS, FF), plus the lag, at
+            ' its start (FS, SS) or at its finish (FF, SF).
+            For Each d In outline.SelectMany(Function(o) o.TaskDependencies.Items.Where(Function(x) x.To Is o)).ToList()
                 ScheduleTask(d.From, done)
-                If Not TypeOf d.From.Finish Is Date Then Continue For
-                Dim after = MSProject.Calendar.AddWorkingMinutes(CDate(d.From.Finish), Amount(d.Lag))
+                Dim from = If(d.Type = PjTaskLinkType.pjStartToStart OrElse d.Type = PjTaskLinkType.pjStartToFinish, d.From.Start, d.From.Finish)
+                If Not TypeOf from Is Date Then Continue For
+                Dim after = MSProject.Calendar.AddWorkingMinutes(CDate(from), Amount(d.Lag))
+                If d.Type = PjTaskLinkType.pjFinishToFinish OrElse d.Type = PjTaskLinkType.pjStartToFinish Then after = MSProject.Calendar.AddWorkingMinutes(after, -Amount(t.Duration))
                 If after > start Then start = after
             Next
             ' So do their "start no earlier than" constraints.

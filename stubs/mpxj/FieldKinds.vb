@@ -26,7 +26,7 @@ Namespace net.sf.mpxj
             "Cost n, FixedCost n, OvertimeCost n, OvertimeWork w, ActualStart d, ActualFinish d, ActualDuration t, RemainingDuration t, " &
             "ActualWork w, ActualOvertimeWork w, RemainingWork w, ActualCost n, ActualOvertimeCost n, CostVariance n, " &
             "PercentComplete n, PercentWorkComplete n, PhysicalPercentComplete n, ACWP n, BCWP n, BCWS n, CV n, SV n, " &
-            "Hyperlink s, HyperlinkAddress s, HyperlinkSubAddress s, Notes s")
+            "ConstraintType i, ConstraintDate d, Hyperlink s, HyperlinkAddress s, HyperlinkSubAddress s, Notes s")
 
         Public ReadOnly ResourceFields As Dictionary(Of String, Kind) = Table(
             "UID i, GUID g, ID i, Name s, Type i, IsGeneric f, Code s, Group s, EmailAddress s, MaterialLabel s, NTAccount s, " &

@@ -4,7 +4,7 @@
 ' through the ADO.NET connection that its caller opens (java.sql.Connection from DriverManager):
 ' no database server is part of this stand-in. Both build the project as MPXJ does: WBS elements
 ' become summary tasks, activities their child tasks, with resources and assignments (and, from
-' PMXML, the activities' links).
+' PMXML, the activities' links and primary constraints and the assignments' units per time).
 Imports System.Data
 Imports System.Globalization
 
@@ -91,6 +91,11 @@ Namespace net.sf.mpxj.primavera
                         Dim pct = Number(a, "PercentComplete")
                         If pct.HasValue Then t.SetValue("PercentComplete", New java.lang.Double(pct.Value))
                         If If(Text(a, "Type"), "").IndexOf("Milestone", StringComparison.OrdinalIgnoreCase) >= 0 Then t.SetValue("Milestone", New java.lang.Boolean(True))
+                        ' The primary constraint, as the host's constraint type (P6's mandatory ones are its "must" ones).
+                        Dim constraint = Array.IndexOf({"As Soon As Possible", "As Late As Possible", "Start On", "Finish On", "Start On or After", "Start On or Before",
+                                                        "Finish On or After", "Finish On or Before", "Mandatory Start", "Mandatory Finish"}, Text(a, "PrimaryConstraintType"))
+                        If constraint > 0 Then t.SetValue("ConstraintType", New java.lang.Integer(If(constraint > 7, constraint - 6, constraint)))
+                        Put(t, "ConstraintDate", DateOf(a, "PrimaryConstraintDate"))
                         tasksByActivity(Text(a, "ObjectId")) = t
                     Next
                 End Sub
@@ -130,6 +135,8 @@ Namespace net.sf.mpxj.primavera
                 Dim asg = file.AddAssignment(t, res)
                 Put(asg, "GUID", Guid(a))
                 Put(asg, "Work", Hours(Number(a, "PlannedUnits")))
+                Dim perTime = Number(a, "PlannedUnitsPerTime")
+                If perTime.HasValue Then asg.SetValue("Units", New java.lang.Double(perTime.Value * 100))
                 Put(asg, "ActualWork", Hours(Number(a, "ActualUnits")))
                 Put(asg, "RemainingWork", Hours(Number(a, "RemainingUnits")))
                 Dim cost = Number(a, "PlannedCost"), actualCost = Number(a, "ActualCost")

@@ -346,18 +346,20 @@ Public Class HostModelJobsTests
         End Try
     End Sub
 
-    ''' <summary>A WBS element of an imported Primavera project spans its activities.</summary>
+    ''' <summary>A WBS element of an imported Primavera project spans its activities, which keep their constraints.</summary>
     <Fact>
     Public Sub PrimaveraWbsSummarySpansItsActivities()
         Dim pmxml = Path.Combine(dir, "p6.xml")
         Dim activity = Function(id As Integer, start As String, finish As String) $"<Activity><ObjectId>{id}</ObjectId><WBSObjectId>10</WBSObjectId><Id>A{id}</Id><Name>A{id}</Name>" &
-            $"<PlannedStartDate>2025-03-{start}T08:00:00</PlannedStartDate><PlannedFinishDate>2025-03-{finish}T17:00:00</PlannedFinishDate></Activity>"
+            $"<PlannedStartDate>2025-03-{start}T08:00:00</PlannedStartDate><PlannedFinishDate>2025-03-{finish}T17:00:00</PlannedFinishDate><PlannedDuration>{(CInt(finish) - CInt(start) + 1) * 8}</PlannedDuration>" &
+            $"<PrimaryConstraintType>Start On or After</PrimaryConstraintType><PrimaryConstraintDate>2025-03-{start}T08:00:00</PrimaryConstraintDate></Activity>"
         File.WriteAllText(pmxml,
             "<APIBusinessObjects xmlns=""http://xmlns.oracle.com/Primavera/P6/V8.3/API/BusinessObjects""><Project><Name>Depot</Name>" &
             "<WBS><ObjectId>10</ObjectId><ParentObjectId>1</ParentObjectId><Code>A</Code><Name>Shell</Name></WBS>" &
             activity(100, "03", "04") & activity(101, "05", "07") & "</Project></APIBusinessObjects>")
 
         Run("IMP_PRIMAVERA_FILE", Sub(f) ChooseFile(f, pmxml))
+        App.ActiveProject.Tasks(2).Duration = 8 * 60
 
         Dim shell = App.ActiveProject.Tasks(1)
         Assert.Equal(#3/3/2025 8:00:00 AM#, shell.Start)

@@ -31,6 +31,10 @@ Public Class ImportExportTests
     <InlineData("EXP_MSPDI", "out.xml")>
     Public Sub ExportedProjectReadsBackWithTasksResourcesAssignmentsAndCustomField(command As String, fileName As String)
         Dim original = OpenExample(dir)
+        ' The steel frame starts a day after the footings do (SS+1d).
+        App.ActiveProject.Tasks(4).UnlinkPredecessors(App.ActiveProject.Tasks(3))
+        App.ActiveProject.Tasks(4).LinkPredecessors(App.ActiveProject.Tasks(3), MSProject.PjTaskLinkType.pjStartToStart, 480)
+        App.FileSave()
         Dim expected = Summary(App.ActiveProject)
         Dim target = Path.Combine(dir, fileName)
 
@@ -50,9 +54,11 @@ Public Class ImportExportTests
         Assert.Contains("Excavation=Earthworks", expected)
         Assert.Contains("Excavation/Excavator crew 2880", expected)
         Assert.Empty(seen.Where(Function(s) Not s.StartsWith("file:")))
-        ' The project starts where its tasks do: a change to one task leaves the others on their dates.
+        ' The project starts where its tasks do: a change to one task leaves the others on their dates,
+        ' the steel frame a day after the footings' start.
         App.ActiveProject.Tasks(3).Duration = 8 * 60
         Assert.Equal(#3/3/2025 8:00#, CDate(App.ActiveProject.Tasks(2).Start))
+        Assert.Equal(#3/7/2025 8:00#, CDate(App.ActiveProject.Tasks(4).Start))
     End Sub
 
     <Fact>
@@ -66,7 +72,7 @@ Public Class ImportExportTests
             "<WBS><ObjectId>10</ObjectId><ParentObjectId>1</ParentObjectId><Code>A</Code><Name>Shell</Name></WBS>" &
             "<Activity><ObjectId>100</ObjectId><WBSObjectId>10</WBSObjectId><Id>A100</Id><Name>Lift roof</Name>" &
             "<PlannedStartDate>2025-03-03T08:00:00</PlannedStartDate><PlannedFinishDate>2025-03-04T17:00:00</PlannedFinishDate><PlannedDuration>16</PlannedDuration></Activity>" &
-            "<ResourceAssignment><ObjectId>1000</ObjectId><ActivityObjectId>100</ActivityObjectId><ResourceObjectId>7</ResourceObjectId><PlannedUnits>16</PlannedUnits></ResourceAssignment>" &
+            "<ResourceAssignment><ObjectId>1000</ObjectId><ActivityObjectId>100</ActivityObjectId><ResourceObjectId>7</ResourceObjectId><PlannedUnits>16</PlannedUnits><PlannedUnitsPerTime>1</PlannedUnitsPerTime></ResourceAssignment>" &
             "</Project></APIBusinessObjects>")
 
         Dim seen = Run("IMP_PRIMAVERA_FILE", Sub(f) ChooseFile(f, pmxml))
@@ -78,6 +84,9 @@ Public Class ImportExportTests
         Assert.Equal(2, p.Tasks.Item(2).OutlineLevel)
         Assert.Equal(#3/3/2025 8:00#, CDate(p.ProjectStart))
         Assert.Equal({"Lift roof/Crane 960"}, Summary(p).Where(Function(s) s.Contains("/")))
+        ' The crane works its units over the activity's new duration.
+        p.Tasks.Item(2).Duration = 3 * 480
+        Assert.Equal({"Lift roof/Crane 1440"}, Summary(p).Where(Function(s) s.Contains("/")))
     End Sub
 
     ''' <summary>A binary MPP of the real host can't be read: nothing opens and the log says why.</summary>
