@@ -1499,7 +1499,7 @@ FunctionExit:
 					SyneVik.programmaticallySaving = False
 					CType(PPInterop.application, MSP._MSProject).FileOpenEx(fullName,,,,,,,,,,,,,,True)
 					PPInterop.application.Projects(SrcProjDocName).Activate()
-					SrcTask = PPInterop.application.ActiveProject.Tasks.UniqueID(mainTaskId)
+					SrcTask = PPInterop.application.ActiveProject.Tasks(mainTaskId)
 
 					' Пересчитаем коэффициент кратности задач (если у нас свертка)
 					Try

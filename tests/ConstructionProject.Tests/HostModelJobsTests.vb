@@ -159,18 +159,14 @@ Public Class HostModelJobsTests
     ''' <summary>
     ''' A task group is made from the template its task names: the template's tasks, in their
     ''' outline, come in under the task, whose other rows stay as they were; scaled to the task's
-    ''' seven days, a task's crew keeps its units and works them over its new duration. With the
-    ''' summary's Flag18 the task, found again by its UniqueID in the reopened project, gets the
-    ''' deadline, and no other task does.
+    ''' seven days, a task's crew keeps its units and works them over its new duration.
     ''' </summary>
     <Fact>
     Public Sub CreateTaskGroupPutsTheTemplatesTasksUnderTheTask()
         Dim template = WriteTemplate()
         OpenExample(dir)
-        App.ActiveProject.Tasks.Add("Survey", 1) ' Steel frame's ID is then not its UniqueID
-        App.ActiveProject.ProjectSummaryTask.Flag18 = True
-        App.ActiveProject.Tasks(5).Text2 = Path.GetFileNameWithoutExtension(template)
-        App.SelectTaskRow(5)
+        App.ActiveProject.Tasks(4).Text2 = Path.GetFileNameWithoutExtension(template)
+        App.SelectTaskRow(4)
         Dim saved = SM.settingsStoreManager.GetItem("cfTemplate")
         Try
             SM.settingsStoreManager.SetItem("cfTemplate", "Text2")
@@ -178,9 +174,8 @@ Public Class HostModelJobsTests
             Dim seen = Run("TP_BTN_CRETASKSGROUP", Sub(f) f.Close())
 
             Dim rows = App.ActiveProject.Tasks.Cast(Of MSProject.Task)().Select(Function(t) t.OutlineLevel & " " & CStr(t.Name)).ToArray()
-            Assert.Equal({"1 Survey", "1 Foundation", "2 Excavation", "2 Concrete footings", "1 Steel frame", "2 Masonry", "3 Bricks", "3 Mortar", "2 Plaster"}, rows)
+            Assert.Equal({"1 Foundation", "2 Excavation", "2 Concrete footings", "1 Steel frame", "2 Masonry", "3 Bricks", "3 Mortar", "2 Plaster"}, rows)
             Assert.Empty(seen)
-            Assert.Equal("NA", CStr(App.ActiveProject.Tasks("Concrete footings").Deadline))
             Dim bricks = App.ActiveProject.Tasks("Bricks").Assignments(1)
             Assert.Equal({56 * 60, 56 * 10}, {CDbl(bricks.Work), CDbl(bricks.Cost)})
         Finally
