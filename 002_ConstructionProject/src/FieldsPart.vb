@@ -87,7 +87,10 @@ Public Class FieldsPart
             Dim sfx As String = IIf(t.Summary, "sSUM", "")
             For i = 0 To _fields.Count - 1
                 Dim f = _fields(i)
-                Dim cell = WriteCell(sheet, New Coordinates(x + i, coors.y), f(t), f.DataType, f.Style & sfx, ranges(i))
+                Dim value = f(t)
+                ' Percent values arrive as 0 to 100 and are written as fractions for the percent styles ("0%").
+                If f.Style.EndsWith("sPCT") AndAlso IsNumeric(value) Then value = value / 100
+                Dim cell = WriteCell(sheet, New Coordinates(x + i, coors.y), value, f.DataType, f.Style & sfx, ranges(i))
                 Dim formula = templateFormula(t, f)
                 If formula IsNot Nothing Then cell.Formula = formula
             Next

@@ -108,7 +108,7 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' (The file reader and the host's own bookkeeping set Values directly.)</summary>
         Friend Sub SetValue(name As String, value As Object)
             If TypeOf value Is String AndAlso {"Start", "Finish", "Date", "Duration"}.Contains(FieldTable.Kind(name)) Then value = FieldTable.FromText(name, CStr(value), MinutesPerDay)
-            If TypeOf value Is String AndAlso {"Number", "Cost", "Work"}.Contains(FieldTable.Kind(name)) Then value = FieldTable.Convert(name, CStr(value))
+            If TypeOf value Is String AndAlso {"Number", "Cost", "Work", "PercentComplete", "PercentWorkComplete", "PhysicalPercentComplete"}.Contains(FieldTable.Kind(name)) Then value = FieldTable.Convert(name, CStr(value))
             If Owner IsNot Nothing AndAlso Not Owner.OnBeforeChange(Me, name, value) Then Return
             Dim was = GetValue(name)
             Values(name) = value
@@ -319,6 +319,8 @@ Namespace Microsoft.Office.Interop.MSProject
                     Dim dt As DateTime
                     If DateTime.TryParse(value, dt) Then Return dt
                     Return value
+                Case "PercentComplete", "PercentWorkComplete", "PhysicalPercentComplete"
+                    Return Convert("Number", value?.Replace("%", ""))
                 Case Else
                     Return value
             End Select

@@ -92,13 +92,15 @@ Public Class InstallerFilesTests
 
     ''' <summary>
     ''' The demo project exported to a file with the exchange form of Help/SampleExchangeForm.xlsx,
-    ''' imported in the schema dialog, holds each of its tasks with its percent complete.
+    ''' imported in the schema dialog, holds each of its tasks with its percent complete (a fraction
+    ''' in the percent cell), and the form imported back gives each task its percent.
     ''' </summary>
     <Fact>
     Public Sub ExportWithTheShippedExchangeFormWritesTheProjectsTasks()
         StartAddIn()
         Dim dir = Path.Combine(Path.GetTempPath(), "cp-form-" & Guid.NewGuid().ToString("N"))
         Dim sharing = TPPath.DirectorySharingPath
+        Dim language = Threading.Thread.CurrentThread.CurrentUICulture, locale = App.LocaleID
         Directory.CreateDirectory(dir)
         TPPath.DirectorySharingPath = dir
         Try
@@ -136,9 +138,18 @@ Public Class InstallerFilesTests
                 Next
                 Dim cells = book.Workbook.Worksheets(1).Cells
                 Dim row = cells.First(Function(c) Trim(CStr(c.Value)) = App.ActiveProject.Tasks(3).Name).Start.Row
-                Assert.Equal(40.0, cells(row, cells.First(Function(c) CStr(c.Value) = "% завершения").Start.Column).Value)
+                Assert.Equal(0.4, cells(row, cells.First(Function(c) CStr(c.Value) = "% завершения").Start.Column).Value)
             End Using
+            ' Imported back in a Russian session (the form's headers are its field names), each task takes its percent again.
+            App.ActiveProject.Tasks(3).PercentComplete = 0
+            App.LocaleID = 1049
+            Connect.SetCulture(1049)
+            Run("Excel_ImportFromFile", ExcelImportTests.Answer(Directory.GetFiles(dir, "*.xlsx").Single()))
+            Assert.Equal(40.0, CDbl(App.ActiveProject.Tasks(3).PercentComplete))
         Finally
+            App.LocaleID = locale
+            Connect.SetCulture(locale)
+            Threading.Thread.CurrentThread.CurrentUICulture = language
             CloseAll()
             TPPath.DirectorySharingPath = sharing
             Directory.Delete(dir, True)
