@@ -671,7 +671,6 @@ Namespace Microsoft.Office.Interop.MSProject
             ' As in the host, a work resource works its units over the task's duration (its cost follows from its rate).
             If r.Type = PjResourceTypes.pjResourceTypeWork AndAlso IsNumeric(t.Duration) AndAlso IsNumeric(a.Units) Then a.Values("Work") = CDbl(a.Units) * CDbl(t.Duration)
             t.Assignments.Items.Add(a)
-            t.SumAssignments()
             If task Is Nothing Then Items.Add(a)
             p.Saved = False
             p.App.OnAssignmentNew(p, a.UniqueID)

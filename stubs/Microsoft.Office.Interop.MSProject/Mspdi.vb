@@ -122,6 +122,8 @@ Namespace Microsoft.Office.Interop.MSProject
                 If t Is Nothing OrElse r Is Nothing Then Continue For
                 Dim a As New Assignment(t, r) With {.UniqueID = CInt(Num(x.Element(ns + "UID"), 0))}
                 ReadItem(x, a, assignmentText, assignmentDates, assignmentDurations, assignmentNumbers, {})
+                ' As the host keeps them, a material's work is its units (its quantity) ×60.
+                If r.Type = PjResourceTypes.pjResourceTypeMaterial AndAlso a.Values.ContainsKey("Units") Then a.Values("Work") = CDbl(a.Values("Units")) * 60
                 t.Assignments.Items.Add(a)
                 If a.UniqueID >= p.nextAssignmentUid Then p.nextAssignmentUid = a.UniqueID + 1
             Next
@@ -149,8 +151,9 @@ Namespace Microsoft.Office.Interop.MSProject
             For Each ea In x.Elements(ns + "ExtendedAttribute")
                 Dim id = CInt(Num(ea.Element(ns + "FieldID"), 0))
                 If Not FieldTable.Known(id) Then Continue For
-                Dim name = FieldTable.FieldName(id, PjFieldType.pjTask)
-                item.Values(name) = FieldTable.Convert(name, CStr(ea.Element(ns + "Value")))
+                Dim name = FieldTable.FieldName(id, PjFieldType.pjTask), value = CStr(ea.Element(ns + "Value"))
+                ' The host writes a duration field (Duration1-10) as it writes durations: PT8H0M0S.
+                item.Values(name) = If(FieldTable.Kind(name) = "Duration" AndAlso value Like "P*", Minutes(value), FieldTable.Convert(name, value))
             Next
         End Sub
 
@@ -184,8 +187,6 @@ Namespace Microsoft.Office.Interop.MSProject
         Friend Shared Sub Write(p As Project, path As String)
             Dim shown = p.Subprojects.Items.Where(Function(s) s.Shown IsNot Nothing).SelectMany(Function(s) s.Shown.Keys).ToList()
             Dim own = p.Tasks.Items.Except(shown).ToList()
-            ' As the host's file, a task with assignments carries their work and cost.
-            own.ForEach(Sub(t) t.SumAssignments())
             Dim root As New XElement(ns + "Project",
                 New XElement(ns + "SaveVersion", 14),
                 New XElement(ns + "Name", p.Name))

@@ -6,8 +6,9 @@
 ' no earlier than" constraint of it or of its summary tasks and on that of its "must start on"; a
 ' started task stays at its actual start. It ends that much working time after its start. A task
 ' with assignments costs theirs (Fields.vb: from the resources' rates) plus its fixed cost and
-' works theirs of work resources; a summary task, and the project summary task, spans its children
-' and sums their work and cost. With automatic calculation (the host's default) a change of a
+' works theirs of work resources; a summary task, and the project summary task, spans its children,
+' adds their work and cost to its own and is as complete as they are, weighted by their
+' durations, at any time (GetValue). With automatic calculation (the host's default) a change of a
 ' task's dates, duration, constraint or links, or of the project's start, does the same at once
 ' (Recalculate); a task's assignments, a summary's too, move with it (MoveAssignments), and when
 ' its duration changes their work follows it (WorkFollowsDuration).
@@ -52,15 +53,34 @@ Namespace Microsoft.Office.Interop.MSProject
                 If (a.Values.TryGetValue("Start", s) AndAlso Not Equals(s, Start)) OrElse (a.Values.TryGetValue("Finish", f) AndAlso Not Equals(f, wasFinish)) Then Continue For
                 a.Values("Work") = CDbl(a.Units) * CDbl(Duration)
             Next
-            SumAssignments()
         End Sub
 
-        ''' <summary>A task with assignments costs theirs plus its fixed cost and works theirs of work resources.</summary>
+        ''' <summary>As the host gives them at any time: a task's work and cost summed afresh
+        ''' (SumAssignments), and a summary task's % complete its children's weighted by their durations.</summary>
+        Friend Overrides Function GetValue(name As String) As Object
+            If name.Equals("Work", StringComparison.OrdinalIgnoreCase) OrElse name.Equals("Cost", StringComparison.OrdinalIgnoreCase) Then SumAssignments()
+            If name.Equals("PercentComplete", StringComparison.OrdinalIgnoreCase) Then
+                Dim children = OutlineChildren.Items, duration = children.Sum(Function(c) MSProject.Project.Amount(c.Duration))
+                If duration > 0 Then Return Math.Round(children.Sum(Function(c) MSProject.Project.Amount(c.PercentComplete) * MSProject.Project.Amount(c.Duration)) / duration)
+            End If
+            Return MyBase.GetValue(name)
+        End Function
+
+        ''' <summary>A task with assignments costs theirs plus its fixed cost and works theirs of work
+        ''' resources; a summary task, and the project summary task, adds its children's work and cost
+        ''' (summed afresh first).</summary>
         Friend Sub SumAssignments()
-            If Assignments.Count = 0 Then Return
-            Values("Cost") = Assignments.Items.Sum(Function(a) MSProject.Project.Amount(a.Cost)) + MSProject.Project.Amount(FixedCost)
-            Values("Work") = Assignments.Items.Where(Function(a) a.Resource.Type = PjResourceTypes.pjResourceTypeWork).Sum(Function(a) MSProject.Project.Amount(a.Work))
+            Dim children = OutlineChildren.Items
+            children.ForEach(Sub(c) c.SumAssignments())
+            If Assignments.Count = 0 AndAlso children.Count = 0 Then Return
+            Values("Cost") = Assignments.Items.Sum(Function(a) MSProject.Project.Amount(a.Cost)) + MSProject.Project.Amount(FixedCost) + children.Sum(Function(c) MSProject.Project.Amount(c.Stored("Cost")))
+            Values("Work") = Assignments.Items.Where(Function(a) a.Resource.Type = PjResourceTypes.pjResourceTypeWork).Sum(Function(a) MSProject.Project.Amount(a.Work)) + children.Sum(Function(c) MSProject.Project.Amount(c.Stored("Work")))
         End Sub
+
+        ''' <summary>The value kept: as last summed, or as set on a task with neither assignments nor children.</summary>
+        Private Function Stored(name As String) As Object
+            Return MyBase.GetValue(name)
+        End Function
 
         ''' <summary>As in the host, an assignment that keeps dates of its own moves with its task:
         ''' as much working time as the task's start moved; one that ended with the task still ends
@@ -113,7 +133,7 @@ Namespace Microsoft.Office.Interop.MSProject
         End Sub
 
         ''' <summary>Summary tasks and the project summary task span their children and sum their
-        ''' work and cost, as the host shows them (also on opening a file).</summary>
+        ''' work and cost with their own assignments', as the host shows them (also on opening a file).</summary>
         Friend Sub RollUpSummaries()
             For i = Tasks.Items.Count - 1 To 0 Step -1
                 Dim children = Tasks.Items(i).OutlineChildren.Items
@@ -168,8 +188,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 summary.Values("Duration") = MSProject.Calendar.WorkingMinutes(starts.Min(), finishes.Max())
                 summary.MoveAssignments(wasStart, wasFinish)
             End If
-            summary.Values("Work") = children.Sum(Function(c) Amount(c.Work))
-            summary.Values("Cost") = children.Sum(Function(c) Amount(c.Cost))
+            summary.SumAssignments()
         End Sub
 
         Friend Shared Function Amount(v As Object) As Double

@@ -172,6 +172,9 @@ Public Class HostModelJobsTests
             Assert.Empty(seen)
             Dim bricks = App.ActiveProject.Tasks("Bricks").Assignments(1)
             Assert.Equal({56 * 60, 56 * 10}, {CDbl(bricks.Work), CDbl(bricks.Cost)})
+            ' The group row works and costs its own erectors' 56 hours at 52 and its subtasks' (the masons').
+            Dim frame = App.ActiveProject.Tasks("Steel frame")
+            Assert.Equal({112 * 60, 56 * 52 + 56 * 10}, {CDbl(frame.Work), CDbl(frame.Cost)})
         Finally
             SM.settingsStoreManager.SetItem("cfTemplate", saved)
             SM.LoadSettings()
@@ -277,20 +280,20 @@ Public Class HostModelJobsTests
     ''' <summary>
     ''' Risk analysis draws each task's duration and recalculates the project each time: the
     ''' project's mean span is that of the three linked tasks one after another, about three times
-    ''' a task's mean (1120 min each from the triangle 480, 960, 1920), and its σ their spread.
+    ''' a task's mean (1120 min each from the triangle 480, 960, 1920), and its σ their spread. The
+    ''' file holds the estimates in the host's notation of durations.
     ''' </summary>
     <Fact>
     Public Sub RiskAnalysisProjectMeanIsTheSpanOfTheLinkedTasks()
-        OpenExample(dir)
+        Dim estimates = String.Concat({(188743783, 8), (188743784, 16), (188743785, 32)}.Select(
+            Function(e) $"<ExtendedAttribute><FieldID>{e.Item1}</FieldID><Value>PT{e.Item2}H0M0S</Value></ExtendedAttribute>"))
+        File.WriteAllText(Path.Combine(dir, "risks.xml"), File.ReadAllText(RepoFile("stubs", "ProjectHost", "example.xml")).Replace("</Duration>", "</Duration>" & estimates))
+        App.FileOpenEx(Path.Combine(dir, "risks.xml"))
         Dim pj = App.ActiveProject
         Dim reserved = {"OptDuration=Duration1", "EstDuration=Duration2", "PesDuration=Duration3", "PreciseDuration=Number1", "DurationDisp=Number2",
                         "OptCost=Cost1", "EstCost=Cost2", "PesCost=Cost3", "PreciseCost=Number3", "CostDisp=Number4", "OutlineCode=OutlineCode7"}
         Dim rows = reserved.Select(Function(r) SM.FieldSettings.Rows.Add(Nothing, r.Split("="c)(1), Nothing, "RISK.TRM" & r.Split("="c)(0))).ToList()
         Try
-            For Each t As MSProject.Task In pj.Tasks
-                t.Duration1 = 480 : t.Duration2 = 960 : t.Duration3 = 1920
-            Next
-
             Run("TRM_MONTECARLO_BUTTONNAME", Sub(f) f.DialogResult = If(TypeOf f Is TurboRiscManager.TRMSettings, DialogResult.OK, DialogResult.Cancel))
 
             Assert.InRange(CDbl(pj.ProjectSummaryTask.Number1), 3 * 1120 * 0.85, 3 * 1120 * 1.15)

@@ -38,6 +38,8 @@ Public Class ImportExportTests
         Assert.True(File.Exists(target), String.Join("; ", seen))
         ' The excavation's crew costs its 48 hours at 45 an hour, as the host's saved copy has it.
         Assert.Contains("2160", File.ReadAllText(target))
+        ' Its summary, priced though the file has no costs, costs its subtasks': the 2160 and the concrete's 24 m3 at 110.
+        Assert.Contains("4800", File.ReadAllText(target))
         ' The user goes on in the original, and the job's temporary copy is gone.
         Assert.Equal(original, App.ActiveProject.FullName)
         Assert.Equal(1, App.Projects.Count)

@@ -174,7 +174,8 @@ Public Class MonoFormsTests
 
     ''' <summary>
     ''' A task of the procurement kind (as the field's value list names it) opens its procurements
-    ''' from the DALREBEX tab, with the volume its procurement assignment keeps (500 m3).
+    ''' from the DALREBEX tab, with the volume its procurement assignment keeps (the 24 m3 of concrete
+    ''' its file gives as the assignment's units).
     ''' </summary>
     <Fact>
     Public Sub ProcurementTaskOpensItsProcurements()
@@ -184,14 +185,13 @@ Public Class MonoFormsTests
             Call New Ribbon().Btn11_ConvertExistingToCP_Click(Nothing)
             task.Text29 = DALREBEX_Constants.Text29_Procurement
             task.Assignments(1).Flag20 = True
-            task.Assignments(1).Work = 500 * DALREBEX_Constants.WorkScaler ' as the form writes a volume of 500
             App.SelectTaskRow(3)
 
             dalrebex.Btn5_Proc_TaskData_Click(Nothing)
         End Using
 
         Assert.Equal("Concrete footings", Opened(Of DALREBEX_Grid_Procure)().Text)
-        Assert.Equal(500.0, CDbl(task.Number20))
+        Assert.Equal(24.0, CDbl(task.Number20))
     End Sub
 
     ''' <summary>
