@@ -20,7 +20,14 @@ Partial Public Class DALREBEX_Grid_SMR
             If CurTask.Assignments.Count > 0 Then
                 For Each ass As Microsoft.Office.Interop.MSProject.Assignment In CurTask.Assignments
                     If CBool(ass.Flag20) Then
+                        Dim DelIndex As Long = ass.Index
                         ass.Delete()
+                        ' The host renumbers the task's later assignments, so their rows take the new Index as the load gives it.
+                        If SelRow.NestedRows.Count = 1 AndAlso TypeOf SelRow.NestedRows(0) Is WinFrame.WinGrid.NestedGridRow Then
+                            For Each r As WinFrame.WinGrid.GridRow In CType(SelRow.NestedRows(0), WinFrame.WinGrid.NestedGridRow).NestedGrid.Rows
+                                If CLng(r.GetCellValue(r.Grid.Columns("AssgID_Nested"))) > DelIndex Then r.SetCellValue(r.Grid.Columns("AssgID_Nested"), CLng(r.GetCellValue(r.Grid.Columns("AssgID_Nested"))) - 1)
+                            Next
+                        End If
                     End If
                 Next
             End If

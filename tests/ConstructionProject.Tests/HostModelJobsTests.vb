@@ -88,7 +88,8 @@ Public Class HostModelJobsTests
     ''' The works of the demo project's task open from its file, its excavator priced IN from rate
     ''' table A (its standard rate), then from table B as the user chooses it; the user right-clicks the task's resource row, assigns the
     ''' fitters, who work the task's three days, and the concrete, removes the excavator through the context menu and types 30 hours
-    ''' into the fitters' row, which still edits their own assignment.
+    ''' into the fitters' row, which still edits their own assignment; so does the excavator's row added below a subcontractor that
+    ''' is then changed for another.
     ''' </summary>
     <Fact>
     Public Sub WorksFormRemovesAResourceThroughItsContextMenu()
@@ -132,6 +133,27 @@ Public Class HostModelJobsTests
             edit("BeginEdit", {resources, resources.Rows(0), resources.Columns("FValue_Nested"), "30"})
             edit("EndEdit", {True})
             Assert.Equal({1800.0, 60.0}, App.ActiveProject.Tasks(2).Assignments.Cast(Of MSProject.Assignment)().Select(Function(a) CDbl(a.Work)))
+
+            ' A subcontractor, the excavator's row below it, another subcontractor in its place: the excavator's row still edits its own assignment.
+            For Each name In {"ООО Монолит", "ООО Гранит"}
+                Dim firm = App.ActiveProject.Resources.Add(name)
+                firm.Type = MSProject.PjResourceTypes.pjResourceTypeMaterial
+                firm.Flag17 = True
+            Next
+            Dim pick = Sub(bounds As Drawing.Rectangle, menu As ToolStripMenuItem, name As String)
+                           GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(works.SGrid_SMR, {New MouseEventArgs(MouseButtons.Right, 1, bounds.X + 2, bounds.Y + 2, 0)})
+                           works.ContextMenuStrip1.Show(works.SGrid_SMR, New Drawing.Point(bounds.X + 2, bounds.Y + 2))
+                           menu.DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = name).PerformClick()
+                       End Sub
+            Dim firmCell = works.SGrid_SMR.Rows(0).Cells(works.SGrid_SMR.Columns("Subcontractor").Index).Bounds
+            Using New DialogAnswerer(Sub(f) f.DialogResult = DialogResult.Yes)
+                pick(firmCell, works.TSMI2_ChngSupplier, "ООО Монолит")
+                pick(cell, works.TSMI32_FromResList, "Экскаватор")
+                pick(firmCell, works.TSMI2_ChngSupplier, "ООО Гранит")
+            End Using
+            edit("BeginEdit", {resources, resources.Rows(2), resources.Columns("FValue_Nested"), "30"})
+            edit("EndEdit", {True})
+            Assert.Equal(1800.0, CDbl(App.ActiveProject.Tasks(2).Assignments.Cast(Of MSProject.Assignment)().Single(Function(a) a.ResourceName = "Экскаватор").Work))
         Finally
             works.Close()
         End Try
