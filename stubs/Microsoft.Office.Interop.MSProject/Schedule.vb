@@ -24,8 +24,10 @@ Namespace Microsoft.Office.Interop.MSProject
     Partial Public Class Task
         ''' <summary>As in the host: a start set on a task it schedules becomes the task's "start no
         ''' earlier than" constraint, with the finish its duration after it; a finish set gives the
-        ''' duration up to it; and the project is calculated again.</summary>
+        ''' duration up to it; and the project is calculated again. Any field set marks the project
+        ''' changed since its last save (Saved False).</summary>
         Friend Overrides Sub Changed(name As String, was As Object)
+            Parent.Saved = False
             If Not {"Start", "Finish", "Duration", "ConstraintType", "ConstraintDate", "Manual"}.Contains(name, StringComparer.OrdinalIgnoreCase) Then Return
             If name.Equals("Start", StringComparison.OrdinalIgnoreCase) AndAlso TypeOf Start Is Date AndAlso Not CBool(Manual) Then
                 Dim wasFinish = Finish
