@@ -4,8 +4,7 @@
 ' subproject's task shown in its master at the subproject's), as its and its summary tasks' links
 ' to predecessors allow (finish-to-start, start-to-start, finish-to-finish and start-to-finish,
 ' each with its lag), not before the date of a "start no earlier than" constraint of it or of its
-' summary tasks and on that of its "must start on"; a
-' started task stays at its actual start. It ends that much working time after its start. A task
+' summary tasks and on that of its "must start on"; a started task stays at its actual start. It ends that much working time after its start. A task
 ' with assignments costs theirs (Fields.vb: from the resources' rates) plus its fixed cost and
 ' works theirs of work resources; a summary task, and the project summary task, spans its children,
 ' adds their work and cost to its own and is as complete as they are, weighted by their
@@ -135,8 +134,8 @@ Namespace Microsoft.Office.Interop.MSProject
             RollUpSummaries()
         End Sub
 
-        ''' <summary>Summary tasks and the project summary task span their children and sum their
-        ''' work and cost with their own assignments', as the host shows them (also on opening a file).</summary>
+        ''' <summary>Summary tasks and the project summary task span their children, as the host
+        ''' shows them (also on opening a file); their work and cost are summed when read (GetValue).</summary>
         Friend Sub RollUpSummaries()
             For i = Tasks.Items.Count - 1 To 0 Step -1
                 Dim children = Tasks.Items(i).OutlineChildren.Items
@@ -182,7 +181,6 @@ Namespace Microsoft.Office.Interop.MSProject
                 t.Values("Finish") = MSProject.Calendar.AddWorkingMinutes(start, minutes)
                 t.MoveAssignments(wasStart, wasFinish)
             End If
-            t.SumAssignments()
         End Sub
 
         Private Shared Sub RollUp(summary As Task, children As List(Of Task))
@@ -195,7 +193,6 @@ Namespace Microsoft.Office.Interop.MSProject
                 summary.Values("Duration") = MSProject.Calendar.WorkingMinutes(starts.Min(), finishes.Max())
                 summary.MoveAssignments(wasStart, wasFinish)
             End If
-            summary.SumAssignments()
         End Sub
 
         Friend Shared Function Amount(v As Object) As Double
