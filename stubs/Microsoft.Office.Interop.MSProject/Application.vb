@@ -182,7 +182,8 @@ Namespace Microsoft.Office.Interop.MSProject
 
         ''' <summary>Opens an MSPDI XML file (whatever its extension; a name without one is the
         ''' .mpp file) and makes it the active project; a project already open under that path is
-        ''' activated instead.</summary>
+        ''' activated instead, and a subproject shown in an open master gives that shown project
+        ''' (Subproject.Merged), which the master shows again once it is closed.</summary>
         Public Function FileOpenEx(Optional Name As Object = Nothing, Optional [ReadOnly] As Object = Nothing, Optional Merge As Object = Nothing,
                                    Optional TaskInformation As Object = Nothing, Optional Table As Object = Nothing, Optional Sheet As Object = Nothing,
                                    Optional NoAuto As Object = Nothing, Optional UserID As Object = Nothing, Optional DatabasePassWord As Object = Nothing,
@@ -197,8 +198,11 @@ Namespace Microsoft.Office.Interop.MSProject
                     Return True
                 End If
             Next
-            Dim p As New Project(Me)
-            Mspdi.Read(p, path)
+            ' A subproject shown in an open master is open there: its project, with what the master shows of it.
+            Dim shown = Projects.Items.SelectMany(Function(m) m.Subprojects.Items).FirstOrDefault(
+                Function(s) s.Shown IsNot Nothing AndAlso s.Row.Index > 0 AndAlso String.Equals(s.Path, path, StringComparison.OrdinalIgnoreCase))
+            Dim p = If(shown Is Nothing, New Project(Me), shown.Merged())
+            If shown Is Nothing Then Mspdi.Read(p, path) Else shown.SourceProject = p
             p.RollUpSummaries()
             p.Name = IO.Path.GetFileName(path)
             p.Path = IO.Path.GetDirectoryName(path)
@@ -244,7 +248,9 @@ Namespace Microsoft.Office.Interop.MSProject
             Return True
         End Function
 
-        ''' <summary>Closes the active project, saving it first when told to (pjSave) and it has a file.</summary>
+        ''' <summary>Closes the active project, saving it first when told to (pjSave) and it has a file;
+        ''' with pjPromptSave a project changed since its last save is closed as the user answers
+        ''' the host's question (AskSave): Cancel keeps it open and gives False.</summary>
         Public Function FileCloseEx(Optional Save As PjSaveType = PjSaveType.pjPromptSave, Optional CheckIn As Object = Nothing,
                                     Optional NoAuto As Object = Nothing) As Boolean
             Dim p = _active
@@ -253,10 +259,15 @@ Namespace Microsoft.Office.Interop.MSProject
             If Save = PjSaveType.pjSave AndAlso p.Path <> "" Then
                 Mspdi.Write(p, p.FullName)
                 p.Saved = True
+            ElseIf Save = PjSaveType.pjPromptSave AndAlso Not AskSave(p) Then
+                Return False
             End If
             Dim i = Projects.Items.IndexOf(p)
             Projects.Items.RemoveAt(i)
             If i < Windows2.Count Then Windows2.Items.RemoveAt(i)
+            For Each s In Projects.Items.SelectMany(Function(m) m.Subprojects.Items).Where(Function(x) x.SourceProject Is p).ToList()
+                s.Reshow()
+            Next
             ActiveProject = If(Projects.Count > 0, Projects.Items(Projects.Count - 1), Nothing)
             Return True
         End Function
@@ -311,8 +322,33 @@ Namespace Microsoft.Office.Interop.MSProject
             Return path
         End Function
 
-        ''' <summary>Raises ApplicationBeforeClose; True when no handler cancelled.</summary>
+        ''' <summary>Asks, as the host does, whether to save a project changed since its last save
+        ''' (Saved False): Yes saves it as File Save does (its before-save events run), No leaves
+        ''' the changes; True when it may be closed, False on Cancel or a save that did not happen.</summary>
+        Private Function AskSave(p As Project) As Boolean
+            If p.Saved Then Return True
+            Select Case MsgBox("Do you want to save changes to '" & p.Name & "'?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Exclamation, Name)
+                Case MsgBoxResult.Yes
+                    ActiveProject = p
+                    Return FileSave() AndAlso p.Saved
+                Case MsgBoxResult.No
+                    Return True
+            End Select
+            Return False
+        End Function
+
+        ''' <summary>Saves the changed projects as told (pjPromptSave: as the user answers for each,
+        ''' pjSave: each), then raises ApplicationBeforeClose; True when neither a Cancel nor a
+        ''' handler stopped it.</summary>
         Public Function Quit(Optional SaveChanges As PjSaveType = PjSaveType.pjPromptSave) As Boolean
+            For Each p In Projects.Items.ToList()
+                If SaveChanges = PjSaveType.pjSave AndAlso Not p.Saved Then
+                    ActiveProject = p
+                    FileSave()
+                ElseIf SaveChanges = PjSaveType.pjPromptSave AndAlso Not AskSave(p) Then
+                    Return False
+                End If
+            Next
             Return RaiseBeforeQuit()
         End Function
 #End Region

@@ -137,6 +137,25 @@ Namespace Microsoft.Office.Interop.MSProject
             Subprojects.Items.Add(New Subproject With {.Index = Subprojects.Count + 1, .Path = CStr(row.Subproject), .Row = row})
         End Sub
 
+        ''' <summary>A task of the project as a link to another file names it: the file it is kept in
+        ''' (a subproject's, for a task of a subproject shown in it) and its unique ID there.</summary>
+        Friend Function FileTask(t As Task) As String
+            Dim s = Subprojects.Items.FirstOrDefault(Function(x) x.Shown IsNot Nothing AndAlso x.Shown.ContainsKey(t))
+            Return If(s Is Nothing, FullName & "\" & t.UniqueID, s.Path & "\" & s.Shown(t))
+        End Function
+
+        ''' <summary>Joins each external link of its tasks (kept as "~ext" and the other file's task,
+        ''' FileTask) whose other task is now here: its own, or one of a subproject shown in it.</summary>
+        Friend Sub JoinExternalLinks()
+            Dim byName = Tasks.Items.GroupBy(Function(t) FileTask(t), StringComparer.OrdinalIgnoreCase).ToDictionary(Function(g) g.Key, Function(g) g.First(), StringComparer.OrdinalIgnoreCase)
+            For Each t In Tasks.Items
+                For Each k In t.Values.Keys.Where(Function(key) key.StartsWith("~ext") AndAlso byName.ContainsKey(key.Substring(4))).ToList()
+                    t.TaskDependencies.Items.Add(New TaskDependency With {.From = byName(k.Substring(4)), .[To] = t, .Type = CType(t.Values(k)(0), PjTaskLinkType), .Lag = t.Values(k)(1)})
+                    t.Values.Remove(k)
+                Next
+            Next
+        End Sub
+
         ''' <summary>Writes the project as MSPDI XML; with no name, under its own file, or (never
         ''' saved) under its name in the documents folder, where the host's dialog would offer it; a name
         ''' without extension gets the default .mpp.</summary>
@@ -434,12 +453,17 @@ Namespace Microsoft.Office.Interop.MSProject
         End Function
 
         ''' <summary>Shows the tasks under it; under an inserted project's row, the subproject's
-        ''' tasks from its file, as tasks of that project with their IDs in it, scheduled from its start.</summary>
+        ''' tasks from its file (from its project while that is open, FileOpenEx), as tasks of that
+        ''' project with their IDs in it, scheduled from its start; the external links between them
+        ''' and the other tasks shown are joined (JoinExternalLinks).</summary>
         Public Sub OutlineShowSubTasks()
             Dim s = _project.Subprojects.Items.FirstOrDefault(Function(x) x.Row Is Me)
-            If s Is Nothing OrElse s.Shown IsNot Nothing OrElse Not IO.File.Exists(s.Path) Then Return
-            Dim source As New Project(_project.App) With {.Name = IO.Path.GetFileName(s.Path)}
-            Mspdi.Read(source, s.Path)
+            If s Is Nothing OrElse s.Shown IsNot Nothing OrElse (s.SourceProject Is Nothing AndAlso Not IO.File.Exists(s.Path)) Then Return
+            Dim source = s.SourceProject
+            If source Is Nothing Then
+                source = New Project(_project.App) With {.Name = IO.Path.GetFileName(s.Path)}
+                Mspdi.Read(source, s.Path)
+            End If
             _project.Tasks.InsertCopies(source, Index, OutlineLevel)
             s.Shown = New Dictionary(Of Task, Integer)
             s.Start = CDate(source.ProjectStart)
@@ -450,6 +474,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 s.Shown(t) = source.Tasks.Items(i).UniqueID
             Next
             _project.Tasks.Renumber()
+            _project.JoinExternalLinks()
         End Sub
 
         Public Sub OutlineHideSubTasks()
@@ -863,19 +888,28 @@ Namespace Microsoft.Office.Interop.MSProject
     Public Class Subproject
         Public Property Index As Integer
         Public Property Path As String
+        ''' <summary>The subproject's project once its file is opened while it is shown (FileOpenEx).</summary>
         Public Property SourceProject As Project
         Friend Row As Task
         Friend Shown As Dictionary(Of Task, Integer)
         Friend Start As Date
 
-        ''' <summary>Saved with its master, as the host saves an inserted project: what is set on
-        ''' the row goes to the subproject's summary task, what is set on its tasks shown in the
-        ''' master and their assignments to those tasks and theirs (by resource), and the
-        ''' subproject is written to its file.</summary>
+        ''' <summary>Saved with its master, as the host saves an inserted project: the subproject
+        ''' (Merged) is written to its file.</summary>
         Friend Sub Save()
             If Row.Index = 0 OrElse Not IO.File.Exists(Path) Then Return
+            Mspdi.Write(Merged(), Path)
+        End Sub
+
+        ''' <summary>The subproject as its master shows it: its open project (opened from its shown
+        ''' tasks, as is), else its file's, with what is set on the row on its summary task, what
+        ''' is set on its tasks shown in the master and their assignments on those tasks and
+        ''' theirs (by resource), and the links to those tasks: to one another as they are, to
+        ''' other files' tasks as external links (the other file's task, FileTask).</summary>
+        Friend Function Merged() As Project
             Dim app = Row.Parent.App
             Dim p = app.Projects.Items.FirstOrDefault(Function(o) String.Equals(o.FullName, Path, StringComparison.OrdinalIgnoreCase))
+            If p IsNot Nothing AndAlso p Is SourceProject Then Return p
             If p Is Nothing Then
                 p = New Project(app) With {.Name = IO.Path.GetFileName(Path)}
                 Mspdi.Read(p, Path)
@@ -886,7 +920,21 @@ Namespace Microsoft.Office.Interop.MSProject
                 If t IsNot Nothing Then pairs.Add(New KeyValuePair(Of Task, Task)(kv.Key, t))
             Next
             For Each pair In pairs
-                For Each v In pair.Key.Values.Where(Function(x) Not {"Subproject", "Project", "Guid"}.Contains(x.Key, StringComparer.OrdinalIgnoreCase)).ToList()
+                If pair.Key IsNot Row Then
+                    pair.Value.TaskDependencies.Items.Clear()
+                    For Each k In pair.Value.Values.Keys.Where(Function(x) x.StartsWith("~ext")).ToList()
+                        pair.Value.Values.Remove(k)
+                    Next
+                    For Each d In pair.Key.TaskDependencies.Items
+                        Dim from = pairs.Skip(1).FirstOrDefault(Function(x) x.Key Is d.From).Value
+                        If from Is Nothing Then
+                            pair.Value.Values("~ext" & Row.Parent.FileTask(d.From)) = {CInt(d.Type), d.Lag}
+                        Else
+                            pair.Value.TaskDependencies.Items.Add(New TaskDependency With {.From = from, .[To] = pair.Value, .Type = d.Type, .Lag = d.Lag})
+                        End If
+                    Next
+                End If
+                For Each v In pair.Key.Values.Where(Function(x) Not {"Subproject", "Project", "Guid"}.Contains(x.Key, StringComparer.OrdinalIgnoreCase) AndAlso Not (pair.Key Is Row AndAlso x.Key.StartsWith("~ext"))).ToList()
                     pair.Value.Values(v.Key) = v.Value
                 Next
                 For Each a In pair.Key.Assignments.Items
@@ -897,7 +945,26 @@ Namespace Microsoft.Office.Interop.MSProject
                     Next
                 Next
             Next
-            Mspdi.Write(p, Path)
+            Return p
+        End Function
+
+        ''' <summary>Its project, opened from its shown tasks, closed: the master shows that project's
+        ''' tasks in their place (the links between them and the master's other tasks kept), as
+        ''' the host's master shows the one project it shares with that window.</summary>
+        Friend Sub Reshow()
+            Dim master = Row.Parent
+            If Row.Index > 0 AndAlso Shown IsNot Nothing Then
+                For Each t In master.Tasks.Items.Where(Function(x) Not Shown.ContainsKey(x))
+                    For Each d In t.TaskDependencies.Items.Where(Function(x) Shown.ContainsKey(x.From)).ToList()
+                        t.Values("~ext" & master.FileTask(d.From)) = {CInt(d.Type), d.Lag}
+                        t.TaskDependencies.Items.Remove(d)
+                    Next
+                Next
+                master.Tasks.Items.RemoveAll(Function(t) Shown.ContainsKey(t))
+                Shown = Nothing
+                Row.OutlineShowSubTasks()
+            End If
+            SourceProject = Nothing
         End Sub
     End Class
 

@@ -3,6 +3,8 @@
 ' read and written whatever the file's extension. Durations and work are kept in minutes, as
 ' the object model gives them; the file holds them as ISO 8601 durations (PT8H0M0S), a link's
 ' lag in tenths of a minute and the default work units as WorkFormat (1 minutes ... 5 months).
+' A link to a task of another file (a master's and its subprojects') is written, in the file of
+' its successor, as the host writes it: CrossProject 1 and CrossProjectName (file\UID).
 Imports System.Xml.Linq
 
 Namespace Microsoft.Office.Interop.MSProject
@@ -84,7 +86,9 @@ Namespace Microsoft.Office.Interop.MSProject
                 t.OutlineLevel = CShort(Num(x.Element(ns + "OutlineLevel"), 1))
                 ReadItem(x, t, taskText, taskDates, taskDurations, taskNumbers, taskFlags)
                 For Each link In x.Elements(ns + "PredecessorLink")
-                    t.Values("~pred" & CStr(link.Element(ns + "PredecessorUID"))) = {CInt(Num(link.Element(ns + "Type"), 1)), Num(link.Element(ns + "LinkLag"), 0) / 10}
+                    ' A link to another file's task (CrossProject) is kept as it is, by that file and task, until that file is shown with it (Project.JoinExternalLinks).
+                    Dim key = If(Num(link.Element(ns + "CrossProject"), 0) = 1, "~ext" & CStr(link.Element(ns + "CrossProjectName")), "~pred" & CStr(link.Element(ns + "PredecessorUID")))
+                    t.Values(key) = {CInt(Num(link.Element(ns + "Type"), 1)), Num(link.Element(ns + "LinkLag"), 0) / 10}
                 Next
             Next
             p.Tasks.Renumber()
@@ -187,6 +191,7 @@ Namespace Microsoft.Office.Interop.MSProject
         Friend Shared Sub Write(p As Project, path As String)
             Dim shown = p.Subprojects.Items.Where(Function(s) s.Shown IsNot Nothing).SelectMany(Function(s) s.Shown.Keys).ToList()
             Dim own = p.Tasks.Items.Except(shown).ToList()
+            Dim ownSet As New HashSet(Of Task)(own)
             Dim root As New XElement(ns + "Project",
                 New XElement(ns + "SaveVersion", 14),
                 New XElement(ns + "Name", p.Name))
@@ -235,8 +240,15 @@ Namespace Microsoft.Office.Interop.MSProject
                     New XElement(ns + "Summary", If(t.Summary, 1, 0)))
                 WriteItem(x, t, taskText, taskDates, taskDurations, taskNumbers, taskFlags)
                 For Each d In t.TaskDependencies.Items
-                    x.Add(New XElement(ns + "PredecessorLink", New XElement(ns + "PredecessorUID", d.From.UniqueID), New XElement(ns + "Type", CInt(d.Type)),
-                                         New XElement(ns + "LinkLag", CDbl(If(IsNumeric(d.Lag), d.Lag, 0)) * 10)))
+                    If ownSet.Contains(d.From) Then
+                        x.Add(New XElement(ns + "PredecessorLink", New XElement(ns + "PredecessorUID", d.From.UniqueID), New XElement(ns + "Type", CInt(d.Type)),
+                                             New XElement(ns + "LinkLag", CDbl(If(IsNumeric(d.Lag), d.Lag, 0)) * 10)))
+                    Else
+                        AddExternalLink(x, d.From.Parent.FileTask(d.From), d.Type, d.Lag)
+                    End If
+                Next
+                For Each kv In t.Values.Where(Function(v) v.Key.StartsWith("~ext"))
+                    AddExternalLink(x, kv.Key.Substring(4), kv.Value(0), kv.Value(1))
                 Next
                 tasks.Add(x)
             Next
@@ -310,6 +322,13 @@ Namespace Microsoft.Office.Interop.MSProject
                 Dim s = If(TypeOf v Is Date, CDate(v).ToString("s"), If(TypeOf v Is Boolean, If(CBool(v), "1", "0"), Convert.ToString(v, Globalization.CultureInfo.InvariantCulture)))
                 x.Add(New XElement(ns + "ExtendedAttribute", New XElement(ns + "FieldID", id), New XElement(ns + "Value", s)))
             Next
+        End Sub
+
+        ''' <summary>A link to a task of another file, as the host writes it: CrossProject 1 and
+        ''' CrossProjectName the file and the task's unique ID there (file\UID).</summary>
+        Private Shared Sub AddExternalLink(x As XElement, name As String, type As Object, lag As Object)
+            x.Add(New XElement(ns + "PredecessorLink", New XElement(ns + "PredecessorUID", name.Substring(name.LastIndexOf("\"c) + 1)), New XElement(ns + "Type", CInt(type)),
+                               New XElement(ns + "CrossProject", 1), New XElement(ns + "CrossProjectName", name), New XElement(ns + "LinkLag", CDbl(If(IsNumeric(lag), lag, 0)) * 10)))
         End Sub
 
         Private Shared Sub AddText(x As XElement, name As String, v As Object)

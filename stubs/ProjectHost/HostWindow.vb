@@ -6,8 +6,10 @@
 ' task) makes the ribbons ask their callbacks again, as the controls that follow the active cell
 ' need; a right click on a row shows the host's context menu of a task or a resource with the
 ' add-in's entries.
-' Closing the window raises the application's ApplicationBeforeClose and then the add-in's
-' Shutdown; the add-in's code, whose forms are not the host's window, does not close it.
+' Closing a project (File > Close project) or the window (Exit) asks first whether to save each
+' changed project, as the host does (Application.FileCloseEx, Quit; Cancel keeps it open); closing
+' the window then raises the application's ApplicationBeforeClose and the add-in's Shutdown;
+' the add-in's code, whose forms are not the host's window, does not close it.
 Imports MSProject = Microsoft.Office.Interop.MSProject
 
 Friend Class HostWindow

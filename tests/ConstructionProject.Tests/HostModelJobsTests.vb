@@ -333,23 +333,35 @@ Public Class HostModelJobsTests
     End Sub
 
     ''' <summary>
-    ''' Levelling links a resource's overlapping tasks and recalculates: the tasks then follow one
-    ''' another.
+    ''' Levelling links a resource's overlapping tasks, the one of an inserted project too, and
+    ''' recalculates: the tasks then follow one another, and the links to and from the inserted
+    ''' project's task are there again once the saved master is reopened and shows it.
     ''' </summary>
     <Fact>
     Public Sub LevellingMovesAResourcesTasksOneAfterAnother()
-        App.FileNew()
+        Dim subproject = Path.Combine(dir, "lift2.xml"), master = Path.Combine(dir, "lifts.xml")
+        For Each names In {({"Lift 2"}, subproject), ({"Lift 1", "Lift 3"}, master)}
+            App.FileNew()
+            App.ActiveProject.ProjectStart = #3/3/2025 8:00:00 AM#
+            Dim crane = App.ActiveProject.Resources.Add("Crane")
+            names.Item1.ToList().ForEach(Sub(n) App.ActiveProject.Tasks.Add(n).Assignments.Add(ResourceID:=crane.ID))
+            App.ActiveProject.SaveAs(names.Item2)
+        Next
+        App.SelectTaskRow(2)
+        App.ConsolidateProjects(subproject)
         Dim pj = App.ActiveProject
-        pj.ProjectStart = #3/3/2025 8:00:00 AM#
-        Dim crane = pj.Resources.Add("Crane")
-        Dim tasks = {"Lift 1", "Lift 2", "Lift 3"}.Select(Function(n) pj.Tasks.Add(n)).ToList()
-        tasks.ForEach(Sub(t) t.Assignments.Add(ResourceID:=crane.ID))
 
         Run("TP_BTN_RL_ADDLINKS", Sub(f) f.Close())
 
+        Dim tasks = {"Lift 1", "Lift 2", "Lift 3"}.Select(Function(n) pj.Tasks(n)).ToList()
         Assert.Equal(#3/3/2025 8:00:00 AM#, tasks(0).Start)
         Assert.Equal(#3/4/2025 8:00:00 AM#, tasks(1).Start)
         Assert.Equal(#3/5/2025 8:00:00 AM#, tasks(2).Start)
+        App.FileSave()
+        CloseAll()
+        App.FileOpenEx(master)
+        App.ActiveProject.Tasks(2).OutlineShowSubTasks()
+        Assert.Equal({"Lift 1", "Lift 2"}, {"Lift 2", "Lift 3"}.Select(Function(n) CStr(App.ActiveProject.Tasks(n).PredecessorTasks(1).Name)))
     End Sub
 
     ''' <summary>

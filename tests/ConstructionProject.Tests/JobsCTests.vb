@@ -272,19 +272,25 @@ Public Class JobsCTests
     ''' <summary>
     ''' The autostart script of the user's settings folder, run as the start runs it, opens the
     ''' project beside it, sets a field and checks it twice, and its lines, the checks' results
-    ''' and its echo are in the log window.
+    ''' and its echo are in the log window; its close of the changed project asks to save it, and
+    ''' Cancel keeps it open.
     ''' </summary>
     <Fact>
     Public Sub AutostartScriptRunsItsCommandsAndLogsThem()
+        Dim seen As List(Of String) = Nothing
         WithSharedFolder(
             Sub()
                 Dim script = SM.LocalSettingsPath & "\autostart"
                 File.Copy(RepoFile("stubs", "ProjectHost", "example.xml"), SM.LocalSettingsPath & "\example.xml")
                 File.WriteAllLines(script, {"# checks at the start", "open example.xml", "set_task_field 2 Number1 12",
-                                            "check_task_field 2 Number1 12 0", "check_task_field 2 Number1 99 0", "echo autostart-done"})
-                Call New ScriptedTest(True).Run(script, Nothing)
+                                            "check_task_field 2 Number1 12 0", "check_task_field 2 Number1 99 0", "echo autostart-done", "close"})
+                Using answerer As New DialogAnswerer(Sub(f) f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick())
+                    Call New ScriptedTest(True).Run(script, Nothing)
+                    seen = answerer.Seen
+                End Using
             End Sub)
 
+        Assert.Equal({"message:Do you want to save changes to 'example.xml'?"}, seen)
         Assert.Equal("example.xml", CStr(App.ActiveProject.Name))
         Assert.Equal(12.0, CDbl(App.ActiveProject.Tasks(2).Number1))
         Run("TP_BTN_LOG", AddressOf CloseWindow)
