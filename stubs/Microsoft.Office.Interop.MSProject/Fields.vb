@@ -4409,12 +4409,17 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("ActualStart", value)
             End Set
         End Property
+        ''' <summary>As in the host, work done gives the assignment its actual start (its start) and,
+        ''' once it is all its work, its actual finish (its finish); none leaves neither.</summary>
         Public Property ActualWork As Object
             Get
                 Return GetValue("ActualWork")
             End Get
             Set(value As Object)
                 SetValue("ActualWork", value)
+                Dim done = MSProject.Project.Amount(ActualWork)
+                Values("ActualStart") = If(done <= 0, "NA", If(TypeOf ActualStart Is Date, ActualStart, Start))
+                Values("ActualFinish") = If(done > 0 AndAlso done >= MSProject.Project.Amount(Work), Finish, "NA")
             End Set
         End Property
         Public Property Baseline10Cost As Object
@@ -5217,12 +5222,15 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("Number9", value)
             End Set
         End Property
+        ''' <summary>As in the host, the share of its work done (ActualWork / Work × 100); set, it sets the work done.</summary>
         Public Property PercentWorkComplete As Object
             Get
-                Return GetValue("PercentWorkComplete")
+                Dim w = MSProject.Project.Amount(Work)
+                Return If(w > 0, Math.Round(MSProject.Project.Amount(ActualWork) / w * 100), GetValue("PercentWorkComplete"))
             End Get
             Set(value As Object)
                 SetValue("PercentWorkComplete", value)
+                ActualWork = MSProject.Project.Amount(Work) * MSProject.Project.Amount(value) / 100
             End Set
         End Property
         Public Property RemainingWork As Object

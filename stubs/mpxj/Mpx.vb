@@ -2,7 +2,7 @@
 ' one a line, fields separated by the delimiter the header line names (MPX,... or MPX;...). The
 ' writer takes separators, number and date formats from its locale and states them in records 10
 ' (currency) and 12 (date and time); the reader takes them from those records. Tasks (60/70/71,
-' their links in the Predecessors field), resources (40/50/51) and assignments (75) are written
+' their links in the Predecessors field, their constraint type by its name), resources (40/50/51) and assignments (75) are written
 ' with text table definitions that name their fields; the reader reads the fields those
 ' definitions name and refuses the numeric ones (41/61).
 Imports System.Globalization
@@ -24,11 +24,15 @@ Namespace net.sf.mpxj.mpx
         Public Shared ReadOnly TaskColumns As String() = Fields(
             "ID UID Name WBS OutlineLevel OutlineNumber Priority Start Finish Duration Work Cost FixedCost ActualStart ActualFinish ActualDuration " &
             "ActualWork ActualCost RemainingDuration RemainingWork PercentComplete PercentWorkComplete BaselineStart BaselineFinish BaselineDuration " &
-            "BaselineWork BaselineCost Milestone Summary Critical Marked EarlyStart EarlyFinish LateStart LateFinish TotalSlack FreeSlack Predecessors",
+            "BaselineWork BaselineCost Milestone Summary Critical Marked EarlyStart EarlyFinish LateStart LateFinish TotalSlack FreeSlack ConstraintType ConstraintDate Predecessors",
             {("Text", 10), ("Number", 5), ("Flag", 10), ("Cost", 3), ("Date", 5), ("Duration", 3), ("Start", 5), ("Finish", 5)})
         Public Shared ReadOnly ResourceColumns As String() = Fields(
             "ID UID Name Code Group EmailAddress MaxUnits StandardRate OvertimeRate CostPerUse Cost BaselineCost ActualCost Work BaselineWork " &
             "ActualWork OvertimeWork RemainingWork", {("Text", 5)})
+
+        ''' <summary>The constraint types by name, as MPX writes them, in the order of their numbers.</summary>
+        Public Shared ReadOnly ConstraintNames As String() = {"As Soon As Possible", "As Late As Possible", "Must Start On", "Must Finish On",
+            "Start No Earlier Than", "Start No Later Than", "Finish No Earlier Than", "Finish No Later Than"}
 
         Private Shared Function Fields(names As String, custom As (String, Integer)()) As String()
             Return names.Split(" "c).Concat(custom.SelectMany(Function(c) Enumerable.Range(1, c.Item2).Select(Function(i) c.Item1 & i))).ToArray
@@ -125,6 +129,7 @@ Namespace net.sf.mpxj.mpx
             Select Case True
                 Case TypeOf value Is java.util.Date : Return DirectCast(value, java.util.Date).ToLocal.ToString(DatePattern, CultureInfo.InvariantCulture)
                 Case TypeOf value Is java.lang.Boolean : Return If(DirectCast(value, java.lang.Boolean).booleanValue, "Yes", "No")
+                Case TypeOf value Is java.lang.Integer AndAlso name = "ConstraintType" : Return ConstraintNames(DirectCast(value, java.lang.Integer).intValue)
                 Case TypeOf value Is java.lang.Integer : Return DirectCast(value, java.lang.Integer).intValue.ToString(CultureInfo.InvariantCulture)
                 Case TypeOf value Is java.lang.Number
                     Dim text = DirectCast(value, java.lang.Number).doubleValue.ToString("0.##########", Numbers)
@@ -318,7 +323,8 @@ Namespace net.sf.mpxj.mpx
         Private Shared Sub Fill(f As MpxFormat, entity As FieldContainer, names As List(Of String), values As List(Of String), kinds As Dictionary(Of String, Kind))
             Dim props = entity.getParentFile.getProjectProperties
             For i = 0 To Math.Min(names.Count, values.Count) - 1
-                entity.SetValue(names(i), f.Parse(MpxFormat.KindOf(names(i), kinds), values(i), props))
+                Dim constraint = Array.FindIndex(MpxFormat.ConstraintNames, Function(n) n.Equals(values(i).Trim, StringComparison.OrdinalIgnoreCase))
+                entity.SetValue(names(i), If(names(i) = "ConstraintType" AndAlso constraint >= 0, New java.lang.Integer(constraint), f.Parse(MpxFormat.KindOf(names(i), kinds), values(i), props)))
             Next
         End Sub
     End Class

@@ -103,6 +103,16 @@ Public Class HostAnswersTests
         For Each follower In {crew, cement}
             Assert.Equal({CDbl(follower.Cost5) / 2, CDbl(follower.Cost8) / 2}, {CDbl(follower.Cost4), CDbl(follower.Cost7)})
         Next
+
+        ' All done: the followers are done too, finishing when the subcontractor does.
+        subcontract.ActualWork = subcontract.Work
+        Using New DialogAnswerer(Sub(f) f.Close())
+            Call New DALREBEX_Ribbon().Btn1_PjCalc_Click(Nothing)
+        End Using
+        For Each follower In {crew, cement}
+            Assert.Equal({100.0, CDbl(follower.Work)}, {CDbl(follower.PercentWorkComplete), CDbl(follower.ActualWork)})
+            Assert.Equal(subcontract.ActualFinish, follower.ActualFinish)
+        Next
     End Sub
 
     ''' <summary>

@@ -34,6 +34,9 @@ Public Class ImportExportTests
         ' The steel frame starts a day after the footings do (SS+1d).
         App.ActiveProject.Tasks(4).UnlinkPredecessors(App.ActiveProject.Tasks(3))
         App.ActiveProject.Tasks(4).LinkPredecessors(App.ActiveProject.Tasks(3), MSProject.PjTaskLinkType.pjStartToStart, 480)
+        ' The footings start no earlier than 10 March.
+        App.ActiveProject.Tasks(3).ConstraintType = MSProject.PjConstraint.pjSNET
+        App.ActiveProject.Tasks(3).ConstraintDate = #3/10/2025 8:00#
         App.FileSave()
         Dim expected = Summary(App.ActiveProject)
         Dim target = Path.Combine(dir, fileName)
@@ -57,10 +60,9 @@ Public Class ImportExportTests
         Assert.Contains("Excavation/Excavator crew 2880", expected)
         Assert.Empty(seen.Where(Function(s) Not s.StartsWith("file:")))
         ' The project starts where its tasks do: a change to one task leaves the others on their dates,
-        ' the steel frame a day after the footings' start.
+        ' the footings on their constraint and the steel frame a day after the footings' start.
         App.ActiveProject.Tasks(3).Duration = 8 * 60
-        Assert.Equal(#3/3/2025 8:00#, CDate(App.ActiveProject.Tasks(2).Start))
-        Assert.Equal(#3/7/2025 8:00#, CDate(App.ActiveProject.Tasks(4).Start))
+        Assert.Equal({#3/3/2025 8:00#, #3/10/2025 8:00#, #3/11/2025 8:00#}, {CDate(App.ActiveProject.Tasks(2).Start), CDate(App.ActiveProject.Tasks(3).Start), CDate(App.ActiveProject.Tasks(4).Start)})
     End Sub
 
     <Fact>
