@@ -623,6 +623,12 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Property UniqueID As Integer
         Public Property Type As PjResourceTypes
 
+        ''' <summary>As the host gives it, a resource's cost is the sum of its assignments' costs.</summary>
+        Friend Overrides Function GetValue(name As String) As Object
+            If name.Equals("Cost", StringComparison.OrdinalIgnoreCase) Then Return Assignments.Items.Sum(Function(a) MSProject.Project.Amount(a.Cost))
+            Return MyBase.GetValue(name)
+        End Function
+
         ''' <summary>The resource's assignments across the project's tasks.</summary>
         Public ReadOnly Property Assignments As Assignments
             Get

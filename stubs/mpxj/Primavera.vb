@@ -4,7 +4,8 @@
 ' through the ADO.NET connection that its caller opens (java.sql.Connection from DriverManager):
 ' no database server is part of this stand-in. Both build the project as MPXJ does: WBS elements
 ' become summary tasks, activities their child tasks, with resources and assignments (and, from
-' PMXML, the activities' links and primary constraints and the assignments' units per time).
+' PMXML, the activities' links and primary constraints and the assignments' units per time, a
+' material's its planned units).
 Imports System.Data
 Imports System.Globalization
 
@@ -135,8 +136,9 @@ Namespace net.sf.mpxj.primavera
                 Dim asg = file.AddAssignment(t, res)
                 Put(asg, "GUID", Guid(a))
                 Put(asg, "Work", Hours(Number(a, "PlannedUnits")))
-                Dim perTime = Number(a, "PlannedUnitsPerTime")
-                If perTime.HasValue Then asg.SetValue("Units", New java.lang.Double(perTime.Value * 100))
+                ' A material's units are its quantity (its planned units), another resource's its units per time.
+                Dim units = If(res IsNot Nothing AndAlso res.getType Is ResourceType.MATERIAL, Number(a, "PlannedUnits"), Number(a, "PlannedUnitsPerTime"))
+                If units.HasValue Then asg.SetValue("Units", New java.lang.Double(units.Value * 100))
                 Put(asg, "ActualWork", Hours(Number(a, "ActualUnits")))
                 Put(asg, "RemainingWork", Hours(Number(a, "RemainingUnits")))
                 Dim cost = Number(a, "PlannedCost"), actualCost = Number(a, "ActualCost")

@@ -37,6 +37,8 @@ Public Class ImportExportTests
         ' The footings start no earlier than 10 March.
         App.ActiveProject.Tasks(3).ConstraintType = MSProject.PjConstraint.pjSNET
         App.ActiveProject.Tasks(3).ConstraintDate = #3/10/2025 8:00#
+        ' The excavator crew also works the steel frame's 56 hours.
+        App.ActiveProject.Tasks(4).Assignments.Add(ResourceID:=1)
         App.FileSave()
         Dim expected = Summary(App.ActiveProject)
         Dim target = Path.Combine(dir, fileName)
@@ -47,6 +49,8 @@ Public Class ImportExportTests
         Assert.Contains("2160", File.ReadAllText(target))
         ' Its summary, priced though the file has no costs, costs its subtasks': the 2160 and the concrete's 24 m3 at 110.
         Assert.Contains("4800", File.ReadAllText(target))
+        ' The crew costs its two assignments': 2160 and 56 hours at 45.
+        Assert.Contains("4680", File.ReadAllText(target))
         ' The user goes on in the original, and the job's temporary copy is gone.
         Assert.Equal(original, App.ActiveProject.FullName)
         Assert.Equal(1, App.Projects.Count)
@@ -72,11 +76,13 @@ Public Class ImportExportTests
         File.WriteAllText(pmxml,
             "<APIBusinessObjects xmlns=""http://xmlns.oracle.com/Primavera/P6/V8.3/API/BusinessObjects"">" &
             "<Resource><ObjectId>7</ObjectId><Id>CR</Id><Name>Crane</Name><ResourceType>Nonlabor</ResourceType></Resource>" &
+            "<Resource><ObjectId>8</ObjectId><Id>CO</Id><Name>Concrete</Name><ResourceType>Material</ResourceType></Resource>" &
             "<Project><Name>Depot</Name>" &
             "<WBS><ObjectId>10</ObjectId><ParentObjectId>1</ParentObjectId><Code>A</Code><Name>Shell</Name></WBS>" &
             "<Activity><ObjectId>100</ObjectId><WBSObjectId>10</WBSObjectId><Id>A100</Id><Name>Lift roof</Name>" &
             "<PlannedStartDate>2025-03-03T08:00:00</PlannedStartDate><PlannedFinishDate>2025-03-04T17:00:00</PlannedFinishDate><PlannedDuration>16</PlannedDuration></Activity>" &
             "<ResourceAssignment><ObjectId>1000</ObjectId><ActivityObjectId>100</ActivityObjectId><ResourceObjectId>7</ResourceObjectId><PlannedUnits>16</PlannedUnits><PlannedUnitsPerTime>1</PlannedUnitsPerTime></ResourceAssignment>" &
+            "<ResourceAssignment><ObjectId>1001</ObjectId><ActivityObjectId>100</ActivityObjectId><ResourceObjectId>8</ResourceObjectId><PlannedUnits>24</PlannedUnits><PlannedUnitsPerTime>1.5</PlannedUnitsPerTime></ResourceAssignment>" &
             "</Project></APIBusinessObjects>")
 
         Dim seen = Run("IMP_PRIMAVERA_FILE", Sub(f) ChooseFile(f, pmxml))
@@ -87,10 +93,11 @@ Public Class ImportExportTests
         Assert.True(p.Tasks.Item(1).Summary)
         Assert.Equal(2, p.Tasks.Item(2).OutlineLevel)
         Assert.Equal(#3/3/2025 8:00#, CDate(p.ProjectStart))
-        Assert.Equal({"Lift roof/Crane 960"}, Summary(p).Where(Function(s) s.Contains("/")))
+        ' The concrete's 24 m3 (a material's work is its quantity × 60).
+        Assert.Equal({"Lift roof/Crane 960", "Lift roof/Concrete 1440"}, Summary(p).Where(Function(s) s.Contains("/")))
         ' The crane works its units over the activity's new duration.
         p.Tasks.Item(2).Duration = 3 * 480
-        Assert.Equal({"Lift roof/Crane 1440"}, Summary(p).Where(Function(s) s.Contains("/")))
+        Assert.Equal({"Lift roof/Crane 1440", "Lift roof/Concrete 1440"}, Summary(p).Where(Function(s) s.Contains("/")))
     End Sub
 
     ''' <summary>A binary MPP of the real host can't be read: nothing opens and the log says why.</summary>
