@@ -1,7 +1,9 @@
 ' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject):
 ' the fields of tasks, resources, assignments and projects that the code reads and sets. Each
 ' keeps what is set and gives it back (GetField/SetField reach the same values); the number
-' custom fields (Number1-20) are Doubles, as the host declares them.
+' custom fields (Number1-20) are Doubles, as the host declares them. As in the host, an
+' assignment's % work complete and actual dates follow its actual work, and a project's filter
+' lists name its filters.
 Namespace Microsoft.Office.Interop.MSProject
 
     Partial Public Class Project
@@ -195,13 +197,11 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("ProjectStart", value)
             End Set
         End Property
-        Public Property ResourceFilterList As Object
+        ''' <summary>As in the host, the names of the project's filters.</summary>
+        Public ReadOnly Property ResourceFilterList As Object
             Get
-                Return GetValue("ResourceFilterList")
+                Return ResourceFilters.Items.Select(Function(f) f.Name).ToArray()
             End Get
-            Set(value As Object)
-                SetValue("ResourceFilterList", value)
-            End Set
         End Property
         Public Property ScheduleFromStart As Object
             Get
@@ -235,13 +235,11 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("Start", value)
             End Set
         End Property
-        Public Property TaskFilterList As Object
+        ''' <summary>As in the host, the names of the project's filters.</summary>
+        Public ReadOnly Property TaskFilterList As Object
             Get
-                Return GetValue("TaskFilterList")
+                Return TaskFilters.Items.Select(Function(f) f.Name).ToArray()
             End Get
-            Set(value As Object)
-                SetValue("TaskFilterList", value)
-            End Set
         End Property
         Public Property Title As Object
             Get

@@ -149,8 +149,10 @@ Public Class HostAnswersTests
             Function(a) $"<ExtendedAttribute><FieldID>{a.Item1}</FieldID><FieldName>{a.Item2}</FieldName><Alias>{a.Item3}</Alias></ExtendedAttribute>"))
         File.WriteAllText(Path.Combine(dir, "aliases.xml"), File.ReadAllText(RepoFile("stubs", "ProjectHost", "example.xml")).Replace("<ExtendedAttributes>", "<ExtendedAttributes>" & aliases))
         App.FileOpenEx(Path.Combine(dir, "aliases.xml"))
+        App.FilterEdit("Earthworks", True, True, FieldName:="Text1", Value:="Earthworks")
+        App.FilterEdit("Crews", False, True, FieldName:="Group", Value:="Crews")
         Keep(SM.ExcelSchemasPath, "<Schemas></Schemas>")
-        Dim listed As New List(Of String)
+        Dim listed As New List(Of String), filters As New List(Of String)
 
         Run("Excel_ExportToFile",
             Sub(f)
@@ -165,6 +167,7 @@ Public Class HostAnswersTests
                             Next
                             .addFieldButton.PerformClick()
                             listed.AddRange(.selectedFieldsGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(.FieldAlias.Name).Value)))
+                            filters.AddRange(.taskFilter.Items.Cast(Of String)().Concat(.cbResFilterList.Items.Cast(Of String)()))
                         End With
                     End If
                 Finally
@@ -173,6 +176,8 @@ Public Class HostAnswersTests
             End Sub)
 
         Assert.Equal({"Unique ID", "Volume", "Section", "Mail"}, listed)
+        ' Its task and resource filters offer the project's.
+        Assert.Equal({"Earthworks", "Crews"}, filters)
     End Sub
 
     ''' <summary>Writes the file (deletes it for Nothing); Dispose puts back what was there.</summary>
