@@ -4415,11 +4415,14 @@ Namespace Microsoft.Office.Interop.MSProject
             End Get
             Set(value As Object)
                 SetValue("ActualWork", value)
-                Dim done = MSProject.Project.Amount(ActualWork)
-                Values("ActualStart") = If(done <= 0, "NA", If(TypeOf ActualStart Is Date, ActualStart, Start))
-                Values("ActualFinish") = If(done > 0 AndAlso done >= MSProject.Project.Amount(Work), Finish, "NA")
+                Dim w = MSProject.Project.Amount(Work), done = MSProject.Project.Amount(ActualWork)
+                SetActualDates(If(w > 0, done / w, If(done > 0, 1, 0)))
             End Set
         End Property
+        Private Sub SetActualDates(share As Double)
+            Values("ActualStart") = If(share <= 0, "NA", If(TypeOf ActualStart Is Date, ActualStart, Start))
+            Values("ActualFinish") = If(share >= 1, Finish, "NA")
+        End Sub
         Public Property Baseline10Cost As Object
             Get
                 Return GetValue("Baseline10Cost")
@@ -5220,7 +5223,8 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("Number9", value)
             End Set
         End Property
-        ''' <summary>As in the host, the share of its work done (ActualWork / Work × 100); set, it sets the work done.</summary>
+        ''' <summary>As in the host, the share of its work done (ActualWork / Work × 100); set, it sets the work done
+        ''' (on an assignment without work, a cost resource's, its actual dates).</summary>
         Public Property PercentWorkComplete As Object
             Get
                 Dim w = MSProject.Project.Amount(Work)
@@ -5229,6 +5233,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Set(value As Object)
                 SetValue("PercentWorkComplete", value)
                 ActualWork = MSProject.Project.Amount(Work) * MSProject.Project.Amount(value) / 100
+                If MSProject.Project.Amount(Work) = 0 Then SetActualDates(MSProject.Project.Amount(value) / 100)
             End Set
         End Property
         Public Property RemainingWork As Object
