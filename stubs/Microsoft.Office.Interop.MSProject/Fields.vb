@@ -1,7 +1,9 @@
 ' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject):
 ' the fields of tasks, resources, assignments and projects that the code reads and sets. Each
 ' keeps what is set and gives it back (GetField/SetField reach the same values); the number
-' custom fields (Number1-20) are Doubles, as the host declares them.
+' custom fields (Number1-20) are Doubles, as the host declares them. As in the host, an
+' assignment's % work complete and actual dates follow its actual work, and a project's filter
+' lists name its filters.
 Namespace Microsoft.Office.Interop.MSProject
 
     Partial Public Class Project
@@ -195,13 +197,11 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("ProjectStart", value)
             End Set
         End Property
-        Public Property ResourceFilterList As Object
+        ''' <summary>As in the host, the names of the project's filters.</summary>
+        Public ReadOnly Property ResourceFilterList As Object
             Get
-                Return GetValue("ResourceFilterList")
+                Return ResourceFilters.Items.Select(Function(f) f.Name).ToArray()
             End Get
-            Set(value As Object)
-                SetValue("ResourceFilterList", value)
-            End Set
         End Property
         Public Property ScheduleFromStart As Object
             Get
@@ -235,13 +235,11 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("Start", value)
             End Set
         End Property
-        Public Property TaskFilterList As Object
+        ''' <summary>As in the host, the names of the project's filters.</summary>
+        Public ReadOnly Property TaskFilterList As Object
             Get
-                Return GetValue("TaskFilterList")
+                Return TaskFilters.Items.Select(Function(f) f.Name).ToArray()
             End Get
-            Set(value As Object)
-                SetValue("TaskFilterList", value)
-            End Set
         End Property
         Public Property Title As Object
             Get
@@ -4409,14 +4407,22 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("ActualStart", value)
             End Set
         End Property
+        ''' <summary>As in the host, work done gives the assignment its actual start (its start) and,
+        ''' once it is all its work, its actual finish (its finish); none leaves neither.</summary>
         Public Property ActualWork As Object
             Get
                 Return GetValue("ActualWork")
             End Get
             Set(value As Object)
                 SetValue("ActualWork", value)
+                Dim w = MSProject.Project.Amount(Work), done = MSProject.Project.Amount(ActualWork)
+                SetActualDates(If(w > 0, done / w, If(done > 0, 1, 0)))
             End Set
         End Property
+        Private Sub SetActualDates(share As Double)
+            Values("ActualStart") = If(share <= 0, "NA", If(TypeOf ActualStart Is Date, ActualStart, Start))
+            Values("ActualFinish") = If(share >= 1, Finish, "NA")
+        End Sub
         Public Property Baseline10Cost As Object
             Get
                 Return GetValue("Baseline10Cost")
@@ -5217,12 +5223,17 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("Number9", value)
             End Set
         End Property
+        ''' <summary>As in the host, the share of its work done (ActualWork / Work × 100); set, it sets the work done
+        ''' (on an assignment without work, a cost resource's, its actual dates).</summary>
         Public Property PercentWorkComplete As Object
             Get
-                Return GetValue("PercentWorkComplete")
+                Dim w = MSProject.Project.Amount(Work)
+                Return If(w > 0, Math.Round(MSProject.Project.Amount(ActualWork) / w * 100), GetValue("PercentWorkComplete"))
             End Get
             Set(value As Object)
                 SetValue("PercentWorkComplete", value)
+                ActualWork = MSProject.Project.Amount(Work) * MSProject.Project.Amount(value) / 100
+                If MSProject.Project.Amount(Work) = 0 Then SetActualDates(MSProject.Project.Amount(value) / 100)
             End Set
         End Property
         Public Property RemainingWork As Object

@@ -103,6 +103,16 @@ Public Class HostAnswersTests
         For Each follower In {crew, cement}
             Assert.Equal({CDbl(follower.Cost5) / 2, CDbl(follower.Cost8) / 2}, {CDbl(follower.Cost4), CDbl(follower.Cost7)})
         Next
+
+        ' All done: the followers are done too, finishing when the subcontractor does.
+        subcontract.ActualWork = subcontract.Work
+        Using New DialogAnswerer(Sub(f) f.Close())
+            Call New DALREBEX_Ribbon().Btn1_PjCalc_Click(Nothing)
+        End Using
+        For Each follower In {crew, cement}
+            Assert.Equal({100.0, CDbl(follower.Work)}, {CDbl(follower.PercentWorkComplete), CDbl(follower.ActualWork)})
+            Assert.Equal(subcontract.ActualFinish, follower.ActualFinish)
+        Next
     End Sub
 
     ''' <summary>
@@ -139,8 +149,10 @@ Public Class HostAnswersTests
             Function(a) $"<ExtendedAttribute><FieldID>{a.Item1}</FieldID><FieldName>{a.Item2}</FieldName><Alias>{a.Item3}</Alias></ExtendedAttribute>"))
         File.WriteAllText(Path.Combine(dir, "aliases.xml"), File.ReadAllText(RepoFile("stubs", "ProjectHost", "example.xml")).Replace("<ExtendedAttributes>", "<ExtendedAttributes>" & aliases))
         App.FileOpenEx(Path.Combine(dir, "aliases.xml"))
+        App.FilterEdit("Earthworks", True, True, FieldName:="Text1", Value:="Earthworks")
+        App.FilterEdit("Crews", False, True, FieldName:="Group", Value:="Crews")
         Keep(SM.ExcelSchemasPath, "<Schemas></Schemas>")
-        Dim listed As New List(Of String)
+        Dim listed As New List(Of String), filters As New List(Of String)
 
         Run("Excel_ExportToFile",
             Sub(f)
@@ -155,6 +167,7 @@ Public Class HostAnswersTests
                             Next
                             .addFieldButton.PerformClick()
                             listed.AddRange(.selectedFieldsGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells(.FieldAlias.Name).Value)))
+                            filters.AddRange(.taskFilter.Items.Cast(Of String)().Concat(.cbResFilterList.Items.Cast(Of String)()))
                         End With
                     End If
                 Finally
@@ -163,6 +176,8 @@ Public Class HostAnswersTests
             End Sub)
 
         Assert.Equal({"Unique ID", "Volume", "Section", "Mail"}, listed)
+        ' Its task and resource filters offer the project's.
+        Assert.Equal({"Earthworks", "Crews"}, filters)
     End Sub
 
     ''' <summary>Writes the file (deletes it for Nothing); Dispose puts back what was there.</summary>
