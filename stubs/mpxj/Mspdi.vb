@@ -69,9 +69,11 @@ Namespace net.sf.mpxj.mspdi
                 ReadFields(e, ns, file.AddResource, ResourceFields, customNames, FieldTypeClass.RESOURCE)
             Next
             Dim tasksByUid = file.getTasks.Cast(Of Task).Where(Function(t) t.getUniqueID IsNot Nothing).ToDictionary(Function(t) t.getUniqueID.intValue)
-            ' Links: the predecessor by its UID, the lag in tenths of a minute shown in the unit of LagFormat.
+            ' Links: the predecessor by its UID, the lag in tenths of a minute shown in the unit of LagFormat;
+            ' a link to another file's task (CrossProject 1) names no task of this file.
             For Each link In links
                 Dim target As Task = Nothing
+                If link.Link.Element(ns + "CrossProject")?.Value = "1" Then Continue For
                 If Not tasksByUid.TryGetValue(CInt(If(link.Link.Element(ns + "PredecessorUID")?.Value, "-1")), target) Then Continue For
                 Dim type = NamedValue.ByValue(RelationType.All, CInt(If(link.Link.Element(ns + "Type")?.Value, "1")))
                 Dim lag = Duration.getInstance(Double.Parse(If(link.Link.Element(ns + "LinkLag")?.Value, "0"), CultureInfo.InvariantCulture) / 10, TimeUnit.MINUTES)
