@@ -91,7 +91,7 @@ Public Class FieldsPart
                 ' Percent values arrive as 0 to 100 and are written as fractions for the percent styles ("0%").
                 If f.Style.EndsWith("sPCT") AndAlso IsNumeric(value) Then value = value / 100
                 Dim cell = WriteCell(sheet, New Coordinates(x + i, coors.y), value, f.DataType, f.Style & sfx, ranges(i))
-                Dim formula = templateFormula(t, f)
+                Dim formula = If(templateFormula(t, f), fieldFormula(f, i))
                 If formula IsNot Nothing Then cell.Formula = formula
             Next
             If _fixedDet And t.UniqueID = _detTaskUid Then
@@ -188,8 +188,11 @@ Public Class FieldsPart
             Dim cx As Integer = x
             For i = 0 To rv.FieldList.Count - 1
                 Dim fv = rv.FieldList(i)
-                Dim cell = WriteCell(sheet, New Coordinates(cx, coors.y), fv.Value, fv.Field.DataType, fv.Field.Style, ranges(i))
-                Dim formula = templateFormula(t, fv.Field)
+                Dim value = fv.Value
+                ' Percent values are written as fractions for the percent styles, as in InsertInto.
+                If fv.Field.Style.EndsWith("sPCT") AndAlso IsNumeric(value) Then value = value / 100
+                Dim cell = WriteCell(sheet, New Coordinates(cx, coors.y), value, fv.Field.DataType, fv.Field.Style, ranges(i))
+                Dim formula = If(templateFormula(t, fv.Field), fieldFormula(fv.Field, i))
                 If formula IsNot Nothing Then cell.Formula = formula
                 cx += 1
             Next
@@ -209,16 +212,16 @@ Public Class FieldsPart
         Return lastX
     End Function
 
-    ''' <summary>Work in hours of the task, or of its assignment of the named resource, in the period.</summary>
+    ''' <summary>Work in hours of the task, or of its assignment of the named resource, in the period, read by days.</summary>
     Private Function periodWork(ByVal t As MSProject.Task, ByVal resName As String, ByVal start As Date, ByVal finish As Date) As Double
         Dim total As Double = 0
         Dim tsv As MSProject.TimeScaleValues = Nothing
         If resName <> "" Then
             For Each a As MSProject.Assignment In t.Assignments
-                If a.ResourceName = resName Then tsv = a.TimeScaleData(start, finish, MSProject.PjAssignmentTimescaledData.pjAssignmentTimescaledWork, _gp.Dimension, 1)
+                If a.ResourceName = resName Then tsv = a.TimeScaleData(start, finish, MSProject.PjAssignmentTimescaledData.pjAssignmentTimescaledWork, MSProject.PjTimescaleUnit.pjTimescaleDays, 1)
             Next
         Else
-            tsv = t.TimeScaleData(start, finish, MSProject.PjTaskTimescaledData.pjTaskTimescaledWork, _gp.Dimension, 1)
+            tsv = t.TimeScaleData(start, finish, MSProject.PjTaskTimescaledData.pjTaskTimescaledWork, MSProject.PjTimescaleUnit.pjTimescaleDays, 1)
         End If
         If tsv Is Nothing Then Return 0
         For Each v As MSProject.TimeScaleValue In tsv
@@ -235,6 +238,23 @@ Public Class FieldsPart
             ranges.Add(range)
         Next
         Return ranges
+    End Function
+
+    ''' <summary>
+    ''' The schema's formula of the field in column i, each [field] name (as the formula editor
+    ''' offers it, or the field's header) standing for this row's cell of that field; Nothing
+    ''' without a formula.
+    ''' </summary>
+    Private Function fieldFormula(ByVal f As FieldDesc, ByVal i As Integer) As String
+        If String.IsNullOrEmpty(f.Formula) Then Return Nothing
+        Return System.Text.RegularExpressions.Regex.Replace(f.Formula, "\[([^\]]+)\]",
+            Function(m)
+                Dim name As String = m.Groups(1).Value
+                Dim row = PPInterop.PjTaskFields.Rows.Cast(Of DataRow).FirstOrDefault(Function(r) {r("Name"), r("LocalName"), r("LocalNameUA")}.Contains(name))
+                If row IsNot Nothing Then name = CStr(row("Name")).Replace(" ", "").Replace("%", "Percent")
+                Dim j = _fields.FindIndex(Function(q) q.Name = name OrElse q.Header = m.Groups(1).Value)
+                Return If(j < 0, m.Value, "R[0]C[" & (j - i) & "]")
+            End Function)
     End Function
 
     Private Function templateFormula(ByVal t As MSProject.Task, ByVal f As FieldDesc) As String

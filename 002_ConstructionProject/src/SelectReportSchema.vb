@@ -509,6 +509,7 @@ Public Class SelectReportSchema
                 importDoc.Load(schemaFileName)
                 Dim Schemas As XmlNodeList = importDoc.SelectNodes("//Schema")
                 Dim IgnoreAll As Boolean = False
+                Dim KeepAll As Boolean = False
 
                 For Each schemaNode As XmlNode In Schemas
                     Dim schemaName As String = schemaNode.Attributes("ID").Value
@@ -520,12 +521,15 @@ Public Class SelectReportSchema
                         Xschema.DocumentElement.AppendChild(schSchema)
                     Else
                         ' On a name clash, Cancel keeps the existing schema and skips this one,
-                        ' and Ignore sets IgnoreAll so later clashes are replaced without asking.
-                        ' Any other result replaces this one.
+                        ' Abort sets KeepAll so this and later clashes keep theirs, and Ignore
+                        ' sets IgnoreAll so later clashes are replaced without asking. Any other
+                        ' result replaces this one.
+                        If KeepAll Then Continue For
                         If Not IgnoreAll Then
                             Using replaceDialog = New ReplaceAllDialog(String.Format(My.Resources.messages.ImportSchema_ReplaceSchema, schemaName), My.Resources.strings.TurboPlanner)
                                 Select Case replaceDialog.ShowDialog()
                                     Case DialogResult.Cancel : Continue For
+                                    Case DialogResult.Abort : KeepAll = True : Continue For
                                     Case DialogResult.Ignore : IgnoreAll = True
                                 End Select
                             End Using

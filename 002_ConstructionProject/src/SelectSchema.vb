@@ -456,9 +456,11 @@ Public Class SelectSchema
                 Dim configDocument As New XmlDocument
                 configDocument.Load(configPath)
                 Dim lst As XmlNodeList = configDocument.SelectNodes("//Schema")
-                ' Once the user answers Ignore, every later duplicate is replaced without asking.
-                ' Cancel skips only the current schema, and any other answer replaces it.
+                ' Once the user answers Ignore, every later duplicate is replaced without asking;
+                ' once Abort, every later duplicate is kept. Cancel skips only the current schema,
+                ' and any other answer replaces it.
                 Dim userAsking As Boolean
+                Dim keepAll As Boolean
                 For Each node As XmlNode In lst
                     Dim schemaId As String = node.Attributes("ID").Value
                     Dim oldnode As XmlNode = Me.Xschema.DocumentElement.SelectSingleNode([String].Format("Schema[@ID='{0}']", schemaId))
@@ -469,10 +471,14 @@ Public Class SelectSchema
                         oldnode = Me.Xschema.ImportNode(node, True)
                         Me.Xschema.DocumentElement.AppendChild(oldnode)
                     Else
+                        If keepAll Then Continue For
                         If Not userAsking Then
                             Using dlg As New ReplaceAllDialog(String.Format(My.Resources.messages.ImportSchema_ReplaceSchema, schemaId), My.Resources.strings.TurboPlanner)
                                 Dim res As DialogResult = dlg.ShowDialog()
                                 If res = DialogResult.Cancel Then
+                                    Continue For
+                                ElseIf res = DialogResult.Abort Then
+                                    keepAll = True
                                     Continue For
                                 ElseIf res = DialogResult.Ignore Then
                                     userAsking = True

@@ -27,7 +27,8 @@ Public MustInherit Class TaskTimescaledValue
         Dim total As Double = 0
         For Each a As MSProject.Assignment In t.Assignments
             If a Is Nothing OrElse Not match(a) Then Continue For
-            For Each v As MSProject.TimeScaleValue In a.TimeScaleData(start, finish, data, dimension, 1)
+            ' Read by days: the host's weeks need not start on Monday as the period does.
+            For Each v As MSProject.TimeScaleValue In a.TimeScaleData(start, finish, data, MSProject.PjTimescaleUnit.pjTimescaleDays, 1)
                 If IsNumeric(v.Value) Then
                     total += CDbl(v.Value)
                     found = True

@@ -69,10 +69,14 @@ Public Class ExcelImportTests
         Assert.Equal({"Concrete footings", "2400"}, {CStr(App.ActiveProject.Tasks.Item(3).Name), CStr(App.ActiveProject.Tasks.Item(3).Duration)})
     End Sub
 
-    ''' <summary>A per-day export with one row per assignment writes each field value under its header.</summary>
+    ''' <summary>
+    ''' A weekly export with one row per assignment writes each field value under its header, and in
+    ''' each Monday-to-Sunday column the work of that week alone.
+    ''' </summary>
     <Fact>
-    Public Sub PerDayFormWithOneRowPerAssignmentWritesEachValueUnderItsHeader()
-        Keep(SM.ExcelSchemasPath, SchemaXml.Replace("<ShowTSData>False", "<ShowTSData>True").Replace("Week", "Day").Replace("<Template", "<ResourceColumns HeaderType=""0"" DuringPeriodEntire=""False"" /><Template"))
+    Public Sub WeeklyFormWithOneRowPerAssignmentWritesEachValueUnderItsHeader()
+        Keep(SM.ExcelSchemasPath, SchemaXml.Replace("<ShowTSData>False", "<ShowTSData>True").Replace("<Template", "<ResourceColumns HeaderType=""0"" DuringPeriodEntire=""False"" /><Template"))
+        ExamplePeriod()
         OpenExample(dir)
         Dim seen = Run("Excel_ExportToFile", Answer(Path.Combine(dir, "out.xlsx")))
 
@@ -80,6 +84,33 @@ Public Class ExcelImportTests
             Dim cells = book.Workbook.Worksheets(1).Cells
             Dim column = cells.Last(Function(c) CStr(c.Value) = "Name").Start.Column
             Assert.True(cells.Any(Function(c) c.Start.Column = column AndAlso CStr(c.Value) = "Excavation"), String.Join("; ", seen))
+            ' The steel erectors work 8 h a day from Thursday 13 March: 16 h in the week of the 10th.
+            Assert.Equal(16.0, cells(cells.Single(Function(c) CStr(c.Value) = "Steel erectors").Start.Row, cells.First(Function(c) TypeOf c.Value Is Double AndAlso CDbl(c.Value) = #3/10/2025#.ToOADate()).Start.Column).Value)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A weekly report: a task's percent complete is written as a fraction in its percent cell
+    ''' and each Monday-to-Sunday column holds the task's work of that week alone.
+    ''' </summary>
+    <Fact>
+    Public Sub WeeklyReportWritesThePercentAsAFractionAndEachWeeksWork()
+        Keep(SM.ExcelSchemasPath, SchemaXml.Replace("<ShowTSData>False", "<ShowTSData>True").Replace("<Template", "<IsReport LevelHierarchy=""3"" ReportType=""" & ReportTypeStruc.Task & """ /><Template").
+             Replace("</Fields>", "<Field name=""% Complete"" cfName=""% Complete"" type=""Number"" style=""sPCT"" toLoad=""False"" SummaryRows=""True"" Enterprize=""False"" /></Fields>"))
+        ExamplePeriod()
+        OpenExample(dir)
+        App.ActiveProject.Tasks(4).PercentComplete = 40
+        Setting("LFExFormFolder", dir)
+        Run("RPT_Main", Sub(f) If TypeOf f Is SelectReportSchema Then CType(f, SelectReportSchema).tsbSendSchema.PerformClick() Else Answer(Nothing)(f))
+
+        Using pkg As SpreadsheetDocument = SpreadsheetDocument.Open(Directory.GetFiles(dir, "*.xlsx", SearchOption.AllDirectories).Single(), False)
+            Dim strings = pkg.WorkbookPart.SharedStringTablePart.SharedStringTable
+            Dim cells = pkg.WorkbookPart.WorksheetParts.Single().Worksheet.Descendants(Of OX.Cell)().ToList()
+            Dim textOf = Function(c As OX.Cell) If(c.DataType Is Nothing, c.CellValue?.Text, strings.ChildElements(CInt(c.CellValue.Text)).InnerText)
+            Dim row = cells.Last(Function(c) textOf(c) = "Steel frame").CellReference.Value.TrimStart("ABCDEFGHIJKLMNOPQRSTUVWXYZ".ToCharArray())
+            Dim valueUnder = Function(title As String) textOf(cells.Single(Function(c) c.CellReference.Value = cells.First(Function(h) textOf(h) = title).CellReference.Value.TrimEnd("0123456789".ToCharArray()) & row))
+            ' 40 % as 0.4 in the "0%" cell; 16 h in the week of the 10th (the steel erectors' Thursday and Friday).
+            Assert.Equal({"0.4", "16"}, {valueUnder("% Complete"), valueUnder(CStr(#3/10/2025#.ToOADate()))})
         End Using
     End Sub
 
@@ -176,6 +207,12 @@ Public Class ExcelImportTests
                 $"<StartDate>{Date.Today.AddDays(-10):s}</StartDate><EndDate>{Date.Today.AddDays(20):s}</EndDate><Closed>false</Closed></Periods></Periods>"
         End Get
     End Property
+
+    ''' <summary>The open period: the example project's three weeks.</summary>
+    Private Shared Sub ExamplePeriod()
+        File.WriteAllText(SM.TimesheetPeriodsFile, PeriodsXml.Substring(0, PeriodsXml.IndexOf("<Start")) & "<StartDate>2025-03-03T00:00:00</StartDate><EndDate>2025-03-21T00:00:00</EndDate><Closed>false</Closed></Periods></Periods>")
+        BulkOfPeriods.Reload()
+    End Sub
 
     ''' <summary>Sets the setting; Dispose puts back what was there.</summary>
     Private Sub Setting(name As String, value As String)
