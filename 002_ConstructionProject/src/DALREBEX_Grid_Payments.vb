@@ -1246,6 +1246,7 @@ Partial Public Class DALREBEX_Grid_Payments
                     Else
                         SGrid_Payments.Rows.Insert(gcell.ParentRow.Index, GrRow)
                     End If
+                    DALREBEX_Grid_Payments_LoadRefresh.TaskListLoadPayments(inTask, Me)
                     OpenedFormsGridUpdate(pj)
                     TaskID_Selected = d_task_.ID
                     If falg_ev_allow Then AsgBeforeChangeEventAllow = True
@@ -1285,6 +1286,7 @@ Partial Public Class DALREBEX_Grid_Payments
                         Else
                             SGrid_Payments.Rows.Insert(gcell.ParentRow.Index, GrRow)
                         End If
+                        DALREBEX_Grid_Payments_LoadRefresh.TaskListLoadPayments(inTask, Me)
                         OpenedFormsGridUpdate(pj)
                         TaskID_Selected = d_task_.ID
                         If falg_ev_allow Then AsgBeforeChangeEventAllow = True
@@ -1337,6 +1339,7 @@ Partial Public Class DALREBEX_Grid_Payments
                         SGrid_Payments.Rows.Insert(gcell.ParentRow.Index, GrRowSum)
                         GrRowSum.NestedRows.Add(GrRow)
                     End If
+                    DALREBEX_Grid_Payments_LoadRefresh.TaskListLoadPayments(inTask, Me)
                     OpenedFormsGridUpdate(pj)
                     TaskID_Selected = d_taskSum_.ID
                     If falg_ev_allow Then AsgBeforeChangeEventAllow = True

@@ -118,7 +118,7 @@ Public Class DALREBEX_Grid_Procure
             Select Case e.Column.DataPropertyName
                 Case FValue.DataPropertyName
                     Dim Sel_Task As MSProject.Task, Sel_Asg As MSProject.Assignment = Nothing, FvalueNew As Decimal
-                    Sel_Task = pj.Tasks(CLng(e.Row.GetCellValue(TaskID)))
+                    Sel_Task = pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(TaskID)))
                     ' Only the text before the first space is parsed, so a value shown with its
                     ' unit, such as "12.5 t", reads as 12.5 under the current culture.
                     If Decimal.TryParse(Split(e.Value, " ").First, FvalueNew) Then
@@ -129,7 +129,7 @@ Public Class DALREBEX_Grid_Procure
                         e.Cancel = True
                     End If
                 Case Duration.DataPropertyName
-                    Dim Sel_Task As MSProject.Task = pj.Tasks(CLng(e.Row.GetCellValue(TaskID)))
+                    Dim Sel_Task As MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(TaskID)))
                     Dim DurationNew As Decimal
                     If Decimal.TryParse(Split(e.Value, " ").First, DurationNew) Then
                         ' The task is made fixed-work for the duration change, so Work, which
@@ -145,7 +145,7 @@ Public Class DALREBEX_Grid_Procure
                         e.Cancel = True
                     End If
                 Case Start.DataPropertyName
-                    Dim Sel_Task As MSProject.Task = pj.Tasks(CLng(e.Row.GetCellValue(TaskID)))
+                    Dim Sel_Task As MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(TaskID)))
                     If Not Sel_Task.Summary Then
                         Try
                             ' Yes and No set two different constraint types on the entered date,
@@ -169,7 +169,7 @@ Public Class DALREBEX_Grid_Procure
                         End Try
                     End If
                 Case Finish.DataPropertyName
-                    Dim Sel_Task As MSProject.Task = pj.Tasks(CLng(e.Row.GetCellValue(TaskID)))
+                    Dim Sel_Task As MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(TaskID)))
                     If Not Sel_Task.Summary Then
                         Try
                             Select Case MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.AfterEdit_Finish, vbNewLine), MsgBoxStyle.YesNoCancel)
@@ -193,7 +193,7 @@ Public Class DALREBEX_Grid_Procure
                 ' cancelled.
                 Case ItemCostIN.DataPropertyName
                     Dim Sel_Asg As MSProject.Assignment = Nothing
-                    Dim Sel_Task As MSProject.Task = pj.Tasks(CLng(e.Row.GetCellValue(TaskID)))
+                    Dim Sel_Task As MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(TaskID)))
                     If Not Sel_Task.Summary Then
                         Dim ItemCostNew As Double
                         If PPInterop.ParseNumber(e.Value, ItemCostNew) Then
@@ -226,7 +226,7 @@ Public Class DALREBEX_Grid_Procure
                         End If
                     End If
                 Case TaskName.DataPropertyName
-                    Dim Sel_Task As MSProject.Task = pj.Tasks(CLng(e.Row.GetCellValue(TaskID)))
+                    Dim Sel_Task As MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(TaskID)))
                     Try
                         Dim ItemCostNew As String = e.Value
                         Sel_Task.Name = ItemCostNew
@@ -287,7 +287,7 @@ Public Class DALREBEX_Grid_Procure
                     Case FValue.DataPropertyName
 
                         Dim Sel_Asg As MSProject.Assignment = Nothing, Sel_Task As MSProject.Task
-                        Sel_Task = pj.Tasks(CLng(e.Row.GetCellValue(TaskID)))
+                        Sel_Task = pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(TaskID)))
                         Dim FvalueNew As Decimal
                         CancelMessage = False
                         If Decimal.TryParse(Split(e.Value, " ").First, FvalueNew) Then
@@ -327,7 +327,7 @@ Public Class DALREBEX_Grid_Procure
                         End If
                     Case Duration.DataPropertyName
                         Dim Sel_Task As MSProject.Task
-                        Sel_Task = pj.Tasks(CLng(e.Row.GetCellValue(TaskID)))
+                        Sel_Task = pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(TaskID)))
                         Dim DurationNew As Decimal
                         If Decimal.TryParse(Split(e.Value, " ").First, DurationNew) Then
 
@@ -341,7 +341,7 @@ Public Class DALREBEX_Grid_Procure
                             CancelMessage = True
                         End If
                     Case Start.DataPropertyName
-                        Dim Sel_Task As MSProject.Task = pj.Tasks(CLng(e.Row.GetCellValue(TaskID)))
+                        Dim Sel_Task As MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(TaskID)))
                         If Not Sel_Task.Summary Then
                             Try
                                 ' A pasted date gets no prompt and always takes the constraint
@@ -357,7 +357,7 @@ Public Class DALREBEX_Grid_Procure
                         End If
 
                     Case Finish.DataPropertyName
-                        Dim Sel_Task As MSProject.Task = pj.Tasks(CLng(e.Row.GetCellValue(TaskID)))
+                        Dim Sel_Task As MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(TaskID)))
                         If Not Sel_Task.Summary Then
                             Try
                                 Sel_Task.ConstraintType = 7 'pjMFO
@@ -372,7 +372,7 @@ Public Class DALREBEX_Grid_Procure
                     Case ItemCostIN.DataPropertyName
 
                         Dim Sel_Asg As MSProject.Assignment = Nothing
-                        Dim Sel_Task As MSProject.Task = pj.Tasks(CLng(e.Row.GetCellValue(TaskID)))
+                        Dim Sel_Task As MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(TaskID)))
                         If Not Sel_Task.Summary Then
                             CancelMessage = False
                             Dim ItemCostNew As Double
@@ -405,7 +405,7 @@ Public Class DALREBEX_Grid_Procure
                         End If
 
                     Case TaskName.DataPropertyName
-                        Dim Sel_Task As MSProject.Task = pj.Tasks(CLng(e.Row.GetCellValue(TaskID)))
+                        Dim Sel_Task As MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(TaskID)))
                         Try
                             Dim ItemCostNew As String = e.Value
                             Sel_Task.Name = ItemCostNew
@@ -530,7 +530,7 @@ Public Class DALREBEX_Grid_Procure
             If row.NestedRows.Count = 1 AndAlso TypeOf row.NestedRows(0) Is NestedGridRow Then
                 Dim NestRow As WinFrame.WinGrid.NestedGridRow = row.NestedRows(0)
                 For Each Task_ In NestRow.NestedGrid.Rows
-                    DALREBEX_Grid_SMR_LoadRefresh.TaskProcurementCost_Recalc(pj.Tasks(Task_.GetCellValue(Task_.Grid.Columns("TaskUID_Nested"))))
+                    DALREBEX_Grid_SMR_LoadRefresh.TaskProcurementCost_Recalc(pj.Tasks.UniqueID(Task_.GetCellValue(Task_.Grid.Columns("TaskUID_Nested"))))
                 Next Task_
                 DALREBEX_Grid_Payments_LoadRefresh.CostIN_PaymentsOUT_Sync(pj)
             End If
@@ -542,7 +542,7 @@ Public Class DALREBEX_Grid_Procure
         Dim ExistingSwitcher As Boolean = DALREBEX_Handlers.AsgBeforeChangeEventAllow
         If ExistingSwitcher Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = False
         Try
-            Dim SelTask As MSProject.Task = pj.Tasks(e.Row.GetCellValue(TaskID))
+            Dim SelTask As MSProject.Task = pj.Tasks.UniqueID(e.Row.GetCellValue(TaskID))
             If SelTask.Summary Then
                 MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.ActsINClick_Summ, vbNewLine), MsgBoxStyle.Information)
             Else
@@ -683,7 +683,7 @@ Public Class DALREBEX_Grid_Procure
                 If Not GridCell_.Grid.IsNested Then
                     ' This local inTask is the task of the clicked row and shadows the form's
                     ' field in every branch below.
-                    Dim inTask As MSProject.Task = pj.Tasks(CLng(GridCell_.ParentRow.GetCellValue(TaskID)))
+                    Dim inTask As MSProject.Task = pj.Tasks.UniqueID(CLng(GridCell_.ParentRow.GetCellValue(TaskID)))
                     If Not inTask.Summary Then
                         Select Case GridCell_.ParentColumn.DataPropertyName
                             Case "ResToProcure"
@@ -977,7 +977,7 @@ Public Class DALREBEX_Grid_Procure
             Try
                 ' The target is still the cell that was selected when the menu opened.
                 Dim ActiveGridCell As GridCell = SGrid_Procure.SelectedElements(0)
-                Dim SelectedTask As MSProject.Task = pj.Tasks(CLng(ActiveGridCell.ParentRow.GetCellValue(TaskID)))
+                Dim SelectedTask As MSProject.Task = pj.Tasks.UniqueID(CLng(ActiveGridCell.ParentRow.GetCellValue(TaskID)))
                 SelectedTask.Text25 = NewResource.Name
                 If NewResource.Type = MSProject.PjResourceTypes.pjResourceTypeMaterial Then
                     SelectedTask.Text30 = NewResource.MaterialLabel
@@ -1032,7 +1032,7 @@ Public Class DALREBEX_Grid_Procure
             End If
 
             Dim ActiveGridCell As GridCell = SGrid_Procure.SelectedElements(0)
-            Dim SelectedTask As MSProject.Task = pj.Tasks(CLng(ActiveGridCell.ParentRow.GetCellValue(TaskID)))
+            Dim SelectedTask As MSProject.Task = pj.Tasks.UniqueID(CLng(ActiveGridCell.ParentRow.GetCellValue(TaskID)))
             Dim ResourceAssigned As Boolean = False
             For Each Asg_ As MSProject.Assignment In SelectedTask.Assignments
                 ' Re-picking a supplier that is already assigned to the task changes nothing.
@@ -1102,7 +1102,7 @@ Public Class DALREBEX_Grid_Procure
             Dim InputedTask As Microsoft.Office.Interop.MSProject.Task
             If SGrid_Procure.ActiveGrid.SelectedElementCount = 1 AndAlso SGrid_Procure.ActiveGrid.SelectedElements(0).[GetType]() Is GetType(GridCell) Then
                 Dim GridCell_ As GridCell = SGrid_Procure.ActiveGrid.SelectedElements(0)
-                Dim ActiveTask As MSProject.Task = pj.Tasks(CLng(GridCell_.ParentRow.GetCellValue(TaskID)))
+                Dim ActiveTask As MSProject.Task = pj.Tasks.UniqueID(CLng(GridCell_.ParentRow.GetCellValue(TaskID)))
                 If ActiveTask IsNot Nothing Then
 
                     Dim ExistingSwitcher As Boolean = DALREBEX_Handlers.AsgBeforeChangeEventAllow
@@ -1141,7 +1141,7 @@ Public Class DALREBEX_Grid_Procure
             Dim InputedTask As Microsoft.Office.Interop.MSProject.Task
             If SGrid_Procure.ActiveGrid.SelectedElementCount = 1 AndAlso SGrid_Procure.ActiveGrid.SelectedElements(0).[GetType]() Is GetType(GridCell) Then
                 Dim GridCell_ As GridCell = SGrid_Procure.ActiveGrid.SelectedElements(0)
-                Dim ActiveTask As MSProject.Task = pj.Tasks(CLng(GridCell_.ParentRow.GetCellValue(TaskID)))
+                Dim ActiveTask As MSProject.Task = pj.Tasks.UniqueID(CLng(GridCell_.ParentRow.GetCellValue(TaskID)))
                 If ActiveTask IsNot Nothing Then
                     Dim ExistingSwitcher As Boolean = DALREBEX_Handlers.AsgBeforeChangeEventAllow
                     If ExistingSwitcher Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = False

@@ -262,7 +262,7 @@ Public Class DALREBEX_Grid_Procure_LoadRefresh
             If unid = 0 Then
                 tsk = pj.ProjectSummaryTask
             Else
-                tsk = pj.Tasks(unid)
+                tsk = pj.Tasks.UniqueID(unid)
             End If
 
             ' For a summary root only the nested rows are walked, and the leaf-only columns below
@@ -526,7 +526,7 @@ Public Class DALREBEX_Grid_Procure_LoadRefresh
         For Each newRow In SummaryRow.NestedRows
             ' Rows are tied to tasks only through the TaskID cell, which load filled with the
             ' task's UniqueID.
-            t_a_sk = pj.Tasks(CLng(newRow.GetCellValue(SGrid.Columns("TaskID"))))
+            t_a_sk = pj.Tasks.UniqueID(CLng(newRow.GetCellValue(SGrid.Columns("TaskID"))))
 
             'Name
             If Not newRow.GetCellValue(SGrid.Columns("TaskName")) = t_a_sk.Name Then

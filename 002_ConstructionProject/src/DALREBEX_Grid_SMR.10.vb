@@ -24,7 +24,7 @@ Partial Public Class DALREBEX_Grid_SMR
 					If Not SelCell.Grid.IsNested Then
 						' The TaskID text is converted with CLng. Non-numeric text throws, which
 						' shows the error box and cancels the menu.
-						CurTask = pj.Tasks(CLng(SelCell.ParentRow.Cells(TaskID.Index).Text))
+						CurTask = pj.Tasks.UniqueID(CLng(SelCell.ParentRow.Cells(TaskID.Index).Text))
 						If Not CurTask.Summary Then
 							With SelCell.ParentColumn
 								Select Case .DataPropertyName
@@ -224,7 +224,7 @@ Partial Public Class DALREBEX_Grid_SMR
 					Else
 						' In a nested grid, the task ID comes from the TaskID_Nested column value
 						' instead of the cell text.
-						CurTask = pj.Tasks(CLng(SelCell.ParentRow.GetCellValue(SelCell.ParentRow.Grid.Columns("TaskID_Nested"))))
+						CurTask = pj.Tasks.UniqueID(CLng(SelCell.ParentRow.GetCellValue(SelCell.ParentRow.Grid.Columns("TaskID_Nested"))))
 						Select Case SelCell.ParentColumn.DataPropertyName
 							Case "Resource_Nested"
 								ContextMenuStrip1.Items(0).Visible = False

@@ -269,9 +269,9 @@ Partial Public Class DALREBEX_Grid_SMR
             Dim SelTask As MPJ.Task
 
             If Not SelCell.Grid.IsNested Then
-                SelTask = pj.Tasks(CLng(SelCell.ParentRow.GetCellValue(SelCell.ParentRow.Grid.Columns("TaskID"))))
+                SelTask = pj.Tasks.UniqueID(CLng(SelCell.ParentRow.GetCellValue(SelCell.ParentRow.Grid.Columns("TaskID"))))
             Else
-                SelTask = pj.Tasks(CLng(SelCell.ParentRow.GetCellValue(SelCell.ParentRow.Grid.Columns("TaskID_Nested"))))
+                SelTask = pj.Tasks.UniqueID(CLng(SelCell.ParentRow.GetCellValue(SelCell.ParentRow.Grid.Columns("TaskID_Nested"))))
             End If
 
             Dim resToAssign As Resource = Nothing
@@ -296,9 +296,9 @@ Partial Public Class DALREBEX_Grid_SMR
             ElseIf e.ClickedItem.Name = "_AssignMany" Then
                 ' Определяем задание, на которое будет назначен ресурс
                 If Not SelCell.Grid.IsNested Then
-                    SelTask = pj.Tasks(CLng(SelCell.ParentRow.GetCellValue(SelCell.ParentRow.Grid.Columns("TaskID"))))
+                    SelTask = pj.Tasks.UniqueID(CLng(SelCell.ParentRow.GetCellValue(SelCell.ParentRow.Grid.Columns("TaskID"))))
                 Else
-                    SelTask = pj.Tasks(CLng(SelCell.ParentRow.GetCellValue(SelCell.ParentRow.Grid.Columns("TaskID_Nested"))))
+                    SelTask = pj.Tasks.UniqueID(CLng(SelCell.ParentRow.GetCellValue(SelCell.ParentRow.Grid.Columns("TaskID_Nested"))))
                 End If
 
                 Dim ListOfGreatedAssignment As List(Of Resource)
@@ -502,7 +502,7 @@ Partial Public Class DALREBEX_Grid_SMR
             ' Если пользователь выбрал строку с ресурсом, то
             If SelCell.Grid.IsNested Then
                 ' СЧИТЫВАЕМ НОМЕР ЗАДАНИЯ
-                SelTask = pj.Tasks(CLng(SelCell.ParentRow.GetCellValue(SelCell.ParentRow.Grid.Columns("TaskID_Nested"))))
+                SelTask = pj.Tasks.UniqueID(CLng(SelCell.ParentRow.GetCellValue(SelCell.ParentRow.Grid.Columns("TaskID_Nested"))))
 
                 ' СЧИТЫВАЕМ НОМЕР НАЗНАЧЕНИЯ
                 SelAssignment = ConstructionProject.DALREBEX_Grid_SMR_LoadRefresh.GetAssignmentByIndex(SelTask, CLng(SelCell.ParentRow.GetCellValue(SelCell.ParentRow.Grid.Columns("AssgID_Nested"))))

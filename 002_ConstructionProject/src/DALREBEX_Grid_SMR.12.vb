@@ -25,7 +25,7 @@ Partial Public Class DALREBEX_Grid_SMR
                 ' pj.Tasks.
                 Dim activeCell As WF.GridCell = Me.SGrid_SMR.ActiveGrid.SelectedElements(0)
 
-                Dim selTask As Task = pj.Tasks(CLng(activeCell.ParentRow.Cells(TaskID.Index).Text))
+                Dim selTask As Task = pj.Tasks.UniqueID(CLng(activeCell.ParentRow.Cells(TaskID.Index).Text))
 
                 Dim guid_ As Guid = Guid.NewGuid
 
@@ -116,7 +116,7 @@ Partial Public Class DALREBEX_Grid_SMR
 
                 Dim activeCell As WF.GridCell = Me.SGrid_SMR.ActiveGrid.SelectedElements(0)
 
-                selTask = pj.Tasks(CLng(activeCell.ParentRow.Cells(TaskID.Index).Text))
+                selTask = pj.Tasks.UniqueID(CLng(activeCell.ParentRow.Cells(TaskID.Index).Text))
 
                 If Not selTask.Summary Then
 
@@ -183,7 +183,7 @@ Partial Public Class DALREBEX_Grid_SMR
             Dim tUid As Int64
 
             If Int64.TryParse(row_.GetCellValue(TaskID), tUid) Then
-                Dim nestedTask As MSProject.Task = pj.Tasks(tUid)
+                Dim nestedTask As MSProject.Task = pj.Tasks.UniqueID(tUid)
 
                 If CBool(nestedTask.Summary) Then
 
@@ -214,7 +214,7 @@ Partial Public Class DALREBEX_Grid_SMR
 
         Try
             Dim activeCell As WF.GridCell = Me.SGrid_SMR.ActiveGrid.SelectedElements(0)
-            Dim selTask As Task = pj.Tasks(CLng(activeCell.ParentRow.Cells(TaskID.Index).Text))
+            Dim selTask As Task = pj.Tasks.UniqueID(CLng(activeCell.ParentRow.Cells(TaskID.Index).Text))
 
             Dim SelectedCostOUT As Double = 0
             ' If the cell value does not parse, SelectedCostOUT stays 0 and no warning is shown.
@@ -281,7 +281,7 @@ Partial Public Class DALREBEX_Grid_SMR
 
     Private Sub TSMI7_SetComplexTask_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TSMI7_SetComplexTask.Click
         Dim activeCell As WF.GridCell = Me.SGrid_SMR.ActiveGrid.SelectedElements(0)
-        Dim selTask As Task = pj.Tasks(CLng(activeCell.ParentRow.Cells(TaskID.Index).Text))
+        Dim selTask As Task = pj.Tasks.UniqueID(CLng(activeCell.ParentRow.Cells(TaskID.Index).Text))
 
         Me.Cursor = Cursors.WaitCursor
 
@@ -315,7 +315,7 @@ Partial Public Class DALREBEX_Grid_SMR
     ''' </summary>
     Public Sub FValueScale(ByVal scale As Double, SelRow As WF.GridRow)
         For Each r_ As WF.GridRow In SelRow.NestedRows
-            If pj.Tasks(CLng(r_.Cells(TaskID.Index).Text)).Summary Then
+            If pj.Tasks.UniqueID(CLng(r_.Cells(TaskID.Index).Text)).Summary Then
                 Call FValueScale(scale, r_)
             Else
                 Dim tFvalue As Double
@@ -332,7 +332,7 @@ Partial Public Class DALREBEX_Grid_SMR
             ' GridCell.
             If Me.SGrid_SMR.ActiveGrid.SelectedElementCount = 1 AndAlso GetType(WF.GridCell).Equals(Me.SGrid_SMR.ActiveGrid.SelectedElements(0).GetType) Then
                 Dim activeCell As WF.GridCell = Me.SGrid_SMR.ActiveGrid.SelectedElements(0)
-                Dim selTask As Task = pj.Tasks(CLng(activeCell.ParentRow.GetCellValue(TaskID)))
+                Dim selTask As Task = pj.Tasks.UniqueID(CLng(activeCell.ParentRow.GetCellValue(TaskID)))
 
                 If selTask IsNot Nothing Then
 
@@ -375,7 +375,7 @@ Partial Public Class DALREBEX_Grid_SMR
                 ' Only nested rows get a task after them. A top-level selection does nothing.
                 If activeCell.ParentRow.ParentRow IsNot Nothing Then
 
-                    Dim selTask As Task = pj.Tasks(CLng(activeCell.ParentRow.GetCellValue(TaskID)))
+                    Dim selTask As Task = pj.Tasks.UniqueID(CLng(activeCell.ParentRow.GetCellValue(TaskID)))
 
                     If selTask IsNot Nothing Then
 
@@ -415,7 +415,7 @@ Partial Public Class DALREBEX_Grid_SMR
             If Me.SGrid_SMR.ActiveGrid.SelectedElementCount = 1 AndAlso GetType(WF.GridCell).Equals(Me.SGrid_SMR.ActiveGrid.SelectedElements(0).GetType) Then
                 Dim activeCell As WF.GridCell = Me.SGrid_SMR.ActiveGrid.SelectedElements(0)
 
-                Dim selTask As Task = pj.Tasks(CLng(activeCell.ParentRow.GetCellValue(TaskID)))
+                Dim selTask As Task = pj.Tasks.UniqueID(CLng(activeCell.ParentRow.GetCellValue(TaskID)))
 
                 If selTask IsNot Nothing Then
 

@@ -222,7 +222,7 @@ Partial Public Class DALREBEX_Grid_SMR
             For Each row As GridRow In SelRow.NestedRows
                 ' The task is looked up from the TaskID cell text, so that column must hold a
                 ' numeric task ID.
-                Dim TaskRowed As Task = pj.Tasks(CLng(row.Cells(TaskID.Index).Text))
+                Dim TaskRowed As Task = pj.Tasks.UniqueID(CLng(row.Cells(TaskID.Index).Text))
                 If TaskRowed.Summary Then AssignSubcontractorToSummary(row, Res) : Continue For
                 Dim IsAnySubconExist As Boolean = False
                 Dim exist_asg As Assignment = Nothing

@@ -13,7 +13,7 @@ Partial Public Class DALREBEX_Grid_SMR
     Private Function AssignSubcontractor(ByVal SelRow As WinFrame.WinGrid.GridRow, ByVal SelRes As Microsoft.Office.Interop.MSProject.Resource) As Boolean
         AssignSubcontractor = True
         Try
-            Dim CurTask As Microsoft.Office.Interop.MSProject.Task = pj.Tasks(CLng(SelRow.Cells(TaskID.Index).Text))
+            Dim CurTask As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.UniqueID(CLng(SelRow.Cells(TaskID.Index).Text))
 
             ' Assignments flagged by an earlier run are removed, so only the new one carries
             ' Flag20 as the subcontractor assignment.

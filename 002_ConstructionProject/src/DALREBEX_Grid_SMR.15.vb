@@ -33,7 +33,7 @@ Partial Public Class DALREBEX_Grid_SMR
 
             ' A task ID cell that is not numeric throws here and ends the call with an empty
             ' result.
-            pjTask = Me.pj.Tasks(CLng(TaskID))
+            pjTask = Me.pj.Tasks.UniqueID(CLng(TaskID))
 
             If pjTask IsNot Nothing AndAlso
                 Not pjTask.Summary AndAlso

@@ -28,7 +28,7 @@ Partial Public Class DALREBEX_Grid_SMR
                     ' instead of being written.
                     Dim newname As String = Misc.ReplaceForbiddenSymbolsForTaskname(e.Value.ToString, " ")
                     If Not String.IsNullOrEmpty(newname) Then
-                        Dim t As MSProject.Task = pj.Tasks(e.Row.GetCellValue(TaskID))
+                        Dim t As MSProject.Task = pj.Tasks.UniqueID(e.Row.GetCellValue(TaskID))
                         e.Value = newname
                         t.Name = newname
                     Else
@@ -64,7 +64,7 @@ Partial Public Class DALREBEX_Grid_SMR
                     ' Only the number before the first space is read, so text like "0.5 unit/unit"
                     ' parses. LTrim stops a leading space from making the first token empty.
                     If Double.TryParse(Split(LTrim(e.Value), " ")(0), v) Then
-                        Dim t As MSProject.Task = pj.Tasks(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
+                        Dim t As MSProject.Task = pj.Tasks.UniqueID(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
                         ' The edit starts out rejected. It is accepted only when the task exists,
                         ' Number20 is nonzero and the quantity change succeeds.
                         e.Cancel = True
@@ -84,7 +84,7 @@ Partial Public Class DALREBEX_Grid_SMR
                         e.Cancel = True
                     End If
                 Case "TaskPerformance_Nested"
-                    Dim t As MSProject.Task = pj.Tasks(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
+                    Dim t As MSProject.Task = pj.Tasks.UniqueID(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
                     ' The edit starts out rejected, so every path that does not reach a successful
                     ' change reverts the cell, including a parse failure.
                     e.Cancel = True
@@ -215,7 +215,7 @@ Partial Public Class DALREBEX_Grid_SMR
                         End If
                     End If
                 Case "Units_Nested"
-                    Dim t As MSProject.Task = pj.Tasks(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
+                    Dim t As MSProject.Task = pj.Tasks.UniqueID(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
                     ' The edit starts out rejected. Material assignments fall through the Select
                     ' and leave it that way.
                     e.Cancel = True
@@ -289,7 +289,7 @@ Partial Public Class DALREBEX_Grid_SMR
                 Case "CostRateTableIN"
                     Try
                         e.Value = CType(CInt(e.Value), DALREBEX_Constants.RateTablesApplied)
-                        Dim t As MSProject.Task = pj.Tasks(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
+                        Dim t As MSProject.Task = pj.Tasks.UniqueID(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
                         Dim a As MSProject.Assignment = DALREBEX_Grid_SMR_LoadRefresh.GetAssignmentByIndex(t, e.Row.GetCellValue(e.Row.Grid.Columns("AssgID_Nested")))
                         ' Flag14 on the assignment locks its IN costs, which makes the rate table
                         ' read-only here.
@@ -332,7 +332,7 @@ Partial Public Class DALREBEX_Grid_SMR
                 Case "CostRateTableOUT"
                     Try
                         e.Value = CType(CInt(e.Value), DALREBEX_Constants.RateTablesApplied)
-                        Dim t As MSProject.Task = pj.Tasks(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
+                        Dim t As MSProject.Task = pj.Tasks.UniqueID(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
                         Dim a As MSProject.Assignment = DALREBEX_Grid_SMR_LoadRefresh.GetAssignmentByIndex(t, e.Row.GetCellValue(e.Row.Grid.Columns("AssgID_Nested")))
                         a.Number13 = e.Value
                         If t.Flag15 Then
@@ -360,7 +360,7 @@ Partial Public Class DALREBEX_Grid_SMR
                         e.Cancel = True
                     End Try
                 Case "ItemCostIN_Res"
-                    Dim t As MSProject.Task = pj.Tasks(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
+                    Dim t As MSProject.Task = pj.Tasks.UniqueID(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
                     ' Flag14 on the assignment blocks edits to its IN cost.
                     If Not DALREBEX_Grid_SMR_LoadRefresh.GetAssignmentByIndex(t, e.Row.GetCellValue(e.Row.Grid.Columns("AssgID_Nested"))).Flag14 Then
                         Dim v As Double
@@ -376,7 +376,7 @@ Partial Public Class DALREBEX_Grid_SMR
                         e.Cancel = True
                     End If
                 Case "ItemCostOUT_Res"
-                    Dim t As MSProject.Task = pj.Tasks(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
+                    Dim t As MSProject.Task = pj.Tasks.UniqueID(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
                     Dim a As MSProject.Assignment = DALREBEX_Grid_SMR_LoadRefresh.GetAssignmentByIndex(t, e.Row.GetCellValue(e.Row.Grid.Columns("AssgID_Nested")))
                     Dim v As Double
                     If PPInterop.ParseNumber(e.Value, v) Then
@@ -386,7 +386,7 @@ Partial Public Class DALREBEX_Grid_SMR
                         e.Cancel = True
                     End If
                 Case "CostIN_Res"
-                    Dim t As MSProject.Task = pj.Tasks(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
+                    Dim t As MSProject.Task = pj.Tasks.UniqueID(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
                     If Not DALREBEX_Grid_SMR_LoadRefresh.GetAssignmentByIndex(t, e.Row.GetCellValue(e.Row.Grid.Columns("AssgID_Nested"))).Flag14 Then
                         Dim v As Double
                         If PPInterop.ParseNumber(e.Value, v) Then
@@ -409,7 +409,7 @@ Partial Public Class DALREBEX_Grid_SMR
                         e.Cancel = True
                     End If
                 Case "CostOUT_Res"
-                    Dim t As MSProject.Task = pj.Tasks(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
+                    Dim t As MSProject.Task = pj.Tasks.UniqueID(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
                     Dim a As MSProject.Assignment = DALREBEX_Grid_SMR_LoadRefresh.GetAssignmentByIndex(t, e.Row.GetCellValue(e.Row.Grid.Columns("AssgID_Nested")))
                     Dim v As Double
                     If PPInterop.ParseNumber(e.Value, v) Then
@@ -424,7 +424,7 @@ Partial Public Class DALREBEX_Grid_SMR
                         e.Cancel = True
                     End If
                 Case "VA_Res"
-                    Dim t As MSProject.Task = pj.Tasks(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
+                    Dim t As MSProject.Task = pj.Tasks.UniqueID(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
                     Dim a As MSProject.Assignment = DALREBEX_Grid_SMR_LoadRefresh.GetAssignmentByIndex(t, e.Row.GetCellValue(e.Row.Grid.Columns("AssgID_Nested")))
                     Dim v As Double
                     If Double.TryParse(e.Value, v) Then
@@ -448,7 +448,7 @@ Partial Public Class DALREBEX_Grid_SMR
                     End If
 
                 Case "VAvalue_Res"
-                    Dim t As MSProject.Task = pj.Tasks(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
+                    Dim t As MSProject.Task = pj.Tasks.UniqueID(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))
                     Dim a As MSProject.Assignment = DALREBEX_Grid_SMR_LoadRefresh.GetAssignmentByIndex(t, e.Row.GetCellValue(e.Row.Grid.Columns("AssgID_Nested")))
                     Dim v As Double
                     If Double.TryParse(e.Value, v) Then
@@ -476,7 +476,7 @@ Partial Public Class DALREBEX_Grid_SMR
                     Dim tm As Double
                     ' Only the number before the first space is parsed, so "5 d" gives 5.
                     If Double.TryParse(Split(e.Value, " ")(0), tm) Then
-                        Dim t As MSProject.Task = pj.Tasks(e.Row.GetCellValue(TaskID))
+                        Dim t As MSProject.Task = pj.Tasks.UniqueID(e.Row.GetCellValue(TaskID))
                         ' Changing a non-Flag20 summary task's duration needs confirmation. The
                         ' change goes ahead on OK or when doNotAsk comes back set.
                         If t.Summary AndAlso Not t.Flag20 Then
@@ -504,7 +504,7 @@ Partial Public Class DALREBEX_Grid_SMR
                     End If
                 Case Start.DataPropertyName
                     ' The task ID is read from the cell text rather than the cell value.
-                    Dim t As MSProject.Task = pj.Tasks(CInt(e.Row.Cells(TaskID.Index).Text))
+                    Dim t As MSProject.Task = pj.Tasks.UniqueID(CInt(e.Row.Cells(TaskID.Index).Text))
                     If Not t.Summary Then
                         Try
                             Select Case MsgBox(
@@ -554,7 +554,7 @@ Partial Public Class DALREBEX_Grid_SMR
                         End Try
                     End If
                 Case Finish.DataPropertyName
-                    Dim t As MSProject.Task = pj.Tasks(CInt(e.Row.Cells(TaskID.Index).Text))
+                    Dim t As MSProject.Task = pj.Tasks.UniqueID(CInt(e.Row.Cells(TaskID.Index).Text))
                     If Not t.Summary Then
                         Try
                             Select Case MsgBox(

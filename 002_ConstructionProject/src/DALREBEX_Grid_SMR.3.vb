@@ -87,7 +87,7 @@ Partial Public Class DALREBEX_Grid_SMR
                             Try
                                 ' The TaskID cell text is the key into pj.Tasks. A non-numeric ID
                                 ' throws and ends up as cancel.
-                                Dim TaskResult As MSProject.Task = pj.Tasks(CLng(e.Row.Cells(TaskID.Index).Text))
+                                Dim TaskResult As MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.Cells(TaskID.Index).Text))
                                 ' The unit is only changed on tasks with zero percent complete.
                                 If TaskResult.PercentComplete = 0 Then
                                     TaskResult.Text30 = NewMeasureNorm
@@ -157,7 +157,7 @@ Partial Public Class DALREBEX_Grid_SMR
                     Case "ItemCostIN_Res"
                         ' Assignments with Flag14 set are locked against cost edits, so the paste
                         ' is rejected.
-                        If Not GetAssignmentByIndex(pj.Tasks(CLng(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))), e.Row.GetCellValue(e.Row.Grid.Columns("AssgID_Nested"))).Flag14 Then
+                        If Not GetAssignmentByIndex(pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))), e.Row.GetCellValue(e.Row.Grid.Columns("AssgID_Nested"))).Flag14 Then
                             Dim nVal As Double
                             If ParseNumber(e.Value, nVal) Then
                                 cancel = Me.ItemCostIN_Res_changing(e.Row, nVal)
@@ -170,7 +170,7 @@ Partial Public Class DALREBEX_Grid_SMR
                         End If
 
                     Case "ItemCostOUT_Res"
-                        If Not GetAssignmentByIndex(pj.Tasks(CLng(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))), e.Row.GetCellValue(e.Row.Grid.Columns("AssgID_Nested"))).Flag14 Then
+                        If Not GetAssignmentByIndex(pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))), e.Row.GetCellValue(e.Row.Grid.Columns("AssgID_Nested"))).Flag14 Then
                             Dim nVal As Double
                             If ParseNumber(e.Value, nVal) Then
                                 cancel = Me.ItemCostOUT_Res_changing(e.Row, nVal)
@@ -183,7 +183,7 @@ Partial Public Class DALREBEX_Grid_SMR
                         End If
 
                     Case "CostIN_Res"
-                        If Not GetAssignmentByIndex(pj.Tasks(CLng(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))), e.Row.GetCellValue(e.Row.Grid.Columns("AssgID_Nested"))).Flag14 Then
+                        If Not GetAssignmentByIndex(pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))), e.Row.GetCellValue(e.Row.Grid.Columns("AssgID_Nested"))).Flag14 Then
                             Dim nVal As Double
                             If ParseNumber(e.Value, nVal) Then
                                 'делаем расчёт комплексной цены ресурса без OH и EP на единицу измерения
@@ -202,7 +202,7 @@ Partial Public Class DALREBEX_Grid_SMR
                         End If
 
                     Case "CostOUT_Res"
-                        If Not GetAssignmentByIndex(pj.Tasks(CLng(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))), e.Row.GetCellValue(e.Row.Grid.Columns("AssgID_Nested"))).Flag14 Then
+                        If Not GetAssignmentByIndex(pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(e.Row.Grid.Columns("TaskID_Nested")))), e.Row.GetCellValue(e.Row.Grid.Columns("AssgID_Nested"))).Flag14 Then
                             Dim nVal As Double
                             If ParseNumber(e.Value, nVal) Then
                                 'делаем расчёт комплексной цены ресурса без OH и EP на единицу измерения
@@ -240,7 +240,7 @@ Partial Public Class DALREBEX_Grid_SMR
                         End If
 
                     Case Start.DataPropertyName
-                        Dim Task As MSProject.Task = pj.Tasks(CLng(e.Row.Cells(TaskID.Index).Text))
+                        Dim Task As MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.Cells(TaskID.Index).Text))
                         ' Summary tasks are left unchanged, and cancel stays False for them.
                         If Not Task.Summary Then
                             Try
@@ -257,7 +257,7 @@ Partial Public Class DALREBEX_Grid_SMR
                         End If
 
                     Case Finish.DataPropertyName
-                        Dim Task As MSProject.Task = pj.Tasks(CLng(e.Row.Cells(TaskID.Index).Text))
+                        Dim Task As MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.Cells(TaskID.Index).Text))
                         If Not Task.Summary Then
                             Try
                                 ' The finish date becomes a Finish No Later Than constraint.

@@ -33,7 +33,7 @@ Partial Public Class DALREBEX_Grid_SMR
                     If tsk IsNot Nothing Then
                         Ftsk = tsk
                     Else
-                        Ftsk = pj.Tasks(row.Cells(TaskID.Index).Text)
+                        Ftsk = pj.Tasks.UniqueID(row.Cells(TaskID.Index).Text)
                     End If
 #End Region
 
@@ -239,7 +239,7 @@ Partial Public Class DALREBEX_Grid_SMR
 
 
         Try
-            Dim ntsk As Microsoft.Office.Interop.MSProject.Task = pj.Tasks(row.GetCellValue(row.Grid.Columns("TaskID_Nested")))
+            Dim ntsk As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.UniqueID(row.GetCellValue(row.Grid.Columns("TaskID_Nested")))
             ' Captured before any edit, so the assignment end can be pinned back to these dates.
             Nfinish = ntsk.Finish : nstart = ntsk.Start
             ' Automatic calculation makes Work and the dates read back below reflect Project's

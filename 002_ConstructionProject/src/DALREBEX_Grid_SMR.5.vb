@@ -35,10 +35,10 @@ Partial Public Class DALREBEX_Grid_SMR
             If Not tsk Is Nothing Then
                 curTsk = tsk
             ElseIf row.Grid.IsNested Then
-                curTsk = pj.Tasks(CType(row.GetCellValue(row.Grid.Columns("TaskID_Nested")), Long))
+                curTsk = pj.Tasks.UniqueID(CType(row.GetCellValue(row.Grid.Columns("TaskID_Nested")), Long))
             Else
 
-                curTsk = pj.Tasks(CType(row.Cells(TaskID.Index).Text, Long))
+                curTsk = pj.Tasks.UniqueID(CType(row.Cells(TaskID.Index).Text, Long))
             End If
 
 
@@ -142,9 +142,9 @@ Partial Public Class DALREBEX_Grid_SMR
             Dim tsk As Microsoft.Office.Interop.MSProject.Task = Nothing
 
             If row.Grid.IsNested Then
-                tsk = pj.Tasks(CType(row.GetCellValue(row.Grid.Columns("TaskID_Nested")), Long))
+                tsk = pj.Tasks.UniqueID(CType(row.GetCellValue(row.Grid.Columns("TaskID_Nested")), Long))
             Else
-                tsk = pj.Tasks(CType(row.Cells(TaskID.Index).Text, Long))
+                tsk = pj.Tasks.UniqueID(CType(row.Cells(TaskID.Index).Text, Long))
 
             End If
 
@@ -243,7 +243,7 @@ Partial Public Class DALREBEX_Grid_SMR
             Dim tsk As Microsoft.Office.Interop.MSProject.Task
 
             ' Always reads the top-level TaskID column, never the nested one.
-            tsk = pj.Tasks(CType(row.Cells(TaskID.Index).Text, Long))
+            tsk = pj.Tasks.UniqueID(CType(row.Cells(TaskID.Index).Text, Long))
 
 
             ' Summary rows never take a unit cost. The warning is shown only for flagged
@@ -323,7 +323,7 @@ Partial Public Class DALREBEX_Grid_SMR
         If RestartCatchAsgEvents Then AsgBeforeChangeEventAllow = False
 
         Try
-            Dim tsk As Microsoft.Office.Interop.MSProject.Task = pj.Tasks(CType(row.GetCellValue(row.Grid.Columns("TaskID_Nested")), Long))
+            Dim tsk As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.UniqueID(CType(row.GetCellValue(row.Grid.Columns("TaskID_Nested")), Long))
             Dim ExceptionAssg As Microsoft.Office.Interop.MSProject.Assignment
 
             ' Nested resource row; the assignment is looked up by its index within the task.

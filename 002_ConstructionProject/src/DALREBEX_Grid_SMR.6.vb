@@ -22,7 +22,7 @@ Partial Public Class DALREBEX_Grid_SMR
         If AsgBeforeChangeEventAllow_old = True Then AsgBeforeChangeEventAllow = False
         Try
             TempAsg = Nothing
-            Dim Task As MSP.Task = pj.Tasks(CLng(row.Cells(TaskID.Index).Text))
+            Dim Task As MSP.Task = pj.Tasks.UniqueID(CLng(row.Cells(TaskID.Index).Text))
 
             If Task.Summary = True Then
                 If Task.Flag20 = True Then
@@ -155,7 +155,7 @@ Partial Public Class DALREBEX_Grid_SMR
         Dim AsgBeforeChangeEventAllow_old As Boolean = AsgBeforeChangeEventAllow
         If AsgBeforeChangeEventAllow_old = True Then AsgBeforeChangeEventAllow = False
         Try
-            Dim Task As MSP.Task = pj.Tasks(CLng(row.GetCellValue(row.Grid.Columns("TaskID_Nested"))))
+            Dim Task As MSP.Task = pj.Tasks.UniqueID(CLng(row.GetCellValue(row.Grid.Columns("TaskID_Nested"))))
             ' Nested rows carry their own task and assignment IDs, separate from the main TaskID
             ' column.
             Dim Asg As MSP.Assignment = GetAssignmentByIndex(Task, CLng(row.GetCellValue(row.Grid.Columns("AssgID_Nested"))))
@@ -194,7 +194,7 @@ Partial Public Class DALREBEX_Grid_SMR
         Dim AsgBeforeChangeEventAllow_old As Boolean = AsgBeforeChangeEventAllow
         If AsgBeforeChangeEventAllow_old = True Then AsgBeforeChangeEventAllow = False
         Try
-            Dim Task As MSP.Task = pj.Tasks(CLng(row.Cells(TaskID.Index).Text))
+            Dim Task As MSP.Task = pj.Tasks.UniqueID(CLng(row.Cells(TaskID.Index).Text))
             Dim TempAsg As MSP.Assignment
 
             If Task.Summary = True Then
@@ -265,7 +265,7 @@ Partial Public Class DALREBEX_Grid_SMR
         Dim AsgBeforeChangeEventAllow_old As Boolean = AsgBeforeChangeEventAllow
         If AsgBeforeChangeEventAllow_old = True Then AsgBeforeChangeEventAllow = False
         Try
-            Dim Task As MSP.Task = pj.Tasks(CLng(row.Cells(TaskID.Index).Text))
+            Dim Task As MSP.Task = pj.Tasks.UniqueID(CLng(row.Cells(TaskID.Index).Text))
 
             If Task.Summary = True Then
                 If Task.Flag20 = True Then
@@ -408,7 +408,7 @@ Partial Public Class DALREBEX_Grid_SMR
         Dim AsgBeforeChangeEventAllow_old As Boolean = AsgBeforeChangeEventAllow
         If AsgBeforeChangeEventAllow_old = True Then AsgBeforeChangeEventAllow = False
         Try
-            Dim TempAsg As MSP.Assignment = GetAssignmentByIndex(pj.Tasks(CLng(row.GetCellValue(row.Grid.Columns("TaskID_Nested")))), CLng(row.GetCellValue(row.Grid.Columns("AssgID_Nested"))))
+            Dim TempAsg As MSP.Assignment = GetAssignmentByIndex(pj.Tasks.UniqueID(CLng(row.GetCellValue(row.Grid.Columns("TaskID_Nested")))), CLng(row.GetCellValue(row.Grid.Columns("AssgID_Nested"))))
             If Not TempAsg Is Nothing Then
                 TempAsg.Flag16 = NewFlag16
             Else

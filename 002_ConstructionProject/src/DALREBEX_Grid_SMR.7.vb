@@ -21,7 +21,7 @@ Partial Public Class DALREBEX_Grid_SMR
         Try
             ' The task is found by the ID shown in the TaskID cell; non-numeric text throws and
             ' ends in the Catch, returning True.
-            Dim tsk As Task = pj.Tasks.Item(CLng(row.Cells(TaskID.Index).Text))
+            Dim tsk As Task = pj.Tasks.UniqueID(CLng(row.Cells(TaskID.Index).Text))
             If tsk.Summary Then
                 If ShowWarninig Then
                     ' A summary row asks once. Its children are then processed with ShowWarninig
@@ -110,7 +110,7 @@ Partial Public Class DALREBEX_Grid_SMR
         Dim previous_allow As Boolean = AsgBeforeChangeEventAllow
         If previous_allow Then AsgBeforeChangeEventAllow = False
         Try
-            Dim tsk As Task = pj.Tasks.Item(CLng(row.Cells(TaskID.Index).Text))
+            Dim tsk As Task = pj.Tasks.UniqueID(CLng(row.Cells(TaskID.Index).Text))
             If tsk.Summary Then
                 If ShowWarninig Then
                     If MsgBox(IIf(NewValue = CheckState.Checked, My.Resources.DALREBEXLoc_messages.SMR_ItemCostOUT_ch1, My.Resources.DALREBEXLoc_messages.SMR_ItemCostOUT_ch2),

@@ -12,7 +12,7 @@ Partial Public Class DALREBEX_Grid_SMR
             ' task ID is always read from the top-level row.
             If SelCell.ParentRow.Grid.IsNested Then SelCell = CType(CType(SelCell.Grid.ParentElement, WinFrame.WinGrid.GridRow).ParentRow.Cells(TaskName.Index), WinFrame.WinGrid.GridCell)
             Dim T As Microsoft.Office.Interop.MSProject.Task
-            T = pj.Tasks(CInt(SelCell.ParentRow.Cells(TaskID.Index).Text))
+            T = pj.Tasks.UniqueID(CInt(SelCell.ParentRow.Cells(TaskID.Index).Text))
             If T.Summary Then MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.ProcClick_Summ, vbCrLf), vbInformation) : Exit Sub
             Dim arr() As String
             Dim arr2() As String
@@ -54,7 +54,7 @@ Partial Public Class DALREBEX_Grid_SMR
                             ' A failing reference only shows a message; the remaining entries
                             ' still load.
                             Try
-                                PProc = pj.Tasks(PTID)
+                                PProc = pj.Tasks.UniqueID(PTID)
                                 money = 0
                                 If PProc IsNot Nothing Then
                                     ' Tasks not marked as procurement in Text29 are skipped

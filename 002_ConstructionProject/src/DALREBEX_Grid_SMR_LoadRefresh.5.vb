@@ -24,7 +24,7 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
         Try
             For j As Integer = 0 To SGrid.Rows.Count - 1
                 WGRow = SGrid.Rows(j)
-                task = pj.Tasks(CLng(WGRow.GetCellValue(SGrid.Columns!TaskID)))
+                task = pj.Tasks.UniqueID(CLng(WGRow.GetCellValue(SGrid.Columns!TaskID)))
 
                 'Если перед нами суммарная задача - запускаем обновление всех дочерних строк/задач
                 If task.Summary Then
@@ -65,7 +65,7 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
             If Long.TryParse(GrRow.GetCellValue(SGrid.Columns!TaskID), longTaskID) Then
 
                 Try
-                    SmrTask = pj.Tasks(longTaskID)
+                    SmrTask = pj.Tasks.UniqueID(longTaskID)
 
                     'В рамках обновление строки обновляем строку - LS
                     RowRefresh1(SGrid, GrRow, SmrTask, pj)

@@ -269,7 +269,7 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
                         (Double.TryParse(SubStrs(1), NumberStyles.Number, dFrmt_ru, coeff) OrElse
                          Double.TryParse(SubStrs(1), NumberStyles.Number, dFrmt_us, coeff)) Then
 
-                        Dim currentTask As Task = activeProject.Tasks(CInt(M))
+                        Dim currentTask As Task = activeProject.Tasks.UniqueID(CInt(M))
                         Dim curTsk_Proc As Double = 0
                         If currentTask IsNot Nothing AndAlso
                             DALREBEX_Main.CheckInStr("PRC,Закупки,Закупівлі",

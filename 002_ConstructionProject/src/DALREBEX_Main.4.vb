@@ -189,7 +189,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                         End If
                     Next
                 Else
-                    Dim fAsg As Assignment = Asg.Resource.Assignments.Item(Asg.UniqueID)
+                    Dim fAsg As Assignment = Asg.Resource.Assignments.UniqueID(Asg.UniqueID)
 
                     If Not Asg.Cost10.Equals(fAsg.Cost10) Then fAsg.Cost10 = Asg.Cost10
                     If Not Asg.Cost9.Equals(fAsg.Cost9) Then fAsg.Cost9 = Asg.Cost9

@@ -563,7 +563,7 @@ Module Misc
         If SM.SummaryTaskId > 0 Then
             PPInterop.application.FilterClear()
             Dim summaryTaskId As Integer = -1
-            Dim cutTaskId As Integer = 0
+            Dim cutTaskId As Integer = tasks.Count
 
             For Each task As Microsoft.Office.Interop.MSProject.Task In tasks
                 ' Blank task rows are Nothing, and the null-conditional result then counts as

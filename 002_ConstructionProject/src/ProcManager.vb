@@ -78,7 +78,7 @@ Public Class ProcManager
     Private Sub FilterRow(ByVal _row As WinFrame.WinGrid.GridRow)
         For Each row As WinFrame.WinGrid.GridRow In _row.NestedRows
             Try
-                If Not pj.Tasks(CLng(row.GetCellValue(TaskID))).Summary Then
+                If Not pj.Tasks.UniqueID(CLng(row.GetCellValue(TaskID))).Summary Then
                     ' It's task row so check for filtering string
                     If CBool(row.GetCellValue(Checked)) OrElse
                             row.GetCellValue(ResToProcure).ToString.ToLower.Contains(TextBox1_Search.Text.ToLower) Then
@@ -115,7 +115,7 @@ Public Class ProcManager
             ProjectProcDataRefresh()
 
             Dim pj As MSProject.Project = CurPj
-            Dim SMR_task As MSProject.Task = pj.Tasks(CLng(Label3_TaskID.Text))
+            Dim SMR_task As MSProject.Task = pj.Tasks.UniqueID(CLng(Label3_TaskID.Text))
             Dim SelCell As WinFrame.WinGrid.GridCell = Nothing
             ' Requires the owner to be the DALREBEX_Grid_SMR form with a cell selected. Otherwise the
             ' cast throws, the error is shown and nothing below runs.
@@ -656,7 +656,7 @@ Public Class ProcManager
             For Each Sub_TaskID As String In splStr
                 If Long.TryParse(Sub_TaskID, Nested_TaskID) Then
                     Try
-                        procTask = pj.Tasks(Nested_TaskID)
+                        procTask = pj.Tasks.UniqueID(Nested_TaskID)
                     Catch
                         procTask = Nothing
                     End Try
@@ -780,15 +780,15 @@ Public Class ProcManager
             ' Written only while shorter than 256 characters. Otherwise the warning is shown and
             ' Text24 and the lower grid keep their previous content.
             If new_DataGrid_rows.Length < 256 Then
-                pj.Tasks(CLng(Label3_TaskID.Text)).Text24 = new_DataGrid_rows
-                DataGridRefresh(pj.Tasks(CLng(Label3_TaskID.Text)))  'Visualize changed data 
+                pj.Tasks.UniqueID(CLng(Label3_TaskID.Text)).Text24 = new_DataGrid_rows
+                DataGridRefresh(pj.Tasks.UniqueID(CLng(Label3_TaskID.Text)))  'Visualize changed data 
                 Return
             End If
             MsgBox(My.Resources.DALREBEXLoc_messages.ResProcTooManyRes, vbExclamation, My.Resources.DALREBEXLoc_messages.ResProcTooManyRes_title)
             Return
 
         ElseIf ColumnName = TaskName.DataPropertyName Then
-            Dim evenddt As MSProject.Task = pj.Tasks(CLng(e.Row.GetCellValue(TaskID)))
+            Dim evenddt As MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(TaskID)))
             Try
                 Dim newName As String = CStr(e.Value)
                 evenddt.Name = newName
@@ -798,7 +798,7 @@ Public Class ProcManager
             End Try
 
         ElseIf ColumnName = FValue.DataPropertyName Then
-            Dim evenddt As MSProject.Task = pj.Tasks(CLng(e.Row.GetCellValue(TaskID)))
+            Dim evenddt As MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(TaskID)))
 
             Dim FValue_new As Double
             Dim ParseRes As Boolean
@@ -819,7 +819,7 @@ Public Class ProcManager
             End If
         ElseIf ColumnName = ItemCostIN.DataPropertyName Then
             Dim proc_assg As MSProject.Assignment = Nothing
-            Dim pj_task As MSProject.Task = pj.Tasks(CLng(e.Row.GetCellValue(TaskID)))
+            Dim pj_task As MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(TaskID)))
             Dim OldItemCostIN As Double = CDbl(pj_task.Cost2)
             If Not pj_task.Summary Then
                 Dim NewItemCostIN As Double
@@ -854,14 +854,14 @@ Public Class ProcManager
                             If e.Row.NestedRows.Count = 1 AndAlso TypeOf e.Row.NestedRows(0) Is WinFrame.WinGrid.NestedGridRow Then
                                 Dim sm As WinFrame.WinGrid.NestedGridRow = CType(e.Row.NestedRows(0), WinFrame.WinGrid.NestedGridRow)
                                 For Each nrw As Object In sm.NestedGrid.Rows
-                                    DALREBEX_Grid_SMR_LoadRefresh.TaskProcurementCost_Recalc(pj.Tasks(nrw.GetCellValue(nrw.Grid.Columns("TaskUID_Nested"))))
+                                    DALREBEX_Grid_SMR_LoadRefresh.TaskProcurementCost_Recalc(pj.Tasks.UniqueID(nrw.GetCellValue(nrw.Grid.Columns("TaskUID_Nested"))))
                                 Next
                                 DALREBEX_Grid_Payments_LoadRefresh.CostIN_PaymentsOUT_Sync(pj)
                             End If
                         Catch ex As Exception
                         End Try
 
-                        DataGridRefresh(pj.Tasks(CLng(Label3_TaskID.Text)))           'Visualize changed data 
+                        DataGridRefresh(pj.Tasks.UniqueID(CLng(Label3_TaskID.Text)))           'Visualize changed data 
                         Return
                     End If
                     ' Without a Flag20 supplier assignment the price cannot be stored, so the cell
@@ -940,7 +940,7 @@ Public Class ProcManager
 
                     ' --- Get current Task
                     If Long.TryParse(CStr(nSelElem.ParentRow.GetCellValue(TaskID)), TaskToChng_UID) AndAlso Not TaskToChng_UID.Equals(0L) Then
-                        SelectedTask_ = pj.Tasks(TaskToChng_UID)
+                        SelectedTask_ = pj.Tasks.UniqueID(TaskToChng_UID)
 
                         Select Case nSelElem.ParentColumn.DataPropertyName
                             Case "TaskName"
@@ -1261,7 +1261,7 @@ Public Class ProcManager
         Try
             Dim nSelElem = CType(SGrid_ProcChoice.SelectedElements(0), WinFrame.WinGrid.GridCell)
             ' --- Get current Task
-            Dim CurTask As MSProject.Task = pj.Tasks(CLng(nSelElem.ParentRow.GetCellValue(TaskID)))           'Get current task
+            Dim CurTask As MSProject.Task = pj.Tasks.UniqueID(CLng(nSelElem.ParentRow.GetCellValue(TaskID)))           'Get current task
             Dim selres As MSProject.Resource = Nothing
 
             If e.ClickedItem.Name = "_GreateLocalMT" Then
@@ -1338,7 +1338,7 @@ Public Class ProcManager
 
             If selres IsNot Nothing Then
                 sel_cell = CType(SGrid_ProcChoice.ActiveGrid.SelectedElements(0), WinFrame.WinGrid.GridCell)
-                SupplTask = pj.Tasks(CLng(sel_cell.ParentRow.GetCellValue(TaskID)))
+                SupplTask = pj.Tasks.UniqueID(CLng(sel_cell.ParentRow.GetCellValue(TaskID)))
 
                 Dim AsgPresentFl As Boolean = False
                 ' Choosing a supplier that is already assigned changes nothing apart from the
@@ -1400,7 +1400,7 @@ Public Class ProcManager
         Try
             If SGrid_ProcChoice.ActiveGrid.SelectedElementCount = 1 AndAlso SGrid_ProcChoice.ActiveGrid.SelectedElements(0).GetType() Is GetType(WinFrame.WinGrid.GridCell) Then
                 Dim selectedCell As WinFrame.WinGrid.GridCell = CType(SGrid_ProcChoice.ActiveGrid.SelectedElements(0), WinFrame.WinGrid.GridCell)
-                Dim selectedTask As MSProject.Task = pj.Tasks(CLng(selectedCell.ParentRow.GetCellValue(TaskID)))
+                Dim selectedTask As MSProject.Task = pj.Tasks.UniqueID(CLng(selectedCell.ParentRow.GetCellValue(TaskID)))
                 If selectedTask IsNot Nothing Then
                     Dim AsgMgrEventAllow As Boolean = AsgBeforeChangeEventAllow
                     If AsgMgrEventAllow Then AsgBeforeChangeEventAllow = False
@@ -1435,7 +1435,7 @@ Public Class ProcManager
         Try
             If SGrid_ProcChoice.ActiveGrid.SelectedElementCount = 1 AndAlso SGrid_ProcChoice.ActiveGrid.SelectedElements(0).GetType() Is GetType(WinFrame.WinGrid.GridCell) Then
                 Dim selectedCell As WinFrame.WinGrid.GridCell = CType(SGrid_ProcChoice.ActiveGrid.SelectedElements(0), WinFrame.WinGrid.GridCell)
-                Dim selectedTask As MSProject.Task = pj.Tasks(CLng(selectedCell.ParentRow.GetCellValue(TaskID)))
+                Dim selectedTask As MSProject.Task = pj.Tasks.UniqueID(CLng(selectedCell.ParentRow.GetCellValue(TaskID)))
                 If selectedTask IsNot Nothing Then
                     Dim AsgMgrEventAllow As Boolean = AsgBeforeChangeEventAllow
                     If AsgMgrEventAllow Then AsgBeforeChangeEventAllow = False
@@ -1493,7 +1493,7 @@ Public Class ProcManager
                     End If
 
                     Try
-                        Dim Sub_Task As MSProject.Task = pj.Tasks.Item(Sub_TaskID)
+                        Dim Sub_Task As MSProject.Task = pj.Tasks.UniqueID(Sub_TaskID)
                         Dim ItemCostINDec As Decimal = Nothing
                         ' Check for "PRC" or "Закупки" or "Закупівлі"
                         If Sub_Task IsNot Nothing AndAlso DALREBEX_Main.CheckInStr("PRC,Закупки,Закупівлі", Sub_Task.Text29) Then
@@ -1566,7 +1566,7 @@ Public Class ProcManager
 
         Try
             Dim pj As MSProject.Project = CurPj
-            Dim smrTask As MSProject.Task = pj.Tasks(CLng(Label3_TaskID.Text))  ' get current task 
+            Dim smrTask As MSProject.Task = pj.Tasks.UniqueID(CLng(Label3_TaskID.Text))  ' get current task 
             Dim outp As String = ""     ' Final string in Text24
             Dim total As Decimal = 0
             Dim SplitStr() As String
@@ -1575,7 +1575,7 @@ Public Class ProcManager
                 ' Read Grid and get data
                 For Each Row As DataGridViewRow In DataGridView1_Proc.Rows
                     If outp <> "" Then outp += "|"
-                    Dim subTask As MSProject.Task = pj.Tasks(CInt(Row.Cells("ProcTaskID").Value))
+                    Dim subTask As MSProject.Task = pj.Tasks.UniqueID(CInt(Row.Cells("ProcTaskID").Value))
                     outp += String.Format("{0}{1}{2}", subTask.UniqueID, ", ", Convert.ToString(Row.Cells("ProcFV").Value, DotDecimalSeparator))
                     ' Calculate item cost IN
                     Row.Cells("ProcCostIN").Value = CDec(Row.Cells("ProcFV").Value) * CDec(Row.Cells("ProcItemCostIN").Value)
@@ -1624,10 +1624,10 @@ Public Class ProcManager
             ' It's task row so check if procurement needed
             If CType(row.Cells(row.Grid.Columns("Checked").Index), WinFrame.WinGrid.Specialized.GridCheckBoxCell).Checked Then
                 ' If procurement allowed
-                Dim sub_task As MSProject.Task = pj.Tasks(CLng(row.GetCellValue(row.Grid.Columns("TaskID"))))
+                Dim sub_task As MSProject.Task = pj.Tasks.UniqueID(CLng(row.GetCellValue(row.Grid.Columns("TaskID"))))
 
                 If Not String.IsNullOrEmpty(sub_task.Text25) Then                               ' If procurement resource is valid
-                    Dim CurrentTask As MSProject.Task = pj.Tasks(CLng(Label3_TaskID.Text))
+                    Dim CurrentTask As MSProject.Task = pj.Tasks.UniqueID(CLng(Label3_TaskID.Text))
                     Dim inDGV As Boolean = False
                     Dim existed As Boolean = False
                     If Proc_Data <> "" Then Proc_Data &= "|"
