@@ -129,6 +129,31 @@ Public Class HostAnswersTests
         Assert.Equal({"Разработка котлована", "Бетон"}, {row.Cells(0).Text, row.Cells(works.SGrid_SMR.Columns("Subcontractor").Index).Text})
     End Sub
 
+    ''' <summary>"Показать отчёт" in the works of the project's last task writes that task's row.</summary>
+    <Fact>
+    Public Sub WorksReportOfTheLastTaskHoldsItsRow()
+        OpenSample()
+        Keep(SM.ExcelSchemasPath, ExcelImportTests.SchemaXml.Replace("<FileFormat", "<IsReport LevelHierarchy=""1"" /><FileFormat"))
+        App.SelectTaskRow(6)
+        OpenWorks(Sub(f) f.Close())
+        ' The user has a period open, as the periods manager keeps it.
+        Dim periods = CType(GetType(BulkOfPeriods).GetField("periods", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), DataTable)
+        Dim period = periods.Rows.Add(Guid.NewGuid(), "March", #3/1/2025#, #3/31/2025#, False)
+        Try
+            Using New DialogAnswerer(ExcelImportTests.Answer(Nothing))
+                System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().Single().Button1_ShowReport.PerformClick()
+            End Using
+        Finally
+            periods.Rows.Remove(period)
+        End Try
+
+        Dim report = New DirectoryInfo(SM.LFExFormFolderPath).GetFiles("Tasks_*.xlsx", SearchOption.AllDirectories).OrderBy(Function(f) f.LastWriteTime).Last()
+        Using book As New OfficeOpenXml.ExcelPackage(report)
+            Assert.Contains("Устройство кровли", book.Workbook.Worksheets(1).Cells.Select(Function(c) CStr(c.Value)))
+        End Using
+        report.Delete()
+    End Sub
+
     ''' <summary>
     ''' A project file gives Text2 and Number1 aliases (the host's field numbers): the schema editor
     ''' lists the fields picked under them.
