@@ -129,6 +129,36 @@ Public Class HostAnswersTests
         Assert.Equal({"Разработка котлована", "Бетон"}, {row.Cells(0).Text, row.Cells(works.SGrid_SMR.Columns("Subcontractor").Index).Text})
     End Sub
 
+    ''' <summary>
+    ''' The works of the foundation, a task added before the concrete's: the sale price typed into the
+    ''' concrete's row is its own, and the subcontractor's advance on another task stays as it was.
+    ''' </summary>
+    <Fact>
+    Public Sub WorksRowEditsItsOwnTaskAfterAnInsert()
+        OpenSample()
+        Dim concrete = App.ActiveProject.Resources("Бетон")
+        concrete.Flag17 = True ' a subcontractor
+        Dim footings = App.ActiveProject.Tasks(3)
+        footings.Assignments(1).Flag20 = True
+        footings.Assignments(1).Number20 = 10
+        Dim advance = App.ActiveProject.Tasks(5).Assignments.Add(ResourceID:=concrete.ID)
+        advance.Cost10 = 20000
+        App.SelectTaskRow(1)
+        OpenWorks(Sub(f) f.Close())
+        Dim works = System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().Single()
+        Dim grid = works.SGrid_SMR
+        Dim row = grid.Rows(0).NestedRows.OfType(Of WinFrame.WinGrid.GridRow)().Single(Function(r) r.Cells(0).Text = footings.Name)
+        grid.SelectElement(row.Cells(0))
+        works.BeforeSelectedToolStripMenuItem.PerformClick()
+
+        grid.SelectElement(row.Cells(grid.Columns("CostOUT").Index))
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New KeyPressEventArgs("1"c)})
+        Dim editor = grid.Controls.OfType(Of TextBox)().Single()
+        editor.Text = "1200"
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(editor, {New KeyEventArgs(Keys.Enter)})
+        Assert.Equal({4, 1200.0, 20000.0}, {footings.ID, CDbl(footings.Cost8), CDbl(advance.Cost10)})
+    End Sub
+
     ''' <summary>"Показать отчёт" in the works of the project's last task writes that task's row.</summary>
     <Fact>
     Public Sub WorksReportOfTheLastTaskHoldsItsRow()
