@@ -21,8 +21,8 @@ Partial Public Class DALREBEX_Grid_SMR
 
             Try
 
-                ' Assumes a cell is selected. The row's TaskID cell text is the index passed to
-                ' pj.Tasks.
+                ' Assumes a cell is selected. The row's TaskID cell text is the UniqueID passed to
+                ' pj.Tasks.UniqueID.
                 Dim activeCell As WF.GridCell = Me.SGrid_SMR.ActiveGrid.SelectedElements(0)
 
                 Dim selTask As Task = pj.Tasks.UniqueID(CLng(activeCell.ParentRow.Cells(TaskID.Index).Text))

@@ -19,7 +19,7 @@ Partial Public Class DALREBEX_Grid_SMR
         Dim previous_allow As Boolean = AsgBeforeChangeEventAllow
         If previous_allow Then AsgBeforeChangeEventAllow = False
         Try
-            ' The task is found by the ID shown in the TaskID cell; non-numeric text throws and
+            ' The task is found by the UniqueID in the TaskID cell; non-numeric text throws and
             ' ends in the Catch, returning True.
             Dim tsk As Task = pj.Tasks.UniqueID(CLng(row.Cells(TaskID.Index).Text))
             If tsk.Summary Then
