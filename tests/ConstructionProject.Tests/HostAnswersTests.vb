@@ -140,6 +140,61 @@ Public Class HostAnswersTests
     End Sub
 
     ''' <summary>
+    ''' The works of the foundation, a task added before the concrete's: the sale price typed into the
+    ''' concrete's row is its own, and the subcontractor's advance on another task stays as it was.
+    ''' </summary>
+    <Fact>
+    Public Sub WorksRowEditsItsOwnTaskAfterAnInsert()
+        OpenSample()
+        Dim concrete = App.ActiveProject.Resources("Бетон")
+        concrete.Flag17 = True ' a subcontractor
+        Dim footings = App.ActiveProject.Tasks(3)
+        footings.Assignments(1).Flag20 = True
+        footings.Assignments(1).Number20 = 10
+        Dim advance = App.ActiveProject.Tasks(5).Assignments.Add(ResourceID:=concrete.ID)
+        advance.Cost10 = 20000
+        App.SelectTaskRow(1)
+        OpenWorks(Sub(f) f.Close())
+        Dim works = System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().Single()
+        Dim grid = works.SGrid_SMR
+        Dim row = grid.Rows(0).NestedRows.OfType(Of WinFrame.WinGrid.GridRow)().Single(Function(r) r.Cells(0).Text = footings.Name)
+        grid.SelectElement(row.Cells(0))
+        works.BeforeSelectedToolStripMenuItem.PerformClick()
+
+        grid.SelectElement(row.Cells(grid.Columns("CostOUT").Index))
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New KeyPressEventArgs("1"c)})
+        Dim editor = grid.Controls.OfType(Of TextBox)().Single()
+        editor.Text = "1200"
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(editor, {New KeyEventArgs(Keys.Enter)})
+        Assert.Equal({4, 1200.0, 20000.0}, {footings.ID, CDbl(footings.Cost8), CDbl(advance.Cost10)})
+    End Sub
+
+    ''' <summary>"Показать отчёт" in the works of the project's last task writes that task's row.</summary>
+    <Fact>
+    Public Sub WorksReportOfTheLastTaskHoldsItsRow()
+        OpenSample()
+        Keep(SM.ExcelSchemasPath, ExcelImportTests.SchemaXml.Replace("<FileFormat", "<IsReport LevelHierarchy=""1"" /><FileFormat"))
+        App.SelectTaskRow(6)
+        OpenWorks(Sub(f) f.Close())
+        ' The user has a period open, as the periods manager keeps it.
+        Dim periods = CType(GetType(BulkOfPeriods).GetField("periods", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), DataTable)
+        Dim period = periods.Rows.Add(Guid.NewGuid(), "March", #3/1/2025#, #3/31/2025#, False)
+        Try
+            Using New DialogAnswerer(ExcelImportTests.Answer(Nothing))
+                System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().Single().Button1_ShowReport.PerformClick()
+            End Using
+        Finally
+            periods.Rows.Remove(period)
+        End Try
+
+        Dim report = New DirectoryInfo(SM.LFExFormFolderPath).GetFiles("Tasks_*.xlsx", SearchOption.AllDirectories).OrderBy(Function(f) f.LastWriteTime).Last()
+        Using book As New OfficeOpenXml.ExcelPackage(report)
+            Assert.Contains("Устройство кровли", book.Workbook.Worksheets(1).Cells.Select(Function(c) CStr(c.Value)))
+        End Using
+        report.Delete()
+    End Sub
+
+    ''' <summary>
     ''' A project file gives Text2 and Number1 aliases (the host's field numbers): the schema editor
     ''' lists the fields picked under them.
     ''' </summary>
