@@ -160,7 +160,7 @@ Partial Public Class TaskPart
     Public Sub InsertIntoNoWBS(ByVal sheet As XSheet, ByRef coors As Coordinates, ByVal levelHierarchy As Integer, ByVal addNumberTask As Boolean, ByVal reportFieldValueList As List(Of ReportFieldPartValue))
         If _exportedTasks IsNot Nothing Then
             Dim nr As New NamedRange("Task")
-            Dim nrDep As New NamedRange(My.Resources.strings.EXCEL_NodeDep)
+            Dim nrDep As New NamedRange(My.Resources.strings.EXCEL_NodeDep.Replace(" ", "_"))
 
 
             Dim taskNamedRanges As New Dictionary(Of Integer, NamedRange)
