@@ -165,13 +165,17 @@ Public Class ARPSEdit
 
     Private Sub AddAllCoeffButton_Click(sender As Object, e As EventArgs) Handles AddAllCoeffButton.Click
         ' Merge matches rows by the table's primary key, if one is defined; without a key, each
-        ' click appends another copy of every row.
+        ' click appends another copy of every row. The grid is bound again after it: Mono's grid, bound during a Merge, shows none of the rows.
+        ctrlCoeff.dgv_Coeff.DataSource = Nothing
         xmlDS.Coeff.Merge(arpsDS.Coeff)
+        ctrlCoeff.dgv_Coeff.DataSource = xmlDS.Coeff
     End Sub
 
     Private Sub addAllLimitCostsButton_Click(sender As Object, e As EventArgs) Handles addAllLimitCostsButton.Click
         ' Same Merge rule as for coefficients: rows match only by primary key.
+        ctrlLimitCost.dgv_LimitCost.DataSource = Nothing
         xmlDS.LimitCost.Merge(arpsDS.LimitCost)
+        ctrlLimitCost.dgv_LimitCost.DataSource = xmlDS.LimitCost
     End Sub
 
     Private Sub tsbSelect_Click(sender As Object, e As EventArgs) Handles tsbSelect.Click
@@ -241,6 +245,7 @@ Public Class ARPSEdit
                 ' Overwrites any file already at the target path.
                 IO.File.Copy(openFileDialog.FileName, SM.SmetaTemplateXmlPath, True)
                 tbCurrentTemplate.Text = SM.SmetaTemplateXmlFileName
+                ReadTemplate()
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -1163,12 +1163,11 @@ Partial Public NotInheritable Class DALREBEX_Main
             If CurPj IsNot Nothing AndAlso pj.ID = CurPj.ID Then
                 SubPrjSumTasksList = Nothing
             End If
+
+            DALREBEX_Handlers.ResBeforeChangeEventAllow = True
+            DALREBEX_Handlers.AsgBeforeChangeEventAllow = True
+            SM.SilenceMode = False
         End Try
-
-
-        DALREBEX_Handlers.ResBeforeChangeEventAllow = True
-        DALREBEX_Handlers.AsgBeforeChangeEventAllow = True
-        SM.SilenceMode = False
     End Sub
 
 End Class

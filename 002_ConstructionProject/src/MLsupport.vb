@@ -3,9 +3,20 @@ Imports Microsoft.Office.Interop
 Module MLsupport
     Private ListOfCultures As New List(Of CultureInfo) From {
         New CultureInfo("ru-RU"),
-        New CultureInfo("ua-UK"),
-        New CultureInfo("en-EN")
+        Culture("ua-UK"),
+        Culture("en-EN")
     }
+
+    ' Windows makes up a culture for a name it does not know, Mono refuses it: its language's or the invariant culture finds the same resources.
+    Private Function Culture(name As String) As CultureInfo
+        For Each n In {name, name.Split("-"c)(0)}
+            Try
+                Return New CultureInfo(n)
+            Catch ex As CultureNotFoundException
+            End Try
+        Next
+        Return CultureInfo.InvariantCulture
+    End Function
 
     ReadOnly Property Cultures As List(Of CultureInfo)
         Get

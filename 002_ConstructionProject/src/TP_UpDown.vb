@@ -1491,15 +1491,16 @@ FunctionExit:
 					If PSI.PROJECT_SERVER_URI <> "" AndAlso Not projectsWithSubProjsNewlyCreated.Contains(SrcProjDocName) Then projectsWithSubProjsNewlyCreated.Add(SrcProjDocName)
 					CreateSubProject = 1
 					Dim fullName As String = PPInterop.application.ActiveProject.FullName
-					' The master is saved, closed and reopened. SrcTask is fetched again by
-					' UniqueID because the old object belonged to the closed document.
+					' The master is saved, closed and reopened. SrcTask is fetched again because the old
+					' object belonged to the closed document: by its UniqueID for a task group, whose
+					' task is still there.
 					Dim mainTaskId As Integer = SrcTask.UniqueID
 					SyneVik.programmaticallySaving = True
 					CType(PPInterop.application, MSP._MSProject).FileCloseEx(MSP.PjSaveType.pjSave, True, True)
 					SyneVik.programmaticallySaving = False
 					CType(PPInterop.application, MSP._MSProject).FileOpenEx(fullName,,,,,,,,,,,,,,True)
 					PPInterop.application.Projects(SrcProjDocName).Activate()
-					SrcTask = PPInterop.application.ActiveProject.Tasks(mainTaskId)
+					SrcTask = If(Subproject, PPInterop.application.ActiveProject.Tasks(mainTaskId), PPInterop.application.ActiveProject.Tasks.UniqueID(mainTaskId))
 
 					' Пересчитаем коэффициент кратности задач (если у нас свертка)
 					Try

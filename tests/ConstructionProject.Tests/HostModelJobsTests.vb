@@ -186,6 +186,7 @@ Public Class HostModelJobsTests
     <Fact>
     Public Sub CreateTaskGroupPutsTheTemplatesTasksUnderTheTask()
         Dim template = WriteTemplate()
+        Dim flat = template.Replace(".mpt", "flat.mpt")
         OpenExample(dir)
         App.ActiveProject.Tasks(4).Text2 = Path.GetFileNameWithoutExtension(template)
         App.SelectTaskRow(4)
@@ -203,10 +204,33 @@ Public Class HostModelJobsTests
             ' The group row works and costs its own erectors' 56 hours at 52 and its subtasks' (the masons').
             Dim frame = App.ActiveProject.Tasks("Steel frame")
             Assert.Equal({112 * 60, 56 * 52 + 56 * 10}, {CDbl(frame.Work), CDbl(frame.Cost)})
+
+            ' A second group, of a flat template, on a construction project: its main task chosen in "Основная задача" rescales it.
+            File.WriteAllText(flat, File.ReadAllText(template).Replace("<OutlineLevel>2<", "<OutlineLevel>1<"))
+            App.ActiveProject.ProjectSummaryTask.Flag18 = True
+            Dim roof = App.ActiveProject.Tasks.Add("Roof")
+            roof.Text2 = Path.GetFileNameWithoutExtension(flat)
+            roof.Text29 = "СМР"
+            roof.Number20 = 10
+            App.SelectTaskRow(roof.ID)
+            Dim titles As New List(Of String)
+            seen = Run("TP_BTN_CRETASKSGROUP", Sub(f)
+                                                   If TypeOf f Is SetMainTask Then
+                                                       titles.Add(f.Text)
+                                                       GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(CType(f, SetMainTask).DataGridView1_TaskList, {New DataGridViewCellEventArgs(0, 0)})
+                                                       Click(f, "Button1_Set")
+                                                   End If
+                                                   f.Close()
+                                               End Sub)
+            roof = App.ActiveProject.Tasks("Roof")
+            Assert.Equal({"Основная задача для ""Roof"""}, titles)
+            Assert.True(CBool(roof.OutlineChildren(1).Flag20))
+            Assert.Equal(CDate(roof.Finish).AddDays(1), CDate(roof.Deadline))
         Finally
             SM.settingsStoreManager.SetItem("cfTemplate", saved)
             SM.LoadSettings()
             File.Delete(template)
+            File.Delete(flat)
         End Try
     End Sub
 

@@ -322,7 +322,7 @@ Public Class LoadFavoriteResources
             ' stored value. The resulting change re-enters this handler through the Else branch.
             If codeModify Then Exit Sub
             If cb.CheckState = CheckState.Indeterminate Then
-                cb.Checked = Not checked
+                cb.CheckState = If(checked, CheckState.Unchecked, CheckState.Checked) ' Mono raises no CheckStateChanged when Checked is set
             Else
                 checked = cb.Checked
                 cbCheckedChanged()
@@ -434,7 +434,7 @@ Public Class LoadFavoriteResources
     Private Sub cbCheckSelected_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbCheckSelected.CheckStateChanged
         If codeModify Then Exit Sub
         If cbCheckSelected.CheckState = CheckState.Indeterminate Then
-            cbCheckSelected.Checked = Not cbCheckSelectedChecked
+            cbCheckSelected.CheckState = If(cbCheckSelectedChecked, CheckState.Unchecked, CheckState.Checked)
         Else
             cbCheckSelectedChecked = cbCheckSelected.Checked
             cbCheckSelected_CheckedChanged()
