@@ -235,6 +235,56 @@ Public Class HostModelJobsTests
     End Sub
 
     ''' <summary>
+    ''' The payments form's spread mode of contract Д-1 (150 000 of work from 24.03 to 18.04.2025), monthly on day 5:
+    ''' the contract's payment gives way to a payment per month of the work done in it, on the 5th day after the month
+    ''' (06.04, a Sunday, is the host's Monday).
+    ''' </summary>
+    <Fact>
+    Public Sub PaymentsSpreadModeDistributesTheContractsPayment()
+        OpenExample(dir)
+        Dim pj = App.ActiveProject
+        Dim firm = pj.Resources.Add("ООО Монолит")
+        firm.Type = MSProject.PjResourceTypes.pjResourceTypeMaterial
+        firm.Flag17 = True
+        Dim walls = pj.Tasks.Add("Кладка")
+        walls.Start = #3/24/2025 8:00#
+        walls.Finish = #3/28/2025 17:00#
+        Dim roof = pj.Tasks.Add("Кровля")
+        roof.Start = #4/7/2025 8:00#
+        roof.Finish = #4/18/2025 17:00#
+        Dim payments = pj.Tasks.Add("Платежи")
+        Dim pay = pj.Tasks.Add("Оплата по акту")
+        pay.OutlineIndent()
+        pay.Estimated = False ' its duration entered
+        For Each t In {walls, roof, pay}
+            t.Text29 = If(t Is pay, "Платеж", "СМР")
+            t.OutlineCode10 = "Д-1"
+            Dim asg = t.Assignments.Add(, firm.ID)
+            asg.Work = 600
+            asg.Cost5 = If(t Is walls, 60000, If(t Is roof, 90000, 0))
+            asg.Cost10 = If(t Is pay, 150000, 0)
+        Next
+        Using form As New DALREBEX_Grid_Payments(payments), answerer As New DialogAnswerer(Sub(f)
+                                                                                             If TypeOf f Is DALREBEX_Grid_Payments_SpreadMode Then
+                                                                                                 CType(f, DALREBEX_Grid_Payments_SpreadMode).ComboBox1_Day.SelectedItem = 5
+                                                                                                 Click(f, "Button1_OK")
+                                                                                             End If
+                                                                                             f.Close()
+                                                                                         End Sub)
+            form.Show()
+            form.SubconSelected = firm.Name
+            form.TaskID_Selected = payments.ID
+            Dim gop As New DALREBEX_Grid_Payments_GOP
+            gop.Owner = form
+            gop.GOP_load()
+            Call New DALREBEX_Grid_Payments_SpreadMode(DALREBEX_Constants.PaymentSpreadMode.Monthly, "Д-1").ShowDialog(gop)
+            Assert.Equal({"DALREBEX_Grid_Payments_SpreadMode"}, answerer.Seen)
+        End Using
+        Dim paid = pj.Tasks.Cast(Of MSProject.Task)().Where(Function(t) t.OutlineCode10 = "Д-1" AndAlso Not t.Summary AndAlso t.Text29 <> "СМР")
+        Assert.Equal({"07.04.2025 60000", "06.05.2025 90000"}, paid.Select(Function(t) $"{CDate(t.Start):dd.MM.yyyy} {t.Cost10}"))
+    End Sub
+
+    ''' <summary>
     ''' A subproject made from the task's template takes the task's place in the saved project as
     ''' a subproject task; opening it opens the subproject's file with the template's tasks.
     ''' </summary>
