@@ -103,6 +103,7 @@ Public Class ARPSEdit
     ''' </summary>
     Private Sub ReadTemplate()
         Try
+            ctrlCoeffTemplate.dgv_Coeff.DataSource = Nothing ' bound again below: Mono's grid shows no rows read into its bound table
             templateDS.Coeff.Clear()
             If smetaLoader Is Nothing Then
                 Exit Sub

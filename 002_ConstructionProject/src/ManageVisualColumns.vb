@@ -395,6 +395,11 @@ Public Class ManageVisualColumns
 
     End Sub
 
+    Private Sub SettingsGridView_RowLeave(sender As Object, e As DataGridViewCellEventArgs) Handles SettingsGridView.RowLeave
+        ' Mono's grid raises no RowValidating: there the row is checked and stored once it is left.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then BeginInvoke(New MethodInvoker(Sub() SettingsGridView_RowValidating(sender, New DataGridViewCellCancelEventArgs(e.ColumnIndex, e.RowIndex))))
+    End Sub
+
     Private Sub SettingsGridView_DataError(sender As Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles SettingsGridView.DataError
         e.Cancel = False
     End Sub

@@ -74,6 +74,9 @@ Public Class PjTaskFieldsSelect
             ' Fields with no settings row keep a null DisplayName and are filtered out along with
             ' empty ones.
             dvFieldName.RowFilter = "(Type='Number' or Type='Cost' or Type='Text') and Access='R/W' and DisplayName <>''"
+            ' Bound again: Mono's grid keeps the columns of the view's former table and shows blank rows.
+            dgvFields.DataSource = Nothing
+            dgvFields.DataSource = dvFieldName
         End If
     End Sub
     Public Sub New(owningRect As Rectangle)
