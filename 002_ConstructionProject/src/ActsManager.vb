@@ -52,6 +52,8 @@ Public Class ActsManager
         MsgBox(My.Resources.DALREBEXLoc_messages.NotFormat, MsgBoxStyle.Exclamation)
         ' Keeps a value the grid cannot convert from being committed.
         e.Cancel = True
+        ' Mono ends the edit again when the message gives the focus back, so there it is given up.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then DataGridView1_Acts.CancelEdit()
     End Sub
 
     Private Sub DataGrid_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles DataGridView1_Acts.CellBeginEdit
@@ -232,8 +234,9 @@ Public Class ActsManager
                                     End If
                             End Select
                             ' Commit the edited cell now so that its Value, read below when
-                            ' building the row, already holds the new text.
-                            If Not CellFormatError Then DataGridView1_Acts.CommitEdit(DataGridViewDataErrorContexts.Commit)
+                            ' building the row, already holds the new text. Mono's CommitEdit raises
+                            ' CellValidating again, which the cleared flag lets pass.
+                            If Not CellFormatError Then ChangeProcessingAllowed = False : DataGridView1_Acts.CommitEdit(DataGridViewDataErrorContexts.Commit)
                         Else
                             ' Only the other cells are checked here. Until all four columns hold a
                             ' value, nothing is written to the task and the row stays in the grid
@@ -310,6 +313,9 @@ Public Class ActsManager
                     End If
                 End If
 
+                ' Mono ends a refused edit again, unchecked, when the message gives the focus back:
+                ' there it is given up.
+                If e.Cancel AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then DataGridView1_Acts.CancelEdit()
                 ' Cleared so that validation fired without a new CellBeginEdit, such as only
                 ' moving between cells, does not write to the task again.
                 ChangeProcessingAllowed = False
@@ -336,6 +342,10 @@ Public Class ActsManager
     Private Sub DataGrid_RowsDeleted(sender As Object, e As DataGridViewRowsRemovedEventArgs) Handles DataGridView1_Acts.RowsRemoved
         Dim OldList As String = ""
         Dim NewList As String = ""
+        ' A user's deletion leaves the new row below. Rows removed with none after them are that
+        ' new row, or all rows, which Mono removes itself when it makes the grid's handle and when
+        ' the dialog is disposed: they leave the stored acts as they are.
+        If e.RowIndex >= DataGridView1_Acts.Rows.Count Then Exit Sub
         Select Case Label4_INOUT.Text
             Case "OUT"
                 OldList = CurPj.Tasks(CInt(Label3_TaskID.Text)).Text26

@@ -236,7 +236,7 @@ Partial Friend Class SmetaRollUpManager
                     ' A summary child is switched off only when it is active and its Text19 parses
                     ' as a GUID that belongs to a loaded document.
                     Dim f As Boolean = Not (task Is Nothing) AndAlso task.Active AndAlso task.Summary AndAlso Guid.TryParse(task.Text19, Nothing)
-                    If f AndAlso Smeta.UASTS.STS_doc.Where(Function(d) d.UASTS_DOCUMS_ID = task.Text19).Any Then
+                    If f AndAlso Smeta.UASTS.STS_doc.Where(Function(d) d.UASTS_DOCUMS_ID = New Guid(task.Text19)).Any Then
                         task.Active = False
                     End If
                 Next

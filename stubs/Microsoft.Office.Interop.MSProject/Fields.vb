@@ -1,7 +1,8 @@
 ' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject):
 ' the fields of tasks, resources, assignments and projects that the code reads and sets. Each
 ' keeps what is set and gives it back (GetField/SetField reach the same values); the number
-' custom fields (Number1-20) are Doubles, as the host declares them.
+' custom fields (Number1-20) are Doubles, and a task's text fields (Text1-30) and a project's
+' CurrencySymbol Strings, as the host declares them.
 Namespace Microsoft.Office.Interop.MSProject
 
     Partial Public Class Project
@@ -45,11 +46,11 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("CurrencyDigits", value)
             End Set
         End Property
-        Public Property CurrencySymbol As Object
+        Public Property CurrencySymbol As String
             Get
-                Return GetValue("CurrencySymbol")
+                Return CStr(GetValue("CurrencySymbol"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("CurrencySymbol", value)
             End Set
         End Property
@@ -2537,243 +2538,243 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetValue("TCPI", value)
             End Set
         End Property
-        Public Property Text1 As Object
+        Public Property Text1 As String
             Get
-                Return GetValue("Text1")
+                Return CStr(GetValue("Text1"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text1", value)
             End Set
         End Property
-        Public Property Text10 As Object
+        Public Property Text10 As String
             Get
-                Return GetValue("Text10")
+                Return CStr(GetValue("Text10"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text10", value)
             End Set
         End Property
-        Public Property Text11 As Object
+        Public Property Text11 As String
             Get
-                Return GetValue("Text11")
+                Return CStr(GetValue("Text11"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text11", value)
             End Set
         End Property
-        Public Property Text12 As Object
+        Public Property Text12 As String
             Get
-                Return GetValue("Text12")
+                Return CStr(GetValue("Text12"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text12", value)
             End Set
         End Property
-        Public Property Text13 As Object
+        Public Property Text13 As String
             Get
-                Return GetValue("Text13")
+                Return CStr(GetValue("Text13"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text13", value)
             End Set
         End Property
-        Public Property Text14 As Object
+        Public Property Text14 As String
             Get
-                Return GetValue("Text14")
+                Return CStr(GetValue("Text14"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text14", value)
             End Set
         End Property
-        Public Property Text15 As Object
+        Public Property Text15 As String
             Get
-                Return GetValue("Text15")
+                Return CStr(GetValue("Text15"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text15", value)
             End Set
         End Property
-        Public Property Text16 As Object
+        Public Property Text16 As String
             Get
-                Return GetValue("Text16")
+                Return CStr(GetValue("Text16"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text16", value)
             End Set
         End Property
-        Public Property Text17 As Object
+        Public Property Text17 As String
             Get
-                Return GetValue("Text17")
+                Return CStr(GetValue("Text17"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text17", value)
             End Set
         End Property
-        Public Property Text18 As Object
+        Public Property Text18 As String
             Get
-                Return GetValue("Text18")
+                Return CStr(GetValue("Text18"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text18", value)
             End Set
         End Property
-        Public Property Text19 As Object
+        Public Property Text19 As String
             Get
-                Return GetValue("Text19")
+                Return CStr(GetValue("Text19"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text19", value)
             End Set
         End Property
-        Public Property Text2 As Object
+        Public Property Text2 As String
             Get
-                Return GetValue("Text2")
+                Return CStr(GetValue("Text2"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text2", value)
             End Set
         End Property
-        Public Property Text20 As Object
+        Public Property Text20 As String
             Get
-                Return GetValue("Text20")
+                Return CStr(GetValue("Text20"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text20", value)
             End Set
         End Property
-        Public Property Text21 As Object
+        Public Property Text21 As String
             Get
-                Return GetValue("Text21")
+                Return CStr(GetValue("Text21"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text21", value)
             End Set
         End Property
-        Public Property Text22 As Object
+        Public Property Text22 As String
             Get
-                Return GetValue("Text22")
+                Return CStr(GetValue("Text22"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text22", value)
             End Set
         End Property
-        Public Property Text23 As Object
+        Public Property Text23 As String
             Get
-                Return GetValue("Text23")
+                Return CStr(GetValue("Text23"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text23", value)
             End Set
         End Property
-        Public Property Text24 As Object
+        Public Property Text24 As String
             Get
-                Return GetValue("Text24")
+                Return CStr(GetValue("Text24"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text24", value)
             End Set
         End Property
-        Public Property Text25 As Object
+        Public Property Text25 As String
             Get
-                Return GetValue("Text25")
+                Return CStr(GetValue("Text25"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text25", value)
             End Set
         End Property
-        Public Property Text26 As Object
+        Public Property Text26 As String
             Get
-                Return GetValue("Text26")
+                Return CStr(GetValue("Text26"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text26", value)
             End Set
         End Property
-        Public Property Text27 As Object
+        Public Property Text27 As String
             Get
-                Return GetValue("Text27")
+                Return CStr(GetValue("Text27"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text27", value)
             End Set
         End Property
-        Public Property Text28 As Object
+        Public Property Text28 As String
             Get
-                Return GetValue("Text28")
+                Return CStr(GetValue("Text28"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text28", value)
             End Set
         End Property
-        Public Property Text29 As Object
+        Public Property Text29 As String
             Get
-                Return GetValue("Text29")
+                Return CStr(GetValue("Text29"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text29", value)
             End Set
         End Property
-        Public Property Text3 As Object
+        Public Property Text3 As String
             Get
-                Return GetValue("Text3")
+                Return CStr(GetValue("Text3"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text3", value)
             End Set
         End Property
-        Public Property Text30 As Object
+        Public Property Text30 As String
             Get
-                Return GetValue("Text30")
+                Return CStr(GetValue("Text30"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text30", value)
             End Set
         End Property
-        Public Property Text4 As Object
+        Public Property Text4 As String
             Get
-                Return GetValue("Text4")
+                Return CStr(GetValue("Text4"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text4", value)
             End Set
         End Property
-        Public Property Text5 As Object
+        Public Property Text5 As String
             Get
-                Return GetValue("Text5")
+                Return CStr(GetValue("Text5"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text5", value)
             End Set
         End Property
-        Public Property Text6 As Object
+        Public Property Text6 As String
             Get
-                Return GetValue("Text6")
+                Return CStr(GetValue("Text6"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text6", value)
             End Set
         End Property
-        Public Property Text7 As Object
+        Public Property Text7 As String
             Get
-                Return GetValue("Text7")
+                Return CStr(GetValue("Text7"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text7", value)
             End Set
         End Property
-        Public Property Text8 As Object
+        Public Property Text8 As String
             Get
-                Return GetValue("Text8")
+                Return CStr(GetValue("Text8"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text8", value)
             End Set
         End Property
-        Public Property Text9 As Object
+        Public Property Text9 As String
             Get
-                Return GetValue("Text9")
+                Return CStr(GetValue("Text9"))
             End Get
-            Set(value As Object)
+            Set(value As String)
                 SetValue("Text9", value)
             End Set
         End Property

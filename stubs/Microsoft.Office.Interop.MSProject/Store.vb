@@ -249,7 +249,7 @@ Namespace Microsoft.Office.Interop.MSProject
         End Function
 
         ''' <summary>A new item's value: no date ("NA"), No flags but Active (and a project scheduled from its start), zero amounts, types, cost rate tables (A) and earned value methods (% Complete),
-        ''' today as the current date and a new project's start, empty text.</summary>
+        ''' today as the current date and a new project's start, the user's currency symbol, empty text.</summary>
         Friend Shared Function DefaultValue(name As String) As Object
             Select Case Kind(name)
                 Case "Start", "Finish", "Date", "ActualStart", "ActualFinish", "Deadline", "ConstraintDate", "BaselineStart", "BaselineFinish",
@@ -266,6 +266,8 @@ Namespace Microsoft.Office.Interop.MSProject
                     Return DateTime.Today.AddHours(8)
                 Case "Number", "Cost", "Work", "Duration"
                     Return 0
+                Case "CurrencySymbol"
+                    Return Globalization.CultureInfo.CurrentCulture.NumberFormat.CurrencySymbol
             End Select
             If System.Text.RegularExpressions.Regex.IsMatch(name, "(Cost|Work|Duration|Units|Percent|Complete|Rate|Slack|Variance|Delay|Priority|PerDay|PerWeek|PerMonth|Digits|Accrual|Type|CostRateTable|EarnedValueMethod|ACWP|BCWP|BCWS|EAC|VAC|CPI|SPI|TCPI|CV|SV)$") Then Return 0
             Return ""

@@ -109,7 +109,9 @@ Public Class MonoFormsTests
     ''' the task list with the details panel at its full height, listing the task and its resource;
     ''' the user assigns the subcontractor they ask for (a volume of 1 in the task's 3 days), then
     ''' types a volume of 50 at a price of 1000 and later a volume of 40: the row shows each volume,
-    ''' its cost, and the rate of 1/3 a day it keeps, over 120 days for 40.
+    ''' its cost, and the rate of 1/3 a day it keeps, over 120 days for 40. Ticking "Показывать акты"
+    ''' (the summary keeps no setting yet) shows the acts; the task's two acts stay through the acts
+    ''' dialog's OK, and one typed into its new row is added with the totals.
     ''' </summary>
     <Fact>
     Public Sub SmrTaskDataOpensWithItsDetailsPanel()
@@ -170,6 +172,27 @@ Public Class MonoFormsTests
         Assert.Equal(Format(40000, PPInterop.FormatCurrency()), cell("CostIN"))
         Assert.StartsWith($"{0.3333} ", cell("Performance"))
         Assert.Equal(120, App.ActiveProject.Tasks(2).Duration / (8 * 60), 1)
+
+        form.CheckBox2_ShowActs.Checked = True
+        Assert.True(grid.Columns("ActsIN").Visible)
+        Dim task = App.ActiveProject.Tasks(2)
+        task.Text27 = "1000, A-1, 05.03.2025, 10|2000, A-2, 06.03.2025, 20"
+        Using New DialogAnswerer(Sub(f)
+                                     Dim acts = TryCast(f, ActsManager)
+                                     If acts Is Nothing Then Answer(f) : Return
+                                     Dim g = acts.DataGridView1_Acts
+                                     For c = 0 To 3
+                                         g.CurrentCell = g.Rows(2).Cells(c)
+                                         g.BeginEdit(True)
+                                         g.EditingControl.Text = {"3000", "A-3", "2025-03-07", "30"}(c)
+                                     Next
+                                     g.CurrentCell = g.Rows(0).Cells(0)
+                                     Click(acts, "Button1_OK")
+                                 End Sub)
+            GetType(WinFrame.WinGrid.GridColumn).GetMethod("CellClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid.Columns("ActsIN"), {grid, taskRow})
+        End Using
+        Assert.StartsWith("1000, A-1, 05.03.2025, 10|2000, A-2, 06.03.2025, 20|3000, A-3, ", task.Text27)
+        Assert.Equal({6000.0, 60.0}, {task.Number19, task.Number13})
     End Sub
 
     ''' <summary>
