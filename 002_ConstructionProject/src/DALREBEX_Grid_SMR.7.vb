@@ -174,12 +174,12 @@ Partial Public Class DALREBEX_Grid_SMR
         Dim previous_allow As Boolean = AsgBeforeChangeEventAllow
         If previous_allow Then AsgBeforeChangeEventAllow = False
         Try
-            If pj.Tasks.Item(CLng(e.Row.Cells(TaskID.Index).Text)).Summary Then
+            If pj.Tasks.UniqueID(CLng(e.Row.Cells(TaskID.Index).Text)).Summary Then
                 MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.ActsINClick_Summ, vbCrLf), MsgBoxStyle.Information)
             Else
                 Using acts_manager As New ActsManager
                     Dim sum_cost As Double = 0, acts_ As String, act_() As String, cost_, FV_ As Double, totalsumfv As Double = 0, date_ As DateTime
-                    Dim tsk As Task = pj.Tasks.Item(e.Row.GetCellValue(TaskID))
+                    Dim tsk As Task = pj.Tasks.UniqueID(e.Row.GetCellValue(TaskID))
                     acts_manager.Text = String.Format(My.Resources.DALREBEXLoc_messages.ActsIN_frm, tsk.ID, e.Row.Cells(TaskName.Index).Text)
                     acts_manager.StartPosition = FormStartPosition.CenterParent
                     acts_manager.Label3_SubContractor.Text = ""
@@ -245,12 +245,12 @@ Partial Public Class DALREBEX_Grid_SMR
         Dim previous_allow As Boolean = AsgBeforeChangeEventAllow
         If previous_allow Then AsgBeforeChangeEventAllow = False
         Try
-            If pj.Tasks.Item(e.Row.Cells(TaskID.Index).Text).Summary Then
+            If pj.Tasks.UniqueID(e.Row.Cells(TaskID.Index).Text).Summary Then
                 MsgBox(My.Resources.DALREBEXLoc_messages.ActsOUTClick_Summ, MsgBoxStyle.Information)
             Else
                 Dim acts_manager As New ActsManager
                 Dim sum_cost As Double = 0, acts_ As String, act_() As String, cost_, FV_ As Double, totalsumfo As Double = 0, dt As DateTime
-                Dim tsk As Task = pj.Tasks.Item(e.Row.GetCellValue(TaskID))
+                Dim tsk As Task = pj.Tasks.UniqueID(e.Row.GetCellValue(TaskID))
                 acts_manager.Text = String.Format(My.Resources.DALREBEXLoc_messages.ActsOUT_frm, tsk.ID, e.Row.Cells(TaskName.Index).Text)
                 acts_manager.StartPosition = FormStartPosition.CenterParent
                 acts_manager.Label3_SubContractor.Text = ""
