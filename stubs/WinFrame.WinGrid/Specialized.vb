@@ -103,7 +103,7 @@ Namespace WinFrame.WinGrid.Specialized
         Friend Overrides Sub CellClicked(ByVal root As WinGrid, ByVal row As GridRow)
             Dim cell = If(Index < row.Cells.Count, TryCast(row.Cells(Index), GridCheckBoxCell), Nothing)
             If cell IsNot Nothing AndAlso Not cell.DrawButton Then Return
-            root.CommitValue(row, Me, Not AsBoolean(row.GetCellValue(Me)))
+            root.ToggleValue(row, Me)
         End Sub
 
         Friend Overrides Function DrawValue(ByVal context As RenderingContext, ByVal cell As GridCell, ByVal value As Object,

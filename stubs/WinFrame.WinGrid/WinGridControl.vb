@@ -125,10 +125,20 @@ Namespace WinFrame.WinGrid
             End If
         End Sub
 
-        ''' <summary>Shows the rows as they would print.</summary>
+        ''' <summary>Shows the rows as they would print; the preview's print button prints them.</summary>
         Public Sub PrintPreview()
             Using dlg As New PrintPreviewDialog()
+                ' Mono's preview keeps its own controller in the document and leaves its print button
+                ' (the first of its tool bar) without work: the button prints the rows to the printer.
+                PrintDocument.PrintController = New StandardPrintController()
                 dlg.Document = PrintDocument
+                For Each bar In dlg.Controls.OfType(Of ToolBar)()
+                    AddHandler bar.ButtonClick, Sub(s, e)
+                                                    If e.Button IsNot bar.Buttons(0) Then Return
+                                                    PrintDocument.PrintController = New StandardPrintController()
+                                                    PrintDocument.Print()
+                                                End Sub
+                Next
                 dlg.ShowDialog(FindForm())
             End Using
         End Sub
@@ -160,14 +170,21 @@ Namespace WinFrame.WinGrid
                 Return
             End If
             Dim top As Integer = _lines(_printLine).Y
-            Using ctx As New RenderingContext(e.Graphics, Renderer, Color.White, Color.Black)
-                e.Graphics.SetClip(area)
-                While _printLine < _lines.Count
-                    Dim line = _lines(_printLine)
-                    If line.Y + line.Height - top > area.Height AndAlso line.Y > top Then Exit While
-                    PaintLine(ctx, line, -area.Left, top - area.Top)
-                    _printLine += 1
-                End While
+            ' The rows are drawn as on screen into a picture of the printable area (at 3 dots to its
+            ' hundredth of an inch) that goes on the paper: Mono's printer drops or misplaces text
+            ' laid out in a cell's box.
+            Using page As New Bitmap(area.Width * 3, area.Height * 3), gfx = Graphics.FromImage(page)
+                gfx.ScaleTransform(3, 3)
+                gfx.Clear(Color.White)
+                Using ctx As New RenderingContext(gfx, Renderer, Color.White, Color.Black)
+                    While _printLine < _lines.Count
+                        Dim line = _lines(_printLine)
+                        If line.Y + line.Height - top > area.Height AndAlso line.Y > top Then Exit While
+                        PaintLine(ctx, line, 0, top)
+                        _printLine += 1
+                    End While
+                End Using
+                e.Graphics.DrawImage(page, area)
             End Using
             e.HasMorePages = _printLine < _lines.Count
             Invalidate()
@@ -582,7 +599,7 @@ Namespace WinFrame.WinGrid
             _downOnRow = e.Button = MouseButtons.Left
             If e.Button <> MouseButtons.Left OrElse col Is Nothing Then Return
             If col.TogglesOnClick OrElse TypeOf col Is Specialized.GridButtonColumn Then
-                If CanEdit(g, row, col) OrElse TypeOf col Is Specialized.GridButtonColumn Then col.CellClicked(Me, row)
+                CellClicked(g, row, col)
                 Return
             End If
             Select Case MouseEditMode
@@ -654,6 +671,13 @@ Namespace WinFrame.WinGrid
                     Invalidate()
                     OnSelectionChanged(New SelectionChangedEventArgs())
             End Select
+        End Sub
+
+        ''' <summary>A click on a button or check box cell; a check-box column's box toggles even where the
+        ''' column's editing is off, a Boolean column's only where the cell can be edited.</summary>
+        Private Sub CellClicked(ByVal g As WinGridBase, ByVal row As GridRow, ByVal col As GridColumn)
+            If TypeOf col Is Specialized.GridBooleanColumn AndAlso Not CanEdit(g, row, col) Then Return
+            col.CellClicked(Me, row)
         End Sub
 
         Private Sub ToggleCheck(ByVal row As GridRow)
@@ -733,6 +757,14 @@ Namespace WinFrame.WinGrid
                     If row IsNot Nothing AndAlso g.CheckBoxes Then
                         ToggleCheck(row)
                         e.Handled = True
+                    ElseIf row IsNot Nothing Then
+                        ' The focused cell's check box, or in a focused row its first one.
+                        Dim box = If(TypeOf _focused Is GridCell, col, g.Columns.DisplayColumns.FirstOrDefault(Function(c) c.TogglesOnClick))
+                        If box IsNot Nothing AndAlso box.TogglesOnClick Then
+                            CellClicked(g, row, box)
+                            e.Handled = True
+                            e.SuppressKeyPress = True
+                        End If
                     End If
                 Case Keys.V
                     If e.Control AndAlso AllowPaste AndAlso row IsNot Nothing AndAlso col IsNot Nothing Then
@@ -812,7 +844,7 @@ Namespace WinFrame.WinGrid
             EndEdit(True)
         End Sub
 
-        ''' <summary>Closes the editor; with commit, its value goes through ValueParsing and AfterEdit into the row.</summary>
+        ''' <summary>Closes the editor; with commit, its value goes through AfterEdit and ValueParsing into the row.</summary>
         Private Sub EndEdit(ByVal commit As Boolean)
             If _editor Is Nothing OrElse _ending Then Return
             _ending = True
@@ -825,24 +857,19 @@ Namespace WinFrame.WinGrid
                 RemoveHandler editor.Leave, AddressOf EditorLeave
                 Controls.Remove(editor)
                 editor.Dispose()
-                If commit Then
-                    Dim value As Object = Nothing
-                    If ParseInput(row, col, raw, value) Then CommitValue(row, col, value)
-                End If
+                If commit Then CommitValue(row, col, raw)
             Finally
                 _ending = False
             End Try
             Invalidate()
         End Sub
 
-        ''' <summary>Turns text into the column's value (ValueParsing first); False when refused.</summary>
+        ''' <summary>Turns a value (text typed or pasted, a check box's CheckState) into the column's value, ValueParsing first; False when refused.</summary>
         Private Function ParseInput(ByVal row As GridRow, ByVal col As GridColumn, ByVal raw As Object, ByRef value As Object) As Boolean
-            If TypeOf raw Is String Then
-                Dim vt As New GridValueTransformingEventArgs(row, col, raw)
-                OnValueParsing(vt)
-                If vt.Cancel Then Return False
-                raw = vt.Value
-            End If
+            Dim vt As New GridValueTransformingEventArgs(row, col, raw)
+            OnValueParsing(vt)
+            If vt.Cancel Then Return False
+            raw = vt.Value
             If TypeOf raw Is String Then
                 Try
                     raw = col.ParseValue(CStr(raw))
@@ -857,13 +884,25 @@ Namespace WinFrame.WinGrid
             Return True
         End Function
 
-        ''' <summary>Raises AfterEdit and, unless it is cancelled, stores the value in the row.</summary>
+        ''' <summary>An edit's value: AfterEdit gets it as the editor gives it and, unless it is cancelled,
+        ''' ValueParsing turns it into the value stored in the row.</summary>
         Friend Sub CommitValue(ByVal row As GridRow, ByVal col As GridColumn, ByVal value As Object)
             Dim ae As New GridAfterEditEventArgs(row, col, value)
             OnAfterEdit(ae)
-            If ae.Cancel Then Return
+            If Not ae.Cancel AndAlso ParseInput(row, col, ae.Value, value) Then StoreValue(row, col, value)
+        End Sub
+
+        ''' <summary>A click or Space on a check box: ValueParsing gets its new CheckState, the row keeps it as a Boolean.</summary>
+        Friend Sub ToggleValue(ByVal row As GridRow, ByVal col As GridColumn)
+            Dim value As Object = Nothing
+            If ParseInput(row, col, If(Specialized.GridCheckBoxColumn.AsBoolean(row.GetCellValue(col)), CheckState.Unchecked, CheckState.Checked), value) Then
+                StoreValue(row, col, Specialized.GridCheckBoxColumn.AsBoolean(value))
+            End If
+        End Sub
+
+        Private Sub StoreValue(ByVal row As GridRow, ByVal col As GridColumn, ByVal value As Object)
             Try
-                row.SetCellValue(col, ae.Value)
+                row.SetCellValue(col, value)
             Catch ex As Exception
                 Dim de As New GridDataErrorEventArgs("Commit")
                 OnDataError(de)

@@ -108,8 +108,9 @@ Public Class MonoFormsTests
     ''' The works of a construction task (the project made one, the task typed as such) open below
     ''' the task list with the details panel at its full height, listing the task and its resource;
     ''' the user assigns the subcontractor they ask for (a volume of 1 in the task's 3 days), then
-    ''' types a volume of 50 at a price of 1000 and later a volume of 40: the row shows each volume,
-    ''' its cost, and the rate of 1/3 a day it keeps, over 120 days for 40.
+    ''' types a volume of 50 ("Отменить" puts the 1 back), again 50 at a price of 1000 and later a volume of 40: the row shows
+    ''' each volume, its cost, and the rate of 1/3 a day it keeps, over 120 days for 40; "Из закупок" links the procurement
+    ''' row the user ticks and adds its resource.
     ''' </summary>
     <Fact>
     Public Sub SmrTaskDataOpensWithItsDetailsPanel()
@@ -162,6 +163,9 @@ Public Class MonoFormsTests
         Dim cell = Function(column As String) CStr(taskRow.GetCellValue(grid.Columns(column)))
         Assert.Equal("Earthworks Ltd", cell("Subcontractor"))
         type("FValue", "50")
+        form.Button2_Undo.PerformClick()
+        Assert.Equal({"1", "1"}, {cell("FValue"), CStr(App.ActiveProject.Tasks(2).Number20)})
+        type("FValue", "50")
         type("ItemCostIN", "1000")
         Assert.Equal("50", cell("FValue"))
         Assert.Equal(Format(50000, PPInterop.FormatCurrency()), cell("CostIN"))
@@ -170,6 +174,25 @@ Public Class MonoFormsTests
         Assert.Equal(Format(40000, PPInterop.FormatCurrency()), cell("CostIN"))
         Assert.StartsWith($"{0.3333} ", cell("Performance"))
         Assert.Equal(120, App.ActiveProject.Tasks(2).Duration / (8 * 60), 1)
+
+        ' The concrete footings made a procurement of concrete: "Из закупок" lists them, a click ticks their box and the concrete is added.
+        App.ActiveProject.Tasks(3).Text29 = DALREBEX_Constants.Text29_Procurement
+        App.ActiveProject.Tasks(3).Text25 = "Concrete"
+        Using New DialogAnswerer(Sub(f)
+                                     Dim choice = TryCast(f, ProcManager)
+                                     If choice Is Nothing Then Answer(f) : Return
+                                     choice.Button1_Change.PerformClick()
+                                     choice.SGrid_ProcChoice.Refresh()
+                                     Dim box = choice.SGrid_ProcChoice.Rows(0).NestedRows(0).NestedRows(0).Cells(choice.Checked.Index).Bounds
+                                     GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(choice.SGrid_ProcChoice, {New MouseEventArgs(MouseButtons.Left, 1, box.X + box.Width \ 2, box.Y + box.Height \ 2, 0)})
+                                     If choice.DataGridView1_Proc.Rows.Count = 0 Then choice.Close() : Return ' nothing ticked: the test fails below
+                                     GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(choice.DataGridView1_Proc, {New DataGridViewCellEventArgs(0, 0)})
+                                     choice.Button4_OK.PerformClick()
+                                 End Sub)
+            grid.SelectElement(taskRow.Cells(0))
+            form.TSMI31_FromProcurements.PerformClick()
+        End Using
+        Assert.Equal({"3, 1", "Concrete"}, {App.ActiveProject.Tasks(2).Text24, App.ActiveProject.Tasks(2).Assignments.Cast(Of MSProject.Assignment)().Last().ResourceName})
     End Sub
 
     ''' <summary>
