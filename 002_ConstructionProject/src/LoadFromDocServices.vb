@@ -503,7 +503,7 @@ Public Class LoadFromDocServices
     ''' <summary>
     ''' Moves a tracked file into an Archive subfolder next to it and stops tracking it. Example:
     ''' "Site\Res\plan.xlsx" goes to "Site\Res\Archive\plan.xlsx". A FullPath without a backslash
-    ''' makes Insert throw.
+    ''' or slash makes Insert throw.
     ''' </summary>
     Private Sub ToArchive(ByVal dr As DataRow)
         Dim ofpath As String = dr.Item("FullPath").ToString
@@ -511,9 +511,9 @@ Public Class LoadFromDocServices
         Dim attachmentInfo = serviceClient.SearchFile(pth)
         If attachmentInfo IsNot Nothing Then
             'Check for dublicates
-            Dim mdCash1 As String = ofpath.Insert(ofpath.LastIndexOf("\", StringComparison.Ordinal), "\Archive")
+            Dim mdCash1 As String = ofpath.Insert(ofpath.LastIndexOfAny({"\"c, "/"c}), "\Archive")
             mdCash1 = GetFullPath(mdCash1)
-            Directory.CreateDirectory(mdCash1.Substring(0, mdCash1.LastIndexOf("\", StringComparison.Ordinal)))
+            Directory.CreateDirectory(mdCash1.Substring(0, mdCash1.LastIndexOfAny({"\"c, "/"c})))
 
             ' An existing archive file is not overwritten; GenFileName supplies the target name
             ' instead.
@@ -546,6 +546,7 @@ Public Class LoadFromDocServices
         periodEnd.Enabled = sender.Checked
 
         PeriodFiltering()
+        applyRowFilter()
     End Sub
     Private Sub PeriodFiltering()
 
@@ -1349,7 +1350,7 @@ Public Class LoadFromDocServices
                 ' through GetFullPath.
                 If Not prjName.StartsWith("<>", StringComparison.InvariantCultureIgnoreCase) Then prjName = GetFullPath(prjName)
 
-                Dim shortProjName As String = prjName.Split("\"c).Last
+                Dim shortProjName As String = prjName.Split("\"c, "/"c).Last
                 Dim vdoc As New DataView(docMgr.DocumentsTable)
 
                 ' Only enabled documents of this project with StatusID 2, 3 or 5 are taken. The

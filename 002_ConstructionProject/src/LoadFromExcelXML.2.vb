@@ -174,7 +174,7 @@ Partial Class LoadFromExcelXML
     Private Sub FillMPPKeys()
         Dim keyStr As String
         For Each t As Microsoft.Office.Interop.MSProject.Task In PPInterop.application.ActiveProject.Tasks.Cast(Of Object).Select(Function(t1) CType(t1, Microsoft.Office.Interop.MSProject.Task)).Where(Function(t1) t1 IsNot Nothing)
-            keyStr = _keyFields.Aggregate("", Function(res, fConst) res & vbCr & CStr(t.GetField(fConst)))
+            keyStr = _keyFields.Aggregate("", Function(res, fConst) res & CStr(t.GetField(fConst)) & vbCr)
             _mppKeys.Add(keyStr)
         Next
     End Sub

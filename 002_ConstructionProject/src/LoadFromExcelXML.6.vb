@@ -13,6 +13,7 @@ Partial Class LoadFromExcelXML
             End If
             If IO.File.Exists(filePath.Text) Then
                 LoadSchemaList()
+                _fieldSchemaDictionary.Clear()
                 SchemaName.Text = ""
                 Dim doc As New ExcelDocument.ExcelDoc()
                 Try
@@ -360,9 +361,9 @@ Partial Class LoadFromExcelXML
             Return
         End If
         Try
-            ' The greedy match keeps everything up to the last backslash, e.g. "C:\Data\plan.xml"
-            ' gives "C:\Data\".
-            Process.Start(Regex.Match(_pathReal, ".*\\").ToString())
+            ' The greedy match keeps everything up to the last backslash (or slash), e.g.
+            ' "C:\Data\plan.xml" gives "C:\Data\".
+            Process.Start(Regex.Match(_pathReal, ".*[\\/]").ToString())
             Close()
         Catch ex As Exception
             Misc.ShowExtError("", ex.ToString())

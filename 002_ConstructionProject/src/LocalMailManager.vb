@@ -54,7 +54,7 @@ Public Class LocalMailManager
         ' A missing storage file just means an empty list. Any other exception propagates. Columns
         ' in the file that are not in the schema are dropped.
         Try
-            Dim ds As New DataTable
+            Dim ds As DataTable = _incomingDocs.Clone()
             ConfigManager.LoadDataST(docsStoragePath, "IncomingDocs", ds)
             _incomingDocs.Merge(ds, True, MissingSchemaAction.Ignore)
         Catch ex As FileNotFoundException

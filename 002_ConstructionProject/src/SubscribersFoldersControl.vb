@@ -15,7 +15,7 @@ Public Class SubscribersFoldersControl
                     ' Each non-blank line is one folder: name;owner;subscribers;bySubj;priority,
                     ' e.g. "Forms\Site1;owner;subscribers;False;500". A line with fewer than three
                     ' fields throws and ends the loop; rows already added stay.
-                    For Each ss In SM.settingsStoreManager.GetItem("SyncFolders").Split(New String() {vbCrLf}, StringSplitOptions.None)
+                    For Each ss In SM.settingsStoreManager.GetItem("SyncFolders").Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
                         If ss.Trim = "" Then Continue For
                         Dim folderItems() = ss.Split(";")
                         Dim rowIndex = SubscriptionFoldersDataGridView.Rows.Add()
@@ -122,7 +122,7 @@ Public Class SubscribersFoldersControl
 
             If SyncFolderBrowserDialog.ShowDialog = DialogResult.OK Then
 
-                Dim selectedPath = SyncFolderBrowserDialog.SelectedPath
+                Dim selectedPath = SyncFolderBrowserDialog.SelectedPath.Replace(IO.Path.DirectorySeparatorChar, "\"c)
 
                 ' An empty root aborts after the dialog, without adding a row.
                 If exchangeFormFolder = "" Then
@@ -134,9 +134,9 @@ Public Class SubscribersFoldersControl
                     ' A substring test: the root may occur anywhere in the path, and Replace
                     ' strips every occurrence. With root D:\Exchange, D:\Exchange\Forms\Site1
                     ' becomes Forms\Site1.
-                    If selectedPath.Contains(exchangeFormFolder) Then
+                    If selectedPath.Contains(exchangeFormFolder.Replace(IO.Path.DirectorySeparatorChar, "\"c)) Then
 
-                        selectedPath = selectedPath.Replace(exchangeFormFolder, "")
+                        selectedPath = selectedPath.Replace(exchangeFormFolder.Replace(IO.Path.DirectorySeparatorChar, "\"c), "")
 
                         If selectedPath.StartsWith("\") Then selectedPath = selectedPath.Substring(1, selectedPath.Length - 1)
                         If selectedPath.EndsWith("\") Then selectedPath = selectedPath.Substring(0, selectedPath.Length - 1)

@@ -11,7 +11,7 @@ Public Class SyncFolderList
     Public Sub New(ByVal SourceString As String)
 
         logger = Singleton(Of SimpleLogger).Instance
-        Dim arr() As String = SourceString.Split(vbCrLf)
+        Dim arr() As String = SourceString.Split(vbCrLf.ToCharArray())
         For Each s As String In arr
             ' Blank lines are skipped, and each other line becomes one folder.
             If Not s.Trim = String.Empty Then AddFolder(New SyncFolder(s))

@@ -44,7 +44,8 @@ Public Class ExcelImportTests
     ''' <summary>
     ''' Export to a file, change a task's name, Text1 and duration in the workbook, import the
     ''' file: the open project's task takes the three values, and its finish (and its successors,
-    ''' with their work) moves with its duration.
+    ''' with their work) moves with its duration. The changed copy is chosen in the preview with
+    ''' "Файл..." after the unchanged one was opened: its data is what OK loads.
     ''' </summary>
     <Fact>
     Public Sub FileImportChangesTheTaskValuesEditedInTheExportedWorkbook()
@@ -52,10 +53,14 @@ Public Class ExcelImportTests
         App.ActiveProject.CurrentDate = Date.Today
         Dim target = Path.Combine(dir, "out.xlsx")
         Dim seen = Run("Excel_ExportToFile", Answer(target))
-        Dim written = Directory.GetFiles(dir, "*.xlsx").Single()
-        Edit(written, "Excavation", "Trenching", "Ground", 4)
+        Dim written = Directory.GetFiles(dir, "*.xlsx").Single(), changed = Path.Combine(dir, "changed.xlsx"), pick = written
+        File.Copy(written, changed)
+        Edit(changed, "Excavation", "Trenching", "Ground", 4)
 
-        seen.AddRange(Run("Excel_ImportFromFile", Answer(written)))
+        seen.AddRange(Run("Excel_ImportFromFile", Sub(f)
+                                                      If TypeOf f Is LoadFromExcelXML Then pick = changed : Click(f, "selectFilePathButton")
+                                                      Answer(pick)(f)
+                                                  End Sub))
 
         Dim t = App.ActiveProject.Tasks.Item(2)
         Assert.True("Trenching" = CStr(t.Name), String.Join("; ", seen))

@@ -98,15 +98,29 @@ Public Class JobsBTests
 
     ''' <summary>
     ''' Import by e-mail opens the list of received documents even when no mail server is set up
-    ''' (the port is read when the inbox is opened).
+    ''' (the port is read when the inbox is opened); a document received earlier and not loaded
+    ''' yet, kept in the list's file as "Получить" writes it, is listed again.
     ''' </summary>
     <Fact>
     Public Sub ImportByEmailOpensTheReceivedDocumentsList()
         OpenExample(dir)
+        Dim list = SM.LocalSettingsPath & "\IncomingDocs.xml", kept = If(File.Exists(list), File.ReadAllBytes(list), Nothing)
+        File.Delete(list)
+        Dim received = New LocalMailManager().IncomingDocs
+        received.Rows.Add(Nothing, "plan.xlsx", "plan.xlsx", Path.Combine(dir, "plan.xlsx"), "site@example.test", "Site", Date.Now)
+        ConfigManager.SaveDataST(list, "IncomingDocs", received)
+        Dim listed = -1
+        Try
+            Dim seen = Harness.Run("Excel_ImportByEmail", Sub(f)
+                                                              listed = CType(f, LoadFromMailer).DocumentsGridView.Rows.Count
+                                                              f.Close()
+                                                          End Sub)
 
-        Dim seen = Run("Excel_ImportByEmail", Nothing)
-
-        Assert.Equal({"LoadFromLocalReceiver"}, seen)
+            Assert.Equal({"LoadFromLocalReceiver"}, seen)
+            Assert.Equal(1, listed)
+        Finally
+            If kept Is Nothing Then File.Delete(list) Else File.WriteAllBytes(list, kept)
+        End Try
     End Sub
 
     ''' <summary>
