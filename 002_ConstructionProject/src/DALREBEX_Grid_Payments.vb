@@ -583,7 +583,7 @@ Partial Public Class DALREBEX_Grid_Payments
                             Try
                                 ' The amount is copied to the same assignment as seen from the
                                 ' resource. Enterprise resources are found by scanning for the
-                                ' UniqueID; local ones are indexed by it directly. Errors here are
+                                ' UniqueID; local ones are looked up by it. Errors here are
                                 ' ignored and the task field is still written below.
                                 If asgn.Resource.Enterprise Then
                                     For Each d_asg As Microsoft.Office.Interop.MSProject.Assignment In asgn.Resource.Assignments
@@ -594,7 +594,7 @@ Partial Public Class DALREBEX_Grid_Payments
                                         End If
                                     Next
                                 Else
-                                    asgn.Resource.Assignments.Item(asgn.UniqueID).Cost9 = cost_
+                                    asgn.Resource.Assignments.UniqueID(asgn.UniqueID).Cost9 = cost_
                                 End If
                             Catch
                             End Try
@@ -611,7 +611,7 @@ Partial Public Class DALREBEX_Grid_Payments
                                         End If
                                     Next
                                 Else
-                                    asgn.Resource.Assignments.Item(asgn.UniqueID).Cost10 = cost_
+                                    asgn.Resource.Assignments.UniqueID(asgn.UniqueID).Cost10 = cost_
                                 End If
                             Catch
                             End Try
@@ -641,7 +641,7 @@ Partial Public Class DALREBEX_Grid_Payments
                                                 End If
                                             Next
                                         Else
-                                            asgn.Resource.Assignments.Item(asgn.UniqueID).Number17 = newper
+                                            asgn.Resource.Assignments.UniqueID(asgn.UniqueID).Number17 = newper
                                         End If
                                     Catch
                                     End Try
@@ -663,7 +663,7 @@ Partial Public Class DALREBEX_Grid_Payments
                                                 End If
                                             Next
                                         Else
-                                            asgn.Resource.Assignments.Item(asgn.UniqueID).Number17 = newper
+                                            asgn.Resource.Assignments.UniqueID(asgn.UniqueID).Number17 = newper
                                         End If
                                     Catch
                                     End Try
