@@ -141,7 +141,8 @@ Public Class HostAnswersTests
 
     ''' <summary>
     ''' The works of the foundation, a task added before the concrete's: the sale price typed into the
-    ''' concrete's row is its own, and the subcontractor's advance on another task stays as it was.
+    ''' concrete's row is its own, and the subcontractor's advance on another task stays as it was; so it
+    ''' does when the footings' paid amount is typed in the foundation's payments.
     ''' </summary>
     <Fact>
     Public Sub WorksRowEditsItsOwnTaskAfterAnInsert()
@@ -167,6 +168,21 @@ Public Class HostAnswersTests
         editor.Text = "1200"
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(editor, {New KeyEventArgs(Keys.Enter)})
         Assert.Equal({4, 1200.0, 20000.0}, {footings.ID, CDbl(footings.Cost8), CDbl(advance.Cost10)})
+
+        ' The footings paid as a payment of the foundation: the amount typed in the payments is theirs alone too.
+        App.ActiveProject.Tasks(1).Text29 = "Платеж"
+        footings.Text29 = "Платеж"
+        Using payments As New DALREBEX_Grid_Payments(App.ActiveProject.Tasks(1))
+            payments.Show()
+            grid = payments.SGrid_Payments
+            row = grid.Rows(0).NestedRows.OfType(Of WinFrame.WinGrid.GridRow)().Single(Function(r) r.Cells(0).Text = footings.Name)
+            grid.SelectElement(row.Cells(grid.Columns("PaidOUT").Index))
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New KeyEventArgs(Keys.F2)}) ' its cells are edited on F2
+            editor = grid.Controls.OfType(Of TextBox)().Single()
+            editor.Text = "5000"
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(editor, {New KeyEventArgs(Keys.Enter)})
+        End Using
+        Assert.Equal({5000.0, 20000.0}, {CDbl(footings.Assignments(1).Cost10), CDbl(advance.Cost10)})
     End Sub
 
     ''' <summary>"Показать отчёт" in the works of the project's last task writes that task's row.</summary>
