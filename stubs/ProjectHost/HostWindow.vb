@@ -5,7 +5,8 @@
 ' command (a view switch) or a ribbon's action (which may change the view, the active cell or its
 ' task) makes the ribbons ask their callbacks again, as the controls that follow the active cell
 ' need; a right click on a row shows the host's context menu of a task or a resource with the
-' add-in's entries.
+' add-in's entries. The view is drawn anew when the window is activated again, so what the add-in's
+' own windows changed shows when the user comes back to it, as the host shows each change.
 ' Closing a project (File > Close project) or the window (Exit) asks first whether to save each
 ' changed project, as the host does (Application.FileCloseEx, Quit; Cancel keeps it open); closing
 ' the window then raises the application's ApplicationBeforeClose and the add-in's Shutdown;
@@ -68,6 +69,11 @@ Friend Class HostWindow
                 view.Show(tabs, Me)
             Next
         End If
+        ShowProject()
+    End Sub
+
+    Protected Overrides Sub OnActivated(e As EventArgs)
+        MyBase.OnActivated(e)
         ShowProject()
     End Sub
 
