@@ -91,7 +91,7 @@ Public Class FieldsPart
                 ' Percent values arrive as 0 to 100 and are written as fractions for the percent styles ("0%").
                 If f.Style.EndsWith("sPCT") AndAlso IsNumeric(value) Then value = value / 100
                 Dim cell = WriteCell(sheet, New Coordinates(x + i, coors.y), value, f.DataType, f.Style & sfx, ranges(i))
-                Dim formula = If(templateFormula(t, f), fieldFormula(f, i))
+                Dim formula = If(templateFormula(t, f), fieldFormula(f, i, t))
                 If formula IsNot Nothing Then cell.Formula = formula
             Next
             If _fixedDet And t.UniqueID = _detTaskUid Then
@@ -192,7 +192,7 @@ Public Class FieldsPart
                 ' Percent values are written as fractions for the percent styles, as in InsertInto.
                 If fv.Field.Style.EndsWith("sPCT") AndAlso IsNumeric(value) Then value = value / 100
                 Dim cell = WriteCell(sheet, New Coordinates(cx, coors.y), value, fv.Field.DataType, fv.Field.Style, ranges(i))
-                Dim formula = If(templateFormula(t, fv.Field), fieldFormula(fv.Field, i))
+                Dim formula = If(templateFormula(t, fv.Field), fieldFormula(fv.Field, i, t))
                 If formula IsNot Nothing Then cell.Formula = formula
                 cx += 1
             Next
@@ -242,18 +242,20 @@ Public Class FieldsPart
 
     ''' <summary>
     ''' The schema's formula of the field in column i, each [field] name (as the formula editor
-    ''' offers it, or the field's header) standing for this row's cell of that field; Nothing
-    ''' without a formula.
+    ''' offers it, or the field's header) standing for this row's cell of that field, or for the
+    ''' task's value of a field that is no column of the schema; Nothing without a formula.
     ''' </summary>
-    Private Function fieldFormula(ByVal f As FieldDesc, ByVal i As Integer) As String
+    Private Function fieldFormula(ByVal f As FieldDesc, ByVal i As Integer, ByVal t As MSProject.Task) As String
         If String.IsNullOrEmpty(f.Formula) Then Return Nothing
         Return System.Text.RegularExpressions.Regex.Replace(f.Formula, "\[([^\]]+)\]",
             Function(m)
                 Dim name As String = m.Groups(1).Value
                 Dim row = PPInterop.PjTaskFields.Rows.Cast(Of DataRow).FirstOrDefault(Function(r) {r("Name"), r("LocalName"), r("LocalNameUA")}.Contains(name))
-                If row IsNot Nothing Then name = CStr(row("Name")).Replace(" ", "").Replace("%", "Percent")
+                If row IsNot Nothing Then name = CStr(row("Name"))
                 Dim j = _fields.FindIndex(Function(q) q.Name = name OrElse q.Header = m.Groups(1).Value)
-                Return If(j < 0, m.Value, "R[0]C[" & (j - i) & "]")
+                If j >= 0 OrElse row Is Nothing Then Return If(j < 0, m.Value, "R[0]C[" & (j - i) & "]")
+                Dim v = (New FieldDesc(CStr(row("Name")), m.Groups(1).Value, "", "", ""))(t)
+                Return If(IsNumeric(v), CDbl(v).ToString(Globalization.CultureInfo.InvariantCulture), """" & CStr(v).Replace("""", """""") & """")
             End Function)
     End Function
 

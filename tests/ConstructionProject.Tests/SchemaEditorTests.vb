@@ -36,8 +36,8 @@ Public Class SchemaEditorTests
 
     ''' <summary>
     ''' The user creates a schema with Name, Text1 (alias "Section") and Text2 and Text3 (no alias:
-    ''' they keep their names; Text3 with the formula "[Text2]"), exports the example project with
-    ''' it (Text3's cells hold the formula), changes a task's Section in the workbook and imports
+    ''' they keep their names; Text3 with the formula "[Text2]&[Duration]"), exports the example project
+    ''' with it (Text3's cells hold the formula, the task's duration standing for Duration, no field of it), changes a task's Section in the workbook and imports
     ''' it: the task takes the value.
     ''' </summary>
     <Fact>
@@ -77,10 +77,10 @@ Public Class SchemaEditorTests
             Dim textOf = Function(c As OX.Cell) If(c.DataType Is Nothing, c.CellValue?.Text, strings.ChildElements(CInt(c.CellValue.Text)).InnerText)
             Assert.Superset(New HashSet(Of String) From {"Section", "Text2", "Text3"}, New HashSet(Of String)(cells.Select(textOf)))
             Dim cell = cells.Single(Function(c) textOf(c) = "Earthworks")
-            ' Text3's cell in that row holds the formula: Text2's cell of the row.
+            ' Text3's cell in that row holds the formula: Text2's cell of the row and the task's duration.
             Dim column = Function(title As String) cells.Last(Function(h) textOf(h) = title).CellReference.Value.TrimEnd("0123456789".ToCharArray())
             Dim row = cell.CellReference.Value.Substring(column("Section").Length)
-            Assert.Equal(column("Text2") & row, cells.Single(Function(c) c.CellReference.Value = column("Text3") & row).CellFormula?.Text)
+            Assert.Equal(column("Text2") & row & "&""3 days""", cells.Single(Function(c) c.CellReference.Value = column("Text3") & row).CellFormula?.Text)
             strings.AppendChild(New OX.SharedStringItem(New OX.Text("Ground")))
             cell.DataType = OX.CellValues.SharedString
             cell.CellValue = New OX.CellValue(CStr(strings.ChildElements.Count - 1))
@@ -104,7 +104,7 @@ Public Class SchemaEditorTests
                     row.Cells(0).Selected = {"Name", "Text1", "Text2", "Text3"}.Contains(CStr(row.Cells("FieldName").Value))
                 Next
                 .addFieldButton.PerformClick()
-                ' Text3 gets the formula "[Text2]" through "Формула...".
+                ' Text3 gets the formula "[Text2]&[Duration]" through "Формула...".
                 .selectedFieldsGridView.CurrentCell = .selectedFieldsGridView.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("selectedFieldName").Value) = "Text3").Cells(0)
                 .bFormulaEditor.PerformClick()
             End With
@@ -116,8 +116,11 @@ Public Class SchemaEditorTests
         ElseIf TypeOf f Is FormulaEditor Then
             With CType(f, FormulaEditor)
                 .formulaText.Clear()
-                .fieldList.SelectedIndex = .fieldsView.Cast(Of DataRowView)().ToList().FindIndex(Function(r) CStr(r("Name")) = "Text2")
-                .addFieldButton.PerformClick()
+                For Each name In {"Text2", "Duration"}
+                    If .formulaText.Text <> "" Then .formulaText.AppendText("&")
+                    .fieldList.SelectedIndex = .fieldsView.Cast(Of DataRowView)().ToList().FindIndex(Function(r) CStr(r("Name")) = name)
+                    .addFieldButton.PerformClick()
+                Next
             End With
             Click(f, "OKButton")
         Else
