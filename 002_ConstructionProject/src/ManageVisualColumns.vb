@@ -396,8 +396,24 @@ Public Class ManageVisualColumns
     End Sub
 
     Private Sub SettingsGridView_RowLeave(sender As Object, e As DataGridViewCellEventArgs) Handles SettingsGridView.RowLeave
-        ' Mono's grid raises no RowValidating: there the row is checked and stored once it is left.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then BeginInvoke(New MethodInvoker(Sub() SettingsGridView_RowValidating(sender, New DataGridViewCellCancelEventArgs(e.ColumnIndex, e.RowIndex))))
+        ' Mono's grid raises no RowValidating: there the row is checked and stored once it is left. Mono
+        ' also raises RowLeave on every move between cells, so the row counts as left only when the
+        ' current cell is in another row.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then BeginInvoke(New MethodInvoker(Sub() If SettingsGridView.CurrentCellAddress.Y <> e.RowIndex Then SettingsGridView_RowValidating(sender, New DataGridViewCellCancelEventArgs(e.ColumnIndex, e.RowIndex))))
+    End Sub
+
+    Private Sub SettingsGridView_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles SettingsGridView.CellValueChanged
+        ' Mono's grid leaves its new row after the first cell without adding the row to the view, and
+        ' then cancels it, so a field typed or picked there was lost. There the row is added to the
+        ' view once its field is set, and the blank row the grid appends for it becomes the grid's new
+        ' row; the row is then checked and stored when it is left, as any other.
+        Dim drv As DataRowView = TryCast(SettingsGridView.Rows(e.RowIndex).DataBoundItem, DataRowView)
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso drv IsNot Nothing AndAlso drv.IsNew AndAlso Not IsDBNull(drv("FieldName")) Then
+            drv.EndEdit()
+            Dim fl As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            GetType(DataGridView).GetField("new_row_editing", fl).SetValue(SettingsGridView, False)
+            GetType(DataGridView).GetField("editing_row", fl).SetValue(SettingsGridView, SettingsGridView.Rows(SettingsGridView.Rows.Count - 1))
+        End If
     End Sub
 
     Private Sub SettingsGridView_DataError(sender As Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles SettingsGridView.DataError
@@ -437,6 +453,11 @@ Public Class ManageVisualColumns
             'изменяем параметр "Свойство из задачи"
             If dr("PrimaveraExport") = "Да" Then dr("PrimaveraExport") = True Else dr("PrimaveraExport") = False
         Next
+        ' A row typed into the grid's new row starts unlinked, so it passes the row filter once it is
+        ' added to the view (under Mono, CellValueChanged), and may name a field that has a row already: the
+        ' stored row is updated when it is saved.
+        FieldSettingsCopy.Columns("LinkWithAssn").DefaultValue = False
+        FieldSettingsCopy.PrimaryKey = Nothing
 
         'Обновляем содержимое таблицы Visual Columns
         isNeedValidate = False
