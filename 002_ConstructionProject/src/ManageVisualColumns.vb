@@ -454,10 +454,8 @@ Public Class ManageVisualColumns
             If dr("PrimaveraExport") = "Да" Then dr("PrimaveraExport") = True Else dr("PrimaveraExport") = False
         Next
         ' A row typed into the grid's new row starts unlinked, so it passes the row filter once it is
-        ' added to the view (under Mono, CellValueChanged), and may name a field that has a row already: the
-        ' stored row is updated when it is saved.
+        ' added to the view (under Mono, CellValueChanged).
         FieldSettingsCopy.Columns("LinkWithAssn").DefaultValue = False
-        FieldSettingsCopy.PrimaryKey = Nothing
 
         'Обновляем содержимое таблицы Visual Columns
         isNeedValidate = False
