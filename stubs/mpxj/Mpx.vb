@@ -323,8 +323,9 @@ Namespace net.sf.mpxj.mpx
         Private Shared Sub Fill(f As MpxFormat, entity As FieldContainer, names As List(Of String), values As List(Of String), kinds As Dictionary(Of String, Kind))
             Dim props = entity.getParentFile.getProjectProperties
             For i = 0 To Math.Min(names.Count, values.Count) - 1
-                Dim constraint = Array.FindIndex(MpxFormat.ConstraintNames, Function(n) n.Equals(values(i).Trim, StringComparison.OrdinalIgnoreCase))
-                entity.SetValue(names(i), If(names(i) = "ConstraintType" AndAlso constraint >= 0, New java.lang.Integer(constraint), f.Parse(MpxFormat.KindOf(names(i), kinds), values(i), props)))
+                ' A constraint type is written by its name (a number is read as it is).
+                Dim constraint = If(names(i) = "ConstraintType", Array.FindIndex(MpxFormat.ConstraintNames, Function(n) n.Equals(values(i).Trim, StringComparison.OrdinalIgnoreCase)), -1)
+                entity.SetValue(names(i), If(constraint >= 0, New java.lang.Integer(constraint), f.Parse(MpxFormat.KindOf(names(i), kinds), values(i), props)))
             Next
         End Sub
     End Class
