@@ -172,14 +172,15 @@ Namespace WinFrame.WinGrid
             Dim top As Integer = _lines(_printLine).Y
             ' The rows are drawn as on screen into a picture of the printable area (at 3 dots to its
             ' hundredth of an inch) that goes on the paper: Mono's printer drops or misplaces text
-            ' laid out in a cell's box.
+            ' laid out in a cell's box. Columns wider than the page are scaled down to its width.
+            Dim scale As Single = Math.Min(1.0F, CSng(area.Width / Math.Max(1, _contentWidth)))
             Using page As New Bitmap(area.Width * 3, area.Height * 3), gfx = Graphics.FromImage(page)
-                gfx.ScaleTransform(3, 3)
+                gfx.ScaleTransform(3 * scale, 3 * scale)
                 gfx.Clear(Color.White)
                 Using ctx As New RenderingContext(gfx, Renderer, Color.White, Color.Black)
                     While _printLine < _lines.Count
                         Dim line = _lines(_printLine)
-                        If line.Y + line.Height - top > area.Height AndAlso line.Y > top Then Exit While
+                        If (line.Y + line.Height - top) * scale > area.Height AndAlso line.Y > top Then Exit While
                         PaintLine(ctx, line, 0, top)
                         _printLine += 1
                     End While
