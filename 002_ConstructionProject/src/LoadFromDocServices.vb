@@ -602,6 +602,10 @@ Public Class LoadFromDocServices
 
         End If
 
+        ' The new filter rebuilds the grid's rows: their ticks come back from EnableSynch, as after
+        ' a sort, and the rows "changed only" hides are hidden again.
+        Synch_WingridChecked_with_DocColEnable()
+        If CheckBox1_ChangedOnly.Checked Then CheckBox1_ChangedOnly_CheckedChanged(CheckBox1_ChangedOnly, EventArgs.Empty)
     End Sub
     Private Sub periodStart_ValueChanged(sender As Object, e As EventArgs) Handles periodStart.ValueChanged
         applyRowFilter()

@@ -338,6 +338,7 @@ Public Class LoadFavoriteResources
                 ' re-marked by them.
                 For Each s In slaves
                     s.cb.Checked = cb.Checked
+                    s.checked = cb.Checked ' its next click toggles from what it shows
                 Next
 
                 For Each s In masters
