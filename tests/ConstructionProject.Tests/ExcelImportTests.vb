@@ -146,8 +146,19 @@ Public Class ExcelImportTests
             Dim written = PPInterop.GetFullPath(CStr(tracking.DocumentsTable.Rows.Cast(Of DataRow)().Single()("FullPath")))
             Edit(written, "Excavation", "Trenching", "Ground", 4, {"Название", "Текст1", "Длительность", "Начало"}, #3/10/2025#)
 
-            seen.AddRange(Run("Excel_ImportFromLocalFolders", Answer(Nothing)))
+            ' The user ticks and unticks "По дате" first: the form's row stays ticked.
+            Dim ticked = False
+            seen.AddRange(Run("Excel_ImportFromLocalFolders", Sub(f)
+                                                                  Dim d = TryCast(f, LoadFromDocServices)
+                                                                  If d IsNot Nothing Then
+                                                                      d.dateFilter.Checked = True
+                                                                      d.dateFilter.Checked = False
+                                                                      ticked = d.WinGrid1_DocsView.Rows(0).Checked
+                                                                  End If
+                                                                  Answer(Nothing)(f)
+                                                              End Sub))
 
+            Assert.True(ticked)
             Dim t = App.ActiveProject.Tasks.Item(2)
             Assert.True("Trenching" = CStr(t.Name), String.Join("; ", seen))
             Assert.Equal("Ground", CStr(t.Text1))

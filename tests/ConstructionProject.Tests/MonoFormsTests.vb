@@ -74,12 +74,14 @@ Public Class MonoFormsTests
     ''' The key resources dialog opens with the estimate's resources and positions, unfiltered; the
     ''' user opens the field list of the filter and moves to "Применить фильтр" (the filter adds a
     ''' row), then opens the list again and closes the dialog: no list is left open either time.
+    ''' After ticking "Работы" and ticking and unticking "Выбрать все", a click on "Работы" changes it.
     ''' </summary>
     <Fact>
     Public Sub SmetaFavouriteResOpensTheResourceChoice()
         Dim codes As String() = Nothing
         Dim lists As New List(Of ComboBox)
         Dim openAfterLeave = True
+        Dim workClicked = False
         Dim seen = Run("SmetaFavouriteRes", Sub(f)
                                                 Dim d = TryCast(f, Smeta.LoadFavoriteResources)
                                                 If d IsNot Nothing Then
@@ -94,6 +96,13 @@ Public Class MonoFormsTests
                                                     lists.Add(CType(d.FilterBuilder1.EditingControl, ComboBox))
                                                     openAfterLeave = lists.Any(Function(l) l.DroppedDown)
                                                     dropList()
+                                                    Dim click = Sub(cb As CheckBox) GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(cb, {EventArgs.Empty})
+                                                    For Each cb In {d.cbSelectWork, d.cbSelectAll, d.cbSelectAll}
+                                                        click(cb)
+                                                    Next
+                                                    Dim shown = d.cbSelectWork.CheckState
+                                                    click(d.cbSelectWork)
+                                                    workClicked = d.cbSelectWork.CheckState <> shown
                                                 End If
                                                 Answer(f)
                                             End Sub)
@@ -102,6 +111,7 @@ Public Class MonoFormsTests
         Assert.Equal({"1-100", "E01-01"}, codes)
         Assert.False(openAfterLeave)
         Assert.DoesNotContain(lists, Function(l) l.DroppedDown)
+        Assert.True(workClicked)
     End Sub
 
     ''' <summary>
