@@ -843,7 +843,8 @@ Partial Public Class DALREBEX_Handlers
         End If
     End Sub
     Public Shared Sub OpenedFormsGridUpdate(ByVal pj As Project) 'SMR.done
-        For Each form As Form In System.Windows.Forms.Application.OpenForms
+        ' A copy is walked: under Mono a message box shown during a refresh joins OpenForms.
+        For Each form As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList
             Dim Ftype As Type = form.GetType
             If Ftype = GetType(DALREBEX_Grid_SMR) Then
                 Dim p As DALREBEX_Grid_SMR = form

@@ -566,12 +566,12 @@ Public Class ProcManager
         NewRow.SetCellValue(SGrid.Columns("ContractsIN"), task_.OutlineCode10)
 
         ' Only the first assignment with Flag20 set is treated as the supplier. Its Work and
-        ' ActualWork, rounded to 4 places, overwrite the task's Number20 and Number16 on every
+        ' ActualWork over WorkScaler, rounded to 4 places, overwrite the task's Number20 and Number16 on every
         ' load.
         For Each asgn In task_.Assignments                 'Контрагент заполняется, только если найденный в цикле таск complex
             If CBool(asgn.Flag20) Then
-                task_.Number20 = Math.Round(asgn.Work, 4)
-                task_.Number16 = Math.Round(asgn.ActualWork, 4)
+                task_.Number20 = Math.Round(asgn.Work / DALREBEX_Main.WorkScaler, 4)
+                task_.Number16 = Math.Round(asgn.ActualWork / DALREBEX_Main.WorkScaler, 4)
                 NewRow.SetCellValue(SGrid.Columns("FValue"), task_.Number20)
                 NewRow.SetCellValue(SGrid.Columns("FactFValue"), task_.Number16)
                 NewRow.SetCellValue(SGrid.Columns("Subcontractor"), asgn.ResourceName)

@@ -237,7 +237,7 @@ Public Class HostModelJobsTests
     ''' <summary>
     ''' The payments form's spread mode of contract Д-1 (150 000 of work from 24.03 to 18.04.2025), monthly on day 5:
     ''' the contract's payment gives way to a payment per month of the work done in it, on the 5th day after the month
-    ''' (06.04, a Sunday, is the host's Monday).
+    ''' (06.04, a Sunday, is the host's Monday), each named with its period from its start to its finish.
     ''' </summary>
     <Fact>
     Public Sub PaymentsSpreadModeDistributesTheContractsPayment()
@@ -282,6 +282,8 @@ Public Class HostModelJobsTests
         End Using
         Dim paid = pj.Tasks.Cast(Of MSProject.Task)().Where(Function(t) t.OutlineCode10 = "Д-1" AndAlso Not t.Summary AndAlso t.Text29 <> "СМР")
         Assert.Equal({"07.04.2025 60000", "06.05.2025 90000"}, paid.Select(Function(t) $"{CDate(t.Start):dd.MM.yyyy} {t.Cost10}"))
+        Dim d = Function(day As Date) day.ToShortDateString
+        Assert.Equal({$"Оплата за период с {d(#3/24/2025#)} по {d(#4/1/2025#)}", $"Оплата за период с {d(#4/1/2025#)} по {d(#5/1/2025#)}"}, paid.Select(Function(t) t.Name))
     End Sub
 
     ''' <summary>

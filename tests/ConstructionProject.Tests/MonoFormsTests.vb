@@ -112,7 +112,7 @@ Public Class MonoFormsTests
     ''' each volume, its cost, and the rate of 1/3 a day it keeps, over 120 days for 40. Ticking "Показывать акты"
     ''' (the summary keeps no setting yet) shows the acts; the task's two acts stay through the acts
     ''' dialog's OK, and one typed into its new row is added with the totals. "Из закупок" links the procurement
-    ''' row the user ticks and adds its resource.
+    ''' row the user ticks and adds its resource; the procurement keeps its own volume.
     ''' </summary>
     <Fact>
     Public Sub SmrTaskDataOpensWithItsDetailsPanel()
@@ -201,6 +201,7 @@ Public Class MonoFormsTests
         ' The concrete footings made a procurement of concrete: "Из закупок" lists them, a click ticks their box and the concrete is added.
         App.ActiveProject.Tasks(3).Text29 = DALREBEX_Constants.Text29_Procurement
         App.ActiveProject.Tasks(3).Text25 = "Concrete"
+        App.ActiveProject.Tasks(3).Assignments(1).Flag20 = True ' its supplier's 24 m3
         Using New DialogAnswerer(Sub(f)
                                      Dim choice = TryCast(f, ProcManager)
                                      If choice Is Nothing Then Answer(f) : Return
@@ -216,6 +217,7 @@ Public Class MonoFormsTests
             form.TSMI31_FromProcurements.PerformClick()
         End Using
         Assert.Equal({"3, 1", "Concrete"}, {App.ActiveProject.Tasks(2).Text24, App.ActiveProject.Tasks(2).Assignments.Cast(Of MSProject.Assignment)().Last().ResourceName})
+        Assert.Equal(24.0, CDbl(App.ActiveProject.Tasks(3).Number20))
     End Sub
 
     ''' <summary>
