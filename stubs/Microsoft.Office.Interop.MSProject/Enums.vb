@@ -78,6 +78,8 @@ Namespace Microsoft.Office.Interop.MSProject
         pjMFO = 3
         pjMSO = 2
         pjSNET = 4
+        pjSNLT = 5
+        pjFNET = 6
     End Enum
 
     Public Enum PjCostRateTable

@@ -4,7 +4,9 @@
 ' subproject's task shown in its master at the subproject's), as its and its summary tasks' links
 ' to predecessors allow (finish-to-start, start-to-start, finish-to-finish and start-to-finish,
 ' each with its lag), not before the date of a "start no earlier than" constraint of it or of its
-' summary tasks and on that of its "must start on"; a started task stays at its actual start. It ends that much working time after its start. A task
+' summary tasks, and as its own constraint holds it: its start or finish on the date of a "must start
+' on" or "must finish on", not before that of a "finish no earlier than", not after that of a "start
+' no later than" or "finish no later than" (over its links); a started task stays at its actual start. It ends that much working time after its start. A task
 ' with assignments costs theirs (Fields.vb: from the resources' rates) plus its fixed cost and
 ' works theirs of work resources; a summary task, and the project summary task, spans its children,
 ' adds their work and cost to its own and is as complete as they are, weighted by their
@@ -170,7 +172,20 @@ Namespace Microsoft.Office.Interop.MSProject
             For Each o In outline.Where(Function(x) TypeOf x.ConstraintDate Is Date AndAlso CInt(x.ConstraintType) = PjConstraint.pjSNET)
                 If CDate(o.ConstraintDate) > start Then start = CDate(o.ConstraintDate)
             Next
-            If TypeOf t.ConstraintDate Is Date AndAlso CInt(t.ConstraintType) = PjConstraint.pjMSO Then start = CDate(t.ConstraintDate)
+            ' Its own constraint, as the host's tasks honour their constraint dates: "must start on" and
+            ' "must finish on" put its start or finish at the date, "finish no earlier than" keeps its
+            ' finish from before it and "start/finish no later than" from after it, over its links.
+            If TypeOf t.ConstraintDate Is Date Then
+                Dim at = CDate(t.ConstraintDate)
+                Dim fromFinish = Function() MSProject.Calendar.AddWorkingMinutes(at, -Amount(t.Duration))
+                Select Case CInt(t.ConstraintType)
+                    Case PjConstraint.pjMSO : start = at
+                    Case PjConstraint.pjMFO : start = fromFinish()
+                    Case PjConstraint.pjFNET : start = {start, fromFinish()}.Max()
+                    Case PjConstraint.pjSNLT : start = {start, at}.Min()
+                    Case PjConstraint.pjFNLT : start = {start, fromFinish()}.Min()
+                End Select
+            End If
             If TypeOf t.ActualStart Is Date Then start = CDate(t.ActualStart)
             If t.Values.ContainsKey("Duration") AndAlso Not CBool(t.Manual) AndAlso Not t.Summary Then
                 Dim minutes = Amount(t.Duration)

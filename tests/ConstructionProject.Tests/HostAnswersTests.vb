@@ -154,6 +154,7 @@ Public Class HostAnswersTests
         footings.Assignments(1).Number20 = 10
         Dim advance = App.ActiveProject.Tasks(5).Assignments.Add(ResourceID:=concrete.ID)
         advance.Cost10 = 20000
+        App.ActiveProject.ScheduleFromStart = False ' as the project information has it: the works' finish dates are typed
         App.SelectTaskRow(1)
         OpenWorks(Sub(f) f.Close())
         Dim works = System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().Single()
@@ -168,6 +169,17 @@ Public Class HostAnswersTests
         editor.Text = "1200"
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(editor, {New KeyEventArgs(Keys.Enter)})
         Assert.Equal({4, 1200.0, 20000.0}, {footings.ID, CDbl(footings.Cost8), CDbl(advance.Cost10)})
+
+        ' Their finish picked two weeks later and answered No (Must Finish On): the footings finish then.
+        Dim finish = CDate(footings.Finish).AddDays(14)
+        grid.SelectElement(row.Cells(grid.Columns("Finish").Index))
+        Using New DialogAnswerer(Sub(f) f.Controls.OfType(Of Button)().Single(Function(b) b.Text = "No").PerformClick())
+            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New KeyPressEventArgs("1"c)})
+            Dim picker = grid.Controls.OfType(Of WinFrame.WinGrid.GridDateTimeEditor)().Single()
+            picker.Value = finish
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(picker, {New KeyEventArgs(Keys.Enter)})
+        End Using
+        Assert.Equal(finish, CDate(footings.Finish))
 
         ' The footings paid as a payment of the foundation: the amount typed in the payments is theirs alone too.
         App.ActiveProject.Tasks(1).Text29 = "Платеж"
