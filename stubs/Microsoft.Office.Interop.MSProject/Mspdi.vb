@@ -51,6 +51,7 @@ Namespace Microsoft.Office.Interop.MSProject
             For Each f In projectDates
                 ReadDate(root, Pair(f).Xml, Pair(f).Field, p)
             Next
+            If root.Element(ns + "ScheduleFromStart") IsNot Nothing Then p.Values("ScheduleFromStart") = root.Element(ns + "ScheduleFromStart").Value <> "0"
             Dim minutesPerDay = Num(root.Element(ns + "MinutesPerDay"), 480)
             p.HoursPerDay = minutesPerDay / 60
             p.MinutesPerDay = minutesPerDay
@@ -204,7 +205,7 @@ Namespace Microsoft.Office.Interop.MSProject
             root.Add(New XElement(ns + "MinutesPerDay", CInt(If(IsNumeric(p.MinutesPerDay) AndAlso CDbl(p.MinutesPerDay) > 0, p.MinutesPerDay, 480))),
                      New XElement(ns + "MinutesPerWeek", CInt(If(IsNumeric(p.MinutesPerWeek) AndAlso CDbl(p.MinutesPerWeek) > 0, p.MinutesPerWeek, 2400))),
                      New XElement(ns + "DaysPerMonth", CInt(If(IsNumeric(p.DaysPerMonth) AndAlso CDbl(p.DaysPerMonth) > 0, p.DaysPerMonth, 20))),
-                     New XElement(ns + "WorkFormat", (CInt(p.DefaultWorkUnits) - 1) \ 2))
+                     New XElement(ns + "WorkFormat", (CInt(p.DefaultWorkUnits) - 1) \ 2), New XElement(ns + "ScheduleFromStart", If(CBool(p.ScheduleFromStart), 1, 0)))
 
             Dim used As New SortedSet(Of Integer)
             Dim items As New List(Of _FieldStore)(own)
