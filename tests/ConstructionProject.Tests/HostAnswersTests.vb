@@ -142,7 +142,8 @@ Public Class HostAnswersTests
     ''' <summary>
     ''' The works of the foundation, a task added before the concrete's: the sale price typed into the
     ''' concrete's row is its own, and the subcontractor's advance on another task stays as it was; so it
-    ''' does when the footings' paid amount is typed in the foundation's payments.
+    ''' does when the footings' paid amount is typed in the foundation's payments. A finish picked in the
+    ''' row of a project scheduled from its finish, answered No (Must Finish On), is where the task finishes.
     ''' </summary>
     <Fact>
     Public Sub WorksRowEditsItsOwnTaskAfterAnInsert()
