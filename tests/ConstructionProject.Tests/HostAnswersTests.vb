@@ -142,7 +142,8 @@ Public Class HostAnswersTests
     ''' <summary>
     ''' The works of the foundation, a task added before the concrete's: the sale price typed into the
     ''' concrete's row is its own, and the subcontractor's advance on another task stays as it was; so it
-    ''' does when the footings' paid amount is typed in the foundation's payments.
+    ''' does when the footings' paid amount is typed in the foundation's payments. A finish picked in the
+    ''' row of a project scheduled from its finish, answered No (Must Finish On), is where the task finishes.
     ''' </summary>
     <Fact>
     Public Sub WorksRowEditsItsOwnTaskAfterAnInsert()
@@ -154,6 +155,7 @@ Public Class HostAnswersTests
         footings.Assignments(1).Number20 = 10
         Dim advance = App.ActiveProject.Tasks(5).Assignments.Add(ResourceID:=concrete.ID)
         advance.Cost10 = 20000
+        App.ActiveProject.ScheduleFromStart = False ' as the project information has it: the works' finish dates are typed
         App.SelectTaskRow(1)
         OpenWorks(Sub(f) f.Close())
         Dim works = System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().Single()
@@ -168,6 +170,17 @@ Public Class HostAnswersTests
         editor.Text = "1200"
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(editor, {New KeyEventArgs(Keys.Enter)})
         Assert.Equal({4, 1200.0, 20000.0}, {footings.ID, CDbl(footings.Cost8), CDbl(advance.Cost10)})
+
+        ' Their finish picked two weeks later and answered No (Must Finish On): the footings finish then.
+        Dim finish = CDate(footings.Finish).AddDays(14)
+        grid.SelectElement(row.Cells(grid.Columns("Finish").Index))
+        Using New DialogAnswerer(Sub(f) f.Controls.OfType(Of Button)().Single(Function(b) b.Text = "No").PerformClick())
+            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New KeyPressEventArgs("1"c)})
+            Dim picker = grid.Controls.OfType(Of WinFrame.WinGrid.GridDateTimeEditor)().Single()
+            picker.Value = finish
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(picker, {New KeyEventArgs(Keys.Enter)})
+        End Using
+        Assert.Equal(finish, CDate(footings.Finish))
 
         ' The footings paid as a payment of the foundation: the amount typed in the payments is theirs alone too.
         App.ActiveProject.Tasks(1).Text29 = "Платеж"
