@@ -4419,7 +4419,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 SetActualDates(If(w > 0, done / w, If(done > 0, 1, 0)))
             End Set
         End Property
-        Private Sub SetActualDates(share As Double)
+        Friend Sub SetActualDates(share As Double)
             Values("ActualStart") = If(share <= 0, "NA", If(TypeOf ActualStart Is Date, ActualStart, Start))
             Values("ActualFinish") = If(share >= 1, Finish, "NA")
         End Sub

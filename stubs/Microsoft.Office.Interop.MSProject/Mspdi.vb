@@ -128,6 +128,9 @@ Namespace Microsoft.Office.Interop.MSProject
                 ReadItem(x, a, assignmentText, assignmentDates, assignmentDurations, assignmentNumbers, {})
                 ' As the host keeps them, a material's work is its units (its quantity) ×60.
                 If r.Type = PjResourceTypes.pjResourceTypeMaterial AndAlso a.Values.ContainsKey("Units") Then a.Values("Work") = CDbl(a.Values("Units")) * 60
+                ' As the host takes a task's % complete, an assignment the file gives no actual work does that share of its work.
+                Dim share = Project.Amount(t.PercentComplete) / 100
+                If x.Element(ns + "ActualWork") Is Nothing AndAlso share > 0 Then a.Values("ActualWork") = Project.Amount(a.Work) * share : a.SetActualDates(share)
                 t.Assignments.Items.Add(a)
                 If a.UniqueID >= p.nextAssignmentUid Then p.nextAssignmentUid = a.UniqueID + 1
             Next

@@ -27,6 +27,7 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' changed since its last save (Saved False).</summary>
         Friend Overrides Sub Changed(name As String, was As Object)
             Parent.Saved = False
+            If name.Equals("PercentComplete", StringComparison.OrdinalIgnoreCase) Then SetProgress(MSProject.Project.Amount(PercentComplete) / 100)
             If Not {"Start", "Finish", "Duration", "ConstraintType", "ConstraintDate", "Manual"}.Contains(name, StringComparer.OrdinalIgnoreCase) Then Return
             If name.Equals("Start", StringComparison.OrdinalIgnoreCase) AndAlso TypeOf Start Is Date AndAlso Not CBool(Manual) Then
                 Dim wasFinish = Finish
@@ -42,6 +43,18 @@ Namespace Microsoft.Office.Interop.MSProject
                 WorkFollowsDuration(Finish)
             End If
             Parent.Recalculate()
+        End Sub
+
+        ''' <summary>As in the host, % complete set on a task gives each of its assignments actual work
+        ''' for that share of its work, and the task its start as its actual start (none at 0 %) and, at
+        ''' 100 %, its finish as its actual finish; its assignments' actual dates follow their work.</summary>
+        Private Sub SetProgress(share As Double)
+            Values("ActualStart") = If(share <= 0, "NA", If(TypeOf ActualStart Is Date, ActualStart, Start))
+            Values("ActualFinish") = If(share >= 1, Finish, "NA")
+            For Each a In Assignments.Items
+                a.Values("ActualWork") = MSProject.Project.Amount(a.Work) * share
+                a.SetActualDates(share)
+            Next
         End Sub
 
         ''' <summary>As in the host, when the duration of a task that is not fixed-work changes, each

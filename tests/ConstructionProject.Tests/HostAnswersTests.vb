@@ -58,7 +58,8 @@ Public Class HostAnswersTests
     ''' "Расчет проекта" of the demo construction project runs through: the excavator's output and
     ''' the task's baseline of the calculation are written; 10 м3 of concrete at 5 and a
     ''' subcontractor's 20 м3 at 1000 in / 1200 out keep their volumes, each cost volume × price;
-    ''' half done, its followers (a crew and a material) keep their volumes and earn half their costs.
+    ''' its task set 50 % complete, the subcontractor is half done and its followers (a crew and a
+    ''' material) keep their volumes and earn half their costs.
     ''' </summary>
     <Fact>
     Public Sub ProjectCalculationWritesItsFigures()
@@ -81,7 +82,7 @@ Public Class HostAnswersTests
         Assert.Equal({1.0, 1440.0}, {CDbl(excavation.Assignments(1).Number19), CDbl(excavation.Baseline5Work)})
         Assert.Equal({10.0, 50.0, 20.0, 20000.0, 24000.0}, {CDbl(concrete.Number20), CDbl(concrete.Cost5), CDbl(subcontract.Number20), CDbl(subcontract.Cost5), CDbl(subcontract.Cost8)})
 
-        ' Half done, with a crew and a material the works form added as followers (Flag16).
+        ' Half done (the task's % complete), with a crew and a material the works form added as followers (Flag16).
         Dim masons = App.ActiveProject.Resources.Add("Каменщики")
         Dim crew = App.ActiveProject.Tasks(3).Assignments.Add(ResourceID:=masons.ID)
         crew.Work = 1600 * 60
@@ -93,7 +94,6 @@ Public Class HostAnswersTests
             follower.Cost2 = 500
             follower.Cost3 = 600
         Next
-        subcontract.ActualWork = CDbl(subcontract.Work) / 2
         App.ActiveProject.Tasks(3).PercentComplete = 50
         Using New DialogAnswerer(Sub(f) f.Close())
             Call New DALREBEX_Ribbon().Btn1_PjCalc_Click(Nothing)
