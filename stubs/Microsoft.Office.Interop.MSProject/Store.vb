@@ -107,7 +107,7 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' events of a task, resource or assignment come first, and a handler may cancel the change.
         ''' (The file reader and the host's own bookkeeping set Values directly.)</summary>
         Friend Sub SetValue(name As String, value As Object)
-            If TypeOf value Is String AndAlso {"Start", "Finish", "Date", "Duration"}.Contains(FieldTable.Kind(name)) Then value = FieldTable.FromText(name, CStr(value), MinutesPerDay)
+            If TypeOf value Is String AndAlso ({"Start", "Finish", "Date", "Duration"}.Contains(FieldTable.Kind(name)) OrElse {"ActualStart", "ActualFinish", "ConstraintDate", "Deadline"}.Contains(name)) Then value = FieldTable.FromText(name, CStr(value), MinutesPerDay)
             If TypeOf value Is String AndAlso {"Number", "Cost", "Work", "PercentComplete", "PercentWorkComplete", "PhysicalPercentComplete"}.Contains(FieldTable.Kind(name)) Then value = FieldTable.Convert(name, CStr(value))
             If Owner IsNot Nothing AndAlso Not Owner.OnBeforeChange(Me, name, value) Then Return
             Dim was = GetValue(name)
