@@ -5,8 +5,9 @@
 ' command (a view switch) or a ribbon's action (which may change the view, the active cell or its
 ' task) makes the ribbons ask their callbacks again, as the controls that follow the active cell
 ' need; a right click on a row shows the host's context menu of a task or a resource with the
-' add-in's entries. The view is drawn anew when the window is activated again, so what the add-in's
-' own windows changed shows when the user comes back to it, as the host shows each change.
+' add-in's entries. The view is drawn anew when the project's data changes (a task's field or a
+' calculation) and when the window is activated again, so what the add-in's own windows change shows
+' in it, as the host shows each change.
 ' Closing a project (File > Close project) or the window (Exit) asks first whether to save each
 ' changed project, as the host does (Application.FileCloseEx, Quit; Cancel keeps it open); closing
 ' the window then raises the application's ApplicationBeforeClose and the add-in's Shutdown;
@@ -59,6 +60,19 @@ Friend Class HostWindow
         AddHandler app.NewProject, Sub(pj) ShowProject()
         AddHandler app.ProjectBeforeOpen, Sub(pj) ShowProject()
         AddHandler app.ProjectAfterSave, Sub() ShowProject()
+        AddHandler app.ProjectCalculate, Sub(pj) ShowLater()
+        AddHandler app.ProjectBeforeTaskChange, Sub() ShowLater()
+    End Sub
+
+    Private showPending As Boolean
+    ''' <summary>As the host shows each change of the project's data: the view drawn anew once the change is done.</summary>
+    Private Sub ShowLater()
+        If showPending OrElse Not IsHandleCreated Then Return
+        showPending = True
+        BeginInvoke(Sub()
+                        showPending = False
+                        ShowProject()
+                    End Sub)
     End Sub
 
     Protected Overrides Sub OnLoad(e As EventArgs)
