@@ -886,11 +886,13 @@ Namespace WinFrame.WinGrid
         End Function
 
         ''' <summary>An edit's value: AfterEdit gets it as the editor gives it and, unless it is cancelled,
-        ''' ValueParsing turns it into the value stored in the row.</summary>
+        ''' ValueParsing turns it into the value stored in the row; a value AfterEdit's handler set on the cell is kept.</summary>
         Friend Sub CommitValue(ByVal row As GridRow, ByVal col As GridColumn, ByVal value As Object)
+            Dim was As Object = row.GetCellValue(col)
             Dim ae As New GridAfterEditEventArgs(row, col, value)
             OnAfterEdit(ae)
-            If Not ae.Cancel AndAlso ParseInput(row, col, ae.Value, value) Then StoreValue(row, col, value)
+            Dim setByHandler = Not Object.Equals(was, row.GetCellValue(col))
+            If Not ae.Cancel AndAlso ParseInput(row, col, ae.Value, value) AndAlso Not setByHandler Then StoreValue(row, col, value)
         End Sub
 
         ''' <summary>A click or Space on a check box: ValueParsing gets its new CheckState, the row keeps it as a Boolean.</summary>

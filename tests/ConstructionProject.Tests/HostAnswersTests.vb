@@ -182,6 +182,16 @@ Public Class HostAnswersTests
         End Using
         Assert.Equal(finish, CDate(footings.Finish))
 
+        ' A later finish answered Yes (Finish No Later Than): they finish as soon as they can again, and their row shows that finish.
+        grid.SelectElement(row.Cells(grid.Columns("Finish").Index))
+        Using New DialogAnswerer(Sub(f) f.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Yes").PerformClick())
+            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New KeyPressEventArgs("1"c)})
+            Dim picker = grid.Controls.OfType(Of WinFrame.WinGrid.GridDateTimeEditor)().Single()
+            picker.Value = finish.AddDays(4)
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(picker, {New KeyEventArgs(Keys.Enter)})
+        End Using
+        Assert.Equal({CDate(footings.Finish).Date, True}, {CDate(row.GetCellValue(grid.Columns("Finish"))).Date, CDate(footings.Finish) < finish})
+
         ' The footings paid as a payment of the foundation: the amount typed in the payments is theirs alone too.
         App.ActiveProject.Tasks(1).Text29 = "Платеж"
         footings.Text29 = "Платеж"
