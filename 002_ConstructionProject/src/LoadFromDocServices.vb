@@ -1221,6 +1221,8 @@ Public Class LoadFromDocServices
 
             Dim p As New ProgressController(AddressOf ImportSelectedDocuments, Excel_ImportFromDocService)
             p.DoWork(False)
+            ' Saving the tracking data rebuilds the rows: their ticks come back from EnableSynch.
+            Synch_WingridChecked_with_DocColEnable()
 
 
             If logger.HasErrors Then
