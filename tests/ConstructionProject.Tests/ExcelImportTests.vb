@@ -146,7 +146,7 @@ Public Class ExcelImportTests
             Dim written = PPInterop.GetFullPath(CStr(tracking.DocumentsTable.Rows.Cast(Of DataRow)().Single()("FullPath")))
             Edit(written, "Excavation", "Trenching", "Ground", 4, {"Название", "Текст1", "Длительность", "Начало"}, #3/10/2025#)
 
-            ' The user ticks and unticks "По дате" first: the form's row stays ticked.
+            ' The user ticks and unticks "По дате" first, then "Загрузить": the form's row stays ticked.
             Dim ticked = False
             seen.AddRange(Run("Excel_ImportFromLocalFolders", Sub(f)
                                                                   Dim d = TryCast(f, LoadFromDocServices)
@@ -154,6 +154,8 @@ Public Class ExcelImportTests
                                                                       d.dateFilter.Checked = True
                                                                       d.dateFilter.Checked = False
                                                                       ticked = d.WinGrid1_DocsView.Rows(0).Checked
+                                                                      d.tsbLoad.PerformClick()
+                                                                      ticked = ticked AndAlso d.WinGrid1_DocsView.Rows(0).Checked
                                                                   End If
                                                                   Answer(Nothing)(f)
                                                               End Sub))
