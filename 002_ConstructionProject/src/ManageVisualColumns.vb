@@ -154,6 +154,16 @@ Public Class ManageVisualColumns
         Me.Close()
     End Sub
 
+    Private Sub ManageVisualColumns_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' Windows' grid checks and stores the row being edited when it loses focus ("Выход"), and a row
+        ' it refuses keeps the form open; Mono's raises no RowValidating there, so the row is checked here.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso SettingsGridView.CurrentCell IsNot Nothing AndAlso SettingsGridView.EndEdit() Then
+            Dim ev As New DataGridViewCellCancelEventArgs(SettingsGridView.CurrentCell.ColumnIndex, SettingsGridView.CurrentCell.RowIndex)
+            SettingsGridView_RowValidating(SettingsGridView, ev)
+            e.Cancel = ev.Cancel
+        End If
+    End Sub
+
     Private Sub GlobalEdit_Click(sender As System.Object, e As EventArgs) Handles GlobalEdit.Click
         'редактирование глобальных настроек
         Dim manoptFS As New EditVisualColumns(SM.GlobalFieldSettings, SM.GlobalFieldSettingsFile, "CustomFieldSet")
@@ -407,9 +417,19 @@ Public Class ManageVisualColumns
         ' then cancels it, so a field typed or picked there was lost. There the row is added to the
         ' view once its field is set, and the blank row the grid appends for it becomes the grid's new
         ' row; the row is then checked and stored when it is left, as any other.
+        ' A field that has a row is refused there, as Windows' grid refuses it when it commits the row.
+        ' Mono's type cell also keeps the name it shows ("Затраты"), where Windows' keeps its value ("Cost").
         Dim drv As DataRowView = TryCast(SettingsGridView.Rows(e.RowIndex).DataBoundItem, DataRowView)
+        For Each dt As DataRow In TP_VisualColumns.DataTypeTable.Rows
+            If e.ColumnIndex = DataType.Index AndAlso dt(DataType.DisplayMember).Equals(SettingsGridView(e.ColumnIndex, e.RowIndex).Value) AndAlso Not dt(DataType.ValueMember).Equals(SettingsGridView(e.ColumnIndex, e.RowIndex).Value) Then SettingsGridView(e.ColumnIndex, e.RowIndex).Value = dt(DataType.ValueMember)
+        Next
         If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso drv IsNot Nothing AndAlso drv.IsNew AndAlso Not IsDBNull(drv("FieldName")) Then
-            drv.EndEdit()
+            Try
+                drv.EndEdit()
+            Catch ex As ConstraintException
+                drv("FieldName") = DBNull.Value
+                Exit Sub
+            End Try
             Dim fl As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
             GetType(DataGridView).GetField("new_row_editing", fl).SetValue(SettingsGridView, False)
             GetType(DataGridView).GetField("editing_row", fl).SetValue(SettingsGridView, SettingsGridView.Rows(SettingsGridView.Rows.Count - 1))
@@ -619,7 +639,13 @@ Public Class ManageVisualColumns
     Private Sub fieldNameSelectForm_VisibleChanged(sender As Object, e As EventArgs) Handles fieldNameSelectForm.VisibleChanged
         If fieldNameSelectForm.Visible = False Then
             If fieldNameSelectForm.DialogResult = Windows.Forms.DialogResult.OK Then
-                SettingsGridView.CurrentRow.Cells(FieldName.Index).Value = fieldNameSelectForm.selectedField
+                Try
+                    SettingsGridView.CurrentRow.Cells(FieldName.Index).Value = fieldNameSelectForm.selectedField
+                Catch ex As ConstraintException
+                    ' Mono's grid hands on the refusal of a field that has a row, which Windows' grid
+                    ' gives to DataError: the row keeps its field.
+                    CType(SettingsGridView.CurrentRow.DataBoundItem, DataRowView).CancelEdit()
+                End Try
             End If
         End If
     End Sub
