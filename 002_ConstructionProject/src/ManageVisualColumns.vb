@@ -436,6 +436,13 @@ Public Class ManageVisualColumns
         End If
     End Sub
 
+    Private Sub SettingsGridView_RowEnter(sender As Object, e As DataGridViewCellEventArgs) Handles SettingsGridView.RowEnter
+        ' Mono's grid, entering the row of the view's pending new row, adds another, which ends the pending
+        ' one unfilled (NoNullAllowedException): there the grid is told it is editing its new row already.
+        Dim drv As DataRowView = TryCast(SettingsGridView.Rows(e.RowIndex).DataBoundItem, DataRowView)
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso drv IsNot Nothing AndAlso drv.IsNew Then GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(SettingsGridView, True)
+    End Sub
+
     Private Sub SettingsGridView_DataError(sender As Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles SettingsGridView.DataError
         e.Cancel = False
     End Sub

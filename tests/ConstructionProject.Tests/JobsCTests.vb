@@ -83,11 +83,15 @@ Public Class JobsCTests
     ''' <summary>
     ''' A column set bound to the project in the visual columns window gives its aliases to the
     ''' custom fields once the window is closed; "Применить", as a double click on the row, opens
-    ''' its column in the column's editor with its alias and the resource group it is linked to.
+    ''' its column in the column's editor with its alias and the resource group it is linked to. A
+    ''' column typed into the new row of a Russian session with the type "Затраты" is stored on
+    ''' "Выход" and filled by "Обновить столбцы" with the cost of the resource it names.
     ''' </summary>
     <Fact>
     Public Sub EditVisualColumnsAppliesTheAliasesOfTheBoundColumnSet()
         OpenExample(dir)
+        Dim language = Threading.Thread.CurrentThread.CurrentUICulture
+        Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo("ru-RU")
         App.ActiveProject.Resources(1).Group = "Машины и механизмы"
         Directory.CreateDirectory(SM.LocalFieldSettingsPath)
         Dim setFile = Path.Combine(SM.LocalFieldSettingsPath, "columns-" & Guid.NewGuid().ToString("N") & ".xml")
@@ -118,7 +122,26 @@ Public Class JobsCTests
 
             Assert.Equal("Захватка", App.CustomFieldGetName(MSProject.PjCustomField.pjCustomTaskText7))
             Assert.Equal({"Захватка: Машины и механизмы", "Захватка: Машины и механизмы"}, shown)
+
+            Run("TP_BTN_EDITVISCOLS", Sub(f)
+                                          If TypeOf f IsNot ManageVisualColumns Then f.DialogResult = DialogResult.Cancel : Return
+                                          Dim g = CType(f, ManageVisualColumns).SettingsGridView, n = g.NewRowIndex
+                                          Try
+                                              For Each typed In {"0:Number8", "2:Экскаватор", "4:Excavator crew", "5:Затраты"}
+                                                  g.CurrentCell = g(CInt(typed.Split(":"c)(0)), n)
+                                                  g.BeginEdit(True)
+                                                  Dim list = TryCast(g.EditingControl, ComboBox)
+                                                  If list IsNot Nothing Then list.SelectedIndex = list.FindStringExact(typed.Split(":"c)(1)) Else g.EditingControl.Text = typed.Split(":"c)(1)
+                                                  g.EndEdit()
+                                              Next
+                                          Finally
+                                              CType(f, ManageVisualColumns).Quit.PerformClick() ' "Выход"
+                                          End Try
+                                      End Sub)
+            Run("TP_BTN_UPDVISCOLS", AddressOf CloseWindow)
+            Assert.Equal(2160.0, CDbl(App.ActiveProject.Tasks(2).Number8))
         Finally
+            Threading.Thread.CurrentThread.CurrentUICulture = language
             SM.ActiveProjectFieldSettings = String.Empty
             SM.InitCFSettings(False, True, Nothing, False)
             File.Delete(setFile)
