@@ -13,6 +13,8 @@ Public Class ManageVisualColumns
 
     Dim pjSgsNotDefined As String = My.Resources.ObjectDependentStrings.notDefined
     Dim isNeedValidate As Boolean = False
+    Dim newRowCancelled As Boolean = False
+    Dim rowChecking As Boolean = False
     Private WithEvents fieldNameSelectForm As PjTaskFieldsSelect = Nothing
 
     ''' <summary>
@@ -409,7 +411,20 @@ Public Class ManageVisualColumns
         ' Mono's grid raises no RowValidating: there the row is checked and stored once it is left. Mono
         ' also raises RowLeave on every move between cells, so the row counts as left only when the
         ' current cell is in another row.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then BeginInvoke(New MethodInvoker(Sub() If SettingsGridView.CurrentCellAddress.Y <> e.RowIndex Then SettingsGridView_RowValidating(sender, New DataGridViewCellCancelEventArgs(e.ColumnIndex, e.RowIndex))))
+        ' A row refused there takes the user back to it, as Windows' grid keeps the user in it; a row the grid
+        ' only passes through on its new row (a pending new row or the new row itself) is not checked, nor a
+        ' row left while a row is checked (the grid leaves a row twice on entering its new row) or on the way
+        ' back to it.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not rowChecking Then BeginInvoke(New MethodInvoker(
+            Sub()
+                Dim drv As DataRowView = If(e.RowIndex < SettingsGridView.Rows.Count, TryCast(SettingsGridView.Rows(e.RowIndex).DataBoundItem, DataRowView), Nothing)
+                If rowChecking OrElse SettingsGridView.CurrentCellAddress.Y = e.RowIndex OrElse drv Is Nothing OrElse drv.IsNew Then Exit Sub
+                Dim ev As New DataGridViewCellCancelEventArgs(e.ColumnIndex, e.RowIndex)
+                rowChecking = True
+                SettingsGridView_RowValidating(sender, ev)
+                If ev.Cancel Then SettingsGridView.CurrentCell = SettingsGridView(e.ColumnIndex, e.RowIndex)
+                rowChecking = False
+            End Sub))
     End Sub
 
     Private Sub SettingsGridView_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles SettingsGridView.CellValueChanged
@@ -439,8 +454,31 @@ Public Class ManageVisualColumns
     Private Sub SettingsGridView_RowEnter(sender As Object, e As DataGridViewCellEventArgs) Handles SettingsGridView.RowEnter
         ' Mono's grid, entering the row of the view's pending new row, adds another, which ends the pending
         ' one unfilled (NoNullAllowedException): there the grid is told it is editing its new row already.
+        ' Having cancelled an untouched new row it puts its current cell on its new row, which adds one
+        ' again (ended unfilled as the user moves on): entering it then, and only then, is taken alike.
         Dim drv As DataRowView = TryCast(SettingsGridView.Rows(e.RowIndex).DataBoundItem, DataRowView)
-        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso drv IsNot Nothing AndAlso drv.IsNew Then GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(SettingsGridView, True)
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(SettingsGridView, If(drv Is Nothing, newRowCancelled, drv.IsNew))
+        If drv Is Nothing Then newRowCancelled = False
+    End Sub
+
+    Private Sub SettingsView_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles SettingsView.ListChanged
+        ' Mono's grid, taking off the untouched new row it cancels, cancels it again from within (it still
+        ' counts it as edited), which ended in an error ("The row has not been added..."), and a view rebound
+        ' while it counted a new row as edited got no new row: before the grid hears of either, its new row
+        ' no longer counts as edited there.
+        If Type.GetType("Mono.Runtime") Is Nothing OrElse (e.ListChangedType <> System.ComponentModel.ListChangedType.ItemDeleted AndAlso e.ListChangedType <> System.ComponentModel.ListChangedType.Reset) Then Exit Sub
+        GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(SettingsGridView, False)
+        newRowCancelled = e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted
+    End Sub
+
+    Private Sub SettingsGridView_MouseDown(sender As Object, e As EventArgs) Handles SettingsGridView.MouseDown, SettingsGridView.PreviewKeyDown
+        ' Mono's grid cancels its untouched new row also on a move to another cell of it, and then enters a
+        ' cell of the row it took off (an error): there a click within the current row, or a key that keeps
+        ' to it, cancels nothing, and the row counts as edited again once the move is done.
+        Dim m As MouseEventArgs = TryCast(e, MouseEventArgs), k As PreviewKeyDownEventArgs = TryCast(e, PreviewKeyDownEventArgs)
+        If Type.GetType("Mono.Runtime") Is Nothing OrElse SettingsGridView.CurrentCell Is Nothing OrElse If(m IsNot Nothing, SettingsGridView.HitTest(m.X, m.Y).RowIndex <> SettingsGridView.CurrentCellAddress.Y, k.Modifiers <> Keys.None OrElse Array.IndexOf({Keys.Left, Keys.Right, Keys.Home, Keys.End, Keys.Tab}, k.KeyCode) < 0) Then Exit Sub
+        GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(SettingsGridView, False)
+        BeginInvoke(New MethodInvoker(Sub() If SettingsGridView.CurrentCell IsNot Nothing Then SettingsGridView_RowEnter(SettingsGridView, New DataGridViewCellEventArgs(0, SettingsGridView.CurrentCellAddress.Y))))
     End Sub
 
     Private Sub SettingsGridView_DataError(sender As Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles SettingsGridView.DataError
@@ -488,6 +526,9 @@ Public Class ManageVisualColumns
         isNeedValidate = False
         ' The flag is cleared before rebinding, so row validation during the rebind does not save
         ' again.
+        ' Mono's grid keeps the view's pending new row when a row is stored after the user has moved onto
+        ' the new row: there the new row is cancelled before the view takes the stored table.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then SettingsGridView.CancelEdit()
         Me.SettingsView.BeginInit()
         SettingsView.Table = FieldSettingsCopy
         Me.SettingsView.EndInit()
