@@ -84,8 +84,9 @@ Public Class JobsCTests
     ''' A column set bound to the project in the visual columns window gives its aliases to the
     ''' custom fields once the window is closed; "Применить", as a double click on the row, opens
     ''' its column in the column's editor with its alias and the resource group it is linked to. A
-    ''' column typed into the new row of a Russian session with the type "Затраты" is stored on
-    ''' "Выход" and filled by "Обновить столбцы" with the cost of the resource it names.
+    ''' column typed into the new row of a Russian session with the type "Затраты", once the new row
+    ''' has been entered and left untouched, is stored on "Выход" and filled by "Обновить столбцы"
+    ''' with the cost of the resource it names.
     ''' </summary>
     <Fact>
     Public Sub EditVisualColumnsAppliesTheAliasesOfTheBoundColumnSet()
@@ -127,6 +128,7 @@ Public Class JobsCTests
                                           If TypeOf f IsNot ManageVisualColumns Then f.DialogResult = DialogResult.Cancel : Return
                                           Dim g = CType(f, ManageVisualColumns).SettingsGridView, n = g.NewRowIndex
                                           Try
+                                              g.CurrentCell = g(0, n) : g.CurrentCell = g(0, 0) ' the new row left untouched
                                               For Each typed In {"0:Number8", "2:Экскаватор", "4:Excavator crew", "5:Затраты"}
                                                   g.CurrentCell = g(CInt(typed.Split(":"c)(0)), n)
                                                   g.BeginEdit(True)
