@@ -196,11 +196,11 @@ Public Class ProcManager
 
                                 Dim fv As Double = 0
 
-                                ' Text23 shows the assignment's work per unit of the work task,
-                                ' e.g. work 15 over a task volume of 30 gives 0.5. With task
+                                ' Text23 shows the assignment's volume per unit of the work task,
+                                ' e.g. volume 15 over a task volume of 30 gives 0.5. With task
                                 ' volume 0 the ratio is shown as 0.
                                 If SMR_task.Number20 <> 0 Then
-                                    fv = Math.Round(newAsg.Work / SMR_task.Number20, 4)
+                                    fv = Math.Round(newAsg.Work / (DALREBEX_Main.WorkScaler * SMR_task.Number20), 4)
                                 End If
                                 newAsg.Text23 = String.Format("{0} {1}/{2}", fv.ToString, newAsg.Text30, SMR_task.Text30)
                                 newAsg.Flag16 = True
@@ -295,10 +295,10 @@ Public Class ProcManager
 
                             Dim fv As Double = 0
                             If SMR_task.Number20 <> 0 Then
-                                fv = Math.Round(Assg.Work / SMR_task.Number20, 4)
+                                fv = Math.Round(Assg.Work / (DALREBEX_Main.WorkScaler * SMR_task.Number20), 4)
                             End If
                             Assg.Text23 = String.Format("{0} {1}/{2}", fv.ToString, Assg.Text30, SMR_task.Text30)
-                            Assg.Number20 = Math.Round(Assg.Work, 5)
+                            Assg.Number20 = Math.Round(Assg.Work / DALREBEX_Main.WorkScaler, 5)
                         End If
                     Else
                         MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.ProcManager_but4click_3, Assg.ResourceName), MsgBoxStyle.Information, My.Resources.DALREBEXLoc_messages.ProcManager_but4click_3_title)
@@ -314,7 +314,7 @@ Public Class ProcManager
         ' Restored even after an error, since the Catch above does not rethrow.
         If AsgMgrEventAllow Then AsgBeforeChangeEventAllow = True
 
-        ActiveForm.Close()
+        Close()
     End Sub
 
     ''' <summary>

@@ -228,6 +228,22 @@ Public Class MonoFormsTests
         End Using
         Assert.Equal({"3, 1", "Concrete"}, {App.ActiveProject.Tasks(2).Text24, App.ActiveProject.Tasks(2).Assignments.Cast(Of MSProject.Assignment)().Last().ResourceName})
         Assert.Equal(24.0, CDbl(App.ActiveProject.Tasks(3).Number20))
+        Assert.StartsWith($"{0.025} ", App.ActiveProject.Tasks(2).Assignments.Cast(Of MSProject.Assignment)().Last().Text23)
+
+        ' 30 m3 typed in its row: the concrete's volume becomes 30 when its resync is answered Yes.
+        Using New DialogAnswerer(Sub(f)
+                                     Dim choice = TryCast(f, ProcManager)
+                                     Dim yes = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Yes")
+                                     If yes IsNot Nothing Then yes.PerformClick() : Return
+                                     If choice Is Nothing Then Answer(f) : Return
+                                     choice.DataGridView1_Proc.Rows(0).Cells("ProcFV").Value = 30.0
+                                     choice.Button4_OK.PerformClick()
+                                 End Sub)
+            form.TSMI31_FromProcurements.PerformClick()
+        End Using
+        Dim concrete = App.ActiveProject.Tasks(2).Assignments.Cast(Of MSProject.Assignment)().Last()
+        Assert.Equal({30.0, 1800.0}, {CDbl(concrete.Number20), CDbl(concrete.Work)})
+        Assert.StartsWith($"{0.75} ", concrete.Text23)
     End Sub
 
     ''' <summary>
