@@ -780,12 +780,12 @@ Partial Public Class DALREBEX_Handlers
                     Assg_.Cost2 = Assg_.Task.Cost2
                     Assg_.Cost3 = Assg_.Task.Cost3
                     ' A nonzero task volume wins and Work is rebuilt from it. Otherwise the
-                    ' assignment's Work value becomes the volume and is written back to the task.
+                    ' assignment's Work over WorkScaler becomes the volume and is written back to the task.
                     If Not Assg_.Task.Number20 = 0 Then
                         Assg_.Number20 = Assg_.Task.Number20
                         Assg_.Work = Math.Round(Assg_.Number20 * DALREBEX_Main.WorkScaler, 4)
                     Else
-                        Assg_.Number20 = Assg_.Work
+                        Assg_.Number20 = Math.Round(Assg_.Work / DALREBEX_Main.WorkScaler, 4)
                         Assg_.Task.Number20 = Assg_.Number20
                     End If
                     ' For example, unit price 50 and volume 100 give Cost5 = 5000, which is also
@@ -821,7 +821,7 @@ Partial Public Class DALREBEX_Handlers
                         Assg_.Number20 = Assg_.Task.Number20
                         Assg_.Work = Math.Round(Assg_.Number20 * DALREBEX_Main.WorkScaler, 4)
                     Else
-                        Assg_.Number20 = Assg_.Work  'Абсолютная база
+                        Assg_.Number20 = Math.Round(Assg_.Work / DALREBEX_Main.WorkScaler, 4)  'Абсолютная база
                         Assg_.Task.Number20 = Assg_.Number20
                     End If
                     Assg_.Cost5 = Assg_.Cost2 * Assg_.Number20
