@@ -60,6 +60,10 @@ Public Class ManageVisualColumns
     Public Sub New()
         InitializeComponent()
         fieldNameSelectForm = New PjTaskFieldsSelect(SettingsGridView, FieldName, selectFieldButton)
+        ' Mono takes a form shown over a modal one for part of the modal one's loop when both have the same
+        ' ApplicationContext, and activates the modal one again at once (the picker then hides on Deactivate).
+        ' The picker has none, and this form loses its own once a message box over it closes: the picker gets its own.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then GetType(Form).GetField("context", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(fieldNameSelectForm, New ApplicationContext)
 
         'Назначаем источники данных столбцам
         FieldName.DataPropertyName = "FieldName"
