@@ -4416,13 +4416,9 @@ Namespace Microsoft.Office.Interop.MSProject
             Set(value As Object)
                 SetValue("ActualWork", value)
                 Dim w = MSProject.Project.Amount(Work), done = MSProject.Project.Amount(ActualWork)
-                SetActualDates(If(w > 0, done / w, If(done > 0, 1, 0)))
+                SetActualDates(If(w > 0, done / w, If(done > 0, 1, 0)), Start, Finish)
             End Set
         End Property
-        Friend Sub SetActualDates(share As Double)
-            Values("ActualStart") = If(share <= 0, "NA", If(TypeOf ActualStart Is Date, ActualStart, Start))
-            Values("ActualFinish") = If(share >= 1, Finish, "NA")
-        End Sub
         Public Property Baseline10Cost As Object
             Get
                 Return GetValue("Baseline10Cost")
@@ -5233,7 +5229,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Set(value As Object)
                 SetValue("PercentWorkComplete", value)
                 ActualWork = MSProject.Project.Amount(Work) * MSProject.Project.Amount(value) / 100
-                If MSProject.Project.Amount(Work) = 0 Then SetActualDates(MSProject.Project.Amount(value) / 100)
+                If MSProject.Project.Amount(Work) = 0 Then SetActualDates(MSProject.Project.Amount(value) / 100, Start, Finish)
             End Set
         End Property
         Public Property RemainingWork As Object

@@ -131,7 +131,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 If r.Type = PjResourceTypes.pjResourceTypeMaterial AndAlso a.Values.ContainsKey("Units") Then a.Values("Work") = CDbl(a.Values("Units")) * 60
                 ' As the host takes a task's % complete, an assignment the file gives no actual work does that share of its work.
                 Dim share = Project.Amount(t.PercentComplete) / 100
-                If x.Element(ns + "ActualWork") Is Nothing AndAlso share > 0 Then a.Values("ActualWork") = Project.Amount(a.Work) * share : a.SetActualDates(share)
+                If x.Element(ns + "ActualWork") Is Nothing AndAlso share > 0 Then a.Values("ActualWork") = Project.Amount(a.Work) * share : a.SetActualDates(share, a.Start, a.Finish)
                 t.Assignments.Items.Add(a)
                 If a.UniqueID >= p.nextAssignmentUid Then p.nextAssignmentUid = a.UniqueID + 1
             Next

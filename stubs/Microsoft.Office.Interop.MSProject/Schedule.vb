@@ -20,6 +20,13 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' <summary>Follows each field set through the object model (SetValue), with the value it had.</summary>
         Friend Overridable Sub Changed(name As String, was As Object)
         End Sub
+
+        ''' <summary>A task's or assignment's actual dates for the share of it done: its actual start (its
+        ''' start, or the one it has) once begun, none at 0 %; its finish as its actual finish once all done.</summary>
+        Friend Sub SetActualDates(share As Double, start As Object, finish As Object)
+            Values("ActualStart") = If(share <= 0, "NA", If(TypeOf GetValue("ActualStart") Is Date, GetValue("ActualStart"), start))
+            Values("ActualFinish") = If(share >= 1, finish, "NA")
+        End Sub
     End Class
 
     Partial Public Class Task
@@ -51,11 +58,10 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' for that share of its work, and the task its start as its actual start (none at 0 %) and, at
         ''' 100 %, its finish as its actual finish; its assignments' actual dates follow their work.</summary>
         Private Sub SetProgress(share As Double)
-            Values("ActualStart") = If(share <= 0, "NA", If(TypeOf ActualStart Is Date, ActualStart, Start))
-            Values("ActualFinish") = If(share >= 1, Finish, "NA")
+            SetActualDates(share, Start, Finish)
             For Each a In Assignments.Items
                 a.Values("ActualWork") = MSProject.Project.Amount(a.Work) * share
-                a.SetActualDates(share)
+                a.SetActualDates(share, a.Start, a.Finish)
             Next
         End Sub
 
