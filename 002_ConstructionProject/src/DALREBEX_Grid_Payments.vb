@@ -191,7 +191,7 @@ Partial Public Class DALREBEX_Grid_Payments
             ' every transaction opened here.
             pj.Application.OpenUndoTransaction(undo_pay_prfx & e.Column.DataPropertyName, gen_guid_)
             If Not e.Row.Grid.IsNested Then
-                Dim task_ As Microsoft.Office.Interop.MSProject.Task = pj.Tasks(CLng(e.Row.Cells(TaskID.Index).Text))
+                Dim task_ As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.Cells(TaskID.Index).Text))
                 Dim eValue As String
                 ' An empty cell counts as "0", so clearing a paid cell sets the amount to zero
                 ' rather than failing the parse.
@@ -382,10 +382,10 @@ Partial Public Class DALREBEX_Grid_Payments
                     pj.Application.OpenUndoTransaction(undo_pay_prfx & e.Column.DataPropertyName, gen_guid_)
                 End If
                 PasteItemNumber = PasteItemNumber + 1
-                Dim task_ As Microsoft.Office.Interop.MSProject.Task = pj.Tasks(CLng(e.Row.Cells(TaskID.Index).Text))
+                Dim task_ As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.Cells(TaskID.Index).Text))
                 If eValue = vbNullChar Or eValue Is Nothing Or eValue = "" Then eValue = "0"
                 If Not e.Row.Grid.IsNested Then
-                    task_ = pj.Tasks(CLng(e.Row.Cells(TaskID.Index).Text))
+                    task_ = pj.Tasks.UniqueID(CLng(e.Row.Cells(TaskID.Index).Text))
                     Select Case e.Column.DataPropertyName
                         Case Start.DataPropertyName
                             If Not task_.Summary Then
@@ -689,7 +689,7 @@ Partial Public Class DALREBEX_Grid_Payments
     Private Sub ChangeLag(Row As WinFrame.WinGrid.GridRow, e As WinFrame.WinGrid.GridAfterEditEventArgs)
         ' Replaces the form's pj with the active project for every later call on this form.
         pj = Globals.Connect.Application.ActiveProject
-        Dim task As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.Item(CLng(Row.Cells(TaskID.Index).Text))
+        Dim task As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.UniqueID(CLng(Row.Cells(TaskID.Index).Text))
         Dim task_pred As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.Item(CLng(e.Row.Cells(e.Row.Grid.Columns("TaskID_Nested").Index).Text))
         For Each dep As Microsoft.Office.Interop.MSProject.TaskDependency In task.TaskDependencies
             ' Only the first dependency from this predecessor receives the new lag.
@@ -728,7 +728,7 @@ Partial Public Class DALREBEX_Grid_Payments
         End If
         If TasID <> 0 Then
             Dim SelResource As Microsoft.Office.Interop.MSProject.Resource = Nothing
-            Dim SelTask As Microsoft.Office.Interop.MSProject.Task = pj.Tasks(TasID)
+            Dim SelTask As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.UniqueID(TasID)
             For Each asg As Microsoft.Office.Interop.MSProject.Assignment In SelTask.Assignments
                 If asg.Flag20 Then
                     SelResource = asg.Resource
@@ -743,7 +743,7 @@ Partial Public Class DALREBEX_Grid_Payments
                     UpdateFinanceOnBottom(SelResource)
                     SubconSelected = Subconstr
                 Else
-                    If TasID <> TaskID_Selected Then
+                    If SelTask.ID <> TaskID_Selected Then
                         Dim sumtask_cost As Double = 0
                         GetSummaryTaskSubconCost(SelTask.OutlineParent, SelResource, sumtask_cost)
                         ' Zero is shown as a bare "0" instead of formatted currency.
@@ -754,7 +754,7 @@ Partial Public Class DALREBEX_Grid_Payments
                         End If
                     End If
                 End If
-                TaskID_Selected = TasID
+                TaskID_Selected = SelTask.ID
             End If
         End If
 
@@ -843,7 +843,7 @@ Partial Public Class DALREBEX_Grid_Payments
             If SGrid_Payments.ActiveGrid.SelectedElementCount = 1 AndAlso SGrid_Payments.ActiveGrid.SelectedElements(0).GetType Is GetType(WinFrame.WinGrid.GridCell) Then
                 Dim gcell As WinFrame.WinGrid.GridCell = CType(SGrid_Payments.ActiveGrid.SelectedElements(0), WinFrame.WinGrid.GridCell)
                 If Not gcell.ParentRow.Grid.IsNested Then
-                    Dim task_ As Microsoft.Office.Interop.MSProject.Task = pj.Tasks(CLng(gcell.ParentRow.Cells(TaskID.Index).Text))
+                    Dim task_ As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.UniqueID(CLng(gcell.ParentRow.Cells(TaskID.Index).Text))
 
                     Select Case gcell.ParentColumn.DataPropertyName
                         Case TaskName.DataPropertyName
@@ -1034,7 +1034,7 @@ Partial Public Class DALREBEX_Grid_Payments
     Private Function TaskLinkPlat(Row As WinFrame.WinGrid.GridRow, TaskIDPred As Long) As Boolean
         ' Replaces the form's pj with the active project for every later call on this form.
         pj = Globals.Connect.Application.ActiveProject
-        Dim TaskIDSuc As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.Item(CLng(Row.Cells(TaskID.Index).Text))
+        Dim TaskIDSuc As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.UniqueID(CLng(Row.Cells(TaskID.Index).Text))
         If TaskIDSuc.Summary Then
             MsgBox(My.Resources.DALREBEXLoc_strings.TaskLinkPlat_selNotSumm)
             Return False
@@ -1146,7 +1146,7 @@ Partial Public Class DALREBEX_Grid_Payments
                     ' Relies on the selection made when the menu opened still being a single
                     ' GridCell.
                     Dim gcell As WinFrame.WinGrid.GridCell = CType(SGrid_Payments.ActiveGrid.SelectedElements(0), WinFrame.WinGrid.GridCell)
-                    Dim task_ As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.Item(CLng(gcell.ParentRow.Cells(TaskID.Index).Text))
+                    Dim task_ As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.UniqueID(CLng(gcell.ParentRow.Cells(TaskID.Index).Text))
                     Dim resEx As Boolean = False
                     For Each asg As Microsoft.Office.Interop.MSProject.Assignment In task_.Assignments
                         If asg.Resource.ID = newRes.ID Then
@@ -1217,7 +1217,7 @@ Partial Public Class DALREBEX_Grid_Payments
         Try
             If SGrid_Payments.ActiveGrid.SelectedElementCount = 1 AndAlso SGrid_Payments.ActiveGrid.SelectedElements(0).GetType Is GetType(WinFrame.WinGrid.GridCell) Then
                 Dim gcell As WinFrame.WinGrid.GridCell = CType(SGrid_Payments.ActiveGrid.SelectedElements(0), WinFrame.WinGrid.GridCell)
-                Dim task_ As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.Item(CLng(gcell.ParentRow.GetCellValue(TaskID)))
+                Dim task_ As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.UniqueID(CLng(gcell.ParentRow.GetCellValue(TaskID)))
                 If task_ IsNot Nothing Then
                     Dim falg_ev_allow As Boolean = AsgBeforeChangeEventAllow
                     If falg_ev_allow Then AsgBeforeChangeEventAllow = AsgBeforeChangeEventAllow Xor True
@@ -1236,7 +1236,7 @@ Partial Public Class DALREBEX_Grid_Payments
                     End If
                     Dim GrRow As WinFrame.WinGrid.GridRow = SGrid_Payments.NewRow
                     GrRow.SetCellValue(TaskName, My.Resources.DALREBEXLoc_strings.NewPayTask)
-                    GrRow.SetCellValue(TaskID, d_task_.ID)
+                    GrRow.SetCellValue(TaskID, d_task_.UniqueID)
                     If asg_res IsNot Nothing Then
                         Dim d_asg As Microsoft.Office.Interop.MSProject.Assignment = d_task_.Assignments.Add(, asg_res.ID)
                         GrRow.SetCellValue(Subcontractor, asg_res.Name)
@@ -1263,7 +1263,7 @@ Partial Public Class DALREBEX_Grid_Payments
                 Dim gcell As WinFrame.WinGrid.GridCell = CType(SGrid_Payments.ActiveGrid.SelectedElements(0), WinFrame.WinGrid.GridCell)
                 ' Adding after the selection works only for rows nested under a parent row.
                 If gcell.ParentRow.ParentRow IsNot Nothing Then
-                    Dim task_ As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.Item(CLng(gcell.ParentRow.GetCellValue(TaskID)))
+                    Dim task_ As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.UniqueID(CLng(gcell.ParentRow.GetCellValue(TaskID)))
                     If task_ IsNot Nothing Then
                         Dim falg_ev_allow As Boolean = AsgBeforeChangeEventAllow
                         If falg_ev_allow Then AsgBeforeChangeEventAllow = AsgBeforeChangeEventAllow Xor True
@@ -1276,7 +1276,7 @@ Partial Public Class DALREBEX_Grid_Payments
                         d_task_.Text29 = task_.Text29
                         Dim GrRow As WinFrame.WinGrid.GridRow = SGrid_Payments.NewRow
                         GrRow.SetCellValue(TaskName, My.Resources.DALREBEXLoc_strings.NewPayTask)
-                        GrRow.SetCellValue(TaskID, d_task_.ID)
+                        GrRow.SetCellValue(TaskID, d_task_.UniqueID)
                         If asg_res IsNot Nothing Then
                             Dim d_asg As Microsoft.Office.Interop.MSProject.Assignment = d_task_.Assignments.Add(, asg_res.ID)
                             GrRow.SetCellValue(Subcontractor, asg_res.Name)
@@ -1304,7 +1304,7 @@ Partial Public Class DALREBEX_Grid_Payments
         Try
             If SGrid_Payments.ActiveGrid.SelectedElementCount = 1 AndAlso SGrid_Payments.ActiveGrid.SelectedElements(0).GetType Is GetType(WinFrame.WinGrid.GridCell) Then
                 Dim gcell As WinFrame.WinGrid.GridCell = CType(SGrid_Payments.ActiveGrid.SelectedElements(0), WinFrame.WinGrid.GridCell)
-                Dim task_ As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.Item(CLng(gcell.ParentRow.GetCellValue(TaskID)))
+                Dim task_ As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.UniqueID(CLng(gcell.ParentRow.GetCellValue(TaskID)))
                 If task_ IsNot Nothing Then
                     Dim falg_ev_allow As Boolean = AsgBeforeChangeEventAllow
                     If falg_ev_allow Then AsgBeforeChangeEventAllow = AsgBeforeChangeEventAllow Xor True
@@ -1313,7 +1313,7 @@ Partial Public Class DALREBEX_Grid_Payments
                     d_taskSum_.Text29 = My.Resources.DALREBEXLoc_strings.Payment
                     Dim GrRowSum As WinFrame.WinGrid.GridRow = SGrid_Payments.NewRow
                     GrRowSum.SetCellValue(TaskName, My.Resources.DALREBEXLoc_strings.NewPayTask)
-                    GrRowSum.SetCellValue(TaskID, d_taskSum_.ID)
+                    GrRowSum.SetCellValue(TaskID, d_taskSum_.UniqueID)
                     Dim bold_font As New Drawing.Font(SGrid_Payments.Font.FontFamily, SGrid_Payments.Font.Size, Drawing.FontStyle.Bold)
                     GrRowSum.Cells(SGrid_Payments.Columns("TaskName").Index).Font = bold_font
                     GrRowSum.Cells(SGrid_Payments.Columns("Start").Index).Font = bold_font
@@ -1329,7 +1329,7 @@ Partial Public Class DALREBEX_Grid_Payments
                     ' Project renumbers IDs on insert, so after the summary task is added task_.ID
                     ' has moved down by one. This second Add therefore lands just below the new
                     ' summary task, and OutlineIndent makes it that task's child.
-                    GrRow.SetCellValue(TaskID, d_task_.ID)
+                    GrRow.SetCellValue(TaskID, d_task_.UniqueID)
                     If gcell.ParentRow.ParentRow IsNot Nothing Then
                         gcell.ParentRow.ParentRow.NestedRows.Insert(gcell.ParentRow.Index, GrRowSum)
                         ' The Insert above pushed the clicked row down, so Index - 1 now points at

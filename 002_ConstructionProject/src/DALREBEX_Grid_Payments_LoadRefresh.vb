@@ -175,7 +175,7 @@ Public Class DALREBEX_Grid_Payments_LoadRefresh
 
         Row.SetCellValue(SGrid.Columns("Constraint"), bConstraint)
 
-        Row.SetCellValue(SGrid.Columns("TaskID"), task_.ID)
+        Row.SetCellValue(SGrid.Columns("TaskID"), task_.UniqueID)
 
         If Not task_.PercentComplete = 0 Then
 
@@ -443,7 +443,7 @@ Public Class DALREBEX_Grid_Payments_LoadRefresh
                             ' Any failure while reading or refreshing a row, such as an ID whose
                             ' task no longer exists, becomes WinGridNotValidException. That
                             ' exception clears and reloads the grid below.
-                            _task = pj.Tasks.Item(tID)
+                            _task = pj.Tasks.UniqueID(tID)
 
                             If _task.Summary Then
 
@@ -523,7 +523,7 @@ Public Class DALREBEX_Grid_Payments_LoadRefresh
 
             Try
 
-                _task = pj.Tasks.Item(tRow.GetCellValue(SGrid.Columns("TaskID")))
+                _task = pj.Tasks.UniqueID(tRow.GetCellValue(SGrid.Columns("TaskID")))
 
                 If _task.Summary Then
                     SGridRowResfreshPlat(SGrid, tRow, pj)

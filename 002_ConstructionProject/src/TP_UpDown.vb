@@ -1493,8 +1493,9 @@ FunctionExit:
 					Dim fullName As String = PPInterop.application.ActiveProject.FullName
 					' The master is saved, closed and reopened. SrcTask is fetched again because the old
 					' object belonged to the closed document: by its UniqueID for a task group, whose
-					' task is still there.
-					Dim mainTaskId As Integer = SrcTask.UniqueID
+					' task is still there, and for a subproject by the ID of its row, which took the
+					' deleted task's place.
+					Dim mainTaskId As Integer = If(Subproject, newTask.ID, SrcTask.UniqueID)
 					SyneVik.programmaticallySaving = True
 					CType(PPInterop.application, MSP._MSProject).FileCloseEx(MSP.PjSaveType.pjSave, True, True)
 					SyneVik.programmaticallySaving = False

@@ -272,6 +272,11 @@ Public Class HostModelJobsTests
                                                                                              f.Close()
                                                                                          End Sub)
             form.Show()
+            ' A task inserted above: the refreshed rows keep their tasks.
+            pj.Tasks.Add("Аванс подрядчику", 1)
+            DALREBEX_Handlers.OpenedFormsGridUpdate(pj)
+            Dim row = form.SGrid_Payments.Rows(0)
+            Assert.Equal({"Платежи", "Оплата по акту"}, {row.Cells(0).Text, row.NestedRows(0).Cells(0).Text})
             form.SubconSelected = firm.Name
             form.TaskID_Selected = payments.ID
             Dim gop As New DALREBEX_Grid_Payments_GOP
@@ -294,6 +299,9 @@ Public Class HostModelJobsTests
     Public Sub CreatedSubprojectReplacesTheTaskAndOpensFromIt()
         Dim template = WriteTemplate()
         OpenExample(dir)
+        ' The task made again: its UniqueID (5) is not its ID (4).
+        App.ActiveProject.Tasks(4).Delete()
+        App.ActiveProject.Tasks.Add("Steel frame")
         App.ActiveProject.Tasks(4).Text2 = Path.GetFileNameWithoutExtension(template)
         App.SelectTaskRow(4)
         Dim saved = SM.settingsStoreManager.GetItem("cfTemplate")
