@@ -152,6 +152,13 @@ Namespace Microsoft.Office.Interop.MSProject
             For Each t In Tasks.Items
                 ScheduleTask(t, done)
             Next
+            ' Then, as in the host, "as late as possible" tasks go as late as their successors and the
+            ' project's finish (its tasks' latest finish) allow.
+            Dim finish = Tasks.Items.Where(Function(t) Not t.Summary).Select(Function(t) t.Finish).OfType(Of Date)().DefaultIfEmpty().Max()
+            done.Clear()
+            For Each t In Tasks.Items
+                ScheduleLate(t, finish, done)
+            Next
             RollUpSummaries()
         End Sub
 
@@ -215,6 +222,38 @@ Namespace Microsoft.Office.Interop.MSProject
                 t.Values("Finish") = MSProject.Calendar.AddWorkingMinutes(start, minutes)
                 t.MoveAssignments(wasStart, wasFinish)
             End If
+        End Sub
+
+        ''' <summary>An "as late as possible" task finishes at the latest at the project's finish and as its and its
+        ''' summary tasks' links to successors allow (from a successor's start (FS, SS) or finish (FF, SF), less
+        ''' the lag, at its finish (FS, FF) or start (SS, SF)), those of them that go late placed first; it never
+        ''' moves earlier than it can start, and a started task stays.</summary>
+        Private Sub ScheduleLate(t As Task, finish As Date, done As HashSet(Of Task))
+            If Not done.Add(t) OrElse CInt(t.ConstraintType) <> PjConstraint.pjALAP OrElse Not TypeOf t.Start Is Date OrElse TypeOf t.ActualStart Is Date OrElse
+                Not t.Values.ContainsKey("Duration") OrElse CBool(t.Manual) OrElse t.Summary Then Return
+            Dim minutes = Amount(t.Duration)
+            Dim outline As New List(Of Task)
+            Dim parent = t
+            While parent IsNot Nothing AndAlso parent IsNot ProjectSummaryTask
+                outline.Add(parent)
+                parent = parent.OutlineParent
+            End While
+            For Each d In outline.SelectMany(Function(o) o.TaskDependencies.Items.Where(Function(x) x.From Is o)).ToList()
+                ScheduleLate(d.To, finish, done)
+                Dim until = If(d.Type = PjTaskLinkType.pjFinishToFinish OrElse d.Type = PjTaskLinkType.pjStartToFinish, d.To.Finish, d.To.Start)
+                If Not TypeOf until Is Date Then Continue For
+                Dim before = MSProject.Calendar.AddWorkingMinutes(CDate(until), -Amount(d.Lag))
+                If d.Type = PjTaskLinkType.pjStartToStart OrElse d.Type = PjTaskLinkType.pjStartToFinish Then before = MSProject.Calendar.AddWorkingMinutes(before, minutes)
+                If before < finish Then finish = before
+            Next
+            Dim start = MSProject.Calendar.AddWorkingMinutes(finish, -minutes)
+            ' A start at the end of a working day is the next working day's start.
+            If minutes > 0 Then start = MSProject.Calendar.AddWorkingMinutes(MSProject.Calendar.AddWorkingMinutes(start, 1), -1)
+            If start <= CDate(t.Start) Then Return
+            Dim wasStart = t.Start, wasFinish = t.Finish
+            t.Values("Start") = start
+            t.Values("Finish") = MSProject.Calendar.AddWorkingMinutes(start, minutes)
+            t.MoveAssignments(wasStart, wasFinish)
         End Sub
 
         Private Shared Sub RollUp(summary As Task, children As List(Of Task))

@@ -28,6 +28,9 @@ Namespace net.sf.mpxj.mspdi
             props.Fields("Name") = If(root.Element(ns + "Name")?.Value, IO.Path.GetFileName(fileName))
             Dim title = root.Element(ns + "Title")?.Value
             If Not String.IsNullOrEmpty(title) Then props.Fields("Title") = title
+            ' As MPXJ's ScheduleFrom: START, or FINISH for a project scheduled from its finish.
+            Dim fromStart = root.Element(ns + "ScheduleFromStart")?.Value
+            If fromStart IsNot Nothing Then props.Fields("ScheduleFrom") = If(fromStart = "0", "FINISH", "START")
             Dim startDate = FromXml(net.sf.mpxj.Kind.Date, root.Element(ns + "StartDate")?.Value, props)
             If startDate IsNot Nothing Then props.Fields("StartDate") = startDate
             For Each name In {"MinutesPerDay", "MinutesPerWeek"}
@@ -219,6 +222,7 @@ Namespace net.sf.mpxj.mspdi
                 New XElement(Ns + "SaveVersion", 14),
                 New XElement(Ns + "Name", If(props.getName, "")),
                 New XElement(Ns + "Title", If(props.getProjectTitle, "")),
+                New XElement(Ns + "ScheduleFromStart", If(props.Fields.ContainsKey("ScheduleFrom") AndAlso Equals(props.Fields("ScheduleFrom"), "FINISH"), 0, 1)),
                 If(start Is Nothing, Nothing, New XElement(Ns + "StartDate", FieldKinds.ToXml(start, props))),
                 New XElement(Ns + "CalendarUID", 1),
                 New XElement(Ns + "MinutesPerDay", props.getMinutesPerDay.intValue),

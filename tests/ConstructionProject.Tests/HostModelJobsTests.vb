@@ -235,9 +235,11 @@ Public Class HostModelJobsTests
     End Sub
 
     ''' <summary>
-    ''' The payments form's spread mode of contract Д-1 (150 000 of work from 24.03 to 18.04.2025), monthly on day 5:
-    ''' the contract's payment gives way to a payment per month of the work done in it, on the 5th day after the month
-    ''' (06.04, a Sunday, is the host's Monday), each named with its period from its start to its finish.
+    ''' The payments form's spread mode of contract Д-1 (150 000 of work from 24.03 to 18.04.2025), monthly on day 5,
+    ''' 10 % withheld: the contract's payment gives way to a payment per month of the work done in it less 10 %, on the
+    ''' 5th day after the month (06.04, a Sunday, is the host's Monday), each named with its period from its start to
+    ''' its finish, and a final settlement of the 10 % as late as possible, at the project's finish, where the
+    ''' contract's summary starts with its first payment.
     ''' </summary>
     <Fact>
     Public Sub PaymentsSpreadModeDistributesTheContractsPayment()
@@ -267,6 +269,7 @@ Public Class HostModelJobsTests
         Using form As New DALREBEX_Grid_Payments(payments), answerer As New DialogAnswerer(Sub(f)
                                                                                              If TypeOf f Is DALREBEX_Grid_Payments_SpreadMode Then
                                                                                                  CType(f, DALREBEX_Grid_Payments_SpreadMode).ComboBox1_Day.SelectedItem = 5
+                                                                                                 CType(f, DALREBEX_Grid_Payments_SpreadMode).cb2_Withheld.Checked = True
                                                                                                  Click(f, "Button1_OK")
                                                                                              End If
                                                                                              f.Close()
@@ -281,9 +284,10 @@ Public Class HostModelJobsTests
             Assert.Equal({"DALREBEX_Grid_Payments_SpreadMode"}, answerer.Seen)
         End Using
         Dim paid = pj.Tasks.Cast(Of MSProject.Task)().Where(Function(t) t.OutlineCode10 = "Д-1" AndAlso Not t.Summary AndAlso t.Text29 <> "СМР")
-        Assert.Equal({"07.04.2025 60000", "06.05.2025 90000"}, paid.Select(Function(t) $"{CDate(t.Start):dd.MM.yyyy} {t.Cost10}"))
+        Assert.Equal({"07.04.2025 54000", "06.05.2025 81000", "06.05.2025 15000"}, paid.Select(Function(t) $"{CDate(t.Start):dd.MM.yyyy} {t.Cost10}"))
+        Assert.Equal(#4/7/2025 8:00#, pj.Tasks.Cast(Of MSProject.Task)().Single(Function(t) t.Summary AndAlso t.Name = "Д-1").Start)
         Dim d = Function(day As Date) day.ToShortDateString
-        Assert.Equal({$"Оплата за период с {d(#3/24/2025#)} по {d(#4/1/2025#)}", $"Оплата за период с {d(#4/1/2025#)} по {d(#5/1/2025#)}"}, paid.Select(Function(t) t.Name))
+        Assert.Equal({$"Оплата за период с {d(#3/24/2025#)} по {d(#4/1/2025#)}", $"Оплата за период с {d(#4/1/2025#)} по {d(#5/1/2025#)}", $"Окончательный расчет {10.0:N1}%"}, paid.Select(Function(t) t.Name))
     End Sub
 
     ''' <summary>

@@ -37,6 +37,7 @@ Public Class ImportExportTests
         ' The footings start no earlier than 10 March.
         App.ActiveProject.Tasks(3).ConstraintType = MSProject.PjConstraint.pjSNET
         App.ActiveProject.Tasks(3).ConstraintDate = #3/10/2025 8:00#
+        App.ActiveProject.ScheduleFromStart = False ' scheduled from its finish
         ' The excavator crew also works the steel frame's 56 hours.
         App.ActiveProject.Tasks(4).Assignments.Add(ResourceID:=1)
         App.FileSave()
@@ -60,6 +61,7 @@ Public Class ImportExportTests
         Assert.Equal(2, App.Projects.Count)
         Assert.NotEqual(original, App.ActiveProject.FullName)
         Assert.Equal(expected, Summary(App.ActiveProject))
+        If command = "EXP_MSPDI" Then Assert.False(CBool(App.ActiveProject.ScheduleFromStart))
         Assert.Contains("Excavation=Earthworks", expected)
         Assert.Contains("Excavation/Excavator crew 2880", expected)
         Assert.Empty(seen.Where(Function(s) Not s.StartsWith("file:")))
