@@ -23,8 +23,10 @@ Public Class MonoFormsTests
         Dim estimate = Path.Combine(dir, "est.arp")
         File.WriteAllLines(estimate, {
             "1#АРПС#Prog#1.10",
+            "3#1#Договор#Адрес#Смета 1#Объект",
             "20#1#E01-01#м3#Разработка грунта#0#10#5#0#4#0#0#0#3#1#0#0#0#0#0#0#0#0#0#0#1#2#0#0#0",
-            "30#1-100#чел.-ч#Рабочий#0#2#10#10#10"}, Encoding.GetEncoding(Smeta.ARPS._CodePage))
+            "30#1-100#чел.-ч#Рабочий#0#2#10#10#10",
+            "30#1-200#чел.-ч#Машинист#0#1#10#10#10"}, Encoding.GetEncoding(Smeta.ARPS._CodePage))
         savedPath = SM.SmetaFilePath
         SM.SmetaFilePath = estimate
     End Sub
@@ -73,8 +75,10 @@ Public Class MonoFormsTests
     ''' <summary>
     ''' The key resources dialog opens with the estimate's resources and positions, unfiltered; the
     ''' user opens the field list of the filter and moves to "Применить фильтр" (the filter adds a
-    ''' row), then opens the list again and closes the dialog: no list is left open either time.
-    ''' After ticking "Работы" and ticking and unticking "Выбрать все", a click on "Работы" changes it.
+    ''' row), then opens the list again: no list is left open either time. After ticking "Работы"
+    ''' and ticking and unticking "Выбрать все", a click on "Работы" changes it; a click on the
+    ''' second worker's box drops its cost from the total at once. After OK the dialog opened again
+    ''' keeps the one worker of the two chosen (and the position).
     ''' </summary>
     <Fact>
     Public Sub SmetaFavouriteResOpensTheResourceChoice()
@@ -82,6 +86,7 @@ Public Class MonoFormsTests
         Dim lists As New List(Of ComboBox)
         Dim openAfterLeave = True
         Dim workClicked = False
+        Dim total = ""
         Dim seen = Run("SmetaFavouriteRes", Sub(f)
                                                 Dim d = TryCast(f, Smeta.LoadFavoriteResources)
                                                 If d IsNot Nothing Then
@@ -103,15 +108,29 @@ Public Class MonoFormsTests
                                                     Dim shown = d.cbSelectWork.CheckState
                                                     click(d.cbSelectWork)
                                                     workClicked = d.cbSelectWork.CheckState <> shown
+                                                    Dim g = d.FavoriteResourcesGridView
+                                                    g.CurrentCell = g.Rows(1).Cells(0)
+                                                    GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(g, {New DataGridViewCellEventArgs(0, 1)})
+                                                    total = d.favCostLabel.Text
+                                                    d.OK_Button.PerformClick()
+                                                Else
+                                                    Answer(f)
                                                 End If
-                                                Answer(f)
                                             End Sub)
 
         Assert.Equal({"LoadFavoriteResources"}, seen.Except({"ARPSEdit"}))
-        Assert.Equal({"1-100", "E01-01"}, codes)
+        Assert.Equal({"1-100", "1-200", "E01-01"}, codes)
         Assert.False(openAfterLeave)
         Assert.DoesNotContain(lists, Function(l) l.DroppedDown)
         Assert.True(workClicked)
+        Assert.Equal(Format(40, "N"), total) ' 1-100 alone of the two workers
+        Dim chosen As String() = Nothing
+        Run("SmetaFavouriteRes", Sub(f)
+                                     Dim d = TryCast(f, Smeta.LoadFavoriteResources)
+                                     If d IsNot Nothing Then chosen = d.ResourcesView.Cast(Of DataRowView)().Where(Function(r) CBool(r("isFavoriteResource"))).Select(Function(r) CStr(r("Code"))).ToArray()
+                                     Answer(f)
+                                 End Sub)
+        Assert.Equal({"1-100", "E01-01"}, chosen)
     End Sub
 
     ''' <summary>

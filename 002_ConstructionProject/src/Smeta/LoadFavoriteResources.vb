@@ -104,11 +104,13 @@ Public Class LoadFavoriteResources
                     End Select
                 End If
             Next
+            codeModify = True ' the boxes show the rows' stored choice and mark none of them
             cbSelectAllControl.InitState()
             cbSelectMatControl.InitState()
             cbSelectMechControl.InitState()
             cbSelectPosControl.InitState()
             cbSelectWorkControl.InitState()
+            codeModify = False
 
 
             Me.cbLoadResAuto.Checked = SM.settingsStoreManager.GetBool("SmetaLoadResAuto", False)
@@ -218,6 +220,11 @@ Public Class LoadFavoriteResources
             Misc.ShowExtError("", ex.ToString)
         End Try
 
+    End Sub
+
+    ''' <summary>Mono's grid raises no CurrentCellDirtyStateChanged and stores a box's click only when its cell is left: the edit is ended at the click.</summary>
+    Private Sub FavoriteResourcesGridView_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles FavoriteResourcesGridView.CellContentClick
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso e.ColumnIndex = Me.IsFavoriteResourceDataGridViewTextBoxColumn.Index Then Me.FavoriteResourcesGridView.EndEdit()
     End Sub
 
 #End Region
@@ -376,6 +383,7 @@ Public Class LoadFavoriteResources
                 Case Else
                     Exit Sub
             End Select
+            checked = (cb.CheckState = CheckState.Checked) ' its next click toggles from what it shows
         End Sub
 
         Public Sub CountChecked(ByVal rowChecked As Boolean)
