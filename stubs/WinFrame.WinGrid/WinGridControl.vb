@@ -698,6 +698,14 @@ Namespace WinFrame.WinGrid
             Return MyBase.IsInputKey(keyData)
         End Function
 
+        ''' <summary>Escape in a cell's editor cancels the edit, before the form's CancelButton gets it.</summary>
+        Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
+            If keyData <> Keys.Escape OrElse _editor Is Nothing Then Return MyBase.ProcessDialogKey(keyData)
+            EndEdit(False)
+            Focus()
+            Return True
+        End Function
+
         Private Sub FocusedRowAndColumn(ByRef row As GridRow, ByRef col As GridColumn)
             row = TryCast(_focused, GridRow)
             col = Nothing
@@ -885,14 +893,23 @@ Namespace WinFrame.WinGrid
             Return True
         End Function
 
-        ''' <summary>An edit's value: AfterEdit gets it as the editor gives it and, unless it is cancelled,
-        ''' ValueParsing turns it into the value stored in the row; a value AfterEdit's handler set on the cell is kept.</summary>
+        ''' <summary>An edit's value: the cell holds it (in the column's type) while AfterEdit gets it as the editor gives it;
+        ''' unless it is cancelled, ValueParsing turns AfterEdit's value into the value stored in the row. A value AfterEdit's
+        ''' handler set on the cell is kept; a cancelled or refused edit puts the former value back.</summary>
         Friend Sub CommitValue(ByVal row As GridRow, ByVal col As GridColumn, ByVal value As Object)
             Dim was As Object = row.GetCellValue(col)
+            Dim edited As Object = value
+            Try
+                If TypeOf value Is String Then edited = col.ParseValue(CStr(value))
+            Catch
+                edited = was
+            End Try
+            row.SetCellValue(col, edited)
             Dim ae As New GridAfterEditEventArgs(row, col, value)
             OnAfterEdit(ae)
-            Dim setByHandler = Not Object.Equals(was, row.GetCellValue(col))
-            If Not ae.Cancel AndAlso ParseInput(row, col, ae.Value, value) AndAlso Not setByHandler Then StoreValue(row, col, value)
+            Dim setByHandler = Not Object.Equals(edited, row.GetCellValue(col))
+            If ae.Cancel OrElse Not ParseInput(row, col, ae.Value, value) Then value = was
+            If setByHandler Then Invalidate() Else StoreValue(row, col, value)
         End Sub
 
         ''' <summary>A click or Space on a check box: ValueParsing gets its new CheckState, the row keeps it as a Boolean.</summary>

@@ -143,7 +143,8 @@ Public Class HostAnswersTests
     ''' The works of the foundation, a task added before the concrete's: the sale price typed into the
     ''' concrete's row is its own, and the subcontractor's advance on another task stays as it was; so it
     ''' does when the footings' paid amount is typed in the foundation's payments. A finish picked in the
-    ''' row of a project scheduled from its finish, answered No (Must Finish On), is where the task finishes.
+    ''' row of a project scheduled from its finish, answered No (Must Finish On), is where the task finishes;
+    ''' one later than its finish answered Yes leaves it and its row where it was; Escape drops an edit.
     ''' </summary>
     <Fact>
     Public Sub WorksRowEditsItsOwnTaskAfterAnInsert()
@@ -171,18 +172,8 @@ Public Class HostAnswersTests
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(editor, {New KeyEventArgs(Keys.Enter)})
         Assert.Equal({4, 1200.0, 20000.0}, {footings.ID, CDbl(footings.Cost8), CDbl(advance.Cost10)})
 
-        ' Their finish picked two weeks later and answered No (Must Finish On): the footings finish then.
-        Dim finish = CDate(footings.Finish).AddDays(14)
-        grid.SelectElement(row.Cells(grid.Columns("Finish").Index))
-        Using New DialogAnswerer(Sub(f) f.Controls.OfType(Of Button)().Single(Function(b) b.Text = "No").PerformClick())
-            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New KeyPressEventArgs("1"c)})
-            Dim picker = grid.Controls.OfType(Of WinFrame.WinGrid.GridDateTimeEditor)().Single()
-            picker.Value = finish
-            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(picker, {New KeyEventArgs(Keys.Enter)})
-        End Using
-        Assert.Equal(finish, CDate(footings.Finish))
-
-        ' A later finish answered Yes (Finish No Later Than): they finish as soon as they can again, and their row shows that finish.
+        ' A later finish answered Yes (Finish No Later Than): they finish as soon as they can, where their row shows them.
+        Dim finish = CDate(footings.Finish)
         grid.SelectElement(row.Cells(grid.Columns("Finish").Index))
         Using New DialogAnswerer(Sub(f) f.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Yes").PerformClick())
             GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New KeyPressEventArgs("1"c)})
@@ -190,7 +181,23 @@ Public Class HostAnswersTests
             picker.Value = finish.AddDays(4)
             GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(picker, {New KeyEventArgs(Keys.Enter)})
         End Using
-        Assert.Equal({CDate(footings.Finish).Date, True}, {CDate(row.GetCellValue(grid.Columns("Finish"))).Date, CDate(footings.Finish) < finish})
+        Assert.Equal({finish, finish}, {CDate(footings.Finish), CDate(row.GetCellValue(grid.Columns("Finish")))})
+
+        ' Their finish picked two weeks later and answered No (Must Finish On): the footings finish then.
+        grid.SelectElement(row.Cells(grid.Columns("Finish").Index))
+        Using New DialogAnswerer(Sub(f) f.Controls.OfType(Of Button)().Single(Function(b) b.Text = "No").PerformClick())
+            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New KeyPressEventArgs("1"c)})
+            Dim picker = grid.Controls.OfType(Of WinFrame.WinGrid.GridDateTimeEditor)().Single()
+            picker.Value = finish.AddDays(14)
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(picker, {New KeyEventArgs(Keys.Enter)})
+        End Using
+        Assert.Equal(finish.AddDays(14), CDate(footings.Finish))
+
+        ' Escape in the picker drops its edit, and the works stay open.
+        grid.SelectElement(row.Cells(grid.Columns("Finish").Index))
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New KeyPressEventArgs("1"c)})
+        GetType(Control).GetMethod("ProcessDialogKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid.Controls.OfType(Of WinFrame.WinGrid.GridDateTimeEditor)().Single(), {Keys.Escape})
+        Assert.Equal({True, False}, {works.Visible, grid.Controls.OfType(Of WinFrame.WinGrid.GridDateTimeEditor)().Any()})
 
         ' The footings paid as a payment of the foundation: the amount typed in the payments is theirs alone too.
         App.ActiveProject.Tasks(1).Text29 = "Платеж"
