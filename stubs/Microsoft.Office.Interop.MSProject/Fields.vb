@@ -3,7 +3,8 @@
 ' keeps what is set and gives it back (GetField/SetField reach the same values); the number
 ' custom fields (Number1-20) are Doubles, and a task's text fields (Text1-30) and a project's
 ' CurrencySymbol Strings, as the host declares them. As in the host, an assignment's % work
-' complete and actual dates follow its actual work, and a project's filter lists name its filters.
+' complete, remaining work and actual dates follow its actual work (a task's: Schedule.vb GetValue),
+' and a project's filter lists name its filters.
 Namespace Microsoft.Office.Interop.MSProject
 
     Partial Public Class Project
@@ -5232,12 +5233,14 @@ Namespace Microsoft.Office.Interop.MSProject
                 If MSProject.Project.Amount(Work) = 0 Then SetActualDates(MSProject.Project.Amount(value) / 100, Start, Finish)
             End Set
         End Property
+        ''' <summary>As in the host, its work less its actual work (GetValue); set, its work is its actual work plus that.</summary>
         Public Property RemainingWork As Object
             Get
                 Return GetValue("RemainingWork")
             End Get
             Set(value As Object)
                 SetValue("RemainingWork", value)
+                Work = MSProject.Project.Amount(ActualWork) + MSProject.Project.Amount(value)
             End Set
         End Property
         ''' <summary>The GUID of the assigned resource.</summary>

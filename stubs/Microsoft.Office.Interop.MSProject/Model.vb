@@ -648,6 +648,11 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Property UniqueID As Integer
         Public Property Type As PjResourceTypes
 
+        ''' <summary>As in the host, any field set marks the project changed since its last save (Saved False).</summary>
+        Friend Overrides Sub Changed(name As String, was As Object)
+            _project.Saved = False
+        End Sub
+
         ''' <summary>As the host gives it, a resource's cost is the sum of its assignments' costs.</summary>
         Friend Overrides Function GetValue(name As String) As Object
             If name.Equals("Cost", StringComparison.OrdinalIgnoreCase) Then Return Assignments.Items.Sum(Function(a) MSProject.Project.Amount(a.Cost))
@@ -755,12 +760,19 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Property UniqueID As Integer
 
         ''' <summary>As the host gives them, an assignment's start and finish are its task's until
-        ''' set apart (never "NA" on a scheduled task), and its cost is the one its rates give (Cost).</summary>
+        ''' set apart (never "NA" on a scheduled task), its cost is the one its rates give (Cost) and its
+        ''' remaining work its work less its actual work.</summary>
         Friend Overrides Function GetValue(name As String) As Object
             If Not Values.ContainsKey(name) AndAlso {"Start", "Finish"}.Contains(name, StringComparer.OrdinalIgnoreCase) Then Return Task.GetValue(name)
             If name.Equals("Cost", StringComparison.OrdinalIgnoreCase) AndAlso Resource.Type <> PjResourceTypes.pjResourceTypeCost Then Return Cost
+            If name.Equals("RemainingWork", StringComparison.OrdinalIgnoreCase) Then Return MSProject.Project.Amount(Work) - MSProject.Project.Amount(ActualWork)
             Return MyBase.GetValue(name)
         End Function
+
+        ''' <summary>As in the host, any field set marks the project changed since its last save (Saved False).</summary>
+        Friend Overrides Sub Changed(name As String, was As Object)
+            Task.Parent.Saved = False
+        End Sub
 
         Public ReadOnly Property Application As Application
             Get

@@ -104,6 +104,12 @@ Namespace Microsoft.Office.Interop.MSProject
                 Next
             Next
 
+            ' As % complete set through the object model gives it, a task the file gives % complete and no
+            ' actual start has its start as its actual start and, all done, its finish as its actual finish.
+            For Each t In p.Tasks.Items.Where(Function(o) Project.Amount(o.PercentComplete) > 0 AndAlso Not TypeOf o.ActualStart Is Date)
+                t.SetActualDates(Project.Amount(t.PercentComplete) / 100, t.Start, t.Finish)
+            Next
+
             For Each x In root.Elements(ns + "Resources").Elements(ns + "Resource")
                 Dim uid = CInt(Num(x.Element(ns + "UID"), 0))
                 If uid = 0 AndAlso x.Element(ns + "Name") Is Nothing Then Continue For

@@ -78,10 +78,14 @@ Namespace Microsoft.Office.Interop.MSProject
             Next
         End Sub
 
-        ''' <summary>As the host gives them at any time: a task's work and cost summed afresh
-        ''' (SumAssignments), and a summary task's % complete its children's weighted by their durations.</summary>
+        ''' <summary>As the host gives them at any time: a task's work, actual work and cost summed afresh
+        ''' (SumAssignments), its remaining work its work less its actual work and its % work complete
+        ''' the share of its work done, and a summary task's % complete its children's weighted by their durations.</summary>
         Friend Overrides Function GetValue(name As String) As Object
-            If name.Equals("Work", StringComparison.OrdinalIgnoreCase) OrElse name.Equals("Cost", StringComparison.OrdinalIgnoreCase) Then SumAssignments()
+            If {"Work", "Cost", "ActualWork", "RemainingWork", "PercentWorkComplete"}.Contains(name, StringComparer.OrdinalIgnoreCase) Then SumAssignments()
+            Dim work = MSProject.Project.Amount(Stored("Work")), done = MSProject.Project.Amount(Stored("ActualWork"))
+            If name.Equals("RemainingWork", StringComparison.OrdinalIgnoreCase) Then Return work - done
+            If name.Equals("PercentWorkComplete", StringComparison.OrdinalIgnoreCase) AndAlso work > 0 Then Return Math.Round(done / work * 100)
             If name.Equals("PercentComplete", StringComparison.OrdinalIgnoreCase) Then
                 Dim children = OutlineChildren.Items, duration = children.Sum(Function(c) MSProject.Project.Amount(c.Duration))
                 If duration > 0 Then Return Math.Round(children.Sum(Function(c) MSProject.Project.Amount(c.PercentComplete) * MSProject.Project.Amount(c.Duration)) / duration)
@@ -89,8 +93,8 @@ Namespace Microsoft.Office.Interop.MSProject
             Return MyBase.GetValue(name)
         End Function
 
-        ''' <summary>A task with assignments costs theirs plus its fixed cost and works theirs of work
-        ''' resources; a summary task, and the project summary task, adds its children's work and cost
+        ''' <summary>A task with assignments costs theirs plus its fixed cost and works (and has done) theirs of work
+        ''' resources; a summary task, and the project summary task, adds its children's work, actual work and cost
         ''' (summed afresh first).</summary>
         Friend Sub SumAssignments()
             Dim children = OutlineChildren.Items
@@ -98,6 +102,7 @@ Namespace Microsoft.Office.Interop.MSProject
             If Assignments.Count = 0 AndAlso children.Count = 0 Then Return
             Values("Cost") = Assignments.Items.Sum(Function(a) MSProject.Project.Amount(a.Cost)) + MSProject.Project.Amount(FixedCost) + children.Sum(Function(c) MSProject.Project.Amount(c.Stored("Cost")))
             Values("Work") = Assignments.Items.Where(Function(a) a.Resource.Type = PjResourceTypes.pjResourceTypeWork).Sum(Function(a) MSProject.Project.Amount(a.Work)) + children.Sum(Function(c) MSProject.Project.Amount(c.Stored("Work")))
+            Values("ActualWork") = Assignments.Items.Where(Function(a) a.Resource.Type = PjResourceTypes.pjResourceTypeWork).Sum(Function(a) MSProject.Project.Amount(a.ActualWork)) + children.Sum(Function(c) MSProject.Project.Amount(c.Stored("ActualWork")))
         End Sub
 
         ''' <summary>The value kept: as last summed, or as set on a task with neither assignments nor children.</summary>

@@ -65,7 +65,8 @@ Public Class AddInMendsTests
     ''' The act of an estimate is written beside the estimate's file, named after the estimate's
     ''' task and today's date, whatever the culture's date separator; it carries the actual work
     ''' of its position per day (Excavation: 48 h over three days, 24 h of it done, started a day
-    ''' after the project's start, where it stays when the project is calculated) and a row for
+    ''' after the project's start, as the file gives it 50 % complete, where it stays when the
+    ''' project is calculated) and a row for
     ''' the estimate row its assignment's notes link, also after the file is saved and opened.
     ''' </summary>
     <Fact>
@@ -73,7 +74,7 @@ Public Class AddInMendsTests
         Dim example = Path.Combine(dir, "example.xml")
         File.WriteAllText(example, File.ReadAllText(RepoFile("stubs", "ProjectHost", "example.xml")).Replace(
             "<Start>2025-03-03T08:00:00</Start>" & vbLf & "      <Finish>2025-03-05T17:00:00</Finish>",
-            "<Start>2025-03-04T08:00:00</Start><ActualStart>2025-03-04T08:00:00</ActualStart><Finish>2025-03-06T17:00:00</Finish>"))
+            "<Start>2025-03-04T08:00:00</Start><PercentComplete>50</PercentComplete><Finish>2025-03-06T17:00:00</Finish>"))
         App.FileOpenEx(example)
         Dim estimate = App.ActiveProject.Tasks(1)
         estimate.Text18 = dir & "\smeta.xml"

@@ -213,8 +213,9 @@ Public Class HostProgramTests
 
     ''' <summary>
     ''' In the resource sheet the unit button shows for a material resource under the cursor, not for
-    ''' a work resource; OK in its window keeps the chosen unit in the resource and closes the window
-    ''' without an error (an answer ended by an error is not listed in Seen).
+    ''' a work resource; OK in its window keeps the chosen unit in the resource, a change of the
+    ''' project to be saved, and closes the window without an error (an answer ended by an error is
+    ''' not listed in Seen).
     ''' </summary>
     <Fact>
     Public Sub UnitButtonFollowsTheResourceUnderTheCursorAndTheChosenUnitIsKept()
@@ -240,11 +241,13 @@ Public Class HostProgramTests
                                                          f.Close() ' a failing OK then fails the test instead of leaving the window open
                                                      End Try
                                                  End Sub)
+                App.ActiveProject.Saved = True
                 unitButton(2).PerformClick()
                 Assert.Equal({"SetResourceMaterialLabel"}, answerer.Seen)
             End Using
 
             Assert.Equal("т", App.ActiveProject.Resources(2).MaterialLabel)
+            Assert.False(App.ActiveProject.Saved)
         End Using
     End Sub
 
