@@ -104,9 +104,10 @@ Namespace Microsoft.Office.Interop.MSProject
                 Next
             Next
 
-            ' As % complete set through the object model gives it, a task the file gives % complete and no
-            ' actual start has its start as its actual start and, all done, its finish as its actual finish.
-            For Each t In p.Tasks.Items.Where(Function(o) Project.Amount(o.PercentComplete) > 0 AndAlso Not TypeOf o.ActualStart Is Date)
+            ' As % complete set through the object model gives it, a task (not a summary, whose progress is
+            ' its subtasks') the file gives % complete and no actual start has its start as its actual start
+            ' and, all done, its finish as its actual finish.
+            For Each t In p.Tasks.Items.Where(Function(o) Project.Amount(o.PercentComplete) > 0 AndAlso Not TypeOf o.ActualStart Is Date AndAlso Not o.Summary)
                 t.SetActualDates(Project.Amount(t.PercentComplete) / 100, t.Start, t.Finish)
             Next
 
