@@ -83,9 +83,8 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' the share of its work done, and a summary task's % complete its children's weighted by their durations.</summary>
         Friend Overrides Function GetValue(name As String) As Object
             If {"Work", "Cost", "ActualWork", "RemainingWork", "PercentWorkComplete"}.Contains(name, StringComparer.OrdinalIgnoreCase) Then SumAssignments()
-            Dim work = MSProject.Project.Amount(Stored("Work")), done = MSProject.Project.Amount(Stored("ActualWork"))
-            If name.Equals("RemainingWork", StringComparison.OrdinalIgnoreCase) Then Return work - done
-            If name.Equals("PercentWorkComplete", StringComparison.OrdinalIgnoreCase) AndAlso work > 0 Then Return Math.Round(done / work * 100)
+            If name.Equals("RemainingWork", StringComparison.OrdinalIgnoreCase) Then Return MSProject.Project.Amount(Stored("Work")) - MSProject.Project.Amount(Stored("ActualWork"))
+            If name.Equals("PercentWorkComplete", StringComparison.OrdinalIgnoreCase) AndAlso MSProject.Project.Amount(Stored("Work")) > 0 Then Return Math.Round(MSProject.Project.Amount(Stored("ActualWork")) / MSProject.Project.Amount(Stored("Work")) * 100)
             If name.Equals("PercentComplete", StringComparison.OrdinalIgnoreCase) Then
                 Dim children = OutlineChildren.Items, duration = children.Sum(Function(c) MSProject.Project.Amount(c.Duration))
                 If duration > 0 Then Return Math.Round(children.Sum(Function(c) MSProject.Project.Amount(c.PercentComplete) * MSProject.Project.Amount(c.Duration)) / duration)
