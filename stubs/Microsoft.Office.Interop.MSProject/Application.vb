@@ -3,7 +3,8 @@
 ' through both names); Application adds the events the host raises. Its file format is MSPDI
 ' XML whatever the extension: FileOpenEx reads it, FileSave/FileSaveAs write it. View commands
 ' (views, tables, filters, sorting, selection) keep what they are told on the active project
-' (SelectAll selects the tasks the applied filter shows); the host draws nothing;
+' (SelectAll selects the tasks the applied filter shows); the host draws nothing (with
+' ScreenUpdating turned on again, ScreenUpdated tells the host's window to draw);
 ' CalculateProject schedules in the plainest way (Schedule.vb).
 Namespace Microsoft.Office.Interop.MSProject
 
@@ -39,7 +40,18 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' <summary>The UI language: the user's culture's, English (1033) when it has none.</summary>
         Public Property LocaleID As Integer = If(Globalization.CultureInfo.CurrentCulture.LCID = Globalization.CultureInfo.InvariantCulture.LCID, 1033, Globalization.CultureInfo.CurrentCulture.LCID)
         Public Property Caption As String = "Project"
-        Public Property ScreenUpdating As Boolean = True
+        Private _screenUpdating As Boolean = True
+        ''' <summary>Off, the host's window draws no change; turned on again, it draws once (ScreenUpdated).</summary>
+        Public Property ScreenUpdating As Boolean
+            Get
+                Return _screenUpdating
+            End Get
+            Set(value As Boolean)
+                Dim resumed = value AndAlso Not _screenUpdating
+                _screenUpdating = value
+                If resumed Then RaiseScreenUpdated()
+            End Set
+        End Property
         Public Property DisplayAlerts As Boolean = True
         Private _calculation As PjCalculation = PjCalculation.pjAutomatic
         Public Property StatusBar As Object = False
@@ -162,6 +174,7 @@ Namespace Microsoft.Office.Interop.MSProject
         Protected MustOverride Function RaiseBeforeSave(p As Project, saveAsUi As Boolean) As Boolean
         Protected MustOverride Sub RaiseAfterSave()
         Protected MustOverride Sub RaiseCalculate(p As Project)
+        Protected MustOverride Sub RaiseScreenUpdated()
         Protected MustOverride Function RaiseBeforeQuit() As Boolean
 
 #Region "Files"
@@ -686,6 +699,8 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Event ProjectBeforeAssignmentChange As _EProjectApp2_ProjectBeforeAssignmentChangeEventHandler
         Public Event ProjectBeforeAssignmentChange2 As _EProjectApp2_ProjectBeforeAssignmentChangeEventHandler
         Public Event ApplicationBeforeClose(Info As EventInfo)
+        ''' <summary>The host's own: screen updating turned on again, its window draws anew.</summary>
+        Public Event ScreenUpdated()
 
         Protected Overrides Function RaiseBeforeChange(item As _FieldStore, field As PjField, value As Object) As Boolean
             Dim info As New EventInfo
@@ -735,6 +750,10 @@ Namespace Microsoft.Office.Interop.MSProject
 
         Protected Overrides Sub RaiseCalculate(p As Project)
             RaiseEvent ProjectCalculate(p)
+        End Sub
+
+        Protected Overrides Sub RaiseScreenUpdated()
+            RaiseEvent ScreenUpdated()
         End Sub
 
         Protected Overrides Function RaiseBeforeQuit() As Boolean

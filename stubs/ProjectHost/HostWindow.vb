@@ -7,7 +7,8 @@
 ' need; a right click on a row shows the host's context menu of a task or a resource with the
 ' add-in's entries. The view is drawn anew when the project's data changes (a task's field or a
 ' calculation) and when the window is activated again, so what the add-in's own windows change shows
-' in it, as the host shows each change.
+' in it, as the host shows each change; while the application's ScreenUpdating is off, a change
+' draws nothing, and turning it on again draws the view once.
 ' Closing a project (File > Close project) or the window (Exit) asks first whether to save each
 ' changed project, as the host does (Application.FileCloseEx, Quit; Cancel keeps it open); closing
 ' the window then raises the application's ApplicationBeforeClose and the add-in's Shutdown;
@@ -62,16 +63,18 @@ Friend Class HostWindow
         AddHandler app.ProjectAfterSave, Sub() ShowProject()
         AddHandler app.ProjectCalculate, Sub(pj) ShowLater()
         AddHandler app.ProjectBeforeTaskChange, Sub() ShowLater()
+        AddHandler app.ScreenUpdated, Sub() ShowLater()
     End Sub
 
     Private showPending As Boolean
-    ''' <summary>As the host shows each change of the project's data: the view drawn anew once the change is done.</summary>
+    ''' <summary>As the host shows each change of the project's data: the view drawn anew once the change is done,
+    ''' unless screen updating is off by then.</summary>
     Private Sub ShowLater()
         If showPending OrElse Not IsHandleCreated Then Return
         showPending = True
         BeginInvoke(Sub()
                         showPending = False
-                        ShowProject()
+                        If app.ScreenUpdating Then ShowProject()
                     End Sub)
     End Sub
 
