@@ -153,7 +153,8 @@ Namespace Microsoft.Office.Interop.MSProject
                 ScheduleTask(t, done)
             Next
             ' Then, as in the host, "as late as possible" tasks go as late as their successors and the
-            ' project's finish (its tasks' latest finish) allow.
+            ' project's finish (its tasks' latest finish) allow; a summary successor spans its subtasks as placed.
+            RollUpSummaries()
             Dim finish = Tasks.Items.Where(Function(t) Not t.Summary).Select(Function(t) t.Finish).OfType(Of Date)().DefaultIfEmpty().Max()
             done.Clear()
             For Each t In Tasks.Items
@@ -238,8 +239,10 @@ Namespace Microsoft.Office.Interop.MSProject
                 outline.Add(parent)
                 parent = parent.OutlineParent
             End While
-            For Each d In outline.SelectMany(Function(o) o.TaskDependencies.Items.Where(Function(x) x.From Is o)).ToList()
-                ScheduleLate(d.To, finish, done)
+            ' A task's links are kept on their successor (TaskDependencies), so its successors are found there.
+            Dim projectFinish = finish
+            For Each d In Tasks.Items.SelectMany(Function(x) x.TaskDependencies.Items).Where(Function(x) outline.Contains(x.From)).ToList()
+                ScheduleLate(d.To, projectFinish, done)
                 Dim until = If(d.Type = PjTaskLinkType.pjFinishToFinish OrElse d.Type = PjTaskLinkType.pjStartToFinish, d.To.Finish, d.To.Start)
                 If Not TypeOf until Is Date Then Continue For
                 Dim before = MSProject.Calendar.AddWorkingMinutes(CDate(until), -Amount(d.Lag))
