@@ -782,7 +782,7 @@ Partial Public Class DALREBEX_Grid_Payments
                 Dim Sumtask As Microsoft.Office.Interop.MSProject.Task
                 Dim SumtaskCost As Double
                 Try
-                    Sumtask = pj.Tasks(TasID).OutlineParent
+                    Sumtask = pj.Tasks.UniqueID(TasID).OutlineParent
                     If Sumtask IsNot Nothing Then
                         GetSummaryTaskSubconCost(Sumtask, res, SumtaskCost)
                         If SumtaskCost.Equals(0.0) Then
