@@ -333,8 +333,8 @@ Public Class DALREBEX_Grid_Payments_SpreadMode
                     ' The list is reloaded from the task the grid was opened on. If that task is
                     ' the parent, its ID stays selected; otherwise the parent's ID is selected.
                     If OpenGOPTask Then
-                        DALREBEX_Grid_Payments_LoadRefresh.TaskListLoadPayments(pj.Tasks(inTaskID), OwnerForm)
-                        OwnerForm.TaskID_Selected = inTaskID
+                        DALREBEX_Grid_Payments_LoadRefresh.TaskListLoadPayments(OwnerForm.inTask, OwnerForm)
+                        OwnerForm.TaskID_Selected = OwnerForm.inTask.ID
                     Else
                         DALREBEX_Grid_Payments_LoadRefresh.TaskListLoadPayments(OwnerForm.inTask, OwnerForm)
                         OwnerForm.TaskID_Selected = ParentTask.ID
