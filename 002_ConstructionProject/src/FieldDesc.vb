@@ -79,9 +79,9 @@ Public Class FieldDesc
             End Try
             ' A missing value, including one after a failed read, displays as an empty string.
             If value Is Nothing Then Return ""
-            ' Any name containing "Work", and ActualDuration, is divided by 60 to show minutes as
-            ' hours, e.g. 480 becomes 8.
-            If fieldName.IndexOf("Work", StringComparison.Ordinal) >= 0 Or fieldName.IndexOf("ActualDuration", StringComparison.Ordinal) >= 0 Then
+            ' Any name containing "Work" but PercentWorkComplete, and ActualDuration, is divided by 60
+            ' to show minutes as hours, e.g. 480 becomes 8.
+            If fieldName.IndexOf("Work", StringComparison.Ordinal) >= 0 AndAlso Not fieldName.Equals("PercentWorkComplete") Or fieldName.IndexOf("ActualDuration", StringComparison.Ordinal) >= 0 Then
                 Return value / 60
             ElseIf value.GetType.Name = "Boolean" Then
                 Return IIf(value, My.Resources.strings.Common_Yes, My.Resources.strings.Common_No)

@@ -102,7 +102,7 @@ Public Class ExcelImportTests
     <Fact>
     Public Sub WeeklyReportWritesThePercentAsAFractionAndEachWeeksWork()
         Keep(SM.ExcelSchemasPath, SchemaXml.Replace("<ShowTSData>False", "<ShowTSData>True").Replace("<Template", "<IsReport LevelHierarchy=""3"" ReportType=""" & ReportTypeStruc.Task & """ /><Template").
-             Replace("</Fields>", String.Concat({("% Complete", "sPCT"), ("Actual Work", "sWORK"), ("Remaining Work", "sWORK")}.Select(
+             Replace("</Fields>", String.Concat({("% Complete", "sPCT"), ("Actual Work", "sWORK"), ("Remaining Work", "sWORK"), ("% Work Complete", "sPCT")}.Select(
                  Function(f) $"<Field name=""{f.Item1}"" cfName=""{f.Item1}"" type=""Number"" style=""{f.Item2}"" toLoad=""False"" SummaryRows=""True"" Enterprize=""False"" />")) & "</Fields>"))
         ExamplePeriod()
         OpenExample(dir)
@@ -116,8 +116,8 @@ Public Class ExcelImportTests
             Dim textOf = Function(c As OX.Cell) If(c.DataType Is Nothing, c.CellValue?.Text, strings.ChildElements(CInt(c.CellValue.Text)).InnerText)
             Dim row = cells.Last(Function(c) textOf(c) = "Steel frame").CellReference.Value.TrimStart("ABCDEFGHIJKLMNOPQRSTUVWXYZ".ToCharArray())
             Dim valueUnder = Function(title As String) textOf(cells.Single(Function(c) c.CellReference.Value = cells.First(Function(h) textOf(h) = title).CellReference.Value.TrimEnd("0123456789".ToCharArray()) & row))
-            ' 40 % as 0.4 in the "0%" cell, 40 % of its 56 h done and 60 % left; 16 h in the week of the 10th (the steel erectors' Thursday and Friday).
-            Assert.Equal({"0.4", "22.4", "33.6", "16"}, {valueUnder("% Complete"), valueUnder("Actual Work"), valueUnder("Remaining Work"), valueUnder(CStr(#3/10/2025#.ToOADate()))})
+            ' 40 % as 0.4 in the "0%" cell, 40 % of its 56 h done and 60 % left (% work complete 0.4); 16 h in the week of the 10th (the steel erectors' Thursday and Friday).
+            Assert.Equal({"0.4", "22.4", "33.6", "0.4", "16"}, {valueUnder("% Complete"), valueUnder("Actual Work"), valueUnder("Remaining Work"), valueUnder("% Work Complete"), valueUnder(CStr(#3/10/2025#.ToOADate()))})
         End Using
     End Sub
 
