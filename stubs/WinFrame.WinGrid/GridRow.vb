@@ -321,6 +321,8 @@ Namespace WinFrame.WinGrid
 
         Friend _row As GridRow
         Private _value As Object
+        ''' <summary>The text the cell shows while an edit of it is committed: its former value's, until the cell is written.</summary>
+        Friend _shown As String
 
         Public Sub New()
         End Sub
@@ -350,6 +352,7 @@ Namespace WinFrame.WinGrid
 
         Public Property Text As String
             Get
+                If _shown IsNot Nothing Then Return _shown
                 Dim c = ParentColumn
                 If c IsNot Nothing Then Return c.FormatValue(GetValue())
                 Return If(GetValue() Is Nothing, String.Empty, Convert.ToString(GetValue()))
@@ -365,6 +368,7 @@ Namespace WinFrame.WinGrid
 
         Public Sub SetValue(ByVal value As Object)
             _value = value
+            _shown = Nothing
             RedrawNeeded()
         End Sub
 

@@ -893,7 +893,7 @@ Namespace WinFrame.WinGrid
             Return True
         End Function
 
-        ''' <summary>An edit's value: the cell holds it (in the column's type) while AfterEdit gets it as the editor gives it;
+        ''' <summary>An edit's value: the cell holds it (in the column's type, its Text still the former one) while AfterEdit gets it as the editor gives it;
         ''' unless it is cancelled, ValueParsing turns AfterEdit's value into the value stored in the row. A value AfterEdit's
         ''' handler set on the cell is kept; a cancelled or refused edit puts the former value back.</summary>
         Friend Sub CommitValue(ByVal row As GridRow, ByVal col As GridColumn, ByVal value As Object)
@@ -905,8 +905,11 @@ Namespace WinFrame.WinGrid
                 edited = was
             End Try
             row.SetCellValue(col, edited)
+            Dim cell = If(col.Index < row.Cells.Count, row.Cells(col.Index), Nothing)
+            If cell IsNot Nothing Then cell._shown = col.FormatValue(was)
             Dim ae As New GridAfterEditEventArgs(row, col, value)
             OnAfterEdit(ae)
+            If cell IsNot Nothing Then cell._shown = Nothing
             Dim setByHandler = Not Object.Equals(edited, row.GetCellValue(col))
             If ae.Cancel OrElse Not ParseInput(row, col, ae.Value, value) Then value = was
             If setByHandler Then Invalidate() Else StoreValue(row, col, value)
