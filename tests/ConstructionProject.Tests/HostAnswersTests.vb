@@ -142,7 +142,8 @@ Public Class HostAnswersTests
     ''' <summary>
     ''' The works of the foundation, a task added before the concrete's: the sale price typed into the
     ''' concrete's row is its own, and the subcontractor's advance on another task stays as it was; so it
-    ''' does when the footings' paid amount is typed in the foundation's payments. A finish picked in the
+    ''' does when the footings' paid amount is typed in the foundation's payments, where a task's ID typed in their
+    ''' predecessors' "*" row links it to them. A finish picked in the
     ''' row of a project scheduled from its finish, answered No (Must Finish On), is where the task finishes;
     ''' one later than its finish answered Yes leaves it and its row where it was; Escape drops an edit.
     ''' </summary>
@@ -211,8 +212,17 @@ Public Class HostAnswersTests
             editor = grid.Controls.OfType(Of TextBox)().Single()
             editor.Text = "5000"
             GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(editor, {New KeyEventArgs(Keys.Enter)})
+
+            ' The ID of the task inserted before them, typed into their predecessors' "*" row, links it to them.
+            Dim links = CType(row.NestedRows(0), WinFrame.WinGrid.NestedGridRow).NestedGrid
+            grid.SelectElement(links.Rows(links.Rows.Count - 1).Cells(links.Columns("TaskID_Nested").Index))
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New KeyEventArgs(Keys.F2)})
+            editor = grid.Controls.OfType(Of TextBox)().Single()
+            editor.Text = "3"
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(editor, {New KeyEventArgs(Keys.Enter)})
         End Using
         Assert.Equal({5000.0, 20000.0}, {CDbl(footings.Assignments(1).Cost10), CDbl(advance.Cost10)})
+        Assert.Contains(3, footings.PredecessorTasks.Cast(Of Microsoft.Office.Interop.MSProject.Task)().Select(Function(t) CInt(t.ID)))
     End Sub
 
     ''' <summary>"Показать отчёт" in the works of the project's last task writes that task's row.</summary>
