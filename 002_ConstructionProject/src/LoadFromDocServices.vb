@@ -603,9 +603,10 @@ Public Class LoadFromDocServices
         End If
 
         ' The new filter rebuilds the grid's rows: their ticks come back from EnableSynch, as after
-        ' a sort, and the rows "changed only" hides are hidden again.
+        ' a sort, and the rows "changed only" and "open project only" hide are hidden again.
         Synch_WingridChecked_with_DocColEnable()
         If CheckBox1_ChangedOnly.Checked Then CheckBox1_ChangedOnly_CheckedChanged(CheckBox1_ChangedOnly, EventArgs.Empty)
+        If CheckBox2_OpenPjonly.Checked Then CheckBox2_OpenPjonly_CheckedChanged(CheckBox2_OpenPjonly, EventArgs.Empty)
     End Sub
     Private Sub periodStart_ValueChanged(sender As Object, e As EventArgs) Handles periodStart.ValueChanged
         applyRowFilter()
@@ -1413,7 +1414,7 @@ Public Class LoadFromDocServices
                                 End If
 
                                 'Reload IsOpened
-                                For Each row As DataRowView In DocumentsView
+                                For Each row As DataRowView In New DataView(docMgr.DocumentsTable)
                                     If item("Hash") = row("Hash") Then
                                         row.Row.Item("StatusID") = SkyDriveIntegration.WebDocStatus.Received
                                         ' Forcing the local status here makes every imported

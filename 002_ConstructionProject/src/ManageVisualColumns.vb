@@ -162,8 +162,9 @@ Public Class ManageVisualColumns
 
     Private Sub ManageVisualColumns_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Windows' grid checks and stores the row being edited when it loses focus ("Выход"), and a row
-        ' it refuses keeps the form open; Mono's raises no RowValidating there, so the row is checked here.
-        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso SettingsGridView.CurrentCell IsNot Nothing AndAlso SettingsGridView.EndEdit() Then
+        ' it refuses keeps the form open; Mono's raises no RowValidating there, so the row is checked here (the grid's
+        ' blank new row holds nothing to store).
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso SettingsGridView.CurrentCell IsNot Nothing AndAlso SettingsGridView.EndEdit() AndAlso SettingsGridView.CurrentRow.DataBoundItem IsNot Nothing Then
             Dim ev As New DataGridViewCellCancelEventArgs(SettingsGridView.CurrentCell.ColumnIndex, SettingsGridView.CurrentCell.RowIndex)
             SettingsGridView_RowValidating(SettingsGridView, ev)
             e.Cancel = ev.Cancel
@@ -442,7 +443,15 @@ Public Class ManageVisualColumns
         For Each dt As DataRow In TP_VisualColumns.DataTypeTable.Rows
             If e.ColumnIndex = DataType.Index AndAlso dt(DataType.DisplayMember).Equals(SettingsGridView(e.ColumnIndex, e.RowIndex).Value) AndAlso Not dt(DataType.ValueMember).Equals(SettingsGridView(e.ColumnIndex, e.RowIndex).Value) Then SettingsGridView(e.ColumnIndex, e.RowIndex).Value = dt(DataType.ValueMember)
         Next
+        ' A row given another cell before its field stays pending: below it the grid gets a blank new row (its own, ending
+        ' the edit of a cell on its new row, takes the row for stored and ends in an error), dropped once the row is added.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso drv IsNot Nothing AndAlso drv.IsNew AndAlso IsDBNull(drv("FieldName")) AndAlso e.RowIndex = SettingsGridView.NewRowIndex Then
+            GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(SettingsGridView, False)
+            GetType(DataGridView).GetField("editing_row", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(SettingsGridView, Nothing)
+            GetType(DataGridView).GetMethod("PrepareEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(SettingsGridView, {False, False})
+        End If
         If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso drv IsNot Nothing AndAlso drv.IsNew AndAlso Not IsDBNull(drv("FieldName")) Then
+            GetType(DataGridView).GetMethod("RemoveEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(SettingsGridView, Nothing)
             Try
                 drv.EndEdit()
             Catch ex As ConstraintException
@@ -480,6 +489,24 @@ Public Class ManageVisualColumns
         ' cell of the row it took off (an error): there a click within the current row, or a key that keeps
         ' to it, cancels nothing, and the row counts as edited again once the move is done.
         Dim m As MouseEventArgs = TryCast(e, MouseEventArgs), k As PreviewKeyDownEventArgs = TryCast(e, PreviewKeyDownEventArgs)
+        ' A pending new row left by a click with no field is refused, as Windows' grid refuses it (leaving it would store it
+        ' unfilled): it is taken off before the grid leaves it and given back, as it was typed, on the grid's new row.
+        Dim drv As DataRowView = If(SettingsGridView.CurrentRow Is Nothing, Nothing, TryCast(SettingsGridView.CurrentRow.DataBoundItem, DataRowView))
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso m IsNot Nothing AndAlso drv IsNot Nothing AndAlso drv.IsNew AndAlso SettingsGridView.HitTest(m.X, m.Y).RowIndex <> SettingsGridView.CurrentCellAddress.Y AndAlso SettingsGridView.EndEdit() AndAlso drv.IsNew AndAlso isNeedValidate Then
+            Dim ev As New DataGridViewCellCancelEventArgs(SettingsGridView.CurrentCellAddress.X, SettingsGridView.CurrentCellAddress.Y), typed() As Object = drv.Row.ItemArray
+            SettingsGridView_RowValidating(SettingsGridView, ev)
+            drv.CancelEdit()
+            newRowCancelled = False
+            BeginInvoke(New MethodInvoker(
+                Sub()
+                    rowChecking = True
+                    SettingsGridView.CurrentCell = SettingsGridView(ev.ColumnIndex, SettingsGridView.NewRowIndex)
+                    For Each c As DataGridViewColumn In SettingsGridView.Columns
+                        If c.DataPropertyName <> "" AndAlso Not IsDBNull(typed(SettingsView.Table.Columns(c.DataPropertyName).Ordinal)) Then SettingsGridView(c.Index, ev.RowIndex).Value = typed(SettingsView.Table.Columns(c.DataPropertyName).Ordinal)
+                    Next
+                    rowChecking = False
+                End Sub))
+        End If
         If Type.GetType("Mono.Runtime") Is Nothing OrElse SettingsGridView.CurrentCell Is Nothing OrElse If(m IsNot Nothing, SettingsGridView.HitTest(m.X, m.Y).RowIndex <> SettingsGridView.CurrentCellAddress.Y, k.Modifiers <> Keys.None OrElse Array.IndexOf({Keys.Left, Keys.Right, Keys.Home, Keys.End, Keys.Tab}, k.KeyCode) < 0) Then Exit Sub
         GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(SettingsGridView, False)
         BeginInvoke(New MethodInvoker(Sub() If SettingsGridView.CurrentCell IsNot Nothing Then SettingsGridView_RowEnter(SettingsGridView, New DataGridViewCellEventArgs(0, SettingsGridView.CurrentCellAddress.Y))))

@@ -146,14 +146,18 @@ Public Class ExcelImportTests
             Dim written = PPInterop.GetFullPath(CStr(tracking.DocumentsTable.Rows.Cast(Of DataRow)().Single()("FullPath")))
             Edit(written, "Excavation", "Trenching", "Ground", 4, {"Название", "Текст1", "Длительность", "Начало"}, #3/10/2025#)
 
-            ' The user ticks and unticks "По дате" first, then "Загрузить": the form's row stays ticked.
-            Dim ticked = False
+            ' The user ticks and unticks "По дате" first, then the left "Загрузить" while "По дате" hides the form (it is received), then "Загрузить": the form's row stays ticked.
+            Dim ticked = False, received = 0
             seen.AddRange(Run("Excel_ImportFromLocalFolders", Sub(f)
                                                                   Dim d = TryCast(f, LoadFromDocServices)
                                                                   If d IsNot Nothing Then
                                                                       d.dateFilter.Checked = True
                                                                       d.dateFilter.Checked = False
                                                                       ticked = d.WinGrid1_DocsView.Rows(0).Checked
+                                                                      d.dateFilter.Checked = True : d.periodEnd.Value = Date.Today.AddDays(-1) ' the ticked form hidden
+                                                                      d.tsb_Load.PerformClick()
+                                                                      received = CInt(New SkyDriveIntegration.DocumentTrackingManager(SM.LocalFoldersTrackingPath, "LocalFoldersTracking").DocumentsTable.Rows(0)("StatusID"))
+                                                                      d.dateFilter.Checked = False
                                                                       d.tsbLoad.PerformClick()
                                                                       ticked = ticked AndAlso d.WinGrid1_DocsView.Rows(0).Checked
                                                                   End If
@@ -161,6 +165,7 @@ Public Class ExcelImportTests
                                                               End Sub))
 
             Assert.True(ticked)
+            Assert.True(SkyDriveIntegration.WebDocStatus.Received = received, String.Join("; ", seen))
             Dim t = App.ActiveProject.Tasks.Item(2)
             Assert.True("Trenching" = CStr(t.Name), String.Join("; ", seen))
             Assert.Equal("Ground", CStr(t.Text1))

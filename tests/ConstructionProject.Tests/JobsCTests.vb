@@ -129,7 +129,7 @@ Public Class JobsCTests
                                           Dim g = CType(f, ManageVisualColumns).SettingsGridView, n = g.NewRowIndex
                                           Try
                                               g.CurrentCell = g(0, n) : g.CurrentCell = g(0, 0) ' the new row left untouched
-                                              For Each typed In {"0:Number8", "2:Экскаватор", "4:Excavator crew", "5:Затраты"}
+                                              For Each typed In {"2:Экскаватор", "0:Number8", "4:Excavator crew", "5:Затраты"} ' the title before the field
                                                   g.CurrentCell = g(CInt(typed.Split(":"c)(0)), n)
                                                   g.BeginEdit(True)
                                                   Dim list = TryCast(g.EditingControl, ComboBox)
