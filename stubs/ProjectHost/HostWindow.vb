@@ -57,7 +57,7 @@ Friend Class HostWindow
         Controls.Add(status)
         MainMenuStrip = menu
 
-        AddHandler app.ProjectTaskNew, Sub(pj, id) ShowProject()
+        AddHandler app.ProjectTaskNew, Sub(pj, id) If app.ScreenUpdating Then ShowProject()
         AddHandler app.NewProject, Sub(pj) ShowProject()
         AddHandler app.ProjectBeforeOpen, Sub(pj) ShowProject()
         AddHandler app.ProjectAfterSave, Sub() ShowProject()
