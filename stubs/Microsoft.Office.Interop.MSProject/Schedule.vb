@@ -178,17 +178,23 @@ Namespace Microsoft.Office.Interop.MSProject
             If TypeOf ProjectSummaryTask.Finish Is Date Then Values("ProjectFinish") = ProjectSummaryTask.Finish
         End Sub
 
-        Private Sub ScheduleTask(t As Task, done As HashSet(Of Task))
-            If Not done.Add(t) Then Return
-            Dim shownIn = Subprojects.Items.FirstOrDefault(Function(s) s.Shown IsNot Nothing AndAlso s.Shown.ContainsKey(t))
-            Dim start = If(shownIn IsNot Nothing, shownIn.Start, CDate(ProjectStart))
-            ' A summary task's predecessors hold its subtasks too.
+        ''' <summary>The task and its summary tasks up to (not with) the project summary task.</summary>
+        Private Function OutlineOf(t As Task) As List(Of Task)
             Dim outline As New List(Of Task)
             Dim parent = t
             While parent IsNot Nothing AndAlso parent IsNot ProjectSummaryTask
                 outline.Add(parent)
                 parent = parent.OutlineParent
             End While
+            Return outline
+        End Function
+
+        Private Sub ScheduleTask(t As Task, done As HashSet(Of Task))
+            If Not done.Add(t) Then Return
+            Dim shownIn = Subprojects.Items.FirstOrDefault(Function(s) s.Shown IsNot Nothing AndAlso s.Shown.ContainsKey(t))
+            Dim start = If(shownIn IsNot Nothing, shownIn.Start, CDate(ProjectStart))
+            ' A summary task's predecessors hold its subtasks too.
+            Dim outline = OutlineOf(t)
             ' A link holds it from its predecessor's start (SS, SF) or finish (FS, FF), plus the lag, at
             ' its start (FS, SS) or at its finish (FF, SF).
             For Each d In outline.SelectMany(Function(o) o.TaskDependencies.Items.Where(Function(x) x.To Is o)).ToList()
@@ -237,12 +243,7 @@ Namespace Microsoft.Office.Interop.MSProject
             If Not done.Add(t) OrElse CInt(t.ConstraintType) <> PjConstraint.pjALAP OrElse Not TypeOf t.Start Is Date OrElse TypeOf t.ActualStart Is Date OrElse
                 Not t.Values.ContainsKey("Duration") OrElse CBool(t.Manual) OrElse t.Summary Then Return
             Dim minutes = Amount(t.Duration)
-            Dim outline As New List(Of Task)
-            Dim parent = t
-            While parent IsNot Nothing AndAlso parent IsNot ProjectSummaryTask
-                outline.Add(parent)
-                parent = parent.OutlineParent
-            End While
+            Dim outline = OutlineOf(t)
             ' A task's links are kept on their successor (TaskDependencies), so its successors are found there.
             Dim projectFinish = finish
             For Each d In Tasks.Items.SelectMany(Function(x) x.TaskDependencies.Items).Where(Function(x) outline.Contains(x.From)).ToList()
