@@ -229,6 +229,8 @@ Public Class ManageVisualColumns
     ''' Escape goes through the Quit button, so the form closes by only one path.
     ''' </summary>
     Protected Overloads Overrides Function ProcessCmdKey(ByRef msg As System.Windows.Forms.Message, keyData As System.Windows.Forms.Keys) As Boolean
+        Dim kd As New KeyEventArgs(keyData)
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso SettingsGridView.ContainsFocus Then SettingsGridView_MouseDown(SettingsGridView, kd) : If kd.Handled Then Return True
         If keyData = Keys.Escape Then
             Quit.PerformClick()
             Return True
@@ -488,18 +490,20 @@ Public Class ManageVisualColumns
         ' Mono's grid cancels its untouched new row also on a move to another cell of it, and then enters a
         ' cell of the row it took off (an error): there a click within the current row, or a key that keeps
         ' to it, cancels nothing, and the row counts as edited again once the move is done.
-        Dim m As MouseEventArgs = TryCast(e, MouseEventArgs), k As PreviewKeyDownEventArgs = TryCast(e, PreviewKeyDownEventArgs)
-        ' A pending new row left by a click with no field is refused, as Windows' grid refuses it (leaving it would store it
+        Dim m As MouseEventArgs = TryCast(e, MouseEventArgs), k As PreviewKeyDownEventArgs = TryCast(e, PreviewKeyDownEventArgs), kd As KeyEventArgs = TryCast(e, KeyEventArgs)
+        ' A pending new row left by a click or a key (from ProcessCmdKey: Mono's grid moves on a key in its editing cell before any event) with no field is refused, as Windows' grid refuses it (leaving it would store it
         ' unfilled): it is taken off before the grid leaves it and given back, as it was typed, on the grid's new row.
         Dim drv As DataRowView = If(SettingsGridView.CurrentRow Is Nothing, Nothing, TryCast(SettingsGridView.CurrentRow.DataBoundItem, DataRowView))
-        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso m IsNot Nothing AndAlso drv IsNot Nothing AndAlso drv.IsNew AndAlso SettingsGridView.HitTest(m.X, m.Y).RowIndex <> SettingsGridView.CurrentCellAddress.Y AndAlso SettingsGridView.EndEdit() AndAlso drv.IsNew AndAlso isNeedValidate Then
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso drv IsNot Nothing AndAlso drv.IsNew AndAlso If(m IsNot Nothing, SettingsGridView.HitTest(m.X, m.Y).RowIndex <> SettingsGridView.CurrentCellAddress.Y, kd IsNot Nothing AndAlso (Array.IndexOf({Keys.Up, Keys.Down, Keys.PageUp, Keys.PageDown, Keys.Enter}, kd.KeyCode) >= 0 OrElse kd.KeyCode = Keys.Tab AndAlso SettingsGridView.CurrentCellAddress.X = If(kd.Shift, 0, SettingsGridView.ColumnCount - 1))) AndAlso SettingsGridView.EndEdit() AndAlso drv.IsNew AndAlso isNeedValidate Then
             Dim ev As New DataGridViewCellCancelEventArgs(SettingsGridView.CurrentCellAddress.X, SettingsGridView.CurrentCellAddress.Y), typed() As Object = drv.Row.ItemArray
             SettingsGridView_RowValidating(SettingsGridView, ev)
             drv.CancelEdit()
             newRowCancelled = False
+            If kd IsNot Nothing Then kd.Handled = True
             BeginInvoke(New MethodInvoker(
                 Sub()
                     rowChecking = True
+                    SettingsGridView.CurrentCell = Nothing ' after a key the grid's current cell is still that of the row taken off
                     SettingsGridView.CurrentCell = SettingsGridView(ev.ColumnIndex, SettingsGridView.NewRowIndex)
                     For Each c As DataGridViewColumn In SettingsGridView.Columns
                         If c.DataPropertyName <> "" AndAlso Not IsDBNull(typed(SettingsView.Table.Columns(c.DataPropertyName).Ordinal)) Then SettingsGridView(c.Index, ev.RowIndex).Value = typed(SettingsView.Table.Columns(c.DataPropertyName).Ordinal)
@@ -507,7 +511,7 @@ Public Class ManageVisualColumns
                     rowChecking = False
                 End Sub))
         End If
-        If Type.GetType("Mono.Runtime") Is Nothing OrElse SettingsGridView.CurrentCell Is Nothing OrElse If(m IsNot Nothing, SettingsGridView.HitTest(m.X, m.Y).RowIndex <> SettingsGridView.CurrentCellAddress.Y, k.Modifiers <> Keys.None OrElse Array.IndexOf({Keys.Left, Keys.Right, Keys.Home, Keys.End, Keys.Tab}, k.KeyCode) < 0) Then Exit Sub
+        If Type.GetType("Mono.Runtime") Is Nothing OrElse kd IsNot Nothing OrElse SettingsGridView.CurrentCell Is Nothing OrElse If(m IsNot Nothing, SettingsGridView.HitTest(m.X, m.Y).RowIndex <> SettingsGridView.CurrentCellAddress.Y, k.Modifiers <> Keys.None OrElse Array.IndexOf({Keys.Left, Keys.Right, Keys.Home, Keys.End, Keys.Tab}, k.KeyCode) < 0) Then Exit Sub
         GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(SettingsGridView, False)
         BeginInvoke(New MethodInvoker(Sub() If SettingsGridView.CurrentCell IsNot Nothing Then SettingsGridView_RowEnter(SettingsGridView, New DataGridViewCellEventArgs(0, SettingsGridView.CurrentCellAddress.Y))))
     End Sub
