@@ -448,22 +448,30 @@ Public Class ManageVisualColumns
         ' A row given another cell before its field stays pending: below it the grid gets a blank new row (its own, ending
         ' the edit of a cell on its new row, takes the row for stored and ends in an error), dropped once the row is added.
         If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso drv IsNot Nothing AndAlso drv.IsNew AndAlso IsDBNull(drv("FieldName")) AndAlso e.RowIndex = SettingsGridView.NewRowIndex Then
-            GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(SettingsGridView, False)
-            GetType(DataGridView).GetField("editing_row", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(SettingsGridView, Nothing)
-            GetType(DataGridView).GetMethod("PrepareEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(SettingsGridView, {False, False})
+            SetMonoGridField("new_row_editing", False)
+            SetMonoGridField("editing_row", Nothing)
+            CallMonoGridMethod("PrepareEditingRow", False, False)
         End If
         If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso drv IsNot Nothing AndAlso drv.IsNew AndAlso Not IsDBNull(drv("FieldName")) Then
-            GetType(DataGridView).GetMethod("RemoveEditingRow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(SettingsGridView, Nothing)
+            CallMonoGridMethod("RemoveEditingRow")
             Try
                 drv.EndEdit()
             Catch ex As ConstraintException
                 drv("FieldName") = DBNull.Value
                 Exit Sub
             End Try
-            Dim fl As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-            GetType(DataGridView).GetField("new_row_editing", fl).SetValue(SettingsGridView, False)
-            GetType(DataGridView).GetField("editing_row", fl).SetValue(SettingsGridView, SettingsGridView.Rows(SettingsGridView.Rows.Count - 1))
+            SetMonoGridField("new_row_editing", False)
+            SetMonoGridField("editing_row", SettingsGridView.Rows(SettingsGridView.Rows.Count - 1))
         End If
+    End Sub
+
+    ''' <summary>Mono's DataGridView keeps the state of its new row in private members that no public one sets.</summary>
+    Private Sub SetMonoGridField(name As String, value As Object)
+        GetType(DataGridView).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(SettingsGridView, value)
+    End Sub
+
+    Private Sub CallMonoGridMethod(name As String, ParamArray args() As Object)
+        GetType(DataGridView).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(SettingsGridView, args)
     End Sub
 
     Private Sub SettingsGridView_RowEnter(sender As Object, e As DataGridViewCellEventArgs) Handles SettingsGridView.RowEnter
@@ -472,7 +480,7 @@ Public Class ManageVisualColumns
         ' Having cancelled an untouched new row it puts its current cell on its new row, which adds one
         ' again (ended unfilled as the user moves on): entering it then, and only then, is taken alike.
         Dim drv As DataRowView = TryCast(SettingsGridView.Rows(e.RowIndex).DataBoundItem, DataRowView)
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(SettingsGridView, If(drv Is Nothing, newRowCancelled, drv.IsNew))
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then SetMonoGridField("new_row_editing", If(drv Is Nothing, newRowCancelled, drv.IsNew))
         If drv Is Nothing Then newRowCancelled = False
     End Sub
 
@@ -482,7 +490,7 @@ Public Class ManageVisualColumns
         ' while it counted a new row as edited got no new row: before the grid hears of either, its new row
         ' no longer counts as edited there.
         If Type.GetType("Mono.Runtime") Is Nothing OrElse (e.ListChangedType <> System.ComponentModel.ListChangedType.ItemDeleted AndAlso e.ListChangedType <> System.ComponentModel.ListChangedType.Reset) Then Exit Sub
-        GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(SettingsGridView, False)
+        SetMonoGridField("new_row_editing", False)
         newRowCancelled = e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted
     End Sub
 
@@ -512,7 +520,7 @@ Public Class ManageVisualColumns
                 End Sub))
         End If
         If Type.GetType("Mono.Runtime") Is Nothing OrElse kd IsNot Nothing OrElse SettingsGridView.CurrentCell Is Nothing OrElse If(m IsNot Nothing, SettingsGridView.HitTest(m.X, m.Y).RowIndex <> SettingsGridView.CurrentCellAddress.Y, k.Modifiers <> Keys.None OrElse Array.IndexOf({Keys.Left, Keys.Right, Keys.Home, Keys.End, Keys.Tab}, k.KeyCode) < 0) Then Exit Sub
-        GetType(DataGridView).GetField("new_row_editing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(SettingsGridView, False)
+        SetMonoGridField("new_row_editing", False)
         BeginInvoke(New MethodInvoker(Sub() If SettingsGridView.CurrentCell IsNot Nothing Then SettingsGridView_RowEnter(SettingsGridView, New DataGridViewCellEventArgs(0, SettingsGridView.CurrentCellAddress.Y))))
     End Sub
 
