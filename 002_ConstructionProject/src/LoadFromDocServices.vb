@@ -1446,11 +1446,12 @@ NextItem:
                     Next
 
                     ' Archiving waits until the import loop ends because ToArchive deletes rows
-                    ' from the tracking table.
+                    ' from the tracking table. The rows are looked up in the table itself: the
+                    ' filtered view no longer holds them once they are received.
                     For Each itemHash In ArchiveCashe
 
                         Dim itemH = DirectCast(itemHash, String)
-                        For Each dataView As DataRowView In DocumentsView
+                        For Each dataView As DataRowView In New DataView(docMgr.DocumentsTable)
                             If itemH = dataView.Row.Item("Hash") Then
                                 ToArchive(dataView.Row)
                             End If
@@ -1522,7 +1523,8 @@ NextItem:
 
             AppState.Revert(wScrUpd)
             docMgr.Load()
-            Synch_WingridChecked_with_DocColEnable()
+            ' The reloaded rows are filtered again, as after a filter change.
+            applyRowFilter()
             If logger.HasErrors Then
                 logger.Show()
             End If

@@ -126,7 +126,8 @@ Public Class ExcelImportTests
     ''' from the local folders: the document is found changed and its values reach the project,
     ''' also for a user whose decimal separator is a comma (the time of saving is a number), in a
     ''' Russian session, whose form's headers are the host's Russian field names: its duration
-    ''' and its start are read as such.
+    ''' and its start are read as such. Its schema moves loaded forms to the archive: the left
+    ''' "Загрузить" under "По дате" moves it there.
     ''' </summary>
     <Fact>
     Public Sub LocalFoldersImportLoadsTheChangedTrackedForm()
@@ -138,7 +139,7 @@ Public Class ExcelImportTests
         Connect.SetCulture(1049)
         Keep(SM.ExcelSchemasPath, SchemaXml.Replace("name=""Name""", "name=""Название""").Replace("name=""Text1""", "name=""Текст1""").
              Replace("name=""Duration""", "name=""Длительность""").Replace("</Fields>", "<Field name=""Начало"" cfName=""Start"" type=""DateTime"" " &
-             "style=""sDATE"" toLoad=""True"" SummaryRows=""True"" Enterprize=""False"" /></Fields>"))
+             "style=""sDATE"" toLoad=""True"" SummaryRows=""True"" Enterprize=""False"" /></Fields>").Replace("<MoveToArchive>False", "<MoveToArchive>True"))
         Try
             OpenExample(dir)
             App.ActiveProject.CurrentDate = Date.Today
@@ -148,26 +149,27 @@ Public Class ExcelImportTests
             Dim written = PPInterop.GetFullPath(CStr(tracking.DocumentsTable.Rows.Cast(Of DataRow)().Single()("FullPath")))
             Edit(written, "Excavation", "Trenching", "Ground", 4, {"Название", "Текст1", "Длительность", "Начало"}, #3/10/2025#)
 
-            ' The user ticks and unticks "По дате" first, then the left "Загрузить" while "По дате" hides the form (it is received), then "Загрузить": the form's row stays ticked.
-            Dim ticked = False, received = 0
+            ' The user ticks and unticks "По дате" first, then "Загрузить": the form's row stays ticked; then the left "Загрузить"
+            ' while "По дате" hides the form: it is received (found in its own row for that) and archived, its row gone.
+            Dim ticked = False, rows = -1
             seen.AddRange(Run("Excel_ImportFromLocalFolders", Sub(f)
                                                                   Dim d = TryCast(f, LoadFromDocServices)
                                                                   If d IsNot Nothing Then
                                                                       d.dateFilter.Checked = True
                                                                       d.dateFilter.Checked = False
                                                                       ticked = d.WinGrid1_DocsView.Rows(0).Checked
-                                                                      d.dateFilter.Checked = True : d.periodEnd.Value = Date.Today.AddDays(-1) ' the ticked form hidden
-                                                                      d.tsb_Load.PerformClick()
-                                                                      received = CInt(New SkyDriveIntegration.DocumentTrackingManager(SM.LocalFoldersTrackingPath, "LocalFoldersTracking").DocumentsTable.Rows(0)("StatusID"))
-                                                                      d.dateFilter.Checked = False
                                                                       d.tsbLoad.PerformClick()
                                                                       ticked = ticked AndAlso d.WinGrid1_DocsView.Rows(0).Checked
+                                                                      d.dateFilter.Checked = True : d.periodEnd.Value = Date.Today.AddDays(-1) ' the ticked form hidden
+                                                                      d.tsb_Load.PerformClick()
+                                                                      rows = New SkyDriveIntegration.DocumentTrackingManager(SM.LocalFoldersTrackingPath, "LocalFoldersTracking").DocumentsTable.Rows.Count
                                                                   End If
                                                                   Answer(Nothing)(f)
                                                               End Sub))
 
             Assert.True(ticked)
-            Assert.True(SkyDriveIntegration.WebDocStatus.Received = received, String.Join("; ", seen))
+            Assert.True(0 = rows, String.Join("; ", seen))
+            Assert.True(File.Exists(Path.Combine(Path.GetDirectoryName(written), "Archive", Path.GetFileName(written))) AndAlso Not File.Exists(written))
             Dim t = App.ActiveProject.Tasks.Item(2)
             Assert.True("Trenching" = CStr(t.Name), String.Join("; ", seen))
             Assert.Equal("Ground", CStr(t.Text1))
