@@ -222,6 +222,9 @@ Public Class CreateReportSchema
         ' The sort by Ord sets the grid order, and EditShema writes fields in grid order, so Ord
         ' decides the column order in the saved XML.
         selectedFieldsView.Sort = "Ord"
+        ' Mono's grid maps its columns to the view's fields when bound, not when the view gets its
+        ' table later: without binding it again, its rows give no field name until the tab is shown.
+        selectedFieldsGridView.DataSource = Nothing : selectedFieldsGridView.DataSource = selectedFieldsView
 
         synchCodeView.Table = _selectedFields
         synchCodeView.Sort = "Alias"

@@ -95,9 +95,9 @@ Public Class ExcelImportTests
     End Sub
 
     ''' <summary>
-    ''' A weekly report: a task's percent complete is written as a fraction in its percent cell,
-    ''' its actual and remaining work in hours, and each Monday-to-Sunday column holds the task's
-    ''' work of that week alone.
+    ''' A weekly report, its schema renamed in the editor and saved at once: a task's percent
+    ''' complete is written as a fraction in its percent cell, its actual and remaining work in
+    ''' hours, and each Monday-to-Sunday column holds the task's work of that week alone.
     ''' </summary>
     <Fact>
     Public Sub WeeklyReportWritesThePercentAsAFractionAndEachWeeksWork()
@@ -108,7 +108,25 @@ Public Class ExcelImportTests
         OpenExample(dir)
         App.ActiveProject.Tasks(4).PercentComplete = 40
         Setting("LFExFormFolder", dir)
-        Run("RPT_Main", Sub(f) If TypeOf f Is SelectReportSchema Then CType(f, SelectReportSchema).tsbSendSchema.PerformClick() Else Answer(Nothing)(f))
+        ' "Изменить схему" first: the report is renamed and saved at once, its "Поля" tab never
+        ' shown; the report is then made with it.
+        Dim seen = Run("RPT_Main",
+            Sub(f)
+                If TypeOf f Is SelectReportSchema Then
+                    CType(f, SelectReportSchema).tsbEditSchema.PerformClick()
+                    CType(f, SelectReportSchema).tsbSendSchema.PerformClick()
+                ElseIf TypeOf f Is CreateReportSchema Then
+                    CType(f, CreateReportSchema).schemaName.Text = "Weekly"
+                    Try
+                        Click(f, "OK_Button")
+                    Finally
+                        If f.DialogResult <> DialogResult.OK Then f.Close()
+                    End Try
+                Else
+                    Answer(Nothing)(f)
+                End If
+            End Sub)
+        Assert.True(File.ReadAllText(SM.ExcelSchemasPath).Contains("<Schema ID=""Weekly"">"), String.Join("; ", seen))
 
         Using pkg As SpreadsheetDocument = SpreadsheetDocument.Open(Directory.GetFiles(dir, "*.xlsx", SearchOption.AllDirectories).Single(), False)
             Dim strings = pkg.WorkbookPart.SharedStringTablePart.SharedStringTable
