@@ -4,7 +4,8 @@
 ' XML whatever the extension: FileOpenEx reads it, FileSave/FileSaveAs write it. View commands
 ' (views, tables, filters, sorting, selection) keep what they are told on the active project
 ' (SelectAll selects the tasks the applied filter shows); the host draws nothing (with
-' ScreenUpdating turned on again, ScreenUpdated tells the host's window to draw);
+' ScreenUpdating turned on again, after an undo or a new resource, ScreenUpdated tells the host's
+' window to draw);
 ' CalculateProject schedules in the plainest way (Schedule.vb).
 Namespace Microsoft.Office.Interop.MSProject
 
@@ -156,6 +157,11 @@ Namespace Microsoft.Office.Interop.MSProject
 
         Friend Sub OnCalculate(p As Project)
             RaiseCalculate(p)
+        End Sub
+
+        ''' <summary>A change that raises no event of its own (an undo, a new resource): the host's window draws it (ScreenUpdated).</summary>
+        Friend Sub OnRedraw()
+            RaiseScreenUpdated()
         End Sub
 
         ''' <summary>Raises the before-change events of a task, resource or assignment field set
@@ -699,7 +705,7 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Event ProjectBeforeAssignmentChange As _EProjectApp2_ProjectBeforeAssignmentChangeEventHandler
         Public Event ProjectBeforeAssignmentChange2 As _EProjectApp2_ProjectBeforeAssignmentChangeEventHandler
         Public Event ApplicationBeforeClose(Info As EventInfo)
-        ''' <summary>The host's own: screen updating turned on again, its window draws anew.</summary>
+        ''' <summary>The host's own: screen updating turned on again (or an undo, a new resource), its window draws anew.</summary>
         Public Event ScreenUpdated()
 
         Protected Overrides Function RaiseBeforeChange(item As _FieldStore, field As PjField, value As Object) As Boolean

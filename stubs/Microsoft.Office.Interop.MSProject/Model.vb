@@ -595,6 +595,7 @@ Namespace Microsoft.Office.Interop.MSProject
             End If
             Renumber()
             project.Saved = False
+            project.App.OnRedraw()
             Return r
         End Function
 

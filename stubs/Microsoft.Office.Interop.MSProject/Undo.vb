@@ -1,6 +1,7 @@
 ' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject):
 ' the undo list. OpenUndoTransaction records the active project's state under a name; Undo
-' puts the project back as it was when the newest entries were opened.
+' puts the project back as it was when the newest entries were opened, and the host's window
+' shows it at once.
 Namespace Microsoft.Office.Interop.MSProject
 
     Partial Public Class Project
@@ -89,6 +90,7 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Function Undo(Optional Times As Object = Nothing) As Boolean
             If ActiveProject Is Nothing Then Return False
             ActiveProject.UndoSteps(If(Times Is Nothing OrElse TypeOf Times Is System.Reflection.Missing, 1, CInt(Times)))
+            OnRedraw()
             Return True
         End Function
     End Class

@@ -5,10 +5,11 @@
 ' command (a view switch) or a ribbon's action (which may change the view, the active cell or its
 ' task) makes the ribbons ask their callbacks again, as the controls that follow the active cell
 ' need; a right click on a row shows the host's context menu of a task or a resource with the
-' add-in's entries. The view is drawn anew when the project's data changes (a task's field or a
-' calculation) and when the window is activated again, so what the add-in's own windows change shows
-' in it, as the host shows each change; while the application's ScreenUpdating is off, a change
-' draws nothing, and turning it on again draws the view once.
+' add-in's entries. The view is drawn anew when the project's data changes (a task's or a
+' resource's field, a new task, assignment or resource, an undo, a calculation) and when the window
+' is activated again, so what the add-in's own windows change shows in it, as the host shows each
+' change; while the application's ScreenUpdating is off, a change draws nothing, and turning it on
+' again draws the view once.
 ' Closing a project (File > Close project) or the window (Exit) asks first whether to save each
 ' changed project, as the host does (Application.FileCloseEx, Quit; Cancel keeps it open); closing
 ' the window then raises the application's ApplicationBeforeClose and the add-in's Shutdown;
@@ -63,6 +64,8 @@ Friend Class HostWindow
         AddHandler app.ProjectAfterSave, Sub() ShowProject()
         AddHandler app.ProjectCalculate, Sub(pj) ShowLater()
         AddHandler app.ProjectBeforeTaskChange, Sub() ShowLater()
+        AddHandler app.ProjectBeforeResourceChange, Sub() ShowLater()
+        AddHandler app.ProjectAssignmentNew, Sub(pj, id) ShowLater()
         AddHandler app.ScreenUpdated, Sub() ShowLater()
     End Sub
 
