@@ -8,9 +8,10 @@
 ' on" or "must finish on", not before that of a "finish no earlier than", not after that of a "start
 ' no later than" or "finish no later than" (over its links); a started task stays at its actual start. It ends that much working time after its start. A task
 ' with assignments costs theirs (Fields.vb: from the resources' rates) plus its fixed cost and
-' works theirs of work resources; a summary task, and the project summary task, spans its children,
-' adds their work and cost to its own and is as complete as they are, weighted by their
-' durations, at any time (GetValue). With automatic calculation (the host's default) a change of a
+' works theirs of work resources; a summary task, and the project summary task, spans its children
+' (a summary task as this calculation places them, before its successors are placed), adds their
+' work and cost to its own and is as complete as they are, weighted by their durations,
+' at any time (GetValue). With automatic calculation (the host's default) a change of a
 ' task's dates, duration, constraint or links, or of the project's start, does the same at once
 ' (Recalculate); a task's assignments, a summary's too, move with it (MoveAssignments), and when
 ' its duration changes their work follows it (WorkFollowsDuration).
@@ -233,6 +234,12 @@ Namespace Microsoft.Office.Interop.MSProject
                 t.Values("Finish") = MSProject.Calendar.AddWorkingMinutes(start, minutes)
                 t.MoveAssignments(wasStart, wasFinish)
             End If
+            ' A summary spans its subtasks as this calculation places them, so that its successors
+            ' are placed from that span, as in the host.
+            Dim children = t.OutlineChildren.Items
+            If children.Count = 0 Then Return
+            children.ForEach(Sub(c) ScheduleTask(c, done))
+            RollUp(t, children)
         End Sub
 
         ''' <summary>An "as late as possible" task finishes at the latest at the project's finish and as its and its

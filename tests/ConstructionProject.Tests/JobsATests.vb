@@ -26,7 +26,8 @@ Public Class JobsATests
     ''' <summary>
     ''' Levelling links the later of two overlapping tasks of one resource to the earlier, after
     ''' the user agrees to add links where tasks already have some, and notes the link in Text12;
-    ''' removing the links takes away only the ones it noted.
+    ''' removing the links takes away only the ones it noted, and the successors of a summary
+    ''' whose subtask it puts back follow it in the same calculation.
     ''' </summary>
     <Fact>
     Public Sub LevellingLinksOverlappingTasksOfOneResourceAndRemovesOnlyItsOwnLinks()
@@ -35,6 +36,17 @@ Public Class JobsATests
         tasks(4).Manual = True
         tasks(4).Start = #3/4/2025 8:00:00 AM#
         tasks(4).Assignments.Add(4, 1)
+        ' A summary (5) whose subtask (6) of the same resource levelling puts after task 4, its
+        ' successor, a summary (7, of 8), and that one's successor (9).
+        tasks.Add("Roof")
+        tasks.Add("Roof sheets").OutlineIndent()
+        tasks.Add("Fit-out").OutlineOutdent()
+        tasks.Add("Fit-out works").OutlineIndent()
+        tasks.Add("Handover").OutlineOutdent()
+        tasks(7).Predecessors = "5"
+        tasks(9).Predecessors = "7"
+        tasks(6).Start = #3/6/2025 8:00:00 AM#
+        tasks(6).Assignments.Add(6, 1)
 
         Dim asked = Run("TP_BTN_RL_ADDLINKS", "Yes")
 
@@ -42,8 +54,11 @@ Public Class JobsATests
         Assert.Equal("3,2", tasks(4).Predecessors)
         Assert.Equal("2", tasks(4).Text12)
         Assert.Equal("", tasks(4).Text13)
+        Assert.Equal(#3/26/2025 8:00:00 AM#, CDate(tasks(9).Start))
 
         Run("TP_BTN_RL_DELLINKS", Nothing)
+
+        Assert.Equal(#3/10/2025 8:00:00 AM#, CDate(tasks(9).Start))
 
         Assert.Equal("3", tasks(4).Predecessors)
         Assert.Equal("2", tasks(3).Predecessors)
