@@ -164,7 +164,7 @@ Public Class ManageVisualColumns
         ' Windows' grid checks and stores the row being edited when it loses focus ("Выход"), and a row
         ' it refuses keeps the form open; Mono's raises no RowValidating there, so the row is checked here (the grid's
         ' blank new row holds nothing to store).
-        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso SettingsGridView.CurrentCell IsNot Nothing AndAlso SettingsGridView.EndEdit() AndAlso SettingsGridView.CurrentRow.DataBoundItem IsNot Nothing Then
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso SettingsGridView.CurrentCell IsNot Nothing AndAlso SettingsGridView.EndEdit() AndAlso SettingsGridView.CurrentRow.DataBoundItem IsNot Nothing AndAlso RowToCheck(CType(SettingsGridView.CurrentRow.DataBoundItem, DataRowView)) Then
             Dim ev As New DataGridViewCellCancelEventArgs(SettingsGridView.CurrentCell.ColumnIndex, SettingsGridView.CurrentCell.RowIndex)
             SettingsGridView_RowValidating(SettingsGridView, ev)
             e.Cancel = ev.Cancel
@@ -445,23 +445,22 @@ Public Class ManageVisualColumns
         For Each dt As DataRow In TP_VisualColumns.DataTypeTable.Rows
             If e.ColumnIndex = DataType.Index AndAlso dt(DataType.DisplayMember).Equals(SettingsGridView(e.ColumnIndex, e.RowIndex).Value) AndAlso Not dt(DataType.ValueMember).Equals(SettingsGridView(e.ColumnIndex, e.RowIndex).Value) Then SettingsGridView(e.ColumnIndex, e.RowIndex).Value = dt(DataType.ValueMember)
         Next
-        ' A row given another cell before its field stays pending: below it the grid gets a blank new row (its own, ending
-        ' the edit of a cell on its new row, takes the row for stored and ends in an error), dropped once the row is added.
-        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso drv IsNot Nothing AndAlso drv.IsNew AndAlso IsDBNull(drv("FieldName")) AndAlso e.RowIndex = SettingsGridView.NewRowIndex Then
-            SetMonoGridField("new_row_editing", False)
-            SetMonoGridField("editing_row", Nothing)
-            CallMonoGridMethod("PrepareEditingRow", False, False)
-        End If
         If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso drv IsNot Nothing AndAlso drv.IsNew AndAlso Not IsDBNull(drv("FieldName")) Then
             CallMonoGridMethod("RemoveEditingRow")
             Try
                 drv.EndEdit()
+                SetMonoGridField("new_row_editing", False)
+                SetMonoGridField("editing_row", SettingsGridView.Rows(SettingsGridView.Rows.Count - 1))
             Catch ex As ConstraintException
                 drv("FieldName") = DBNull.Value
-                Exit Sub
             End Try
+        End If
+        ' A row given another cell before its field (or whose field is refused) stays pending: below it the grid gets a blank new row (its
+        ' own, ending the edit of a cell on its new row, takes the row for stored and ends in an error), dropped once the row is added.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso drv IsNot Nothing AndAlso drv.IsNew AndAlso IsDBNull(drv("FieldName")) AndAlso e.RowIndex = SettingsGridView.NewRowIndex Then
             SetMonoGridField("new_row_editing", False)
-            SetMonoGridField("editing_row", SettingsGridView.Rows(SettingsGridView.Rows.Count - 1))
+            SetMonoGridField("editing_row", Nothing)
+            CallMonoGridMethod("PrepareEditingRow", False, False)
         End If
     End Sub
 
@@ -470,9 +469,24 @@ Public Class ManageVisualColumns
         GetType(DataGridView).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(SettingsGridView, value)
     End Sub
 
-    Private Sub CallMonoGridMethod(name As String, ParamArray args() As Object)
-        GetType(DataGridView).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(SettingsGridView, args)
-    End Sub
+    Private Function CallMonoGridMethod(name As String, ParamArray args() As Object) As Object
+        Return GetType(DataGridView).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(SettingsGridView, args)
+    End Function
+
+    ''' <summary>
+    ''' Under Mono, whether a row left is to be checked: a new row with nothing in it (an edit begun and left empty, or its field
+    ''' refused) is an untouched new row, as Windows' grid takes it, and the grid is told so, to drop it as such; a key that
+    ''' leaves it (Ctrl+End keeps to the last row) is handed to the grid, which no longer hears it once the row's edit ended here.
+    ''' </summary>
+    Private Function RowToCheck(drv As DataRowView, Optional kd As KeyEventArgs = Nothing) As Boolean
+        If drv.IsNew AndAlso drv.Row.Table.Columns.Cast(Of DataColumn)().All(Function(c) {c.DefaultValue, ""}.Contains(drv.Row(c))) Then
+            isNeedValidate = False
+            CallMonoGridMethod("RemoveEditingRow")
+            SetMonoGridField("new_row_editing", True)
+            If kd IsNot Nothing AndAlso kd.KeyData <> (Keys.Control Or Keys.End) Then kd.Handled = CBool(CallMonoGridMethod("ProcessDataGridViewKey", kd))
+        End If
+        Return isNeedValidate
+    End Function
 
     Private Sub SettingsGridView_RowEnter(sender As Object, e As DataGridViewCellEventArgs) Handles SettingsGridView.RowEnter
         ' Mono's grid, entering the row of the view's pending new row, adds another, which ends the pending
@@ -502,7 +516,7 @@ Public Class ManageVisualColumns
         ' A pending new row left by a click or a key (from ProcessCmdKey: Mono's grid moves on a key in its editing cell before any event) with no field is refused, as Windows' grid refuses it (leaving it would store it
         ' unfilled): it is taken off before the grid leaves it and given back, as it was typed, on the grid's new row.
         Dim drv As DataRowView = If(SettingsGridView.CurrentRow Is Nothing, Nothing, TryCast(SettingsGridView.CurrentRow.DataBoundItem, DataRowView))
-        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso drv IsNot Nothing AndAlso drv.IsNew AndAlso If(m IsNot Nothing, SettingsGridView.HitTest(m.X, m.Y).RowIndex <> SettingsGridView.CurrentCellAddress.Y, kd IsNot Nothing AndAlso (Array.IndexOf({Keys.Up, Keys.Down, Keys.PageUp, Keys.PageDown, Keys.Enter}, kd.KeyCode) >= 0 OrElse kd.Control AndAlso (kd.KeyCode = Keys.Home OrElse kd.KeyCode = Keys.End) OrElse kd.KeyCode = Keys.Tab AndAlso SettingsGridView.CurrentCellAddress.X = If(kd.Shift, 0, SettingsGridView.ColumnCount - 1))) AndAlso SettingsGridView.EndEdit() AndAlso drv.IsNew AndAlso isNeedValidate Then
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso drv IsNot Nothing AndAlso drv.IsNew AndAlso If(m IsNot Nothing, SettingsGridView.HitTest(m.X, m.Y).RowIndex <> SettingsGridView.CurrentCellAddress.Y, kd IsNot Nothing AndAlso (Array.IndexOf({Keys.Up, Keys.Down, Keys.PageUp, Keys.PageDown, Keys.Enter}, kd.KeyCode) >= 0 OrElse kd.Control AndAlso (kd.KeyCode = Keys.Home OrElse kd.KeyCode = Keys.End) OrElse kd.KeyCode = Keys.Tab AndAlso SettingsGridView.CurrentCellAddress.X = If(kd.Shift, 0, SettingsGridView.ColumnCount - 1))) AndAlso SettingsGridView.EndEdit() AndAlso drv.IsNew AndAlso RowToCheck(drv, kd) Then
             Dim ev As New DataGridViewCellCancelEventArgs(SettingsGridView.CurrentCellAddress.X, SettingsGridView.CurrentCellAddress.Y), typed() As Object = drv.Row.ItemArray
             SettingsGridView_RowValidating(SettingsGridView, ev)
             drv.CancelEdit()
