@@ -6,9 +6,10 @@ Public Class ProgressInfo
     ''' <summary>
     ''' Polls the shared reporter every 1000 ms, starting once the window is shown: a close from
     ''' the timer before the window is up (a job that ends at once) would dispose the form that
-    ''' Application.Run is about to show.
+    ''' Application.Run is about to show. A timer of the window's own, so the bar, the label and the
+    ''' close are changed only on the window's thread.
     ''' </summary>
-    Private WithEvents updTimer As System.Threading.Timer
+    Private WithEvents updTimer As New System.Windows.Forms.Timer With {.Interval = 1000}
     Dim logPath As String
     Public Delegate Sub WorkCompletedHandler(ByVal result As Object, ByVal err As String, ByVal cancelled As Boolean)
     Public Delegate Sub CancelHandler()
@@ -28,7 +29,6 @@ Public Class ProgressInfo
         ' Добавьте все инициализирующие действия после вызова InitializeComponent().
         Me.Text = worker.WorkName
 
-        updTimer = New System.Threading.Timer(AddressOf updateProgress, worker, Timeout.Infinite, 1000)
         Try
             Dim path As String = IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location)
             logPath = path & "\Log\Progress.txt"
@@ -41,12 +41,17 @@ Public Class ProgressInfo
     End Sub
 
     Private Sub ProgressInfo_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
-        updTimer.Change(0, 1000)
+        updTimer.Start()
+    End Sub
+
+    Private Sub updTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles updTimer.Tick
+        updateProgress(worker)
     End Sub
 
     Private Sub updateProgress(ByVal stateInfo As Object)
         Try
             If stateInfo.Finished Then
+                updTimer.Stop()
                 Me.Close()
             End If
 
@@ -58,8 +63,7 @@ Public Class ProgressInfo
 
             If stateInfo.stateInfo IsNot Nothing Then Me.TaskLabel.Text = stateInfo.stateInfo.ToString
         Catch ex As Exception
-            ' Errors are logged, not thrown, because an unhandled exception on a timer thread-pool
-            ' thread ends the process.
+            ' Errors are logged, not thrown, so a failed tick does not stop the window's thread.
             Try : IO.File.AppendAllText(logPath, ex.ToString) : Catch : End Try
         End Try
     End Sub
