@@ -164,8 +164,19 @@ Friend Class RibbonView
         If cb Is Nothing Then Return
         Dim args As New List(Of Object) From {Ctl(e)}
         args.AddRange(extra)
+        ' The host's ribbon holds no mouse capture while an action runs: under Mono a held capture
+        ' grabs the pointer, so a window the action shows on a thread of its own (a progress
+        ' window's cancel button) took no clicks until the action ended.
+        If tabs IsNot Nothing Then LetMouseGo(tabs)
         Invoke(cb, args.ToArray())
         RaiseEvent ActionDone()
+    End Sub
+
+    Private Shared Sub LetMouseGo(c As Windows.Forms.Control)
+        c.Capture = False
+        For Each child As Windows.Forms.Control In c.Controls
+            LetMouseGo(child)
+        Next
     End Sub
 #End Region
 
