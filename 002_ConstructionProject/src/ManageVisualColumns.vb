@@ -476,14 +476,15 @@ Public Class ManageVisualColumns
     ''' <summary>
     ''' Under Mono, whether a row left is to be checked: a new row with nothing in it (an edit begun and left empty, or its field
     ''' refused) is an untouched new row, as Windows' grid takes it, and the grid is told so, to drop it as such; a key that
-    ''' leaves it (Ctrl+End keeps to the last row) is handed to the grid, which no longer hears it once the row's edit ended here.
+    ''' leaves it is handed to the grid, which no longer hears it once the row's edit ended here; Ctrl+End keeps to that row (the
+    ''' last), so there the grid is told the row is not edited, to move within it without dropping it, until it enters the cell.
     ''' </summary>
     Private Function RowToCheck(drv As DataRowView, Optional kd As KeyEventArgs = Nothing) As Boolean
         If drv.IsNew AndAlso drv.Row.Table.Columns.Cast(Of DataColumn)().All(Function(c) {c.DefaultValue, ""}.Contains(drv.Row(c))) Then
             isNeedValidate = False
             CallMonoGridMethod("RemoveEditingRow")
-            SetMonoGridField("new_row_editing", True)
-            If kd IsNot Nothing AndAlso kd.KeyData <> (Keys.Control Or Keys.End) Then kd.Handled = CBool(CallMonoGridMethod("ProcessDataGridViewKey", kd))
+            SetMonoGridField("new_row_editing", kd Is Nothing OrElse kd.KeyCode <> Keys.End)
+            If kd IsNot Nothing AndAlso kd.KeyCode <> Keys.End Then kd.Handled = CBool(CallMonoGridMethod("ProcessDataGridViewKey", kd))
         End If
         Return isNeedValidate
     End Function
