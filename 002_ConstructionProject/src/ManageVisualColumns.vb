@@ -439,7 +439,7 @@ Public Class ManageVisualColumns
         ' then cancels it, so a field typed or picked there was lost. There the row is added to the
         ' view once its field is set, and the blank row the grid appends for it becomes the grid's new
         ' row; the row is then checked and stored when it is left, as any other.
-        ' A field that has a row is refused there, as Windows' grid refuses it when it commits the row.
+        ' A field that has a row, or a name that is no field of the host, is refused there, as Windows' grid refuses it when it commits the row.
         ' Mono's type cell also keeps the name it shows ("Затраты"), where Windows' keeps its value ("Cost").
         Dim drv As DataRowView = TryCast(SettingsGridView.Rows(e.RowIndex).DataBoundItem, DataRowView)
         For Each dt As DataRow In TP_VisualColumns.DataTypeTable.Rows
@@ -448,10 +448,11 @@ Public Class ManageVisualColumns
         If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso drv IsNot Nothing AndAlso drv.IsNew AndAlso Not IsDBNull(drv("FieldName")) Then
             CallMonoGridMethod("RemoveEditingRow")
             Try
+                CType(drv.Row.Table, SettingsTable).ValidateRow(drv.Row) ' a name the host has no field of: the table would drop the row as it is added, under the grid's edit
                 drv.EndEdit()
                 SetMonoGridField("new_row_editing", False)
                 SetMonoGridField("editing_row", SettingsGridView.Rows(SettingsGridView.Rows.Count - 1))
-            Catch ex As ConstraintException
+            Catch ex As Exception
                 drv("FieldName") = DBNull.Value
             End Try
         End If
