@@ -85,7 +85,7 @@ Public Class JobsCTests
     ''' custom fields once the window is closed; "Применить", as a double click on the row, opens
     ''' its column in the column's editor with its alias and the resource group it is linked to. A
     ''' column typed into the new row of a Russian session with the type "Затраты", once the new row
-    ''' has been entered and left untouched and after a field that has a row was typed there and refused,
+    ''' has been entered and left untouched and after a field that has a row and a name that is no field were typed there and refused,
     ''' is stored on "Выход" and filled by "Обновить столбцы" with the cost of the resource it names.
     ''' </summary>
     <Fact>
@@ -129,7 +129,7 @@ Public Class JobsCTests
                                           Dim g = CType(f, ManageVisualColumns).SettingsGridView, n = g.NewRowIndex
                                           Try
                                               g.CurrentCell = g(0, n) : g.CurrentCell = g(0, 0) ' the new row left untouched
-                                              For Each typed In {"0:Text7", "2:Экскаватор", "0:Number8", "4:Excavator crew", "5:Затраты"} ' a field that has a row (refused), the title before the field
+                                              For Each typed In {"0:Text7", "0:Text99", "2:Экскаватор", "0:Number8", "4:Excavator crew", "5:Затраты"} ' a field that has a row, a name that is no field (both refused), the title before the field
                                                   g.CurrentCell = g(CInt(typed.Split(":"c)(0)), n)
                                                   g.BeginEdit(True)
                                                   Dim list = TryCast(g.EditingControl, ComboBox)
