@@ -439,7 +439,7 @@ Public Class ManageVisualColumns
         ' then cancels it, so a field typed or picked there was lost. There the row is added to the
         ' view once its field is set, and the blank row the grid appends for it becomes the grid's new
         ' row; the row is then checked and stored when it is left, as any other.
-        ' A field that has a row is refused there, as Windows' grid refuses it when it commits the row.
+        ' A field that has a row, or a name that is no field of the host, is refused there, as Windows' grid refuses it when it commits the row.
         ' Mono's type cell also keeps the name it shows ("Затраты"), where Windows' keeps its value ("Cost").
         Dim drv As DataRowView = TryCast(SettingsGridView.Rows(e.RowIndex).DataBoundItem, DataRowView)
         For Each dt As DataRow In TP_VisualColumns.DataTypeTable.Rows
@@ -448,10 +448,11 @@ Public Class ManageVisualColumns
         If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso drv IsNot Nothing AndAlso drv.IsNew AndAlso Not IsDBNull(drv("FieldName")) Then
             CallMonoGridMethod("RemoveEditingRow")
             Try
+                CType(drv.Row.Table, SettingsTable).ValidateRow(drv.Row) ' a name the host has no field of: the table would drop the row as it is added, under the grid's edit
                 drv.EndEdit()
                 SetMonoGridField("new_row_editing", False)
                 SetMonoGridField("editing_row", SettingsGridView.Rows(SettingsGridView.Rows.Count - 1))
-            Catch ex As ConstraintException
+            Catch ex As Exception
                 drv("FieldName") = DBNull.Value
             End Try
         End If
@@ -476,14 +477,15 @@ Public Class ManageVisualColumns
     ''' <summary>
     ''' Under Mono, whether a row left is to be checked: a new row with nothing in it (an edit begun and left empty, or its field
     ''' refused) is an untouched new row, as Windows' grid takes it, and the grid is told so, to drop it as such; a key that
-    ''' leaves it (Ctrl+End keeps to the last row) is handed to the grid, which no longer hears it once the row's edit ended here.
+    ''' leaves it is handed to the grid, which no longer hears it once the row's edit ended here; Ctrl+End keeps to that row (the
+    ''' last), so there the grid is told the row is not edited, to move within it without dropping it, until it enters the cell.
     ''' </summary>
     Private Function RowToCheck(drv As DataRowView, Optional kd As KeyEventArgs = Nothing) As Boolean
         If drv.IsNew AndAlso drv.Row.Table.Columns.Cast(Of DataColumn)().All(Function(c) {c.DefaultValue, ""}.Contains(drv.Row(c))) Then
             isNeedValidate = False
             CallMonoGridMethod("RemoveEditingRow")
-            SetMonoGridField("new_row_editing", True)
-            If kd IsNot Nothing AndAlso kd.KeyData <> (Keys.Control Or Keys.End) Then kd.Handled = CBool(CallMonoGridMethod("ProcessDataGridViewKey", kd))
+            SetMonoGridField("new_row_editing", kd Is Nothing OrElse kd.KeyCode <> Keys.End)
+            If kd IsNot Nothing AndAlso kd.KeyCode <> Keys.End Then kd.Handled = CBool(CallMonoGridMethod("ProcessDataGridViewKey", kd))
         End If
         Return isNeedValidate
     End Function
