@@ -195,7 +195,6 @@ Friend Class RibbonView
         rebuilding = True
         Try
             tabs.SuspendLayout()
-            Dim scrolled As New Dictionary(Of FlowLayoutPanel, Point)
             Dim at = If(pages.Count > 0, tabs.TabPages.IndexOf(pages(0)), tabs.TabCount)
             Dim shown = Named(markup, "ribbon").SelectMany(Function(r) Named(r, "tabs")).SelectMany(Function(t) Named(t, "tab")).
                 Where(Function(t) Flag(t, "visible", "getVisible", True)).ToList()
@@ -212,11 +211,19 @@ Friend Class RibbonView
                     pages.Insert(shown.IndexOf(tabNode), page)
                 End If
                 page.Text = Label(tabNode)
-                Dim was = page.Controls.OfType(Of FlowLayoutPanel)().Select(Function(f) f.AutoScrollPosition).FirstOrDefault()
-                For Each old In page.Controls.Cast(Of Windows.Forms.Control)().ToList()
-                    old.Dispose()
-                Next
-                Dim flow As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = True}
+                ' The page keeps its scrolling pane and the panel in it, whose groups are made anew, so it stays
+                ' scrolled where it was, as the host's ribbon stays put after an action, without being scrolled back
+                ' (Mono's X11 driver then copies the area and waits for the server's answer, which the message loop
+                ' of a window on another thread, such as a progress window's, may take first: the host hung).
+                Dim flow = page.Controls.Cast(Of Windows.Forms.Control)().SelectMany(Function(p) p.Controls.OfType(Of FlowLayoutPanel)()).FirstOrDefault()
+                If flow Is Nothing Then
+                    flow = New FlowLayoutPanel With {.WrapContents = False, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}
+                    Dim pane As New Panel With {.Dock = DockStyle.Fill, .AutoScroll = True}
+                    pane.Controls.Add(flow)
+                    page.Controls.Add(pane)
+                End If
+                flow.SuspendLayout()
+                Dim olds = flow.Controls.Cast(Of Windows.Forms.Control)().ToList()
                 For Each group In Named(tabNode, "group")
                     If Not Flag(group, "visible", "getVisible", True) Then Continue For
                     Dim box As New GroupBox With {.Text = Label(group), .Padding = New Padding(2, 2, 2, 2)}
@@ -235,15 +242,10 @@ Friend Class RibbonView
                     box.Size = strip.Size + (box.Size - box.DisplayRectangle.Size)
                     flow.Controls.Add(box)
                 Next
-                page.Controls.Add(flow)
-                scrolled(flow) = New Point(-was.X, -was.Y)
+                olds.ForEach(Sub(old) old.Dispose())
+                flow.ResumeLayout()
             Next
             tabs.ResumeLayout()
-            ' Each page stays scrolled where it was, as the host's ribbon stays put after an action.
-            For Each pair In scrolled
-                pair.Key.PerformLayout()
-                pair.Key.AutoScrollPosition = pair.Value
-            Next
         Finally
             rebuilding = False
         End Try
