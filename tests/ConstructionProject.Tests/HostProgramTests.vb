@@ -296,7 +296,7 @@ Public Class HostProgramTests
 
     ''' <summary>The buttons the ribbon shows on its tabs.</summary>
     Private Shared Function Buttons(tabs As TabControl) As IEnumerable(Of ToolStripItem)
-        Return tabs.TabPages.Cast(Of TabPage)().SelectMany(Function(p) p.Controls(0).Controls.Cast(Of Control)()).
+        Return tabs.TabPages.Cast(Of TabPage)().SelectMany(Function(p) p.Controls(0).Controls(0).Controls.Cast(Of Control)()).
             SelectMany(Function(g) g.Controls.OfType(Of ToolStrip)()).SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)())
     End Function
     ''' <summary>Each link as successor&lt;predecessor and type.</summary>
