@@ -215,6 +215,8 @@ Friend Class RibbonView
                 ' scrolled where it was, as the host's ribbon stays put after an action, without being scrolled back
                 ' (Mono's X11 driver then copies the area and waits for the server's answer, which the message loop
                 ' of a window on another thread, such as a progress window's, may take first: the host hung).
+                ' A page not shown is made anew, unscrolled: Mono's pane, laid out while hidden, left its scroll bars out of step.
+                If page IsNot tabs.SelectedTab Then page.Controls.Cast(Of Windows.Forms.Control)().ToList().ForEach(Sub(c) c.Dispose())
                 Dim flow = page.Controls.Cast(Of Windows.Forms.Control)().SelectMany(Function(p) p.Controls.OfType(Of FlowLayoutPanel)()).FirstOrDefault()
                 If flow Is Nothing Then
                     flow = New FlowLayoutPanel With {.WrapContents = False, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}
