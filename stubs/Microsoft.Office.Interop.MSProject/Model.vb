@@ -214,7 +214,9 @@ Namespace Microsoft.Office.Interop.MSProject
         End Function
 
         ''' <summary>A new task at the end, or ahead of the row Before, starting at the project's start
-        ''' with an estimated day's duration; the project's ProjectTaskNew follows.</summary>
+        ''' with an estimated day's duration; the project's ProjectTaskNew follows. As in the host, a
+        ''' row inserted takes the outline level of the task above it, one more when that task is a
+        ''' summary (the level of the row below then), and level 1 at the top.</summary>
         Friend Function AddAt(Name As Object, Before As Integer) As Task
             Dim t As New Task(project) With {.UniqueID = project.nextTaskUid}
             t.Values("Start") = CDate(project.ProjectStart)
@@ -224,7 +226,7 @@ Namespace Microsoft.Office.Interop.MSProject
             project.nextTaskUid += 1
             If Name IsNot Nothing AndAlso Not TypeOf Name Is System.Reflection.Missing Then t.Values("Name") = CStr(Name)
             If Before >= 1 AndAlso Before <= Items.Count Then
-                t.OutlineLevel = Items(Before - 1).OutlineLevel
+                t.OutlineLevel = If(Before = 1, 1S, Math.Max(Items(Before - 2).OutlineLevel, Items(Before - 1).OutlineLevel))
                 Items.Insert(Before - 1, t)
             Else
                 If Items.Count > 0 Then t.OutlineLevel = Math.Max(1, Items(Items.Count - 1).OutlineLevel)
