@@ -297,15 +297,18 @@ Public Class HostModelJobsTests
 
     ''' <summary>
     ''' A subproject made from the task's template takes the task's place in the saved project as
-    ''' a subproject task; opening it opens the subproject's file with the template's tasks.
+    ''' a subproject task, under the task's summary at its level when it is the summary's last
+    ''' subtask; opening it opens the subproject's file with the template's tasks.
     ''' </summary>
     <Fact>
     Public Sub CreatedSubprojectReplacesTheTaskAndOpensFromIt()
         Dim template = WriteTemplate()
         OpenExample(dir)
-        ' The task made again: its UniqueID (5) is not its ID (4).
+        ' The task made again: its UniqueID (5) is not its ID (4); it is Foundation's last
+        ' subtask, followed by a task of the top level.
         App.ActiveProject.Tasks(4).Delete()
         App.ActiveProject.Tasks.Add("Steel frame")
+        App.ActiveProject.Tasks.Add("Roof").OutlineOutdent()
         App.ActiveProject.Tasks(4).Text2 = Path.GetFileNameWithoutExtension(template)
         App.SelectTaskRow(4)
         Dim saved = SM.settingsStoreManager.GetItem("cfTemplate")
@@ -317,7 +320,7 @@ Public Class HostModelJobsTests
             Assert.DoesNotContain("FeedBack", seen)
 
             Dim master = App.ActiveProject
-            Assert.Equal({"Foundation", "Excavation", "Concrete footings", "Steel frame"}, master.Tasks.Cast(Of MSProject.Task)().Select(Function(t) CStr(t.Name)).ToArray())
+            Assert.Equal({"Foundation 1", "Excavation 2", "Concrete footings 2", "Steel frame 2", "Roof 1"}, master.Tasks.Cast(Of MSProject.Task)().Select(Function(t) $"{t.Name} {t.OutlineLevel}").ToArray())
             Dim subproject = CStr(master.Tasks(4).Subproject)
             Assert.Equal(Path.Combine(dir, "Steel frame - example.mpp"), subproject)
 
