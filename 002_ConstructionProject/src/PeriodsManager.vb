@@ -28,7 +28,7 @@ Public Class PeriodsManager
         ' Comparing against Nothing means "later than Date.MinValue", that is, at least one row
         ' was found.
         If maxEndDate > Nothing Then
-            periodStartBox.Text = maxEndDate.AddDays(1).ToString
+            periodStartBox.Value = maxEndDate.AddDays(1)
         End If
     End Sub
     Private Sub initDataGridView()
