@@ -232,6 +232,44 @@ Public Class ExcelImportTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' "Периоды" in the local folders' "Загрузка документов", a period stored: the manager offers the
+    ''' day after it as the next start; the user creates two periods of a week ("W1", "W2") from it,
+    ''' twice, and saves: each stored period starts the day after the one before ends.
+    ''' </summary>
+    <Fact>
+    Public Sub PeriodsManagerGoesOnFromTheStoredPeriod()
+        OpenExample(dir)
+        Keep(SM.LocalFoldersTrackingPath, Nothing)
+        Dim offered As Date
+        Dim seen = Run("Excel_ImportFromLocalFolders", Sub(f)
+                                                           If TypeOf f Is LoadFromDocServices Then
+                                                               CType(f, LoadFromDocServices).tsbPeriods.PerformClick()
+                                                               f.Close()
+                                                           ElseIf TypeOf f Is PeriodsManager Then
+                                                               With CType(f, PeriodsManager)
+                                                                   offered = .periodStartBox.Value
+                                                                   .periodPrefixBox.Text = "W" : .periodCountBox.Text = "2" : .periodDurationBox.Text = "7"
+                                                                   .createBulkBtn.PerformClick()
+                                                                   .createBulkBtn.PerformClick()
+                                                                   .saveBtn.PerformClick()
+                                                                   If .DialogResult <> DialogResult.OK Then f.Close() ' a refused save fails the test, not hangs it
+                                                               End With
+                                                           Else
+                                                               Answer(Nothing)(f)
+                                                           End If
+                                                       End Sub)
+
+        Assert.True(Date.Today.AddDays(21) = offered, String.Join("; ", seen))
+        BulkOfPeriods.Reload()
+        Dim stored = BulkOfPeriods.PeriodsDic.Values.OrderBy(Function(p) p.StartDate).ToList()
+        Assert.Equal(5, stored.Count)
+        For i = 1 To 4
+            Assert.Equal(stored(i - 1).EndDate.AddDays(1), stored(i).StartDate)
+            Assert.Equal(stored(i).StartDate.AddDays(6), stored(i).EndDate)
+        Next
+    End Sub
+
 #Region "Harness"
     Friend Const SchemaXml As String =
         "<Schemas><Schema ID=""Tasks""><Entity type=""Task"" name=""TS""><Fields>" &
