@@ -1310,6 +1310,7 @@ Partial Public Class DALREBEX_Grid_Payments
                     If falg_ev_allow Then AsgBeforeChangeEventAllow = AsgBeforeChangeEventAllow Xor True
 
                     Dim d_taskSum_ As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.Add(My.Resources.DALREBEXLoc_strings.NewPayTask, task_.ID)
+                    If task_.OutlineLevel < d_taskSum_.OutlineLevel Then d_taskSum_.OutlineLevel = task_.OutlineLevel
                     d_taskSum_.Text29 = My.Resources.DALREBEXLoc_strings.Payment
                     Dim GrRowSum As WinFrame.WinGrid.GridRow = SGrid_Payments.NewRow
                     GrRowSum.SetCellValue(TaskName, My.Resources.DALREBEXLoc_strings.NewPayTask)

@@ -1110,6 +1110,7 @@ Public Class DALREBEX_Grid_Procure
                     ' Tasks.Add inserts before the given ID, so the selected task's ID puts the
                     ' new task above it.
                     InputedTask = pj.Tasks.Add(My.Resources.DALREBEXLoc_strings.NewProcTask, ActiveTask.ID)
+                    If ActiveTask.OutlineLevel < InputedTask.OutlineLevel Then InputedTask.OutlineLevel = ActiveTask.OutlineLevel
                     ' Text29 tags the new task as procurement. This is the field
                     ' ProcFvalueSummaryResfresh checks.
                     InputedTask.Text29 = My.Resources.DALREBEXLoc_strings.Procurement
