@@ -425,6 +425,7 @@ Partial Public Class DALREBEX_Grid_SMR
                     ' The group task goes above the selected task and is tagged with the SMR
                     ' category string.
                     Dim ProjTask As Task = pj.Tasks.Add(My.Resources.DALREBEXLoc_strings.NewSMRTask, selTask.ID)
+                    If selTask.OutlineLevel < ProjTask.OutlineLevel Then ProjTask.OutlineLevel = selTask.OutlineLevel
                     ProjTask.Text29 = My.Resources.DALREBEXLoc_strings.SMR
 
                     Dim NewRow As WF.GridRow = Me.SGrid_SMR.NewRow

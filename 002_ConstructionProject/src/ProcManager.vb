@@ -1405,6 +1405,7 @@ Public Class ProcManager
                     Dim AsgMgrEventAllow As Boolean = AsgBeforeChangeEventAllow
                     If AsgMgrEventAllow Then AsgBeforeChangeEventAllow = False
                     Dim NProc_task As MSProject.Task = pj.Tasks.Add(My.Resources.DALREBEXLoc_strings.NewProcTask, selectedTask.ID)
+                    If selectedTask.OutlineLevel < NProc_task.OutlineLevel Then NProc_task.OutlineLevel = selectedTask.OutlineLevel
                     ' DataGridRefresh accepts a task as procurement only by its Text29 label.
                     NProc_task.Text29 = My.Resources.DALREBEXLoc_strings.Procurement
 
