@@ -292,6 +292,51 @@ Public Class HostAnswersTests
     End Sub
 
     ''' <summary>Writes the file (deletes it for Nothing); Dispose puts back what was there.</summary>
+    ''' <summary>
+    ''' A payments group, a works group and a procurement added before the row that follows a group's last
+    ''' subtask (the foundation's handover after its framing) stay beside that row, where each form puts
+    ''' them, not in the group, which the host gives a row inserted there.
+    ''' </summary>
+    <Fact>
+    Public Sub RowAddedBeforeTheRowAfterAGroupStaysBesideIt()
+        OpenSample()
+        Dim pj = App.ActiveProject
+        pj.Tasks(4).OutlineIndent() ' the framing and its tasks into the foundation
+        Dim handover = pj.Tasks.Add("Сдача")
+        handover.OutlineOutdent()
+        Dim levels = Function() Enumerable.Range(handover.ID - 2, 3).Select(Function(id) CInt(pj.Tasks(id).OutlineLevel))
+        Dim rowOf = Function(grid As WinFrame.WinGrid.WinGrid) grid.Rows(0).NestedRows.OfType(Of WinFrame.WinGrid.GridRow)().Single(Function(r) r.Cells(0).Text = handover.Name)
+        Dim mark = Sub(kind As String)
+                       For Each t As Microsoft.Office.Interop.MSProject.Task In pj.Tasks
+                           t.Text29 = kind
+                       Next
+                   End Sub
+
+        mark(DALREBEX_Constants.Text29_Payment)
+        Using payments As New DALREBEX_Grid_Payments(pj.Tasks(1))
+            payments.Show()
+            payments.SGrid_Payments.SelectElement(rowOf(payments.SGrid_Payments).Cells(0))
+            payments.AddSummaryToolStripMenuItem.PerformClick()
+        End Using
+        Assert.Equal({2, 3, 2}, levels())
+
+        mark(DALREBEX_Constants.Text29_SMR)
+        App.SelectTaskRow(1)
+        OpenWorks(Sub(f) f.Close())
+        Dim works = System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().Single()
+        works.SGrid_SMR.SelectElement(rowOf(works.SGrid_SMR).Cells(0))
+        works.AddSummaryToolStripMenuItem.PerformClick()
+        Assert.Equal({2, 3, 2}, levels())
+
+        mark(DALREBEX_Constants.Text29_Procurement)
+        Using procure As New DALREBEX_Grid_Procure(pj.Tasks(1))
+            procure.Show()
+            procure.SGrid_Procure.SelectElement(rowOf(procure.SGrid_Procure).Cells(0))
+            procure.UpperSelectedTSM.PerformClick()
+        End Using
+        Assert.Equal({3, 2, 2}, levels())
+    End Sub
+
     Private Sub Keep(file As String, text As String)
         saved(file) = If(IO.File.Exists(file), IO.File.ReadAllBytes(file), Nothing)
         If text Is Nothing Then IO.File.Delete(file) Else IO.File.WriteAllText(file, text)
