@@ -342,6 +342,7 @@ Partial Public Class DALREBEX_Grid_SMR
                     ' Passing the selected task's ID as the position inserts the new task directly
                     ' above it. Copying Text29 keeps it in the same category.
                     Dim ProjTask As Task = pj.Tasks.Add(My.Resources.DALREBEXLoc_strings.NewSMRTask, selTask.ID)
+                    If selTask.OutlineLevel < ProjTask.OutlineLevel Then ProjTask.OutlineLevel = selTask.OutlineLevel
                     ProjTask.Text29 = selTask.Text29
 
                     Dim NewRow As WF.GridRow = Me.SGrid_SMR.NewRow

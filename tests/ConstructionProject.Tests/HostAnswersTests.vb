@@ -291,10 +291,9 @@ Public Class HostAnswersTests
         Assert.Equal({"Earthworks", "Crews"}, filters)
     End Sub
 
-    ''' <summary>Writes the file (deletes it for Nothing); Dispose puts back what was there.</summary>
     ''' <summary>
-    ''' A payments group, a works group and a procurement added before the row that follows a group's last
-    ''' subtask (the foundation's handover after its framing) stay beside that row, where each form puts
+    ''' A payments group, a works group, a work and a procurement added before the row that follows a group's
+    ''' last subtask (the foundation's handover after its framing) stay beside that row, where each form puts
     ''' them, not in the group, which the host gives a row inserted there.
     ''' </summary>
     <Fact>
@@ -305,7 +304,7 @@ Public Class HostAnswersTests
         Dim handover = pj.Tasks.Add("Сдача")
         handover.OutlineOutdent()
         Dim levels = Function() Enumerable.Range(handover.ID - 2, 3).Select(Function(id) CInt(pj.Tasks(id).OutlineLevel))
-        Dim rowOf = Function(grid As WinFrame.WinGrid.WinGrid) grid.Rows(0).NestedRows.OfType(Of WinFrame.WinGrid.GridRow)().Single(Function(r) r.Cells(0).Text = handover.Name)
+        Dim rowOf = Function(grid As WinFrame.WinGrid.WinGrid, task As Microsoft.Office.Interop.MSProject.Task) grid.Rows(0).NestedRows.OfType(Of WinFrame.WinGrid.GridRow)().Single(Function(r) r.Cells(0).Text = task.Name)
         Dim mark = Sub(kind As String)
                        For Each t As Microsoft.Office.Interop.MSProject.Task In pj.Tasks
                            t.Text29 = kind
@@ -315,28 +314,33 @@ Public Class HostAnswersTests
         mark(DALREBEX_Constants.Text29_Payment)
         Using payments As New DALREBEX_Grid_Payments(pj.Tasks(1))
             payments.Show()
-            payments.SGrid_Payments.SelectElement(rowOf(payments.SGrid_Payments).Cells(0))
+            payments.SGrid_Payments.SelectElement(rowOf(payments.SGrid_Payments, handover).Cells(0))
             payments.AddSummaryToolStripMenuItem.PerformClick()
         End Using
         Assert.Equal({2, 3, 2}, levels())
+        Dim paymentsGroup = pj.Tasks(handover.ID - 2) ' after the framing's last subtask
 
         mark(DALREBEX_Constants.Text29_SMR)
         App.SelectTaskRow(1)
         OpenWorks(Sub(f) f.Close())
         Dim works = System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().Single()
-        works.SGrid_SMR.SelectElement(rowOf(works.SGrid_SMR).Cells(0))
+        works.SGrid_SMR.SelectElement(rowOf(works.SGrid_SMR, handover).Cells(0))
         works.AddSummaryToolStripMenuItem.PerformClick()
         Assert.Equal({2, 3, 2}, levels())
+        works.SGrid_SMR.SelectElement(rowOf(works.SGrid_SMR, paymentsGroup).Cells(0))
+        works.BeforeSelectedToolStripMenuItem.PerformClick()
+        Assert.Equal(2, CInt(pj.Tasks(paymentsGroup.ID - 1).OutlineLevel))
 
         mark(DALREBEX_Constants.Text29_Procurement)
         Using procure As New DALREBEX_Grid_Procure(pj.Tasks(1))
             procure.Show()
-            procure.SGrid_Procure.SelectElement(rowOf(procure.SGrid_Procure).Cells(0))
+            procure.SGrid_Procure.SelectElement(rowOf(procure.SGrid_Procure, handover).Cells(0))
             procure.UpperSelectedTSM.PerformClick()
         End Using
         Assert.Equal({3, 2, 2}, levels())
     End Sub
 
+    ''' <summary>Writes the file (deletes it for Nothing); Dispose puts back what was there.</summary>
     Private Sub Keep(file As String, text As String)
         saved(file) = If(IO.File.Exists(file), IO.File.ReadAllBytes(file), Nothing)
         If text Is Nothing Then IO.File.Delete(file) Else IO.File.WriteAllText(file, text)
