@@ -304,7 +304,11 @@ Public Class HostAnswersTests
         Dim handover = pj.Tasks.Add("Сдача")
         handover.OutlineOutdent()
         Dim levels = Function() Enumerable.Range(handover.ID - 2, 3).Select(Function(id) CInt(pj.Tasks(id).OutlineLevel))
-        Dim rowOf = Function(grid As WinFrame.WinGrid.WinGrid, task As Microsoft.Office.Interop.MSProject.Task) grid.Rows(0).NestedRows.OfType(Of WinFrame.WinGrid.GridRow)().Single(Function(r) r.Cells(0).Text = task.Name)
+        Dim press = Sub(form As Form, grid As WinFrame.WinGrid.WinGrid, item As ToolStripItem, task As Microsoft.Office.Interop.MSProject.Task)
+                        form.Show()
+                        grid.SelectElement(grid.Rows(0).NestedRows.OfType(Of WinFrame.WinGrid.GridRow)().Single(Function(r) r.Cells(0).Text = task.Name).Cells(0))
+                        item.PerformClick()
+                    End Sub
         Dim mark = Sub(kind As String)
                        For Each t As Microsoft.Office.Interop.MSProject.Task In pj.Tasks
                            t.Text29 = kind
@@ -313,9 +317,7 @@ Public Class HostAnswersTests
 
         mark(DALREBEX_Constants.Text29_Payment)
         Using payments As New DALREBEX_Grid_Payments(pj.Tasks(1))
-            payments.Show()
-            payments.SGrid_Payments.SelectElement(rowOf(payments.SGrid_Payments, handover).Cells(0))
-            payments.AddSummaryToolStripMenuItem.PerformClick()
+            press(payments, payments.SGrid_Payments, payments.AddSummaryToolStripMenuItem, handover)
         End Using
         Assert.Equal({2, 3, 2}, levels())
         Dim paymentsGroup = pj.Tasks(handover.ID - 2) ' after the framing's last subtask
@@ -324,18 +326,14 @@ Public Class HostAnswersTests
         App.SelectTaskRow(1)
         OpenWorks(Sub(f) f.Close())
         Dim works = System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().Single()
-        works.SGrid_SMR.SelectElement(rowOf(works.SGrid_SMR, handover).Cells(0))
-        works.AddSummaryToolStripMenuItem.PerformClick()
+        press(works, works.SGrid_SMR, works.AddSummaryToolStripMenuItem, handover)
         Assert.Equal({2, 3, 2}, levels())
-        works.SGrid_SMR.SelectElement(rowOf(works.SGrid_SMR, paymentsGroup).Cells(0))
-        works.BeforeSelectedToolStripMenuItem.PerformClick()
+        press(works, works.SGrid_SMR, works.BeforeSelectedToolStripMenuItem, paymentsGroup)
         Assert.Equal(2, CInt(pj.Tasks(paymentsGroup.ID - 1).OutlineLevel))
 
         mark(DALREBEX_Constants.Text29_Procurement)
         Using procure As New DALREBEX_Grid_Procure(pj.Tasks(1))
-            procure.Show()
-            procure.SGrid_Procure.SelectElement(rowOf(procure.SGrid_Procure, handover).Cells(0))
-            procure.UpperSelectedTSM.PerformClick()
+            press(procure, procure.SGrid_Procure, procure.UpperSelectedTSM, handover)
         End Using
         Assert.Equal({3, 2, 2}, levels())
     End Sub
