@@ -214,7 +214,7 @@ Namespace Microsoft.Office.Interop.MSProject
         End Function
 
         ''' <summary>A new task at the end, or ahead of the row Before, starting at the project's start
-        ''' with an estimated day's duration; the project's ProjectTaskNew follows. As in the host, a
+        ''' with an estimated day's duration; the project's ProjectTaskNew follows, then its automatic calculation. As in the host, a
         ''' row inserted takes the outline level of the task above it, one more when that task is a
         ''' summary (the level of the row below then), and level 1 at the top.</summary>
         Friend Function AddAt(Name As Object, Before As Integer) As Task
@@ -235,6 +235,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Renumber()
             project.Saved = False
             project.App.OnTaskNew(project, t.ID)
+            project.Recalculate()
             Return t
         End Function
 
