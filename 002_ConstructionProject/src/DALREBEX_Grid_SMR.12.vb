@@ -455,6 +455,7 @@ Partial Public Class DALREBEX_Grid_SMR
                     ' summary.
                     Dim ProjTaskFirstChild As Task = pj.Tasks.Add(My.Resources.DALREBEXLoc_strings.NewSMRTask, selTask.ID)
                     ProjTaskFirstChild.OutlineIndent()
+                    ProjTaskFirstChild.Text29 = My.Resources.DALREBEXLoc_strings.SMR
 
                     Dim NewRowFirstChild As WF.GridRow = Me.SGrid_SMR.NewRow
                     NewRowFirstChild.SetCellValue(TaskName, My.Resources.DALREBEXLoc_strings.NewSMRTask)

@@ -294,7 +294,8 @@ Public Class HostAnswersTests
     ''' <summary>
     ''' A payments group, a works group, a work and a procurement added before the row that follows a group's
     ''' last subtask (the foundation's handover after its framing) stay beside that row, where each form puts
-    ''' them, not in the group, which the host gives a row inserted there.
+    ''' them, not in the group, which the host gives a row inserted there; a works group added on a level-1 row
+    ''' has a work as its first child.
     ''' </summary>
     <Fact>
     Public Sub RowAddedBeforeTheRowAfterAGroupStaysBesideIt()
@@ -336,6 +337,14 @@ Public Class HostAnswersTests
             press(procure, procure.SGrid_Procure, procure.UpperSelectedTSM, handover)
         End Using
         Assert.Equal({3, 2, 2}, levels())
+
+        ' On the level-1 row the form was opened on, the new group's first child is a work, so the works open on it.
+        works.SGrid_SMR.SelectElement(works.SGrid_SMR.Rows(0).Cells(0))
+        works.AddSummaryToolStripMenuItem.PerformClick()
+        Assert.Equal(DALREBEX_Constants.Text29_SMR, pj.Tasks(2).Text29)
+        App.SelectTaskRow(1)
+        OpenWorks(Sub(f) f.Close())
+        Assert.Contains(System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)(), Function(f) f.inTask IsNot Nothing AndAlso f.inTask.UniqueID = pj.Tasks(1).UniqueID)
     End Sub
 
     ''' <summary>Writes the file (deletes it for Nothing); Dispose puts back what was there.</summary>
