@@ -143,6 +143,7 @@ Public Class DALREBEX_Grid_Payments_SpreadMode
                             pj.Tasks.Add(String.Format(My.Resources.DALREBEXLoc_strings.PAY_GOP_Nested_AdvPay, value1.Value.ToString("N1")),
                                          ParentTask.ID)
                         If AdvTask.OutlineLevel = DGTask.OutlineLevel Then AdvTask.OutlineIndent()
+                        MLsupport.SetPaymentTaskType(AdvTask)
                         AdvTask.OutlineCode10 = Me.DG_Name
                         AdvTask.Number19 = value1
                         AdvTask.Text24 = "advnp"
@@ -206,6 +207,7 @@ Public Class DALREBEX_Grid_Payments_SpreadMode
                             pj.Tasks.Add(String.Format(My.Resources.DALREBEXLoc_strings.PAY_GOP_Nested_FromTo, Me.TextBox1_PayTaskPrefix.Text, d2.ToShortDateString, d1.ToShortDateString), _
                                          ParentTask.ID)
                         If PayTask.OutlineLevel = DGTask.OutlineLevel Then PayTask.OutlineIndent()
+                        MLsupport.SetPaymentTaskType(PayTask)
                         PayTask.OutlineCode10 = Me.DG_Name
                         ' The pay date is ComboBox1_Day days after an anchor. "last" anchors on
                         ' the period end. "current" steps back from d1 by the length of d2's
@@ -301,6 +303,7 @@ Public Class DALREBEX_Grid_Payments_SpreadMode
                             Else
                                 Dim PostPayTask = pj.Tasks.Add(String.Format(My.Resources.DALREBEXLoc_strings.PAY_GOP_Nested_PostPay, value4.ToString("N1")), ParentTask.ID)
                                 If PostPayTask.OutlineLevel = DGTask.OutlineLevel Then PostPayTask.OutlineIndent()
+                                MLsupport.SetPaymentTaskType(PostPayTask)
                                 PostPayTask.OutlineCode10 = Me.DG_Name
                                 PostPayTask.Number19 = value4
                                 PostPayTask.Text24 = "postp"

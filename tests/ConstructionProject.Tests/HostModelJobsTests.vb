@@ -239,12 +239,14 @@ Public Class HostModelJobsTests
     ''' 10 % withheld: the contract's payment gives way to a payment per month of the work done in it less 10 %, on the
     ''' 5th day after the month (06.04, a Sunday, is the host's Monday), each named with its period from its start to
     ''' its finish, and a final settlement of the 10 % as late as possible, at the project's finish, where the
-    ''' contract's summary starts with its first payment.
+    ''' contract's summary starts with its first payment. In a construction project with the contract's row at level 1,
+    ''' each of them is a payment (Text29), the first too, which has no parent yet when the host calculates it.
     ''' </summary>
     <Fact>
     Public Sub PaymentsSpreadModeDistributesTheContractsPayment()
         OpenExample(dir)
         Dim pj = App.ActiveProject
+        pj.ProjectSummaryTask.Flag18 = True
         Dim firm = pj.Resources.Add("ООО Монолит")
         firm.Type = MSProject.PjResourceTypes.pjResourceTypeMaterial
         firm.Flag17 = True
@@ -288,7 +290,7 @@ Public Class HostModelJobsTests
             Call New DALREBEX_Grid_Payments_SpreadMode(DALREBEX_Constants.PaymentSpreadMode.Monthly, "Д-1").ShowDialog(gop)
             Assert.Equal({"DALREBEX_Grid_Payments_SpreadMode"}, answerer.Seen)
         End Using
-        Dim paid = pj.Tasks.Cast(Of MSProject.Task)().Where(Function(t) t.OutlineCode10 = "Д-1" AndAlso Not t.Summary AndAlso t.Text29 <> "СМР")
+        Dim paid = pj.Tasks.Cast(Of MSProject.Task)().Where(Function(t) t.OutlineCode10 = "Д-1" AndAlso Not t.Summary AndAlso t.Text29 = "Платеж")
         Assert.Equal({"07.04.2025 54000", "06.05.2025 81000", "06.05.2025 15000"}, paid.Select(Function(t) $"{CDate(t.Start):dd.MM.yyyy} {t.Cost10}"))
         Assert.Equal(#4/7/2025 8:00#, pj.Tasks.Cast(Of MSProject.Task)().Single(Function(t) t.Summary AndAlso t.Name = "Д-1").Start)
         Dim d = Function(day As Date) day.ToShortDateString
