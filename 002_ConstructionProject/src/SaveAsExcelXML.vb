@@ -127,6 +127,7 @@ Friend Class SaveAsExcelXML
         For Each XkeyValue As KeyValuePair(Of String, List(Of String)) In schemasByProjects
             Dim schemaName As String = XkeyValue.Key
 
+            exportSchema = New ExchangeSchema With {.BindToProject = pjName}
             exportSchema.Load(schemaName)
             If expType = ExcelExportType.Inbox Then
                 ' One synthetic scenario is reused, and its Props are replaced for each inbox path

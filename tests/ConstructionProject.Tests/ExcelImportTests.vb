@@ -203,6 +203,27 @@ Public Class ExcelImportTests
     End Sub
 
     ''' <summary>
+    ''' "Экспорт по запросу" exports each schema by its own settings: a schema without a task filter,
+    ''' exported after one whose filter shows Excavation alone, writes every row, the summary Foundation too.
+    ''' </summary>
+    <Fact>
+    Public Sub ExportByRequestWritesAllRowsOfASchemaWithoutFilterAfterAFilteredOne()
+        Dim schema = Function(id As String, filter As String) SchemaXml.Replace("<Schemas>", "").Replace("</Schemas>", "").Replace("""Tasks""", $"""{id}""").
+            Replace("</Fields>", "</Fields>" & filter).Replace("<FileFormat", "<BulkExport><ByRequest /></BulkExport><FileFormat")
+        Keep(SM.ExcelSchemasPath, "<Schemas>" & schema("Filtered", "<Filter name=""Excavation"" />") & schema("SchemaW", "") & "</Schemas>")
+        OpenExample(dir)
+        App.ActiveProject.CurrentDate = Date.Today
+        App.FilterEdit("Excavation", True, True, FieldName:="Name", Value:="Excavation")
+        Setting("LFExFormFolder", dir)
+
+        Dim seen = Run("Excel_ExportByRequest", Answer(Nothing))
+
+        Using book As New OfficeOpenXml.ExcelPackage(New FileInfo(Directory.GetFiles(dir, "SchemaW*.xlsx", SearchOption.AllDirectories).Single()))
+            Assert.True(book.Workbook.Worksheets(1).Cells.Any(Function(c) CStr(c.Value) = "Foundation"), String.Join("; ", seen))
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Export to the cloud store, the user changes the form there, import from the store: the
     ''' document's status moves on from sent to loaded and its values reach the project.
     ''' </summary>
