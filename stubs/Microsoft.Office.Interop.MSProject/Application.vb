@@ -567,8 +567,9 @@ Namespace Microsoft.Office.Interop.MSProject
             Next
             If moved.Any(Function(t) t.OutlineLevel + levels < 1) Then Return
             For Each t In moved
-                t.OutlineLevel = CShort(t.OutlineLevel + levels)
+                t.Level = CShort(t.Level + levels)
             Next
+            If moved.Count > 0 Then _active.Recalculate()
         End Sub
 
         Public Function FontEx(Optional Name As Object = Nothing, Optional Size As Object = Nothing, Optional Bold As Object = Nothing,

@@ -351,7 +351,20 @@ Namespace Microsoft.Office.Interop.MSProject
 
         Public Property ID As Integer
         Public Property UniqueID As Integer
+        Friend Level As Short
+
+        ''' <summary>As in the host, a change of a numbered task's level is followed by the project's
+        ''' automatic calculation (summaries rolled up again).</summary>
         Public Property OutlineLevel As Short
+            Get
+                Return Level
+            End Get
+            Set(value As Short)
+                If value = Level Then Return
+                Level = value
+                If ID > 0 Then _project.Recalculate()
+            End Set
+        End Property
 
         ''' <summary>The task's place in its project's tasks (1 for the first); 0 for the project
         ''' summary task.</summary>
@@ -433,19 +446,22 @@ Namespace Microsoft.Office.Interop.MSProject
 
         Public ReadOnly Property TaskDependencies As New TaskDependencies()
 
-        ''' <summary>One level deeper, with the tasks under it.</summary>
+        ''' <summary>One level deeper, with the tasks under it; then the automatic calculation.</summary>
         Public Sub OutlineIndent()
             For Each t In WithSubtasks()
-                t.OutlineLevel = CShort(t.OutlineLevel + 1)
+                t.Level += 1S
             Next
+            _project.Recalculate()
         End Sub
 
-        ''' <summary>One level up (not above the top level), with the tasks under it.</summary>
+        ''' <summary>One level up (not above the top level), with the tasks under it; then the
+        ''' automatic calculation.</summary>
         Public Sub OutlineOutdent()
             If OutlineLevel = 1 Then Return
             For Each t In WithSubtasks()
-                t.OutlineLevel = CShort(t.OutlineLevel - 1)
+                t.Level -= 1S
             Next
+            _project.Recalculate()
         End Sub
 
         ''' <summary>The task and the deeper tasks that follow it.</summary>

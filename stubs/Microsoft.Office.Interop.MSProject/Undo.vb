@@ -51,7 +51,7 @@ Namespace Microsoft.Office.Interop.MSProject
                        For Each kv In assignments
                            kv.Key.Assignments.Items.Clear()
                            kv.Key.Assignments.Items.AddRange(kv.Value)
-                           kv.Key.OutlineLevel = levels(kv.Key)
+                           kv.Key.Level = levels(kv.Key)
                            kv.Key.TaskDependencies.Items.Clear()
                            kv.Key.TaskDependencies.Items.AddRange(links(kv.Key))
                        Next

@@ -329,8 +329,10 @@ Public Class HostAnswersTests
         Dim works = System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().Single()
         press(works, works.SGrid_SMR, works.AddSummaryToolStripMenuItem, handover)
         Assert.Equal({2, 3, 2}, levels())
+        Dim span = {pj.Tasks(4).Start, pj.Tasks(4).Finish}
         press(works, works.SGrid_SMR, works.BeforeSelectedToolStripMenuItem, paymentsGroup)
         Assert.Equal(2, CInt(pj.Tasks(paymentsGroup.ID - 1).OutlineLevel))
+        Assert.Equal(span, {pj.Tasks(4).Start, pj.Tasks(4).Finish}) ' the framing before it keeps its span
 
         mark(DALREBEX_Constants.Text29_Procurement)
         Using procure As New DALREBEX_Grid_Procure(pj.Tasks(1))
