@@ -1512,6 +1512,9 @@ FunctionExit:
 							' Пересчет коэффициента кратности задач при свертке
 							' [#4392]
 							If Not Subproject AndAlso PPInterop.application.ActiveProject.ProjectSummaryTask.Flag18 Then
+								For Each t As MSP.Task In SrcTask.OutlineChildren
+									If t.Text29 = "" Then t.Text29 = SrcTask.Text29
+								Next
 								DALREBEX_Main.FValueScaleAfterTaskGroupInsert(SrcTask, SrcDuration)
 
 								' BUG #5875 starts

@@ -225,6 +225,7 @@ Public Class HostModelJobsTests
             roof = App.ActiveProject.Tasks("Roof")
             Assert.Equal({"Основная задача для ""Roof"""}, titles)
             Assert.True(CBool(roof.OutlineChildren(1).Flag20))
+            Assert.Equal("СМР", roof.OutlineChildren(4).Text29) ' each of the group's rows is a works row, as the task is
             Assert.Equal(CDate(roof.Finish).AddDays(1), CDate(roof.Deadline))
         Finally
             SM.settingsStoreManager.SetItem("cfTemplate", saved)
