@@ -266,7 +266,7 @@ Namespace Microsoft.Office.Interop.MSProject
     End Enum
 
     Public Enum PjCustomOutlineCodeSequence
-        pjCustomOutlineCodeCharacters = 0
+        pjCustomOutlineCodeCharacters = 3
     End Enum
 
     Public Enum PjEarnedValueMethod

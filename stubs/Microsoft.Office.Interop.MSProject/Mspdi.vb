@@ -75,6 +75,25 @@ Namespace Microsoft.Office.Interop.MSProject
                 End If
             Next
 
+            ' The outline codes with their code masks and lookup tables (each entry under its
+            ' parent's ValueID).
+            For Each x In root.Elements(ns + "OutlineCodes").Elements(ns + "OutlineCode")
+                Dim code = p.OutlineCodes.Add(CType(CInt(Num(x.Element(ns + "FieldID"), 0)), PjCustomField),
+                                              CStr(x.Element(ns + "Alias")))
+                For Each m In x.Elements(ns + "Masks").Elements(ns + "Mask")
+                    Dim length = CInt(Num(m.Element(ns + "Length"), 0))
+                    code.CodeMask.Add(CType(CInt(Num(m.Element(ns + "Type"), 3)), PjCustomOutlineCodeSequence),
+                                      If(length = 0, Nothing, CObj(length)), If(CStr(m.Element(ns + "Separator")), "."))
+                Next
+                For Each v In x.Elements(ns + "Values").Elements(ns + "Value")
+                    Dim entry = code.LookupTable.AddChild(CStr(v.Element(ns + "Value")),
+                                                          CInt(Num(v.Element(ns + "ParentValueID"), 0)))
+                    entry.UniqueID = CInt(Num(v.Element(ns + "ValueID"), entry.UniqueID))
+                    entry.Description = If(CStr(v.Element(ns + "Description")), "")
+                Next
+                code.OnlyLookUpTableCodes = Num(x.Element(ns + "OnlyTableValuesAllowed"), 0) = 1
+            Next
+
             For Each x In root.Elements(ns + "Tasks").Elements(ns + "Task")
                 Dim uid = CInt(Num(x.Element(ns + "UID"), 0))
                 Dim t As Task
@@ -240,6 +259,18 @@ Namespace Microsoft.Office.Interop.MSProject
                     If(list Is Nothing, Nothing, New XElement(ns + "ValueList",
                         list.Select(Function(v, i) New XElement(ns + "Value", New XElement(ns + "ID", i + 1), New XElement(ns + "Value", v.Key), New XElement(ns + "Description", v.Value)))))))
             Next
+            ' As the host writes them, before the extended attributes: each outline code, its lookup
+            ' table's entries (ParentValueID 0 at the top level) and its code mask (Length 0 for any).
+            root.Add(New XElement(ns + "OutlineCodes", p.OutlineCodes.Items.Select(Function(c) New XElement(ns + "OutlineCode",
+                New XElement(ns + "FieldID", CInt(c.FieldID)), New XElement(ns + "Alias", c.Name),
+                New XElement(ns + "Values", c.LookupTable.Items.Select(Function(e) New XElement(ns + "Value",
+                    New XElement(ns + "ValueID", e.UniqueID),
+                    New XElement(ns + "ParentValueID", If(e.ParentEntry Is Nothing, 0, e.ParentEntry.UniqueID)),
+                    New XElement(ns + "Value", e.Name), New XElement(ns + "Description", e.Description)))),
+                New XElement(ns + "OnlyTableValuesAllowed", If(c.OnlyLookUpTableCodes, 1, 0)),
+                New XElement(ns + "Masks", c.CodeMask.Items.Select(Function(l) New XElement(ns + "Mask",
+                    New XElement(ns + "Level", l.Level), New XElement(ns + "Type", CInt(l.Sequence)),
+                    New XElement(ns + "Length", If(IsNumeric(l.Length), l.Length, 0)), New XElement(ns + "Separator", l.Separator))))))))
             root.Add(eas)
 
             Dim tasks As New XElement(ns + "Tasks")

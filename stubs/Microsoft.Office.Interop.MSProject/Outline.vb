@@ -28,6 +28,21 @@ Namespace Microsoft.Office.Interop.MSProject
             project.Aliases(CInt(FieldID)) = Name
             Return c
         End Function
+
+        ''' <summary>As the host does, a value set on a task's outline code field that the code's
+        ''' lookup table does not hold is added to the table, level by level (parts joined by "."),
+        ''' unless the code takes only the table's codes (OnlyLookUpTableCodes).</summary>
+        Friend Sub Entered(name As String, value As Object)
+            Dim id = FieldTable.ConstantOrZero(name, PjFieldType.pjTask)
+            Dim code = Items.FirstOrDefault(Function(c) CInt(c.FieldID) = id)
+            If code Is Nothing OrElse code.OnlyLookUpTableCodes OrElse CStr(value) = "" Then Return
+            Dim entry As LookupTableEntry = Nothing
+            For Each part In CStr(value).Split("."c)
+                Dim parent = entry
+                entry = If(code.LookupTable.Items.FirstOrDefault(Function(e) e.ParentEntry Is parent AndAlso e.Name = part),
+                           code.LookupTable.AddChild(part, If(parent Is Nothing, 0, parent.UniqueID)))
+            Next
+        End Sub
     End Class
 
     Public Class OutlineCode

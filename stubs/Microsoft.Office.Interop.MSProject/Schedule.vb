@@ -34,9 +34,11 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' <summary>As in the host: a start set on a task it schedules becomes the task's "start no
         ''' earlier than" constraint, with the finish its duration after it; a finish set gives the
         ''' duration up to it; and the project is calculated again. Any field set marks the project
-        ''' changed since its last save (Saved False).</summary>
+        ''' changed since its last save (Saved False), and a value set on an outline code field joins
+        ''' its lookup table (OutlineCodes.Entered).</summary>
         Friend Overrides Sub Changed(name As String, was As Object)
             Parent.Saved = False
+            Parent.OutlineCodes.Entered(name, GetValue(name))
             If name.Equals("PercentComplete", StringComparison.OrdinalIgnoreCase) Then SetProgress(MSProject.Project.Amount(PercentComplete) / 100)
             If Not {"Start", "Finish", "Duration", "ConstraintType", "ConstraintDate", "Manual"}.Contains(name, StringComparer.OrdinalIgnoreCase) Then Return
             If name.Equals("Start", StringComparison.OrdinalIgnoreCase) AndAlso TypeOf Start Is Date AndAlso Not CBool(Manual) Then

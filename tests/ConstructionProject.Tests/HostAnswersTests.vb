@@ -59,7 +59,8 @@ Public Class HostAnswersTests
     ''' the task's baseline of the calculation are written; 10 м3 of concrete at 5 and a
     ''' subcontractor's 20 м3 at 1000 in / 1200 out keep their volumes, each cost volume × price;
     ''' its task set 50 % complete, the subcontractor is half done and its followers (a crew and a
-    ''' material) keep their volumes and earn half their costs.
+    ''' material) keep their volumes and earn half their costs. A contract entered on a task (its
+    ''' "Договор_IN") stays there, also when the project is saved, opened again and calculated.
     ''' </summary>
     <Fact>
     Public Sub ProjectCalculationWritesItsFigures()
@@ -113,6 +114,15 @@ Public Class HostAnswersTests
             Assert.Equal({100.0, CDbl(follower.Work)}, {CDbl(follower.PercentWorkComplete), CDbl(follower.ActualWork)})
             Assert.Equal(subcontract.ActualFinish, follower.ActualFinish)
         Next
+
+        App.ActiveProject.Tasks(3).OutlineCode10 = "Д-1"
+        Using New DialogAnswerer(Sub(f) f.Close())
+            App.FileSave()
+            CloseAll()
+            App.FileOpenEx(Path.Combine(dir, "SampleProject.mpp"))
+            Call New DALREBEX_Ribbon().Btn1_PjCalc_Click(Nothing)
+        End Using
+        Assert.Equal("Д-1", App.ActiveProject.Tasks(3).OutlineCode10)
     End Sub
 
     ''' <summary>
