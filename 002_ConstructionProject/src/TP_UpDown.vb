@@ -1512,8 +1512,8 @@ FunctionExit:
 							' Пересчет коэффициента кратности задач при свертке
 							' [#4392]
 							If Not Subproject AndAlso PPInterop.application.ActiveProject.ProjectSummaryTask.Flag18 Then
-								For Each t As MSP.Task In SrcTask.OutlineChildren
-									If t.Text29 = "" Then t.Text29 = SrcTask.Text29
+								For Each t As MSP.Task In PPInterop.application.ActiveProject.Tasks
+									If t.OutlineNumber.StartsWith(SrcTask.OutlineNumber & ".") AndAlso t.Text29 = "" Then t.Text29 = SrcTask.Text29
 								Next
 								DALREBEX_Main.FValueScaleAfterTaskGroupInsert(SrcTask, SrcDuration)
 

@@ -227,6 +227,13 @@ Public Class HostModelJobsTests
             Assert.True(CBool(roof.OutlineChildren(1).Flag20))
             Assert.Equal("СМР", roof.OutlineChildren(4).Text29) ' each of the group's rows is a works row, as the task is
             Assert.Equal(CDate(roof.Finish).AddDays(1), CDate(roof.Deadline))
+            ' A third, of the template with a sub-group, on the construction project: the sub-group's rows are works rows too.
+            Dim walls = App.ActiveProject.Tasks.Add("Walls")
+            walls.Text2 = Path.GetFileNameWithoutExtension(template)
+            walls.Text29 = "СМР"
+            App.SelectTaskRow(walls.ID)
+            Run("TP_BTN_CRETASKSGROUP", Sub(f) If TypeOf f Is DALREBEX_FValueScale Then Click(f, "Button1_Change") Else f.Close())
+            Assert.Equal("СМР", App.ActiveProject.Tasks("Walls").OutlineChildren(1).OutlineChildren(1).Text29)
         Finally
             SM.settingsStoreManager.SetItem("cfTemplate", saved)
             SM.LoadSettings()
