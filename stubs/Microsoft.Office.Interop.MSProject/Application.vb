@@ -297,9 +297,10 @@ Namespace Microsoft.Office.Interop.MSProject
 
         ''' <summary>Inserts each file into the active project ahead of the selected task (into a
         ''' new project when NewWindow is True), at the outline level a task inserted there takes
-        ''' (AddAt), and selects the inserted row: linked (AttachToSources True or left out), the subproject's summary task,
-        ''' which names the file (Subproject in Model.vb); otherwise a summary task with a copy of
-        ''' the file's tasks, their assignments and resources below it. A name without extension is taken as the default .mpp file.</summary>
+        ''' (AddAt), and selects the inserted row: linked (AttachToSources True or left out), the
+        ''' subproject's summary task, which names the file (Subproject in Model.vb); otherwise a
+        ''' summary task with a copy of the file's tasks, their assignments and resources below it.
+        ''' A name without extension is taken as the default .mpp file.</summary>
         Public Function ConsolidateProjects(Filenames As String, Optional NewWindow As Object = Nothing, Optional AttachToSources As Object = Nothing,
                                             Optional PoolResources As Object = Nothing, Optional HideSubtasks As Object = Nothing) As Boolean
             Dim target = _active

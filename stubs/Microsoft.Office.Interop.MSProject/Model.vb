@@ -213,10 +213,11 @@ Namespace Microsoft.Office.Interop.MSProject
             Return AddAt(Name, If(Before IsNot Nothing AndAlso Not TypeOf Before Is System.Reflection.Missing AndAlso CInt(Before) >= 1 AndAlso CInt(Before) <= mine.Count, mine(CInt(Before) - 1).Index, 0))
         End Function
 
-        ''' <summary>A new task at the end, or ahead of the row Before, starting at the project's start
-        ''' with an estimated day's duration; the project's ProjectTaskNew follows, then its automatic
-        ''' calculation. As in the host, a row inserted takes the outline level of the task above it,
-        ''' one more when that task is a summary (the level of the row below then), and level 1 at the top.</summary>
+        ''' <summary>A new task at the end, or ahead of the row Before, starting at the project's
+        ''' start with an estimated day's duration; the project's ProjectTaskNew follows, then its
+        ''' automatic calculation. As in the host, a row inserted takes the outline level of the
+        ''' task above it, one more when that task is a summary (the level of the row below then),
+        ''' and level 1 at the top.</summary>
         Friend Function AddAt(Name As Object, Before As Integer) As Task
             Dim t As New Task(project) With {.UniqueID = project.nextTaskUid}
             t.Values("Start") = CDate(project.ProjectStart)
