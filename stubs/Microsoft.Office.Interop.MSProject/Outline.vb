@@ -51,7 +51,7 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Property OnlyLookUpTableCodes As Boolean
         Public Property SortOrder As PjListOrder
         Public ReadOnly Property CodeMask As New CodeMask()
-        Public ReadOnly Property LookupTable As New LookupTable()
+        Public ReadOnly Property LookupTable As New LookupTable() With {.Parent = Me}
     End Class
 
     Public Class CodeMask

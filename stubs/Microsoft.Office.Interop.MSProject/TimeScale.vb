@@ -1,10 +1,10 @@
 ' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject):
-' timephased values. A range is cut into periods of the unit asked for; each period's value is
-' kept on its task, resource or assignment by data type and period start. Work and actual work
-' not set so are computed as the host computes them: an assignment's work spread evenly over the
-' working time from its start to its finish, its actual work at that rate from its actual start;
-' a task's and a resource's the sums of their assignments' (a task's of its work resources').
-' A period without work is empty.
+' timephased values. A range is cut into periods of the unit asked for, those that begin before
+' its end date (at least one); each period's value is kept on its task, resource or assignment by
+' data type and period start. Work and actual work not set so are computed as the host computes
+' them: an assignment's work spread evenly over the working time from its start to its finish,
+' its actual work at that rate from its actual start; a task's and a resource's the sums of their
+' assignments' (a task's of its work resources'). A period without work is empty.
 Namespace Microsoft.Office.Interop.MSProject
 
     Public Class TimeScaleValues
@@ -20,7 +20,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 Next
                 Items.Add(New TimeScaleValue(owner, type, s, e))
                 s = e
-            Loop While s <= endDate
+            Loop While s < endDate
         End Sub
 
         Default Public ReadOnly Property Item(Index As Object) As TimeScaleValue
