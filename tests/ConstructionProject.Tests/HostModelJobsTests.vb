@@ -199,6 +199,10 @@ Public Class HostModelJobsTests
             Dim rows = App.ActiveProject.Tasks.Cast(Of MSProject.Task)().Select(Function(t) t.OutlineLevel & " " & CStr(t.Name)).ToArray()
             Assert.Equal({"1 Foundation", "2 Excavation", "2 Concrete footings", "1 Steel frame", "2 Masonry", "3 Bricks", "3 Mortar", "2 Plaster"}, rows)
             Assert.Empty(seen)
+            ' The template's outline code (a contract code of two levels) comes into the project with its lookup table and mask.
+            Dim code = App.ActiveProject.OutlineCodes("Договор заказчика")
+            Assert.Equal({"Нет", "Д-1", "Д-1.1"}, code.LookupTable.Cast(Of MSProject.LookupTableEntry)().Select(Function(e) e.FullName))
+            Assert.Equal(2, code.CodeMask.Count)
             Dim bricks = App.ActiveProject.Tasks("Bricks").Assignments(1)
             Assert.Equal({56 * 60, 56 * 10}, {CDbl(bricks.Work), CDbl(bricks.Cost)})
             ' The group row works and costs its own erectors' 56 hours at 52 and its subtasks' (the masons').
@@ -540,7 +544,9 @@ Public Class HostModelJobsTests
     Private Shared Function WriteTemplate() As String
         Dim template = Path.Combine(SM.TemplatesLocation, "Walls" & Guid.NewGuid().ToString("N") & ".mpt")
         File.WriteAllText(template,
-            "<Project xmlns='http://schemas.microsoft.com/project'><Tasks>" &
+            "<Project xmlns='http://schemas.microsoft.com/project'><OutlineCodes><OutlineCode><FieldID>188745810</FieldID><Alias>Договор заказчика</Alias><Values>" &
+            "<Value><ValueID>1</ValueID><Value>Нет</Value></Value><Value><ValueID>2</ValueID><Value>Д-1</Value></Value><Value><ValueID>3</ValueID><ParentValueID>2</ParentValueID><Value>1</Value></Value>" &
+            "</Values><Masks><Mask><Level>1</Level></Mask><Mask><Level>2</Level></Mask></Masks></OutlineCode></OutlineCodes><Tasks>" &
             "<Task><UID>1</UID><Name>Masonry</Name><OutlineLevel>1</OutlineLevel><Duration>PT16H0M0S</Duration></Task>" &
             "<Task><UID>2</UID><Name>Bricks</Name><OutlineLevel>2</OutlineLevel><Start>2025-03-03T08:00:00</Start><Finish>2025-03-03T17:00:00</Finish><Duration>PT8H0M0S</Duration></Task>" &
             "<Task><UID>3</UID><Name>Mortar</Name><OutlineLevel>2</OutlineLevel><Start>2025-03-03T08:00:00</Start><Finish>2025-03-03T17:00:00</Finish><Duration>PT8H0M0S</Duration></Task>" &
