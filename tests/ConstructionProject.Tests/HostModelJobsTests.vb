@@ -247,8 +247,9 @@ Public Class HostModelJobsTests
     End Sub
 
     ''' <summary>
-    ''' The payments form's spread mode of contract Д-1 (150 000 of work from 24.03 to 18.04.2025), monthly on day 5,
-    ''' 10 % withheld: the contract's payment gives way to a payment per month of the work done in it less 10 %, on the
+    ''' The payments form's spread mode of contract Д-1 (100 000 of work from 24.03 to 04.04.2025, 50 000 from 07.04
+    ''' to 18.04), monthly on day 5, 10 % withheld: the contract's payment gives way to a payment per month of the work
+    ''' done in it less 10 % (01.04 in April's alone, so the payments sum to the contract's 150 000), on the
     ''' 5th day after the month (06.04, a Sunday, is the host's Monday), each named with its period from its start to
     ''' its finish, and a final settlement of the 10 % as late as possible, at the project's finish, where the
     ''' contract's summary starts with its first payment. In a construction project with the contract's row at level 1,
@@ -264,7 +265,7 @@ Public Class HostModelJobsTests
         firm.Flag17 = True
         Dim walls = pj.Tasks.Add("Кладка")
         walls.Start = #3/24/2025 8:00#
-        walls.Finish = #3/28/2025 17:00#
+        walls.Finish = #4/4/2025 17:00#
         Dim roof = pj.Tasks.Add("Кровля")
         roof.Start = #4/7/2025 8:00#
         roof.Finish = #4/18/2025 17:00#
@@ -277,7 +278,7 @@ Public Class HostModelJobsTests
             t.OutlineCode10 = "Д-1"
             Dim asg = t.Assignments.Add(, firm.ID)
             asg.Work = 600
-            asg.Cost5 = If(t Is walls, 60000, If(t Is roof, 90000, 0))
+            asg.Cost5 = If(t Is walls, 100000, If(t Is roof, 50000, 0))
             asg.Cost10 = If(t Is pay, 150000, 0)
         Next
         Using form As New DALREBEX_Grid_Payments(payments), answerer As New DialogAnswerer(Sub(f)
