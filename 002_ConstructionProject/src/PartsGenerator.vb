@@ -189,7 +189,9 @@ Partial Public Class ResColumnsPart
                                 assnFinish = task.Finish
                             Else
                                 assnStart = openPeriod.StartDate
-                                assnFinish = openPeriod.EndDate
+                                ' The period's end date is its last day; the day after is passed so
+                                ' that the last day is part of the range.
+                                assnFinish = openPeriod.EndDate.AddDays(1)
                             End If
                             Dim tsv As MSProject.TimeScaleValues = assn.TimeScaleData(assnStart, assnFinish,
                                       MSProject.PjAssignmentTimescaledData.pjAssignmentTimescaledActualWork,

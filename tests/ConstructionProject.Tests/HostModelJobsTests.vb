@@ -25,7 +25,8 @@ Public Class HostModelJobsTests
 
     ''' <summary>
     ''' The export to a file, with the schema the user picks in its list, writes a row for each of
-    ''' the project's tasks.
+    ''' the project's tasks; its resource column of actual work sums the open period's days, its
+    ''' last day too.
     ''' </summary>
     <Fact>
     Public Sub TaskFormExportWritesTheProjectsTaskRows()
@@ -34,10 +35,12 @@ Public Class HostModelJobsTests
         Dim schemas = SM.ExcelSchemasPath
         Dim saved = If(File.Exists(schemas), File.ReadAllText(schemas), Nothing)
         Dim field = Function(name As String) $"<Field name='{name}' cfName='{name}' type='String' style='sTXT' toLoad='False' SummaryRows='' />"
-        File.WriteAllText(schemas, $"<Schemas><Schema ID='Tasks'><Entity type='Task' name='TS'><Fields>{field("Unique ID")}{field("Name")}</Fields><TSData><ShowTSData>False</ShowTSData></TSData><Finance /><Detalisation /></Entity></Schema></Schemas>")
+        File.WriteAllText(schemas, $"<Schemas><Schema ID='Tasks'><Entity type='Task' name='TS'><Fields>{field("Unique ID")}{field("Name")}</Fields><ResourceColumns HeaderType='0' AssignmentField='2' /><TSData><ShowTSData>False</ShowTSData></TSData><Finance /><Detalisation /></Entity></Schema></Schemas>")
         ' The user has a period open, as the periods manager keeps it.
         Dim periods = CType(GetType(BulkOfPeriods).GetField("periods", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), DataTable)
-        Dim period = periods.Rows.Add(Guid.NewGuid(), "March", #3/1/2025#, #3/31/2025#, False)
+        Dim period = periods.Rows.Add(Guid.NewGuid(), "March", #3/1/2025#, #3/21/2025#, False)
+        ' The steel frame done: 56 h of actual work on 13-21.03, 8 h a day, the period's last day too.
+        App.ActiveProject.Tasks(4).PercentComplete = 100
         Try
             Dim seen = Run("Excel_ExportToFile",
                 Sub(f)
@@ -58,6 +61,8 @@ Public Class HostModelJobsTests
             Using book As New OfficeOpenXml.ExcelPackage(New FileInfo(written))
                 Dim cells = book.Workbook.Worksheets(1).Cells.Select(Function(c) CStr(c.Value)).ToList()
                 Assert.All({"Foundation", "Excavation", "Concrete footings", "Steel frame"}, Sub(name) Assert.Contains(name, cells))
+                Dim sheet = book.Workbook.Worksheets(1).Cells
+                Assert.Equal(56 * 60.0, CDbl(sheet(sheet.Last(Function(c) CStr(c.Value) = "Steel frame").Start.Row, sheet.First(Function(c) CStr(c.Value).StartsWith("Steel erectors")).Start.Column).Value))
             End Using
         Finally
             periods.Rows.Remove(period)
