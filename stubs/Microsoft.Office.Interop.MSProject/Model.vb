@@ -56,7 +56,8 @@ Namespace Microsoft.Office.Interop.MSProject
         Friend ReadOnly App As _MSProject
         Friend nextTaskUid As Integer = 1
         Friend nextResourceUid As Integer = 1
-        Friend nextAssignmentUid As Integer = 1
+        ''' <summary>As the host gives them, an assignment's UniqueID is its file's number plus 2^20.</summary>
+        Friend nextAssignmentUid As Integer = 1048577
         ''' <summary>The cursor row of the project's window while another project is active.</summary>
         Friend cursorRow As Integer = 1
         ''' <summary>The project's names of its custom fields, by constant.</summary>
@@ -214,7 +215,8 @@ Namespace Microsoft.Office.Interop.MSProject
         End Function
 
         ''' <summary>A new task at the end, or ahead of the row Before, starting at the project's
-        ''' start with an estimated day's duration; the project's ProjectTaskNew follows, then its
+        ''' start with a day's duration, estimated while the project's NewTasksEstimated is True (the
+        ''' default); the project's ProjectTaskNew follows, then its
         ''' automatic calculation. As in the host, a row inserted takes the outline level of the
         ''' task above it, one more when that task is a summary (the level of the row below then),
         ''' and level 1 at the top.</summary>
@@ -223,7 +225,7 @@ Namespace Microsoft.Office.Interop.MSProject
             t.Values("Start") = CDate(project.ProjectStart)
             t.Values("Duration") = 480
             t.Values("Finish") = Calendar.AddWorkingMinutes(CDate(project.ProjectStart), 480)
-            t.Values("Estimated") = True
+            t.Values("Estimated") = CBool(project.NewTasksEstimated)
             project.nextTaskUid += 1
             If Name IsNot Nothing AndAlso Not TypeOf Name Is System.Reflection.Missing Then t.Values("Name") = CStr(Name)
             If Before >= 1 AndAlso Before <= Items.Count Then
@@ -720,10 +722,13 @@ Namespace Microsoft.Office.Interop.MSProject
             Me.resource = resource
         End Sub
 
-        ''' <summary>An assignment by its 1-based position.</summary>
+        ''' <summary>An assignment by its 1-based position; as in the host, an index that is no
+        ''' position is the UniqueID of an assignment of the project.</summary>
         Default Public ReadOnly Property Item(Index As Object) As Assignment
             Get
-                Return Items(CInt(Index) - 1)
+                Dim i = CInt(Index)
+                If i >= 1 AndAlso i <= Items.Count Then Return Items(i - 1)
+                Return If(If(task IsNot Nothing, task.Parent, resource.Parent).AllAssignments().FirstOrDefault(Function(a) a.UniqueID = i), Items(i - 1))
             End Get
         End Property
 
@@ -737,7 +742,7 @@ Namespace Microsoft.Office.Interop.MSProject
         End Property
 
         ''' <summary>Assigns a resource to a task (each by ID; the collection's own task or
-        ''' resource when left out); ProjectAssignmentNew follows.</summary>
+        ''' resource when left out); ProjectAssignmentNew follows with its Index in its task.</summary>
         Public Function Add(Optional TaskID As Object = Nothing, Optional ResourceID As Object = Nothing, Optional Units As Object = Nothing) As Assignment
             Dim p = If(task IsNot Nothing, task.Parent, resource.Parent)
             Dim t = If(TaskID Is Nothing OrElse TypeOf TaskID Is System.Reflection.Missing, task, p.Tasks(CInt(TaskID)))
@@ -751,7 +756,7 @@ Namespace Microsoft.Office.Interop.MSProject
             t.Assignments.Items.Add(a)
             If task Is Nothing Then Items.Add(a)
             p.Saved = False
-            p.App.OnAssignmentNew(p, a.UniqueID)
+            p.App.OnAssignmentNew(p, CInt(a.Index))
             Return a
         End Function
     End Class

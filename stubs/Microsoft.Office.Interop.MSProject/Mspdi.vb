@@ -151,7 +151,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 Dim t = p.Tasks.Items.FirstOrDefault(Function(o) o.UniqueID = taskUid)
                 Dim r = p.Resources.Items.FirstOrDefault(Function(o) o.UniqueID = resUid)
                 If t Is Nothing OrElse r Is Nothing Then Continue For
-                Dim a As New Assignment(t, r) With {.UniqueID = CInt(Num(x.Element(ns + "UID"), 0))}
+                Dim a As New Assignment(t, r) With {.UniqueID = CInt(Num(x.Element(ns + "UID"), 0)) + 1048576}
                 ReadItem(x, a, assignmentText, assignmentDates, assignmentDurations, assignmentNumbers, {})
                 ' As the host keeps them, a material's work is its units (its quantity) ×60.
                 If r.Type = PjResourceTypes.pjResourceTypeMaterial AndAlso a.Values.ContainsKey("Units") Then a.Values("Work") = CDbl(a.Values("Units")) * 60
@@ -311,7 +311,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Dim assignments As New XElement(ns + "Assignments")
             For Each a In own.SelectMany(Function(t) t.Assignments.Items)
                 Dim x As New XElement(ns + "Assignment",
-                    New XElement(ns + "UID", a.UniqueID),
+                    New XElement(ns + "UID", a.UniqueID - 1048576),
                     New XElement(ns + "TaskUID", a.Task.UniqueID),
                     New XElement(ns + "ResourceUID", a.Resource.UniqueID))
                 WriteItem(x, a, assignmentText, assignmentDates, assignmentDurations, assignmentNumbers, {})

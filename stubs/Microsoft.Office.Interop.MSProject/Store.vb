@@ -258,7 +258,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 Case "Flag", "Summary", "Milestone", "Critical", "Estimated", "Manual", "Marked", "ExternalTask", "Overallocated",
                      "EffortDriven", "Enterprise", "EnterpriseGeneric", "CanLevel", "IsTeam", "IgnoreResourceCalendar", "SubProjectReadOnly", "Budget"
                     Return False
-                Case "Active", "ScheduleFromStart"
+                Case "Active", "ScheduleFromStart", "NewTasksEstimated"
                     Return True
                 Case "DefaultWorkUnits"
                     Return PjUnit.pjHour

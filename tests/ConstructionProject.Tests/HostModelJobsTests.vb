@@ -259,12 +259,15 @@ Public Class HostModelJobsTests
     ''' its finish, and a final settlement of the 10 % as late as possible, at the project's finish, where the
     ''' contract's summary starts with its first payment. In a construction project with the contract's row at level 1,
     ''' each of them is a payment (Text29), the first too, which has no parent yet when the host calculates it.
+    ''' The first work lengthened to 20 days, "Расчет проекта" pays the contract's total by the new spans.
     ''' </summary>
     <Fact>
     Public Sub PaymentsSpreadModeDistributesTheContractsPayment()
         OpenExample(dir)
         Dim pj = App.ActiveProject
         pj.ProjectSummaryTask.Flag18 = True
+        pj.NewTasksEstimated = False ' as a construction project opens, with its contracts' outline code
+        pj.OutlineCodes.Add(MSProject.PjCustomField.pjCustomTaskOutlineCode10, "Договор заказчика")
         Dim firm = pj.Resources.Add("ООО Монолит")
         firm.Type = MSProject.PjResourceTypes.pjResourceTypeMaterial
         firm.Flag17 = True
@@ -284,6 +287,8 @@ Public Class HostModelJobsTests
             Dim asg = t.Assignments.Add(, firm.ID)
             asg.Work = 600
             asg.Cost5 = If(t Is walls, 100000, If(t Is roof, 50000, 0))
+            asg.Cost2 = asg.Cost5 / 10 ' its price: 10 units of the subcontract (Flag20)
+            asg.Flag20 = True
             asg.Cost10 = If(t Is pay, 150000, 0)
         Next
         Using form As New DALREBEX_Grid_Payments(payments), answerer As New DialogAnswerer(Sub(f)
@@ -313,6 +318,13 @@ Public Class HostModelJobsTests
         Assert.Equal(#4/7/2025 8:00#, pj.Tasks.Cast(Of MSProject.Task)().Single(Function(t) t.Summary AndAlso t.Name = "Д-1").Start)
         Dim d = Function(day As Date) day.ToShortDateString
         Assert.Equal({$"Оплата за период с {d(#3/24/2025#)} по {d(#4/1/2025#)}", $"Оплата за период с {d(#4/1/2025#)} по {d(#5/1/2025#)}", $"Окончательный расчет {10.0:N1}%"}, paid.Select(Function(t) t.Name))
+
+        walls.Duration = 20 * 480
+        Using answerer As New DialogAnswerer(Sub(f) f.Close())
+            Call New DALREBEX_Ribbon().Btn1_PjCalc_Click(Nothing)
+            Assert.DoesNotContain("FeedBack", answerer.Seen)
+        End Using
+        Assert.Equal({27000.0, 108000.0, 15000.0}, paid.Select(Function(t) CDbl(t.Cost10)))
     End Sub
 
     ''' <summary>
