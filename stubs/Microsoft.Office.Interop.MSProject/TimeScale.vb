@@ -1,10 +1,13 @@
 ' Stand-in for the scheduling host's object model (Microsoft.Office.Interop.MSProject):
 ' timephased values. A range is cut into periods of the unit asked for, those that begin before
 ' its end date (at least one); each period's value is kept on its task, resource or assignment by
-' data type and period start. Work and actual work not set so are computed as the host computes
-' them: an assignment's work spread evenly over the working time from its start to its finish,
-' its actual work at that rate from its actual start; a task's and a resource's the sums of their
-' assignments' (a task's of its work resources'). A period without work is empty.
+' data type and period start. Work and actual work are computed as the host computes them: an
+' assignment's work spread evenly over the working time from its start to its finish, its actual
+' work at that rate from its actual start; a task's and a resource's the sums of their assignments'
+' (a task's of its work resources'). A period without work is empty. As in the host, an
+' assignment's work or actual work set on a period replaces the period's in its total and is kept
+' on the period's days, evenly over their working time; once a day is kept, the assignment's
+' periods read what their days keep.
 Namespace Microsoft.Office.Interop.MSProject
 
     Public Class TimeScaleValues
@@ -68,12 +71,14 @@ Namespace Microsoft.Office.Interop.MSProject
         Private ReadOnly owner As _FieldStore
         Private ReadOnly key As String
         Private ReadOnly type As String
+        Private ReadOnly kind As String
 
         Friend Sub New(owner As _FieldStore, type As String, startDate As Date, endDate As Date)
             Me.owner = owner
             Me.StartDate = startDate
             Me.EndDate = endDate
             Me.type = type
+            kind = If(type.EndsWith("ActualWork"), "ActualWork", "Work")
             key = "~" & type & "@" & startDate.ToString("o") & "/" & endDate.ToString("o")
         End Sub
 
@@ -88,13 +93,47 @@ Namespace Microsoft.Office.Interop.MSProject
                 If Not type.EndsWith("TimescaledWork") AndAlso Not type.EndsWith("TimescaledActualWork") Then Return ""
                 Dim assignments = If(TypeOf owner Is Assignment, {CType(owner, Assignment)}, If(TypeOf owner Is Task,
                     CType(owner, Task).Assignments.Items.Where(Function(a) a.Resource.Type = PjResourceTypes.pjResourceTypeWork), CType(owner, Resource).Assignments.Items))
-                Dim work = assignments.Sum(Function(a) Spread(a, type.EndsWith("ActualWork")))
+                Dim work = assignments.Sum(Function(a) InPeriod(a))
                 Return If(work = 0, "", CObj(work))
             End Get
             Set(value As Object)
-                owner.Values(key) = value
+                If Not TypeOf owner Is Assignment OrElse (Not type.EndsWith("TimescaledWork") AndAlso Not type.EndsWith("TimescaledActualWork")) Then
+                    owner.Values(key) = value
+                    Return
+                End If
+                ' The value replaces the period's: the assignment's days keep their spread first.
+                Dim a = CType(owner, Assignment), was = InPeriod(a)
+                If Not Kept(a) Then
+                    For Each d In New TimeScaleValues(a, CDate(a.Start), CDate(a.Finish), type, PjTimescaleUnit.pjTimescaleDays, 1).Items.ToDictionary(Function(x) DayKey(x.StartDate), Function(x) x.Value)
+                        If IsNumeric(d.Value) Then a.Values(d.Key) = d.Value
+                    Next
+                End If
+                Dim span = Days().Sum(Function(d) Calendar.WorkingMinutes(d, d.AddDays(1)))
+                For Each d In Days()
+                    a.Values(DayKey(d)) = If(span > 0, CDbl(value) * Calendar.WorkingMinutes(d, d.AddDays(1)) / span, CDbl(value) / Days().Count)
+                Next
+                If kind = "Work" Then a.Work = Project.Amount(a.Work) - was + CDbl(value) Else a.ActualWork = Project.Amount(a.ActualWork) - was + CDbl(value)
             End Set
         End Property
+
+        Private Function DayKey(d As Date) As String
+            Return "~" & kind & "#" & d.ToString("yyyy-MM-dd")
+        End Function
+
+        Private Function Kept(a As Assignment) As Boolean
+            Return a.Values.Keys.Any(Function(k) k.StartsWith("~" & kind & "#"))
+        End Function
+
+        ''' <summary>The period's days.</summary>
+        Private Function Days() As List(Of Date)
+            Return Enumerable.Range(0, CInt(Math.Ceiling((EndDate - StartDate.Date).TotalDays))).Select(Function(i) StartDate.Date.AddDays(i)).ToList()
+        End Function
+
+        ''' <summary>The assignment's work (or actual work) in this period: what its days keep, else its spread.</summary>
+        Private Function InPeriod(a As Assignment) As Double
+            If Not Kept(a) Then Return Spread(a, kind = "ActualWork")
+            Return Days().Sum(Function(d) Project.Amount(If(a.Values.ContainsKey(DayKey(d)), a.Values(DayKey(d)), 0)))
+        End Function
 
         ''' <summary>The assignment's work (or actual work) that falls in this period.</summary>
         Private Function Spread(a As Assignment, actual As Boolean) As Double
