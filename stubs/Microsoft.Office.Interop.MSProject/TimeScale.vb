@@ -78,7 +78,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Me.StartDate = startDate
             Me.EndDate = endDate
             Me.type = type
-            kind = If(type.EndsWith("ActualWork"), "ActualWork", "Work")
+            kind = If(type.EndsWith("TimescaledActualWork"), "ActualWork", If(type.EndsWith("TimescaledWork"), "Work", Nothing))
             key = "~" & type & "@" & startDate.ToString("o") & "/" & endDate.ToString("o")
         End Sub
 
@@ -97,7 +97,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 Return If(work = 0, "", CObj(work))
             End Get
             Set(value As Object)
-                If Not TypeOf owner Is Assignment OrElse (Not type.EndsWith("TimescaledWork") AndAlso Not type.EndsWith("TimescaledActualWork")) Then
+                If Not TypeOf owner Is Assignment OrElse kind Is Nothing Then
                     owner.Values(key) = value
                     Return
                 End If
@@ -151,8 +151,9 @@ Namespace Microsoft.Office.Interop.MSProject
             Return upTo(EndDate) - upTo(StartDate)
         End Function
 
+        ''' <summary>Removes the value set; a period of an assignment whose days are kept keeps no work.</summary>
         Public Sub Clear()
-            owner.Values.Remove(key)
+            If TypeOf owner Is Assignment AndAlso kind IsNot Nothing AndAlso Kept(CType(owner, Assignment)) Then Value = 0 Else owner.Values.Remove(key)
         End Sub
     End Class
 
