@@ -270,9 +270,7 @@ Partial Friend Class LoadFromExcelXML
                                             End If
                                         Next
                                     Else
-                                        ' A failed lookup here is swallowed and leaves currentRes
-                                        ' Nothing, which skips the plan and actual blocks.
-                                        currentRes = t.Resources(GantResUID)
+                                        currentRes = t.Resources.UniqueID(GantResUID)
                                         For Each asn1 As Assignment In t.Assignments
                                             If asn1.ResourceUniqueID = currentRes.UniqueID Then
                                                 assn = asn1
@@ -325,9 +323,9 @@ Partial Friend Class LoadFromExcelXML
                                         End If
 
                                         Dim PlanValueInMinutes As Double = tsdPlanValuesInMinutes(kp)
-                                        ' Values for material resources are multiplied by 60
-                                        ' before writing, so 2.5 becomes 150.
-                                        If assn.ResourceType = PjResourceTypes.pjResourceTypeMaterial Then PlanValueInMinutes *= 60
+                                        ' The sheet holds hours (a material's volume) and is
+                                        ' multiplied by 60 before writing, so 2.5 becomes 150.
+                                        PlanValueInMinutes *= 60
 
                                         ' With the same start and end date, TimeScaleData returns
                                         ' the one period of the chosen unit that contains that
@@ -362,7 +360,7 @@ Partial Friend Class LoadFromExcelXML
                                         End If
 
                                         Dim FactValueInMinutes As Double = factValuesInMinutes(kp)
-                                        If assn.ResourceType = PjResourceTypes.pjResourceTypeMaterial Then FactValueInMinutes *= 60
+                                        FactValueInMinutes *= 60
 
                                         Dim tsValue = assn.TimeScaleData(_tsdDates(kp), _tsdDates(kp), PjAssignmentTimescaledData.pjAssignmentTimescaledActualWork, MppFiscalInterval)(1)
                                         ' DivFinish holds the day before the EndDate of the last

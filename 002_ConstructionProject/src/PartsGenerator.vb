@@ -166,12 +166,7 @@ Partial Public Class ResColumnsPart
                             colDesc.Header = res.Code
                     End Select
                     colDesc.DataType = "Number"
-                    Select Case _resColumnsSettings.FieldType
-                        Case ExchangeSchema.ResColumnFieldTypes.ActualWork
-                            colDesc.Style = "sPCT"
-                        Case Else
-                            colDesc.Style = "sDBL"
-                    End Select
+                    colDesc.Style = "sDBL"
                     colDesc.Style &= IIf(task.Summary, "sSUM", "").ToString
                 End If
                 Dim value As Object = Nothing
@@ -201,6 +196,8 @@ Partial Public Class ResColumnsPart
                                 ' and becomes a number at the first addition.
                                 If IsNumeric(tstv.Value) Then value += tstv.Value
                             Next
+                            ' In hours for a work resource, a material's volume for a material.
+                            If value IsNot Nothing Then value /= 60
                         End If
                     Else
                         value = AssignmentHelper.GetAssnField(assn, _resColumnsSettings.FieldType.ToString)
