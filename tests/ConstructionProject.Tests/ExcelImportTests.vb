@@ -76,7 +76,8 @@ Public Class ExcelImportTests
 
     ''' <summary>
     ''' A weekly export with one row per assignment writes each field value under its header, and in
-    ''' each Monday-to-Sunday column the work of that week alone.
+    ''' each Monday-to-Sunday column the work of that week alone. A single resource's form by day
+    ''' and by week gives the actual work typed in it back in hours, by day and by week.
     ''' </summary>
     <Fact>
     Public Sub WeeklyFormWithOneRowPerAssignmentWritesEachValueUnderItsHeader()
@@ -92,6 +93,35 @@ Public Class ExcelImportTests
             ' The steel erectors work 8 h a day from Thursday 13 March: 16 h in the week of the 10th.
             Assert.Equal(16.0, cells(cells.Single(Function(c) CStr(c.Value) = "Steel erectors").Start.Row, cells.First(Function(c) TypeOf c.Value Is Double AndAlso CDbl(c.Value) = #3/10/2025#.ToOADate()).Start.Column).Value)
         End Using
+
+        ' The steel erectors' single-resource form with actual work: 8 h done on Thursday the 13th; 6 h typed for Friday the 14th
+        ' in the day form, then 6 h for the week of the 17th in the week form: each comes back in hours, by day and by week.
+        Dim steel = App.ActiveProject.Tasks.Item(4).Assignments(1)
+        steel.TimeScaleData(#3/13/2025#, #3/13/2025#, MSProject.PjAssignmentTimescaledData.pjAssignmentTimescaledActualWork, MSProject.PjTimescaleUnit.pjTimescaleDays)(1).Value = 480
+        Dim actual = Function(dimension As String, typed As Date) As Dictionary(Of Date, Object)
+                         Keep(SM.ExcelSchemasPath, SchemaXml.Replace("<ShowTSData>False", "<ShowTSData>True").Replace("<ShowFact>False", "<ShowFact>True").
+                              Replace("""Week""", $"""{dimension}""").Replace("</TSData>", "<Resource Name=""Steel erectors"" UID=""3"" /></TSData>"))
+                         Dim folder = Directory.CreateDirectory(Path.Combine(dir, dimension & typed.Day)).FullName
+                         seen.AddRange(Run("Excel_ExportToFile", Answer(Path.Combine(folder, "out.xlsx"))))
+                         Dim form = Directory.GetFiles(folder).Single(), typedCell As String
+                         Using book As New OfficeOpenXml.ExcelPackage(New FileInfo(form))
+                             Dim sheet = book.Workbook.Worksheets(1), row = sheet.Cells.First(Function(c) CStr(c.Value) = "Steel frame").Start.Row
+                             Dim columns = sheet.Cells.Where(Function(c) TypeOf c.Value Is Double AndAlso c.Start.Row = row - 5).ToDictionary(Function(c) Date.FromOADate(CDbl(c.Value)), Function(c) c.Start.Column)
+                             If typed = Nothing Then Return columns.ToDictionary(Function(c) c.Key, Function(c) sheet.Cells(row, c.Value).Value)
+                             typedCell = sheet.Cells(row, columns(typed)).Address
+                         End Using
+                         Using pkg As SpreadsheetDocument = SpreadsheetDocument.Open(form, True)
+                             pkg.WorkbookPart.WorksheetParts.Single().Worksheet.Descendants(Of OX.Cell)().Single(Function(c) c.CellReference.Value = typedCell).CellValue = New OX.CellValue("6")
+                         End Using
+                         seen.AddRange(Run("Excel_ImportFromFile", Answer(form)))
+                         Return Nothing
+                     End Function
+        actual("Day", #3/14/2025#)
+        actual("Week", #3/17/2025#)
+        Dim byDay = actual("Day", Nothing), byWeek = actual("Week", Nothing)
+        Dim figures = {byDay(#3/13/2025#), byDay(#3/14/2025#), byDay(#3/17/2025#), byWeek(#3/10/2025#), byWeek(#3/17/2025#)}
+        Assert.True(figures.SequenceEqual({8.0, 6.0, 1.2, 14.0, 6.0}.Cast(Of Object)), String.Join(" ", figures) & "; " & String.Join("; ", seen))
+        Assert.Equal(20 * 60.0, CDbl(steel.ActualWork))
     End Sub
 
     ''' <summary>
