@@ -68,6 +68,8 @@ Public Class ExcelImportTests
         Assert.Equal(4 * 480.0, CDbl(t.Duration))
         Assert.Equal(#3/6/2025 5:00:00 PM#, CDate(t.Finish))
         ' Its successors move, with their work: the steel erectors' last day is now the 24th.
+        ' The open period runs on to the end of the week of the 17th.
+        File.WriteAllText(SM.TimesheetPeriodsFile, File.ReadAllText(SM.TimesheetPeriodsFile).Replace("2025-03-21", "2025-03-23")) : BulkOfPeriods.Reload()
         Dim steel = App.ActiveProject.Tasks.Item(4).Assignments(1)
         Assert.Equal("480", CStr(steel.TimeScaleData(#3/24/2025#, #3/24/2025#, TimeScaleUnit:=MSProject.PjTimescaleUnit.pjTimescaleDays)(1).Value))
         ' The rows the user left as they were leave their tasks as they were.
@@ -96,6 +98,8 @@ Public Class ExcelImportTests
 
         ' The steel erectors' single-resource form with actual work: 8 h done on Thursday the 13th; 6 h typed for Friday the 14th
         ' in the day form, then 6 h for the week of the 17th in the week form: each comes back in hours, by day and by week.
+        ' The open period runs on to the end of the week of the 17th.
+        File.WriteAllText(SM.TimesheetPeriodsFile, File.ReadAllText(SM.TimesheetPeriodsFile).Replace("2025-03-21", "2025-03-23")) : BulkOfPeriods.Reload()
         Dim steel = App.ActiveProject.Tasks.Item(4).Assignments(1)
         steel.TimeScaleData(#3/13/2025#, #3/13/2025#, MSProject.PjAssignmentTimescaledData.pjAssignmentTimescaledActualWork, MSProject.PjTimescaleUnit.pjTimescaleDays)(1).Value = 480
         Dim actual = Function(dimension As String, typed As Date) As Dictionary(Of Date, Object)
