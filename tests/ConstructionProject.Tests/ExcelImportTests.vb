@@ -68,8 +68,6 @@ Public Class ExcelImportTests
         Assert.Equal(4 * 480.0, CDbl(t.Duration))
         Assert.Equal(#3/6/2025 5:00:00 PM#, CDate(t.Finish))
         ' Its successors move, with their work: the steel erectors' last day is now the 24th.
-        ' The open period runs on to the end of the week of the 17th.
-        File.WriteAllText(SM.TimesheetPeriodsFile, File.ReadAllText(SM.TimesheetPeriodsFile).Replace("2025-03-21", "2025-03-23")) : BulkOfPeriods.Reload()
         Dim steel = App.ActiveProject.Tasks.Item(4).Assignments(1)
         Assert.Equal("480", CStr(steel.TimeScaleData(#3/24/2025#, #3/24/2025#, TimeScaleUnit:=MSProject.PjTimescaleUnit.pjTimescaleDays)(1).Value))
         ' The rows the user left as they were leave their tasks as they were.
@@ -360,7 +358,7 @@ Public Class ExcelImportTests
 
     ''' <summary>Writes the file (deletes it for Nothing); Dispose puts back what was there.</summary>
     Private Sub Keep(file As String, text As String)
-        saved(file) = If(IO.File.Exists(file), IO.File.ReadAllBytes(file), Nothing)
+        If Not saved.ContainsKey(file) Then saved(file) = If(IO.File.Exists(file), IO.File.ReadAllBytes(file), Nothing)
         If text Is Nothing Then IO.File.Delete(file) Else IO.File.WriteAllText(file, text)
     End Sub
 

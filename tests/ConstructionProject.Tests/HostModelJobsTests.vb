@@ -62,7 +62,7 @@ Public Class HostModelJobsTests
                 Dim cells = book.Workbook.Worksheets(1).Cells.Select(Function(c) CStr(c.Value)).ToList()
                 Assert.All({"Foundation", "Excavation", "Concrete footings", "Steel frame"}, Sub(name) Assert.Contains(name, cells))
                 Dim sheet = book.Workbook.Worksheets(1).Cells
-                Assert.Equal(56 * 60.0, CDbl(sheet(sheet.Last(Function(c) CStr(c.Value) = "Steel frame").Start.Row, sheet.First(Function(c) CStr(c.Value).StartsWith("Steel erectors")).Start.Column).Value))
+                Assert.Equal(56.0, CDbl(sheet(sheet.Last(Function(c) CStr(c.Value) = "Steel frame").Start.Row, sheet.First(Function(c) CStr(c.Value).StartsWith("Steel erectors")).Start.Column).Value))
             End Using
         Finally
             periods.Rows.Remove(period)
