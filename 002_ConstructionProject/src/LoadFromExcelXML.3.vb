@@ -582,7 +582,7 @@ Partial Friend Class LoadFromExcelXML
                                                 End If
 
                                                 Dim currentDay As Date = taskStart.AddDays(i)
-                                                assn.TimeScaleData(currentDay, currentDay, PjAssignmentTimescaledData.pjAssignmentTimescaledActualWork, MppFiscalInterval)(1).Value = valueInCurrentDay
+                                                assn.TimeScaleData(currentDay, currentDay, PjAssignmentTimescaledData.pjAssignmentTimescaledActualWork, PjTimescaleUnit.pjTimescaleDays)(1).Value = valueInCurrentDay
                                             Next
                                         Else
                                             ' Values other than actual work go through the licence

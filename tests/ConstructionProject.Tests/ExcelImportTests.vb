@@ -77,7 +77,8 @@ Public Class ExcelImportTests
     ''' <summary>
     ''' A weekly export with one row per assignment writes each field value under its header, and in
     ''' each Monday-to-Sunday column the work of that week alone. A single resource's form by day
-    ''' and by week gives the actual work typed in it back in hours, by day and by week.
+    ''' and by week gives the actual work typed in it back in hours, by day and by week; so does a
+    ''' week form's resource column of actual work.
     ''' </summary>
     <Fact>
     Public Sub WeeklyFormWithOneRowPerAssignmentWritesEachValueUnderItsHeader()
@@ -124,6 +125,22 @@ Public Class ExcelImportTests
         Dim figures = {byDay(#3/13/2025#), byDay(#3/14/2025#), byDay(#3/17/2025#), byWeek(#3/10/2025#), byWeek(#3/17/2025#)}
         Assert.True(figures.SequenceEqual({8.0, 6.0, 1.2, 14.0, 6.0}.Cast(Of Object)), String.Join(" ", figures) & "; " & String.Join("; ", seen))
         Assert.Equal(20 * 60.0, CDbl(steel.ActualWork))
+        ' The week form's resource column of actual work: 40 h typed for the excavator crew come back as 40.
+        Keep(SM.ExcelSchemasPath, SchemaXml.Replace("<ShowTSData>False", "<ShowTSData>True").Replace("<Template", "<ResourceColumns HeaderType=""0"" AssignmentField=""2"" /><Template"))
+        For Each typed In {"40", Nothing}
+            Dim folder = Directory.CreateDirectory(Path.Combine(dir, "Resources" & typed)).FullName
+            seen.AddRange(Run("Excel_ExportToFile", Answer(Path.Combine(folder, "out.xlsx"))))
+            Dim form = Directory.GetFiles(folder).Single(), typedCell As String
+            Using book As New OfficeOpenXml.ExcelPackage(New FileInfo(form))
+                Dim cells = book.Workbook.Worksheets(1).Cells, cell = cells(cells.First(Function(c) CStr(c.Value) = "Excavation").Start.Row, cells.First(Function(c) CStr(c.Value).StartsWith("Excavator crew")).Start.Column)
+                If typed Is Nothing Then Assert.True(40.0 = cell.Value, cell.Value & "; " & String.Join("; ", seen)) Else typedCell = cell.Address
+            End Using
+            If typed Is Nothing Then Exit For
+            Using pkg As SpreadsheetDocument = SpreadsheetDocument.Open(form, True)
+                pkg.WorkbookPart.WorksheetParts.First().Worksheet.Descendants(Of OX.Cell)().Single(Function(c) c.CellReference.Value = typedCell).CellValue = New OX.CellValue(typed)
+            End Using
+            seen.AddRange(Run("Excel_ImportFromFile", Answer(form)))
+        Next
     End Sub
 
     ''' <summary>
