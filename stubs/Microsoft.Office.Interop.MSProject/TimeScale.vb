@@ -90,7 +90,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Get
                 Dim v As Object = Nothing
                 If owner.Values.TryGetValue(key, v) Then Return v
-                If Not type.EndsWith("TimescaledWork") AndAlso Not type.EndsWith("TimescaledActualWork") Then Return ""
+                If kind Is Nothing Then Return ""
                 Dim assignments = If(TypeOf owner Is Assignment, {CType(owner, Assignment)}, If(TypeOf owner Is Task,
                     CType(owner, Task).Assignments.Items.Where(Function(a) a.Resource.Type = PjResourceTypes.pjResourceTypeWork), CType(owner, Resource).Assignments.Items))
                 Dim work = assignments.Sum(Function(a) InPeriod(a))
@@ -101,7 +101,8 @@ Namespace Microsoft.Office.Interop.MSProject
                     owner.Values(key) = value
                     Return
                 End If
-                ' The value replaces the period's: the assignment's days keep their spread first.
+                ' The value replaces the period's: the assignment's days keep their spread first (read
+                ' all before any is kept, as a kept day changes what the others read).
                 Dim a = CType(owner, Assignment), was = InPeriod(a)
                 If Not Kept(a) Then
                     For Each d In New TimeScaleValues(a, CDate(a.Start), CDate(a.Finish), type, PjTimescaleUnit.pjTimescaleDays, 1).Items.ToDictionary(Function(x) DayKey(x.StartDate), Function(x) x.Value)
