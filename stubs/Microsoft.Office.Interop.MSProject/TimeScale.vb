@@ -109,9 +109,9 @@ Namespace Microsoft.Office.Interop.MSProject
                         If IsNumeric(d.Value) Then a.Values(d.Key) = d.Value
                     Next
                 End If
-                Dim span = Days().Sum(Function(d) Calendar.WorkingMinutes(d, d.AddDays(1)))
-                For Each d In Days()
-                    a.Values(DayKey(d)) = If(span > 0, CDbl(value) * Calendar.WorkingMinutes(d, d.AddDays(1)) / span, CDbl(value) / Days().Count)
+                Dim periodDays = Days(), span = periodDays.Sum(Function(d) Calendar.WorkingMinutes(d, d.AddDays(1)))
+                For Each d In periodDays
+                    a.Values(DayKey(d)) = If(span > 0, CDbl(value) * Calendar.WorkingMinutes(d, d.AddDays(1)) / span, CDbl(value) / periodDays.Count)
                 Next
                 If kind = "Work" Then a.Work = Project.Amount(a.Work) - was + CDbl(value) Else a.ActualWork = Project.Amount(a.ActualWork) - was + CDbl(value)
             End Set
