@@ -261,15 +261,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 Items.Insert(row + copies.Count, c)
                 copies(s) = c
                 For Each a In s.Assignments.Items
-                    Dim r = project.Resources.Items.FirstOrDefault(Function(x) String.Equals(CStr(x.Name), CStr(a.Resource.Name), StringComparison.OrdinalIgnoreCase))
-                    If r Is Nothing Then
-                        r = New Resource(project) With {.UniqueID = project.nextResourceUid, .Type = a.Resource.Type}
-                        For Each kv In a.Resource.Values.Where(Function(v) v.Key <> "Guid")
-                            r.Values(kv.Key) = kv.Value
-                        Next
-                        project.Resources.Insert(r)
-                    End If
-                    Dim n As New Assignment(c, r) With {.UniqueID = project.nextAssignmentUid}
+                    Dim n As New Assignment(c, project.Resources.Matching(a.Resource)) With {.UniqueID = project.nextAssignmentUid}
                     project.nextAssignmentUid += 1
                     For Each kv In a.Values
                         n.Values(kv.Key) = kv.Value
@@ -631,6 +623,19 @@ Namespace Microsoft.Office.Interop.MSProject
                 Items(i).ID = i + 1
             Next
         End Sub
+
+        ''' <summary>The project's resource named as another project's resource, else a copy of that resource.</summary>
+        Friend Function Matching(source As Resource) As Resource
+            Dim r = Items.FirstOrDefault(Function(x) String.Equals(CStr(x.Name), CStr(source.Name), StringComparison.OrdinalIgnoreCase))
+            If r IsNot Nothing Then Return r
+            r = New Resource(project) With {.UniqueID = project.nextResourceUid, .Type = source.Type}
+            For Each kv In source.Values.Where(Function(v) v.Key <> "Guid")
+                r.Values(kv.Key) = kv.Value
+            Next
+            Insert(r)
+            Renumber()
+            Return r
+        End Function
     End Class
 
     Partial Public Class Resource
@@ -948,8 +953,10 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' <summary>The subproject as its master shows it: its open project (opened from its shown
         ''' tasks, as is), else its file's, with what is set on the row on its summary task, what
         ''' is set on its tasks shown in the master and their assignments on those tasks and
-        ''' theirs (by resource), and the links to those tasks: to one another as they are, to
-        ''' other files' tasks as external links (the other file's task, FileTask).</summary>
+        ''' theirs (by resource; an assignment a shown task has gained is added with the file's next
+        ''' UniqueID, its resource found by name or copied, and one it has lost is removed), and the
+        ''' links to those tasks: to one another as they are, to other files' tasks as external
+        ''' links (the other file's task, FileTask).</summary>
         Friend Function Merged() As Project
             Dim app = Row.Parent.App
             Dim p = app.Projects.Items.FirstOrDefault(Function(o) String.Equals(o.FullName, Path, StringComparison.OrdinalIgnoreCase))
@@ -965,6 +972,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Next
             For Each pair In pairs
                 If pair.Key IsNot Row Then
+                    pair.Value.Assignments.Items.RemoveAll(Function(b) Not pair.Key.Assignments.Items.Any(Function(a) String.Equals(a.ResourceName, b.ResourceName, StringComparison.OrdinalIgnoreCase)))
                     pair.Value.TaskDependencies.Items.Clear()
                     For Each k In pair.Value.Values.Keys.Where(Function(x) x.StartsWith("~ext")).ToList()
                         pair.Value.Values.Remove(k)
@@ -983,7 +991,12 @@ Namespace Microsoft.Office.Interop.MSProject
                 Next
                 For Each a In pair.Key.Assignments.Items
                     Dim b = pair.Value.Assignments.Items.FirstOrDefault(Function(o) String.Equals(o.ResourceName, a.ResourceName, StringComparison.OrdinalIgnoreCase))
-                    If b Is Nothing Then Continue For
+                    If b Is Nothing AndAlso pair.Key Is Row Then Continue For
+                    If b Is Nothing Then
+                        b = New Assignment(pair.Value, p.Resources.Matching(a.Resource)) With {.UniqueID = p.nextAssignmentUid}
+                        p.nextAssignmentUid += 1
+                        pair.Value.Assignments.Items.Add(b)
+                    End If
                     For Each v In a.Values.ToList()
                         b.Values(v.Key) = v.Value
                     Next

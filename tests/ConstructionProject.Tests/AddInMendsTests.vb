@@ -306,7 +306,8 @@ Public Class AddInMendsTests
     ''' Updating the project cards of a saved master project gives its inserted project's row the
     ''' value of the task field paired with each project field; saved with the master, it reaches
     ''' the subproject's file, and the second subproject's (after a first whose row is named apart
-    ''' from its file).
+    ''' from its file), as do an assignment added to a shown task (with the file's next UniqueID)
+    ''' and one removed from it.
     ''' </summary>
     <Fact>
     Public Sub ProjectCardsGiveTheSubprojectTaskThePairedFieldsValue()
@@ -333,9 +334,13 @@ Public Class AddInMendsTests
         End Try
 
         Assert.Equal("Card", task.Text4)
+        Dim excavation = App.ActiveProject.Tasks.Cast(Of MSProject.Task)().ElementAt(task.Index + 1)
+        excavation.Assignments(1).Delete()
+        excavation.Assignments.Add(ResourceID:=App.ActiveProject.Resources.Add("Setka").ID)
         App.FileSave()
         App.FileOpenEx(subproject)
         Assert.Equal("Card", CStr(App.ActiveProject.ProjectSummaryTask.Text4))
+        Assert.Equal({"Setka 1048580"}, App.ActiveProject.Tasks("Excavation").Assignments.Cast(Of MSProject.Assignment)().Select(Function(a) a.ResourceName & " " & a.UniqueID))
         App.FileOpenEx(second)
         Assert.Equal("Roof card", CStr(App.ActiveProject.ProjectSummaryTask.Text4))
     End Sub
