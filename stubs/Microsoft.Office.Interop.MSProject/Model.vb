@@ -991,8 +991,8 @@ Namespace Microsoft.Office.Interop.MSProject
                 Next
                 For Each a In pair.Key.Assignments.Items
                     Dim b = pair.Value.Assignments.Items.FirstOrDefault(Function(o) String.Equals(o.ResourceName, a.ResourceName, StringComparison.OrdinalIgnoreCase))
-                    If b Is Nothing AndAlso pair.Key Is Row Then Continue For
                     If b Is Nothing Then
+                        If pair.Key Is Row Then Continue For
                         b = New Assignment(pair.Value, p.Resources.Matching(a.Resource)) With {.UniqueID = p.nextAssignmentUid}
                         p.nextAssignmentUid += 1
                         pair.Value.Assignments.Items.Add(b)
