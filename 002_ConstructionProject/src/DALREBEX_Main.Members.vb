@@ -261,8 +261,8 @@ Partial Public NotInheritable Class DALREBEX_Main
     ''' Makes the project a construction project (Процедура добавления доп.полей): each custom field
     ''' named by a resource "tmpl_CF_&lt;Field&gt;" (a resource field when it ends in "_Res") gets that
     ''' name, the value lists of the task type (Text29) and of the units (Text30) get their default
-    ''' values, and the summary task's Flag18 marks the project. False (with the reason) when a step
-    ''' fails.
+    ''' values, the summary task's Flag18 marks the project and its new tasks are not estimated.
+    ''' False (with the reason) when a step fails.
     ''' </summary>
     Public Shared Function CopySMRprjFieldsAndViewsIntoTargetProject(pj As Project) As Boolean
         If pj Is Nothing Then Return False
@@ -283,6 +283,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                 If Not CheckAndAddMeasure(pair(0), pj) Then Return False
             Next
             pj.ProjectSummaryTask.Flag18 = True
+            pj.NewTasksEstimated = False
             Return True
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)

@@ -146,8 +146,8 @@ Public Class SmetaDalrebexTests
 
     ''' <summary>
     ''' Converting the open project to a construction project names the custom fields after the
-    ''' template's aliases, fills the work-kind and unit lists, marks the project, and, once the
-    ''' user agrees, applies the construction Gantt view.
+    ''' template's aliases, fills the work-kind and unit lists, marks the project (its new tasks
+    ''' not estimated), and, once the user agrees, applies the construction Gantt view.
     ''' </summary>
     <Fact>
     Public Sub ConvertExistingProjectAddsTheFieldsListsAndAliases()
@@ -162,6 +162,7 @@ Public Class SmetaDalrebexTests
 
         Assert.Equal({"message:" & String.Format(DalrebexMessages.ThisAddin_ConvertPj, vbCrLf)}, seen)
         Assert.True(CBool(pj.ProjectSummaryTask.Flag18))
+        Assert.False(CBool(pj.Tasks.Add("Оплата").Estimated))
         Assert.Equal(DalrebexNames.tmpl_VIEW_MainGantt, CStr(pj.CurrentView))
         Assert.Equal(DalrebexNames.tmpl_CF_Number20, App.CustomFieldGetName(MSProject.PjCustomField.pjCustomTaskNumber20))
         Assert.Equal(DalrebexNames.tmpl_CF_Text22, App.CustomFieldGetName(MSProject.PjCustomField.pjCustomTaskText22))
