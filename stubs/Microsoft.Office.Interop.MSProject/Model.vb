@@ -275,7 +275,6 @@ Namespace Microsoft.Office.Interop.MSProject
                 Next
             Next
             Renumber()
-            project.Resources.Renumber()
             project.Saved = False
             Return copies.Count
         End Function
