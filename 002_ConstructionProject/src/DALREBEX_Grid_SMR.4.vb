@@ -53,10 +53,10 @@ Partial Public Class DALREBEX_Grid_SMR
                                                 ' below cannot divide by zero. This changes the
                                                 ' project.
                                                 If subasg.Work.Equals(0.0) Then subasg.Work = 1
-                                                ' val is the ratio of new to current quantity and
-                                                ' scales the sibling subtasks below. For example,
-                                                ' 150 / 100 gives 1.5.
-                                                val = FvalueNew / subasg.Work
+                                                ' val is the ratio of new to current quantity (Work
+                                                ' is quantity × WorkScaler) and scales the sibling
+                                                ' subtasks below. For example, 150 / 100 gives 1.5.
+                                                val = FvalueNew * WorkScaler / subasg.Work
 
                                                 ' Durations are in minutes, so this tests for more
                                                 ' than one working day. The rate is volume per day:
@@ -110,9 +110,9 @@ Partial Public Class DALREBEX_Grid_SMR
                                                         stsk.Number17 = TR
 
                                                         ' The subordinate quantity scales with the main one.
-                                                        ' With Work 40 and val 1.5 it becomes 60. cancel is
-                                                        ' overwritten on each call.
-                                                        cancel = AssgFV_Changing(subasg, subasg.Work * val, TR)
+                                                        ' With quantity 40 (Work 40 × WorkScaler) and val 1.5
+                                                        ' it becomes 60. cancel is overwritten on each call.
+                                                        cancel = AssgFV_Changing(subasg, subasg.Work / WorkScaler * val, TR)
                                                         Exit For
                                                     End If
                                                 Next

@@ -156,6 +156,7 @@ Public Class HostAnswersTests
     ''' predecessors' "*" row links it to them. A finish picked in the
     ''' row of a project scheduled from its finish, answered No (Must Finish On), is where the task finishes;
     ''' one later than its finish answered Yes leaves it and its row where it was; Escape drops an edit.
+    ''' The foundation made a group led by its excavation (Flag20), its volume doubled doubles the footings' payment.
     ''' </summary>
     <Fact>
     Public Sub WorksRowEditsItsOwnTaskAfterAnInsert()
@@ -233,6 +234,20 @@ Public Class HostAnswersTests
         End Using
         Assert.Equal({5000.0, 20000.0}, {CDbl(footings.Assignments(1).Cost10), CDbl(advance.Cost10)})
         Assert.Contains(3, footings.PredecessorTasks.Cast(Of Microsoft.Office.Interop.MSProject.Task)().Select(Function(t) CInt(t.ID)))
+
+        ' The foundation led by its excavation's 24 hours: 48 typed in its row doubles the footings' payment.
+        Dim excavation = App.ActiveProject.Tasks(2)
+        App.ActiveProject.Tasks(1).Flag20 = True
+        excavation.Flag20 = True
+        excavation.Assignments(1).Flag20 = True
+        footings.Cost9 = 0.0 ' nothing received, as a file gives it
+        grid = works.SGrid_SMR
+        grid.SelectElement(grid.Rows(0).Cells(grid.Columns("FValue").Index))
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New KeyPressEventArgs("4"c)})
+        editor = grid.Controls.OfType(Of TextBox)().Single()
+        editor.Text = "48"
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(editor, {New KeyEventArgs(Keys.Enter)})
+        Assert.Equal({48.0 * 60, 10000.0, 10000.0}, {CDbl(excavation.Assignments(1).Work), CDbl(footings.Cost10), CDbl(footings.Assignments(1).Cost10)})
     End Sub
 
     ''' <summary>"Показать отчёт" in the works of the project's last task writes that task's row.</summary>
