@@ -10,9 +10,10 @@
 ' with assignments costs theirs (Fields.vb: from the resources' rates) plus its fixed cost and
 ' works theirs of work resources; a summary task, and the project summary task, spans its children
 ' (a summary task as this calculation places them, before its successors are placed), adds their
-' work and cost to its own and is as complete as they are, weighted by their durations,
-' at any time (GetValue). With automatic calculation (the host's default) a change of a
-' task's dates, duration, constraint or links, or of the project's start, does the same at once
+' work and cost to its own, is as complete as they are, weighted by their durations, and
+' has their cost totals (Cost4-Cost10) summed, at any time (GetValue). With automatic
+' calculation (the host's default) a change of a task's dates, duration, constraint or links,
+' or of the project's start, does the same at once
 ' (Recalculate); a task's assignments, a summary's too, move with it (MoveAssignments), and when
 ' its duration changes their work follows it (WorkFollowsDuration).
 Namespace Microsoft.Office.Interop.MSProject
@@ -83,8 +84,14 @@ Namespace Microsoft.Office.Interop.MSProject
 
         ''' <summary>As the host gives them at any time: a task's work, actual work and cost summed afresh
         ''' (SumAssignments), its remaining work its work less its actual work and its % work complete
-        ''' the share of its work done, and a summary task's % complete its children's weighted by their durations.</summary>
+        ''' the share of its work done, and a summary task's % complete its children's weighted by their durations
+        ''' and its cost totals (Cost4-Cost10) its children's summed (what is set there is not kept; its unit
+        ''' prices, Cost1-Cost3, are as set).</summary>
         Friend Overrides Function GetValue(name As String) As Object
+            If CostTotals.Contains(name, StringComparer.OrdinalIgnoreCase) Then
+                Dim subtasks = OutlineChildren.Items
+                If subtasks.Count > 0 Then Return subtasks.Sum(Function(c) MSProject.Project.Amount(c.GetValue(name)))
+            End If
             If {"Work", "Cost", "ActualWork", "RemainingWork", "PercentWorkComplete"}.Contains(name, StringComparer.OrdinalIgnoreCase) Then SumAssignments()
             If name.Equals("RemainingWork", StringComparison.OrdinalIgnoreCase) Then Return MSProject.Project.Amount(Stored("Work")) - MSProject.Project.Amount(Stored("ActualWork"))
             If name.Equals("PercentWorkComplete", StringComparison.OrdinalIgnoreCase) AndAlso MSProject.Project.Amount(Stored("Work")) > 0 Then Return Math.Round(MSProject.Project.Amount(Stored("ActualWork")) / MSProject.Project.Amount(Stored("Work")) * 100)
@@ -94,6 +101,8 @@ Namespace Microsoft.Office.Interop.MSProject
             End If
             Return MyBase.GetValue(name)
         End Function
+
+        Private Shared ReadOnly CostTotals As String() = {"Cost4", "Cost5", "Cost6", "Cost7", "Cost8", "Cost9", "Cost10"}
 
         ''' <summary>A task with assignments costs theirs plus its fixed cost and works (and has done) theirs of work
         ''' resources; a summary task, and the project summary task, adds its children's work, actual work and cost

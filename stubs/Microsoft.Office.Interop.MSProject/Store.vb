@@ -96,10 +96,15 @@ Namespace Microsoft.Office.Interop.MSProject
     Public MustInherit Class _FieldStore
         Friend ReadOnly Values As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
 
+        ''' <summary>The value kept, else the default; as the host gives them, a cost field (Cost1-10, the
+        ''' baseline costs, Cost, FixedCost, ActualCost...) and a percent complete are Doubles, whatever number
+        ''' was set, never set or read from a file.</summary>
         Friend Overridable Function GetValue(name As String) As Object
             Dim v As Object = Nothing
-            If Values.TryGetValue(name, v) Then Return v
-            Return FieldTable.DefaultValue(name)
+            If Not Values.TryGetValue(name, v) Then v = FieldTable.DefaultValue(name)
+            If Not TypeOf v Is Double AndAlso Not TypeOf v Is String AndAlso Not TypeOf v Is Boolean AndAlso IsNumeric(v) AndAlso
+               {"Cost", "PercentComplete", "PercentWorkComplete", "PhysicalPercentComplete"}.Contains(FieldTable.Kind(name)) Then Return CDbl(v)
+            Return v
         End Function
 
         ''' <summary>Sets a field as the object model does: text on a date, duration, number, cost or

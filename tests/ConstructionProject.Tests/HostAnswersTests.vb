@@ -80,8 +80,11 @@ Public Class HostAnswersTests
         End Using
 
         Dim excavation = App.ActiveProject.Tasks(2)
-        Assert.Equal({1.0, 1440.0}, {CDbl(excavation.Assignments(1).Number19), CDbl(excavation.Baseline5Work)})
+        Assert.Equal(1.0, CDbl(excavation.Assignments(1).Number19))
         Assert.Equal({10.0, 50.0, 20.0, 20000.0, 24000.0}, {CDbl(concrete.Number20), CDbl(concrete.Cost5), CDbl(subcontract.Number20), CDbl(subcontract.Cost5), CDbl(subcontract.Cost8)})
+        ' The project summary's cost in is the sum of its rows'.
+        Dim rows = App.ActiveProject.Tasks.Cast(Of Microsoft.Office.Interop.MSProject.Task)().Where(Function(t) Not t.Summary)
+        Assert.Equal({20000.0, 20000.0}, {rows.Sum(Function(t) CDbl(t.Cost5)), CDbl(App.ActiveProject.ProjectSummaryTask.Cost5)})
 
         ' Half done (the task's % complete), with a crew and a material the works form added as followers (Flag16).
         Dim masons = App.ActiveProject.Resources.Add("Каменщики")
@@ -101,6 +104,7 @@ Public Class HostAnswersTests
         End Using
 
         Assert.Equal({20.0, 10000.0, 1600.0}, {CDbl(subcontract.Number20), CDbl(cement.Number20), CDbl(crew.Number20)})
+        Assert.Equal(1440.0, CDbl(excavation.Baseline5Work)) ' saved by a calculation of a project with a cost in (Cost5)
         For Each follower In {crew, cement}
             Assert.Equal({CDbl(follower.Cost5) / 2, CDbl(follower.Cost8) / 2}, {CDbl(follower.Cost4), CDbl(follower.Cost7)})
         Next

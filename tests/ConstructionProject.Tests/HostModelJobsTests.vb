@@ -319,12 +319,25 @@ Public Class HostModelJobsTests
         Dim d = Function(day As Date) day.ToShortDateString
         Assert.Equal({$"Оплата за период с {d(#3/24/2025#)} по {d(#4/1/2025#)}", $"Оплата за период с {d(#4/1/2025#)} по {d(#5/1/2025#)}", $"Окончательный расчет {10.0:N1}%"}, paid.Select(Function(t) t.Name))
 
+        ' The advance, a payment of the subcontractor whose amount is set on it and its assignment, not paid (no Cost9):
+        ' the payments form gives it its share of the subcontractor's works, and the calculation keeps its amount.
+        Dim advance = pj.Tasks.Cast(Of MSProject.Task)().Single(Function(t) t.Name = "Аванс подрядчику")
+        advance.Text29 = "Платеж"
+        Dim advanced = advance.Assignments.Add(, firm.ID)
+        advanced.Flag20 = True
+        advanced.Cost10 = 20000
+        advance.Cost10 = 20000
+        Using form As New DALREBEX_Grid_Payments(advance)
+            form.Show()
+        End Using
+
         walls.Duration = 20 * 480
         Using answerer As New DialogAnswerer(Sub(f) f.Close())
             Call New DALREBEX_Ribbon().Btn1_PjCalc_Click(Nothing)
             Assert.DoesNotContain("FeedBack", answerer.Seen)
         End Using
         Assert.Equal({27000.0, 108000.0, 15000.0}, paid.Select(Function(t) CDbl(t.Cost10)))
+        Assert.Equal({20000.0, 20000.0}, {CDbl(advance.Cost10), CDbl(advanced.Cost10)})
     End Sub
 
     ''' <summary>
