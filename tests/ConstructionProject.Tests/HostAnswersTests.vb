@@ -244,7 +244,6 @@ Public Class HostAnswersTests
         App.ActiveProject.Tasks(1).Flag20 = True
         excavation.Flag20 = True
         excavation.Assignments(1).Flag20 = True
-        footings.Cost9 = 0.0 ' nothing received, as a file gives it
         grid = works.SGrid_SMR
         grid.SelectElement(grid.Rows(0).Cells(grid.Columns("FValue").Index))
         GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New KeyPressEventArgs("4"c)})
