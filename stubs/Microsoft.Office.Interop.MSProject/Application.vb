@@ -113,7 +113,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 Dim c As New Cell With {.FieldID = cursorField}
                 If _active IsNot Nothing AndAlso CStr(_active.CurrentView).StartsWith("Resource", StringComparison.OrdinalIgnoreCase) Then
                     If cursorRow >= 1 AndAlso cursorRow <= _active.Resources.Count Then c.Resource = _active.Resources.Items(cursorRow - 1)
-                ElseIf _active IsNot Nothing AndAlso cursorRow >= 1 AndAlso cursorRow <= _active.Tasks.Count Then
+                ElseIf _active IsNot Nothing AndAlso cursorRow >= 1 AndAlso cursorRow <= _active.Tasks.Items.Count Then
                     c.Task = _active.Tasks.Items(cursorRow - 1)
                 End If
                 Return c
@@ -131,7 +131,7 @@ Namespace Microsoft.Office.Interop.MSProject
                         s.Tasks.Items.AddRange(If(filter Is Nothing, _active.Tasks.Items, filter.Shown(_active)))
                     Else
                         For row = Math.Min(cursorRow, cursorRow + extendRows) To Math.Max(cursorRow, cursorRow + extendRows)
-                            If row >= 1 AndAlso row <= _active.Tasks.Count Then s.Tasks.Items.Add(_active.Tasks.Items(row - 1))
+                            If row >= 1 AndAlso row <= _active.Tasks.Items.Count Then s.Tasks.Items.Add(_active.Tasks.Items(row - 1))
                         Next
                     End If
                     s.Resources = New Resources(_active)
@@ -304,7 +304,7 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Function ConsolidateProjects(Filenames As String, Optional NewWindow As Object = Nothing, Optional AttachToSources As Object = Nothing,
                                             Optional PoolResources As Object = Nothing, Optional HideSubtasks As Object = Nothing) As Boolean
             Dim target = _active
-            Dim row = If(target Is Nothing, 1, Math.Min(cursorRow, target.Tasks.Count + 1))
+            Dim row = If(target Is Nothing, 1, Math.Min(cursorRow, target.Tasks.Items.Count + 1))
             If target Is Nothing OrElse (Given(NewWindow) AndAlso CBool(NewWindow)) Then
                 target = AddProject(New Project(Me))
                 row = 1

@@ -10,7 +10,7 @@ Namespace Microsoft.Office.Interop.MSProject
         Implements IEnumerable
         Friend ReadOnly Items As New List(Of T)
 
-        Public ReadOnly Property Count As Integer
+        Public Overridable ReadOnly Property Count As Integer
             Get
                 Return Items.Count
             End Get
@@ -195,6 +195,14 @@ Namespace Microsoft.Office.Interop.MSProject
                     Throw New ArgumentException("No task named " & CStr(Index))
                 End If
                 Return If(Me Is project.Tasks, Own(), Items)(CInt(Index) - 1)
+            End Get
+        End Property
+
+        ''' <summary>As many as Item reaches by ID: in a project's tasks, its own tasks (Own); in
+        ''' other collections, its rows.</summary>
+        Public Overrides ReadOnly Property Count As Integer
+            Get
+                Return If(Me Is project.Tasks, Own(), Items).Count
             End Get
         End Property
 
@@ -480,7 +488,7 @@ Namespace Microsoft.Office.Interop.MSProject
             _project.Tasks.InsertCopies(source, Index, OutlineLevel)
             s.Shown = New Dictionary(Of Task, Integer)
             s.Start = CDate(source.ProjectStart)
-            For i = 0 To source.Tasks.Count - 1
+            For i = 0 To source.Tasks.Items.Count - 1
                 Dim t = _project.Tasks.Items(Index + i)
                 t.Values("Project") = source.Project
                 t.ID = source.Tasks.Items(i).ID

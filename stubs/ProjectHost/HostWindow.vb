@@ -161,7 +161,7 @@ Friend Class HostWindow
                     taskList.Items.Add(row)
                 Next
             End If
-            statusText.Text = p.FullName & "  |  " & p.Tasks.Count & " tasks, " & p.Resources.Count & " resources" &
+            statusText.Text = p.FullName & "  |  " & p.Tasks.Cast(Of Object)().Count() & " tasks, " & p.Resources.Count & " resources" &
                 If(addIn Is Nothing, "  |  no add-in", "")
             Dim current = If(OnResources(), CObj(app.ActiveCell.Resource), app.ActiveCell.Task)
             For Each row As ListViewItem In taskList.Items
