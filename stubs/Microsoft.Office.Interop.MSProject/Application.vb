@@ -220,15 +220,22 @@ Namespace Microsoft.Office.Interop.MSProject
             ' A subproject shown in an open master is open there: its project, with what the master shows of it.
             Dim shown = Projects.Items.SelectMany(Function(m) m.Subprojects.Items).FirstOrDefault(
                 Function(s) s.Shown IsNot Nothing AndAlso s.Row.Index > 0 AndAlso String.Equals(s.Path, path, StringComparison.OrdinalIgnoreCase))
+            Dim p = Load(path, shown)
+            If shown IsNot Nothing Then shown.SourceProject = p
+            RaiseOpened(p)
+            Return True
+        End Function
+
+        ''' <summary>A file's project as FileOpenEx opens it, without its open event, made the active
+        ''' project: a subproject's as its master shows it (Subproject.Merged) when one is given.</summary>
+        Friend Function Load(path As String, shown As Subproject) As Project
             Dim p = If(shown Is Nothing, New Project(Me), shown.Merged())
-            If shown Is Nothing Then Mspdi.Read(p, path) Else shown.SourceProject = p
+            If shown Is Nothing Then Mspdi.Read(p, path)
             p.RollUpSummaries()
             p.Name = IO.Path.GetFileName(path)
             p.Path = IO.Path.GetDirectoryName(path)
             p.Saved = True
-            AddProject(p)
-            RaiseOpened(p)
-            Return True
+            Return AddProject(p)
         End Function
 
         Public Function FileOpen(Optional Name As Object = Nothing, Optional [ReadOnly] As Object = Nothing, Optional Merge As Object = Nothing,
@@ -281,10 +288,13 @@ Namespace Microsoft.Office.Interop.MSProject
             ElseIf Save = PjSaveType.pjPromptSave AndAlso Not AskSave(p) Then
                 Return False
             End If
-            Dim i = Projects.Items.IndexOf(p)
-            Projects.Items.RemoveAt(i)
-            If i < Windows2.Count Then Windows2.Items.RemoveAt(i)
-            For Each s In Projects.Items.SelectMany(Function(m) m.Subprojects.Items).Where(Function(x) x.SourceProject Is p).ToList()
+            ' The projects loaded for its subprojects (SourceProject) are closed with it.
+            For Each q In {p}.Concat(p.Subprojects.Items.Where(Function(x) x.ForMaster).Select(Function(x) x.Source)).Where(Function(x) Projects.Items.Contains(x)).ToList()
+                Dim i = Projects.Items.IndexOf(q)
+                Projects.Items.RemoveAt(i)
+                If i < Windows2.Count Then Windows2.Items.RemoveAt(i)
+            Next
+            For Each s In Projects.Items.SelectMany(Function(m) m.Subprojects.Items).Where(Function(x) x.Source Is p).ToList()
                 s.Reshow()
             Next
             ActiveProject = If(Projects.Count > 0, Projects.Items(Projects.Count - 1), Nothing)

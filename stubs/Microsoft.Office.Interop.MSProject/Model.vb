@@ -479,8 +479,8 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' and the other tasks shown are joined (JoinExternalLinks).</summary>
         Public Sub OutlineShowSubTasks()
             Dim s = _project.Subprojects.Items.FirstOrDefault(Function(x) x.Row Is Me)
-            If s Is Nothing OrElse s.Shown IsNot Nothing OrElse (s.SourceProject Is Nothing AndAlso Not IO.File.Exists(s.Path)) Then Return
-            Dim source = s.SourceProject
+            If s Is Nothing OrElse s.Shown IsNot Nothing OrElse (s.Source Is Nothing AndAlso Not IO.File.Exists(s.Path)) Then Return
+            Dim source = s.Source
             If source Is Nothing Then
                 source = New Project(_project.App) With {.Name = IO.Path.GetFileName(s.Path)}
                 Mspdi.Read(source, s.Path)
@@ -944,8 +944,31 @@ Namespace Microsoft.Office.Interop.MSProject
     Public Class Subproject
         Public Property Index As Integer
         Public Property Path As String
-        ''' <summary>The subproject's project once its file is opened while it is shown (FileOpenEx).</summary>
+        ''' <summary>The subproject's project: once its file is opened while it is shown (FileOpenEx),
+        ''' that project; else, as the host loads an inserted project for its master, its file's open
+        ''' project, or the project as the master shows it (Merged) loaded as FileOpenEx loads a file
+        ''' (Load) but with no open event and the active project kept (ForMaster): closed, the master
+        ''' shows it again (Reshow); it is closed with the master.</summary>
         Public Property SourceProject As Project
+            Get
+                If Source IsNot Nothing OrElse Row.Index = 0 OrElse Not IO.File.Exists(Path) Then Return Source
+                Dim app = Row.Parent.App
+                Dim open = app.Projects.Items.FirstOrDefault(Function(o) String.Equals(o.FullName, Path, StringComparison.OrdinalIgnoreCase))
+                If open IsNot Nothing Then Return open
+                Dim active = app.ActiveProject
+                Source = app.Load(Path, Me)
+                ForMaster = True
+                app.ActiveProject = active
+                Return Source
+            End Get
+            Set(value As Project)
+                Source = value
+            End Set
+        End Property
+        Friend Source As Project
+        ''' <summary>Source was loaded for the master, which shows it: the master's save writes its
+        ''' shown tasks into it (Merged).</summary>
+        Friend ForMaster As Boolean
         Friend Row As Task
         Friend Shown As Dictionary(Of Task, Integer)
         Friend Start As Date
@@ -957,8 +980,9 @@ Namespace Microsoft.Office.Interop.MSProject
             Mspdi.Write(Merged(), Path)
         End Sub
 
-        ''' <summary>The subproject as its master shows it: its open project (opened from its shown
-        ''' tasks, as is), else its file's, with what is set on the row on its summary task, what
+        ''' <summary>The subproject as its master shows it: its open project (as is when opened from
+        ''' its shown tasks, FileOpenEx, not when loaded for the master, ForMaster), else its file's,
+        ''' with what is set on the row on its summary task, what
         ''' is set on its tasks shown in the master and their assignments on those tasks and
         ''' theirs (by resource; an assignment a shown task has gained is added with the file's next
         ''' UniqueID, its resource found by name or copied, and one it has lost is removed), and the
@@ -967,7 +991,7 @@ Namespace Microsoft.Office.Interop.MSProject
         Friend Function Merged() As Project
             Dim app = Row.Parent.App
             Dim p = app.Projects.Items.FirstOrDefault(Function(o) String.Equals(o.FullName, Path, StringComparison.OrdinalIgnoreCase))
-            If p IsNot Nothing AndAlso p Is SourceProject Then Return p
+            If p IsNot Nothing AndAlso p Is Source AndAlso Not ForMaster Then Return p
             If p Is Nothing Then
                 p = New Project(app) With {.Name = IO.Path.GetFileName(Path)}
                 Mspdi.Read(p, Path)
@@ -1028,7 +1052,8 @@ Namespace Microsoft.Office.Interop.MSProject
                 Shown = Nothing
                 Row.OutlineShowSubTasks()
             End If
-            SourceProject = Nothing
+            Source = Nothing
+            ForMaster = False
         End Sub
     End Class
 

@@ -307,7 +307,9 @@ Public Class AddInMendsTests
     ''' value of the task field paired with each project field; saved with the master, it reaches
     ''' the subproject's file, and the second subproject's (after a first whose row is named apart
     ''' from its file), as do an assignment added to a shown task (with the file's next UniqueID)
-    ''' and one removed from it.
+    ''' and one removed from it. "Расчет проекта" runs on the master, first subproject shown and
+    ''' second collapsed, with no message (both shown, their tasks counted as the master's rows
+    ''' overflow its progress).
     ''' </summary>
     <Fact>
     Public Sub ProjectCardsGiveTheSubprojectTaskThePairedFieldsValue()
@@ -322,6 +324,14 @@ Public Class AddInMendsTests
         task.Name = "Steel frame"
         task.Text3 = "Card"
         App.ActiveProject.Tasks(5).Text3 = "Roof card"
+        task.OutlineShowSubTasks()
+        For Each construction In {App.ActiveProject.ProjectSummaryTask, task, App.ActiveProject.Tasks(5)}
+            construction.Flag18 = True
+        Next
+        Using answerer As New DialogAnswerer(Sub(f) f.Close())
+            Call New DALREBEX_Ribbon().Btn1_PjCalc_Click(Nothing)
+            Assert.Empty(answerer.Seen.Where(Function(s) s <> NameOf(ShowProgress)))
+        End Using
         Dim saved = {SM.CustomFields, SM.TaskCustomFields}
         Try
             SM.CustomFields = "Text4"
@@ -337,7 +347,9 @@ Public Class AddInMendsTests
         Dim excavation = App.ActiveProject.Tasks.Cast(Of MSProject.Task)().ElementAt(task.Index + 1)
         excavation.Assignments(1).Delete()
         excavation.Assignments.Add(ResourceID:=App.ActiveProject.Resources.Add("Setka").ID)
-        App.FileSave()
+        Using New DialogAnswerer(Sub(f) f.DialogResult = DialogResult.No)
+            App.FileSave()
+        End Using
         App.FileOpenEx(subproject)
         Assert.Equal("Card", CStr(App.ActiveProject.ProjectSummaryTask.Text4))
         Assert.Equal({"Setka 1048580"}, App.ActiveProject.Tasks("Excavation").Assignments.Cast(Of MSProject.Assignment)().Select(Function(a) a.ResourceName & " " & a.UniqueID))
