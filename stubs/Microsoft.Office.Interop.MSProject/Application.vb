@@ -113,7 +113,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 Dim c As New Cell With {.FieldID = cursorField}
                 If _active IsNot Nothing AndAlso CStr(_active.CurrentView).StartsWith("Resource", StringComparison.OrdinalIgnoreCase) Then
                     If cursorRow >= 1 AndAlso cursorRow <= _active.Resources.Count Then c.Resource = _active.Resources.Items(cursorRow - 1)
-                ElseIf _active IsNot Nothing AndAlso cursorRow >= 1 AndAlso cursorRow <= _active.Tasks.Count Then
+                ElseIf _active IsNot Nothing AndAlso cursorRow >= 1 AndAlso cursorRow <= _active.Tasks.Items.Count Then
                     c.Task = _active.Tasks.Items(cursorRow - 1)
                 End If
                 Return c
@@ -131,7 +131,7 @@ Namespace Microsoft.Office.Interop.MSProject
                         s.Tasks.Items.AddRange(If(filter Is Nothing, _active.Tasks.Items, filter.Shown(_active)))
                     Else
                         For row = Math.Min(cursorRow, cursorRow + extendRows) To Math.Max(cursorRow, cursorRow + extendRows)
-                            If row >= 1 AndAlso row <= _active.Tasks.Count Then s.Tasks.Items.Add(_active.Tasks.Items(row - 1))
+                            If row >= 1 AndAlso row <= _active.Tasks.Items.Count Then s.Tasks.Items.Add(_active.Tasks.Items(row - 1))
                         Next
                     End If
                     s.Resources = New Resources(_active)
@@ -220,15 +220,22 @@ Namespace Microsoft.Office.Interop.MSProject
             ' A subproject shown in an open master is open there: its project, with what the master shows of it.
             Dim shown = Projects.Items.SelectMany(Function(m) m.Subprojects.Items).FirstOrDefault(
                 Function(s) s.Shown IsNot Nothing AndAlso s.Row.Index > 0 AndAlso String.Equals(s.Path, path, StringComparison.OrdinalIgnoreCase))
+            Dim p = Load(path, shown)
+            If shown IsNot Nothing Then shown.SourceProject = p
+            RaiseOpened(p)
+            Return True
+        End Function
+
+        ''' <summary>A file's project as FileOpenEx opens it, without its open event, made the active
+        ''' project: a subproject's as its master shows it (Subproject.Merged) when one is given.</summary>
+        Friend Function Load(path As String, shown As Subproject) As Project
             Dim p = If(shown Is Nothing, New Project(Me), shown.Merged())
-            If shown Is Nothing Then Mspdi.Read(p, path) Else shown.SourceProject = p
+            If shown Is Nothing Then Mspdi.Read(p, path)
             p.RollUpSummaries()
             p.Name = IO.Path.GetFileName(path)
             p.Path = IO.Path.GetDirectoryName(path)
             p.Saved = True
-            AddProject(p)
-            RaiseOpened(p)
-            Return True
+            Return AddProject(p)
         End Function
 
         Public Function FileOpen(Optional Name As Object = Nothing, Optional [ReadOnly] As Object = Nothing, Optional Merge As Object = Nothing,
@@ -281,10 +288,13 @@ Namespace Microsoft.Office.Interop.MSProject
             ElseIf Save = PjSaveType.pjPromptSave AndAlso Not AskSave(p) Then
                 Return False
             End If
-            Dim i = Projects.Items.IndexOf(p)
-            Projects.Items.RemoveAt(i)
-            If i < Windows2.Count Then Windows2.Items.RemoveAt(i)
-            For Each s In Projects.Items.SelectMany(Function(m) m.Subprojects.Items).Where(Function(x) x.SourceProject Is p).ToList()
+            ' The projects loaded for its subprojects (SourceProject) are closed with it.
+            For Each q In {p}.Concat(p.Subprojects.Items.Where(Function(x) x.ForMaster).Select(Function(x) x.Source)).Where(Function(x) Projects.Items.Contains(x)).ToList()
+                Dim i = Projects.Items.IndexOf(q)
+                Projects.Items.RemoveAt(i)
+                If i < Windows2.Count Then Windows2.Items.RemoveAt(i)
+            Next
+            For Each s In Projects.Items.SelectMany(Function(m) m.Subprojects.Items).Where(Function(x) x.Source Is p).ToList()
                 s.Reshow()
             Next
             ActiveProject = If(Projects.Count > 0, Projects.Items(Projects.Count - 1), Nothing)
@@ -304,7 +314,7 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Function ConsolidateProjects(Filenames As String, Optional NewWindow As Object = Nothing, Optional AttachToSources As Object = Nothing,
                                             Optional PoolResources As Object = Nothing, Optional HideSubtasks As Object = Nothing) As Boolean
             Dim target = _active
-            Dim row = If(target Is Nothing, 1, Math.Min(cursorRow, target.Tasks.Count + 1))
+            Dim row = If(target Is Nothing, 1, Math.Min(cursorRow, target.Tasks.Items.Count + 1))
             If target Is Nothing OrElse (Given(NewWindow) AndAlso CBool(NewWindow)) Then
                 target = AddProject(New Project(Me))
                 row = 1
