@@ -211,6 +211,12 @@ Namespace Microsoft.Office.Interop.MSProject
                                    Optional IgnoreReadOnlyRecommended As Object = Nothing, Optional XMLName As Object = Nothing,
                                    Optional DoNotLoadFromEnterprise As Object = Nothing) As Boolean
             Dim path = FileOf(CStr(Name))
+            ' One loaded only for its master (Subproject.SourceProject) is opened afresh, as the master shows it now.
+            For Each s In Projects.Items.SelectMany(Function(m) m.Subprojects.Items).Where(Function(x) x.ForMaster AndAlso Projects.Items.Contains(x.Source) AndAlso String.Equals(x.Path, path, StringComparison.OrdinalIgnoreCase)).ToList()
+                Unload(s.Source)
+                s.Source = Nothing
+                s.ForMaster = False
+            Next
             For Each open In Projects.Items
                 If String.Equals(open.FullName, path, StringComparison.OrdinalIgnoreCase) Then
                     ActiveProject = open
@@ -290,9 +296,7 @@ Namespace Microsoft.Office.Interop.MSProject
             End If
             ' The projects loaded for its subprojects (SourceProject) are closed with it.
             For Each q In {p}.Concat(p.Subprojects.Items.Where(Function(x) x.ForMaster).Select(Function(x) x.Source)).Where(Function(x) Projects.Items.Contains(x)).ToList()
-                Dim i = Projects.Items.IndexOf(q)
-                Projects.Items.RemoveAt(i)
-                If i < Windows2.Count Then Windows2.Items.RemoveAt(i)
+                Unload(q)
             Next
             For Each s In Projects.Items.SelectMany(Function(m) m.Subprojects.Items).Where(Function(x) x.Source Is p).ToList()
                 s.Reshow()
@@ -300,6 +304,13 @@ Namespace Microsoft.Office.Interop.MSProject
             ActiveProject = If(Projects.Count > 0, Projects.Items(Projects.Count - 1), Nothing)
             Return True
         End Function
+
+        ''' <summary>Takes a project and its window out of the open ones.</summary>
+        Private Sub Unload(q As Project)
+            Dim i = Projects.Items.IndexOf(q)
+            Projects.Items.RemoveAt(i)
+            If i < Windows2.Count Then Windows2.Items.RemoveAt(i)
+        End Sub
 
         Public Function FileClose(Optional Save As PjSaveType = PjSaveType.pjPromptSave, Optional NoAuto As Object = Nothing) As Boolean
             Return FileCloseEx(Save, Nothing, NoAuto)

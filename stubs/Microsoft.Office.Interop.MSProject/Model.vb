@@ -948,7 +948,8 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' that project; else, as the host loads an inserted project for its master, its file's open
         ''' project, or the project as the master shows it (Merged) loaded as FileOpenEx loads a file
         ''' (Load) but with no open event and the active project kept (ForMaster): closed, the master
-        ''' shows it again (Reshow); it is closed with the master.</summary>
+        ''' shows it again (Reshow); it is closed with the master, and opening its file (FileOpenEx)
+        ''' opens it afresh.</summary>
         Public Property SourceProject As Project
             Get
                 If Source IsNot Nothing OrElse Row.Index = 0 OrElse Not IO.File.Exists(Path) Then Return Source

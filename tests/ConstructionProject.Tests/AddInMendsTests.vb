@@ -358,6 +358,33 @@ Public Class AddInMendsTests
     End Sub
 
     ''' <summary>
+    ''' "Расчет проекта" stopped early (the master is no construction project) after reading its
+    ''' subproject; the subproject's file opened then gives what the master shows, and a task renamed
+    ''' there is what the master's save writes into that file.
+    ''' </summary>
+    <Fact>
+    Public Sub SubprojectOpenedAfterAStoppedCalculationKeepsItsEditThroughTheMastersSave()
+        Dim subproject = Path.Combine(dir, "Steel frame - example.mpp")
+        File.Copy(RepoFile("stubs", "ProjectHost", "example.xml"), subproject)
+        OpenExample(dir)
+        Dim master = App.ActiveProject
+        App.SelectTaskRow(4)
+        App.ConsolidateProjects(subproject, AttachToSources:=True, HideSubtasks:=True)
+        master.Tasks(4).OutlineShowSubTasks()
+        Using New DialogAnswerer(Sub(f) f.Close())
+            Call New DALREBEX_Ribbon().Btn1_PjCalc_Click(Nothing)
+        End Using
+        App.FileOpenEx(subproject)
+        Assert.Equal(subproject, App.ActiveProject.FullName)
+        App.ActiveProject.Tasks("Excavation").Name = "Digging"
+        master.Activate()
+        Using New DialogAnswerer(Sub(f) f.DialogResult = DialogResult.No)
+            App.FileSave()
+        End Using
+        Assert.Contains("Digging", File.ReadAllText(subproject))
+    End Sub
+
+    ''' <summary>
     ''' The export by WBS with the shipped task form, which groups by no field, puts its one
     ''' document in the local exchange folder itself.
     ''' </summary>
