@@ -953,8 +953,7 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Property SourceProject As Project
             Get
                 If Source IsNot Nothing OrElse Row.Index = 0 OrElse Not IO.File.Exists(Path) Then Return Source
-                Dim app = Row.Parent.App
-                Dim open = app.Projects.Items.FirstOrDefault(Function(o) String.Equals(o.FullName, Path, StringComparison.OrdinalIgnoreCase))
+                Dim app = Row.Parent.App, open = OpenProject()
                 If open IsNot Nothing Then Return open
                 Dim active = app.ActiveProject
                 Source = app.Load(Path, Me)
@@ -974,6 +973,11 @@ Namespace Microsoft.Office.Interop.MSProject
         Friend Shown As Dictionary(Of Task, Integer)
         Friend Start As Date
 
+        ''' <summary>The open project of its file, if any.</summary>
+        Private Function OpenProject() As Project
+            Return Row.Parent.App.Projects.Items.FirstOrDefault(Function(o) String.Equals(o.FullName, Path, StringComparison.OrdinalIgnoreCase))
+        End Function
+
         ''' <summary>Saved with its master, as the host saves an inserted project: the subproject
         ''' (Merged) is written to its file.</summary>
         Friend Sub Save()
@@ -990,8 +994,7 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' links to those tasks: to one another as they are, to other files' tasks as external
         ''' links (the other file's task, FileTask).</summary>
         Friend Function Merged() As Project
-            Dim app = Row.Parent.App
-            Dim p = app.Projects.Items.FirstOrDefault(Function(o) String.Equals(o.FullName, Path, StringComparison.OrdinalIgnoreCase))
+            Dim app = Row.Parent.App, p = OpenProject()
             If p IsNot Nothing AndAlso p Is Source AndAlso Not ForMaster Then Return p
             If p Is Nothing Then
                 p = New Project(app) With {.Name = IO.Path.GetFileName(Path)}
