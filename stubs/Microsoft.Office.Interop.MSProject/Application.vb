@@ -201,8 +201,8 @@ Namespace Microsoft.Office.Interop.MSProject
 
         ''' <summary>Opens an MSPDI XML file (whatever its extension; a name without one is the
         ''' .mpp file) and makes it the active project; a project already open under that path is
-        ''' activated instead, and a subproject shown in an open master gives that shown project
-        ''' (Subproject.Merged), which the master shows again once it is closed.</summary>
+        ''' activated instead, and one an open master has loaded (Subproject.Source) is opened as it
+        ''' is: the master and its window share it, as in the host.</summary>
         Public Function FileOpenEx(Optional Name As Object = Nothing, Optional [ReadOnly] As Object = Nothing, Optional Merge As Object = Nothing,
                                    Optional TaskInformation As Object = Nothing, Optional Table As Object = Nothing, Optional Sheet As Object = Nothing,
                                    Optional NoAuto As Object = Nothing, Optional UserID As Object = Nothing, Optional DatabasePassWord As Object = Nothing,
@@ -211,37 +211,28 @@ Namespace Microsoft.Office.Interop.MSProject
                                    Optional IgnoreReadOnlyRecommended As Object = Nothing, Optional XMLName As Object = Nothing,
                                    Optional DoNotLoadFromEnterprise As Object = Nothing) As Boolean
             Dim path = FileOf(CStr(Name))
-            ' One loaded only for its master (Subproject.SourceProject) is opened afresh, as the master shows it now.
-            For Each s In Projects.Items.SelectMany(Function(m) m.Subprojects.Items).Where(Function(x) x.ForMaster AndAlso Projects.Items.Contains(x.Source) AndAlso String.Equals(x.Path, path, StringComparison.OrdinalIgnoreCase)).ToList()
-                Unload(s.Source)
-                s.Source = Nothing
-                s.ForMaster = False
-            Next
+            Dim held = Projects.Items.SelectMany(Function(m) m.Subprojects.Items).Where(Function(x) x.Source IsNot Nothing AndAlso String.Equals(x.Path, path, StringComparison.OrdinalIgnoreCase)).ToList()
+            held.ForEach(Sub(x) x.ForMaster = False)
             For Each open In Projects.Items
                 If String.Equals(open.FullName, path, StringComparison.OrdinalIgnoreCase) Then
                     ActiveProject = open
                     Return True
                 End If
             Next
-            ' A subproject shown in an open master is open there: its project, with what the master shows of it.
-            Dim shown = Projects.Items.SelectMany(Function(m) m.Subprojects.Items).FirstOrDefault(
-                Function(s) s.Shown IsNot Nothing AndAlso s.Row.Index > 0 AndAlso String.Equals(s.Path, path, StringComparison.OrdinalIgnoreCase))
-            Dim p = Load(path, shown)
-            If shown IsNot Nothing Then shown.SourceProject = p
-            RaiseOpened(p)
+            RaiseOpened(If(held.Count > 0, AddProject(held(0).Source), Load(path)))
             Return True
         End Function
 
-        ''' <summary>A file's project as FileOpenEx opens it, without its open event, made the active
-        ''' project: a subproject's as its master shows it (Subproject.Merged) when one is given.</summary>
-        Friend Function Load(path As String, shown As Subproject) As Project
-            Dim p = If(shown Is Nothing, New Project(Me), shown.Merged())
-            If shown Is Nothing Then Mspdi.Read(p, path)
+        ''' <summary>A file's project as FileOpenEx opens it, without its open event: made the active
+        ''' project, or, not opened (for a master, Subproject.Loaded), among no open projects.</summary>
+        Friend Function Load(path As String, Optional opened As Boolean = True) As Project
+            Dim p As New Project(Me)
+            Mspdi.Read(p, path)
             p.RollUpSummaries()
             p.Name = IO.Path.GetFileName(path)
             p.Path = IO.Path.GetDirectoryName(path)
             p.Saved = True
-            Return AddProject(p)
+            Return If(opened, AddProject(p), p)
         End Function
 
         Public Function FileOpen(Optional Name As Object = Nothing, Optional [ReadOnly] As Object = Nothing, Optional Merge As Object = Nothing,
@@ -294,12 +285,14 @@ Namespace Microsoft.Office.Interop.MSProject
             ElseIf Save = PjSaveType.pjPromptSave AndAlso Not AskSave(p) Then
                 Return False
             End If
-            ' The projects loaded for its subprojects (SourceProject) are closed with it.
+            ' The projects loaded for its subprojects (SourceProject) are closed with it; one a master
+            ' still shows stays loaded for it.
             For Each q In {p}.Concat(p.Subprojects.Items.Where(Function(x) x.ForMaster).Select(Function(x) x.Source)).Where(Function(x) Projects.Items.Contains(x)).ToList()
                 Unload(q)
             Next
+            p.Subprojects.Items.Where(Function(x) x.Source IsNot Nothing).ToList().ForEach(Sub(x) x.Source.ShownAt = Nothing)
             For Each s In Projects.Items.SelectMany(Function(m) m.Subprojects.Items).Where(Function(x) x.Source Is p).ToList()
-                s.Reshow()
+                s.ForMaster = True
             Next
             ActiveProject = If(Projects.Count > 0, Projects.Items(Projects.Count - 1), Nothing)
             Return True

@@ -60,6 +60,8 @@ Namespace Microsoft.Office.Interop.MSProject
         Friend nextAssignmentUid As Integer = 1048577
         ''' <summary>The cursor row of the project's window while another project is active.</summary>
         Friend cursorRow As Integer = 1
+        ''' <summary>The master's row under which its tasks are shown (Task.OutlineShowSubTasks), if any.</summary>
+        Friend ShownAt As Task
         ''' <summary>The project's names of its custom fields, by constant.</summary>
         Friend ReadOnly Aliases As New Dictionary(Of Integer, String)
         ''' <summary>The project's value lists of its custom fields, by constant.</summary>
@@ -138,12 +140,20 @@ Namespace Microsoft.Office.Interop.MSProject
             Subprojects.Items.Add(New Subproject With {.Index = Subprojects.Count + 1, .Path = CStr(row.Subproject), .Row = row})
         End Sub
 
-        ''' <summary>A task of the project as a link to another file names it: the file it is kept in
-        ''' (a subproject's, for a task of a subproject shown in it) and its unique ID there.</summary>
+        ''' <summary>A task as a link to another file names it: the file of its project (a subproject's,
+        ''' for a task of a subproject shown in it) and its unique ID there.</summary>
         Friend Function FileTask(t As Task) As String
-            Dim s = Subprojects.Items.FirstOrDefault(Function(x) x.Shown IsNot Nothing AndAlso x.Shown.ContainsKey(t))
-            Return If(s Is Nothing, FullName & "\" & t.UniqueID, s.Path & "\" & s.Shown(t))
+            Return t.Parent.FullName & "\" & t.UniqueID
         End Function
+
+        ''' <summary>Shows the tasks of each subproject shown in it (Subproject.Shown) as its project
+        ''' holds them now, under its row, as the host's master shows the project it shares.</summary>
+        Friend Sub ShowSubprojects()
+            Tasks.Items.RemoveAll(Function(t) t.Parent IsNot Me)
+            For Each s In Subprojects.Items.Where(Function(x) x.Shown AndAlso x.Row.Index > 0)
+                Tasks.Items.InsertRange(s.Row.Index, s.Source.Tasks.Items)
+            Next
+        End Sub
 
         ''' <summary>Joins each external link of its tasks (kept as "~ext" and the other file's task,
         ''' FileTask) whose other task is now here: its own, or one of a subproject shown in it.</summary>
@@ -244,6 +254,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 Items.Add(t)
             End If
             Renumber()
+            If project.ShownAt IsNot Nothing Then project.ShownAt.Parent.ShowSubprojects()
             project.Saved = False
             project.App.OnTaskNew(project, t.ID)
             project.Recalculate()
@@ -288,9 +299,9 @@ Namespace Microsoft.Office.Interop.MSProject
         End Function
 
         ''' <summary>The project's own tasks, numbered 1 to n: without the tasks of the subprojects
-        ''' shown in it, which keep the IDs of their own file, as the host numbers them.</summary>
+        ''' shown in it, which are their projects' and keep their IDs there, as the host numbers them.</summary>
         Friend Function Own() As List(Of Task)
-            Return Items.Except(project.Subprojects.Items.Where(Function(s) s.Shown IsNot Nothing).SelectMany(Function(s) s.Shown.Keys)).ToList()
+            Return Items.Where(Function(t) t.Parent Is project).ToList()
         End Function
 
         Friend Sub Renumber()
@@ -355,6 +366,14 @@ Namespace Microsoft.Office.Interop.MSProject
         Public Property UniqueID As Integer
         Friend Level As Short
 
+        ''' <summary>The outline level as a window shows the task: in a master that shows its project,
+        ''' below the row that shows it (Project.ShownAt).</summary>
+        Friend ReadOnly Property Depth As Integer
+            Get
+                Return Level + If(_project.ShownAt Is Nothing, 0, _project.ShownAt.Depth)
+            End Get
+        End Property
+
         ''' <summary>As in the host, a change of a numbered task's level is followed by the project's
         ''' automatic calculation (summaries rolled up again).</summary>
         Public Property OutlineLevel As Short
@@ -382,7 +401,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 If Me Is _project.ProjectSummaryTask Then Return Nothing
                 Dim i = _project.Tasks.Items.IndexOf(Me)
                 For j = i - 1 To 0 Step -1
-                    If _project.Tasks.Items(j).OutlineLevel < OutlineLevel Then Return _project.Tasks.Items(j)
+                    If _project.Tasks.Items(j).Depth < Depth Then Return _project.Tasks.Items(j)
                 Next
                 Return _project.ProjectSummaryTask
             End Get
@@ -395,8 +414,8 @@ Namespace Microsoft.Office.Interop.MSProject
                 Dim all = _project.Tasks.Items
                 Dim i = all.IndexOf(Me)
                 For j = i + 1 To all.Count - 1
-                    If all(j).OutlineLevel <= OutlineLevel Then Exit For
-                    If all(j).OutlineLevel = OutlineLevel + 1 Then result.Items.Add(all(j))
+                    If all(j).Depth <= Depth Then Exit For
+                    If all(j).Depth = Depth + 1 Then result.Items.Add(all(j))
                 Next
                 Return result
             End Get
@@ -414,7 +433,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 If Me Is _project.ProjectSummaryTask OrElse CStr(Subproject) <> "" Then Return True
                 Dim all = _project.Tasks.Items
                 Dim i = all.IndexOf(Me)
-                Return i >= 0 AndAlso i + 1 < all.Count AndAlso all(i + 1).OutlineLevel > OutlineLevel
+                Return i >= 0 AndAlso i + 1 < all.Count AndAlso all(i + 1).Depth > Depth
             End Get
             Set(value As Boolean)
             End Set
@@ -450,7 +469,7 @@ Namespace Microsoft.Office.Interop.MSProject
 
         ''' <summary>One level deeper, with the tasks under it; then the automatic calculation.</summary>
         Public Sub OutlineIndent()
-            For Each t In WithSubtasks()
+            For Each t In WithSubtasks().Where(Function(x) x.Parent Is _project)
                 t.Level += 1S
             Next
             _project.Recalculate()
@@ -460,7 +479,7 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' automatic calculation.</summary>
         Public Sub OutlineOutdent()
             If OutlineLevel = 1 Then Return
-            For Each t In WithSubtasks()
+            For Each t In WithSubtasks().Where(Function(x) x.Parent Is _project)
                 t.Level -= 1S
             Next
             _project.Recalculate()
@@ -470,31 +489,19 @@ Namespace Microsoft.Office.Interop.MSProject
         Private Function WithSubtasks() As List(Of Task)
             Dim all = _project.Tasks.Items
             Dim i = all.IndexOf(Me)
-            Return all.Skip(i).TakeWhile(Function(t, k) k = 0 OrElse t.OutlineLevel > OutlineLevel).ToList()
+            Return all.Skip(i).TakeWhile(Function(t, k) k = 0 OrElse t.Depth > Depth).ToList()
         End Function
 
-        ''' <summary>Shows the tasks under it; under an inserted project's row, the subproject's
-        ''' tasks from its file (from its project while that is open, FileOpenEx), as tasks of that
-        ''' project with their IDs in it, scheduled from its start; the external links between them
-        ''' and the other tasks shown are joined (JoinExternalLinks).</summary>
+        ''' <summary>Shows the tasks under it; under an inserted project's row, the subproject's own
+        ''' tasks (Subproject.Loaded), as the host's master shows them: tasks of that project with their
+        ''' IDs in it (Project.ShowSubprojects); the external links between them and the other tasks
+        ''' shown are joined (JoinExternalLinks).</summary>
         Public Sub OutlineShowSubTasks()
             Dim s = _project.Subprojects.Items.FirstOrDefault(Function(x) x.Row Is Me)
-            If s Is Nothing OrElse s.Shown IsNot Nothing OrElse (s.Source Is Nothing AndAlso Not IO.File.Exists(s.Path)) Then Return
-            Dim source = s.Source
-            If source Is Nothing Then
-                source = New Project(_project.App) With {.Name = IO.Path.GetFileName(s.Path)}
-                Mspdi.Read(source, s.Path)
-            End If
-            _project.Tasks.InsertCopies(source, Index, OutlineLevel)
-            s.Shown = New Dictionary(Of Task, Integer)
-            s.Start = CDate(source.ProjectStart)
-            For i = 0 To source.Tasks.Items.Count - 1
-                Dim t = _project.Tasks.Items(Index + i)
-                t.Values("Project") = source.Project
-                t.ID = source.Tasks.Items(i).ID
-                s.Shown(t) = source.Tasks.Items(i).UniqueID
-            Next
-            _project.Tasks.Renumber()
+            If s Is Nothing OrElse s.Shown OrElse (s.Source Is Nothing AndAlso Not IO.File.Exists(s.Path)) Then Return
+            s.Loaded().ShownAt = Me
+            s.Shown = True
+            _project.ShowSubprojects()
             _project.JoinExternalLinks()
         End Sub
 
@@ -551,7 +558,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Dim i = all.IndexOf(Me)
             If i < 0 Then Return
             Dim n = 1
-            While i + n < all.Count AndAlso all(i + n).OutlineLevel > OutlineLevel
+            While i + n < all.Count AndAlso all(i + n).Depth > Depth
                 n += 1
             End While
             Dim gone = all.GetRange(i, n)
@@ -560,6 +567,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 t.TaskDependencies.Items.RemoveAll(Function(d) gone.Contains(d.From))
             Next
             _project.Tasks.Renumber()
+            If _project.ShownAt IsNot Nothing Then _project.ShownAt.Parent.ShowSubprojects()
             _project.Saved = False
         End Sub
 
@@ -939,39 +947,47 @@ Namespace Microsoft.Office.Interop.MSProject
     End Class
 
     ''' <summary>A project inserted in its master: its file and the master's row that is its
-    ''' summary task, with the subproject's tasks shown under it (by their tasks' unique IDs in
-    ''' the file) and its project's start once the row is expanded.</summary>
+    ''' summary task, with the subproject's own tasks shown under it once the row is expanded.</summary>
     Public Class Subproject
         Public Property Index As Integer
         Public Property Path As String
-        ''' <summary>The subproject's project: once its file is opened while it is shown (FileOpenEx),
-        ''' that project; else, as the host loads an inserted project for its master, its file's open
-        ''' project, or the project as the master shows it (Merged) loaded as FileOpenEx loads a file
-        ''' (Load) but with no open event and the active project kept (ForMaster): closed, the master
-        ''' shows it again (Reshow); it is closed with the master, and opening its file (FileOpenEx)
-        ''' opens it afresh.</summary>
+        ''' <summary>The subproject's project (Loaded) as its master shows it (Merged), as the host loads
+        ''' an inserted project for its master: among the open projects, the active project kept;
+        ''' closed, it stays loaded for the master, and it is closed with the master.</summary>
         Public Property SourceProject As Project
             Get
-                If Source IsNot Nothing OrElse Row.Index = 0 OrElse Not IO.File.Exists(Path) Then Return Source
-                Dim app = Row.Parent.App, open = OpenProject()
-                If open IsNot Nothing Then Return open
-                Dim active = app.ActiveProject
-                Source = app.Load(Path, Me)
-                ForMaster = True
-                app.ActiveProject = active
-                Return Source
+                If Row.Index = 0 OrElse (Source Is Nothing AndAlso Not IO.File.Exists(Path)) Then Return Source
+                Loaded()
+                Dim app = Row.Parent.App, p = Merged()
+                If Not app.Projects.Items.Contains(p) Then
+                    Dim active = app.ActiveProject
+                    app.AddProject(p)
+                    app.ActiveProject = active
+                End If
+                Return p
             End Get
             Set(value As Project)
                 Source = value
             End Set
         End Property
         Friend Source As Project
-        ''' <summary>Source was loaded for the master, which shows it: the master's save writes its
-        ''' shown tasks into it (Merged).</summary>
+        ''' <summary>Source was loaded for the master, not opened by the user: the master's save writes
+        ''' what is set on its row into it (Merged), and closing the master closes it.</summary>
         Friend ForMaster As Boolean
         Friend Row As Task
-        Friend Shown As Dictionary(Of Task, Integer)
-        Friend Start As Date
+        ''' <summary>The row is expanded: the master shows Source's tasks under it (Project.ShowSubprojects).</summary>
+        Friend Shown As Boolean
+
+        ''' <summary>Its project: the one loaded already, else its file's open project, else read from
+        ''' its file for the master (ForMaster), as FileOpenEx reads it but not opened.</summary>
+        Friend Function Loaded() As Project
+            If Source Is Nothing Then Source = OpenProject()
+            If Source Is Nothing Then
+                Source = Row.Parent.App.Load(Path, False)
+                ForMaster = True
+            End If
+            Return Source
+        End Function
 
         ''' <summary>The open project of its file, if any.</summary>
         Private Function OpenProject() As Project
@@ -982,83 +998,22 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' (Merged) is written to its file.</summary>
         Friend Sub Save()
             If Row.Index = 0 OrElse Not IO.File.Exists(Path) Then Return
-            Mspdi.Write(Merged(), Path)
+            Dim p = Merged()
+            Mspdi.Write(p, Path)
+            p.Saved = True
         End Sub
 
-        ''' <summary>The subproject as its master shows it: its open project (as is when opened from
-        ''' its shown tasks, FileOpenEx, not when loaded for the master, ForMaster), else its file's,
-        ''' with what is set on the row on its summary task, what
-        ''' is set on its tasks shown in the master and their assignments on those tasks and
-        ''' theirs (by resource; an assignment a shown task has gained is added with the file's next
-        ''' UniqueID, its resource found by name or copied, and one it has lost is removed), and the
-        ''' links to those tasks: to one another as they are, to other files' tasks as external
-        ''' links (the other file's task, FileTask).</summary>
+        ''' <summary>The subproject as its master shows it: its project (as is when opened by the user, not
+        ''' ForMaster), else its file's, with what is set on the row on its summary task.</summary>
         Friend Function Merged() As Project
-            Dim app = Row.Parent.App, p = OpenProject()
+            Dim p = If(Source, OpenProject())
             If p IsNot Nothing AndAlso p Is Source AndAlso Not ForMaster Then Return p
-            If p Is Nothing Then
-                p = New Project(app) With {.Name = IO.Path.GetFileName(Path)}
-                Mspdi.Read(p, Path)
-            End If
-            Dim pairs = {New KeyValuePair(Of Task, Task)(Row, p.ProjectSummaryTask)}.ToList()
-            For Each kv In If(Shown, New Dictionary(Of Task, Integer)).Where(Function(x) x.Key.Index > 0)
-                Dim t = p.Tasks.Items.FirstOrDefault(Function(o) o.UniqueID = kv.Value)
-                If t IsNot Nothing Then pairs.Add(New KeyValuePair(Of Task, Task)(kv.Key, t))
-            Next
-            For Each pair In pairs
-                If pair.Key IsNot Row Then
-                    pair.Value.Assignments.Items.RemoveAll(Function(b) Not pair.Key.Assignments.Items.Any(Function(a) String.Equals(a.ResourceName, b.ResourceName, StringComparison.OrdinalIgnoreCase)))
-                    pair.Value.TaskDependencies.Items.Clear()
-                    For Each k In pair.Value.Values.Keys.Where(Function(x) x.StartsWith("~ext")).ToList()
-                        pair.Value.Values.Remove(k)
-                    Next
-                    For Each d In pair.Key.TaskDependencies.Items
-                        Dim from = pairs.Skip(1).FirstOrDefault(Function(x) x.Key Is d.From).Value
-                        If from Is Nothing Then
-                            pair.Value.Values("~ext" & Row.Parent.FileTask(d.From)) = {CInt(d.Type), d.Lag}
-                        Else
-                            pair.Value.TaskDependencies.Items.Add(New TaskDependency With {.From = from, .[To] = pair.Value, .Type = d.Type, .Lag = d.Lag})
-                        End If
-                    Next
-                End If
-                For Each v In pair.Key.Values.Where(Function(x) Not {"Subproject", "Project", "Guid"}.Contains(x.Key, StringComparer.OrdinalIgnoreCase) AndAlso Not (pair.Key Is Row AndAlso x.Key.StartsWith("~ext"))).ToList()
-                    pair.Value.Values(v.Key) = v.Value
-                Next
-                For Each a In pair.Key.Assignments.Items
-                    Dim b = pair.Value.Assignments.Items.FirstOrDefault(Function(o) String.Equals(o.ResourceName, a.ResourceName, StringComparison.OrdinalIgnoreCase))
-                    If b Is Nothing Then
-                        If pair.Key Is Row Then Continue For
-                        b = New Assignment(pair.Value, p.Resources.Matching(a.Resource)) With {.UniqueID = p.nextAssignmentUid}
-                        p.nextAssignmentUid += 1
-                        pair.Value.Assignments.Items.Add(b)
-                    End If
-                    For Each v In a.Values.ToList()
-                        b.Values(v.Key) = v.Value
-                    Next
-                Next
+            If p Is Nothing Then p = Row.Parent.App.Load(Path, False)
+            For Each v In Row.Values.Where(Function(x) Not {"Subproject", "Project", "Guid"}.Contains(x.Key, StringComparer.OrdinalIgnoreCase) AndAlso Not x.Key.StartsWith("~ext")).ToList()
+                p.ProjectSummaryTask.Values(v.Key) = v.Value
             Next
             Return p
         End Function
-
-        ''' <summary>Its project, opened from its shown tasks, closed: the master shows that project's
-        ''' tasks in their place (the links between them and the master's other tasks kept), as
-        ''' the host's master shows the one project it shares with that window.</summary>
-        Friend Sub Reshow()
-            Dim master = Row.Parent
-            If Row.Index > 0 AndAlso Shown IsNot Nothing Then
-                For Each t In master.Tasks.Items.Where(Function(x) Not Shown.ContainsKey(x))
-                    For Each d In t.TaskDependencies.Items.Where(Function(x) Shown.ContainsKey(x.From)).ToList()
-                        t.Values("~ext" & master.FileTask(d.From)) = {CInt(d.Type), d.Lag}
-                        t.TaskDependencies.Items.Remove(d)
-                    Next
-                Next
-                master.Tasks.Items.RemoveAll(Function(t) Shown.ContainsKey(t))
-                Shown = Nothing
-                Row.OutlineShowSubTasks()
-            End If
-            Source = Nothing
-            ForMaster = False
-        End Sub
     End Class
 
     Public Class CostRateTables

@@ -219,8 +219,7 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' <summary>Writes the project without the subprojects' tasks shown in it, and then each
         ''' subproject it holds into the subproject's own file (Subproject.Save).</summary>
         Friend Shared Sub Write(p As Project, path As String)
-            Dim shown = p.Subprojects.Items.Where(Function(s) s.Shown IsNot Nothing).SelectMany(Function(s) s.Shown.Keys).ToList()
-            Dim own = p.Tasks.Items.Except(shown).ToList()
+            Dim own = p.Tasks.Own()
             Dim ownSet As New HashSet(Of Task)(own)
             Dim root As New XElement(ns + "Project",
                 New XElement(ns + "SaveVersion", 14),

@@ -186,25 +186,25 @@ Namespace Microsoft.Office.Interop.MSProject
                 Dim children = Tasks.Items(i).OutlineChildren.Items
                 If children.Count > 0 Then RollUp(Tasks.Items(i), children)
             Next
-            RollUp(ProjectSummaryTask, Tasks.Items.Where(Function(t) t.OutlineLevel = 1).ToList())
+            RollUp(ProjectSummaryTask, Tasks.Items.Where(Function(t) t.Parent Is Me AndAlso t.OutlineLevel = 1).ToList())
             If TypeOf ProjectSummaryTask.Finish Is Date Then Values("ProjectFinish") = ProjectSummaryTask.Finish
         End Sub
 
-        ''' <summary>The task and its summary tasks up to (not with) the project summary task.</summary>
+        ''' <summary>The task and its summary tasks up to (not with) the project summary task; for a
+        ''' subproject's task shown in it, the row that shows that project and its summary tasks.</summary>
         Private Function OutlineOf(t As Task) As List(Of Task)
             Dim outline As New List(Of Task)
             Dim parent = t
             While parent IsNot Nothing AndAlso parent IsNot ProjectSummaryTask
                 outline.Add(parent)
-                parent = parent.OutlineParent
+                parent = If(parent.OutlineParent Is parent.Parent.ProjectSummaryTask AndAlso parent.Parent.ShownAt IsNot Nothing, parent.Parent.ShownAt, parent.OutlineParent)
             End While
             Return outline
         End Function
 
         Private Sub ScheduleTask(t As Task, done As HashSet(Of Task))
             If Not done.Add(t) Then Return
-            Dim shownIn = Subprojects.Items.FirstOrDefault(Function(s) s.Shown IsNot Nothing AndAlso s.Shown.ContainsKey(t))
-            Dim start = If(shownIn IsNot Nothing, shownIn.Start, CDate(ProjectStart))
+            Dim start = CDate(t.Parent.ProjectStart)
             ' A summary task's predecessors hold its subtasks too.
             Dim outline = OutlineOf(t)
             ' A link holds it from its predecessor's start (SS, SF) or finish (FS, FF), plus the lag, at

@@ -183,7 +183,7 @@ Friend Class HostWindow
         If OnResources() Then
             app.SelectRow(taskList.SelectedIndices(0) + 1, False)
         Else
-            app.SelectTaskRow(CType(taskList.SelectedItems(0).Tag, MSProject.Task).Index)
+            app.SelectTaskRow(taskList.SelectedIndices(0) + 1)
         End If
         If addIn IsNot Nothing Then addIn.Ribbons.ForEach(Sub(v) v.Invalidate())
     End Sub

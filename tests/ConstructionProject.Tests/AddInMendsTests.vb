@@ -306,10 +306,10 @@ Public Class AddInMendsTests
     ''' Updating the project cards of a saved master project gives its inserted project's row the
     ''' value of the task field paired with each project field; saved with the master, it reaches
     ''' the subproject's file, and the second subproject's (after a first whose row is named apart
-    ''' from its file), as do an assignment added to a shown task (with the file's next UniqueID)
-    ''' and one removed from it. "Расчет проекта" runs on the master, first subproject shown and
-    ''' second collapsed, with no message (both shown, their tasks counted as the master's rows
-    ''' overflow its progress).
+    ''' from its file), as do an assignment added to a shown task (with the file's next UniqueID),
+    ''' one removed from it and a task added after it in its project. "Расчет проекта" runs on the
+    ''' master, first subproject shown and second collapsed, with no message (the shown tasks,
+    ''' more than the master's own, counted as the master's rows overflow its progress).
     ''' </summary>
     <Fact>
     Public Sub ProjectCardsGiveTheSubprojectTaskThePairedFieldsValue()
@@ -317,7 +317,12 @@ Public Class AddInMendsTests
         Dim second = Path.Combine(dir, "Roof - example.mpp")
         File.Copy(RepoFile("stubs", "ProjectHost", "example.xml"), subproject)
         File.Copy(subproject, second)
-        OpenExample(dir)
+        App.FileOpenEx(subproject)
+        For Each name In {"Walls", "Floors", "Windows", "Doors"}
+            App.ActiveProject.Tasks.Add(name)
+        Next
+        App.FileCloseEx(MSProject.PjSaveType.pjSave)
+        Dim master = OpenExample(dir)
         App.SelectTaskRow(4)
         App.ConsolidateProjects(subproject & "," & second, AttachToSources:=True, HideSubtasks:=True)
         Dim task = App.ActiveProject.Tasks(4)
@@ -346,11 +351,14 @@ Public Class AddInMendsTests
         Assert.Equal("Card", task.Text4)
         Dim excavation = App.ActiveProject.Tasks.Cast(Of MSProject.Task)().ElementAt(task.Index + 1)
         excavation.Assignments(1).Delete()
-        excavation.Assignments.Add(ResourceID:=App.ActiveProject.Resources.Add("Setka").ID)
+        excavation.Assignments.Add(ResourceID:=excavation.Parent.Resources.Add("Setka").ID)
+        excavation.Parent.Tasks.Add("Rebar", excavation.ID + 1)
         Using New DialogAnswerer(Sub(f) f.DialogResult = DialogResult.No)
             App.FileSave()
         End Using
+        Assert.DoesNotContain("Rebar", File.ReadAllText(master))
         App.FileOpenEx(subproject)
+        Assert.Equal("Rebar", CStr(App.ActiveProject.Tasks(3).Name))
         Assert.Equal("Card", CStr(App.ActiveProject.ProjectSummaryTask.Text4))
         Assert.Equal({"Setka 1048580"}, App.ActiveProject.Tasks("Excavation").Assignments.Cast(Of MSProject.Assignment)().Select(Function(a) a.ResourceName & " " & a.UniqueID))
         App.FileOpenEx(second)

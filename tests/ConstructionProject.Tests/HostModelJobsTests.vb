@@ -471,16 +471,21 @@ Public Class HostModelJobsTests
     ''' <summary>
     ''' Levelling links a resource's overlapping tasks, the one of an inserted project too, and
     ''' recalculates: the tasks then follow one another, and the links to and from the inserted
-    ''' project's task are there again once the saved master is reopened and shows it.
+    ''' project's task are there again once the saved master is reopened and shows it. (The
+    ''' inserted project's unique IDs are its file's: the add-in keys the levelled tasks by them, so
+    ''' its levelled task's is one the master's levelled tasks have not.)
     ''' </summary>
     <Fact>
     Public Sub LevellingMovesAResourcesTasksOneAfterAnother()
         Dim subproject = Path.Combine(dir, "lift2.xml"), master = Path.Combine(dir, "lifts.xml")
-        For Each names In {({"Lift 2"}, subproject), ({"Lift 1", "Lift 3"}, master)}
+        For Each names In {({"Survey", "Design", "Lift 2"}, subproject), ({"Lift 1", "Lift 3"}, master)}
             App.FileNew()
             App.ActiveProject.ProjectStart = #3/3/2025 8:00:00 AM#
             Dim crane = App.ActiveProject.Resources.Add("Crane")
-            names.Item1.ToList().ForEach(Sub(n) App.ActiveProject.Tasks.Add(n).Assignments.Add(ResourceID:=crane.ID))
+            For Each n In names.Item1
+                Dim t = App.ActiveProject.Tasks.Add(n)
+                If n.StartsWith("Lift") Then t.Assignments.Add(ResourceID:=crane.ID)
+            Next
             App.ActiveProject.SaveAs(names.Item2)
         Next
         App.SelectTaskRow(2)
