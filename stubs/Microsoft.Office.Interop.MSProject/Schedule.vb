@@ -145,9 +145,11 @@ Namespace Microsoft.Office.Interop.MSProject
         End Sub
 
         ''' <summary>The host's automatic calculation: with Calculation automatic, a change schedules
-        ''' the project at once; with it manual, only CalculateProject does.</summary>
+        ''' the project at once, and the master that shows it (ShownAt); with it manual, only
+        ''' CalculateProject does.</summary>
         Friend Sub Recalculate()
             If App.Calculation = PjCalculation.pjAutomatic Then Calculate()
+            If ShownAt IsNot Nothing Then ShownAt.Parent.Recalculate()
         End Sub
 
         ''' <summary>Schedules the project and raises ProjectCalculate; what its handlers change
