@@ -229,7 +229,7 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' <summary>A new task at the end, or ahead of the project's own task of ID Before.</summary>
         Public Function Add(Optional Name As Object = Nothing, Optional Before As Object = Nothing) As Task
             Dim mine = Own()
-            Return AddAt(Name, If(Before IsNot Nothing AndAlso Not TypeOf Before Is System.Reflection.Missing AndAlso CInt(Before) >= 1 AndAlso CInt(Before) <= mine.Count, mine(CInt(Before) - 1).Index, 0))
+            Return AddAt(Name, If(Before IsNot Nothing AndAlso Not TypeOf Before Is System.Reflection.Missing AndAlso CInt(Before) >= 1 AndAlso CInt(Before) <= mine.Count, Items.IndexOf(mine(CInt(Before) - 1)) + 1, 0))
         End Function
 
         ''' <summary>A new task at the end, or ahead of the row Before, starting at the project's
@@ -387,11 +387,12 @@ Namespace Microsoft.Office.Interop.MSProject
             End Set
         End Property
 
-        ''' <summary>The task's place in its project's tasks (1 for the first); 0 for the project
+        ''' <summary>The task's place in its project's tasks (1 for the first), or, shown in a master
+        ''' (Project.ShownAt), in the master's, as the master's Tasks give it; 0 for the project
         ''' summary task.</summary>
         Public ReadOnly Property Index As Integer
             Get
-                Return _project.Tasks.Items.IndexOf(Me) + 1
+                Return If(_project.ShownAt Is Nothing, _project, _project.ShownAt.Parent).Tasks.Items.IndexOf(Me) + 1
             End Get
         End Property
 
