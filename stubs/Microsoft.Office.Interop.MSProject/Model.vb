@@ -955,7 +955,7 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' <summary>The subproject's project (Loaded) as its master shows it (Merged), as the host loads
         ''' an inserted project for its master: among the open projects, the active project kept;
         ''' closed, it stays loaded for the master, and it is closed with the master.</summary>
-        Public Property SourceProject As Project
+        Public ReadOnly Property SourceProject As Project
             Get
                 If Row.Index = 0 OrElse (Source Is Nothing AndAlso Not IO.File.Exists(Path)) Then Return Source
                 Loaded()
@@ -967,9 +967,6 @@ Namespace Microsoft.Office.Interop.MSProject
                 End If
                 Return p
             End Get
-            Set(value As Project)
-                Source = value
-            End Set
         End Property
         Friend Source As Project
         ''' <summary>Source was loaded for the master, not opened by the user: the master's save writes
