@@ -357,10 +357,11 @@ Namespace Microsoft.Office.Interop.MSProject
         End Function
 
         ''' <summary>Asks, as the host does, whether to save a project changed since its last save
-        ''' (Saved False): Yes saves it as File Save does (its before-save events run), No leaves
+        ''' (Saved False), or one whose subproject loaded for it (ForMaster) is: Yes saves it as File
+        ''' Save does (its before-save events run, its subprojects are saved with it), No leaves
         ''' the changes; True when it may be closed, False on Cancel or a save that did not happen.</summary>
         Private Function AskSave(p As Project) As Boolean
-            If p.Saved Then Return True
+            If p.Saved AndAlso p.Subprojects.Items.All(Function(s) Not s.ForMaster OrElse s.Source.Saved) Then Return True
             Select Case MsgBox("Do you want to save changes to '" & p.Name & "'?", MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Exclamation, Name)
                 Case MsgBoxResult.Yes
                     ActiveProject = p

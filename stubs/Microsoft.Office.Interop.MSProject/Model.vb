@@ -143,7 +143,7 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' <summary>A task as a link to another file names it: the file of its project (a subproject's,
         ''' for a task of a subproject shown in it) and its unique ID there.</summary>
         Friend Function FileTask(t As Task) As String
-            Return t.Parent.FullName & "\" & t.UniqueID
+            Return t.Parent.FullName & "\" & t.Uid
         End Function
 
         ''' <summary>Shows the tasks of each subproject shown in it (Subproject.Shown) as its project
@@ -216,11 +216,12 @@ Namespace Microsoft.Office.Interop.MSProject
             End Get
         End Property
 
-        ''' <summary>A task by its unique ID; an unknown ID throws.</summary>
+        ''' <summary>A task by its unique ID as the collection's project reaches it (Task.UniqueID); in its
+        ''' own project, a task shown in a master also by the number the master gives it; an unknown ID throws.</summary>
         Public ReadOnly Property UniqueID(Index As Integer) As Task
             Get
                 For Each t In Items
-                    If t.UniqueID = Index Then Return t
+                    If t.UniqueIDIn(project) = Index OrElse (t.Parent Is project AndAlso t.UniqueIDIn(Nothing) = Index) Then Return t
                 Next
                 Throw New ArgumentException("No task with unique ID " & Index)
             End Get
@@ -363,8 +364,27 @@ Namespace Microsoft.Office.Interop.MSProject
         End Property
 
         Public Property ID As Integer
-        Public Property UniqueID As Integer
+        ''' <summary>Its unique ID in its own project and file.</summary>
+        Friend Uid As Integer
         Friend Level As Short
+
+        ''' <summary>As the host gives it: its own (Uid), reached through its own project; reached through
+        ''' a master that shows its project (Project.ShownAt), the master row's unique ID × 4194304 (2^22)
+        ''' plus its own, so that no two of the master's tasks share one. Here it is reached through the
+        ''' active project.</summary>
+        Public Property UniqueID As Integer
+            Get
+                Return UniqueIDIn(_project.App.ActiveProject)
+            End Get
+            Set(value As Integer)
+                Uid = value
+            End Set
+        End Property
+
+        ''' <summary>Its unique ID as the project given reaches it (UniqueID).</summary>
+        Friend Function UniqueIDIn(p As Project) As Integer
+            Return If(p Is _project OrElse _project.ShownAt Is Nothing, Uid, _project.ShownAt.UniqueID * 4194304 + Uid)
+        End Function
 
         ''' <summary>The outline level as a window shows the task: in a master that shows its project,
         ''' below the row that shows it (Project.ShownAt).</summary>

@@ -275,14 +275,14 @@ Namespace Microsoft.Office.Interop.MSProject
             Dim tasks As New XElement(ns + "Tasks")
             For Each t In {p.ProjectSummaryTask}.Concat(own)
                 Dim x As New XElement(ns + "Task",
-                    New XElement(ns + "UID", t.UniqueID),
+                    New XElement(ns + "UID", t.Uid),
                     New XElement(ns + "ID", t.ID),
                     New XElement(ns + "OutlineLevel", t.OutlineLevel),
                     New XElement(ns + "Summary", If(t.Summary, 1, 0)))
                 WriteItem(x, t, taskText, taskDates, taskDurations, taskNumbers, taskFlags)
                 For Each d In t.TaskDependencies.Items
                     If ownSet.Contains(d.From) Then
-                        x.Add(New XElement(ns + "PredecessorLink", New XElement(ns + "PredecessorUID", d.From.UniqueID), New XElement(ns + "Type", CInt(d.Type)),
+                        x.Add(New XElement(ns + "PredecessorLink", New XElement(ns + "PredecessorUID", d.From.Uid), New XElement(ns + "Type", CInt(d.Type)),
                                              New XElement(ns + "LinkLag", CDbl(If(IsNumeric(d.Lag), d.Lag, 0)) * 10)))
                     Else
                         AddExternalLink(x, d.From.Parent.FileTask(d.From), d.Type, d.Lag)
@@ -311,7 +311,7 @@ Namespace Microsoft.Office.Interop.MSProject
             For Each a In own.SelectMany(Function(t) t.Assignments.Items)
                 Dim x As New XElement(ns + "Assignment",
                     New XElement(ns + "UID", a.UniqueID - 1048576),
-                    New XElement(ns + "TaskUID", a.Task.UniqueID),
+                    New XElement(ns + "TaskUID", a.Task.Uid),
                     New XElement(ns + "ResourceUID", a.Resource.UniqueID))
                 WriteItem(x, a, assignmentText, assignmentDates, assignmentDurations, assignmentNumbers, {})
                 assignments.Add(x)
@@ -351,7 +351,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Next
             For Each f In numbers
                 Dim v = item.GetValue(f)
-                If IsNumeric(v) Then x.Add(New XElement(ns + f, CDbl(v).ToString(Globalization.CultureInfo.InvariantCulture)))
+                If IsNumeric(v) Then x.Add(New XElement(ns + f, CDbl(v).ToString("R", Globalization.CultureInfo.InvariantCulture)))
             Next
             For Each f In flags
                 x.Add(New XElement(ns + f, If(CBool(item.GetValue(f)), 1, 0)))
@@ -360,7 +360,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 Dim id = CustomId(kv.Key, item.Entity)
                 If id = 0 OrElse kv.Value Is Nothing Then Continue For
                 Dim v = kv.Value
-                Dim s = If(TypeOf v Is Date, CDate(v).ToString("s"), If(TypeOf v Is Boolean, If(CBool(v), "1", "0"), Convert.ToString(v, Globalization.CultureInfo.InvariantCulture)))
+                Dim s = If(TypeOf v Is Date, CDate(v).ToString("s"), If(TypeOf v Is Boolean, If(CBool(v), "1", "0"), If(TypeOf v Is Double, CDbl(v).ToString("R", Globalization.CultureInfo.InvariantCulture), Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
                 x.Add(New XElement(ns + "ExtendedAttribute", New XElement(ns + "FieldID", id), New XElement(ns + "Value", s)))
             Next
         End Sub

@@ -469,16 +469,16 @@ Public Class HostModelJobsTests
     End Sub
 
     ''' <summary>
-    ''' Levelling links a resource's overlapping tasks, the one of an inserted project too, and
-    ''' recalculates: the tasks then follow one another, and the links to and from the inserted
-    ''' project's task are there again once the saved master is reopened and shows it. (The
-    ''' inserted project's unique IDs are its file's: the add-in keys the levelled tasks by them, so
-    ''' its levelled task's is one the master's levelled tasks have not.)
+    ''' Levelling links a resource's overlapping tasks, the one of an inserted project too (its file
+    ''' numbering its tasks from 1, as the master's), and recalculates: the tasks then follow one
+    ''' another, and the links to and from the inserted project's task are there again once the saved
+    ''' master is reopened and shows it. An edit made there only on the shown task is asked about when
+    ''' the master is closed.
     ''' </summary>
     <Fact>
     Public Sub LevellingMovesAResourcesTasksOneAfterAnother()
         Dim subproject = Path.Combine(dir, "lift2.xml"), master = Path.Combine(dir, "lifts.xml")
-        For Each names In {({"Survey", "Design", "Lift 2"}, subproject), ({"Lift 1", "Lift 3"}, master)}
+        For Each names In {({"Lift 2"}, subproject), ({"Lift 1", "Lift 3"}, master)}
             App.FileNew()
             App.ActiveProject.ProjectStart = #3/3/2025 8:00:00 AM#
             Dim crane = App.ActiveProject.Resources.Add("Crane")
@@ -503,6 +503,11 @@ Public Class HostModelJobsTests
         App.FileOpenEx(master)
         App.ActiveProject.Tasks(2).OutlineShowSubTasks()
         Assert.Equal({"Lift 1", "Lift 2"}, {"Lift 2", "Lift 3"}.Select(Function(n) CStr(App.ActiveProject.Tasks(n).PredecessorTasks(1).Name)))
+        App.ActiveProject.Tasks("Lift 2").Duration = 960
+        Using answerer As New DialogAnswerer(Sub(f) f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick())
+            Assert.False(App.FileCloseEx())
+            Assert.Equal({"message:Do you want to save changes to 'lifts.xml'?"}, answerer.Seen)
+        End Using
     End Sub
 
     ''' <summary>
