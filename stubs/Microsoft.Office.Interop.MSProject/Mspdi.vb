@@ -351,7 +351,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Next
             For Each f In numbers
                 Dim v = item.GetValue(f)
-                If IsNumeric(v) Then x.Add(New XElement(ns + f, CDbl(v).ToString("R", Globalization.CultureInfo.InvariantCulture)))
+                If IsNumeric(v) Then x.Add(New XElement(ns + f, CDbl(v).ToString("G17", Globalization.CultureInfo.InvariantCulture)))
             Next
             For Each f In flags
                 x.Add(New XElement(ns + f, If(CBool(item.GetValue(f)), 1, 0)))
@@ -360,7 +360,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 Dim id = CustomId(kv.Key, item.Entity)
                 If id = 0 OrElse kv.Value Is Nothing Then Continue For
                 Dim v = kv.Value
-                Dim s = If(TypeOf v Is Date, CDate(v).ToString("s"), If(TypeOf v Is Boolean, If(CBool(v), "1", "0"), If(TypeOf v Is Double, CDbl(v).ToString("R", Globalization.CultureInfo.InvariantCulture), Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
+                Dim s = If(TypeOf v Is Date, CDate(v).ToString("s"), If(TypeOf v Is Boolean, If(CBool(v), "1", "0"), If(TypeOf v Is Double, CDbl(v).ToString("G17", Globalization.CultureInfo.InvariantCulture), Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
                 x.Add(New XElement(ns + "ExtendedAttribute", New XElement(ns + "FieldID", id), New XElement(ns + "Value", s)))
             Next
         End Sub
