@@ -351,7 +351,7 @@ Namespace Microsoft.Office.Interop.MSProject
             Next
             For Each f In numbers
                 Dim v = item.GetValue(f)
-                If IsNumeric(v) Then x.Add(New XElement(ns + f, CDbl(v).ToString("G17", Globalization.CultureInfo.InvariantCulture)))
+                If IsNumeric(v) Then x.Add(New XElement(ns + f, Digits(CDbl(v))))
             Next
             For Each f In flags
                 x.Add(New XElement(ns + f, If(CBool(item.GetValue(f)), 1, 0)))
@@ -360,7 +360,7 @@ Namespace Microsoft.Office.Interop.MSProject
                 Dim id = CustomId(kv.Key, item.Entity)
                 If id = 0 OrElse kv.Value Is Nothing Then Continue For
                 Dim v = kv.Value
-                Dim s = If(TypeOf v Is Date, CDate(v).ToString("s"), If(TypeOf v Is Boolean, If(CBool(v), "1", "0"), If(TypeOf v Is Double, CDbl(v).ToString("G17", Globalization.CultureInfo.InvariantCulture), Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
+                Dim s = If(TypeOf v Is Date, CDate(v).ToString("s"), If(TypeOf v Is Boolean, If(CBool(v), "1", "0"), If(TypeOf v Is Double, Digits(CDbl(v)), Convert.ToString(v, Globalization.CultureInfo.InvariantCulture))))
                 x.Add(New XElement(ns + "ExtendedAttribute", New XElement(ns + "FieldID", id), New XElement(ns + "Value", s)))
             Next
         End Sub
@@ -371,6 +371,13 @@ Namespace Microsoft.Office.Interop.MSProject
             x.Add(New XElement(ns + "PredecessorLink", New XElement(ns + "PredecessorUID", name.Substring(name.LastIndexOf("\"c) + 1)), New XElement(ns + "Type", CInt(type)),
                                New XElement(ns + "CrossProject", 1), New XElement(ns + "CrossProjectName", name), New XElement(ns + "LinkLag", CDbl(If(IsNumeric(lag), lag, 0)) * 10)))
         End Sub
+
+        ''' <summary>A number as the file keeps it: the fewest digits that read back the same Double
+        ''' (Mono's round-trip format does not always give such digits; 17 always do).</summary>
+        Private Shared Function Digits(v As Double) As String
+            Dim s = v.ToString("R", Globalization.CultureInfo.InvariantCulture)
+            Return If(Double.Parse(s, Globalization.CultureInfo.InvariantCulture) = v, s, v.ToString("G17", Globalization.CultureInfo.InvariantCulture))
+        End Function
 
         Private Shared Sub AddText(x As XElement, name As String, v As Object)
             If v IsNot Nothing AndAlso CStr(v) <> "" Then x.Add(New XElement(ns + name, CStr(v)))
