@@ -401,7 +401,7 @@ namespace oracle.jdbc.rowset
                 newRowSetMetaData.setColumnName(newColIndex, rowsetMetaData.getColumnName(rsmdIndex));
             }
 
-            newRowSetMetaData.setColumnLabel(newColIndex, newRowSetMetaData.getColumnName(rsmdIndex));
+            newRowSetMetaData.setColumnLabel(newColIndex, newRowSetMetaData.getColumnName(newColIndex));
             newRowSetMetaData.setColumnType(newColIndex, rowsetMetaData.getColumnType(rsmdIndex));
             newRowSetMetaData.setColumnTypeName(newColIndex, rowsetMetaData.getColumnTypeName(rsmdIndex));
             newRowSetMetaData.setCurrency(newColIndex, rowsetMetaData.isCurrency(rsmdIndex));
