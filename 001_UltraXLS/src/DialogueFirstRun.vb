@@ -16,8 +16,9 @@ Public Class DialogueFirstRun
         End If
         If PrcSettingsControl IsNot Nothing Then
             CommonMisc.ProcessorName = PrcSettingsControl.tbProcName.Text()
-            ' CInt throws if the thread count is empty or not numeric.
-            CommonMisc.ProcessorPool = CInt(PrcSettingsControl.tbThCount.Text())
+            ' Keep the current pool size if the thread count is empty or not numeric.
+            Dim poolSize As Integer
+            If Integer.TryParse(PrcSettingsControl.tbThCount.Text(), poolSize) Then CommonMisc.ProcessorPool = poolSize
         End If
         CommonMisc.IsFistRun = False
     End Sub
