@@ -234,9 +234,10 @@ Public Class FillDataControl
     Private Sub dgv_ViewData_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
         If initialized Then
             MsgBox("Откат изменений")
-            If PendingChanges.Count > 0 Then
-                ' Rolls back the oldest queued row; with an empty queue nothing is undone.
-                PendingChanges.Dequeue.RejectChanges()
+            If PendingChanges.Count > 0 AndAlso e.RowIndex >= 0 Then
+                ' Rolls back the row whose cell failed; with an empty queue nothing is undone.
+                Dim drv = TryCast(dgv_ViewData.Rows(e.RowIndex).DataBoundItem, DataRowView)
+                If drv IsNot Nothing Then drv.Row.RejectChanges()
             End If
         End If
     End Sub
