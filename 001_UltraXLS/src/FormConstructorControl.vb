@@ -51,8 +51,8 @@ Public Class FormConstructorControl
         'устанавливаем выделенную строку
         Dim r As Integer = IIf(_selectedRow >= 0, _selectedRow, 0)
         ' Keeps the index in range; with no rows r becomes -1 and no cell is selected.
-        If r = dgvForms.Rows.Count Then
-            r = r - 1
+        If r >= dgvForms.Rows.Count Then
+            r = dgvForms.Rows.Count - 1
         End If
         If Not String.IsNullOrEmpty(_newFormName) Then
             For Each gridRow As DataGridViewRow In dgvForms.Rows
