@@ -338,7 +338,7 @@ Partial Class FormEditorControl
         '
         'dtpStartDate
         '
-        Me.dtpStartDate.CustomFormat = "ddMMMMyyyy hh:mm"
+        Me.dtpStartDate.CustomFormat = "ddMMMMyyyy HH:mm"
         Me.dtpStartDate.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dtpStartDate.Enabled = False
         Me.dtpStartDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
