@@ -56,6 +56,7 @@ Public Class FormEditorControl
         End If
 
         tbName.Text = _form.Name
+        tbTemplatePath.Text = _form.TemplatePath
         cbStartDate.Checked = _form.IsUnloadStartDate
         dtpStartDate.Value = _form.UnloadStartDate
         cbCreateNewScheme.Checked = _form.IsCreateNewScheme
@@ -111,8 +112,6 @@ Public Class FormEditorControl
             cbResourceScheme.SelectedValue = _form.ResourceSchemeId
         End If
 
-        dgvSelectedScheme.DataSource = _form.SchemeList
-
         For Each r As DataGridViewRow In dgvScheme.Rows
             SetIcon(r, r.Cells(colId.Name).Value, colSIcon.Name)
         Next
@@ -131,6 +130,7 @@ Public Class FormEditorControl
             End If
         Next
         dgvScheme.DataSource = _schemeList
+        dgvSelectedScheme.DataSource = _form.SchemeList
     End Sub
 
     Private Sub tsbCancel_Click(sender As Object, e As EventArgs) Handles tsbCancel.Click
@@ -165,18 +165,22 @@ Public Class FormEditorControl
     ''' Icons are not data-bound, so each new row gets its icon here.
     ''' </summary>
     Private Sub dgvScheme_RowsAdded(sender As Object, e As DataGridViewRowsAddedEventArgs) Handles dgvScheme.RowsAdded
-        Dim row = dgvScheme.Rows(e.RowIndex)
-        If row IsNot Nothing Then
-            SetIcon(row, row.Cells(colId.Name).Value, colSIcon.Name)
-        End If
+        For i As Integer = e.RowIndex To e.RowIndex + e.RowCount - 1
+            Dim row = dgvScheme.Rows(i)
+            If row IsNot Nothing Then
+                SetIcon(row, row.Cells(colId.Name).Value, colSIcon.Name)
+            End If
+        Next
     End Sub
 
     Private Sub dgvSelectedScheme_RowsAdded(sender As Object, e As DataGridViewRowsAddedEventArgs) Handles dgvSelectedScheme.RowsAdded
         CheckButton()
-        Dim row = dgvSelectedScheme.Rows(e.RowIndex)
-        If row IsNot Nothing Then
-            SetIcon(row, row.Cells(colUserSchemeId.Name).Value, colSSIcon.Name)
-        End If
+        For i As Integer = e.RowIndex To e.RowIndex + e.RowCount - 1
+            Dim row = dgvSelectedScheme.Rows(i)
+            If row IsNot Nothing Then
+                SetIcon(row, row.Cells(colUserSchemeId.Name).Value, colSSIcon.Name)
+            End If
+        Next
     End Sub
 
     ''' <summary>
@@ -321,6 +325,12 @@ Public Class FormEditorControl
         If isCheck And (From q As XlsFormUser In _form.UserList
                         Where q.IsSelected).Count = 0 Then
             MessageBox.Show(My.Resources.Warning.FormEditor_UserCount, My.Resources.Strings.ProjectName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
+
+        ' A period that is empty or not a number would make the assignment below throw.
+        If Not IsNumeric(tbPeriod.Text) Then
+            MessageBox.Show("Введите числовое значение периода.", My.Resources.Strings.ProjectName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
 
