@@ -37,8 +37,8 @@ Public Class FormManagerControl
         Dim rowId As Integer = _selectedRow
         _formsList.Clear()
         _formsList = XlsForm.GetListbyProcessorId(_processorId)
-        cbForms.DataSource = _formsList
         _formTrackingList = XlsFormTracking.GetList(_processorId)
+        cbForms.DataSource = _formsList
 
         ' A saved form Id that is no longer listed falls back to -1, which shows every entry
         ' unfiltered.
@@ -85,12 +85,12 @@ Public Class FormManagerControl
 
     Private Sub tsbPush_Click(sender As Object, e As EventArgs) Handles tsbPush.Click
         If dgvFormTracking.CurrentCell IsNot Nothing Then
-            ' The row index is saved so that UpdateList reselects the same row. The Id is then
-            ' read from the reloaded row and looked up in the fresh list.
+            ' The row index is saved so that UpdateList reselects the same row. The Id is
+            ' read from the selected row before reloading and looked up in the fresh list.
             _selectedRow = dgvFormTracking.CurrentRow.Index
             Try
-                UpdateList()
                 Dim trackingId As Integer = CInt(dgvFormTracking.CurrentRow.Cells(colId.Name).Value)
+                UpdateList()
                 Dim selectForms = _formTrackingList.Where(Function(i) i.Id = trackingId)
                 If selectForms.Count = 0 Then
                     MessageBox.Show(My.Resources.Warning.FormManagerControl_TaskNotFound, My.Resources.Strings.ProjectName,
@@ -158,7 +158,11 @@ Public Class FormManagerControl
                 XlsFormTracking.Delete(id)
                 ' Single throws unless exactly one entry has this Id. The exception is shown by
                 ' the handler below.
-                _formTrackingList.Remove(_formTrackingList.Single(Function(i) i.Id = id))
+                Dim item = _formTrackingList.Single(Function(i) i.Id = id)
+                _formTrackingList.Remove(item)
+                If _formfilterTrackingList IsNot Nothing Then
+                    _formfilterTrackingList.Remove(item)
+                End If
             End If
         Catch ex As Exception
             ErrorMessage.Show(ex)
@@ -169,5 +173,8 @@ Public Class FormManagerControl
     Private Sub tsbDeleteAll_Click(sender As Object, e As EventArgs) Handles tsbDeleteAll.Click
         XlsFormTracking.Delete(0)
         _formTrackingList.Clear()
+        If _formfilterTrackingList IsNot Nothing Then
+            _formfilterTrackingList.Clear()
+        End If
     End Sub
 End Class
