@@ -30,8 +30,8 @@ Public Class LinksManagerControl
         Dim rowIndex As Integer = CType(IIf(_selectedRow >= 0, _selectedRow, 0), Integer)
         ' Steps back when the remembered row is past the end, e.g. row 3 of a 3-row list becomes
         ' row 2; an empty list gives -1.
-        If rowIndex = dgvLinks.Rows.Count Then
-            rowIndex -= 1
+        If rowIndex >= dgvLinks.Rows.Count Then
+            rowIndex = dgvLinks.Rows.Count - 1
         End If
         If rowIndex >= 0 Then
             ' Column 1 is used because colId is hidden.
@@ -91,6 +91,10 @@ Public Class LinksManagerControl
         End Try
     End Sub
     Private Sub tsbRefresh_Click(sender As Object, e As System.EventArgs) Handles tsbRefresh.Click
-        UpdateList()
+        Try
+            UpdateList()
+        Catch ex As Exception
+            ErrorMessage.Show(ex)
+        End Try
     End Sub
 End Class
