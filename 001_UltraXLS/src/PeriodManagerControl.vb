@@ -59,8 +59,8 @@ Public Class PeriodManagerControl
                 'Проверяем следующую дату периода
                 If (i < listPeriod.Count - 1) Then
                     ' A difference of 1 means the next period starts the day after this one ends.
-                    ' Only larger gaps are reported here.
-                    If CInt(DateDiff("d", currentPeriod.DateEnd, listPeriod(i + 1).DateStart)) > 1 Then
+                    ' Gaps and overlaps are both reported here.
+                    If CInt(DateDiff("d", currentPeriod.DateEnd, listPeriod(i + 1).DateStart)) <> 1 Then
                         strCheckErrors += String.Format("Интервал между периодами '{0}' и '{1}' должен быть равен нулю.{2}",
                                                     currentPeriod.LabelPeriod, listPeriod(i + 1).LabelPeriod, vbCrLf)
                     End If
@@ -82,10 +82,8 @@ Public Class PeriodManagerControl
 
     Private Sub dgvPeriod_Click(sender As Object, e As EventArgs) Handles dgvPeriod.Click
         If (dgvPeriod.CurrentCell IsNot Nothing) AndAlso (dgvPeriod.CurrentCell.ColumnIndex = colDel.Index) Then
-            Dim _id As Integer = CInt(dgvPeriod.CurrentRow.Cells(colId.Name).Value)
-            Dim _name As String = CStr(dgvPeriod.CurrentRow.Cells(colLabelPeriod.Name).Value)
-            ' Single throws unless exactly one period matches both Id and label.
-            Dim period As XlsPeriod = _periodList.Single(Function(q) q.Id = _id And q.LabelPeriod = _name)
+            ' Takes the period bound to the clicked row, so periods sharing Id and label are told apart.
+            Dim period As XlsPeriod = CType(dgvPeriod.CurrentRow.DataBoundItem, XlsPeriod)
             _periodList.Remove(period)
             dgvPeriod.DataSource = _periodList
         End If
