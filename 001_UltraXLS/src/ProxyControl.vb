@@ -22,10 +22,11 @@ Public Class ProxyControl
     End Sub
 
     Public Sub Save()
+        ' The port is parsed before any field is stored, since CInt throws on empty or non-numeric port text.
+        Dim port As Integer = CInt(tbPort.Text)
         AdminMisc.ProxySet.IsUseProxy = cbIsUseProxy.Checked
-        ' These fields are stored before CInt, which throws on empty or non-numeric port text.
         AdminMisc.ProxySet.IP = tbIP.Text
-        AdminMisc.ProxySet.Port = CInt(tbPort.Text)
+        AdminMisc.ProxySet.Port = port
         AdminMisc.ProxySet.Login = tbLogin.Text
         AdminMisc.ProxySet.Password = tbPassword.Text
     End Sub
