@@ -91,12 +91,13 @@ Public Class ProxySettings
     End Sub
 
     ''' <summary>
-    ''' Returns Nothing when the proxy is off; otherwise returns the default proxy with its address
-    ''' and credentials replaced.
+    ''' Returns Nothing when the proxy is off or no IP is stored; otherwise returns the default proxy,
+    ''' or a new one when there is no usable default, with its address and credentials replaced.
     ''' </summary>
     Function CheckProxy() As WebProxy
-        If _isUseProxy Then
-            CheckProxy = CType(WebRequest.DefaultWebProxy, WebProxy)
+        If _isUseProxy AndAlso Not String.IsNullOrEmpty(_iP) Then
+            CheckProxy = TryCast(WebRequest.DefaultWebProxy, WebProxy)
+            If CheckProxy Is Nothing Then CheckProxy = New WebProxy()
             CheckProxy.Address = New Uri(String.Format("http://{0}:{1}", _iP, _port))
             CheckProxy.Credentials = New NetworkCredential(_login, _password)
         Else
