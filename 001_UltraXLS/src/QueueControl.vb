@@ -33,9 +33,9 @@ Public Class QueueControl
         Dim selrow As Int32 = _selectedRow
         _formsList.Clear()
         _formsList = XlsForm.GetListbyProcessorId(_processorId)
-        cbForms.DataSource = _formsList
         _formQueueList = XlsFormQueue.GetList(_processorId)
         _formQueueLogList = XlsFormQueueLog.GetList(_processorId)
+        cbForms.DataSource = _formsList
 
         ' A form no longer in the list (or -1) falls back to the unfiltered view.
         If _formsList.Where(Function(t) t.Id = formId).Count() < 1 Then
