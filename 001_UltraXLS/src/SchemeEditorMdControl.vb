@@ -31,7 +31,7 @@ Public Class SchemeEditorMdControl
 #Region "Methods"
     Public Sub Init(Optional scheme As XlsScheme = Nothing)
 
-        tc.SelectedTab = tpFieldsTimeScale
+        tc.SelectedTab = tbMainSettings
 
         cbDTable.ValueMember = NameOf(XlsMetadataTable.Id)
         cbDTable.DisplayMember = NameOf(XlsMetadataTable.AliasTable)
@@ -63,7 +63,7 @@ Public Class SchemeEditorMdControl
 
             cbMTable.SelectedValue = _schemeM.TableId
             tbSchemeName.Text = _schemeM.SchemeName
-            securityControl.Init(SqlGrant.SelectList(SchemeNames.GetViewName(cbMTable.Text, _schemeM.SchemeName)))
+            securityControl.Init(SqlGrant.SelectList(SchemeNames.GetViewName(XlsMetadataTable.GetById(_schemeM.TableId).ViewName, _schemeM.SchemeName)))
         Else
             securityControl.Init(Nothing)
         End If
@@ -125,7 +125,7 @@ Public Class SchemeEditorMdControl
             _tableListD = XlsMetadataTable.GetList(TableTypeEnum.Detail, CInt(cbMTable.SelectedValue))
             cbDTable.DataSource = _tableListD
 
-            ts.TableFieldList = XlsMetadataFields.GetListByTableId(CInt(cbMTable.SelectedValue))
+            ts.TableFieldList = XlsMetadataFields.GetListByTableId(CInt(cbDTable.SelectedValue))
             ts.UpdateFields()
         End If
     End Sub
@@ -199,9 +199,9 @@ Public Class SchemeEditorMdControl
 
         If res Then
 
-            ' Only a new detail with time-scale data gets its own setting id and the TS classes.
-            ' An existing detail keeps its classes.
-            If _schemeD.Id = 0 And cbTimeScale.Checked Then
+            ' A detail not yet marked as time scale gets its own setting id and the TS classes
+            ' when time-scale data is on. A detail already marked keeps its classes.
+            If _schemeD.CompositeClass <> "TS" And cbTimeScale.Checked Then
                 _schemeD.SettingId = XlsSettings.GetNewId()
                 _schemeD.SettingPostfix = "TS"
                 _schemeD.CompositeClass = "TS"
@@ -395,8 +395,10 @@ Public Class SchemeEditorMdControl
 
         Select Case scheme.SchemeClass
             Case "Master"
+                str = _scriptMTrigg
                 If (String.IsNullOrEmpty(_scriptMTrigg) Or sfc.IsNeedRegenerationScript) Then str = XlsScheme.GenerationTrigger(t, sfc.SchemeFieldList, scheme.SchemeName, keyFieldName, False)
             Case "Detail"
+                str = _scriptDTrigg
                 If (String.IsNullOrEmpty(_scriptDTrigg) Or sfc.IsNeedRegenerationScript) Then str = XlsScheme.GenerationTrigger(t, sfc.SchemeFieldList, scheme.SchemeName, keyFieldName, False)
             Case "TimeScale"
                 ' The time-scale trigger is always regenerated, since no script for it is cached.
