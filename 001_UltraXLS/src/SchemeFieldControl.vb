@@ -132,8 +132,8 @@ Public Class SchemeFieldControl
         If row Is Nothing Then Return
         Dim fc As New FormulaConstructor(_scheme.Id, CStr(row.Cells(ColFormula.Name).Value))
         If fc.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim fieldId = CInt(row.Cells(ColSFId.Name).Value)
-            Dim sf = Me.SchemeFieldList.Single(Function(q) q.Id = fieldId)
+            Dim fieldId = CInt(row.Cells(ColFieldId.Name).Value)
+            Dim sf = Me.SchemeFieldList.Single(Function(q) q.FieldId = fieldId)
             sf.Formula = fc.tbFormula.Text
             ' Assigning the same object to DataSource is ignored, so a throwaway list is bound
             ' first to make the grid reread the changed Formula.
@@ -177,7 +177,9 @@ Public Class SchemeFieldControl
                     schFld.RefSchemaId = r.SelectedSchemeId
             End Select
         End If
+        dgvSchemeFieldList.DataSource = New System.ComponentModel.BindingList(Of XlsSchemeFields)
         dgvSchemeFieldList.DataSource = SchemeFieldList
+        CheckSchemeButton()
     End Sub
 
 
@@ -208,28 +210,30 @@ Public Class SchemeFieldControl
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub dgvSchemeFieldList_RowsAdded(sender As Object, e As DataGridViewRowsAddedEventArgs) Handles dgvSchemeFieldList.RowsAdded
-        Dim row = dgvSchemeFieldList.Rows(e.RowIndex)
-        If row Is Nothing Then Return
-        Dim fieldId = CInt(row.Cells(ColFieldId.Name).Value)
-        ' Cases are tested in order, so if an id matches several service fields the first case
-        ' wins. Other fields get the reference icon only when their table field has RefFieldId >
-        ' 0.
-        Select Case fieldId
-            Case SchemeTable.KeyFieldId
-                row.Cells(colIcon.Name).Value = My.Resources.Images.KeyField
-            Case SchemeTable.ResFieldId
-                row.Cells(colIcon.Name).Value = My.Resources.Images.Resource
-            Case SchemeTable.ResponsFieldId
-                row.Cells(colIcon.Name).Value = My.Resources.Images.Responsible
-            Case Else
-                'Если поле является ссылкой
-                Dim tf = (From q In TableFieldDelList Where q.Id = fieldId And q.RefFieldId > 0)
-                If tf.Count > 0 Then
-                    row.Cells(colIcon.Name).Value = My.Resources.Images.Reference
-                Else
-                    row.Cells(colIcon.Name).Value = My.Resources.Images.CleanBackground
-                End If
-        End Select
+        For i = e.RowIndex To e.RowIndex + e.RowCount - 1
+            Dim row = dgvSchemeFieldList.Rows(i)
+            If row Is Nothing Then Continue For
+            Dim fieldId = CInt(row.Cells(ColFieldId.Name).Value)
+            ' Cases are tested in order, so if an id matches several service fields the first case
+            ' wins. Other fields get the reference icon only when their table field has RefFieldId >
+            ' 0.
+            Select Case fieldId
+                Case SchemeTable.KeyFieldId
+                    row.Cells(colIcon.Name).Value = My.Resources.Images.KeyField
+                Case SchemeTable.ResFieldId
+                    row.Cells(colIcon.Name).Value = My.Resources.Images.Resource
+                Case SchemeTable.ResponsFieldId
+                    row.Cells(colIcon.Name).Value = My.Resources.Images.Responsible
+                Case Else
+                    'Если поле является ссылкой
+                    Dim tf = (From q In TableFieldDelList Where q.Id = fieldId And q.RefFieldId > 0)
+                    If tf.Count > 0 Then
+                        row.Cells(colIcon.Name).Value = My.Resources.Images.Reference
+                    Else
+                        row.Cells(colIcon.Name).Value = My.Resources.Images.CleanBackground
+                    End If
+            End Select
+        Next
         CheckSchemeButton()
     End Sub
 
@@ -241,18 +245,20 @@ Public Class SchemeFieldControl
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub dgvTableFieldList_RowsAdded(sender As Object, e As DataGridViewRowsAddedEventArgs) Handles dgvTableFieldList.RowsAdded
-        'Задаем ComboBox описание типов
-        Dim dgvComboBox As New DataGridViewComboBoxCell
-        dgvComboBox.DataSource = FieldType.GetList
-        dgvComboBox.ValueMember = FieldType.GetValueStr
-        dgvComboBox.DisplayMember = FieldType.GetDisplayStr
+        For i = e.RowIndex To e.RowIndex + e.RowCount - 1
+            'Задаем ComboBox описание типов
+            Dim dgvComboBox As New DataGridViewComboBoxCell
+            dgvComboBox.DataSource = FieldType.GetList
+            dgvComboBox.ValueMember = FieldType.GetValueStr
+            dgvComboBox.DisplayMember = FieldType.GetDisplayStr
 
-        ' Each row gets its own combo cell carrying the FieldType list, and it is set before
-        ' SetIcon.
-        dgvTableFieldList.Rows(e.RowIndex).Cells(ColType.Name) = dgvComboBox
-        Dim row = dgvTableFieldList.Rows(e.RowIndex)
-        If row Is Nothing Then Return
-        SetIcon(row)
+            ' Each row gets its own combo cell carrying the FieldType list, and it is set before
+            ' SetIcon.
+            dgvTableFieldList.Rows(i).Cells(ColType.Name) = dgvComboBox
+            Dim row = dgvTableFieldList.Rows(i)
+            If row Is Nothing Then Continue For
+            SetIcon(row)
+        Next
 
     End Sub
 
