@@ -70,6 +70,7 @@ Public Class TableEditorControl
             _isSave = True
         Else
             _table = New XlsMetadataTable
+            _isSave = False
             cbTableType.SelectedValue = 1 'По умолчанию таблица должна быть типом "Простая"
         End If
 
@@ -183,6 +184,9 @@ Public Class TableEditorControl
             Dim tfId As Integer = dgvTableFieldList.CurrentRow.Cells(colTableFieldId.Name).Value
             Dim xlsMetadataFieldse = _tableFieldList.Single(Function(q) q.Id = tfId)
             _tableFieldList.Remove(xlsMetadataFieldse)
+            For Each kv As KeyValuePair(Of Integer, Integer) In _fieldRefList.Where(Function(q) q.Key = tfId OrElse q.Value = tfId).ToList()
+                _fieldRefList.Remove(kv.Key)
+            Next
             dgvTableFieldList.DataSource = _tableFieldList
         End If
 
@@ -268,7 +272,7 @@ Public Class TableEditorControl
             Next
 
             ' If no field matches the current name, curField stays a new empty object.
-            Dim refEditor As New ReferenceEditor(_table.Id, list, curField, row.Cells(colIsResField.Name).Value)
+            Using refEditor As New ReferenceEditor(_table.Id, list, curField, row.Cells(colIsResField.Name).Value)
             If refEditor.ShowDialog = DialogResult.OK Then
                 Dim tableFieldRef = _tableFieldList.Single(Function(q) q.Field = curFieldName)
                 tableFieldRef.RefTableId = refEditor.cbTable.SelectedValue
@@ -286,6 +290,7 @@ Public Class TableEditorControl
 
                 row.Cells(colIcon.Name).Value = My.Resources.Images.Reference
             End If
+            End Using
         End If
     End Sub
 
@@ -359,7 +364,7 @@ Public Class TableEditorControl
             If metaFieldCount > 0 Then
                 ' A user-made field with this name is dropped, and the standard definition is
                 ' appended below.
-                Dim metaList = _tableFieldList.Where(Function(q) q.Field = fieldName)
+                Dim metaList = _tableFieldList.Where(Function(q) q.Field = fieldName).ToList()
                 For i = 0 To metaList.Count - 1
                     _tableFieldList.Remove(metaList.ElementAtOrDefault(i))
                 Next
@@ -406,7 +411,7 @@ Public Class TableEditorControl
                 MessageBox.Show(My.Resources.Warning.TableEditor_SetKeyInRef, My.Resources.Strings.ProjectName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
-            If dgvTableFieldList.CurrentRow.Cells(colIsResponsField.Name).Value > 0 Then
+            If dgvTableFieldList.CurrentRow.Cells(colIsResponsField.Name).Value Then
                 MessageBox.Show(My.Resources.Warning.TableEditor_SetKeyInRespons, My.Resources.Strings.ProjectName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
