@@ -95,8 +95,8 @@ Public Class TableEditorTsControl
             Dim reflst As New List(Of FieldReference)
             For Each field As KeyValuePair(Of Integer, Integer) In _fieldRefList
 
-                ' Single throws if a recorded Id is no longer in the list, for example after that
-                ' row was deleted. The save then stops in the Catch below.
+                ' Single throws if a recorded Id is no longer in the list. The save then stops in
+                ' the Catch below.
                 Dim name = _tableFieldList.Single(Function(q) q.Id = field.Key).Field
                 Dim [ref] = _tableFieldList.Single(Function(q) q.Id = field.Value).Field
 
@@ -130,6 +130,10 @@ Public Class TableEditorTsControl
             Dim field As XlsMetadataFields = _tableFieldList.Single(Function(q) q.Id = fieldId)
 
             _tableFieldList.Remove(field)
+
+            For Each kv As KeyValuePair(Of Integer, Integer) In _fieldRefList.Where(Function(q) q.Key = fieldId OrElse q.Value = fieldId).ToList()
+                _fieldRefList.Remove(kv.Key)
+            Next
 
             dgvTableFieldList.DataSource = _tableFieldList
 
@@ -229,7 +233,7 @@ Public Class TableEditorTsControl
                 End If
             Next
 
-            Dim frmEdReference As New ReferenceEditor(_table.Id, fieldRefList, curField, CBool(currentRow.Cells(colIsResField.Name).Value))
+            Using frmEdReference As New ReferenceEditor(_table.Id, fieldRefList, curField, CBool(currentRow.Cells(colIsResField.Name).Value))
 
             If frmEdReference.ShowDialog = DialogResult.OK Then
 
@@ -250,9 +254,8 @@ Public Class TableEditorTsControl
                     'Если справочник для РЕФЕРЕНСНОЙ таблицы не задаём
                     If ((lookupValueField.TableId <> _table.Id) Or (_table.Id = 0)) Then
 
-                        ' Dictionary.Add throws if this field already has a lookup entry, so
-                        ' setting a lookup twice on one field raises an error.
-                        _fieldRefList.Add(addRef.Id, lookupValueField.Id)
+                        ' Setting a lookup again on the same field replaces its earlier entry.
+                        _fieldRefList(addRef.Id) = lookupValueField.Id
 
                     End If
 
@@ -261,6 +264,7 @@ Public Class TableEditorTsControl
                 currentRow.Cells(colIcon.Name).Value = My.Resources.Images.Reference
 
             End If
+            End Using
 
         End If
 
