@@ -42,7 +42,7 @@ Public Class TableManagerControl
             If scTables.Panel2.Controls(i).Name = tableEditorControl.Name Then
                 scTables.Panel2.Controls(i).Visible = True
             Else
-                scTables.Panel2.Controls.RemoveAt(i)
+                scTables.Panel2.Controls(i).Dispose()
             End If
         Next
     End Sub
@@ -64,10 +64,10 @@ Public Class TableManagerControl
         _isNeedRefresh = False
         dgvTable.DataSource = _tableList
 
-        ' Starts at the remembered row, or row 0. When that row was the last and is now gone, step
-        ' back one; an empty list gives -1 and no cell is set.
+        ' Starts at the remembered row, or row 0. When that row is now past the end, move to the
+        ' last row; an empty list gives -1 and no cell is set.
         Dim selInd = CInt(IIf(_selectedRow >= 0, _selectedRow, 0))
-        If selInd = dgvTable.Rows.Count Then selInd -= 1
+        If selInd >= dgvTable.Rows.Count Then selInd = dgvTable.Rows.Count - 1
 
         'позиционирование по добавляемому объекту
         If Not String.IsNullOrEmpty(_newTableName) Then
