@@ -140,8 +140,8 @@ Public Class XlsSettingsTS
                 result.IsMonth = CBool(r("IsMonth"))
                 result.IsWeek = CBool(r("IsWeek"))
                 result.IsDay = CBool(r("IsDay"))
-                result.StartDate = CDate(r("StartDate"))
-                result.EndDate = CDate(r("EndDate"))
+                result.StartDate = If(IsDBNull(r("StartDate")), New Date?(), CDate(r("StartDate")))
+                result.EndDate = If(IsDBNull(r("EndDate")), New Date?(), CDate(r("EndDate")))
                 result.StartFieldId = CInt(r("StartFieldId"))
                 result.EndFieldId = CInt(r("EndFieldId"))
             Loop
