@@ -150,6 +150,7 @@ Public Class XlsLinks
             comm.Parameters.Add(errors)
 
             Dim dr As SqlDataReader = comm.ExecuteReader
+            dr.Close()
             strWriter.Close()
             ' A non-empty message is raised as an exception and shown by the handler below.
             If Not String.IsNullOrEmpty(errors.Value) Then
