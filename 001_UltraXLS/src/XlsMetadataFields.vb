@@ -200,20 +200,21 @@ Public Class XlsMetadataFields
             Dim errors As New SqlParameter("ErrorMessage", SqlDbType.NVarChar, 1000)
             errors.Direction = ParameterDirection.Output
             comm.Parameters.Add(errors)
-            Dim dr As SqlDataReader = comm.ExecuteReader
-            ' The error text is checked before any row is read. A non-empty message stops the
+            Using dr As SqlDataReader = comm.ExecuteReader
+                ' Only Id and TableId are filled. If several rows come back, the last one wins.
+                While dr.Read
+
+                    result = New XlsMetadataFields
+                    result.Id = dr("Id")
+                    result.TableId = dr("TableId")
+
+                End While
+            End Using
+            ' The error text is checked after the reader is closed. A non-empty message stops the
             ' method.
-            If String.IsNullOrEmpty(errors.Value) = False Then
+            If String.IsNullOrEmpty(Convert.ToString(errors.Value)) = False Then
                 Throw New Exception(errors.Value)
             End If
-            ' Only Id and TableId are filled. If several rows come back, the last one wins.
-            While dr.Read
-
-                result = New XlsMetadataFields
-                result.Id = dr("Id")
-                result.TableId = dr("TableId")
-
-            End While
             Return result
         Catch ex As Exception
             ErrorMessage.Show(ex)
