@@ -385,6 +385,7 @@ Public Class XlsScheme
     Public Shared Function GenerationFunction(resFieldName As String, tableName As String, viewName As String, isParentChild As Boolean) As String
 
         Dim funcName As String = SchemeNames.GetFunctionName(tableName, viewName)
+        Dim rawTableName As String = tableName
         tableName = SchemeNames.GetViewName(tableName, viewName)
         Dim s As String = String.Format("IF OBJECT_ID(N'{0}', N'TF') IS NOT NULL{1}", funcName, vbCrLf)
         s += String.Format("DROP FUNCTION {0}{1}{2}{1}{1}", funcName, vbCrLf, "--Разделитель скриптов.")
@@ -401,9 +402,9 @@ Public Class XlsScheme
         Else
             If isParentChild Then
                 s += String.Format("{0}DECLARE @outlineCode NVARCHAR(MAX){1}", "  ", vbCrLf)
-                ' The separator is read from xls.vMetadata_Table.OutlineCode, matched on the name
-                ' GetViewName returns, not on the raw table name.
-                s += String.Format("{0}DECLARE @separator NVARCHAR(MAX) = (SELECT xmt.OutlineCode FROM xls.vMetadata_Table xmt WHERE xmt.ViewName = '{1}'){2}", "  ", tableName, vbCrLf)
+                ' The separator is read from xls.vMetadata_Table.OutlineCode, matched on the raw
+                ' table name, not on the name GetViewName returns.
+                s += String.Format("{0}DECLARE @separator NVARCHAR(MAX) = (SELECT xmt.OutlineCode FROM xls.vMetadata_Table xmt WHERE xmt.ViewName = '{1}'){2}", "  ", rawTableName, vbCrLf)
                 s += String.Format("{0}DECLARE @res NVARCHAR(MAX){1}", "  ", vbCrLf)
                 s += String.Format("{0}DECLARE @summary BIT{1}", "  ", vbCrLf)
                 s += String.Format("{0}DECLARE @summaryOutlineCode NVARCHAR(MAX)=''{1}", "  ", vbCrLf)
