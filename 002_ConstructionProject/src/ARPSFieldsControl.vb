@@ -38,7 +38,7 @@ Partial Class ARPSFieldsControl
             Get
                 ' Falls back to 0 when the box is empty or holds non-numeric text.
                 If IsNumeric(nLineControl.Text) Then
-                    Return CInt(nLineControl.Text)
+                    Return ToLineNo(nLineControl.Text)
                 Else
                     Return 0
                 End If
@@ -72,7 +72,7 @@ Partial Class ARPSFieldsControl
         If Not String.IsNullOrEmpty(SmetaFilePath) Then
             Dim l As New List(Of ARPSFieldsSGridBindingRow)
             Dim strs As New List(Of String)
-            Dim reader As New StreamReader(SmetaFilePath, System.Text.Encoding.GetEncoding(Smeta.ARPS._CodePage))
+            Using reader As New StreamReader(SmetaFilePath, System.Text.Encoding.GetEncoding(Smeta.ARPS._CodePage))
             Dim iLine As Integer = 0
             Dim nGroup As String = String.Empty
             Dim prevNGroup As String = String.Empty
@@ -150,6 +150,7 @@ Partial Class ARPSFieldsControl
                 curGrid.Rows.Add(r)
                 l.Add(r)
             End While
+            End Using
             lines = l.ToArray
             strings = strs.ToArray
         End If
@@ -164,7 +165,7 @@ Partial Class ARPSFieldsControl
             Dim s As String = tbSearch.Text.ToLower
             For i As Integer = 0 To strings.Length - 1
                 ' Only the first match in file order is scrolled into view.
-                If strings(i).Contains(s) Then
+                If strings(i).ToLower.Contains(s) Then
                     sGrid.ScrollElementIntoView(lines(i))
                     Exit For
                 End If
@@ -172,11 +173,22 @@ Partial Class ARPSFieldsControl
         End If
     End Sub
 
+    ''' <summary>
+    ''' Converts numeric text to a line number; gives 0 when the value does not fit an Integer.
+    ''' </summary>
+    Private Shared Function ToLineNo(ByVal text As String) As Integer
+        Try
+            Return CInt(text)
+        Catch ex As OverflowException
+            Return 0
+        End Try
+    End Function
+
     Private Sub nLine_TextChanged(sender As Object, e As EventArgs) _
         Handles nLine.TextChanged
         sGrid.Refresh()
         If Not lines Is Nothing AndAlso IsNumeric(nLine.Text) Then
-            Dim lno As Integer = CInt(nLine.Text)
+            Dim lno As Integer = ToLineNo(nLine.Text)
             ' Valid numbers run from 1 to lines.Length; the array index is one less.
             If Not (lno <= 0 Or lno > lines.Length) Then
                 sGrid.ScrollElementIntoView(lines(lno - 1))
