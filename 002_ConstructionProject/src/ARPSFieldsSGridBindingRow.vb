@@ -148,6 +148,7 @@ Friend Class ARPSFieldsSGridBindingRow
         End If
 
         MyBase.DrawVirtualCell(context, column, value, usedFont, image, bounds, selected, textFormat, foreColor)
+        If usedFont IsNot font Then usedFont.Dispose()
 
     End Sub
 
