@@ -170,13 +170,11 @@ Public Class ActsManager
 
                             ' Field 0 is cost and field 3 is volume. Both totals are recomputed
                             ' over all acts, not adjusted by the change.
-                            totalCost += CDbl(manyrows(0))
+                            totalCost += CDbl(Split(manyrows(0), CurPj.CurrencySymbol.First).First)
                             totalFV += CDbl(manyrows(3))
                             ' Rows are joined by "|", with none after the last row.
                             If j <> OldStringsActs.Count - 1 Then NewList &= "|"
                         Next j
-                        Label1.Text = Format(totalCost, String.Format("# ##0.00 {0}", CurPj.CurrencySymbol))
-                        Label3_ActsFV.Text = totalFV.ToString
                         Try
                             Select Case Label4_INOUT.Text
                                 Case "OUT"
@@ -188,8 +186,11 @@ Public Class ActsManager
                                     CurPj.Tasks(CInt(Label3_TaskID.Text)).Number19 = totalCost
                                     CurPj.Tasks(CInt(Label3_TaskID.Text)).Number13 = totalFV
                             End Select
+                            Label1.Text = Format(totalCost, String.Format("# ##0.00 {0}", CurPj.CurrencySymbol))
+                            Label3_ActsFV.Text = totalFV.ToString
                         Catch ex As Exception
                             MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.ActsMngr_save_ex, vbCrLf), MsgBoxStyle.Exclamation, My.Resources.DALREBEXLoc_messages.ActsMngr_save_ex_title)
+                            e.Cancel = True
                         End Try
                     Else
                         ' Nothing is written, and the cell keeps its edit until a valid value is
