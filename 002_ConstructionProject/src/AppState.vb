@@ -72,13 +72,16 @@ Friend Class AppState
         If (state.calcModeChanged) Then
             Try
                 ' Recalculates only when returning to automatic. A recalculation error is ignored,
-                ' but the assignment below is outside the Try and can throw.
+                ' as is a failure of the assignment below.
                 If (state.calcMode = PjCalculation.pjAutomatic) Then
                     app.CalculateProject()
                 End If
             Catch ex As Exception
             End Try
-            app.Calculation = state.calcMode
+            Try
+                app.Calculation = state.calcMode
+            Catch ex As Exception
+            End Try
         End If
         If (state.screenUpdatingChanged) Then
             app.ScreenUpdating = state.screenUpdating
