@@ -15,49 +15,57 @@ Friend Class ApplicationHelper
         InteractWithProject = True
         Dim ProjectCount As Integer = PPInterop.application.Projects.Count
         Dim ActiveProject As MSProject.Project = PPInterop.application.ActiveProject
-        ' An exception from projectAction propagates and skips both the flag reset and this state
-        ' restore.
+        ' An exception from projectAction still propagates, but the project is closed or
+        ' reactivated, the flags are reset and this state is restored in the Finally blocks.
         Dim state As AppState = AppState.Disable(False, True, False)
 
-        If OpenFile(filePath) Then
-            projectAction.Invoke(PPInterop.application.ActiveProject)
+        Try
+            If OpenFile(filePath) Then
+                Try
+                    projectAction.Invoke(PPInterop.application.ActiveProject)
 
-            If save Then
-                ' A read-only project is not saved; the result becomes False, but it is still
-                ' closed or reactivated below.
-                If Not PPInterop.application.ActiveProject.ReadOnly Then
-                    ' This flag stays True through the close below and is cleared only after it.
-                    SyneVik.programmaticallySaving = True
-                    DALREBEX_Handlers.PromtForProjectRecalculate = False
-                    PPInterop.application.FileSave()
-                    DALREBEX_Handlers.PromtForProjectRecalculate = True
-                Else
-                    SimpleLogger.SingleInst.Log(New ErrorEntry("Взаимодействие с файлом проекта", _
-                        "Невозможно сохранить изменения в проекте - проект открыт только для чтения"), My.Resources.strings.GL_mod_PPI)
-                    InteractWithProject = False
-                End If
-            End If
+                    If save Then
+                        ' A read-only project is not saved; the result becomes False, but it is still
+                        ' closed or reactivated below.
+                        If Not PPInterop.application.ActiveProject.ReadOnly Then
+                            ' This flag stays True through the close below and is cleared only after it.
+                            SyneVik.programmaticallySaving = True
+                            DALREBEX_Handlers.PromtForProjectRecalculate = False
+                            Try
+                                PPInterop.application.FileSave()
+                            Finally
+                                DALREBEX_Handlers.PromtForProjectRecalculate = True
+                            End Try
+                        Else
+                            SimpleLogger.SingleInst.Log(New ErrorEntry("Взаимодействие с файлом проекта", _
+                                "Невозможно сохранить изменения в проекте - проект открыт только для чтения"), My.Resources.strings.GL_mod_PPI)
+                            InteractWithProject = False
+                        End If
+                    End If
+                Finally
+                    ' Close unsaved only a project this call opened: the count grew, or the single open
+                    ' project is not the one active at the start. Otherwise the starting project is
+                    ' reactivated.
+                    If PPInterop.application.Projects.Count > ProjectCount Or (Not PPInterop.application.ActiveProject Is ActiveProject And PPInterop.application.Projects.Count = 1) Then 'если проект не был открыт пользователем - закрываем
+                        PPInterop.application.FileCloseEx(MSProject.PjSaveType.pjDoNotSave)
+                    Else
+                        ActiveProject.Activate()
+                    End If
 
-            ' Close unsaved only a project this call opened: the count grew, or the single open
-            ' project is not the one active at the start. Otherwise the starting project is
-            ' reactivated.
-            If PPInterop.application.Projects.Count > ProjectCount Or (Not PPInterop.application.ActiveProject Is ActiveProject And PPInterop.application.Projects.Count = 1) Then 'если проект не был открыт пользователем - закрываем
-                PPInterop.application.FileCloseEx(MSProject.PjSaveType.pjDoNotSave)
+                    ' If closing left fewer projects than at the start, a blank project is created.
+                    If ProjectCount > PPInterop.application.Projects.Count Then
+                        PPInterop.application.FileNew()
+                    End If
+                End Try
             Else
-                ActiveProject.Activate()
+                SimpleLogger.SingleInst.Log(New ErrorEntry("Открытие проекта", "Проект не найден: " & filePath), My.Resources.strings.GL_mod_PPI)
+                InteractWithProject = False
             End If
+        Finally
+            SyneVik.programmaticallySaving = False
 
-            ' If closing left fewer projects than at the start, a blank project is created.
-            If ProjectCount > PPInterop.application.Projects.Count Then
-                PPInterop.application.FileNew()
-            End If
-        Else
-            SimpleLogger.SingleInst.Log(New ErrorEntry("Открытие проекта", "Проект не найден: " & filePath), My.Resources.strings.GL_mod_PPI)
-            InteractWithProject = False
-        End If
-        SyneVik.programmaticallySaving = False
-
-        AppState.Revert(state)
+            AppState.Revert(state)
+        End Try
     End Function
 
     Public Shared Function IsServerProject(p As MSProject.Project) As Boolean
