@@ -274,7 +274,7 @@ Class AssignmentHelper
     End Function
 
     Public Shared Function GetResource(p As MSProject.Project, a As MSProject.Assignment) As MSProject.Resource
-        Return p.Resources(a.ResourceUniqueID)
+        Return p.Resources.UniqueID(a.ResourceUniqueID)
     End Function
 
 

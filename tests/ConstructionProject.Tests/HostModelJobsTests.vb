@@ -425,6 +425,7 @@ Public Class HostModelJobsTests
         Dim poolFile = Path.Combine(dir, "norms.xml")
         ResourceBudget.XMLNormPool.Save(pool, poolFile)
         Dim project = App.ActiveProject
+        project.Resources("Concrete").Delete() ' a resource deleted: the resources' IDs no longer follow their unique IDs
         Dim task = project.Tasks.Add("Плита")
         WithResourceBudgetFields(
             Sub()
