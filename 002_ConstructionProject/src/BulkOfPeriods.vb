@@ -52,15 +52,15 @@ Public Class BulkOfPeriods
 
         For Each r As DataRow In periods.Rows
             Dim pStart As Date = r(PeriodsCol_StartDate)
-            ' Only the period bounds are cut to midnight, not iStart and iEnd. So an iEnd of 31
-            ' Mar 14:00 lies past a period ending 31 Mar.
+            ' The period bounds are cut to midnight, and iStart and iEnd are compared to pEnd by
+            ' their date. So an iEnd of 31 Mar 14:00 lies inside a period ending 31 Mar.
             pStart = pStart.Date
 
             Dim pEnd As Date = r(PeriodsCol_EndDate)
             pEnd = pEnd.Date
 
             If Not isStartValidated Then
-                If iStart >= pStart And iStart <= pEnd Then
+                If iStart >= pStart And iStart.Date <= pEnd Then
                     ' A closed period covering the start leaves the flag False, so later rows can
                     ' still validate it.
                     isStartValidated = Not r(PeriodsCol_Closed)
@@ -68,7 +68,7 @@ Public Class BulkOfPeriods
             End If
 
             If Not isEndValidated Then
-                If iEnd >= pStart And iEnd <= pEnd Then
+                If iEnd >= pStart And iEnd.Date <= pEnd Then
                     isEndValidated = Not r(PeriodsCol_Closed)
                 End If
             End If
@@ -353,15 +353,16 @@ Public Class BulkOfPeriods
     End Sub
 
     Public Shared Function Edit() As System.Windows.Forms.DialogResult
-        Dim pm As PeriodsManager = New PeriodsManager(periodsSet)
-        pm.ShowDialog()
+        Using pm As PeriodsManager = New PeriodsManager(periodsSet)
+            pm.ShowDialog()
 
-        ' The list is saved only when the dialog returns OK.
-        If pm.DialogResult = System.Windows.Forms.DialogResult.OK Then
-            Save()
-        End If
+            ' The list is saved only when the dialog returns OK.
+            If pm.DialogResult = System.Windows.Forms.DialogResult.OK Then
+                Save()
+            End If
 
-        Return pm.DialogResult
+            Return pm.DialogResult
+        End Using
     End Function
 
 
