@@ -61,7 +61,7 @@ Friend Class CallbackRegistrator
         CallbackRegistrator.OnAction(id)
         ' Read after the command ran, so a callback can set cancel to stop the button's default
         ' action.
-        cancel = callbacks(id).cancel
+        If id IsNot Nothing AndAlso callbacks.ContainsKey(id) Then cancel = callbacks(id).cancel
     End Sub
 
     ' вызывается, когда надо обработать событие по коду команды
