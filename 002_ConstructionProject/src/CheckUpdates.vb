@@ -52,7 +52,7 @@ Class CheckUpdates
                 Select Case SM.CheckUpdates_check
                     Case "Version"
                         ' The text is converted to a number, e.g. "3.6" counts as newer.
-                        If sCommonValue > 3.5 Then
+                        If Double.Parse(sCommonValue, System.Globalization.CultureInfo.InvariantCulture) > 3.5 Then
                             upd_exists = True
                         End If
                     Case "Build"
