@@ -24,7 +24,7 @@ Public Class ChoiceStartSettings
     Private Sub rbUsePMCS_Click(sender As Object, e As EventArgs) Handles rbUsePMCS.Click
         If rbUsePMCS.Checked Then
             Try
-                Dim f As New SelectTemplate()
+                Using f As New SelectTemplate()
                 ' Cancel or an error switches to rbExisting and keeps the form open; OK closes it
                 ' without bOk.
                 If f.ShowDialog() <> DialogResult.OK Then
@@ -33,6 +33,7 @@ Public Class ChoiceStartSettings
                     isClose = True
                     Close()
                 End If
+                End Using
             Catch ex As Exception
                 ShowExtError("", ex.ToString)
                 rbExisting.Checked = True
