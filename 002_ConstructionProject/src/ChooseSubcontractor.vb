@@ -10,6 +10,7 @@ Imports Microsoft.VisualStudio.Tools.Applications.Runtime
 Public Class ChooseSubcontractor
     Public pj As MSProject.Project
     Public ResSelected As MSProject.Resource
+    Private choiceMade As Boolean = False
 
     Private Sub ChooseSubcontractor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DGV_ResLoad()
@@ -112,6 +113,7 @@ Public Class ChooseSubcontractor
     End Sub
 
     Private Sub Button1_Choose_Click(sender As Object, e As EventArgs) Handles Button1_Choose.Click
+        choiceMade = True
         Me.Close()
     End Sub
 
@@ -132,6 +134,7 @@ Public Class ChooseSubcontractor
             End Using
             ' The dialog stays open if nothing was created.
             If Not ResSelected Is Nothing Then
+                choiceMade = True
                 Me.Close()
             End If
         End If
@@ -146,8 +149,15 @@ Public Class ChooseSubcontractor
             End Try
             ' If the lookup fails, double-click leaves the dialog open.
             If Not Me.ResSelected Is Nothing Then
+                choiceMade = True
                 Me.Close()
             End If
+        End If
+    End Sub
+
+    Private Sub ChooseSubcontractor_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        If Not choiceMade Then
+            Me.ResSelected = Nothing
         End If
     End Sub
 End Class

@@ -130,7 +130,8 @@ Public Class HostAnswersTests
     End Sub
 
     ''' <summary>
-    ''' The works of a task without a volume: the user assigns a subcontractor when the form asks;
+    ''' The works of a task without a volume: the user ticks a subcontractor when the form asks and
+    ''' closes the list (nothing is assigned), then, asked again, ticks it and presses "Выбрать";
     ''' opened again, the form lists the task with its subcontractor.
     ''' </summary>
     <Fact>
@@ -139,15 +140,29 @@ Public Class HostAnswersTests
         App.ActiveProject.Tasks(2).Number20 = 0
         App.ActiveProject.Resources("Бетон").Flag17 = True ' a subcontractor
         App.SelectTaskRow(2)
-        Dim seen = OpenWorks(Sub(f)
-                                 If TypeOf f Is ChooseSubcontractor Then CType(f, ChooseSubcontractor).ResSelected = App.ActiveProject.Resources("Бетон")
-                                 If f.GetType().Name = "MessageBoxForm" Then f.DialogResult = DialogResult.Yes Else f.Close()
-                             End Sub)
+        Dim choose = Function(press As Boolean) As Action(Of Form)
+                         Return Sub(f)
+                                    Dim chooser = TryCast(f, ChooseSubcontractor)
+                                    If chooser Is Nothing Then
+                                        If f.GetType().Name = "MessageBoxForm" Then f.DialogResult = DialogResult.Yes Else f.Close()
+                                        Return
+                                    End If
+                                    Dim list = chooser.DataGridView1_ResList
+                                    Dim concrete = list.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("ResName").Value) = "Бетон").Index
+                                    GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(list, {New DataGridViewCellEventArgs(0, concrete)})
+                                    If press Then chooser.Button1_Choose.PerformClick() Else chooser.Close()
+                                End Sub
+                     End Function
+        Dim seen = OpenWorks(choose(False))
+        Dim works = System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().Single()
+        Assert.Equal("Не назначен", works.SGrid_SMR.Rows.Single().Cells(works.SGrid_SMR.Columns("Subcontractor").Index).Text)
+        works.Close()
+        seen.AddRange(OpenWorks(choose(True)))
         System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().SingleOrDefault()?.Close()
 
         seen.AddRange(OpenWorks(Sub(f) f.Close()))
 
-        Dim works = System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().SingleOrDefault()
+        works = System.Windows.Forms.Application.OpenForms.OfType(Of DALREBEX_Grid_SMR)().SingleOrDefault()
         Assert.True(works IsNot Nothing, String.Join("; ", seen))
         Dim row = works.SGrid_SMR.Rows.Single()
         Assert.Equal({"Разработка котлована", "Бетон"}, {row.Cells(0).Text, row.Cells(works.SGrid_SMR.Columns("Subcontractor").Index).Text})
