@@ -18,6 +18,8 @@ Public Class ComponentMailControl
             smtpPassword.Enabled = False
 
             smtpAutorization.Checked = SM.settingsStoreManager.GetBool("smtpAutorization", False)
+            smtpUser.Enabled = smtpAutorization.Checked
+            smtpPassword.Enabled = smtpAutorization.Checked
             smtpSsl.Checked = SM.settingsStoreManager.GetBool("smtpSsl", False)
 
             pop3Host.Text = SM.settingsStoreManager.GetItem("pop3Host")
@@ -88,11 +90,12 @@ Public Class ComponentMailControl
     End Sub
 
     Private Sub selectIncDocsFolder_Click(sender As Object, e As EventArgs) Handles selectIncDocsFolder.Click
-        Dim folderBrowserDialog As New FolderBrowserDialog
+        Using folderBrowserDialog As New FolderBrowserDialog
         ' Opens the dialog at the current folder; on cancel the text is left unchanged.
         folderBrowserDialog.SelectedPath = incomingDocsFolder.Text
         If folderBrowserDialog.ShowDialog() = DialogResult.OK Then
             incomingDocsFolder.Text = folderBrowserDialog.SelectedPath
         End If
+        End Using
     End Sub
 End Class
