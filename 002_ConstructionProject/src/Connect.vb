@@ -107,10 +107,13 @@ Public NotInheritable Class Connect
 
             ' This creates the add-in's per-user key when it is missing. The key is opened
             ' writable only to test whether it exists.
-            If My.Computer.Registry.CurrentUser.OpenSubKey(
-                "Software\Microsoft\Office\MS Project\Addins\ConstructionProject.Connect", True) Is Nothing Then _
-                My.Computer.Registry.CurrentUser.CreateSubKey(
-                    "Software\Microsoft\Office\MS Project\Addins\ConstructionProject.Connect")
+            Using addinKey = My.Computer.Registry.CurrentUser.OpenSubKey(
+                "Software\Microsoft\Office\MS Project\Addins\ConstructionProject.Connect", True)
+                If addinKey Is Nothing Then
+                    My.Computer.Registry.CurrentUser.CreateSubKey(
+                        "Software\Microsoft\Office\MS Project\Addins\ConstructionProject.Connect")?.Dispose()
+                End If
+            End Using
 
             ' CultureInit and SettingsInit below read PPInterop.application, so keep this call
             ' ahead of them.
@@ -328,8 +331,9 @@ Public NotInheritable Class Connect
         ' In VB, a Nothing string compares equal to String.Empty, so a missing registry value also
         ' opens the dialog.
         If SM.DirectorySharingPath = String.Empty Then
-            Dim ds As DirectorySharing = New DirectorySharing()
-            ds.ShowDialog()
+            Using ds As DirectorySharing = New DirectorySharing()
+                ds.ShowDialog()
+            End Using
             ' The dialog is expected to set SM.DirectorySharingPath. If it is still empty
             ' afterwards, the ribbon is hidden and False is returned.
             If SM.DirectorySharingPath = String.Empty Then
