@@ -30,7 +30,13 @@ Partial Public Class CreateExcelSchema
         _selectedFields.ImportRow(dRow)
         Dim nRow As DataRow = _selectedFields.Rows.Find(fName)
 
-        nRow.Item("Alias") = alias_
+        Try
+            nRow.Item("Alias") = alias_
+        Catch ex As ConstraintException
+            _selectedFields.Rows.Remove(nRow)
+            MsgBox(My.Resources.messages.EXCEL_header_name)
+            Throw
+        End Try
         ' Load is true only for fields not marked "R/O", and never in report mode.
         nRow.Item("Load") = nRow.Item("Access") <> "R/O" And Not cbIsReport.Checked
         nRow.Item("Ord") = ordIndex
