@@ -143,13 +143,17 @@ Partial Public Class CreateExcelSchema
     Private Sub FillFilterList(Optional ByVal forRes As Object = False)
         Dim activeProject As MSProject.Project
         activeProject = PPInterop.application.ActiveProject
+        Dim resText As String = cbResFilterList.Text
 
+        taskFilter.Items.Clear()
         For Each filterName As String In activeProject.TaskFilterList
             taskFilter.Items.Add(filterName)
         Next
+        cbResFilterList.Items.Clear()
         For Each filterName As String In activeProject.ResourceFilterList
             cbResFilterList.Items.Add(filterName)
         Next
+        cbResFilterList.Text = resText
         If forRes Then cbResFilterList.Text = activeProject.CurrentFilter Else taskFilter.Text = activeProject.CurrentFilter
 
     End Sub
@@ -326,6 +330,7 @@ Partial Public Class CreateExcelSchema
                 If frmFormula.ShowDialog = DialogResult.OK Then
                     currRow.Cells("Formula").Value = frmFormula.formulaText.Text
                 End If
+                frmFormula.Dispose()
             End If
         End If
 
@@ -335,6 +340,7 @@ Partial Public Class CreateExcelSchema
         If e.ColumnIndex = selectedFieldToLoad.Index Then
             If Not CheckReadOnlyColumn(e.RowIndex) Then
                 MsgBox(My.Resources.messages.EXCEL_readOnly)
+                e.Cancel = True
 
             End If
         End If
