@@ -108,7 +108,13 @@ Public Class CreateReportSchema
         _selectedFields.ImportRow(fieldRow)
         Dim SelectedFieldsRow As DataRow = _selectedFields.Rows.Find(fName)
 
-        SelectedFieldsRow.Item("Alias") = localName
+        Try
+            SelectedFieldsRow.Item("Alias") = localName
+        Catch ex As ConstraintException
+            _selectedFields.Rows.Remove(SelectedFieldsRow)
+            MsgBox(My.Resources.messages.EXCEL_header_name)
+            Throw
+        End Try
         ' Load is true only for a field that is not read-only in a schema that is not a report.
         SelectedFieldsRow.Item("Load") = (SelectedFieldsRow.Item("Access") <> "R/O") And Not cbIsReport.Checked
         SelectedFieldsRow.Item("Ord") = lastOrder
@@ -156,7 +162,7 @@ Public Class CreateReportSchema
             If fieldName = "Unique ID" Then
                 MsgBox(String.Format(My.Resources.messages.EXCEL_remove_field, fieldName))
                 Exit Sub
-            Else
+            ElseIf Not toDrop.Contains(fieldName) Then
                 toDrop.Push(fieldName)
             End If
         Next
@@ -262,7 +268,7 @@ Public Class CreateReportSchema
             selectedFieldName.Visible = False
         Else
             ' The ID must exist in the loaded file for LoadShema to have a node to read.
-            _schema = _xschema.DocumentElement.SelectSingleNode("Schema[@ID='" & schemaName.Text & "']")
+            _schema = _xschema.DocumentElement.SelectSingleNode("Schema[@ID=" & XPathLiteral(schemaName.Text) & "]")
             LoadShema()
         End If
     End Sub
@@ -484,7 +490,7 @@ Public Class CreateReportSchema
             MsgBox(My.Resources.messages.EXCEL_schema_folder_name)
             Exit Function
         End If
-        Dim oldSchema As Xml.XmlNode = _xschema.DocumentElement.SelectSingleNode("Schema[@ID='" & schemaName.Text & "']")
+        Dim oldSchema As Xml.XmlNode = _xschema.DocumentElement.SelectSingleNode("Schema[@ID=" & XPathLiteral(schemaName.Text) & "]")
         ' Finding the schema's own node means it is being saved under its current name; only
         ' another node with this ID is a clash.
         If Not oldSchema Is Nothing And Not oldSchema Is _schema Then
@@ -737,6 +743,12 @@ Public Class CreateReportSchema
         elem.Attributes(name).Value = value
     End Sub
 
+    Private Shared Function XPathLiteral(ByVal value As String) As String
+        If Not value.Contains("'") Then Return "'" & value & "'"
+        If Not value.Contains("""") Then Return """" & value & """"
+        Return "concat('" & value.Replace("'", "',""'"",'") & "')"
+    End Function
+
     Private Sub selectedFieldsGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles selectedFieldsGridView.DataError
         ' A clash on the unique Alias column ends up here.
         If TypeOf e.Exception Is System.Data.ConstraintException Then
@@ -834,12 +846,16 @@ Public Class CreateReportSchema
     Private Sub FillFilterList(Optional ByVal forRes As Object = False)
         Dim prj = PPInterop.application.ActiveProject
         Dim filter As String
+        Dim resText As String = cbResFilterList.Text
+        taskFilter.Items.Clear()
+        cbResFilterList.Items.Clear()
         For Each filter In prj.TaskFilterList
             taskFilter.Items.Add(filter)
         Next
         For Each filter In prj.ResourceFilterList
             cbResFilterList.Items.Add(filter)
         Next
+        cbResFilterList.Text = resText
         If forRes Then
             cbResFilterList.Text = prj.CurrentFilter
         Else
@@ -926,6 +942,7 @@ Public Class CreateReportSchema
     Private Sub selectedFieldsGridView_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs)
         If (e.ColumnIndex = selectedFieldToLoad.Index) AndAlso Not CheckReadOnlyColumn(e.RowIndex) Then
             MsgBox(My.Resources.messages.EXCEL_readOnly)
+            e.Cancel = True
         End If
         ' The Unique ID row cannot be edited.
         If (selectedFieldsGridView.CurrentRow.Cells(selectedFieldName.Name).Value = "Unique ID") Then
