@@ -59,9 +59,12 @@ Class Des3
         Dim ivByte As Byte() = HexToBytes(iv)
         Dim ms As New MemoryStream()
         Dim crStream As New CryptoStream(ms, des3Provider.CreateDecryptor(keyByte, ivByte), CryptoStreamMode.Write)
-        crStream.Write(dataByte, 0, dataByte.Length)
-        crStream.FlushFinalBlock()
-        crStream.Close()
+        Try
+            crStream.Write(dataByte, 0, dataByte.Length)
+            crStream.FlushFinalBlock()
+        Finally
+            crStream.Close()
+        End Try
         Return Encoding.Unicode.GetString(ms.ToArray())
     End Function
 
@@ -161,6 +164,7 @@ Public NotInheritable Class Crypto3Des
         Dim encStream As New CryptoStream(ms, TripleDes.CreateEncryptor(), CryptoStreamMode.Write)
         encStream.Write(plaintextBytes, 0, plaintextBytes.Length)
         encStream.FlushFinalBlock()
+        encStream.Close()
         Return Convert.ToBase64String(ms.ToArray())
     End Function
 
@@ -171,8 +175,12 @@ Public NotInheritable Class Crypto3Des
         Dim ms As New System.IO.MemoryStream()
         ' Create The Decryptor 
         Dim decStream As New CryptoStream(ms, TripleDes.CreateDecryptor(), CryptoStreamMode.Write)
-        decStream.Write(encryptedBytes, 0, encryptedBytes.Length)
-        decStream.FlushFinalBlock()
+        Try
+            decStream.Write(encryptedBytes, 0, encryptedBytes.Length)
+            decStream.FlushFinalBlock()
+        Finally
+            decStream.Close()
+        End Try
         Return Encoding.Unicode.GetString(ms.ToArray())
     End Function
 End Class
