@@ -166,7 +166,7 @@ Public Class DALREBEX_CreatingEntResMT
     End Sub
 
     Private Sub Button1_CreateRes_Click(sender As Object, e As EventArgs) Handles Button1_CreateRes.Click
-        Dim flag As Short
+        Dim flag As Short = 2
         If Not String.IsNullOrEmpty(TextBox1_Subcontractor.Text) Then
             If TreeView1_RBS.SelectedNode() IsNot Nothing Then
                 ' Forbidden symbols become "_" and the result is written back, so the messages
