@@ -168,7 +168,7 @@ Public Class DALREBEX_CreatingEntResSC
         Form.ActiveForm.Close()
     End Sub
     Private Sub Button1_CreateRes_Click(sender As Object, e As EventArgs) Handles Button1_CreateRes.Click
-        Dim creationAttempt As Short
+        Dim creationAttempt As Short = 2
         If String.IsNullOrEmpty(TextBox1_Subcontractor.Text) = False Then
             If Not TreeView1_RBS.SelectedNode Is Nothing Then
                 ' The Create button is already disabled while forbidden characters are present.
