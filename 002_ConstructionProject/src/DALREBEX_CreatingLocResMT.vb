@@ -97,12 +97,13 @@ Public Class DALREBEX_CreatingLocResMT
 
                     If IsExistName = False Then 'Если совпадения нет - добавляется материальный ресурс
 
+                        Dim MatRes As Resource = Nothing
                         Try
                             ' Type, material label and generic flag are set with the before-change
                             ' handler off; the group is set after it is back on. The flag must be
                             ' restored on every path, including both catch blocks.
                             DALREBEX_Handlers.ResBeforeChangeEventAllow = False
-                            Dim MatRes As Resource = EntPj.Resources.Add(TextBox1_LocResMT.Text)
+                            MatRes = EntPj.Resources.Add(TextBox1_LocResMT.Text)
                             MatRes.Type = PjResourceTypes.pjResourceTypeMaterial
                             MatRes.MaterialLabel = measMT
                             MatRes.EnterpriseGeneric = CheckBox1_Generic.Checked
@@ -112,6 +113,8 @@ Public Class DALREBEX_CreatingLocResMT
                             CreatedRes = MatRes
                         Catch ex As Exception
                             DALREBEX_Handlers.ResBeforeChangeEventAllow = True
+                            If MatRes IsNot Nothing Then MatRes.Delete()
+                            Throw
                         End Try
 
                     Else
