@@ -47,12 +47,13 @@ Public Class DALREBEX_CreatingLocResSC
                     End If
                 Next
                 If Not resExists Then
+                    Dim newRes As Resource = Nothing
                     Try
                         ' The flag is off only while the resource is added and its type, flag and
                         ' generic state are set; it is turned back on before the group is
                         ' assigned, so that change runs with it enabled.
                         ResBeforeChangeEventAllow = False
-                        Dim newRes As Resource = EntPj.Resources.Add(TextBox1_LocResSC.Text)
+                        newRes = EntPj.Resources.Add(TextBox1_LocResSC.Text)
                         newRes.Type = PjResourceTypes.pjResourceTypeMaterial
                         newRes.MaterialLabel = ""
                         newRes.Flag17 = True 'subcontractor
@@ -63,9 +64,12 @@ Public Class DALREBEX_CreatingLocResSC
                         resHasBeenCreated = True
                         CreatedLocResSC = newRes
                     Catch ex As Exception
+                        ' Removes a partly configured resource, so that it does not stay in the project.
+                        If newRes IsNot Nothing Then newRes.Delete()
                         ' Turns the flag back on so a failed Add or property set does not leave it
                         ' off.
                         ResBeforeChangeEventAllow = True
+                        ShowException(ex, My.Resources.DALREBEXLoc_messages.CreatLocRes_ex)
                     End Try
                 Else
                     MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.CreatLocRes_name_eqv, TextBox1_LocResSC.Text))
