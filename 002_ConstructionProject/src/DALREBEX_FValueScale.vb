@@ -156,12 +156,17 @@ Public Class DALREBEX_FValueScale
                         ' duration changes. The task's original type is then put back.
                         If CurTaskType <> MSProject.PjTaskFixedType.pjFixedWork Then
                             task.Type = MSProject.PjTaskFixedType.pjFixedWork
-                            task.Duration *= durCoef
-                            task.Type = CurTaskType
+                            Try
+                                task.Duration *= durCoef
+                            Finally
+                                task.Type = CurTaskType
+                            End Try
                         Else
                             task.Duration *= durCoef
                         End If
-                    Catch : End Try
+                    Catch ex As Exception
+                        ShowException(ex, My.Resources.DALREBEXLoc_messages.FValueScale_ex)
+                    End Try
                     If AsgEvent = True Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = True
                 End If
             End If
