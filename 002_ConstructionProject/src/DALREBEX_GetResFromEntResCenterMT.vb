@@ -7,6 +7,7 @@ Public Class DALREBEX_GetResFromEntResCenterMT
     Dim CF_SubcontractorUID As Guid = New Guid
     Dim CF_RBSUID As Guid = New Guid
     Public all_RBS As DataRow() = Nothing
+    Dim boldFont As System.Drawing.Font = Nothing
 
     Public Sub New(ByVal pj As Microsoft.Office.Interop.MSProject.Project)
         EntPj = pj
@@ -42,6 +43,13 @@ Public Class DALREBEX_GetResFromEntResCenterMT
 
     End Sub
 
+
+    Private Sub GetResFromEntResCenter_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+        If Not boldFont Is Nothing Then
+            boldFont.Dispose()
+            boldFont = Nothing
+        End If
+    End Sub
 
     Private Sub GetResData()
         ' With no server URL nothing is loaded, ResData stays Nothing and the grid stays empty.
@@ -114,7 +122,9 @@ Public Class DALREBEX_GetResFromEntResCenterMT
     ''' </summary>
     Private Sub SGridEntRes_Refresh()
         Try
-            Dim boldFont As New System.Drawing.Font(WinGrid1_EntResList.Font.FontFamily, WinGrid1_EntResList.Font.Size, Drawing.FontStyle.Bold)
+            If boldFont Is Nothing Then
+                boldFont = New System.Drawing.Font(WinGrid1_EntResList.Font.FontFamily, WinGrid1_EntResList.Font.Size, Drawing.FontStyle.Bold)
+            End If
             If Not ResData Is Nothing Then
                 WinGrid1_EntResList.Rows.Clear()
                 Dim row As WinFrame.WinGrid.GridRow
