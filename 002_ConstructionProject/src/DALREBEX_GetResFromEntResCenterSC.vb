@@ -6,6 +6,7 @@ Public Class DALREBEX_GetResFromEntResCenterSC
 
     Dim EntPj As Microsoft.Office.Interop.MSProject.Project
     Dim ResData As DataTable = Nothing
+    Dim ResBoldFont As Font = Nothing ' bold font for the header rows, reused on every refresh
     Dim CF_SubcontractorUID, CF_RBSUID As Guid ' custom fields guids for creating new enterprise resources
     Public ChoosedEntResource As Microsoft.Office.Interop.MSProject.Resource
     Public Sub New(pj As Microsoft.Office.Interop.MSProject.Project)
@@ -149,7 +150,8 @@ Public Class DALREBEX_GetResFromEntResCenterSC
         Try
             If ResData IsNot Nothing Then
                 Me.WinGrid1_EntResList.Rows.Clear()
-                Dim boldFont = New Font(Me.WinGrid1_EntResList.Font.FontFamily, Me.WinGrid1_EntResList.Font.Size, FontStyle.Bold)
+                If ResBoldFont Is Nothing Then ResBoldFont = New Font(Me.WinGrid1_EntResList.Font.FontFamily, Me.WinGrid1_EntResList.Font.Size, FontStyle.Bold)
+                Dim boldFont = ResBoldFont
                 Dim gr = Me.WinGrid1_EntResList.NewRow
                 gr.SetCellValue(Me.WinGrid1_EntResList.Columns("ResName"), My.Resources.DALREBEXLoc_strings.PS_Role)
                 gr.Cells(Me.WinGrid1_EntResList.Columns("ResName").Index).Font = boldFont
@@ -234,6 +236,13 @@ Public Class DALREBEX_GetResFromEntResCenterSC
     ''' </summary>
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1_Search.TextChanged
         SGridEntRes_Refresh()
+    End Sub
+
+    Private Sub DALREBEX_GetResFromEntResCenterSC_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+        If ResBoldFont IsNot Nothing Then
+            ResBoldFont.Dispose()
+            ResBoldFont = Nothing
+        End If
     End Sub
 
     Private Sub Button3_AddResToEnterprise_Click(sender As Object, e As EventArgs) Handles Button3_AddResToEnterprise.Click

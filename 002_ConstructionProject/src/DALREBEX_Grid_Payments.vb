@@ -1130,8 +1130,9 @@ Partial Public Class DALREBEX_Grid_Payments
     Private Sub TSMI2_ChngSupplier_Changed(sender As Object, e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles TSMI2_ChngSupplier.DropDownItemClicked
         Try
             If e.ClickedItem.Name = "_GetFromResCenter" Then
-                Dim newResFromEnterprCollection As New DALREBEX_GetResFromEntResCenterSC(pj)
+                Using newResFromEnterprCollection As New DALREBEX_GetResFromEntResCenterSC(pj)
                 newResFromEnterprCollection.ShowDialog(Me)
+                End Using
             Else
                 Dim newRes As Microsoft.Office.Interop.MSProject.Resource = Nothing
                 For Each xRes As Microsoft.Office.Interop.MSProject.Resource In pj.Resources
