@@ -336,6 +336,10 @@ Partial Public Class DALREBEX_Grid_Payments
             pj.Application.CloseUndoTransaction()
             Me.Button2_Undo.Enabled = True
         Catch
+            Try
+                pj.Application.CloseUndoTransaction()
+            Catch
+            End Try
             MsgBox(My.Resources.DALREBEXLoc_messages.AfterEdit_ex, MsgBoxStyle.Critical)
             e.Cancel = True
         End Try
@@ -522,10 +526,10 @@ Partial Public Class DALREBEX_Grid_Payments
                 ' A rejected cell gets its current value back in e.Value, so the grid keeps
                 ' showing the old value instead of the pasted text.
                 If setCancelFlag Then e.Value = e.Row.Cells(e.Column.Index).GetValue
-                ' Closes the shared transaction once PasteItemNumber reaches TotalPasteItems - 1,
+                ' Closes the shared transaction once PasteItemNumber reaches TotalPasteItems,
                 ' or at once when closeUndo is set. The counter resets to 0 so the next paste
                 ' opens a fresh transaction.
-                If PasteItemNumber >= TotalPasteItems - 1 OrElse closeUndo Then
+                If PasteItemNumber >= TotalPasteItems OrElse closeUndo Then
                     pj.Application.CloseUndoTransaction()
                     Me.Button2_Undo.Enabled = True
                     PasteItemNumber = 0
@@ -536,7 +540,14 @@ Partial Public Class DALREBEX_Grid_Payments
                 End If
             End If
         Catch ex As Exception
-
+            If PasteItemNumber <> 0 Then
+                PasteItemNumber = 0
+                Try
+                    pj.Application.CloseUndoTransaction()
+                Catch
+                End Try
+            End If
+            MsgBox(ex.Message, vbExclamation)
         End Try
         IsPasted = True
         If flag_ Then AsgBeforeChangeEventAllow = True
@@ -824,8 +835,10 @@ Partial Public Class DALREBEX_Grid_Payments
         Else
             If Payments > CostIN Then
                 Label1_PaymentsValue.ForeColor = Color.Red
+                Label2_CostINValue.ForeColor = ForeColor
             Else
                 Label2_CostINValue.ForeColor = Color.Red
+                Label1_PaymentsValue.ForeColor = ForeColor
             End If
         End If
 
@@ -1042,7 +1055,11 @@ Partial Public Class DALREBEX_Grid_Payments
         ' An ID of 0, including the result of Val on empty or non-numeric input, returns False
         ' without a message.
         If TaskIDPred <> 0 Then
-            Dim TaskPred As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.Item(TaskIDPred)
+            Dim TaskPred As Microsoft.Office.Interop.MSProject.Task = Nothing
+            Try
+                TaskPred = pj.Tasks.Item(TaskIDPred)
+            Catch
+            End Try
             If Not IsNothing(TaskPred) Then
                 If Not TaskPred.Summary Then
                     Try
@@ -1161,7 +1178,7 @@ Partial Public Class DALREBEX_Grid_Payments
                         Dim asg As Microsoft.Office.Interop.MSProject.Assignment = task_.Assignments.Add(, newRes.ID)
                         Dim changed As Boolean = False
                         Dim value_paid As Double
-                        If PPInterop.ParseNumber(gcell.ParentRow.Cells(PaidIN.Index).GetValue, value_paid) OrElse value_paid <> 0 Then 'cost9 Состоялось изменение в ячейке объем внутренние
+                        If PPInterop.ParseNumber(gcell.ParentRow.Cells(PaidIN.Index).GetValue, value_paid) AndAlso value_paid <> 0 Then 'cost9 Состоялось изменение в ячейке объем внутренние
                             asg.Cost9 = value_paid
                             asg.Cost10 = 0
                             changed = True
@@ -1173,7 +1190,8 @@ Partial Public Class DALREBEX_Grid_Payments
                         ' which is also what ChangePaid needs before it writes amounts. The
                         ' survivor is marked Flag20 as the subcontractor assignment.
                         If task_.Assignments.Count > 1 Then
-                            For Each asgment As Microsoft.Office.Interop.MSProject.Assignment In task_.Assignments
+                            For i As Integer = task_.Assignments.Count To 1 Step -1
+                                Dim asgment As Microsoft.Office.Interop.MSProject.Assignment = task_.Assignments(i)
                                 If asgment.Index <> asg.Index Then
                                     asgment.Delete()
                                 Else
@@ -1215,12 +1233,13 @@ Partial Public Class DALREBEX_Grid_Payments
 
 #Region "Добавление новой задачи"
     Private Sub BeforeSelectedToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BeforeSelectedToolStripMenuItem.Click
+        Dim falg_ev_allow As Boolean = False
         Try
             If SGrid_Payments.ActiveGrid.SelectedElementCount = 1 AndAlso SGrid_Payments.ActiveGrid.SelectedElements(0).GetType Is GetType(WinFrame.WinGrid.GridCell) Then
                 Dim gcell As WinFrame.WinGrid.GridCell = CType(SGrid_Payments.ActiveGrid.SelectedElements(0), WinFrame.WinGrid.GridCell)
                 Dim task_ As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.UniqueID(CLng(gcell.ParentRow.GetCellValue(TaskID)))
                 If task_ IsNot Nothing Then
-                    Dim falg_ev_allow As Boolean = AsgBeforeChangeEventAllow
+                    falg_ev_allow = AsgBeforeChangeEventAllow
                     If falg_ev_allow Then AsgBeforeChangeEventAllow = AsgBeforeChangeEventAllow Xor True
                     Dim asg_res As Microsoft.Office.Interop.MSProject.Resource = Nothing
                     ' The subcontractor is copied only when the source task has exactly one
@@ -1254,11 +1273,13 @@ Partial Public Class DALREBEX_Grid_Payments
                 End If
             End If
         Catch ex As Exception
-
+            If falg_ev_allow Then AsgBeforeChangeEventAllow = True
+            MsgBox(ex.Message, vbExclamation)
         End Try
     End Sub
 
     Private Sub AfterSlectedToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AfterSelectedToolStripMenuItem.Click
+        Dim falg_ev_allow As Boolean = False
         Try
             If SGrid_Payments.ActiveGrid.SelectedElementCount = 1 AndAlso SGrid_Payments.ActiveGrid.SelectedElements(0).GetType Is GetType(WinFrame.WinGrid.GridCell) Then
                 Dim gcell As WinFrame.WinGrid.GridCell = CType(SGrid_Payments.ActiveGrid.SelectedElements(0), WinFrame.WinGrid.GridCell)
@@ -1266,7 +1287,7 @@ Partial Public Class DALREBEX_Grid_Payments
                 If gcell.ParentRow.ParentRow IsNot Nothing Then
                     Dim task_ As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.UniqueID(CLng(gcell.ParentRow.GetCellValue(TaskID)))
                     If task_ IsNot Nothing Then
-                        Dim falg_ev_allow As Boolean = AsgBeforeChangeEventAllow
+                        falg_ev_allow = AsgBeforeChangeEventAllow
                         If falg_ev_allow Then AsgBeforeChangeEventAllow = AsgBeforeChangeEventAllow Xor True
                         Dim asg_res As Microsoft.Office.Interop.MSProject.Resource = Nothing
                         If task_.Assignments.Count = 1 Then asg_res = task_.Assignments(1).Resource
@@ -1297,17 +1318,19 @@ Partial Public Class DALREBEX_Grid_Payments
             End If
 
         Catch ex As Exception
-
+            If falg_ev_allow Then AsgBeforeChangeEventAllow = True
+            MsgBox(ex.Message, vbExclamation)
         End Try
 
     End Sub
     Private Sub AddSummaryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AddSummaryToolStripMenuItem.Click
+        Dim falg_ev_allow As Boolean = False
         Try
             If SGrid_Payments.ActiveGrid.SelectedElementCount = 1 AndAlso SGrid_Payments.ActiveGrid.SelectedElements(0).GetType Is GetType(WinFrame.WinGrid.GridCell) Then
                 Dim gcell As WinFrame.WinGrid.GridCell = CType(SGrid_Payments.ActiveGrid.SelectedElements(0), WinFrame.WinGrid.GridCell)
                 Dim task_ As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.UniqueID(CLng(gcell.ParentRow.GetCellValue(TaskID)))
                 If task_ IsNot Nothing Then
-                    Dim falg_ev_allow As Boolean = AsgBeforeChangeEventAllow
+                    falg_ev_allow = AsgBeforeChangeEventAllow
                     If falg_ev_allow Then AsgBeforeChangeEventAllow = AsgBeforeChangeEventAllow Xor True
 
                     Dim d_taskSum_ As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.Add(My.Resources.DALREBEXLoc_strings.NewPayTask, task_.ID)
@@ -1349,7 +1372,9 @@ Partial Public Class DALREBEX_Grid_Payments
                 End If
             End If
 
-        Catch
+        Catch ex As Exception
+            If falg_ev_allow Then AsgBeforeChangeEventAllow = True
+            MsgBox(ex.Message, vbExclamation)
         End Try
     End Sub
 #End Region
