@@ -46,13 +46,13 @@ Public Class DALREBEX_Grid_Payments_LoadRefresh
                     Dim tAsg As Microsoft.Office.Interop.MSProject.Assignment = task_.Assignments.Item(1)
 
                     ' Flag20 is set on the assignment both through the task and through the
-                    ' resource's own collection, matched by Index, so both views carry it.
+                    ' resource's own collection, matched by UniqueID, so both views carry it.
                     If Not tAsg.Flag20 And tAsg.Resource.Flag17 Then
 
                         tAsg.Flag20 = True
 
                         For Each asg As Microsoft.Office.Interop.MSProject.Assignment In currentProject.Resources(tAsg.ResourceID).Assignments
-                            If asg.Index = tAsg.Index Then
+                            If asg.UniqueID = tAsg.UniqueID Then
                                 asg.Flag20 = True
                                 Exit For
                             End If
@@ -74,7 +74,7 @@ Public Class DALREBEX_Grid_Payments_LoadRefresh
 
                             ' When the base is zero, the stored Number17 is shown in gray instead
                             ' of a computed share.
-                            If (dResCostOut.Equals(0) AndAlso Not tAsg.Cost10.Equals(0.0)) Then
+                            If dResCostOut.Equals(0) Then
 
                                 Row.SetCellValue(SGrid.Columns("PercentIN"), task_.Number17)
                                 Row.Cells(SGrid.Columns("PercentIN").Index).ForeColor = Color.Gray
@@ -129,7 +129,7 @@ Public Class DALREBEX_Grid_Payments_LoadRefresh
                         Else
                             Dim dResCostIn As Double = mndPayments.GetSubConCostIN(tAsg.Resource.ID)
 
-                            If (dResCostIn.Equals(0) AndAlso Not tAsg.Cost9.Equals(0.0)) Then
+                            If dResCostIn.Equals(0) Then
 
                                 Row.SetCellValue(SGrid.Columns("PercentIN"), task_.Number17)
                                 Row.Cells(SGrid.Columns("PercentIN").Index).ForeColor = Color.Gray
@@ -438,6 +438,8 @@ Public Class DALREBEX_Grid_Payments_LoadRefresh
                     Dim _task As Microsoft.Office.Interop.MSProject.Task
                     If tID = 0 Then
                         _task = pj.ProjectSummaryTask
+                        SGridRowResfreshPlat(SGrid, tRow, pj)
+                        SGridCellRefreshPlat(SGrid, pj, tRow, _task)
                     Else
                         Try
                             ' Any failure while reading or refreshing a row, such as an ID whose
@@ -1063,7 +1065,7 @@ Public Class DALREBEX_Grid_Payments_LoadRefresh
                             ' A retention between 0 and 100 percent reduces the period amount. For
                             ' example, 50,000 of work in the period with Number19 = 5 gives
                             ' 47,500.
-                            If dRetain > 0 AndAlso dRetain < 100 Then
+                            If dRetain >= 0 AndAlso dRetain < 100 Then
                                 GOP_Cost *= (1 - dRetain / 100)
                                 If Math.Abs(row.Cost10 - GOP_Cost) > 0.00001 Then
                                     ' Every change is written to three places that are kept equal:
@@ -1172,6 +1174,8 @@ Public Class DALREBEX_Grid_Payments_LoadRefresh
                 Dim tasksToDelete As New List(Of MSProject.Task)
 
                 For Each pRowList As List(Of MSProject.Assignment) In payGOP
+
+                    If pRowList.Count = 0 Then Continue For
 
                     Dim pRow As IOrderedEnumerable(Of MSProject.Assignment) = From i As MSProject.Assignment In pRowList Order By i.Start
                     Dim pRowByFinish As IOrderedEnumerable(Of MSProject.Assignment) = From i As MSProject.Assignment In pRowList Order By i.Finish
@@ -1289,20 +1293,20 @@ Public Class DALREBEX_Grid_Payments_LoadRefresh
                                 ' negative Number19. The former last payment is reduced by the
                                 ' released amount and gets totalRetain as an ordinary retention.
                                 If nP = periodsCount - 1 AndAlso bRetainLast Then
-                                    Dim totalCost5 As Double = pRowList.Sum(Function(i) CInt(i.Cost5))
+                                    Dim totalCost5 As Double = pRowList.Sum(Function(i) CDbl(i.Cost5))
                                     newCost = GetCostINforPeriod(pRowList, periodStart, periodFinish) * (1 - totalRetain.Value / 100) + totalCost5 * postpProc.Value / 100
                                     newTask.Number19 = -postpProc.Value
-                                    newTask.Number18 = advnpProc.Value
+                                    newTask.Number18 = advnpProc.GetValueOrDefault()
 
                                     Dim lastAsg As MSProject.Assignment = pGOP.Last
                                     lastAsg.Task.Cost10 -= totalCost5 * postpProc.Value / 100
                                     lastAsg.Task.Number19 = totalRetain.Value
                                     lastAsg.Task.Number18 = 0
-                                    lastAsg.Cost10 -= lastAsg.Task.Cost10
+                                    lastAsg.Cost10 = lastAsg.Task.Cost10
                                     lastAsg.Number19 = totalRetain.Value
                                     lastAsg.Number18 = 0
                                     lastAsg = lastAsg.Resource.Assignments.Item(lastAsg.UniqueID)
-                                    lastAsg.Cost10 -= lastAsg.Task.Cost10
+                                    lastAsg.Cost10 = lastAsg.Task.Cost10
                                     lastAsg.Number19 = totalRetain.Value
                                     lastAsg.Number18 = 0
                                 Else

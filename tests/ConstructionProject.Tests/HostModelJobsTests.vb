@@ -341,6 +341,60 @@ Public Class HostModelJobsTests
     End Sub
 
     ''' <summary>
+    ''' A period payment of contract Д-1 without retention (Number19 0, as the spread mode leaves it
+    ''' when nothing is withheld): "Расчет проекта" pays the subcontractor's work in the period, 6 of
+    ''' the walls' 10 days of 100 000.
+    ''' </summary>
+    <Fact>
+    Public Sub ProjectCalculationPaysAPeriodWithoutRetentionItsWork()
+        OpenExample(dir)
+        Dim pj = App.ActiveProject
+        pj.ProjectSummaryTask.Flag18 = True
+        Dim firm = pj.Resources.Add("ООО Монолит")
+        firm.Type = MSProject.PjResourceTypes.pjResourceTypeMaterial
+        firm.Flag17 = True
+        Dim walls = pj.Tasks.Add("Кладка")
+        walls.Start = #3/24/2025 8:00#
+        walls.Duration = 10 * 480
+        Dim pay = pj.Tasks.Add("Оплата за период")
+        pay.Estimated = False
+        Dim es As New Globalization.CultureInfo("es-ES") ' the culture the payments keep their periods in
+        pay.Text24 = $"{#3/24/2025#.ToString(es)}|{#4/1/2025#.ToString(es)}"
+        For Each t In {walls, pay}
+            t.Text29 = If(t Is pay, "Платеж", "СМР")
+            t.OutlineCode10 = "Д-1"
+            Dim asg = t.Assignments.Add(, firm.ID)
+            asg.Flag20 = True
+            If t Is walls Then asg.Work = 600 : asg.Cost5 = 100000 : asg.Cost2 = 10000
+        Next
+        Using New DialogAnswerer(Sub(f) f.Close())
+            Call New DALREBEX_Ribbon().Btn1_PjCalc_Click(Nothing)
+        End Using
+        Assert.Equal({60000.0, 60000.0}, {CDbl(pay.Cost10), CDbl(pay.Assignments(1).Cost10)})
+    End Sub
+
+    ''' <summary>
+    ''' The payments form of an advance to a subcontractor with no works yet gives it no share: it
+    ''' writes none into the advance's Number17.
+    ''' </summary>
+    <Fact>
+    Public Sub PaymentsFormOfAnAdvanceWithoutWorksWritesNoShare()
+        OpenExample(dir)
+        Dim firm = App.ActiveProject.Resources.Add("ООО Монолит")
+        firm.Type = MSProject.PjResourceTypes.pjResourceTypeMaterial
+        firm.Flag17 = True
+        Dim advance = App.ActiveProject.Tasks.Add("Аванс подрядчику")
+        advance.Text29 = "Платеж"
+        advance.Cost10 = 20000
+        Dim advanced = advance.Assignments.Add(, firm.ID)
+        advanced.Cost10 = 20000
+        Using form As New DALREBEX_Grid_Payments(advance)
+            form.Show()
+        End Using
+        Assert.Equal({0.0, 0.0}, {CDbl(advance.Number17), CDbl(advanced.Number17)})
+    End Sub
+
+    ''' <summary>
     ''' A subproject made from the task's template takes the task's place in the saved project as
     ''' a subproject task, under the task's summary at its level when it is the summary's last
     ''' subtask; opening it opens the subproject's file with the template's tasks.
