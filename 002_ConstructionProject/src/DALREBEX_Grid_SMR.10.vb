@@ -100,6 +100,9 @@ Partial Public Class DALREBEX_Grid_SMR
 											ContextMenuStrip1.Items(2).Visible = False
 											ContextMenuStrip1.Items(3).Visible = False
 											ContextMenuStrip1.Items(4).Visible = False
+											ContextMenuStrip1.Items(5).Visible = False
+											ContextMenuStrip1.Items(6).Visible = False
+											ContextMenuStrip1.Items(7).Visible = False
 
 											With TSMI2_ChngSupplier
 
