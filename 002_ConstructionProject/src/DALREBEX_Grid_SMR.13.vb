@@ -48,7 +48,7 @@ Partial Public Class DALREBEX_Grid_SMR
                     ' Scale the total, then derive the unit value from it, e.g. 1000 × 1.1 = 1100,
                     ' and 1100 / 50 = 22.
                     assg.Cost8 = scalevalue_ * assg.Cost8
-                    assg.Cost3 = assg.Cost8 / assg.Number20
+                    If Not assg.Number20 = 0 Then assg.Cost3 = assg.Cost8 / assg.Number20
                     task_.Cost3 = assg.Cost3
                     task_.Cost8 = assg.Cost8
                     CostOUT_DetailedItemsSync(task_, scalevalue_)
@@ -80,7 +80,7 @@ Partial Public Class DALREBEX_Grid_SMR
                     ' The new total is the sum of the assignment's Cost5 and the task's Number15,
                     ' times the scale.
                     assg.Cost8 = scalevalue_ * (assg.Cost5 + assg.Task.Number15)
-                    assg.Cost3 = assg.Cost8 / assg.Number20
+                    If Not assg.Number20 = 0 Then assg.Cost3 = assg.Cost8 / assg.Number20
                     task_.Cost3 = assg.Cost3
                     task_.Cost8 = assg.Cost8
                     SetdResCostAsgValuesEqualToTask(assg)
@@ -115,7 +115,7 @@ Partial Public Class DALREBEX_Grid_SMR
                     Dim prevtaskcost8 As Double = task_.Cost8
                     ' Here the new total comes from the task's current Cost8, not from Cost5.
                     assg.Cost8 = scalevalue_ * task_.Cost8
-                    assg.Cost3 = assg.Cost8 / assg.Number20
+                    If Not assg.Number20 = 0 Then assg.Cost3 = assg.Cost8 / assg.Number20
                     task_.Cost3 = assg.Cost3
                     task_.Cost8 = assg.Cost8
                     SetdResCostAsgValuesEqualToTask(assg)
@@ -202,10 +202,13 @@ Partial Public Class DALREBEX_Grid_SMR
                 ' undo reverts the whole step.
                 Dim Guid As Guid = System.Guid.NewGuid
                 pj.Application.OpenUndoTransaction(My.Resources.DALREBEXLoc_messages.SMR_SetSubcont_undo, Guid)
-                For Each row As GridRow In SGrid_SMR.Rows
-                    AssignSubcontractorToSummary(row, grid.ResSelected)
-                Next
-                pj.Application.CloseUndoTransaction()
+                Try
+                    For Each row As GridRow In SGrid_SMR.Rows
+                        AssignSubcontractorToSummary(row, grid.ResSelected)
+                    Next
+                Finally
+                    pj.Application.CloseUndoTransaction()
+                End Try
                 Button2_Undo.Enabled = True
                 SubConNotAssignedTaskExist = False
                 DALREBEX_Grid_SMR_LoadRefresh.SGridRefresh(SGrid_SMR, pj)
