@@ -18,7 +18,8 @@ Partial Public Class DALREBEX_Grid_SMR
             ' Assignments flagged by an earlier run are removed, so only the new one carries
             ' Flag20 as the subcontractor assignment.
             If CurTask.Assignments.Count > 0 Then
-                For Each ass As Microsoft.Office.Interop.MSProject.Assignment In CurTask.Assignments
+                For i As Integer = CurTask.Assignments.Count To 1 Step -1
+                    Dim ass As Microsoft.Office.Interop.MSProject.Assignment = CurTask.Assignments(i)
                     If CBool(ass.Flag20) Then
                         Dim DelIndex As Long = ass.Index
                         ass.Delete()
@@ -104,7 +105,7 @@ Partial Public Class DALREBEX_Grid_SMR
                             tAss.Number19 = 0
                         Else
                             tNew = 0
-                            tAss.Number19 = tAss.Work / TSpan
+                            tAss.Number19 = 0
                         End If
                     ElseIf tAss.ResourceType = MSProject.PjResourceTypes.pjResourceTypeMaterial Then
                         tAss.Text30 = tAss.Resource.MaterialLabel
