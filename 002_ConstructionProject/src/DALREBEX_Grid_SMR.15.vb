@@ -353,7 +353,7 @@ Partial Public Class DALREBEX_Grid_SMR
                                                             If scr.Count > 1 Then
                                                                 For i = 1 To scr.Count - 1
                                                                     Dim newDate As Long = DateDiff(DateInterval.Day, CDate(asg.Start), scr(i).Start)
-                                                                    If newDate < 0 AndAlso newDate > maxDate Then
+                                                                    If newDate < 0 AndAlso (newDate > maxDate OrElse maxDate > 0) Then
                                                                         maxDate = newDate
                                                                         scrMatch = scr(i)
                                                                     End If
