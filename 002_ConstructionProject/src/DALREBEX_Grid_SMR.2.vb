@@ -150,9 +150,10 @@ Partial Public Class DALREBEX_Grid_SMR
                                             ' on the task. A zero value clears it and is accepted
                                             ' without touching the task.
                                             If Not v.Equals(0.0) Then
+                                                Dim savedPerf As New Dictionary(Of MSProject.Assignment, String)
                                                 For Each ass As MSProject.Assignment In t.Assignments
                                                     If ass.ResourceType = PjResourceTypes.pjResourceTypeWork AndAlso
-                                                        ass.Index <> faa.Index Then ass.Text22 = String.Empty
+                                                        ass.Index <> faa.Index Then savedPerf(ass) = ass.Text22 : ass.Text22 = String.Empty
                                                 Next
                                                 e.Cancel = Performance_changing(e.Row, v)
                                                 If Not e.Cancel Then
@@ -161,6 +162,12 @@ Partial Public Class DALREBEX_Grid_SMR
                                                     ' 1234.5 shows as "1,234.5" and 2 as "2.0".
                                                     faa.Text22 = $"{Format(v, "#,###,##0.0###")} {t.Text30}/{DALREBEX_Constants.d}"
                                                     e.Value = faa.Text22
+                                                Else
+                                                    ' A rejected change puts back the other work
+                                                    ' assignments' performance texts.
+                                                    For Each kept In savedPerf
+                                                        kept.Key.Text22 = kept.Value
+                                                    Next
                                                 End If
                                             Else
                                                 faa.Text22 = String.Empty
@@ -440,7 +447,11 @@ Partial Public Class DALREBEX_Grid_SMR
                                 Else
                                     e.Cancel = True
                                 End If
+                            Else
+                                e.Cancel = True
                             End If
+                        Else
+                            e.Cancel = True
                         End If
                     Else
                         MsgBox(DALREBEXLoc_messages.NotFormat_VA, MsgBoxStyle.Exclamation)
@@ -467,6 +478,8 @@ Partial Public Class DALREBEX_Grid_SMR
                             Else
                                 e.Cancel = True
                             End If
+                        Else
+                            e.Cancel = True
                         End If
                     Else
                         MsgBox(DALREBEXLoc_messages.NotFormat_VAabs, MsgBoxStyle.Exclamation)
@@ -614,13 +627,14 @@ Partial Public Class DALREBEX_Grid_SMR
                         e.Cancel = True
                     End If
             End Select
-            ' This runs whether or not the edit was rejected, so any project writes made before a
-            ' rejection still form a single undo step.
-            pj.Application.CloseUndoTransaction()
             Button2_Undo.Enabled = True
         Catch ex As Exception
             MsgBox(DALREBEXLoc_messages.AfterEdit_ex, MsgBoxStyle.Critical)
             e.Cancel = True
+        Finally
+            ' This runs whether or not the edit was rejected, so any project writes made before a
+            ' rejection still form a single undo step.
+            pj.Application.CloseUndoTransaction()
         End Try
         ' The flag is restored only after the transaction is closed and any exception has been
         ' handled, so it is always reached.
