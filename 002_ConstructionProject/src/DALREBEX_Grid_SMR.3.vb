@@ -21,7 +21,7 @@ Partial Public Class DALREBEX_Grid_SMR
         If SumTask IsNot Nothing AndAlso SumTask.Active Then
             If SumTask.Summary Then
                 For Each Task As MSProject.Task In SumTask.OutlineChildren
-                    SetStartDateForDetailedTasks = SetStartDateForDetailedTasks(Task, StartDate)
+                    If Not SetStartDateForDetailedTasks(Task, StartDate) Then SetStartDateForDetailedTasks = False
                 Next
             Else
                 Try
@@ -317,10 +317,10 @@ Partial Public Class DALREBEX_Grid_SMR
                 ' On rejection the cell keeps the value it already holds.
                 If cancel Then e.Value = e.Row.Cells(e.Column.Index).GetValue
 
-                ' The transaction closes once PasteItemNumber reaches the item count minus one, so
-                ' with 4 items it closes on the 3rd call. A checkbox column that applies its value
+                ' The transaction closes once PasteItemNumber reaches the item count, so
+                ' with 4 items it closes on the 4th call. A checkbox column that applies its value
                 ' closes it after that one cell.
-                If PasteItemNumber >= (pastedItemsCount - 1) OrElse isValueApplied Then 'если вставлены все элементы, что были в буфере обмена
+                If PasteItemNumber >= pastedItemsCount OrElse isValueApplied Then 'если вставлены все элементы, что были в буфере обмена
                     pj.Application.CloseUndoTransaction()  'закрываем транзакцию Undo
                     Button2_Undo.Enabled = True 'Включаем кнопку Undo
                     PasteItemNumber = 0
@@ -333,7 +333,12 @@ Partial Public Class DALREBEX_Grid_SMR
             End If
 
         Catch ex As Exception
-
+            If PasteItemNumber > 0 Then
+                PasteItemNumber = 0
+                pj.Application.CloseUndoTransaction()  'закрываем транзакцию Undo
+                Button2_Undo.Enabled = True
+            End If
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
         ' Set after every call, whatever happened above.
