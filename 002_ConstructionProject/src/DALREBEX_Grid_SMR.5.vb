@@ -298,7 +298,7 @@ Partial Public Class DALREBEX_Grid_SMR
 
             If Not ItemCostINChangeCanSel Then
                 If tsk.OutlineParent.Flag20 Then
-                    If Not tsk.Number20 = 0 Then
+                    If Not tsk.OutlineParent.Number20 = 0 Then
                         ' The project is recalculated so the parent's Cost5 includes this change
                         ' before the parent unit cost is derived from it.
                         pj.Application.CalculateProject()
