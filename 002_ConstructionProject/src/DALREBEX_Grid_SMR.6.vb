@@ -45,6 +45,7 @@ Partial Public Class DALREBEX_Grid_SMR
                             Factor = NewItemCostOUT / Task.Cost3
 
                             For Each TaskChild As MSP.Task In Task.OutlineChildren
+                                TempAsg = Nothing
                                 For Each Asg In TaskChild.Assignments
                                     If Asg.Flag20 = True Then
                                         TempAsg = Asg
@@ -67,6 +68,7 @@ Partial Public Class DALREBEX_Grid_SMR
                             Factor = NewItemCostOUT / Task.Cost2
 
                             For Each TaskChild As MSP.Task In Task.OutlineChildren
+                                TempAsg = Nothing
                                 For Each Asg In TaskChild.Assignments
                                     If Asg.Flag20 = True Then
                                         TempAsg = Asg
@@ -131,8 +133,8 @@ Partial Public Class DALREBEX_Grid_SMR
                 End If
 
                 ' A flagged parent's unit price is re-derived from its recalculated total.
-                ' Number20 of zero on this task skips that step.
-                If Changing = False AndAlso Task.OutlineParent.Flag20 = True AndAlso Task.Number20 <> 0 Then
+                ' Number20 of zero on the parent skips that step.
+                If Changing = False AndAlso Task.OutlineParent.Flag20 = True AndAlso Task.OutlineParent.Number20 <> 0 Then
                     pj.Application.CalculateProject()
                     Task.OutlineParent.Cost3 = Task.OutlineParent.Cost8 / Task.OutlineParent.Number20
                 End If
@@ -209,6 +211,7 @@ Partial Public Class DALREBEX_Grid_SMR
                             CostOUTCalculationNewValue(Task, NewCostOUT / Task.Cost5)
                         Else
                             MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.SMR_CostOUT, vbCrLf), MsgBoxStyle.Exclamation)
+                            Changing = True
                         End If
                     End If
                     pj.Application.CalculateProject()
@@ -289,6 +292,7 @@ Partial Public Class DALREBEX_Grid_SMR
                                 Factor = (Task.Cost5 + Task.Number15) / (Task.Cost8 - NewVA * Task.Cost8 / 100.0#)
 
                                 For Each TaskChild As MSP.Task In Task.OutlineChildren
+                                    TempAsg = Nothing
                                     For Each Asg In TaskChild.Assignments
                                         If Asg.Flag20 = True Then
                                             TempAsg = Asg
@@ -307,6 +311,7 @@ Partial Public Class DALREBEX_Grid_SMR
                                 ' With no current total to scale, each child's total is rebuilt
                                 ' from its own Number15 plus Cost5 at the new margin.
                                 For Each TaskChild As MSP.Task In Task.OutlineChildren
+                                    TempAsg = Nothing
                                     For Each Asg In TaskChild.Assignments
                                         If Asg.Flag20 = True Then
                                             TempAsg = Asg
@@ -314,12 +319,13 @@ Partial Public Class DALREBEX_Grid_SMR
                                         End If
                                     Next
                                     If Not TempAsg Is Nothing Then
+                                        Dim OldChildCostOut As Double = TempAsg.Cost8
                                         TempAsg.Cost8 = (TempAsg.Number15 + TempAsg.Cost5) / (1.0# - NewVA / 100.0#)
                                         TempAsg.Cost3 = TempAsg.Cost8 / TempAsg.Number20
                                         TaskChild.Cost3 = TempAsg.Cost3
                                         TaskChild.Cost8 = TempAsg.Cost8
                                         SetdResCostAsgValuesEqualToTask(TempAsg)
-                                        CostOUT_DetailedItemsSync(TaskChild, Factor)
+                                        If Not OldChildCostOut.Equals(0.0#) Then CostOUT_DetailedItemsSync(TaskChild, TempAsg.Cost8 / OldChildCostOut)
                                     End If
                                 Next
                             End If
