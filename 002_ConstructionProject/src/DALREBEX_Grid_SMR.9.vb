@@ -73,7 +73,7 @@ Partial Public Class DALREBEX_Grid_SMR
                 ' Fixed work keeps the work constant while the duration changes. The original type
                 ' comes back after the rates are set.
                 Assg_.Task.Type = PjTaskFixedType.pjFixedWork
-                Dim WorkSave As Double = 60 * Assg_.Work
+                Dim WorkSave As Double = Assg_.Work
 
                 Assg_.Task.Duration = Math.Round(Assg_.Task.Duration * CoeffDur, 4)  '' 1e-4
 
@@ -133,7 +133,7 @@ Partial Public Class DALREBEX_Grid_SMR
             End If
         Else
             MsgBox(My.Resources.DALREBEXLoc_messages.SMR_AssgSubcontr,
-                   MsgBoxStyle.Exclamation, Assg_.TaskName)
+                   MsgBoxStyle.Exclamation, If(Assg_ IsNot Nothing, Assg_.TaskName, String.Empty))
             Return True
         End If
         Return Nothing
