@@ -72,7 +72,7 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
                     Row.SetCellValue(SGrid.Columns("ItemCostIN"), String.Format("{0}/{1}", Format(CDbl(ass.Cost2), PPInterop.FormatCurrency()), task_.Text30))
                     ' Margin is 1 - (Cost5 + Number15) / Cost8: 600 + 100 against 1000 shows
                     ' 30.00%.
-                    Row.SetCellValue(SGrid.Columns("MarginAdd"), FormatPercent(Math.Round(1 - (CDbl(ass.Cost5) + ass.Task.Number15) / CDbl(ass.Cost8), 4), 2))
+                    If CDbl(ass.Cost8) <> 0 Then Row.SetCellValue(SGrid.Columns("MarginAdd"), FormatPercent(Math.Round(1 - (CDbl(ass.Cost5) + ass.Task.Number15) / CDbl(ass.Cost8), 4), 2))
                     Row.SetCellValue(SGrid.Columns("ItemCostOUT"), String.Format("{0}/{1}", Format(CDbl(ass.Cost3), PPInterop.FormatCurrency()), task_.Text30))
                     Row.SetCellValue(SGrid.Columns("CostIN"), Format(CDbl(ass.Cost5), PPInterop.FormatCurrency()))
                     Row.SetCellValue(SGrid.Columns("CostOUT"), Format(CDbl(ass.Cost8), PPInterop.FormatCurrency()))
