@@ -123,7 +123,7 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
         ' VA percent is 1 - Cost2 / Cost3, so an IN rate of 80 and an OUT rate of 100 give 20.00%.
         ' The VA amount is Number20 * (Cost3 - Cost2), so Number20 = 10 gives 200.
         If Not CDbl(Assg_.Cost3).Equals(0) OrElse Not Assg_.Number20.Equals(0) Then
-            AsgRow.SetCellValue(NGridRow.NestedGrid.Columns("VA_Res"), FormatPercent(Math.Round(1 - CDbl(Assg_.Cost2) / CDbl(Assg_.Cost3), 4), 2))
+            AsgRow.SetCellValue(NGridRow.NestedGrid.Columns("VA_Res"), If(CDbl(Assg_.Cost3).Equals(0), String.Empty, FormatPercent(Math.Round(1 - CDbl(Assg_.Cost2) / CDbl(Assg_.Cost3), 4), 2)))
             AsgRow.SetCellValue(NGridRow.NestedGrid.Columns("VAvalue_Res"), Format(Assg_.Number20 * (CDbl(Assg_.Cost3) - CDbl(Assg_.Cost2)), PPInterop.FormatCurrency))
         Else
             ' When both Cost3 and Number20 are zero, both VA cells are left blank.
