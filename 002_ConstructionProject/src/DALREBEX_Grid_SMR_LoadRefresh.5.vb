@@ -43,14 +43,14 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
             TskListload(frm.inTask, frm)
         Catch ex As System.Exception
             Misc.ShowException(ex, My.Resources.DALREBEXLoc_messages.SGridRefreshEx)
+        Finally
+            ' This runs after both handlers and also when a handler throws, so the undo transaction
+            ' is always closed.
+            pj.Application.CloseUndoTransaction()
+            If AsgChangeStatus Then
+                DALREBEX_Handlers.AsgBeforeChangeEventAllow = True                        'Возвращаем обработку событий
+            End If
         End Try
-
-        ' This runs after both handlers, so the undo transaction is closed once an error has been
-        ' handled.
-        pj.Application.CloseUndoTransaction()
-        If AsgChangeStatus Then
-            DALREBEX_Handlers.AsgBeforeChangeEventAllow = True                        'Возвращаем обработку событий
-        End If
     End Sub
 
     'Обновлении дочерних строк/задач (суммарных)
