@@ -226,12 +226,14 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
         ' with two decimals. For 600 and 150 against 1000 this is 1 − 0.75 = 0.25, shown as 25.00
         ' percent. The strings are compared, so only a change visible in the shown percent is
         ' highlighted.
-        If Not Row.GetCellValue(sgrid.Columns("MarginAdd")) = FormatPercent(Math.Round(1 - ((task_.Cost5 + task_.Number15) / task_.Cost8), 4), 2) Then
+        ' A zero Cost8 has no margin, so the cell is left blank.
+        Dim sMargin As String = If(task_.Cost8 = 0, String.Empty, FormatPercent(Math.Round(1 - ((task_.Cost5 + task_.Number15) / task_.Cost8), 4), 2))
+        If Not Row.GetCellValue(sgrid.Columns("MarginAdd")) = sMargin Then
             Row.Cells(CType(sgrid.Columns("MarginAdd"), GridElement).Index).BackColor = Color.LavenderBlush
         Else
             Row.Cells(CType(sgrid.Columns("MarginAdd"), GridElement).Index).BackColor = sgrid.BackColor
         End If
-        Row.SetCellValue(sgrid.Columns("MarginAdd"), FormatPercent(Math.Round(1 - ((task_.Cost5 + task_.Number15) / task_.Cost8), 4), 2))
+        Row.SetCellValue(sgrid.Columns("MarginAdd"), sMargin)
 
         ' The cell stores a fraction, so 40 percent complete is stored as 0.4. An empty cell reads
         ' as 0, and zero progress is kept blank.
