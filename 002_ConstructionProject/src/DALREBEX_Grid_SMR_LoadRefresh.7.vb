@@ -232,7 +232,7 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
 
                                 r.SetCellValue(r.Grid.Columns("Prorated"), assgn.Flag16)
                                 r.Cells(r.Grid.Columns("Prorated").Index).BackColor = Color.LavenderBlush
-                            Else
+                            ElseIf r.Cells(r.Grid.Columns("Prorated").Index).BackColor <> Color.LavenderBlush Then
                                 r.Cells(nestedRow.NestedGrid.Columns("Prorated").Index).BackColor = Sgrid.BackColor
                             End If
 
@@ -499,8 +499,10 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
 
                                 ' The margin percent is 1 − Cost2/Cost3, rounded to 4 places and
                                 ' shown with 2 decimals. For example, 80 against 100 gives 0.2,
-                                ' shown as "20.00%".
-                                If Not r.GetCellValue(r.Grid.Columns("VA_Res")) = FormatPercent(Round(1 - CDbl(assgn.Cost2) / CDbl(assgn.Cost3), 4), 2) Then
+                                ' shown as "20.00%". A zero Cost3 has no margin percent, so that
+                                ' cell is left blank, as the load leaves it.
+                                Dim sVA As String = If(CDbl(assgn.Cost3).Equals(0), String.Empty, FormatPercent(Round(1 - CDbl(assgn.Cost2) / CDbl(assgn.Cost3), 4), 2))
+                                If Not r.GetCellValue(r.Grid.Columns("VA_Res")) = sVA Then
 
 
                                     r.Cells(r.Grid.Columns("VA_Res").Index).BackColor = Color.LavenderBlush
@@ -513,7 +515,7 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
                                 End If
 
 
-                                r.SetCellValue(r.Grid.Columns("VA_Res"), FormatPercent(Round(1 - CDbl(assgn.Cost2) / CDbl(assgn.Cost3), 4), 2))
+                                r.SetCellValue(r.Grid.Columns("VA_Res"), sVA)
 
                                 ' The margin value is Number20 × (Cost3 − Cost2); for example, 10
                                 ' × (100 − 80) gives 200.
