@@ -283,9 +283,10 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
                                 If Not String.IsNullOrEmpty(pAsg.ResourceName) AndAlso
                                     pAsg.ResourceName = currentTask.Text25 Then
                                     ' The matching assignment is the one whose resource name
-                                    ' equals the procurement task's Text25. Cost5 is rewritten
-                                    ' only when the rate differs.
+                                    ' equals the procurement task's Text25. Cost5 is always
+                                    ' rewritten, Cost2 only when the rate differs.
                                     If pAsg.Cost2.Equals(currentTask.Cost2) Then
+                                        pAsg.Cost5 = curTsk_Proc
                                         Exit For
                                     Else
                                         pAsg.Cost2 = currentTask.Cost2
