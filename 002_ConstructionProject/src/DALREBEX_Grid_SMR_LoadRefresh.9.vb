@@ -146,7 +146,7 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
                                 End If
                             End If
 
-                        ElseIf Not perfomanceValuableAsg Is Nothing AndAlso Math.Abs(tskAsgPerformanceTotal - tskFixAsgPerformanceTotal) > 0.00001 Then
+                        ElseIf Not perfomanceValuableAsg Is Nothing AndAlso Not tskAsgPerformanceTotal.Equals(0) AndAlso Math.Abs(tskAsgPerformanceTotal - tskFixAsgPerformanceTotal) > 0.00001 Then
                             'fixed manual ajust 
                             Dim coeffRound As Double = tskFixAsgPerformanceTotal / tskAsgPerformanceTotal
                             For Each perfAsg As PerfomanceValuableAsg In perfomanceValuableAsg
