@@ -90,10 +90,10 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
 							If task_.Number15 <> 0 Then row_.SetCellValue(.Columns("Procure"), Format(task_.Number15, FormatCurrency))
 						Catch
 						End Try
-						row_.SetCellValue(.Columns("CostOUT"), Format(task_.Cost8, FormatCurrency))
+						If Not (task_.Number20 <> 0 AndAlso task_.Cost3 <> 0 AndAlso task_.Cost8 = 0) Then row_.SetCellValue(.Columns("CostOUT"), Format(task_.Cost8, FormatCurrency))
 						' The margin is 1 - (cost IN + procurement) / cost OUT. For 700, 100 and
 						' 1000 this gives 0.2, shown as 20.00%.
-						row_.SetCellValue(.Columns("MarginAdd"), FormatPercent(Math.Round(1 - ((task_.Cost5 + task_.Number15) / task_.Cost8), 4), 2))
+						If task_.Cost8 <> 0 Then row_.SetCellValue(.Columns("MarginAdd"), FormatPercent(Math.Round(1 - ((task_.Cost5 + task_.Number15) / task_.Cost8), 4), 2))
 						' Percent complete runs 0 to 100 and is stored as a 0 to 1 fraction.
 						If task_.PhysicalPercentComplete <> 0 Then row_.SetCellValue(.Columns("Progress"), CDbl(task_.PhysicalPercentComplete / 100))
 						If task_.Number17 <> 0 Then row_.SetCellValue(.Columns("Performance"), $"{task_.Number17} {task_.Text30}/{DALREBEX_Constants.d}")
@@ -200,8 +200,8 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
 
 						row_.SetCellValue(SGrid.Columns("CostIN"), Format(childTask.Cost5, FormatCurrency))
 						If childTask.Number15 <> 0 Then row_.SetCellValue(SGrid.Columns("Procure"), Format(childTask.Number15, FormatCurrency))
-						row_.SetCellValue(SGrid.Columns("CostOUT"), Format(childTask.Cost8, FormatCurrency))
-						row_.SetCellValue(SGrid.Columns("MarginAdd"), FormatPercent(Math.Round(1 - ((childTask.Cost5 + childTask.Number15) / childTask.Cost8), 4), 2))
+						If Not (childTask.Number20 <> 0 AndAlso childTask.Cost3 <> 0 AndAlso childTask.Cost8 = 0) Then row_.SetCellValue(SGrid.Columns("CostOUT"), Format(childTask.Cost8, FormatCurrency))
+						If childTask.Cost8 <> 0 Then row_.SetCellValue(SGrid.Columns("MarginAdd"), FormatPercent(Math.Round(1 - ((childTask.Cost5 + childTask.Number15) / childTask.Cost8), 4), 2))
 						If childTask.PhysicalPercentComplete <> 0 Then row_.SetCellValue(SGrid.Columns("Progress"), CDbl(childTask.PhysicalPercentComplete / 100))
 						If childTask.Number17 <> 0 Then row_.SetCellValue(SGrid.Columns("Performance"), $"{childTask.Number17} {childTask.Text30}/{DALREBEX_Constants.d}")
 
