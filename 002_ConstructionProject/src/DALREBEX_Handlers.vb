@@ -70,7 +70,7 @@ Partial Public Class DALREBEX_Handlers
                         'Необходимые изменения в пользовательских полях задач с закупками
                         For Each task As Task In Globals.Connect.Application.ActiveProject.Tasks
                             If (Not task Is Nothing AndAlso Not task.Summary AndAlso DALREBEX_Main.CheckInStr("PRC,Закупки,Закупівлі", task.Text29)) AndAlso Not String.IsNullOrEmpty(task.Text25) Then
-                                If task.Text25 = res.Name Then
+                                If task.Text25 = res.Name AndAlso Not Info.Cancel Then
                                     task.Text25 = NewVal
                                 End If
                             End If
@@ -177,6 +177,7 @@ Partial Public Class DALREBEX_Handlers
                                             End If
 
                                         Catch
+                                            AsgBeforeChangeEventAllow = True
                                             MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.Handle_PrjBefAssgChEnt_msg3, vbNewLine), MsgBoxStyle.Exclamation)
                                         End Try
                                     Else
@@ -358,8 +359,8 @@ Partial Public Class DALREBEX_Handlers
                                                     ' Unit prices are totals divided by volume. For
                                                     ' example, Cost5 of 5000 over volume 100 gives Cost2
                                                     ' = 50.
-                                                    tsk.OutlineParent.Cost2 = tsk.OutlineParent.Cost5 / tsk.OutlineParent.Number20
-                                                    tsk.OutlineParent.Cost3 = tsk.OutlineParent.Cost8 / tsk.OutlineParent.Number20
+                                                    tsk.OutlineParent.Cost2 = If(tsk.OutlineParent.Number20 <> 0, tsk.OutlineParent.Cost5 / tsk.OutlineParent.Number20, 0)
+                                                    tsk.OutlineParent.Cost3 = If(tsk.OutlineParent.Number20 <> 0, tsk.OutlineParent.Cost8 / tsk.OutlineParent.Number20, 0)
 
                                                     AsgBeforeChangeEventAllow = True
                                                 Else
@@ -425,6 +426,7 @@ Partial Public Class DALREBEX_Handlers
             Catch
                 ' Any exception lets the edit through.
                 VoidTsk = False
+                AsgBeforeChangeEventAllow = True
             End Try
             Info.Cancel = VoidTsk
 
@@ -739,12 +741,15 @@ Partial Public Class DALREBEX_Handlers
 
                 ' A new task with blank Text29 inherits its parent's value when the parent has
                 ' one.
-                If ProjTaskNew AndAlso pj.Tasks.Item(TaskNewID).Text29 = "" AndAlso Not pj.Tasks.Item(TaskNewID).OutlineParent Is Nothing Then
-                    Dim NewTaskParentProjUnit As String = pj.Tasks.Item(TaskNewID).OutlineParent.Text29
-                    If NewTaskParentProjUnit <> "" Then
-                        pj.Tasks.Item(TaskNewID).Text29 = NewTaskParentProjUnit
+                Try
+                    If ProjTaskNew AndAlso pj.Tasks.Item(TaskNewID).Text29 = "" AndAlso Not pj.Tasks.Item(TaskNewID).OutlineParent Is Nothing Then
+                        Dim NewTaskParentProjUnit As String = pj.Tasks.Item(TaskNewID).OutlineParent.Text29
+                        If NewTaskParentProjUnit <> "" Then
+                            pj.Tasks.Item(TaskNewID).Text29 = NewTaskParentProjUnit
+                        End If
                     End If
-                End If
+                Catch
+                End Try
                 ProjTaskNew = False
 
                 If Not DateChangedTaskIDs Is Nothing Then
@@ -875,9 +880,8 @@ Partial Public Class DALREBEX_Handlers
             ' that collection.
             Dim closingForms As New List(Of Form)
             For Each form As Form In System.Windows.Forms.Application.OpenForms  'get all forms from  application
-                ' The test does not depend on the form, so every open form closes when pj is the
-                ' current project, and none otherwise.
-                If DALREBEX_Main.CurPj IsNot Nothing AndAlso pj.ID = DALREBEX_Main.CurPj.ID Then 'list of opened forms
+                ' Only grids bound to the closing project's ID are closed.
+                If (TypeOf form Is DALREBEX_Grid_SMR AndAlso DirectCast(form, DALREBEX_Grid_SMR).pj.ID = pj.ID) OrElse (TypeOf form Is DALREBEX_Grid_Payments AndAlso DirectCast(form, DALREBEX_Grid_Payments).pj.ID = pj.ID) OrElse (TypeOf form Is DALREBEX_Grid_Procure AndAlso DirectCast(form, DALREBEX_Grid_Procure).pj.ID = pj.ID) Then 'list of opened forms
                     closingForms.Add(form)
                 End If
             Next

@@ -568,7 +568,8 @@ Public Class HostModelJobsTests
     ''' <summary>
     ''' In a project of the solution (its summary task's Flag18), renaming a resource renames it in
     ''' the purchase tasks that name it: the host's before-change event reaches the add-in's
-    ''' handlers as the start attaches them.
+    ''' handlers as the start attaches them. A name another resource has is refused, and the
+    ''' purchase tasks keep the resource's name.
     ''' </summary>
     <Fact>
     Public Sub RenamingAResourceRenamesItInThePurchaseTasksThatNameIt()
@@ -584,6 +585,14 @@ Public Class HostModelJobsTests
 
             supplier.Name = "Supplier B"
 
+            Assert.Equal("Supplier B", CStr(purchase.Text25))
+
+            pj.Resources.Add("Supplier C")
+            Using answerer As New DialogAnswerer(Sub(f) f.Close())
+                supplier.Name = "Supplier C"
+                Assert.NotEmpty(answerer.Seen)
+            End Using
+            Assert.Equal("Supplier B", CStr(supplier.Name))
             Assert.Equal("Supplier B", CStr(purchase.Text25))
         Finally
             GetType(TP_Events).GetProperty("application", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(events, Nothing)
