@@ -53,6 +53,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                 Await Task.WhenAll(Tasks)
                 Tasks.Clear()
             Catch ex As Exception
+                Throw
             End Try
 
         End Function
