@@ -232,6 +232,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                                     If isDeltaCMRAssg Then
                                         Ass_Cost4 += Ass_Prev.Assg_Cost4_Value
                                         Ass_Cost5 += Ass_Prev.Assg_Cost5_Value
+                                        Ass_Cost7 += Ass_Prev.Assg_Cost7_Value
                                         Ass_Cost8 += Ass_Prev.Assg_Cost8_Value
                                         Ass_Cost9 += Ass_Prev.Assg_Cost9_Value
                                         Ass_Cost10 += Ass_Prev.Assg_Cost10_Value
@@ -261,15 +262,15 @@ Partial Public NotInheritable Class DALREBEX_Main
                                         End If
 
                                     Else
-                                        ' In this case, baselines 9 and 10 are zeroed without
-                                        ' checking BS_NotUsed, unlike every other baseline write
-                                        ' here.
+                                        ' In this case, baselines 9 and 10 are zeroed unless
+                                        ' marked unused in BS_NotUsed, like every other baseline
+                                        ' write here.
                                         Dim _boolean1 As Boolean = myAssignment.Baseline9Cost.Equals(0.00)
-                                        If Not _boolean1 Then
+                                        If Not BS_NotUsed(9) AndAlso Not _boolean1 Then
                                             myAssignment.Baseline9Cost = 0 'Перерасчет стоимости, т.к. эл-ты проекта - смета в составе строек в Executive summary формы 1 проектировщиков. Сметы в ПТО. 
                                         End If
                                         Dim _boolean2 As Boolean = myAssignment.Baseline10Cost.Equals(0.00)
-                                        If Not _boolean2 Then
+                                        If Not BS_NotUsed(10) AndAlso Not _boolean2 Then
                                             myAssignment.Baseline10Cost = 0 'Перерасчет стоимости, т.к. эл-ты проекта - смета в составе строек в Executive summary формы 1 проектировщиков. Сметы в ПТО. 
                                         End If
                                     End If
@@ -411,7 +412,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                     If Not ta.Cost10.Equals(Ass_Cost10) Then ta.Cost10 = Ass_Cost10
                     If Not ta.Cost9.Equals(Ass_Cost9) Then ta.Cost9 = Ass_Cost9
                     If Not ta.Cost8.Equals(Ass_Cost8) Then ta.Cost8 = Ass_Cost8
-                    If Not ta.Cost7.Equals(Ass_Work7) Then ta.Cost7 = Ass_Work7
+                    If Not ta.Cost7.Equals(Ass_Cost7) Then ta.Cost7 = Ass_Cost7
                     If Not ta.Cost5.Equals(Ass_Cost5) Then ta.Cost5 = Ass_Cost5
                     If Not ta.Cost4.Equals(Ass_Cost4) Then ta.Cost4 = Ass_Cost4
 
@@ -420,7 +421,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                     If Not BS_NotUsed(10) AndAlso Not ta.Baseline10Cost.Equals(Ass_Cost10) Then ta.Baseline10Cost = Ass_Cost10
                     If Not BS_NotUsed(9) AndAlso Not ta.Baseline9Cost.Equals(Ass_Cost9) Then ta.Baseline9Cost = Ass_Cost9
                     If Not BS_NotUsed(8) AndAlso Not ta.Baseline8Cost.Equals(Ass_Cost8) Then ta.Baseline8Cost = Ass_Cost8
-                    If Not BS_NotUsed(7) AndAlso Not ta.Baseline7Cost.Equals(Ass_Work7) Then ta.Baseline7Cost = Ass_Work7
+                    If Not BS_NotUsed(7) AndAlso Not ta.Baseline7Cost.Equals(Ass_Cost7) Then ta.Baseline7Cost = Ass_Cost7
                     If Not BS_NotUsed(5) AndAlso Not ta.Baseline5Cost.Equals(Ass_Cost5) Then ta.Baseline5Cost = Ass_Cost5
                     If Not BS_NotUsed(4) AndAlso Not ta.Baseline4Cost.Equals(Ass_Cost4) Then ta.Baseline4Cost = Ass_Cost4
 
