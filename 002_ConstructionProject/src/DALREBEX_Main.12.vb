@@ -21,6 +21,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                     ' Ends the partial week on its Sunday: a Wednesday (3) adds 4 days, and a
                     ' Sunday adds 0.
                     Dim wFinst As Date = start_.AddDays(IIf(st = 0, 0, (7 - st)))
+                    If wFinst > finish_ Then wFinst = finish_
                     Await AssgCalc_Async(Assg_, start_, wFinst, MSProject.PjTimescaleUnit.pjTimescaleDays, AssgF20, TskF14, TskF15, AssgF14, BS_NotUsed, rfBS)
                     start_ = wFinst.AddDays(1)
                 End If
@@ -37,6 +38,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                     Await AssgCalc_Async(Assg_, wF, finish_, MSProject.PjTimescaleUnit.pjTimescaleDays, AssgF20, TskF14, TskF15, AssgF14, BS_NotUsed, rfBS)
                 End If
             Catch ex As Exception
+                Throw
             End Try
             Await Task.Yield()
         End Function
