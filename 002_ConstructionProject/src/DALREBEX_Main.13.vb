@@ -46,7 +46,7 @@ Partial Public NotInheritable Class DALREBEX_Main
 
                 If Not tsk.Duration = 0 Then
                     ' Assignment change events are held off while fields are written. They are
-                    ' turned back on afterwards only if they were on, and the empty Catch still
+                    ' turned back on afterwards only if they were on, and the Catch still
                     ' reaches that restore.
                     Dim AsgBCEA As Boolean = DALREBEX_Handlers.AsgBeforeChangeEventAllow
                     If AsgBCEA Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = False
@@ -163,7 +163,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                                 Next
                             Else
                                 If asgListPV IsNot Nothing Then
-                                    If Math.Abs(tsk_sumAsgPerf - t17calc) > 0.00001 Then
+                                    If Math.Abs(tsk_sumAsgPerf - t17calc) > 0.00001 AndAlso Not tsk_sumAsgPerf.Equals(0) Then
                                         ' Scales each parsed rate so that the rates sum to
                                         ' t17calc. Rates 4 and 6 with t17calc 15 give koef 1.5, so
                                         ' they become 6 and 9.
@@ -178,7 +178,8 @@ Partial Public NotInheritable Class DALREBEX_Main
                         End If
 
                         asgListPV = Nothing
-                    Catch
+                    Catch ex As Exception
+                        Misc.ShowException(ex, $"Failed to sync assignment performance for task {tsk.Name}")
                     End Try
 
                     If AsgBCEA Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = True
@@ -201,14 +202,16 @@ Partial Public NotInheritable Class DALREBEX_Main
             Dim tasksAsync As New List(Of System.Threading.Tasks.Task)
 
             For bs_ind As Byte = 4 To 10
-                If Not BS_NotUsed(bs_ind) Then tasksAsync.Add(System.Threading.Tasks.Task.Factory.StartNew(Sub() pj.Application.BaselineClear(, bs_ind + 10)))
+                Dim bs_cur As Byte = bs_ind
+                If Not BS_NotUsed(bs_cur) Then tasksAsync.Add(System.Threading.Tasks.Task.Factory.StartNew(Sub() pj.Application.BaselineClear(, bs_cur + 10)))
             Next
             Await System.Threading.Tasks.Task.WhenAll(tasksAsync)
 
             tasksAsync.Clear()
             pj.Application.CalculateProject()
             For bs_ind As Byte = 4 To 10
-                If Not BS_NotUsed(bs_ind) Then tasksAsync.Add(System.Threading.Tasks.Task.Factory.StartNew(Sub() pj.Application.BaselineSave(, , bs_ind + 10)))
+                Dim bs_cur As Byte = bs_ind
+                If Not BS_NotUsed(bs_cur) Then tasksAsync.Add(System.Threading.Tasks.Task.Factory.StartNew(Sub() pj.Application.BaselineSave(, , bs_cur + 10)))
             Next
             Await System.Threading.Tasks.Task.WhenAll(tasksAsync)
 
