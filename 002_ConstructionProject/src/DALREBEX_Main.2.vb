@@ -298,7 +298,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                                         ' If the date changes altered the work, remaining work is
                                         ' restored to original work minus actual. The task is made
                                         ' fixed-duration during this write and then returned to
-                                        ' origType.
+                                        ' fixed work.
                                         If Math.Abs(cx.Work - assgWork) > 0.0000001 Then
                                             curType = tsk.Type
                                             ' Under fixed duration, changing work alters units
@@ -312,8 +312,8 @@ Partial Public NotInheritable Class DALREBEX_Main
                                                 cx.RemainingWork = assgWork - cx.ActualWork
                                             End If
                                             curType = tsk.Type
-                                            If Not curType.Equals(origType) Then
-                                                tsk.Type = origType
+                                            If Not curType.Equals(MSProject.PjTaskFixedType.pjFixedWork) Then
+                                                tsk.Type = MSProject.PjTaskFixedType.pjFixedWork
                                             End If
                                         End If
                                     ElseIf Math.Abs(cx.Work - cx.ActualWork) < 0.00001 Then
