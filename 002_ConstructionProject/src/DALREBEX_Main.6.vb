@@ -29,8 +29,8 @@ Partial Public NotInheritable Class DALREBEX_Main
                     ' A day counts as working when the first shift's start is not "0".
                     Dim IsWork As Boolean = cal_exep.Shift1.Start <> "0"
 
-                    ' Only a leading run of days inside the project's start and finish is
-                    ' recorded. The first day outside either bound ends the loop.
+                    ' Only days inside the project's start and finish are recorded. Days
+                    ' before the start are skipped, and the first day past the finish ends the loop.
                     For i As Integer = 0 To cal_exep.Occurrences - 1
                         st = CDate(cal_exep.Start).AddDays(i)
                         If st >= pj.Start AndAlso st <= pj.Finish Then
@@ -39,7 +39,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                             Else
                                 CurPjCalendarExceptions.Add(st, IsWork)
                             End If
-                        Else
+                        ElseIf st > pj.Finish Then
                             Exit For
                         End If
                     Next
@@ -80,9 +80,10 @@ Partial Public NotInheritable Class DALREBEX_Main
 
                     For i As Integer = 0 To (cal_exep.Occurrences - 1) * cal_exep.Period Step cal_exep.Period
                         If st <= pj.Finish Then
-                            ' AddDays rolls a MonthDay past the month's end into the next month,
-                            ' so 31 in a 30-day month gives the 1st of the next.
-                            st2 = New DateTime(st.Year, st.Month, 1).AddMonths(i).AddDays(cal_exep.MonthDay - 1)
+                            ' A MonthDay past the month's end is held to the month's last day,
+                            ' so 31 in a 30-day month gives the 30th.
+                            st2 = New DateTime(st.Year, st.Month, 1).AddMonths(i)
+                            st2 = st2.AddDays(Math.Min(CInt(cal_exep.MonthDay), DateTime.DaysInMonth(st2.Year, st2.Month)) - 1)
                             If st2 >= st Then
                                 If st2 > pj.Finish Then Exit For
                                 If CurPjCalendarExceptions.ContainsKey(st2) Then
@@ -119,7 +120,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                             ' A last-position date that lands in a later month is pulled back one
                             ' week.
                             If cal_exep.MonthPosition = PjExceptionPosition.pjLast Then
-                                If st3.Month > st.Month Then st3 = st3.AddDays(-7)
+                                If st3.Month <> st2.AddMonths(i).Month Then st3 = st3.AddDays(-7)
                             End If
 
                             ' Dates before the exception's own start, as in the first month, are
@@ -172,7 +173,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                             st = st.AddDays(-st.DayOfWeek)
                         End If
                         st = st.AddDays(cal_exep.MonthPosition * 7 + Week_adj)
-                        If cal_exep.MonthPosition = PjExceptionPosition.pjLast Then If st.Month > st3.Month Then st = st.AddDays(-7)
+                        If cal_exep.MonthPosition = PjExceptionPosition.pjLast Then If st.Month <> st3.Month Then st = st.AddDays(-7)
 
                         If st <= pj.Finish Then
                             If CurPjCalendarExceptions.ContainsKey(st) Then
