@@ -104,7 +104,7 @@ Partial Public NotInheritable Class DALREBEX_Main
         ''' same ByRef totals. Example: a Wednesday start with a finish 22 days later gives
         ''' Wednesday to Sunday by days, two weeks from the next Monday, then a 3-day tail.
         ''' </summary>
-        Private Sub WeeksTS_Calc(Assg_ As Assignment, start As DateTime, finish As DateTime, ByRef _SumWork As Double, _SumActualWork As Double, AssgF20 As Boolean, TskF14 As Boolean, TskF15 As Boolean, AssgF14 As Boolean, ByRef BS5_PLAN_IN_Value As Double, ByRef BS5_PLAN_IN_Rate As Double, ByRef BS8_PLAN_Value As Double, ByRef BS8_PLAN_IN_Rate As Double, ByRef BS10_PAID_Value As Double, ByRef BS10_PAID_Rate As Double, ByRef BS9_ACT_Value As Double, ByRef BS9_ACT_Rate As Double, ByRef BS4_FACT_IN_Value As Double, ByRef BS4_FACT_IN_Rate As Double, ByRef BS7_FACT_Value As Double, ByRef BS7_FACT_Rate As Double, BS_NotUsed As Boolean())
+        Private Sub WeeksTS_Calc(Assg_ As Assignment, start As DateTime, finish As DateTime, ByRef _SumWork As Double, ByRef _SumActualWork As Double, AssgF20 As Boolean, TskF14 As Boolean, TskF15 As Boolean, AssgF14 As Boolean, ByRef BS5_PLAN_IN_Value As Double, ByRef BS5_PLAN_IN_Rate As Double, ByRef BS8_PLAN_Value As Double, ByRef BS8_PLAN_IN_Rate As Double, ByRef BS10_PAID_Value As Double, ByRef BS10_PAID_Rate As Double, ByRef BS9_ACT_Value As Double, ByRef BS9_ACT_Rate As Double, ByRef BS4_FACT_IN_Value As Double, ByRef BS4_FACT_IN_Rate As Double, ByRef BS7_FACT_Value As Double, ByRef BS7_FACT_Rate As Double, BS_NotUsed As Boolean())
             Try
                 Dim pstart As Date = start
                 Dim pfinish As Date = finish
