@@ -20,7 +20,7 @@ Partial Public NotInheritable Class DALREBEX_Main
         ''' entirely, so the array needs at least eleven elements (indexes up to 10).
         ''' </summary>
         Private Sub AssgCalc(ByVal Assg_ As Assignment,
-            ByVal start As Date, ByVal finish As Date, ByVal PDays As PjTimescaleUnit, ByRef _SumWork As Double, ByVal _SumActualWork As Double,
+            ByVal start As Date, ByVal finish As Date, ByVal PDays As PjTimescaleUnit, ByRef _SumWork As Double, ByRef _SumActualWork As Double,
             ByVal AssgF20 As Boolean, ByVal TskF14 As Boolean, ByVal TskF15 As Boolean, ByVal AssgF14 As Boolean,
             ByRef BS5_PLAN_IN_Value As Double, ByRef BS5_PLAN_IN_Rate As Double,
             ByRef BS8_PLAN_Value As Double, ByRef BS8_PLAN_IN_Rate As Double,
@@ -221,7 +221,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                                         ' empty cell is left empty rather than set to 0.
                                         If Not BS_NotUsed(4) AndAlso IsNumeric(Assignment_TimeScalesBase4_Work(k).Value) Then
                                             Assignment_TimeScalesBase4_Work(k).Value = 0.0
-                                            Assignment_TimeScalesBaseline7_Work(k).Value = 0.0
+                                            If Not BS_NotUsed(7) Then Assignment_TimeScalesBaseline7_Work(k).Value = 0.0
                                         End If
 
                                         If Not BS_NotUsed(7) AndAlso Not Assignment_TimeScalesBaseline7_Cost(k).Value.Equals(0.0) Then
@@ -282,7 +282,7 @@ Partial Public NotInheritable Class DALREBEX_Main
 
                                         If Not BS_NotUsed(4) AndAlso IsNumeric(Assignment_TimeScalesBase4_Work(k).Value) Then
                                             Assignment_TimeScalesBase4_Work(k).Value = 0.0
-                                            Assignment_TimeScalesBaseline7_Work(k).Value = 0.0
+                                            If Not BS_NotUsed(7) Then Assignment_TimeScalesBaseline7_Work(k).Value = 0.0
                                         End If
 
                                         If Not BS_NotUsed(7) AndAlso Not Assignment_TimeScalesBaseline7_Cost(k).Value.Equals(0.0) Then
@@ -343,7 +343,7 @@ Partial Public NotInheritable Class DALREBEX_Main
 
                                         If Not BS_NotUsed(4) AndAlso IsNumeric(Assignment_TimeScalesBase4_Work(k).Value) Then
                                             Assignment_TimeScalesBase4_Work(k).Value = 0.0
-                                            Assignment_TimeScalesBaseline7_Work(k).Value = 0.0
+                                            If Not BS_NotUsed(7) Then Assignment_TimeScalesBaseline7_Work(k).Value = 0.0
                                         End If
 
                                         If Not BS_NotUsed(7) AndAlso Not Assignment_TimeScalesBaseline7_Cost(k).Value.Equals(0.0) Then
@@ -402,7 +402,7 @@ Partial Public NotInheritable Class DALREBEX_Main
 
                                         If Not BS_NotUsed(4) AndAlso IsNumeric(Assignment_TimeScalesBase4_Work(k).Value) Then
                                             Assignment_TimeScalesBase4_Work(k).Value = 0.0
-                                            Assignment_TimeScalesBaseline7_Work(k).Value = 0.0
+                                            If Not BS_NotUsed(7) Then Assignment_TimeScalesBaseline7_Work(k).Value = 0.0
                                         End If
 
                                         If Not BS_NotUsed(7) AndAlso Not Assignment_TimeScalesBaseline7_Cost(k).Value.Equals(0.0) Then
