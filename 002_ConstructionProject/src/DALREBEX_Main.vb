@@ -312,8 +312,7 @@ Partial Public NotInheritable Class DALREBEX_Main
 									RA.RemainingWork = wk - RA.ActualWork
 								End If
 
-								tstype = t.Type
-								If Not tstype.Equals(TaskType) Then t.Type = TaskType
+								If Not t.Type.Equals(tstype) Then t.Type = tstype
 							End If
 						Else
 							If Math.Abs(RA.Work - RA.ActualWork) < 0.00001 Then RA.RemainingWork = 0
