@@ -33,7 +33,7 @@ Partial Public NotInheritable Class DALREBEX_Main
             Dim Arr_baseline10Cost4Assg As MSProject.TimeScaleValues = Nothing
 
             ' Any exception, such as a COM error on one period, ends the loop. Periods already
-            ' written keep their new values, and nothing reaches the caller.
+            ' written keep their new values, and the exception is passed on to the caller.
             Try
                 ' Work and actual work are always read. Each baseline below is read only when its
                 ' BS_NotUsed entry is False and stays Nothing otherwise, so every later access
@@ -276,11 +276,11 @@ Partial Public NotInheritable Class DALREBEX_Main
                                         End If
                                     End If
                                     If Not BS_NotUsed(4) Then
-                                        ' Both work baselines are cleared together, and only when
-                                        ' the period's Baseline4 work holds a number.
+                                        ' Both work baselines are cleared together, each only when
+                                        ' in use, and only when the period's Baseline4 work holds a number.
                                         If IsNumeric(Arr_baseline4Work2(i).Value) Then
                                             Arr_baseline4Work2(i).Value = CDbl(0)
-                                            Arr_Baseline7Work(i).Value = CDbl(0)
+                                            If Not BS_NotUsed(7) Then Arr_Baseline7Work(i).Value = CDbl(0)
                                         End If
                                     End If
                                     If Not BS_NotUsed(7) Then
@@ -359,7 +359,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                                     If Not BS_NotUsed(4) Then
                                         If IsNumeric(Arr_baseline4Work2(i).Value) Then
                                             Arr_baseline4Work2(i).Value = CDbl(0)
-                                            Arr_Baseline7Work(i).Value = CDbl(0)
+                                            If Not BS_NotUsed(7) Then Arr_Baseline7Work(i).Value = CDbl(0)
                                         End If
                                     End If
                                     If Not BS_NotUsed(7) Then
@@ -442,7 +442,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                                     If Not BS_NotUsed(4) Then
                                         If IsNumeric(Arr_baseline4Work2(i).Value) Then
                                             Arr_baseline4Work2(i).Value = CDbl(0)
-                                            Arr_Baseline7Work(i).Value = CDbl(0)
+                                            If Not BS_NotUsed(7) Then Arr_Baseline7Work(i).Value = CDbl(0)
                                         End If
                                     End If
                                     If Not BS_NotUsed(7) Then
@@ -521,7 +521,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                                     If Not BS_NotUsed(4) Then
                                         If IsNumeric(Arr_baseline4Work2(i).Value) Then
                                             Arr_baseline4Work2(i).Value = CDbl(0)
-                                            Arr_Baseline7Work(i).Value = CDbl(0)
+                                            If Not BS_NotUsed(7) Then Arr_Baseline7Work(i).Value = CDbl(0)
                                         End If
                                     End If
                                     If Not BS_NotUsed(7) Then
@@ -630,7 +630,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                 Next
 
             Catch ex As Exception
-
+                Throw
             End Try
 
             ' The method runs synchronously up to this first Await. The whole recalculation
