@@ -16,6 +16,7 @@ Public Class DALREBEX_PS_SetUp
     ''' True after AddCF only if at least one field was sent for creation.
     ''' </summary>
     Public CF_Created As Boolean
+    Private CF_LastCreateOk As Boolean
 
     ''' <summary>
     ''' Used as the byte limit on received messages and the name-table character quota in
@@ -84,23 +85,25 @@ Public Class DALREBEX_PS_SetUp
         CF_Created = False
         ' Any exception that escapes here ends the run. The fields after the failing one are
         ' neither checked nor created, and only the message reaches the log.
+        Dim CFClient As SvcCustomFields.CustomFieldsClient = Nothing
+        Dim LtClient As SvcLookupTable.LookupTableClient = Nothing
         Try
+            'сохраняем активную форму
+            PSFormActive = CType(System.Windows.Forms.Form.ActiveForm, DALREBEX_PS_Settings)
+
             Dim bind As System.ServiceModel.Channels.Binding = GetBinding(pj)
             ' Each endpoint is ServerURL with a service path appended, so ServerURL has to be the
             ' site root the paths are relative to.
             Dim customFieldsEndPointAdd As EndpointAddress = New EndpointAddress(URL + CUSTOMFIELDS_SERVICE_PATH)
 
-            Dim CFClient As New SvcCustomFields.CustomFieldsClient(bind, customFieldsEndPointAdd)
+            CFClient = New SvcCustomFields.CustomFieldsClient(bind, customFieldsEndPointAdd)
             ' Both clients allow impersonation, so the server can act as the signed-in Windows
             ' user. The lookup-table client below is set the same way.
             CFClient.ChannelFactory.Credentials.Windows.AllowedImpersonationLevel = System.Security.Principal.TokenImpersonationLevel.Impersonation
 
             Dim LookupTableWSEndpointAddress As EndpointAddress = New EndpointAddress(URL + LOOKUPTABLE_SERVICE_PATH)
-            Dim LtClient As New SvcLookupTable.LookupTableClient(bind, LookupTableWSEndpointAddress)
+            LtClient = New SvcLookupTable.LookupTableClient(bind, LookupTableWSEndpointAddress)
             LtClient.ChannelFactory.Credentials.Windows.AllowedImpersonationLevel = System.Security.Principal.TokenImpersonationLevel.Impersonation
-
-            'сохраняем активную форму
-            PSFormActive = CType(System.Windows.Forms.Form.ActiveForm, DALREBEX_PS_Settings)
 
             ' The filter limits which columns come back. CF_Exists reads only MD_PROP_NAME.
             Dim f As Microsoft.Office.Project.Server.Library.Filter = GetCF_Filter()
@@ -115,7 +118,7 @@ Public Class DALREBEX_PS_SetUp
             If CF_Exists(Flag20, CFDs) = False Then
                 'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                 CreateCF(Flag20, "Указывает ведущую задачу в пределах составной СМР и ведущее назначение в пределах СМР-задачи", CFClient, 17, 10, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.TaskEntity.UniqueId), Guid.Empty, Guid.Empty)
-                PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Flag20, vbCrLf)
+                If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Flag20, vbCrLf)
                 CF_Created = True
             Else
                 PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' уже существует на сервере.{2}", PSFormActive.LogOutput.Text, Flag20, vbCrLf)
@@ -124,7 +127,7 @@ Public Class DALREBEX_PS_SetUp
             If CF_Exists(Flag17, CFDs) = False Then
                 'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                 CreateCF(Flag17, "Указывает ресурс, который может быть выбран в качестве Подрядчика для СМР задачи. Назначение этого ресурса на задачу может быть 'Ведущим'", CFClient, 17, 10, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.ResourceEntity.UniqueId), Guid.Empty, Guid.Empty)
-                PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Flag17, vbCrLf)
+                If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Flag17, vbCrLf)
                 CF_Created = True
             Else
                 PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' уже существует на сервере.{2}", PSFormActive.LogOutput.Text, Flag17, vbCrLf)
@@ -133,7 +136,7 @@ Public Class DALREBEX_PS_SetUp
             If CF_Exists(Flag19, CFDs) = False Then
                 'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                 CreateCF(Flag19, "Указывает режим Планирования (Ложь) или Выполнения (Истина) для задачи. В режиме Выполнения Стоимость_OUT не пересчитывается при изменении объема или расценок СМР-задачи", CFClient, 17, 10, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.TaskEntity.UniqueId), Guid.Empty, Guid.Empty)
-                PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Flag19, vbCrLf)
+                If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Flag19, vbCrLf)
                 CF_Created = True
             Else
                 PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' уже существует на сервере.{2}", PSFormActive.LogOutput.Text, Flag19, vbCrLf)
@@ -142,7 +145,7 @@ Public Class DALREBEX_PS_SetUp
             If CF_Exists(Number20, CFDs) = False Then
                 'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                 CreateCF(Number20, "Указывает Физический Объем СМР-задачи в единицах измерения, определенных в поле  'ЕИ'.", CFClient, 15, 10, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.TaskEntity.UniqueId), Guid.Empty, Guid.Empty)
-                PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Number20, vbCrLf)
+                If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Number20, vbCrLf)
                 CF_Created = True
             Else
                 PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' уже существует на сервере.{2}", PSFormActive.LogOutput.Text, Number20, vbCrLf)
@@ -151,7 +154,7 @@ Public Class DALREBEX_PS_SetUp
             If CF_Exists(Number19, CFDs) = False Then
                 'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                 CreateCF(Number19, "Указывает сумму по Актам Выполненных работ, закрытых с Подрядчиком.", CFClient, 15, 3, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.TaskEntity.UniqueId), Guid.Empty, Guid.Empty)
-                PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Number19, vbCrLf)
+                If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Number19, vbCrLf)
                 CF_Created = True
             Else
                 PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' уже существует на сервере.{2}", PSFormActive.LogOutput.Text, Number19, vbCrLf)
@@ -160,7 +163,7 @@ Public Class DALREBEX_PS_SetUp
             If CF_Exists(Number18, CFDs) = False Then
                 'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                 CreateCF(Number18, "Указывает сумму по Актам Выполненных работ, закрытых с Заказчиком.", CFClient, 15, 3, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.TaskEntity.UniqueId), Guid.Empty, Guid.Empty)
-                PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Number18, vbCrLf)
+                If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Number18, vbCrLf)
                 CF_Created = True
             Else
                 PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' уже существует на сервере.{2}", PSFormActive.LogOutput.Text, Number18, vbCrLf)
@@ -169,7 +172,7 @@ Public Class DALREBEX_PS_SetUp
             If CF_Exists(Number17, CFDs) = False Then
                 'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                 CreateCF(Number17, "Указывает Производительность  - ЕИ в день.", CFClient, 15, 10, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.TaskEntity.UniqueId), Guid.Empty, Guid.Empty)
-                PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Number17, vbCrLf)
+                If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Number17, vbCrLf)
                 CF_Created = True
             Else
                 PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' уже существует на сервере.{2}", PSFormActive.LogOutput.Text, Number17, vbCrLf)
@@ -178,7 +181,7 @@ Public Class DALREBEX_PS_SetUp
             If CF_Exists(Number16, CFDs) = False Then
                 'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                 CreateCF(Number16, "Указывает Фактический Физический Объем СМР-задачи в единицах измерения, определенных в поле  'ЕИ'.", CFClient, 15, 10, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.TaskEntity.UniqueId), Guid.Empty, Guid.Empty)
-                PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Number16, vbCrLf)
+                If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Number16, vbCrLf)
                 CF_Created = True
             Else
                 PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' уже существует на сервере.{2}", PSFormActive.LogOutput.Text, Number16, vbCrLf)
@@ -187,7 +190,7 @@ Public Class DALREBEX_PS_SetUp
             If CF_Exists(Cost2, CFDs) = False Then
                 'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                 CreateCF(Cost2, "Указывает Входную Расценку СМР-задачи (Rascenka_IN).", CFClient, 9, 10, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.TaskEntity.UniqueId), Guid.Empty, Guid.Empty)
-                PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Cost2, vbCrLf)
+                If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Cost2, vbCrLf)
                 CF_Created = True
             Else
                 PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' уже существует на сервере.{2}", PSFormActive.LogOutput.Text, Cost2, vbCrLf)
@@ -196,7 +199,7 @@ Public Class DALREBEX_PS_SetUp
             If CF_Exists(Cost3, CFDs) = False Then
                 'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                 CreateCF(Cost3, "Указывает Выходную Расценку СМР-задачи (Rascenka_OUT).", CFClient, 9, 10, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.TaskEntity.UniqueId), Guid.Empty, Guid.Empty)
-                PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Cost3, vbCrLf)
+                If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Cost3, vbCrLf)
                 CF_Created = True
             Else
                 PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' уже существует на сервере.{2}", PSFormActive.LogOutput.Text, Cost3, vbCrLf)
@@ -215,7 +218,7 @@ Public Class DALREBEX_PS_SetUp
                 If Text29LtGuid <> Guid.Empty Then
                     'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                     CreateCF(Text29, "Указывает Вид Задачи (СМР, Платеж, МатОбр). Используется в решении по управлению строительными проектами.", CFClient, 21, 10, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.TaskEntity.UniqueId), Text29LtGuid, Guid.Empty)
-                    PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Text29, vbCrLf)
+                    If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Text29, vbCrLf)
                     CF_Created = True
                 Else
                     PSFormActive.LogOutput.Text = String.Format("{0}Таблица подстановки для поля '{1}' не создана. Поле также не будет создано!", PSFormActive.LogOutput.Text, Text29)
@@ -233,7 +236,7 @@ Public Class DALREBEX_PS_SetUp
                 If Text30LtGuid <> Guid.Empty Then
                     'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                     CreateCF(Text30, "Указывает Единицы Измерения физического объема СМР-задачи.", CFClient, 21, 10, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.TaskEntity.UniqueId), Text30LtGuid, Guid.Empty)
-                    PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Text30, vbCrLf)
+                    If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, Text30, vbCrLf)
                     CF_Created = True
                 Else
                     PSFormActive.LogOutput.Text = String.Format("{0}Таблица подстановки для поля '{1}' не создана. Поле также не будет создано!", PSFormActive.LogOutput.Text, Text30)
@@ -252,7 +255,7 @@ Public Class DALREBEX_PS_SetUp
                 If LtGuid <> Guid.Empty Then
                     'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                     CreateCF(OutlineCode10s, "Дублирует Договор_IN в серверное поле с таблицей подстановки", CFClient, 21, 10, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.TaskEntity.UniqueId), LtGuid, Guid.Empty, True)
-                    PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode10s, vbCrLf)
+                    If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode10s, vbCrLf)
                     CF_Created = True
                 Else
                     PSFormActive.LogOutput.Text = String.Format("{0}Таблица подстановки для поля '{1}' не создана. Поле также не будет создано!", PSFormActive.LogOutput.Text, OutlineCode10s)
@@ -269,7 +272,7 @@ Public Class DALREBEX_PS_SetUp
                 If LtGuid <> Guid.Empty Then
                     'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                     CreateCF(OutlineCode9s, "Дублирует Договор_OUT в серверное поле с таблицей подстановки", CFClient, 21, 10, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.TaskEntity.UniqueId), LtGuid, Guid.Empty, True)
-                    PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode9s, vbCrLf)
+                    If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode9s, vbCrLf)
                     CF_Created = True
                 Else
                     PSFormActive.LogOutput.Text = String.Format("{0}Таблица подстановки для поля '{1}' не создана. Поле также не будет создано!", PSFormActive.LogOutput.Text, OutlineCode9s)
@@ -286,7 +289,7 @@ Public Class DALREBEX_PS_SetUp
                 If LtGuid <> Guid.Empty Then
                     'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                     CreateCF(OutlineCode7s, "Дублирует БджСтроки в серверное поле с таблицей подстановки", CFClient, 21, 10, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.TaskEntity.UniqueId), LtGuid, Guid.Empty, True)
-                    PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode7s, vbCrLf)
+                    If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode7s, vbCrLf)
                     CF_Created = True
                 Else
                     PSFormActive.LogOutput.Text = String.Format("{0}Таблица подстановки для поля '{1}' не создана. Поле также не будет создано!", PSFormActive.LogOutput.Text, OutlineCode7s)
@@ -303,7 +306,7 @@ Public Class DALREBEX_PS_SetUp
                 If LtGuid <> Guid.Empty Then
                     'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                     CreateCF(OutlineCode8s, "Дублирует поле Подрядчик в серверное поле с таблицей подстановки", CFClient, 21, 10, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.TaskEntity.UniqueId), LtGuid, Guid.Empty, True)
-                    PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode8s, vbCrLf)
+                    If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode8s, vbCrLf)
                     CF_Created = True
                 Else
                     PSFormActive.LogOutput.Text = String.Format("{0}Таблица подстановки для поля '{1}' не создана. Поле также не будет создано!", PSFormActive.LogOutput.Text, OutlineCode8s)
@@ -317,7 +320,7 @@ Public Class DALREBEX_PS_SetUp
             If CF_Exists(OutlineCode7, CFDs) = False Then
                 'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                 CreateCF(OutlineCode7, "Дублирует Бюджетные Строки Заказчика для не ведущих назначений ресурсов СМР задач.", CFClient, 21, 10, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.TaskEntity.UniqueId), Guid.Empty, Guid.Empty, True)
-                PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode7, vbCrLf)
+                If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode7, vbCrLf)
                 CF_Created = True
             Else
                 PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' уже существует на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode7, vbCrLf)
@@ -326,7 +329,7 @@ Public Class DALREBEX_PS_SetUp
             If CF_Exists(OutlineCode8, CFDs) = False Then
                 'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                 CreateCF(OutlineCode8, "Дублирует Подрядчика для не ведущих назначений ресурсов СМР задач.", CFClient, 21, 10, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.TaskEntity.UniqueId), Guid.Empty, Guid.Empty, True)
-                PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode8, vbCrLf)
+                If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode8, vbCrLf)
                 CF_Created = True
             Else
                 PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' уже существует на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode8, vbCrLf)
@@ -335,7 +338,7 @@ Public Class DALREBEX_PS_SetUp
             If CF_Exists(OutlineCode9, CFDs) = False Then
                 'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                 CreateCF(OutlineCode9, "Дублирует Договор_OUT", CFClient, 21, 10, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.TaskEntity.UniqueId), Guid.Empty, Guid.Empty, True)
-                PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode9, vbCrLf)
+                If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode9, vbCrLf)
                 CF_Created = True
             Else
                 PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' уже существует на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode9, vbCrLf)
@@ -344,18 +347,34 @@ Public Class DALREBEX_PS_SetUp
             If CF_Exists(OutlineCode10, CFDs) = False Then
                 'НУжно создать серверное поле нужного типа, подставляя в создаваемое типовое поле с типовой подстановкой
                 CreateCF(OutlineCode10, "Дублирует Договор_IN", CFClient, 21, 10, New Guid(Microsoft.Office.Project.Server.Library.EntityCollection.Entities.TaskEntity.UniqueId), Guid.Empty, Guid.Empty, True)
-                PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode10, vbCrLf)
+                If CF_LastCreateOk Then PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' успешно создано на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode10, vbCrLf)
                 CF_Created = True
             Else
                 PSFormActive.LogOutput.Text = String.Format("{0}Корпоративное Поле '{1}' уже существует на сервере.{2}", PSFormActive.LogOutput.Text, OutlineCode10, vbCrLf)
             End If
 
         Catch firstExp As System.Web.Services.Protocols.SoapException
-            PSFormActive.LogOutput.Text = PSFormActive.LogOutput.Text & firstExp.Message & vbCrLf
+            If PSFormActive IsNot Nothing Then PSFormActive.LogOutput.Text = PSFormActive.LogOutput.Text & firstExp.Message & vbCrLf
         Catch exc As Exception
-            PSFormActive.LogOutput.Text = PSFormActive.LogOutput.Text & exc.Message & vbCrLf
+            If PSFormActive IsNot Nothing Then PSFormActive.LogOutput.Text = PSFormActive.LogOutput.Text & exc.Message & vbCrLf
+        Finally
+            CloseClient(CFClient)
+            CloseClient(LtClient)
         End Try
 
+    End Sub
+
+    Private Sub CloseClient(client As ICommunicationObject)
+        If client Is Nothing Then Return
+        Try
+            If client.State = CommunicationState.Faulted Then
+                client.Abort()
+            Else
+                client.Close()
+            End If
+        Catch
+            client.Abort()
+        End Try
     End Sub
 
     ' Создаём строения корпоративных полей
@@ -401,7 +420,9 @@ Public Class DALREBEX_PS_SetUp
         Try
             Dim validateOnly As Boolean = False 'default false
             Dim processNow As Boolean = True 'default false
+            CF_LastCreateOk = False
             customFields.CreateCustomFields(customFieldDs, validateOnly, processNow)
+            CF_LastCreateOk = True
         Catch firstExp As System.Web.Services.Protocols.SoapException
             PSFormActive.LogOutput.Text = PSFormActive.LogOutput.Text & firstExp.Message & vbCrLf
         Catch exc As Exception
