@@ -55,7 +55,7 @@ Public Class DALREBEX_PjServer
         lTFilter.Fields.Add(New PSLibrary.Filter.Field(ltDS.LookupTables.TableName, ltDS.LookupTables.LT_UIDColumn.ColumnName))
 
         ' Add a criteria to return only specific lookup tables:
-        Dim lt_filterFields(2) As PSLibrary.Filter.IOperator
+        Dim lt_filterFields(1) As PSLibrary.Filter.IOperator
         ' Only the lookup tables named c_Type_LT or c_ML_LT are returned, each with its name and
         ' UID.
         lt_filterFields(0) = New PSLibrary.Filter.FieldOperator(PSLibrary.Filter.FieldOperationType.Equal, ltDS.LookupTables.LT_NAMEColumn.ColumnName, "c_Type_LT")
@@ -73,11 +73,11 @@ Public Class DALREBEX_PjServer
     Friend Shared Sub OutlineCodeDelete(OC As MSP.OutlineCode)
         ' Afterwards the outline code has neither values nor mask levels.
         Dim lt = OC.LookupTable
-        For Each item As MSP.LookupTableEntry In lt
-            item.Delete()
+        For i As Integer = lt.Count To 1 Step -1
+            lt.Item(i).Delete()
         Next
-        For Each cod As MSP.CodeMaskLevel In OC.CodeMask
-            cod.Delete()
+        For i As Integer = OC.CodeMask.Count To 1 Step -1
+            OC.CodeMask.Item(i).Delete()
         Next
     End Sub
 
@@ -113,7 +113,7 @@ Public Class DALREBEX_PjServer
     End Sub
 
     ''' <summary>
-    ''' The match is exact and case-sensitive on the full dotted name, unlike the prefix test in
+    ''' The match is exact and case-sensitive on the full dotted name, unlike the case-insensitive test in
     ''' AddOCValue.
     ''' </summary>
     Private Shared Function OC_ValueExists(OC As MSP.OutlineCode, NewValue As String) As Boolean
@@ -129,7 +129,7 @@ Public Class DALREBEX_PjServer
 
     ''' <summary>
     ''' Adds a dotted value level by level. For "01.02.03" it checks "01", then "01.02", then
-    ''' "01.02.03". An entry whose full name starts with that text, ignoring case, counts as present
+    ''' "01.02.03". An entry whose full name equals that text, ignoring case, counts as present
     ''' and becomes the parent of the next level. Only the missing levels are added.
     ''' </summary>
     Friend Shared Sub AddOCValue(OC As MSP.OutlineCode, NewValue As String)
@@ -155,7 +155,7 @@ Public Class DALREBEX_PjServer
                 Catch
                 End Try
 
-                If LTE_FullValue.StartsWith(valueToCheck, StringComparison.InvariantCultureIgnoreCase) Then
+                If String.Equals(LTE_FullValue, valueToCheck, StringComparison.InvariantCultureIgnoreCase) Then
                     LTEnotExists = True
                     parentLTE = lte
                     Exit For
@@ -289,7 +289,7 @@ Public Class DALREBEX_PjServer
 
     ''' <summary>
     ''' Server-side counterpart of AddOCValue that works on the LookupTableTrees rows of
-    ''' LookupTableDs. Each level uses the same case-insensitive prefix test. Missing levels get a
+    ''' LookupTableDs. Each level uses the same case-insensitive test. Missing levels get a
     ''' new GUID and are added to the dataset only; the caller still has to send the dataset to the
     ''' server. Any error ends the walk silently, and rows added before the error stay in the
     ''' dataset.
@@ -307,7 +307,7 @@ Public Class DALREBEX_PjServer
                     valueToCheck = valueToCheck & "." & enteredValueArray(level)
                 End If
                 For Each ltEntry As SvcLookupTable.LookupTableDataSet.LookupTableTreesRow In LookupTableDs.LookupTableTrees
-                    If ltEntry.LT_VALUE_FULL.StartsWith(valueToCheck, StringComparison.InvariantCultureIgnoreCase) Then
+                    If String.Equals(ltEntry.LT_VALUE_FULL, valueToCheck, StringComparison.InvariantCultureIgnoreCase) Then
                         OCentryNotExists = True
                         parentTaskRowUid = ltEntry
                         Exit For
@@ -326,9 +326,10 @@ Public Class DALREBEX_PjServer
                     End If
                     Dim ltEntry As SvcLookupTable.LookupTableDataSet.LookupTableTreesRow = AddLookupTableValues(LookupTableDs, ltUID, parentEntryUid _
                                                      , Guid.NewGuid, enteredValueArray(level), valueFullDotSeparated, "")
-                    ' Adding the row now lets the next level's scan find it by prefix and use it
+                    ' Adding the row now lets the next level's scan find it and use it
                     ' as its parent.
                     LookupTableDs.LookupTableTrees.AddLookupTableTreesRow(ltEntry)
+                    parentTaskRowUid = ltEntry
                 End If
             Next
         Catch
@@ -400,7 +401,7 @@ Public Class DALREBEX_PjServer
         lTFilter.Fields.Add(New Filter.Field(ltMultipleFilter.LookupTables.TableName, ltMultipleFilter.LookupTables.LT_UIDColumn.ColumnName))
         lTFilter.Fields.Add(New Filter.Field(ltMultipleFilter.LookupTables.TableName, ltMultipleFilter.LookupTables.LT_NAMEColumn.ColumnName))
 
-        Dim lt_filterFields(LT_Names.Count) As Filter.IOperator
+        Dim lt_filterFields(LT_Names.Count - 1) As Filter.IOperator
         Dim lt_filterLogical As Filter.LogicalOperator
 
         For x As Integer = 0 To LT_Names.Count - 1
