@@ -52,11 +52,11 @@ Public Class DbOperation
 
                 Dim attributes = prop.GetCustomAttributes(True)
                 ' Properties marked CmdParamIgnore are not sent; every other public property
-                ' becomes a parameter of the same name, with a Nothing value passed as is.
+                ' becomes a parameter of the same name, with a Nothing value passed as DBNull.
                 If attributes.Any(Function(q) TypeOf q Is CmdParamIgnore) Then Continue For
 
                 Dim v = prop.GetValue(dbClass, Nothing)
-                cmd.Parameters.AddWithValue(prop.Name, v)
+                cmd.Parameters.AddWithValue(prop.Name, If(v, DBNull.Value))
             Next
         Catch ex As Exception
             Misc.ShowExtError("", ex.ToString)
