@@ -50,7 +50,7 @@ Partial Public Class EpReport
         c = CInt(IIf(c = 0, 1, c))
         ' Example: value 10 across 3 periods gives ch 3 and remainder 1, so the first overlapping
         ' period gets 4 and the others 3, totalling 10.
-        Dim ch As Double = value \ c
+        Dim ch As Double = Math.Truncate(CDbl(value) / c)
         Dim value1 As Double = value Mod c
         Dim res As Double = CLng(value1) / c
         For Each gpPreItem As KeyValuePair(Of Date, Date) In gp.Items
