@@ -238,12 +238,12 @@ Partial Public Class EpReport
                 CachedAsnTSD.Add(assn.UniqueID, tsdData)
             End If
 
-            ' CInt rounds each slot to a whole number. A non-numeric slot makes CInt throw, and
-            ' the function then returns Nothing.
+            ' Slots without a numeric value are skipped, and the others are summed as they are.
+            ' Any other exception makes the function return Nothing.
             Return asnTsd.
                         Cast(Of MSProj.TimeScaleValue).
-                        Where(Function(i) Date.Compare(i.StartDate, st) >= 0 AndAlso Date.Compare(i.EndDate, fn) <= 0).
-                        Sum(Function(i) CInt(i.Value))
+                        Where(Function(i) Date.Compare(i.StartDate, st) >= 0 AndAlso Date.Compare(i.EndDate, fn) <= 0 AndAlso IsNumeric(i.Value)).
+                        Sum(Function(i) CDbl(i.Value))
         Catch ex As Exception
 
         End Try
