@@ -52,9 +52,9 @@ Partial Public Class EpReport
             Case "DurationVariance"
                 If TypeOf t.BaselineStart Is Date Then
                     Try
-                        ' Baseline minus current, so a baseline of 5 days against a current 3 days
-                        ' gives 2, and a longer current duration gives a negative value.
-                        val = PPInterop.application.DateDifference(t.BaselineStart, t.BaselineFinish) / (60 * PPInterop.application.ActiveProject.HoursPerDay) - PPInterop.application.DateDifference(t.Start, t.Finish) / (60 * PPInterop.application.ActiveProject.HoursPerDay)
+                        ' Current minus baseline, so a current 5 days against a baseline of 3 days
+                        ' gives 2, and a shorter current duration gives a negative value.
+                        val = PPInterop.application.DateDifference(t.Start, t.Finish) / (60 * PPInterop.application.ActiveProject.HoursPerDay) - PPInterop.application.DateDifference(t.BaselineStart, t.BaselineFinish) / (60 * PPInterop.application.ActiveProject.HoursPerDay)
                     Catch
                     End Try
                 End If
