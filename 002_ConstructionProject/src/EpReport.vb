@@ -37,6 +37,8 @@ Partial Public Class EpReport
 
     Private CachedAsnTSD As Dictionary(Of Integer, Dictionary(Of Integer, MSProject.TimeScaleValues))
 
+    Private _generateError As Exception
+
     Public Sub Export(ByVal exportSchema As ExchangeSchema)
 
         _exportSchema = exportSchema
@@ -45,7 +47,10 @@ Partial Public Class EpReport
         _levelHierarchy = _exportSchema.TimescaledDataPart.LevelHierarchy
 
         If _isResInsert Then
+            _originalTaskFilter = PPInterop.application.ActiveProject.CurrentFilter
+            _originalview = PPInterop.application.ActiveProject.CurrentView
             _resourceList = GetResForColumn()
+            SetInitialViewState()
         End If
 
         Try
@@ -107,7 +112,7 @@ Partial Public Class EpReport
             _filePath &= System.IO.Path.ChangeExtension(PPInterop.application.ActiveProject.Name, fExt)
 
         Catch ex As Exception
-
+            Throw New Exception($"{My.Resources.strings.LAB_ERROR} ExportToExcel", ex)
         End Try
 
         If PPInterop.application.ActiveProject IsNot Nothing Then
@@ -253,12 +258,14 @@ Partial Public Class EpReport
                 Next
             End If
 
+            _generateError = Nothing
             pr.ShowDialog()
+            If _generateError IsNot Nothing Then Throw _generateError
 
             For Each fileName As String In Me._fileList
             Next fileName
         Catch ex As Exception
-
+            Throw
         End Try
 
         PPInterop.application.ScreenUpdating = True
@@ -282,7 +289,8 @@ Partial Public Class EpReport
             ' Cancelling stops the remaining periods and shows the message once.
             MsgBox(My.Resources.strings.ShowProgress_MessageCur, MsgBoxStyle.OkOnly, _exportSchema.Name)
         Catch ex As Exception
-            'ignored
+            ' Kept for the caller, which rethrows it once the dialog closes.
+            _generateError = ex
         End Try
     End Sub
 

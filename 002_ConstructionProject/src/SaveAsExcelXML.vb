@@ -353,7 +353,12 @@ Friend Class SaveAsExcelXML
                     If exportSchema.ReportType = ReportTypeStruc.Task OrElse PPInterop.application.ActiveProject.Subprojects.Count > 0 Then
                         Dim report As EpReport = New EpReport
                         reportTime = DateTime.Now
-                        report.Export(exportSchema)
+                        Try
+                            report.Export(exportSchema)
+                        Catch ex As InvalidOpenPeriodException
+                            ' A period left closed is logged, as GetProjectAndExport does.
+                            SimpleLogger.SingleInst.Log(New ErrorEntry(messages.EXCEL_Formation_document, ex.Message), strings.GL_mod_forms)
+                        End Try
                     Else
                         Dim report = New EpReportMPXJ
                         reportTime = DateTime.Now

@@ -189,6 +189,27 @@ Public Class ExcelImportTests
     End Sub
 
     ''' <summary>
+    ''' An assignment report whose resource columns take a resource filter: the report is made on
+    ''' the filtered resource sheet, and the user's view is shown again afterwards.
+    ''' </summary>
+    <Fact>
+    Public Sub AssignmentReportWithAResourceFilterShowsTheUsersViewAgain()
+        Keep(SM.ExcelSchemasPath, SchemaXml.Replace("<ShowTSData>False", "<ShowTSData>True").Replace("Type=""Entire""", "Type=""Current""").
+             Replace("<Template", "<IsReport LevelHierarchy=""3"" ReportType=""" & ReportTypeStruc.Assignment & """ /><ResourceColumns HeaderType=""0"" /><ResFilter name=""Crews"" /><Template"))
+        ExamplePeriod()
+        OpenExample(dir)
+        App.FilterEdit("Crews", False, True, FieldName:="Name", Value:="Concrete")
+        App.ViewApply("Gantt Chart")
+        Dim view = App.ActiveProject.CurrentView
+        Setting("LFExFormFolder", dir)
+        Setting("UseEpPlusReport", "True")
+        Dim seen = Run("RPT_Main", Sub(f)
+                                       If TypeOf f Is SelectReportSchema Then CType(f, SelectReportSchema).tsbSendSchema.PerformClick() Else Answer(Nothing)(f)
+                                   End Sub)
+        Assert.True(view = App.ActiveProject.CurrentView, String.Join("; ", seen))
+    End Sub
+
+    ''' <summary>
     ''' Export to the local folders, the user changes the form there and saves it later, import
     ''' from the local folders: the document is found changed and its values reach the project,
     ''' also for a user whose decimal separator is a comma (the time of saving is a number), in a
