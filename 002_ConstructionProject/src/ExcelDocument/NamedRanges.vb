@@ -96,24 +96,22 @@ Public Class NamedRange
     End Property
 
     ''' <summary>
-    ''' Collapses all parts into one CellsRange. Its top-left corner comes from one part and its
-    ''' bottom-right corner from another. With no parts nothing changes.
+    ''' Collapses all parts into one CellsRange. Its corners take the smallest and largest
+    ''' coordinates over all parts. With no parts nothing changes.
     ''' </summary>
     Public Sub SolidRange()
         If _parts.Count <> 0 Then
-            Dim topLeft As CellsRange = _parts.Item(0)
-            Dim bottomRight As CellsRange = _parts.Item(0)
+            Dim topLeft As Coordinates = _parts.Item(0)._topLeft
+            Dim bottomRight As Coordinates = _parts.Item(0)._bottomRight
             For Each part As CellsRange In _parts
-                If part._topLeft.x < topLeft.TopLeft.x Or part._topLeft.y < topLeft.TopLeft.y Then
-                    topLeft = part
-                End If
-                If part._bottomRight.x > bottomRight.BottomRight.x Or part._bottomRight.y > bottomRight.BottomRight.y Then
-                    bottomRight = part
-                End If
+                topLeft.x = Math.Min(topLeft.x, part._topLeft.x)
+                topLeft.y = Math.Min(topLeft.y, part._topLeft.y)
+                bottomRight.x = Math.Max(bottomRight.x, part._bottomRight.x)
+                bottomRight.y = Math.Max(bottomRight.y, part._bottomRight.y)
             Next
-            ' The sheet comes from the part that supplied the top-left corner. The constructor
+            ' The sheet comes from the first part. The constructor
             ' re-validates the corners and throws if the mix is not accepted.
-            Dim solidPart As New CellsRange(topLeft._sheetName, topLeft._topLeft, bottomRight._bottomRight)
+            Dim solidPart As New CellsRange(_parts.Item(0)._sheetName, topLeft, bottomRight)
             _parts.Clear()
             _parts.Add(solidPart)
         End If
