@@ -155,7 +155,7 @@ Partial Public Class OpenXmlCreator
                 Return 1
             Case "Justify"
                 Return 3
-            Case "Disturbed"
+            Case "Distributed"
                 Return 4
             Case "JustifyDistributed"
                 Return 3
