@@ -122,7 +122,7 @@ Public MustInherit Class ExchangeForm
 		style.Borders.Add(New XBorder("Right", "Continuous", 3, "#c9c9c9"))
 		excelBook.Styles.Add(style.ID, style)
 
-		style = New XCellStyle("sGANT_ResComment", "", Nothing, New XInterior(schema.ColorFactField, "Solid"), False, "General", New XFont(True, ExchangeSchema.ContrastColor(schema.ColorFactField), -1))
+		style = New XCellStyle("sGANT_ResComment", "", Nothing, New XInterior(schema.ColorResourceFact, "Solid"), False, "General", New XFont(True, ExchangeSchema.ContrastColor(schema.ColorResourceFact), -1))
 		style.Borders.Add(New XBorder("Bottom", "Continuous", 3, "#FFFFFF"))
 		style.Borders.Add(New XBorder("Right", "Continuous", 3, "#c9c9c9"))
 		excelBook.Styles.Add(style.ID, style)
@@ -177,7 +177,7 @@ Public MustInherit Class ExchangeForm
 		style = New XCellStyle("sDATE", "", New XAlignment("Middle", False, "Center"), Nothing, False, dateTimeDotNet, Nothing)
 		excelBook.Styles.Add("sDATE", style)
 
-		style = New XCellStyle("sDATEyyyy", "", New XAlignment("Middle", False, "Center"), Nothing, False, dateTimeDotNet, Nothing)
+		style = New XCellStyle("sDATEyyyy", "", New XAlignment("Middle", False, "Center"), Nothing, False, std, Nothing)
 		excelBook.Styles.Add("sDATEyyyy", style)
 
 		style = New XCellStyle("sDATEsTIME", "", New XAlignment("Middle", False, "Center"), Nothing, False, String.Format("{0} HH:mm", dateTimeDotNet), Nothing)
@@ -192,13 +192,13 @@ Public MustInherit Class ExchangeForm
 		style = New XCellStyle("sROsDATE", "", New XAlignment("Middle", False, "Center"), Nothing, False, dateTimeDotNet, New XFont(False, "#808080", -1))
 		excelBook.Styles.Add("sROsDATE", style)
 
-		style = New XCellStyle("sROsDATEsTIME", "", New XAlignment("Middle", False, "Center"), Nothing, False, String.Format("{0}", dateTimeDotNet), New XFont(False, "#808080", -1))
+		style = New XCellStyle("sROsDATEsTIME", "", New XAlignment("Middle", False, "Center"), Nothing, False, String.Format("{0} HH:mm", dateTimeDotNet), New XFont(False, "#808080", -1))
 		excelBook.Styles.Add("sROsDATEsTIME", style)
 
 		style = New XCellStyle("sROsDATEsSUM", "", New XAlignment("Middle", False, "Center"), Nothing, False, dateTimeDotNet, New XFont(True, "#808080", -1))
 		excelBook.Styles.Add("sROsDATEsSUM", style)
 
-		style = New XCellStyle("sROsDATEsTIMEsSUM", "", New XAlignment("Middle", False, "Center"), Nothing, False, dateTimeDotNet, New XFont(True, "#808080", -1))
+		style = New XCellStyle("sROsDATEsTIMEsSUM", "", New XAlignment("Middle", False, "Center"), Nothing, False, String.Format("{0} HH:mm", dateTimeDotNet), New XFont(True, "#808080", -1))
 		excelBook.Styles.Add("sROsDATEsTIMEsSUM", style)
 
 		' Both the negative and the zero sections are empty, so only positive durations are
@@ -219,7 +219,7 @@ Public MustInherit Class ExchangeForm
 		style = New XCellStyle("sRUR", "", Nothing, Nothing, False, "#,##0.00", Nothing)
 		excelBook.Styles.Add("sRUR", style)
 
-		style = New XCellStyle("sROsRUR", "", Nothing, Nothing, False, "#,##0.00", Nothing)
+		style = New XCellStyle("sROsRUR", "", Nothing, Nothing, False, "#,##0.00", New XFont(False, "#808080", -1))
 		excelBook.Styles.Add("sROsRUR", style)
 
 		' Percent format multiplies by 100, so 0.25 shows as 25%.
