@@ -268,7 +268,7 @@ Public Class CreateReportSchema
             selectedFieldName.Visible = False
         Else
             ' The ID must exist in the loaded file for LoadShema to have a node to read.
-            _schema = _xschema.DocumentElement.SelectSingleNode("Schema[@ID=" & XPathLiteral(schemaName.Text) & "]")
+            _schema = _xschema.DocumentElement.SelectSingleNode("Schema[@ID=" & ExchangeSchema.XPathLiteral(schemaName.Text) & "]")
             LoadShema()
         End If
     End Sub
@@ -490,7 +490,7 @@ Public Class CreateReportSchema
             MsgBox(My.Resources.messages.EXCEL_schema_folder_name)
             Exit Function
         End If
-        Dim oldSchema As Xml.XmlNode = _xschema.DocumentElement.SelectSingleNode("Schema[@ID=" & XPathLiteral(schemaName.Text) & "]")
+        Dim oldSchema As Xml.XmlNode = _xschema.DocumentElement.SelectSingleNode("Schema[@ID=" & ExchangeSchema.XPathLiteral(schemaName.Text) & "]")
         ' Finding the schema's own node means it is being saved under its current name; only
         ' another node with this ID is a clash.
         If Not oldSchema Is Nothing And Not oldSchema Is _schema Then
@@ -742,12 +742,6 @@ Public Class CreateReportSchema
         elem.Attributes.Append(_xschema.CreateAttribute(name))
         elem.Attributes(name).Value = value
     End Sub
-
-    Private Shared Function XPathLiteral(ByVal value As String) As String
-        If Not value.Contains("'") Then Return "'" & value & "'"
-        If Not value.Contains("""") Then Return """" & value & """"
-        Return "concat('" & value.Replace("'", "',""'"",'") & "')"
-    End Function
 
     Private Sub selectedFieldsGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles selectedFieldsGridView.DataError
         ' A clash on the unique Alias column ends up here.

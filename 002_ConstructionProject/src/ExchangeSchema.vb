@@ -21,7 +21,7 @@ Public Class ExchangeSchema
         If ConfigManager.IsFileExist(schemas, "ExcelSchemas") Then
             Dim docSchema As New System.Xml.XmlDocument
             ConfigManager.LoadXmlDoc(schemas, "ExcelSchemas", docSchema)
-            Return docSchema.DocumentElement.SelectSingleNode($"Schema[@ID='{schemaName}']") IsNot Nothing
+            Return docSchema.DocumentElement.SelectSingleNode($"Schema[@ID={XPathLiteral(schemaName)}]") IsNot Nothing
         End If
         Return False
     End Function
@@ -40,7 +40,7 @@ Public Class ExchangeSchema
         ' Callers should check Exists first. A missing schema ID or a schema with no Task entity
         ' makes this chain throw, and so does a missing settings file, because the empty Schemas
         ' root matches nothing.
-        Dim xEntityTask As System.Xml.XmlNode = _xSchema.DocumentElement.SelectSingleNode($"Schema[@ID='{schemaName}']").SelectSingleNode("Entity[@type='Task']")
+        Dim xEntityTask As System.Xml.XmlNode = _xSchema.DocumentElement.SelectSingleNode($"Schema[@ID={XPathLiteral(schemaName)}]").SelectSingleNode("Entity[@type='Task']")
         Dim xFields As System.Xml.XmlNode = xEntityTask.SelectSingleNode("Fields")
         ' This default applies when there is no Synchronization or SyncCode node, or when SyncCode
         ' is empty.
@@ -475,7 +475,7 @@ Public Class ExchangeSchema
     ''' Picks a white or dark text colour for a background given as an HTML colour string.
     ''' </summary>
     Public Shared Function ContrastColor(colorStr As String) As String
-        Dim colorContrast As String = "#00000"
+        Dim colorContrast As String = "#000000"
         Try
             Dim selColor As Color = ColorTranslator.FromHtml(colorStr)
             Dim r = selColor.R
@@ -489,11 +489,20 @@ Public Class ExchangeSchema
             If (1 - avgColor) >= 0.5 Then
                 colorContrast = "#ffffff"
             Else
-                colorContrast = "#00000"
+                colorContrast = "#000000"
             End If
         Catch ex As Exception
         End Try
         Return colorContrast
+    End Function
+    ''' <summary>
+    ''' A schema name as an XPath string literal, so a name with an apostrophe finds its schema.
+    ''' </summary>
+    Friend Shared Function XPathLiteral(ByVal value As String) As String
+        value = If(value, String.Empty)
+        If Not value.Contains("'") Then Return "'" & value & "'"
+        If Not value.Contains("""") Then Return """" & value & """"
+        Return "concat('" & value.Replace("'", "',""'"",'") & "')"
     End Function
     Public UseTaskFilter As Boolean = False
     Public TaskFilterName As String = ""
