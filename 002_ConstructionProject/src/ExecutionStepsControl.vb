@@ -31,7 +31,7 @@ Partial Public Class ExecutionStepsControl
 
   Private Sub dgv_Steps_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgv_Steps.CellClick
     ' Only clicks in the status column open the step details.
-    If dgv_Steps.Columns(e.ColumnIndex).DataPropertyName = colStatus.DataPropertyName Then
+    If e.RowIndex >= 0 AndAlso dgv_Steps.Columns(e.ColumnIndex).DataPropertyName = colStatus.DataPropertyName Then
       Dim [step] = CType(dgv_Steps.Rows(e.RowIndex).DataBoundItem, ExecutionStep)
       [step].DetalizeStatus()
     End If
