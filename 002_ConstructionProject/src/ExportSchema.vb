@@ -67,7 +67,7 @@ Public Class ExportSchema
                 ' An unchecked checkbox cell may hold Nothing, which CBool turns into False.
                 If CBool(row.Cells(colSelected.Name).Value) = True Then
                     Dim idSchema As String = CStr(row.Cells(ID.Name).Value)
-                    Dim nodeSchema As XmlNode = xSchema.DocumentElement.SelectSingleNode(String.Format("Schema[@ID='{0}']", idSchema))
+                    Dim nodeSchema As XmlNode = xSchema.DocumentElement.SelectSingleNode(String.Format("Schema[@ID={0}]", ExchangeSchema.XPathLiteral(idSchema)))
                     If nodeSchema IsNot Nothing Then
 
                         'добавляем выбранную конфигурацию в список для экспорта
@@ -146,16 +146,16 @@ Public Class ExportSchema
             'создаем архив в папке назначения
             Using zip = New ZipFile(System.Text.Encoding.UTF8)
                 For Each filePath As String In Directory.GetFiles(sTempFolder)
-                    Dim fileReader As FileStream = File.OpenRead(filePath)
-                    Dim memStream As New MemoryStream()
-                    memStream.SetLength(fileReader.Length)
-                    fileReader.Read(memStream.GetBuffer(), 0, Fix(fileReader.Length))
-                    memStream.Seek(0, SeekOrigin.Begin)
-                    zip.AddEntry(SM.GetFileName(filePath), memStream)
+                    Using fileReader As FileStream = File.OpenRead(filePath)
+                        Dim memStream As New MemoryStream()
+                        memStream.SetLength(fileReader.Length)
+                        fileReader.Read(memStream.GetBuffer(), 0, Fix(fileReader.Length))
+                        memStream.Seek(0, SeekOrigin.Begin)
+                        zip.AddEntry(SM.GetFileName(filePath), memStream)
 
-                    zip.Save(archiveName)
-                    memStream.Close()
-                    fileReader.Close()
+                        zip.Save(archiveName)
+                        memStream.Close()
+                    End Using
 
                 Next
             End Using
