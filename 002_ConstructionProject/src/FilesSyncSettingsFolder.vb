@@ -146,8 +146,12 @@ Public Class SyncFolder
                         builder.From.Add(New MailBox(SM.smtpEmail))
                         builder.To.Add(New MailBox(Owner))
                         If Subscribers.Trim <> "" Then
-                            ' The whole Subscribers string is passed as a single Bcc mailbox.
-                            builder.Bcc.Add(New MailBox(Subscribers))
+                            ' Subscribers are separated by commas; each goes to Bcc as its own mailbox.
+                            For Each subscriber As String In Subscribers.Split(","c)
+                                If subscriber.Trim <> "" Then
+                                    builder.Bcc.Add(New MailBox(subscriber.Trim))
+                                End If
+                            Next
                         End If
                         builder.Subject = bFileName
 
@@ -179,14 +183,16 @@ Public Class SyncFolder
                         End Try
                     Else
                         Dim EntryString As String = Nothing
+                        bFileName = String.Empty
                         Select Case bStatus
                             Case WebDocStatus.Received
                                 EntryString = My.Resources.strings.DOCSERVICES_STATUS_RECEIVED
                             Case WebDocStatus.SentByEmail
                                 EntryString = My.Resources.strings.DOCSERVICES_STATUS_SENT_BY_EMAIL
                             Case Else
-                                bStatus.ToString()
+                                EntryString = bStatus.ToString()
                         End Select
+                        EntryResult = EntryString
                     End If
 
                     ParentList.ProcessedFiles.Add(New ProcessedFileEntry(String.Format("{0},{1}", Owner, Subscribers), _

@@ -273,6 +273,50 @@ Public Class ExcelImportTests
     End Sub
 
     ''' <summary>
+    ''' "Отправить" in the local folders' window mails each file of a synchronised folder to its
+    ''' owner and, hidden, to each of its subscribers (written with commas between them).
+    ''' </summary>
+    <Fact>
+    Public Sub SyncFolderFilesAreMailedToTheOwnerAndEachSubscriber()
+        Dim server As New System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0), recipients As New List(Of String)
+        server.Start()
+        Dim mailServer = Threading.Tasks.Task.Run(Sub()
+                                                      Using client = server.AcceptTcpClient(), reader As New StreamReader(client.GetStream()), writer As New StreamWriter(client.GetStream()) With {.AutoFlush = True, .NewLine = vbCrLf}
+                                                          writer.WriteLine("220 ready")
+                                                          Dim line = reader.ReadLine()
+                                                          While line IsNot Nothing AndAlso line <> "QUIT"
+                                                              If line.StartsWith("RCPT TO:") Then recipients.Add(line.Substring(8).Trim("<"c, ">"c))
+                                                              If line = "DATA" Then writer.WriteLine("354 go") : Do : line = reader.ReadLine() : Loop Until line = "." OrElse line Is Nothing
+                                                              writer.WriteLine("250 ok")
+                                                              line = reader.ReadLine()
+                                                          End While
+                                                          writer.WriteLine("221 bye")
+                                                      End Using
+                                                  End Sub)
+        Setting("smtpHost", "127.0.0.1")
+        Setting("smtpPort", CStr(CType(server.LocalEndpoint, System.Net.IPEndPoint).Port))
+        Setting("smtpEmail", "planner@example.test")
+        Setting("LFExFormFolder", dir)
+        Setting("SyncFolders", "Site;owner@example.test;a@example.test, b@example.test;False;500")
+        SM.LoadSettings()
+        Keep(SM.LocalFoldersTrackingPath, Nothing)
+        Directory.CreateDirectory(Path.Combine(dir, "Site"))
+        File.WriteAllText(Path.Combine(dir, "Site", "plan.xlsx"), "form")
+        OpenExample(dir)
+        Try
+            Run("Excel_ImportFromLocalFolders", Sub(f)
+                                                    If TypeOf f Is LoadFromDocServices Then CType(f, LoadFromDocServices).tsbSendSyncFolders.PerformClick()
+                                                    f.Close()
+                                                End Sub)
+
+            Assert.True(mailServer.Wait(10000))
+            Assert.Equal({"owner@example.test", "a@example.test", "b@example.test"}, recipients)
+        Finally
+            server.Stop()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' "Экспорт по запросу" exports each schema by its own settings: a schema without a task filter,
     ''' exported after one whose filter shows Excavation alone, writes every row, the summary Foundation too.
     ''' </summary>
