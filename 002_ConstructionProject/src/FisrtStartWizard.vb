@@ -147,13 +147,10 @@ Public Class FisrtStartWizard
                     Dim curSchemaTemplate = curNode.SelectSingleNode("Entity/Template")
                     If (curSchemaTemplate IsNot Nothing) Then
                         Dim curSchemaTemplatePath As String = curSchemaTemplate.Attributes("path").Value
-                        If String.IsNullOrEmpty(curSchemaTemplatePath) Then
-                            ' An empty Template path also skips the TemplatePWBI copy for this
-                            ' schema.
-                            Continue For
-                        End If
                         Dim sourceTemlpateFile As String = String.Format("{0}\{1}", tempDir, curSchemaTemplatePath)
-                        If IO.File.Exists(sourceTemlpateFile) Then
+                        If String.IsNullOrEmpty(curSchemaTemplatePath) Then
+                            ' An empty Template path leaves the Template element as it is.
+                        ElseIf IO.File.Exists(sourceTemlpateFile) Then
                             Dim targetSchemaTemplateFile As String = String.Format("{0}\{1}", SM.SchemaTemplateFolder, curSchemaTemplatePath)
                             ' An existing template with the same name is overwritten, and the
                             ' attribute then holds the absolute target path.
