@@ -64,7 +64,7 @@ Public Class GlobalLogger
 
 
     Public Shared Function Log(ByVal msgText As String, ByVal Optional id As String = Nothing, ByVal Optional msgType As Messages.LogLevel = Messages.LogLevel.Info, ByVal Optional modName As String = Nothing) As Messages
-        If msgType = Messages.LogLevel.Debug AndAlso isDetailedDebugLogUsed Then Return Nothing
+        If msgType = Messages.LogLevel.Debug AndAlso Not isDetailedDebugLogUsed Then Return Nothing
         If modName = Nothing Then modName = My.Resources.strings.GL_mod_other
         Dim msg = New Messages() With {.Timestamp = Date.Now, .Text = msgText, .level = CByte(msgType), .ObjID = id, .ModName = modName}
         msg.StoreSource(1)
