@@ -446,7 +446,7 @@ Public Class LoadFromDocServices
                 ' A document is imported when its StatusID is 3 or the service has no ready
                 ' restriction. Others are logged with their status name.
                 If statusId = 3 Or (Not serviceClient.ReadyRestriction) Then
-                    If importDoc(webAttachment, ExcelLoadType.Base, curRow, disablePreview) Then
+                    If importDoc(webAttachment, ExcelLoadType.Base, curRow, Not disablePreview) Then
                         curRow("Processed") = True
                         docMgr.Save()
                     End If
@@ -553,7 +553,7 @@ Public Class LoadFromDocServices
         If CheckBox1_ChangedOnly.Checked Then
             Dim qfilteredRows = From _doc As WinFrame.WinGrid.GridRow In WinGrid1_DocsView.Rows
                     Where (_doc.GetCellValue(WinGrid1_DocsView.Columns("StatusName")) <> My.Resources.strings.DOCSERVICES_STATUS_PROCESSING) _
-                    And (_doc.GetCellValue(WinGrid1_DocsView.Columns("LastChangedLocal")) < periodStart.Value) And (_doc.GetCellValue(WinGrid1_DocsView.Columns("LastChangedLocal")) > periodEnd.Value)
+                    And ((_doc.GetCellValue(WinGrid1_DocsView.Columns("LastChangedLocal")) < periodStart.Value) Or (_doc.GetCellValue(WinGrid1_DocsView.Columns("LastChangedLocal")) > periodEnd.Value))
                     Select _doc
 
 
@@ -824,7 +824,7 @@ Public Class LoadFromDocServices
                     ' Timescale unit, data type and resource-column visibility come from this
                     ' schema's entry in ExcelSchemas. Missing or malformed settings fall back to
                     ' days, actual work and hidden resource columns.
-                    Dim ES = propSchemaMapDoc.DocumentElement.SelectSingleNode("Schema[@ID='" & LoadFromExcelXML.SchemaNameFromFile(tempFileName) & "']")
+                    Dim ES = propSchemaMapDoc.DocumentElement.SelectSingleNode("Schema[@ID=" & ExchangeSchema.XPathLiteral(LoadFromExcelXML.SchemaNameFromFile(tempFileName)) & "]")
 
 
                     If ES IsNot Nothing Then
@@ -975,8 +975,8 @@ Public Class LoadFromDocServices
 
                                         ' Task and resource are looked up by the numbers in the
                                         ' Unique_ID and ResUID_Task columns of the same row.
-                                        PpjTask = taskProj.Tasks(Convert.ToInt32(ResUIDrange_UnList.Cells(rowInd, ResUIDrange_UnList.Column).Data))
-                                        PpjRes = taskProj.Resources(Convert.ToInt32(ResUIDrange.Cells(rowInd, ResUIDrange.Column).Data))
+                                        PpjTask = taskProj.Tasks.UniqueID(Convert.ToInt32(ResUIDrange_UnList.Cells(rowInd, ResUIDrange_UnList.Column).Data))
+                                        PpjRes = taskProj.Resources.UniqueID(Convert.ToInt32(ResUIDrange.Cells(rowInd, ResUIDrange.Column).Data))
 
 
                                         If PpjTask IsNot Nothing AndAlso PpjRes IsNot Nothing AndAlso PpjTask.Active AndAlso Not PpjTask.Summary Then
@@ -1262,9 +1262,11 @@ Public Class LoadFromDocServices
 
         If ConfigManager.IsFileExist(SchemaPath, "ExcelSchemas") Then
             ConfigManager.LoadXmlDoc(SchemaPath, "ExcelSchemas", propSchemaMapDoc)
+        Else
+            propSchemaMapDoc.LoadXml("<Schemas></Schemas>")
         End If
 
-        Dim ES = propSchemaMapDoc.DocumentElement.SelectSingleNode("Schema[@ID='" & schemaName & "']")
+        Dim ES = propSchemaMapDoc.DocumentElement.SelectSingleNode("Schema[@ID=" & ExchangeSchema.XPathLiteral(schemaName) & "]")
 
         If ES IsNot Nothing Then
             Return True
@@ -1280,6 +1282,8 @@ Public Class LoadFromDocServices
     ''' restores the starting project and reloads tracking data.
     ''' </summary>
     Private Sub Syncronize(export As Boolean, Optional impotrSelectedItem As Boolean = False)
+        Dim wScrUpd As AppState = Nothing
+        Dim appStateDisabled As Boolean = False
         Try
 
 
@@ -1327,7 +1331,8 @@ Public Class LoadFromDocServices
 
             Dim lastProjWas = application.ActiveProject
 
-            Dim wScrUpd As AppState = AppState.Disable(False, True, False)
+            wScrUpd = AppState.Disable(False, True, False)
+            appStateDisabled = True
 
             ' Stops LoadPreview for the whole batch. Reset after the Try.
             disablePreview = True
@@ -1404,7 +1409,14 @@ Public Class LoadFromDocServices
                                 If File.Exists(tempFileName) Then File.Delete(tempFileName)
 
                                 serviceClient.DownLoadFile(attachmentInfo, tempFileName)
-                                Dim res = importDoc(tempFileName, CInt(item("LoadType")), item, False)
+                                Dim srcRow As DataRow = item
+                                For Each srcView As DataRowView In New DataView(docMgr.DocumentsTable)
+                                    If item("Hash") = srcView("Hash") Then
+                                        srcRow = srcView.Row
+                                        Exit For
+                                    End If
+                                Next
+                                Dim res = importDoc(tempFileName, CInt(item("LoadType")), srcRow, False)
 
                                 ' The first failed or cancelled import stops the remaining
                                 ' documents of this project. Archiving and saving still run for
@@ -1522,6 +1534,7 @@ NextItem:
             programmaticallySaving = False
 
             AppState.Revert(wScrUpd)
+            appStateDisabled = False
             docMgr.Load()
             ' The reloaded rows are filtered again, as after a filter change.
             applyRowFilter()
@@ -1529,6 +1542,7 @@ NextItem:
                 logger.Show()
             End If
         Catch ex As Exception
+            If appStateDisabled Then AppState.Revert(wScrUpd)
             Misc.ShowExtError("", ex.ToString)
         End Try
         ' Runs after the Try as well, so the preview comes back even when the run failed.
