@@ -14,6 +14,7 @@ Partial Class LoadFromExcelXML
 
         If wb Is Nothing Then Exit Sub
 
+        _excelSheet = Nothing
         For Each sh As ExcelDocument.XSheet In wb.Sheets
             If sh.Name = "TS" Then
                 _excelSheet = sh
