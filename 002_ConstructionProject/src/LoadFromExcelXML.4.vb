@@ -157,6 +157,7 @@ Partial Friend Class LoadFromExcelXML
             FillKeysDictionary()
             LoadData() 'Не передаём pro, так как это обрабатывается только в ExportToMPP
         Catch ex As Exception
+            _logger.Log(New ErrorEntry(My.Resources.messages.LoadFromExcelXML_import, ex.Message), _modName)
         End Try
 
         DALREBEX_Handlers.AsgBeforeChangeEventAllow = True
@@ -233,7 +234,7 @@ Partial Friend Class LoadFromExcelXML
     ''' </summary>
     Private Sub Detalisation()
         'Достаём освновные параметры детализации
-        Dim selSchema = xschema.DocumentElement.SelectSingleNode(String.Format("Schema[@ID='{0}']", SchemaName.Text))
+        Dim selSchema = xschema.DocumentElement.SelectSingleNode(String.Format("Schema[@ID={0}]", ExchangeSchema.XPathLiteral(SchemaName.Text)))
         Dim schemaEntity As Xml.XmlNode
         Dim detelement As Xml.XmlNode = Nothing
         Dim detType As String = String.Empty
@@ -342,8 +343,9 @@ Partial Friend Class LoadFromExcelXML
                         ' A child of the parent with the same name is reused instead of added
                         ' again. An indented name is only matched under the last top-level name.
                         For Each t As MSProject.Task In PPInterop.application.ActiveProject.Tasks
+                            If t Is Nothing Then Continue For
                             If t.Name = taskNameValue Then
-                                If t.OutlineParent.Name = curentTask.Name Then
+                                If (outlCount = 0 AndAlso t.OutlineParent.Name = curentTask.Name) OrElse (outlCount > 0 AndAlso t.OutlineParent.Name = fieldHierarchyPrevString) Then
                                     If outlCount = 0 Then
                                         fieldHierarchyPrevString = taskNameValue
                                     End If
@@ -435,6 +437,7 @@ Partial Friend Class LoadFromExcelXML
             Dim normalParentTaskID As Integer
             Dim mpp = PPInterop.application.ActiveProject
             Dim taskNamesCoords = _taskNamesLocalRange.TopPart.TopLeft
+            Dim fieldHierarchyPrevString As String = String.Empty
             For r = taskNamesCoords.y To Worksheet.RowCount
                 taskName = Worksheet.Rows(r - 1).Cells(taskNamesCoords.x - 1).Value
                 If taskName Is Nothing Or taskName = "" Then
@@ -479,13 +482,13 @@ Partial Friend Class LoadFromExcelXML
                         parentTaskFinded = False
                     End If
                 Else
-                    Dim fieldHierarchyPrevString As String = String.Empty
                     If parentTaskFinded AndAlso (Not curentTask.Summary OrElse byWBS) Then
                         Dim outlCount = removeSpaces(taskName)
                         Dim taskFounded As Boolean = False
                         For Each t As MSProject.Task In PPInterop.application.ActiveProject.Tasks
+                            If t Is Nothing Then Continue For
                             If t.Name = taskName Then
-                                If curentTask.Name = t.OutlineParent.Name Then
+                                If (outlCount = 0 AndAlso curentTask.Name = t.OutlineParent.Name) OrElse (outlCount > 0 AndAlso t.OutlineParent.Name = fieldHierarchyPrevString) Then
                                     If outlCount = 0 Then
                                         fieldHierarchyPrevString = taskName
                                     End If
