@@ -181,6 +181,7 @@ Partial Friend Class LoadFromExcelXML
                 Exit Sub
             End If
 
+            _excelSheet = Nothing
             For Each sheet As ExcelDocument.XSheet In excelBook.Sheets
                 If sheet.Name = Me.worksheetName.Text Then _excelSheet = sheet
             Next
@@ -283,10 +284,8 @@ Partial Friend Class LoadFromExcelXML
                 ' If the style lookup gives Nothing, style 0 is used.
                 If cellStyle Is Nothing Then cellStyle = excelBook.Styles(0)
 
-                ' These two are reset for every cell, so the header stack only ever holds what the
-                ' current cell pushed.
-                headerRowsStackHeight = 0
-                rowHeaderCellsStack.Clear()
+                ' These two are kept across cells, so the header stack holds every candidate cell
+                ' pushed during the load.
 
                 ' Cells to the right of the last grid column are skipped entirely, including their
                 ' named-range handling.
