@@ -35,7 +35,7 @@ Partial Class LoadFromExcelXML
                 Next
                 ' xschema is filled by LoadSchemaList above, so that call must stay before this
                 ' lookup.
-                Dim schema As Xml.XmlNode = xschema.DocumentElement.SelectSingleNode("Schema[@ID='" & category & "']")
+                Dim schema As Xml.XmlNode = xschema.DocumentElement.SelectSingleNode("Schema[@ID=" & ExchangeSchema.XPathLiteral(category) & "]")
                 If schema IsNot Nothing Then
                     Dim previewNode As Xml.XmlNode = schema.SelectSingleNode("Entity[@type='Task']/DisablePreview")
                     ' The preview is shown unless the schema has a DisablePreview node; with no
@@ -154,10 +154,11 @@ Partial Class LoadFromExcelXML
                     ' Row values are in grid column order: ID flag, load flag, header text, row
                     ' and column.
                     selectedFields.Rows.Add(New Object() {isID, False, cellValue, rowIdx, colIdx})
-                    ' The map is keyed by column index, so the header area must hold one cell per
-                    ' column; a second header row over the same column makes Add throw
-                    ' ArgumentException.
-                    _selectedFieldsDictionary.Add(colIdx, selectedFields.Rows(selectedFields.RowCount - 1))
+                    ' The map is keyed by column index, so only the first header row over a
+                    ' column is mapped.
+                    If Not _selectedFieldsDictionary.ContainsKey(colIdx) Then
+                        _selectedFieldsDictionary.Add(colIdx, selectedFields.Rows(selectedFields.RowCount - 1))
+                    End If
                 Next
             Next
         Next
