@@ -72,6 +72,7 @@ Public Class LocalMailManager
 
         progReporter.ReportProgress(0, My.Resources.strings.Excel_ConnectingToMailServer)
         pop3Client.OpenInbox()
+        Try
 
         ' Далее загружаем каждое из таких писем согласно индексу. В письме содержится информация о приложенных файлах.
         Dim count As Integer = pop3Client.MessageCount
@@ -85,7 +86,9 @@ Public Class LocalMailManager
                 progReporter.ReportProgress(processed / count * 90, String.Format(My.Resources.strings.Excel_NewMessagesProcessed, processed, count))
             End If
         End While
-        pop3Client.CloseConnection()
+        Finally
+            pop3Client.CloseConnection()
+        End Try
 
         progReporter.ReportProgress(100, My.Resources.strings.Common_Finished)
         Return registerLastReceived()
