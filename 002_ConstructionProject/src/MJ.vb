@@ -76,7 +76,7 @@ Partial Public NotInheritable Class MJ
 
     Public Shared Function StringToDec(ByVal value As String) As Decimal
         Dim decSeparator As String = PPInterop.PpCulture.NumberFormat.NumberDecimalSeparator
-        Dim pattern As String = "^[0-9]+\" & decSeparator & "?[0-9]+"
+        Dim pattern As String = "^[0-9]+(\" & decSeparator & "[0-9]+)?"
         Dim match As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(value, pattern, System.Text.RegularExpressions.RegexOptions.IgnoreCase)
         If match.Value <> "" Then
             Return CDec(match.Value)
@@ -112,6 +112,11 @@ Partial Public NotInheritable Class MJ
         Dim pj As Microsoft.Office.Interop.MSProject.Project = PPInterop.application.ActiveProject
         Dim project As net.sf.mpxj.ProjectFile = ReadMPP(pj.Path & "\" & pj.Name)
         Dim intPj As Integer
+
+        If project Is Nothing Then
+            MsgBox(String.Format(My.Resources.messages.SqlSyn_FailedPublish, pj.Name), MsgBoxStyle.Exclamation, pj.Name)
+            Return
+        End If
 
         If project.getSubProjects.isEmpty Then
             If Not PublishPj_MPXJ(project, , intPj) Then MsgBox(String.Format(My.Resources.messages.SqlSyn_FailedPublish, pj.Name), MsgBoxStyle.Exclamation, pj.Name)
@@ -346,7 +351,7 @@ Partial Public NotInheritable Class MJ
                                             _tsd_row.ASSN_BASE7_COST = _ActWorkH * Aasn.getCost(7).doubleValue
                                         End If
                                         If Not Aasn.getCost(8) Is Nothing Then
-                                            _tsd_row.ASSN_BASE8_COST = _workH * Aasn.getBaselineCost(8).doubleValue
+                                            _tsd_row.ASSN_BASE8_COST = _workH * Aasn.getCost(8).doubleValue
                                         End If
                                         If Not Aasn.getCost(9) Is Nothing Then
                                             _tsd_row.ASSN_BASE9_COST = SetTSValueToTD(Aasn, d, tphdBaselineLine9Cost, 20019)
@@ -386,7 +391,10 @@ Partial Public NotInheritable Class MJ
                     s.WriteToServer(resources)
                 Catch ex As Exception
                     Dim strErrColumns As String = String.Empty
-                    resources.WriteXml("J:\ARPS\err.txt")
+                    Try
+                        resources.WriteXml("J:\ARPS\err.txt")
+                    Catch
+                    End Try
 
                     DALREBEX_Main.ShowProgress(String.Format(My.Resources.messages.SqlSyn_ShowProgress_21, projectname))
                     MsgBox(String.Format(My.Resources.messages.SqlSyn_ShowProgress_Msg, vbCrLf, ex.ToString), MsgBoxStyle.OkOnly, String.Format(My.Resources.messages.SqlSyn_ShowProgress_MsgRes, project.getProjectProperties.getName))
@@ -1537,7 +1545,7 @@ Partial Public NotInheritable Class MJ
             End If
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
@@ -1582,7 +1590,7 @@ Partial Public NotInheritable Class MJ
         re.RES_OVERTIME_RATE = CDec(r.getOvertimeRate.getAmount)
         re.RES_COST_PER_USE = CDec(r.getCostPerUse.doubleValue)
         re.RES_EMAIL_ADDRESS = r.getEmailAddress
-        re.RES_MATERIAL_LABEL = r.getMaterialLabel()
+        If Not r.getMaterialLabel Is Nothing Then re.RES_MATERIAL_LABEL = r.getMaterialLabel()
         re.RES_GROUP = r.getGroup
         If IsNumeric(r.getMaxUnits.intValue) Then
             re.RES_MAX_UNITS = r.getMaxUnits.intValue
@@ -1615,7 +1623,7 @@ Partial Public NotInheritable Class MJ
             re.RES_BCWP = CDec(r.getBCWP.doubleValue)
         End If
         If Not r.getBCWS Is Nothing Then
-            re.RES_BCWP = CDec(r.getBCWS.doubleValue)
+            re.RES_BCWS = CDec(r.getBCWS.doubleValue)
         End If
 
         Dim str As String = String.Empty
@@ -1954,12 +1962,12 @@ Partial Public NotInheritable Class MJ
             ElseIf .Equals("ActualCost", cmp) Then
                 Return TSDtype.ActualCost
 
-            ElseIf .Equals("BaselneWork", cmp) Then
+            ElseIf .Equals("BaselineWork", cmp) Then
                 Return TSDtype.BS00_work
-            ElseIf .Equals("BaselneCost", cmp) Then
+            ElseIf .Equals("BaselineCost", cmp) Then
                 Return TSDtype.BS00_cost
             Else
-                If .StartsWith("Baseliene", cmp) AndAlso .IndexOf("Budget", cmp) < 0 Then
+                If .StartsWith("Baseline", cmp) AndAlso .IndexOf("Budget", cmp) < 0 Then
                     Dim PrdNum As Short? = GetNumbersFromString(fName)
                     If .IndexOf("Work", cmp) > 0 Then
                         If Not PrdNum Is Nothing Then
