@@ -31,6 +31,7 @@ Public Class MSProjectResourcesControl
         ' Clearing also drops any pending Add, Replace or Delete marks not yet saved.
         ResourcesTable.Clear()
         For Each R As Microsoft.Office.Interop.MSProject.Resource In PPInterop.application.ActiveProject.Resources
+            If R Is Nothing Then Continue For
             Dim r2 As dsMSP_UG.ResourceRow = ResourcesTable.NewResourceRow
             ' UniqueID, not ID, is what Save uses to find the resource in the project again.
             r2.UID = CULng(R.UniqueID)
@@ -77,7 +78,7 @@ Public Class MSProjectResourcesControl
     Public Function ResourceExists(Code As String, Name As String) As Boolean
         Dim dv As New DataView
         dv.Table = ResourcesTable
-        dv.RowFilter = "(Code='" & Code & "' or Name='" & Name & "') and Status<>" & CInt(ResourceRowStatus.Delete).ToString
+        dv.RowFilter = "(Code='" & Replace(Code, "'", "''") & "' or Name='" & Replace(Name, "'", "''") & "') and Status<>" & CInt(ResourceRowStatus.Delete).ToString
         Return (dv.Count > 0)
     End Function
 
@@ -86,7 +87,7 @@ Public Class MSProjectResourcesControl
         dv.Table = ResourcesTable
         ' If a row with this exact code and name is pending deletion, it is restored to Unchange
         ' instead of being added twice; any other match is left as it is.
-        dv.RowFilter = "Code='" & Code & "' and Name='" & Name & "'"
+        dv.RowFilter = "Code='" & Replace(Code, "'", "''") & "' and Name='" & Replace(Name, "'", "''") & "'"
         If (dv.Count > 0) Then
             With CType(CType(dv(0), DataRowView).Row, dsMSP_UG.ResourceRow)
                 If .Status = ResourceRowStatus.Delete Then
@@ -108,7 +109,7 @@ Public Class MSProjectResourcesControl
     Public Sub DelResource(Code As String, Name As String)
         Dim dv As New DataView
         dv.Table = ResourcesTable
-        dv.RowFilter = "Code='" & Code & "' and Name='" & Name & "'"
+        dv.RowFilter = "Code='" & Replace(Code, "'", "''") & "' and Name='" & Replace(Name, "'", "''") & "'"
         If (dv.Count > 0) Then
             With CType(CType(dv(0), DataRowView).Row, dsMSP_UG.ResourceRow)
                 ' A row with status Add was never in the project, so dropping it from the table is
@@ -153,7 +154,7 @@ Public Class MSProjectResourcesControl
                 With CType(rv.Row, dsMSP_UG.ResourceRow)
                     ' UID 0 means the row has no counterpart in the project.
                     If .UID <> 0 Then
-                        Dim r = p.Resources(CInt(.UID))
+                        Dim r = p.Resources.UniqueID(CInt(.UID))
                         If r IsNot Nothing Then
                             r.Delete()
                         End If
@@ -165,7 +166,7 @@ Public Class MSProjectResourcesControl
             For Each rv As DataRowView In dv
                 With CType(rv.Row, dsMSP_UG.ResourceRow)
                     If .UID <> 0 Then
-                        Dim r = p.Resources(CInt(.UID))
+                        Dim r = p.Resources.UniqueID(CInt(.UID))
                         If r IsNot Nothing Then
                             r.Code = .Code
                             r.Name = .Name
