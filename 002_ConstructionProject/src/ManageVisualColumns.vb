@@ -175,6 +175,7 @@ Public Class ManageVisualColumns
         'редактирование глобальных настроек
         Dim manoptFS As New EditVisualColumns(SM.GlobalFieldSettings, SM.GlobalFieldSettingsFile, "CustomFieldSet")
         manoptFS.ShowDialog(Me)
+        manoptFS.Dispose()
         SM.InitCFSettings(False, False, Nothing, False)
     End Sub
 
@@ -185,6 +186,7 @@ Public Class ManageVisualColumns
         Dim manoptFS As New EditVisualColumns(
                 SM.LocalFieldSettings, projSettingsFilePath, "VisualColumns")
         manoptFS.ShowDialog(Me)
+        manoptFS.Dispose()
         SM.InitCFSettings(False, False, Nothing, False)
     End Sub
 
@@ -212,6 +214,7 @@ Public Class ManageVisualColumns
             Dim customFS As New EditVisualColumns(FSt, path, wConfName)
             customFS.fieldBox.SelectedValue = setNameSelected
             customFS.ShowDialog(Me)
+            customFS.Dispose()
             SM.InitCFSettings(False, False, Nothing, False)
         Catch ex As FieldSettingsNotDefinedException
             If tsbModeLocal.Checked Then
@@ -276,7 +279,7 @@ Public Class ManageVisualColumns
 
         Catch ex As Exception
             FSTbl.RejectChanges()
-            MessageBox.Show(ex.Message, My.Resources.strings.TurboPlanner)
+            Throw
         End Try
     End Sub
 
@@ -355,9 +358,11 @@ Public Class ManageVisualColumns
             If IsAliasExis Then Throw New Exception(String.Format(My.Resources.messages.VC_fieldAlias, _
                 dgvRow.Cells(FieldAlias.Index).Value)) 'Заголовок <значение поля> уже занят. Укажите другой заголовок
 
-            ' This is a fresh row. Columns not set here keep NewRow's defaults, and SaveChange
-            ' copies them over the stored row.
+            ' This is a fresh row. Columns not set here keep the stored row's values (or NewRow's
+            ' defaults for a new or deleted field), and SaveChange copies them over the stored row.
             dr = FSTbl.NewRow
+            Dim drStored As DataRow = FSTbl.Rows.Find(dgvRow.Cells(FieldName.Index).Value)
+            If drStored IsNot Nothing AndAlso drStored("Mode").ToString() <> "OFF" Then dr.ItemArray = drStored.ItemArray
             dr("Mode") = "ON"
             dr("FieldName") = dgvRow.Cells(FieldName.Index).Value
             dr("FieldAlias") = dgvRow.Cells(FieldAlias.Index).Value
