@@ -80,8 +80,9 @@ Public Class SettingsControl
         End If
         If _prcSettingsControl IsNot Nothing Then
             CommonMisc.ProcessorName = _prcSettingsControl.tbProcName.Text
-            ' Empty or non-numeric text makes CInt throw, and the proxy values are then not saved.
-            CommonMisc.ProcessorPool = CInt(_prcSettingsControl.tbThCount.Text)
+            ' Keep the current pool size if the thread count is empty or not numeric.
+            Dim poolSize As Integer
+            If Integer.TryParse(_prcSettingsControl.tbThCount.Text, poolSize) Then CommonMisc.ProcessorPool = poolSize
         End If
         If _proxyControl IsNot Nothing Then
             _proxyControl.Save()
