@@ -31,13 +31,13 @@ Partial Public Class SchemeManagerControl
         ' and CurrentCell do not open editors for rows that are only passing through.
         _isNeedRefresh = False
         dgvScheme.DataSource = _schemeList
-        ' Falls back to row 0 when nothing is remembered. If that index equals the row count, it
-        ' steps back one: with 3 rows, a remembered row 3 becomes 2, and an empty grid gives -1,
+        ' Falls back to row 0 when nothing is remembered. An index past the last row becomes the
+        ' last row: with 3 rows, a remembered row 3 or 5 becomes 2, and an empty grid gives -1,
         ' so no cell is selected.
         Dim namedRow As Integer = CInt(IIf(_selectedRow >= 0, _selectedRow, 0))
 
-        If namedRow = dgvScheme.Rows.Count Then
-            namedRow = namedRow - 1
+        If namedRow >= dgvScheme.Rows.Count Then
+            namedRow = dgvScheme.Rows.Count - 1
         End If
 
         If Not String.IsNullOrEmpty(_newSchemeName) Then
