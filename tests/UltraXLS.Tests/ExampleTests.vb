@@ -24,4 +24,50 @@ Public Class ExampleTests
         Assert.Equal(CInt(count.Groups(1).Value), Regex.Matches(text, "^opened ", RegexOptions.Multiline).Count)
     End Sub
 
+    ''' <summary>In the periods list, a row's delete cell removes that row, also where two periods share their label.</summary>
+    <Fact>
+    Public Sub DeletingAPeriodRemovesTheClickedRowOfTwoWithOneLabel()
+        Using window As New Windows.Forms.Form, periods As New UltraXLS.PeriodManagerControl
+            window.Controls.Add(periods)
+            window.Show()
+            Dim find = Function(name As String) periods.Controls.Find(name, True)(0)
+            CType(find("nudPeriodCount"), Windows.Forms.NumericUpDown).Value = 1
+            CType(find("bCreateBulk"), Windows.Forms.Button).PerformClick()
+            CType(find("nudFirstPeriodId"), Windows.Forms.NumericUpDown).Value = 1
+            CType(find("bCreateBulk"), Windows.Forms.Button).PerformClick()
+            Dim grid = CType(find("dgvPeriod"), Windows.Forms.DataGridView)
+            Dim first = grid.Rows(0).DataBoundItem
+
+            grid.CurrentCell = grid.Rows(1).Cells("colDel")
+            GetType(Windows.Forms.Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+
+            Assert.Equal(1, grid.Rows.Count)
+            Assert.Same(first, grid.Rows(0).DataBoundItem)
+        End Using
+    End Sub
+
+    ''' <summary>A table made parent-child keeps one Code field, the standard one, however many of its fields were named Code.</summary>
+    <Fact>
+    Public Sub ParentChildTableKeepsOneCodeField()
+        Using window As New Windows.Forms.Form, editor As New UltraXLS.TableEditorControl
+            window.Controls.Add(editor)
+            window.Show()
+            editor.Init()
+            Dim find = Function(name As String) editor.Controls.Find(name, True)(0)
+            CType(find("bAdd"), Windows.Forms.Button).PerformClick()
+            CType(find("bAdd"), Windows.Forms.Button).PerformClick()
+            Dim grid = CType(find("dgvTableFieldList"), Windows.Forms.DataGridView)
+            Dim fields = Function() grid.Rows.Cast(Of Windows.Forms.DataGridViewRow).Select(Function(r) CType(r.DataBoundItem, UltraXLS.XlsMetadataFields)).ToList()
+            For Each field In fields()
+                field.Field = "Code"
+            Next
+
+            CType(find("cbParentChild"), Windows.Forms.CheckBox).Checked = True
+
+            Dim codes = fields().Where(Function(f) f.Field = "Code").ToList()
+            Assert.Equal(1, codes.Count)
+            Assert.Equal("Код", codes(0).AliasField)
+        End Using
+    End Sub
+
 End Class
