@@ -514,8 +514,8 @@ Partial Public NotInheritable Class DALREBEX_Main
                                                     End If
                                                 End If
                                             Else
-                                                If asg.Baseline9Cost.Equals(0.0) = False Then asg.Baseline9Cost = 0
-                                                If asg.Baseline10Cost.Equals(0.0) = False Then asg.Baseline10Cost = 0
+                                                If UsedBaselines(9) = False AndAlso asg.Baseline9Cost.Equals(0.0) = False Then asg.Baseline9Cost = 0
+                                                If UsedBaselines(10) = False AndAlso asg.Baseline10Cost.Equals(0.0) = False Then asg.Baseline10Cost = 0
                                             End If
 
                                             If UsedBaselines(4) = False AndAlso asg.Baseline4Cost.Equals(asgBs4Cost) = False Then asg.Baseline4Cost = asgBs4Cost
