@@ -541,11 +541,8 @@ Public Class SelectReportSchema
                         Xschema.DocumentElement.AppendChild(schSchema)
                     End If
                     Dim tmplt = schSchema.SelectSingleNode("Entity/Template")
-                    If tmplt IsNot Nothing Then
+                    If tmplt IsNot Nothing AndAlso Not String.IsNullOrEmpty(tmplt.Attributes("path").Value) Then
                         Dim fileName As String = tmplt.Attributes("path").Value
-                        ' An empty path skips to the next schema, so this schema's TemplatePWBI
-                        ' node is then left exactly as imported.
-                        If String.IsNullOrEmpty(fileName) Then Continue For
                         Dim templateFileName = $"{tempFolder}\{fileName}"
                         ' The template is copied only if its relative path stays inside both the
                         ' extracted package and the template folder and the file was actually
@@ -570,7 +567,7 @@ Public Class SelectReportSchema
                             File.Copy(templateFileName, newFileName, True)
                             tmpltPWBI.Attributes("path").Value = fileName
                         Else
-                            tmpltPWBI.Attributes("useTemplate").Value = False
+                            tmpltPWBI.Attributes("useTemplatePWBI").Value = False
                             tmpltPWBI.Attributes("path").Value = ""
                         End If
                     End If

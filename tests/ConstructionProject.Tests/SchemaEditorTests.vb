@@ -94,6 +94,32 @@ Public Class SchemaEditorTests
         Assert.True("Ground" = CStr(App.ActiveProject.Tasks.Item(2).Text1), String.Join("; ", seen))
     End Sub
 
+    ''' <summary>
+    ''' A report package whose report has a Power BI template and no Excel template, imported in the
+    ''' reports list ("Импорт"), brings its template into the template folder.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportedReportBringsItsPowerBITemplate()
+        OpenExample(dir)
+        Dim package = Path.Combine(dir, "report.zip"), template = SM.SchemaTemplateFolder & "\report.pbit"
+        Using sample = Ionic.Zip.ZipFile.Read(DALREBEX_Help.GetHelpPath(ConstructionProject.My.Resources.strings.CP_SampleReports_for_usual_project)),
+              schemas As New StreamReader(sample("ExcelSchemas.xml").OpenReader()), zip As New Ionic.Zip.ZipFile()
+            zip.AddEntry("ExcelSchemas.xml", schemas.ReadToEnd().Replace("</Entity>", "<TemplatePWBI useTemplatePWBI=""True"" path=""report.pbit"" /></Entity>"))
+            zip.AddEntry("report.pbit", "template")
+            zip.Save(package)
+        End Using
+        Try
+            Run("RPT_Main", Sub(f)
+                                If TypeOf f Is SelectReportSchema Then CType(f, SelectReportSchema).tsbImport.PerformClick()
+                                If FileDialogOf(f) IsNot Nothing Then ChooseFile(f, package) Else f.Close()
+                            End Sub)
+
+            Assert.Equal("template", File.ReadAllText(template))
+        Finally
+            File.Delete(template)
+        End Try
+    End Sub
+
     ''' <summary>The user's part in the other windows: the editor's fields, the file, OK to messages and the import preview.</summary>
     Private Shared Sub Answer(f As Form, fileName As String)
         If TypeOf f Is CreateExcelSchema Then
