@@ -314,11 +314,12 @@ Partial Friend Class TPSettings
 
     Private Sub bTemplateManager_Click(sender As Object, e As EventArgs) Handles bTemplateManager.Click
         Try
-            Dim form = New SelectTemplate()
+            Using form = New SelectTemplate()
             ' Choosing a template closes the settings window too.
             If form.ShowDialog() = DialogResult.OK Then
                 Me.Close()
             End If
+            End Using
         Catch oEx As Exception
             Misc.ShowExtError("", oEx.ToString)
         End Try
