@@ -209,7 +209,7 @@ Partial Public Class CreateExcelSchema
 
             selectedFieldName.Visible = False
         Else
-            _schema = _xschema.DocumentElement.SelectSingleNode("Schema[@ID='" + schemaName.Text + "']")
+            _schema = _xschema.DocumentElement.SelectSingleNode("Schema[@ID=" + ExchangeSchema.XPathLiteral(schemaName.Text) + "]")
             LoadShema()
         End If
     End Sub

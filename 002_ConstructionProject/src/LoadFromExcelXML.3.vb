@@ -30,7 +30,7 @@ Partial Friend Class LoadFromExcelXML
 
             'loading schema
             Dim Schema As XmlNode = xschema.DocumentElement.SelectSingleNode( _
-                "Schema[@ID='" + SchemaName.Text + "']")
+                "Schema[@ID=" + ExchangeSchema.XPathLiteral(SchemaName.Text) + "]")
 
             Dim TaskNode As XmlNode
             Dim ResourceColumns As XmlNode

@@ -94,7 +94,7 @@ Friend Class SaveAsExcelXML
 
                 For Each ronItem As DataRow In mInbox.Rows
                     mSchemaName = CStr(ronItem.Item(DocumentTrackingKey.keyPartsNames(2)))
-                    If mSchemes.DocumentElement.SelectSingleNode("Schema[@ID='" & mSchemaName & "']") IsNot Nothing Then
+                    If mSchemes.DocumentElement.SelectSingleNode("Schema[@ID=" & ExchangeSchema.XPathLiteral(mSchemaName) & "]") IsNot Nothing Then
 
                         'Здесь метод должен отобрать только схемы Inbox, т.к. другие могут вылететь на этом этапе.
                         If schemasByProjects.ContainsKey(mSchemaName) Then

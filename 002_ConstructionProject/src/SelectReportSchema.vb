@@ -126,7 +126,7 @@ Public Class SelectReportSchema
                 EmptyFormControlsHide()
             Else
                 EmptyFormControlsShow()
-                _schema = Xschema.DocumentElement.SelectSingleNode("Schema[@ID='" & SchemaName & "']")
+                _schema = Xschema.DocumentElement.SelectSingleNode("Schema[@ID=" & ExchangeSchema.XPathLiteral(SchemaName) & "]")
                 LoadShema()
             End If
         Catch
@@ -398,9 +398,9 @@ Public Class SelectReportSchema
             ' "A_<suffix>", and if that exists, "A_<suffix>_<suffix>".
             Do
                 NewSchemaName = String.Format("{0}_{1}", NewSchemaName, My.Resources.strings.EXCEL_SCHEMACOPY)
-                newSchemaExist = Xschema.DocumentElement.SelectSingleNode(String.Format("Schema[@ID='{0}']", NewSchemaName))
+                newSchemaExist = Xschema.DocumentElement.SelectSingleNode(String.Format("Schema[@ID={0}]", ExchangeSchema.XPathLiteral(NewSchemaName)))
             Loop Until newSchemaExist Is Nothing
-            NewSchema = Xschema.DocumentElement.SelectSingleNode("Schema[@ID='" & SchemaName & "']").Clone
+            NewSchema = Xschema.DocumentElement.SelectSingleNode("Schema[@ID=" & ExchangeSchema.XPathLiteral(SchemaName) & "]").Clone
             NewSchema.Attributes("ID").Value = NewSchemaName
             Xschema.DocumentElement.AppendChild(NewSchema)
             Dim idx As Integer = dgvShemasReports.Rows.Add
@@ -513,7 +513,7 @@ Public Class SelectReportSchema
 
                 For Each schemaNode As XmlNode In Schemas
                     Dim schemaName As String = schemaNode.Attributes("ID").Value
-                    Dim schSchema = Xschema.DocumentElement.SelectSingleNode(String.Format("Schema[@ID='{0}']", schemaName))
+                    Dim schSchema = Xschema.DocumentElement.SelectSingleNode(String.Format("Schema[@ID={0}]", ExchangeSchema.XPathLiteral(schemaName)))
                     If schSchema Is Nothing Then
                         ' The node belongs to importDoc and must be imported into Xschema before
                         ' it can be appended.
@@ -639,7 +639,7 @@ Public Class SelectReportSchema
         If Not String.IsNullOrEmpty(SchemaName) Then
             ' _schema may refer to a node from an earlier load, so the node is looked up again by
             ' name before editing.
-            _schema = Xschema.DocumentElement.SelectSingleNode("Schema[@ID='" & SchemaName & "']")
+            _schema = Xschema.DocumentElement.SelectSingleNode("Schema[@ID=" & ExchangeSchema.XPathLiteral(SchemaName) & "]")
             Dim Entity As XmlNode = _schema.SelectSingleNode("Entity[@type='Task']")
             Dim Filter As XmlNode = Entity.SelectSingleNode("Filter")
             ' Setting taskFilter.Text in LoadShema raises this handler as well, so loading a
@@ -665,7 +665,7 @@ Public Class SelectReportSchema
             If cbResFilterList.Text = My.Resources.strings.EXCEL_EpReport_Flag_No Then
                 Exit Sub
             End If
-            _schema = Xschema.DocumentElement.SelectSingleNode("Schema[@ID='" & SchemaName & "']")
+            _schema = Xschema.DocumentElement.SelectSingleNode("Schema[@ID=" & ExchangeSchema.XPathLiteral(SchemaName) & "]")
             Dim Entity As XmlNode = _schema.SelectSingleNode("Entity[@type='Task']")
             Dim ResFilter As XmlElement = Entity.SelectSingleNode("ResFilter")
             If cbResFilterList.Text = My.Resources.strings.EXCEL_EpReport_Flag_No Then
@@ -686,7 +686,7 @@ Public Class SelectReportSchema
     Private Sub Period_CheckedChanged(sender As Object, e As EventArgs) Handles entireProject.CheckedChanged, customPeriod.CheckedChanged
         Dim SchemaName As String = GetSchemaName()
         If Not String.IsNullOrEmpty(SchemaName) Then
-            _schema = Xschema.DocumentElement.SelectSingleNode("Schema[@ID='" & SchemaName & "']")
+            _schema = Xschema.DocumentElement.SelectSingleNode("Schema[@ID=" & ExchangeSchema.XPathLiteral(SchemaName) & "]")
             Dim tsData As XmlNode = _schema.SelectSingleNode("Entity[@type='Task']").SelectSingleNode("TSData")
             If tsData IsNot Nothing Then
                 Dim period As XmlNode = tsData.SelectSingleNode("Period")
@@ -715,7 +715,7 @@ Public Class SelectReportSchema
     Private Sub periodDates_ValueChanged(sender As Object, e As EventArgs) Handles periodStart.ValueChanged, periodFinish.ValueChanged
         Dim SchemaName As String = GetSchemaName()
         If Not String.IsNullOrEmpty(SchemaName) Then
-            _schema = Xschema.DocumentElement.SelectSingleNode("Schema[@ID='" & SchemaName & "']")
+            _schema = Xschema.DocumentElement.SelectSingleNode("Schema[@ID=" & ExchangeSchema.XPathLiteral(SchemaName) & "]")
             Dim tsData As XmlNode = _schema.SelectSingleNode("Entity[@type='Task']").SelectSingleNode("TSData")
             If tsData IsNot Nothing Then
                 Dim period As XmlNode = tsData.SelectSingleNode("Period")
@@ -736,7 +736,7 @@ Public Class SelectReportSchema
         Dim period As XmlNode
         Dim dimension As XmlNode
         If Not String.IsNullOrEmpty(SchemaName) Then
-            _schema = Xschema.DocumentElement.SelectSingleNode("Schema[@ID='" & SchemaName & "']")
+            _schema = Xschema.DocumentElement.SelectSingleNode("Schema[@ID=" & ExchangeSchema.XPathLiteral(SchemaName) & "]")
             tsData = _schema.SelectSingleNode("Entity[@type='Task']").SelectSingleNode("TSData")
             If tsData IsNot Nothing Then
                 period = tsData.SelectSingleNode("Period") : If period Is Nothing Then Exit Sub

@@ -224,7 +224,7 @@ Public Class SelectSchema
         If schema <> "" Then
             If MessageBox.Show(My.Resources.messages.Delete_row, My.Resources.strings.TurboPlanner, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.No Then
                 ' The XML is saved before the grid row is removed.
-                Xschema.DocumentElement.RemoveChild(Xschema.DocumentElement.SelectSingleNode("Schema[@ID='" + schema + "']"))
+                Xschema.DocumentElement.RemoveChild(Xschema.DocumentElement.SelectSingleNode("Schema[@ID=" + ExchangeSchema.XPathLiteral(schema) + "]"))
                 ConfigManager.SaveXmlDoc(SM.ExcelSchemasPath, "ExcelSchemas", Xschema)
                 ' The index is taken before the row is removed. SetSchemaIdx then selects the row
                 ' that moved up into its place, or the new last row. Deleting index 4 of 5 rows
@@ -253,11 +253,11 @@ Public Class SelectSchema
             ' if that exists, "A_S_S".
             Do
                 newSchema = String.Format("{0}_{1}", newSchema, My.Resources.strings.EXCEL_SCHEMACOPY)
-                rootNode = Xschema.DocumentElement.SelectSingleNode(String.Format("Schema[@ID='{0}']", newSchema))
+                rootNode = Xschema.DocumentElement.SelectSingleNode(String.Format("Schema[@ID={0}]", ExchangeSchema.XPathLiteral(newSchema)))
             Loop While Not rootNode Is Nothing
             ' Clone is deep, so the copy keeps its BulkExport/ByRequest node and the Sync flag
             ' matches the source.
-            Dim copy As XmlElement = DirectCast(Xschema.DocumentElement.SelectSingleNode("Schema[@ID='" + schema + "']").Clone(), XmlElement)
+            Dim copy As XmlElement = DirectCast(Xschema.DocumentElement.SelectSingleNode("Schema[@ID=" + ExchangeSchema.XPathLiteral(schema) + "]").Clone(), XmlElement)
             copy.Attributes("ID").Value = newSchema
             Xschema.DocumentElement.AppendChild(copy)
             Dim curRow As Integer
@@ -315,10 +315,10 @@ Public Class SelectSchema
             ' the copy loaded with the list.
             LoadXmlDoc(SchemaPath, "ExcelSchemas", Xschema)
 
-            Dim root As XmlElement = DirectCast(Xschema.SelectSingleNode("/Schemas/Schema[@ID='" + dgvShemas.Rows(e.RowIndex).Cells(ID.Index).Value + "']/Entity"), XmlElement)
+            Dim root As XmlElement = DirectCast(Xschema.SelectSingleNode("/Schemas/Schema[@ID=" + ExchangeSchema.XPathLiteral(dgvShemas.Rows(e.RowIndex).Cells(ID.Index).Value) + "]/Entity"), XmlElement)
             If e.ColumnIndex = Sync.Index Then
-                Dim nodeBulk As XmlElement = DirectCast(Xschema.SelectSingleNode("/Schemas/Schema[@ID='" + dgvShemas.Rows(e.RowIndex).Cells(ID.Index).Value + "']/Entity/BulkExport"), XmlElement)
-                Dim isAutoSync As XmlElement = DirectCast(Xschema.SelectSingleNode("/Schemas/Schema[@ID='" + dgvShemas.Rows(e.RowIndex).Cells(ID.Index).Value + "']/Entity/BulkExport/ByRequest"), XmlElement)
+                Dim nodeBulk As XmlElement = DirectCast(Xschema.SelectSingleNode("/Schemas/Schema[@ID=" + ExchangeSchema.XPathLiteral(dgvShemas.Rows(e.RowIndex).Cells(ID.Index).Value) + "]/Entity/BulkExport"), XmlElement)
+                Dim isAutoSync As XmlElement = DirectCast(Xschema.SelectSingleNode("/Schemas/Schema[@ID=" + ExchangeSchema.XPathLiteral(dgvShemas.Rows(e.RowIndex).Cells(ID.Index).Value) + "]/Entity/BulkExport/ByRequest"), XmlElement)
                 ' The presence of ByRequest is the flag that LoadSchemaList reads back as Sync.
                 ' BulkExport is created only when it is missing.
                 If dgvShemas.Rows(e.RowIndex).Cells(Sync.Index).Value And isAutoSync Is Nothing Then
@@ -354,10 +354,10 @@ Public Class SelectSchema
         If IsFileExist(SchemaPath, "ExcelSchemas") Then
             LoadXmlDoc(SchemaPath, "ExcelSchemas", Xschema)
 
-            Dim root As XmlElement = DirectCast(Xschema.SelectSingleNode("/Schemas/Schema[@ID='" + dgvShemasReports.Rows(e.RowIndex).Cells(IDreport.Index).Value + "']/Entity"), XmlElement)
+            Dim root As XmlElement = DirectCast(Xschema.SelectSingleNode("/Schemas/Schema[@ID=" + ExchangeSchema.XPathLiteral(dgvShemasReports.Rows(e.RowIndex).Cells(IDreport.Index).Value) + "]/Entity"), XmlElement)
             If e.ColumnIndex = SyncReport.Index Then
-                Dim nodeBulk As XmlElement = DirectCast(Xschema.SelectSingleNode("/Schemas/Schema[@ID='" + dgvShemasReports.Rows(e.RowIndex).Cells(IDreport.Index).Value + "']/Entity/BulkExport"), XmlElement)
-                Dim syncNode As XmlElement = DirectCast(Xschema.SelectSingleNode("/Schemas/Schema[@ID='" + dgvShemasReports.Rows(e.RowIndex).Cells(IDreport.Index).Value + "']/Entity/BulkExport/ByRequest"), XmlElement)
+                Dim nodeBulk As XmlElement = DirectCast(Xschema.SelectSingleNode("/Schemas/Schema[@ID=" + ExchangeSchema.XPathLiteral(dgvShemasReports.Rows(e.RowIndex).Cells(IDreport.Index).Value) + "]/Entity/BulkExport"), XmlElement)
+                Dim syncNode As XmlElement = DirectCast(Xschema.SelectSingleNode("/Schemas/Schema[@ID=" + ExchangeSchema.XPathLiteral(dgvShemasReports.Rows(e.RowIndex).Cells(IDreport.Index).Value) + "]/Entity/BulkExport/ByRequest"), XmlElement)
                 If dgvShemasReports.Rows(e.RowIndex).Cells(SyncReport.Index).Value And syncNode Is Nothing Then
                     If nodeBulk Is Nothing Then
                         nodeBulk = Xschema.CreateElement("BulkExport")
@@ -463,7 +463,7 @@ Public Class SelectSchema
                 Dim keepAll As Boolean
                 For Each node As XmlNode In lst
                     Dim schemaId As String = node.Attributes("ID").Value
-                    Dim oldnode As XmlNode = Me.Xschema.DocumentElement.SelectSingleNode([String].Format("Schema[@ID='{0}']", schemaId))
+                    Dim oldnode As XmlNode = Me.Xschema.DocumentElement.SelectSingleNode([String].Format("Schema[@ID={0}]", ExchangeSchema.XPathLiteral(schemaId)))
                     ' Если регламент с таким ID уже существует - удаляем его
                     If oldnode Is Nothing Then
                         ' The node belongs to the archive's document and must be imported before
