@@ -148,7 +148,7 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
                         subRowContents.SetCellValue(SGrid.Columns("ItemCostIN"),
                                                     $"{Format(CDbl(loopAssignment.Cost2), PPInterop.FormatCurrency())}/{asg.Text30}")
 
-                        subRowContents.SetCellValue(SGrid.Columns("MarginAdd"),
+                        If CDbl(loopAssignment.Cost8) <> 0 Then subRowContents.SetCellValue(SGrid.Columns("MarginAdd"),
                                                     FormatPercent(
                                                         Math.Round(
                                                             1 - (CDbl(loopAssignment.Cost5) + loopAssignment.Task.Number15) /
@@ -248,7 +248,7 @@ Partial Public Class DALREBEX_Grid_SMR_LoadRefresh
         MultiContractSMR_GridSummary.SetCellValue(SGrid.Columns("ItemCostIN"),
                                                   $"{Format(task_.Cost2, PPInterop.FormatCurrency())}/{task_.Text30}")
 
-        MultiContractSMR_GridSummary.SetCellValue(SGrid.Columns("MarginAdd"),
+        If task_.Cost8 <> 0 Then MultiContractSMR_GridSummary.SetCellValue(SGrid.Columns("MarginAdd"),
                                                   FormatPercent(
                                                       Math.Round(1 - (task_.Cost5 + task_.Number15) / task_.Cost8,
                                                                  4), 2))
