@@ -134,6 +134,12 @@ Module Misc
             rbs.Add(kvp.Key, rb)
         Next
 
+        Dim okButton As New Button
+        okButton.Text = "OK"
+        okButton.DialogResult = DialogResult.OK
+        p.Controls.Add(okButton)
+        dlg.AcceptButton = okButton
+
         dlg.Controls.Add(p)
 
         If (dlg.ShowDialog() = DialogResult.OK) Then
@@ -473,7 +479,11 @@ Module Misc
         Dim ext As String = Path.GetExtension(ss)
 
         ' The extension is replaced by "_", so "plan.mpp" yields candidates such as "plan_1.mpp".
-        filePath = filePath.Replace(ss, ss.Replace(ext, "_"))
+        If ext = "" Then
+            filePath &= "_"
+        Else
+            filePath = filePath.Replace(ss, ss.Replace(ext, "_"))
+        End If
 
         Dim i As Integer = 1
         ' Multiples of ten are probed first to skip quickly over long runs of existing files, then
