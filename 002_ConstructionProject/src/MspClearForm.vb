@@ -62,23 +62,32 @@ Public Class MspClearForm
                 If MsgBox("Удалить опубликованные данные для выбранного проекта?", MsgBoxStyle.YesNo) <> vbYes Then GoTo E
                 ' The grid is hidden and the message label shown while the stored procedure runs.
                 SetControlsEnabled(False)
-                ' Only project mode turns the key into a string, the project code. The other modes
-                ' pass the key unchanged.
-                spAdapter.ClearProjectByCode(CStr(FocusedKey))
-                ugc.RefreshGrid()
-                SetControlsEnabled(True)
+                Try
+                    ' Only project mode turns the key into a string, the project code. The other modes
+                    ' pass the key unchanged.
+                    spAdapter.ClearProjectByCode(CStr(FocusedKey))
+                    ugc.RefreshGrid()
+                Finally
+                    SetControlsEnabled(True)
+                End Try
             Case MspClear.eApplyTo.TObject
                 If MsgBox("Удалить опубликованные данные для выбранного объекта?", MsgBoxStyle.YesNo) <> vbYes Then GoTo E
                 SetControlsEnabled(False)
-                spAdapter.MspClear_TObject(FocusedKey)
-                ugc.RefreshGrid()
-                SetControlsEnabled(True)
+                Try
+                    spAdapter.MspClear_TObject(FocusedKey)
+                    ugc.RefreshGrid()
+                Finally
+                    SetControlsEnabled(True)
+                End Try
             Case MspClear.eApplyTo.Document
                 If MsgBox("Удалить опубликованные данные для выбранного среза?", MsgBoxStyle.YesNo) <> vbYes Then GoTo E
                 SetControlsEnabled(False)
-                spAdapter.MspClear_Document(FocusedKey)
-                ugc.RefreshGrid()
-                SetControlsEnabled(True)
+                Try
+                    spAdapter.MspClear_Document(FocusedKey)
+                    ugc.RefreshGrid()
+                Finally
+                    SetControlsEnabled(True)
+                End Try
         End Select
 E:
     End Sub
