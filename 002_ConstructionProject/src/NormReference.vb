@@ -30,8 +30,9 @@ Public Class NormReference
             If Not isNew Then
                 ID = Ugc.GetFocusedCode
             End If
-            Dim NE = New NormEditor(ID)
-            NE.ShowDialog()
+            Using NE = New NormEditor(ID)
+                NE.ShowDialog()
+            End Using
             ' Refocus the edited row after the refresh; for a new norm ID is Nothing.
             Ugc.SelectedCode = ID
             Ugc.RefreshGrid()
