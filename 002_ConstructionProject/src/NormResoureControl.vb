@@ -84,7 +84,7 @@ Public Class NormResoureControl
         Dim row = dgv.CurrentRow
         If row Is Nothing Then Return
         Dim code$ = CStr(row.Cells(colCode.Name).Value)
-        Dim q = NormResList.Where(Function(res) res.Code = code)
-        NormResList.Remove(q.First)
+        Dim q = NormResList.FirstOrDefault(Function(res) res.Code = code)
+        If q IsNot Nothing Then NormResList.Remove(q)
     End Sub
 End Class
