@@ -11,6 +11,7 @@ Public Class P6DBConnect
     Public pj As ProjectFile = Nothing
     Private fullHeight As Integer
     Private PMDBreader As PrimaveraDatabaseReader
+    Private P6Conn As Connection = Nothing
     'bt_connect
     Private Sub bt_OK_Click(sender As Object, e As EventArgs) Handles bt_OK.Click
         Cursor = Cursors.WaitCursor
@@ -20,6 +21,11 @@ Public Class P6DBConnect
     'bt_cancel
     Private Sub bt_Cancel_Click(sender As Object, e As EventArgs) Handles bt_Cancel.Click
         Close()
+    End Sub
+
+    Private Sub P6DBConnect_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        If P6Conn IsNot Nothing Then P6Conn.close()
+        P6Conn = Nothing
     End Sub
 
     Private Function CheckConnection() As Boolean
@@ -58,6 +64,8 @@ Public Class P6DBConnect
         If jDBconn Is Nothing Then
             Return False
         Else
+            If P6Conn IsNot Nothing Then P6Conn.close()
+            P6Conn = jDBconn
             PMDBreader = New PrimaveraDatabaseReader
             PMDBreader.setConnection(jDBconn)
             SplitContainer1.Panel2Collapsed = False
@@ -146,7 +154,8 @@ Public Class P6DBConnect
                 PMDBreader.setProjectID(CInt(dgw_projects.SelectedRows(0).Cells(0).Value))
                 pj = PMDBreader.read
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox($"Project read failed,  {ex.Message}")
         End Try
 
     End Sub

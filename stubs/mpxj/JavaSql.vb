@@ -13,6 +13,10 @@ Namespace java.sql
         Public Sub New(db As IDbConnection)
             Me.Db = db
         End Sub
+
+        Public Sub close()
+            Db.Close()
+        End Sub
     End Class
 
     Public Interface Driver
