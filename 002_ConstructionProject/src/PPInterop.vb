@@ -66,13 +66,13 @@ Partial Module PPInterop
                     NewMeasure = Measure.Replace("x1 тонн", "x1 кг")
                     ' Replacing "x1 тонн" leaves the text unchanged when the unit is "x1 т", so
                     ' the shorter form is replaced as a second try.
-                    If NewMeasure = Measure Then NewMeasure = Measure.Replace("x1 т", "x1 кг")
+                    If NewMeasure = Measure Then NewMeasure = Replace(Measure, "x1 т", "x1 кг", Compare:=CompareMethod.Text)
                 ElseIf Measure.StartsWith("тонн", StringComparison.InvariantCulture) OrElse Measure.Equals("т", StringComparison.InvariantCultureIgnoreCase) Then
                     MeasureCoeff = 1000
                     NewMeasure = Measure.Replace("тонн", "кг")
                     ' Same fallback: "тонн" does not occur in "т", so the single letter is
                     ' replaced instead.
-                    If NewMeasure = Measure Then NewMeasure = Measure.Replace("т", "кг")
+                    If NewMeasure = Measure Then NewMeasure = Replace(Measure, "т", "кг", Compare:=CompareMethod.Text)
                 Else
                     ' Each pass multiplies values by 1000 and lowers the shown exponent by 3.
                     ' Example: MinVolume 0.00002 with typeCoeff 1 and coefficient 1 gives 0.02
