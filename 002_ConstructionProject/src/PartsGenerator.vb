@@ -87,7 +87,7 @@ Partial Public Class ResColumnsPart
                 Dim value As Object = resColValue.Value
 
                 Dim resColNamedRange As ExcelDocument.NamedRange = resNamedRanges(resCol.Resource.UniqueID)
-                WriteCell(sheet, coors, value, resCol.DataType, resCol.Style, resColNamedRange)
+                WriteCell(sheet, coors, value, resCol.DataType, resCol.Style & IIf(exportingTask.Summary, "sSUM", "").ToString, resColNamedRange)
                 ' Detail rows are added only under the task set by SetDetalisation, and only for
                 ' its resource columns.
                 If _fixedDet And exportingTask.UniqueID = _detTaskUid Then
@@ -154,7 +154,7 @@ Partial Public Class ResColumnsPart
                 If _resColumnsSettings.ResGroup IsNot Nothing And (res.Group <> _resColumnsSettings.ResGroup) Then Continue For
                 Dim colDesc As ResColDesc = Nothing
                 ' A column descriptor is built once, while processing the first task, and later
-                ' tasks reuse it. That includes its sSUM style suffix.
+                ' tasks reuse it. The sSUM style suffix is added per task row when writing.
                 If Not _resCols.TryGetValue(res, colDesc) Then
                     colDesc = New ResColDesc
                     colDesc.Resource = res
@@ -167,7 +167,6 @@ Partial Public Class ResColumnsPart
                     End Select
                     colDesc.DataType = "Number"
                     colDesc.Style = "sDBL"
-                    colDesc.Style &= IIf(task.Summary, "sSUM", "").ToString
                 End If
                 Dim value As Object = Nothing
                 Dim assn As MSProject.Assignment = AssignmentHelper.GetAssnByRes(task, res)
@@ -242,10 +241,9 @@ Partial Public Class HeaderPart
     Private _desc As String = ""
     Private _showFin As Boolean
     ''' <summary>
-    ''' Stored as Integer, so a fractional rate passed to the constructor is rounded, e.g. 7.6
-    ''' becomes 8.
+    ''' Stored as Double, so a fractional rate passed to the constructor is kept as given.
     ''' </summary>
-    Private _discountRate As Integer
+    Private _discountRate As Double
     Private _currentPeriod As TimesheetPeriod
     Private _balRepTitle As String = ""
     Private _readyFlag As Boolean = False
