@@ -176,7 +176,7 @@ Public Class PeriodsManager
                     ' a period ending 10 Jan followed by one starting 12 Jan gives 2 and is warned
                     ' about.
                     If CInt(DateDiff(DateInterval.Day, finishDate, startDate2)) > 1 Then
-                        periodGapWarningList.Add(periodLabel, periodLabel2)
+                        periodGapWarningList(periodLabel) = periodLabel2
                     End If
                     firstPeriodAnalyzed = True
                 End If
