@@ -111,7 +111,7 @@ Public Class PlanFact
 	End Sub
 
 	Private Function GetPeriodValue(kvp As KeyValuePair(Of Date, Date), a As MSProject.Assignment, field As Integer) As Double
-		Dim Value As Integer = 0
+		Dim Value As Double = 0
 		' The end date is one day later so the month's last day is included.
 		For Each tcv As MSProject.TimeScaleValue In a.TimeScaleData(kvp.Key, kvp.Value.AddDays(1), field, MSProject.PjTimescaleUnit.pjTimescaleDays, 1)
 			If IsNumeric(tcv.Value) Then
