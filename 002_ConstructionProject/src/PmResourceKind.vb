@@ -39,7 +39,7 @@ Public Class ResourceKind
             Dim s As New XmlSerializer(GetType(BindingList(Of Scale)))
             ' The scale list travels as one XML parameter, so the procedure receives every scale
             ' and its rates together.
-            s.Serialize(stringWriter, _scaleList)
+            s.Serialize(stringWriter, ScaleList)
             cmd.Parameters.Add("ScaleList", SqlDbType.Xml).Value = stringWriter.ToString()
             Dim param1 As SqlClient.SqlParameter = New SqlClient.SqlParameter("ErrorMessage", SqlDbType.NVarChar, 1000)
             param1.Direction = ParameterDirection.Output
