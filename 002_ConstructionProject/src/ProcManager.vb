@@ -222,7 +222,7 @@ Public Class ProcManager
                             SelCell.ParentRow.NestedRows.Add(nested_grid_)
                         End If
                         SelCell.ParentRow.Expanded = True
-                        AsgBeforeChangeEventAllow = True
+                        AsgBeforeChangeEventAllow = False
                     End If
                 ElseIf asg IsNot Nothing AndAlso Not CBool(Row.Cells("IsAdded").Value) AndAlso
                     MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.ProcManager_but4click_1, asg.ResourceName, asg.TaskName), MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then    'Удаляем ресурс и его строку из вложенной таблицы
@@ -508,7 +508,7 @@ Public Class ProcManager
 
                     If Sub_task.Number20 <> 0 Then NewSubRow.SetCellValue(SGrid.Columns("FValue"), Sub_task.Number20)
                     NewSubRow.SetCellValue(SGrid.Columns("CostIN"), Format(Sub_task.Cost5, PPInterop.FormatCurrency()))
-                    NewSubRow.SetCellValue(SGrid.Columns("Progress"), CInt(task_.PhysicalPercentComplete))
+                    NewSubRow.SetCellValue(SGrid.Columns("Progress"), CInt(Sub_task.PhysicalPercentComplete))
                     NewSubRow.SetCellValue(SGrid.Columns("FactCostIN"), Format(Sub_task.Cost4, PPInterop.FormatCurrency()))
 
                     NewSubRow.Cells(SGrid.Columns("TaskName").Index).Font = SummaryStyle
@@ -1368,7 +1368,6 @@ Public Class ProcManager
                             asg.Text30 = SupplTask.Text30
                             asg.Text28 = SupplTask.Text30
                         End If
-                        asg.Flag20 = True
                     Next
                     proc_assg.Cost2 = SupplTask.Cost2
                     proc_assg.Cost5 = SupplTask.Cost5
@@ -1404,24 +1403,27 @@ Public Class ProcManager
                 If selectedTask IsNot Nothing Then
                     Dim AsgMgrEventAllow As Boolean = AsgBeforeChangeEventAllow
                     If AsgMgrEventAllow Then AsgBeforeChangeEventAllow = False
-                    Dim NProc_task As MSProject.Task = pj.Tasks.Add(My.Resources.DALREBEXLoc_strings.NewProcTask, selectedTask.ID)
-                    If selectedTask.OutlineLevel < NProc_task.OutlineLevel Then NProc_task.OutlineLevel = selectedTask.OutlineLevel
-                    ' DataGridRefresh accepts a task as procurement only by its Text29 label.
-                    NProc_task.Text29 = My.Resources.DALREBEXLoc_strings.Procurement
+                    Try
+                        Dim NProc_task As MSProject.Task = pj.Tasks.Add(My.Resources.DALREBEXLoc_strings.NewProcTask, selectedTask.ID)
+                        If selectedTask.OutlineLevel < NProc_task.OutlineLevel Then NProc_task.OutlineLevel = selectedTask.OutlineLevel
+                        ' DataGridRefresh accepts a task as procurement only by its Text29 label.
+                        NProc_task.Text29 = My.Resources.DALREBEXLoc_strings.Procurement
 
-                    Dim NewProc_row = SGrid_ProcChoice.NewRow         'Add new procurement task to the SGrid
-                    NewProc_row.SetCellValue(TaskName, My.Resources.DALREBEXLoc_strings.NewProcTask)
-                    NewProc_row.SetCellValue(TaskID, NProc_task.UniqueID)
-                    NewProc_row.SetCellValue(Finish, NProc_task.Finish)
-                    NewProc_row.SetCellValue(Duration, Format(NProc_task.Duration / (pj.HoursPerDay * 60), $"#,###,###.## {d}"))
+                        Dim NewProc_row = SGrid_ProcChoice.NewRow         'Add new procurement task to the SGrid
+                        NewProc_row.SetCellValue(TaskName, My.Resources.DALREBEXLoc_strings.NewProcTask)
+                        NewProc_row.SetCellValue(TaskID, NProc_task.UniqueID)
+                        NewProc_row.SetCellValue(Finish, NProc_task.Finish)
+                        NewProc_row.SetCellValue(Duration, Format(NProc_task.Duration / (pj.HoursPerDay * 60), $"#,###,###.## {d}"))
 
-                    If selectedCell.ParentRow.ParentRow IsNot Nothing Then
-                        selectedCell.ParentRow.ParentRow.NestedRows.Insert(selectedCell.ParentRow.Index, NewProc_row)
-                    Else
-                        SGrid_ProcChoice.Rows.Insert(selectedCell.ParentRow.Index, NewProc_row)
-                    End If
+                        If selectedCell.ParentRow.ParentRow IsNot Nothing Then
+                            selectedCell.ParentRow.ParentRow.NestedRows.Insert(selectedCell.ParentRow.Index, NewProc_row)
+                        Else
+                            SGrid_ProcChoice.Rows.Insert(selectedCell.ParentRow.Index, NewProc_row)
+                        End If
 
-                    If AsgMgrEventAllow Then AsgBeforeChangeEventAllow = True
+                    Finally
+                        If AsgMgrEventAllow Then AsgBeforeChangeEventAllow = True
+                    End Try
                 End If
             End If
         Catch
@@ -1440,18 +1442,21 @@ Public Class ProcManager
                 If selectedTask IsNot Nothing Then
                     Dim AsgMgrEventAllow As Boolean = AsgBeforeChangeEventAllow
                     If AsgMgrEventAllow Then AsgBeforeChangeEventAllow = False
-                    Dim NProc_task As MSProject.Task = pj.Tasks.Add(My.Resources.DALREBEXLoc_strings.NewProcTask, selectedTask.ID + 1)
-                    NProc_task.Text29 = My.Resources.DALREBEXLoc_strings.Procurement
-                    Dim newProcRow = SGrid_ProcChoice.NewRow
-                    newProcRow.SetCellValue(TaskName, My.Resources.DALREBEXLoc_strings.NewProcTask)
-                    newProcRow.SetCellValue(TaskID, NProc_task.UniqueID)
+                    Try
+                        Dim NProc_task As MSProject.Task = pj.Tasks.Add(My.Resources.DALREBEXLoc_strings.NewProcTask, selectedTask.ID + 1)
+                        NProc_task.Text29 = My.Resources.DALREBEXLoc_strings.Procurement
+                        Dim newProcRow = SGrid_ProcChoice.NewRow
+                        newProcRow.SetCellValue(TaskName, My.Resources.DALREBEXLoc_strings.NewProcTask)
+                        newProcRow.SetCellValue(TaskID, NProc_task.UniqueID)
 
-                    If selectedCell.ParentRow.ParentRow IsNot Nothing Then
-                        selectedCell.ParentRow.ParentRow.NestedRows.Insert(selectedCell.ParentRow.Index + 1, newProcRow)
-                    Else
-                        SGrid_ProcChoice.Rows.Insert(selectedCell.ParentRow.Index + 1, newProcRow)
-                    End If
-                    If AsgMgrEventAllow Then AsgBeforeChangeEventAllow = True
+                        If selectedCell.ParentRow.ParentRow IsNot Nothing Then
+                            selectedCell.ParentRow.ParentRow.NestedRows.Insert(selectedCell.ParentRow.Index + 1, newProcRow)
+                        Else
+                            SGrid_ProcChoice.Rows.Insert(selectedCell.ParentRow.Index + 1, newProcRow)
+                        End If
+                    Finally
+                        If AsgMgrEventAllow Then AsgBeforeChangeEventAllow = True
+                    End Try
                 End If
             End If
         Catch
