@@ -66,6 +66,8 @@ Public Class ProgressController
     ''' </summary>
     Public Function DoWork(Optional ByVal bypassForDebug As Boolean = False) As Object
         If Me.enable Then
+            _workException = Nothing
+            reporter.Finished = False
             ' bypassForDebug runs the work on the calling thread without a window, but its
             ' exception is still captured and rethrown below.
             If Not bypassForDebug Then
@@ -81,6 +83,8 @@ Public Class ProgressController
                         updTimer = New System.Threading.Timer(AddressOf updateProgress, reporter, 0, 500)
                         startControl()
                 End Select
+                workThread.Join()
+                updTimer.Dispose()
             Else
                 startWork()
             End If
@@ -134,6 +138,11 @@ Public Class ProgressController
     ''' </summary>
     Private Sub updateProgress(ByVal stateInfo As Object)
         Try
+            If Not Me.controlForm.IsHandleCreated Then Return
+            If Me.controlForm.InvokeRequired Then
+                Me.controlForm.BeginInvoke(New TimerCallback(AddressOf updateProgress), stateInfo)
+                Return
+            End If
             ' Out-of-range values are skipped because ProgressBar.Value throws on them; with
             ' Minimum 0 and Maximum 100, a report of 150 leaves the bar unchanged.
             If stateInfo.ProgressPercentage >= Me.controlForm.ProgressBar1.Minimum And _
@@ -147,7 +156,7 @@ Public Class ProgressController
                 Me.controlForm.Close()
             End If
         Catch ex As Exception
-            Throw New Exception("UpdateProgressException", ex)
+
         End Try
     End Sub
 
