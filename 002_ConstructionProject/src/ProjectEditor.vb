@@ -272,14 +272,19 @@ Public Class ProjectEditor
 
         ' Status and the extended properties are written back only when the editor was opened from
         ' a plan. In the other modes, edits on that tab are not written back by this method.
-        If openFrom = OpenedFrom.Project Then
+        If openFrom = OpenedFrom.Project AndAlso _activeProjProperties IsNot Nothing Then
             _activeProjProperties.Status = tbStatus.Text
-            SetProjectProperties()
+            Try
+                SetProjectProperties()
+            Catch ex As Exception
+                Misc.ShowExtError(ex.Message, ex.ToString)
+                Exit Sub
+            End Try
         End If
 
         ' A failed save leaves the dialog open with the edits intact.
         If _project.Save(_isNew, _oldCode) Then
-            If openFrom = OpenedFrom.Project Then
+            If openFrom = OpenedFrom.Project AndAlso _activeProjProperties IsNot Nothing Then
                 ' The code is written to the plan only after Save succeeds. The extended
                 ' properties above have already been written by then, even if the save fails.
                 _activeProjProperties.Code = _project.Code
@@ -378,7 +383,7 @@ Public Class ProjectEditor
 
     Private Sub bSetStatus_Click(sender As Object, e As EventArgs) Handles bSetStatus.Click
         ' Выводим справочник кодов ХСОМС 
-        Dim wthStatusReference As New StatusReference With {
+        Using wthStatusReference As New StatusReference With {
             .SelectedStatus = tbStatus.Text,
             .Size = New Size(500, 300),
             .MinimumSize = New Size(500, 300),
@@ -389,10 +394,11 @@ Public Class ProjectEditor
             .StartPosition = FormStartPosition.CenterParent
         }
 
-        ' A cancelled dialog leaves the current status text unchanged.
-        If wthStatusReference.ShowDialog() = DialogResult.OK Then
-            tbStatus.Text = wthStatusReference.SelectedStatus ' Обновим здесь код хсомс
-        End If
+            ' A cancelled dialog leaves the current status text unchanged.
+            If wthStatusReference.ShowDialog() = DialogResult.OK Then
+                tbStatus.Text = wthStatusReference.SelectedStatus ' Обновим здесь код хсомс
+            End If
+        End Using
     End Sub
 
     Private Sub SetProjectProperties()
@@ -430,7 +436,7 @@ Public Class ProjectEditor
                 _activeProjProperties.GIPZB = tbGIPZB.Text
             End If
         Catch exMain As Exception
-            Dim ex As Exception = exMain
+            Throw
         End Try
     End Sub
 
