@@ -4,6 +4,7 @@ Public Class ProjectReference
     Public Ugc As UniversalGridControl
 
     Private Sub ProjectReference_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.KeyPreview = True
         Dim user = DBSynch.GetCurrUserSrvData()
         ' Without a server user row there is no login to filter projects by, so the window closes
         ' before the grid is built.
@@ -103,8 +104,9 @@ Public Class ProjectReference
                 CType(PPInterop.application, Microsoft.Office.Interop.MSProject._MSProject).FileOpenEx(fullPath)
             End If
         Catch ex As Exception
-            ' Errors here are only logged, and the user sees no message.
+            ' Errors here are logged and shown to the user.
             GlobalLogger.Log(String.Format("ERROR openning project --> {0}", ex.Message), String.Format("{0}.{1}", System.Reflection.MethodBase.GetCurrentMethod().DeclaringType.ToString(), System.Reflection.MethodBase.GetCurrentMethod().Name), GlobalLogger.Messages.LogLevel.Err, Nothing)
+            Misc.ShowExtError(String.Empty, ex.ToString())
         End Try
     End Sub
 
