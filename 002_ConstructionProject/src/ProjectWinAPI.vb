@@ -24,7 +24,7 @@ Public Class ProjectWinAPI
 
         Do
             hWin = WinAPI.FindWindowEx(appHandle, hWin, Nothing, Nothing)
-            pf.ShowWindow(hWin)
+            If hWin <> IntPtr.Zero Then pf.ShowWindow(hWin)
         Loop Until hWin = IntPtr.Zero
 
     End Sub
