@@ -20,9 +20,11 @@ Public Class ProxyControl
             request.Credentials = CredentialCache.DefaultCredentials
 
             'определение настроек прокси сервера из системных настроек
-            Dim proxy = TryCast(WebRequest.GetSystemWebProxy, WebProxy)
+            Dim systemProxy As IWebProxy = WebRequest.GetSystemWebProxy
+            Dim target As New Uri("https://www.vendor.example")
+            Dim proxy As WebProxy = If(systemProxy.IsBypassed(target), Nothing, New WebProxy(systemProxy.GetProxy(target)))
             ' A saved IP always wins. The system proxy's host and port are shown only while no IP
-            ' is saved, and only when the system proxy is a WebProxy with an address.
+            ' is saved, and only when the system proxy is not bypassed for the service address.
             If proxy IsNot Nothing AndAlso proxy.Address IsNot Nothing And String.IsNullOrEmpty(SM.ProxySet.IP) Then
                 tbIP.Text = proxy.Address.Host
                 tbPort.Text = proxy.Address.Port
@@ -169,7 +171,7 @@ Public Class ProxySettings
     End Sub
 
     ''' <summary>
-    ''' Only an exception that is itself a WebException opens the dialog. Any other failure ends
+    ''' Only a WebException or a communication exception opens the dialog. Any other failure ends
     ''' silently.
     ''' </summary>
     Friend Shared Sub CheckConnection()
@@ -182,7 +184,7 @@ Public Class ProxySettings
             End Using
 
         Catch ex As Exception
-            If TypeOf ex Is WebException Then
+            If TypeOf ex Is WebException OrElse TypeOf ex Is System.ServiceModel.CommunicationException Then
                 Dim hide = New ConnectErrorDialog
                 hide.ShowDialog()
             End If
@@ -198,7 +200,7 @@ Public Class ProxySettings
         Dim proxy As WebProxy
         If _IsUseProxy Then
             ' Проверка прокси-сервера
-            proxy = CType(WebRequest.DefaultWebProxy, WebProxy)
+            proxy = New WebProxy()
             proxy.Address = New Uri(String.Format("http://{0}:{1}", _IP, _Port))
             proxy.Credentials = New NetworkCredential(_Login, _Password)
         Else
