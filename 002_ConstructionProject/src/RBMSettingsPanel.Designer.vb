@@ -1,5 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Class RBMSettingsPanel
+    Inherits System.Windows.Forms.UserControl
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
@@ -40,6 +41,11 @@ Class RBMSettingsPanel
         Me.rcfRBResKind.Name = "rcfRBResKind"
         Me.rcfRBResKind.Size = New System.Drawing.Size(100, 20)
         Me.rcfRBResKind.TabIndex = 9
+        '
+        'RBMSettingsPanel
+        '
+        Me.Controls.Add(Label23)
+        Me.Controls.Add(Me.rcfRBResKind)
     End Sub
 
 End Class
