@@ -49,6 +49,8 @@ Public Class ReportTimeTest
 	End Property
 
 	Public Sub Run()
+		Dim path As String = Nothing
+		Dim projectOpen As Boolean = False
 		Try
 			' Other code can check this flag while the test runs. Finally clears it even when the
 			' test fails.
@@ -56,7 +58,8 @@ Public Class ReportTimeTest
 			' The new project becomes ActiveProject, and every later ActiveProject call depends on
 			' that.
 			PPInterop.application.Projects.Add(False, Nothing, False)
-			Dim path As String = String.Format("{0}/{1}", SM.TempFolder, "ReportTimeTest.mpp")
+			projectOpen = True
+			path = String.Format("{0}/{1}", SM.TempFolder, "ReportTimeTest.mpp")
 			' A file left by an earlier run is removed before SaveAs writes the new plan.
 			If IO.File.Exists(path) Then IO.File.Delete(path)
 			For i As Integer = 1 To RowCount
@@ -104,11 +107,21 @@ Public Class ReportTimeTest
 			DeleteSchema()
 			' The temporary plan is closed without saving, then its file is deleted.
 			PPInterop.application.FileCloseEx(Microsoft.Office.Interop.MSProject.PjSaveType.pjDoNotSave)
+			projectOpen = False
 			If IO.File.Exists(path) Then IO.File.Delete(path)
 		Catch ex As Exception
-			' On a failure the remaining cleanup is skipped. The next run's CreateSchema replaces
-			' any schema left behind.
+			' On a failure the temporary plan, its file and the test schema are removed where
+			' they still exist.
 			Misc.ShowExtError("", ex.ToString)
+			Try
+				If projectOpen Then PPInterop.application.FileCloseEx(Microsoft.Office.Interop.MSProject.PjSaveType.pjDoNotSave)
+				If IO.File.Exists(path) Then IO.File.Delete(path)
+			Catch
+			End Try
+			Try
+				If _xschema.DocumentElement IsNot Nothing AndAlso _xschema.DocumentElement.SelectSingleNode("Schema[@ID='" & _schemaName & "']") IsNot Nothing Then DeleteSchema()
+			Catch
+			End Try
 		Finally
 			IsRun = False
 		End Try
