@@ -226,9 +226,10 @@ Class ResLeveling
 				End If
 				Dim preds() As String = predList.Split(";"c)
 				For Each pred As String In preds
-					' A non-numeric entry or an unknown UniqueID throws here and ends the run for
-					' every task after this one.
-					Dim pTsk As Microsoft.Office.Interop.MSProject.Task = TasksUids(CInt(pred))
+					' A non-numeric entry throws here and ends the run for every task after this
+					' one. An unknown UniqueID, from a predecessor since deleted, is skipped.
+					Dim pTsk As Microsoft.Office.Interop.MSProject.Task = Nothing
+					If Not TasksUids.TryGetValue(CInt(pred), pTsk) Then Continue For
 					Try
 						Tsk.UnlinkPredecessors(pTsk)
 					Catch ex As Exception
