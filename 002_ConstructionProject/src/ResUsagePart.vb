@@ -181,7 +181,7 @@ Public Class ResUsagePart
 					Exit For
 				End If
 			Next
-			If crs IsNot Nothing Then
+			If crs IsNot Nothing AndAlso ns IsNot Nothing Then
 				Dim l As New List(Of MSProject.Resource)
 				Try
 					Dim group As ResourceBudget.ComplexResource = ns.GetCRByName(crs.Name)
@@ -190,12 +190,13 @@ Public Class ResUsagePart
 							Dim rs As ResourceBudget.ComplexResource = ns.GetCRByName(r.Name)
 							If rs IsNot Nothing _
 							AndAlso (rs.Resource.Category = ResourceBudget.ResProperties.Categories.Payment Or rs.Resource.Category = ResourceBudget.ResProperties.Categories.Item) _
-							AndAlso group.ContainsCode(rs.Code) Then
+							AndAlso group IsNot Nothing AndAlso group.ContainsCode(rs.Code) Then
 								l.Add(r)
 							End If
 						End If
 					Next
 				Catch
+					Throw
 				End Try
 				If l.Count > 0 Then
 					_resList = l
