@@ -180,7 +180,7 @@ Friend Class ReservedFields
         ' Asks for a file only when there are edits. The whole dataset is written, not just the
         ' changed rows.
         If _ds.HasChanges Then
-            Dim dlg As New SaveFileDialog
+            Using dlg As New SaveFileDialog
             dlg.Title = My.Resources.messages.SaveChanges
             Select Case CISlocal
                 Case "UA" : dlg.FileName = "ReservedFieldsUA.xml"
@@ -191,6 +191,7 @@ Friend Class ReservedFields
             If dlg.ShowDialog = DialogResult.OK Then
                 _ds.WriteXml(dlg.FileName)
             End If
+            End Using
         End If
     End Sub
 
