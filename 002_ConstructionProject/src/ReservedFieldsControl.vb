@@ -2,8 +2,8 @@ Friend Class ReservedFieldsControl
     Private _ObjType As ReservedFields.FieldObjType
 
     ''' <summary>
-    ''' Set ObjType before the control loads, because the grid binds only here. Errors are ignored,
-    ''' which can leave the grid empty.
+    ''' Set ObjType before the control loads, because the grid binds only here. Errors are shown to the user,
+    ''' and can leave the grid empty.
     ''' </summary>
     Private Sub ReservedFieldsControl_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -16,6 +16,7 @@ Friend Class ReservedFieldsControl
 
             dgvReservedFields.ReadOnly = Not SM.IsTestEnv
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
     End Sub
 
