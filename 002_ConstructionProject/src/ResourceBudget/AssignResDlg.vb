@@ -138,7 +138,7 @@ Friend Class AssignResDlg
             Dim valid As Boolean = True
             ' A failed parse leaves w at 0, so the zero check also rejects it.
             If Not Decimal.TryParse(workBox.Text, w) Then valid = False
-            If w = 0 Then valid = False
+            If w <= 0 Then valid = False
             If Not valid Then
                 MsgBox(MsgInvalidWork)
                 workBox.Focus()
