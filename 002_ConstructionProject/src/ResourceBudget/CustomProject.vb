@@ -68,6 +68,7 @@ Namespace ResourceBudget
             ' third cell checked, the result is 4.
             Dim N As Integer = 1
             With PPInterop.application
+                .SelectCell(0, 2)
                 Dim fi As Long
                 Do
                     N += 1
@@ -294,7 +295,8 @@ Namespace ResourceBudget
 
             ' Every property whose name begins with listName is removed, including ones that only
             ' share the prefix.
-            For Each prop As Office.Core.DocumentProperty In dps
+            For idx As Integer = dps.Count To 1 Step -1
+                Dim prop As Office.Core.DocumentProperty = dps(idx)
                 If prop.Name.StartsWith(listName) Then
                     prop.Delete()
                 End If
@@ -321,7 +323,7 @@ Namespace ResourceBudget
             ' Only string properties whose names start with listName are read.
             For Each prop As Office.Core.DocumentProperty In dps
                 If prop.Type = Office.Core.MsoDocProperties.msoPropertyTypeString And
-                prop.Name.StartsWith(listName) Then
+                prop.Name <> listName And prop.Name.StartsWith(listName) Then
                     getStringDPList.Add(CStr(prop.Value))
                 End If
             Next
