@@ -448,6 +448,10 @@ Friend Class EditComplexRes
         changeSelectedIndex(itemResList)
     End Sub
 
+    Private Sub paymentResList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles paymentResList.SelectedIndexChanged
+        changeSelectedIndex(paymentResList)
+    End Sub
+
     Private Sub costCenterList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles costCenterList.SelectedIndexChanged
         changeSelectedIndex(costCenterList)
     End Sub
