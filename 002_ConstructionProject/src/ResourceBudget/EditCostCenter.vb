@@ -193,12 +193,13 @@ Friend Class EditCostCenter
     End Sub
 
     Private Sub resPropertiesBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles resPropertiesBtn.Click
-        Dim dlg As New EditResource(normStore, costCenter)
+        Using dlg As New EditResource(normStore, costCenter)
 
-        If dlg.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' The properties dialog may rename the center.
-            nameBox.Text = costCenter.Name
-        End If
+            If dlg.ShowDialog = Windows.Forms.DialogResult.OK Then
+                ' The properties dialog may rename the center.
+                nameBox.Text = costCenter.Name
+            End If
+        End Using
     End Sub
 End Class
 End Namespace
