@@ -946,6 +946,11 @@ Partial Class EditTask
         Me.addVolumeBtn.Size = New System.Drawing.Size(100, 36)
         Me.addVolumeBtn.Text = "Физ. объем"
         '
+        'addTeamBtn
+        '
+        Me.addTeamBtn.Name = "addTeamBtn"
+        Me.addTeamBtn.Visible = False
+        '
         'deleteBtn
         '
         Me.deleteBtn.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
