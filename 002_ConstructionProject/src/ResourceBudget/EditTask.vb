@@ -155,7 +155,9 @@ Friend Class EditTask
             End Try
 
             ' When no match is found, the dialog keeps editing the master project and task.
-            ' taskInSubproj stays True, so the close handler still runs.
+            ' taskInSubproj stays True only when the subproject file was opened, so the close
+            ' handler closes that file and not the master project.
+            If subproj Is Nothing Then Me.taskInSubproj = False
             If subTask Is Nothing Then
                 MsgBox("Selected task is in a subproject. Failed to open subproject", vbCritical)
             Else
@@ -255,10 +257,10 @@ Friend Class EditTask
             End If
         Next
 
-        ' Navigation steps UniqueID by one. The bounds are UniqueID 1 and the active project's
-        ' task count.
-        prevTaskBtn.Enabled = task.UniqueID <> 1
-        nextTaskBtn.Enabled = task.UniqueID <> PPInterop.application.ActiveProject.Tasks.Count
+        ' Navigation steps the task ID, skipping empty rows. The bounds are ID 1 and the active
+        ' project's task count.
+        prevTaskBtn.Enabled = task.ID <> 1
+        nextTaskBtn.Enabled = task.ID <> PPInterop.application.ActiveProject.Tasks.Count
     End Sub
     Private Function addAssignment(assnt As AssnData) As Integer
         Dim res As ResProperties = assnt.Resource
@@ -447,10 +449,14 @@ Friend Class EditTask
             normList.Remove(del)
         Next
         For Each ln As LocalNormReader In initialNorms
-            Dim assn As MSProject.Assignment = task.Assignments(ln.UniqueID)
+            Dim assn As MSProject.Assignment = Nothing
+            For Each a As MSProject.Assignment In task.Assignments
+                If a.UniqueID = ln.UniqueID Then assn = a : Exit For
+            Next
+            If assn Is Nothing Then Continue For
             ' Compares the NormCode field stored on the project assignment, not the reader's code.
             If Not codes.Contains(CStr(XMLCustomFieldsManage.GetAssigmentField(assn.UniqueID, "NormCode", Nothing, Nothing))) Then
-                task.Assignments(ln.UniqueID).Delete()
+                assn.Delete()
             End If
         Next
 
@@ -627,12 +633,16 @@ Friend Class EditTask
 
         If sumTeamProductivity > 0 Then
             Dim ratio As Decimal = freeWork / sumTeamProductivity
+            Dim lastFree As TeamData = Nothing
+            Dim distributed As Decimal = 0
             For Each td As TeamData In teamList
                 If Not td.Fixed Then
                     Dim work As Decimal = ratio * nc.GetTeamProductivity2(td.Team, pCR)
                     td.Work = Math.Round(work, ixlemex.NumberBox.GetPrecision(work))
+                    distributed += td.Work : lastFree = td
                 End If
             Next
+            If lastFree IsNot Nothing Then lastFree.Work += freeWork - distributed
         End If
     End Sub
     Private Sub deleteBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles deleteBtn.Click
@@ -936,6 +946,7 @@ Friend Class EditTask
                 distributeTeamWorks()
             End If
 
+            If selAssn.Resource.Category <> ResProperties.Categories.Volume Then
             Dim ln As New NormData(selAssn.Resource.Name, selAssn.Resource.Kind,
                                    normActualModeBox.Checked, normActualWorkBox.GetValue,
                                    normCodeBox.Text, normFixedExpenseBox.GetValue,
@@ -953,6 +964,7 @@ Friend Class EditTask
             selAssn.LocalNorm.Quantity = ln.Quantity
             selAssn.LocalNorm.Utilization = ln.Utilization
             selAssn.LocalNorm.Correction = ln.Correction
+            End If
         ElseIf TypeOf n.Tag Is NormData Then
             Dim ln As NormData = n.Tag
             ln.ActualMode = normActualModeBox.Checked
@@ -993,7 +1005,7 @@ Friend Class EditTask
         Dim selectedSource As Object = Nothing
         ' Nodes are rebuilt on reload, so the selection is restored by item name rather than by
         ' node.
-        If crTreeView.SelectedNode IsNot Nothing Then selectedSource = CType(crTreeView.SelectedNode.Tag, TreeItemData).GetName
+        If crTreeView.SelectedNode IsNot Nothing AndAlso TypeOf crTreeView.SelectedNode.Tag Is TreeItemData Then selectedSource = CType(crTreeView.SelectedNode.Tag, TreeItemData).GetName
         applyChanges()
 
         Try
@@ -1017,20 +1029,27 @@ Friend Class EditTask
     ''' </summary>
     Private Sub nextTaskBtn_Click(sender As Object, e As EventArgs) Handles nextTaskBtn.Click, prevTaskBtn.Click
         storeSelectedNode()
-        applyChanges()
+        If Not applyChanges() Then Exit Sub
         clear()
-        Dim taskID As Int32 = task.UniqueID
+        Dim taskID As Int32 = task.ID
+        Dim stepID As Int32
         If sender Is nextTaskBtn Then
-            taskID += 1
+            stepID = 1
         Else
-            taskID -= 1
+            stepID = -1
         End If
+        Dim nextTask As MSProject.Task = Nothing
         Try
-            task = PPInterop.application.ActiveProject.Tasks(taskID)
+            Do
+                taskID += stepID
+                nextTask = PPInterop.application.ActiveProject.Tasks(taskID)
+            Loop While nextTask Is Nothing
         Catch ex As Exception
             MsgBox("last task?")
+            Me.readTask()
             Exit Sub
         End Try
+        task = nextTask
         Me.readTask()
     End Sub
     Private Sub teamFixBox_CheckedChanged(sender As Object, e As EventArgs) Handles teamFixBox.CheckedChanged
@@ -1081,7 +1100,7 @@ Friend Class EditTask
                     assn.LocalNorm.Correction = ln.Correction
                 End If
             Next
-            If crTreeView.SelectedNode IsNot Nothing And TypeOf crTreeView.SelectedNode.Tag Is AssnData Then showAssignment(crTreeView.SelectedNode.Tag)
+            If crTreeView.SelectedNode IsNot Nothing AndAlso TypeOf crTreeView.SelectedNode.Tag Is AssnData Then showAssignment(crTreeView.SelectedNode.Tag)
         Catch ex As Exception
             Misc.ShowExtError("", ex.ToString)
         End Try
