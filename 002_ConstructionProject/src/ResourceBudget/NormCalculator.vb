@@ -538,7 +538,8 @@ Public Class NormCalculator
                                 ' Team work time times member share. Example: team volume 120 at
                                 ' productivity 10 gives 12, and with quantity 2 and utilization 1
                                 ' that gives 24.
-                                Dim normVolume = teamVolume / teamProductivity(t.Code)
+                                Dim normVolume As Decimal = 0
+                                If teamProductivity.ContainsKey(t.Code) Then normVolume = teamVolume / teamProductivity(t.Code)
                                 calcVolume += CDec(normVolume * memberNorm.Quantity * memberNorm.Utilization)
                             Else
                                 calcVolume += memberNorm.Rate * teamVolume / poolNorms.Multiplier
