@@ -96,13 +96,12 @@ Public Class NormPool
         End If
         resCode = resCode.ToUpper.Replace(NormPool.CodeSeparator, NormPool.SeparatorReplacement)
         Dim nCode As String = resCode
-        ' Tries at most 50 numeric suffixes.
-        For i As Byte = 1 To 50
-            If Not codes.Contains(nCode) Then
-                Exit For
-            End If
+        ' Tries numeric suffixes until a free code is found.
+        Dim i As Integer = 0
+        Do While codes.Contains(nCode)
+            i += 1
             nCode = resCode & i
-        Next
+        Loop
         GenerateCode = nCode
     End Function
     ''' <summary>
