@@ -123,12 +123,14 @@ Public Class PoolEditor
         Dim selectedCR = normStore.GetCRByName(selName)
         ' Cost centers open their own dialog; every other category uses EditComplexRes.
         If selectedCR.Resource.Category = ResProperties.Categories.Center Then
-            Dim dlg As New EditCostCenter(selectedCR, normStore.GetResources, normStore)
-            If dlg.ShowDialog = DialogResult.OK Then
-            End If
+            Using dlg As New EditCostCenter(selectedCR, normStore.GetResources, normStore)
+                If dlg.ShowDialog = DialogResult.OK Then
+                End If
+            End Using
         Else
-            Dim dlg As New EditComplexRes(selectedCR, normStore.GetResources, normStore)
-            dlg.ShowDialog()
+            Using dlg As New EditComplexRes(selectedCR, normStore.GetResources, normStore)
+                dlg.ShowDialog()
+            End Using
         End If
         ' The row is refreshed whatever the dialog returned, because the dialogs edit selectedCR
         ' in place. The name is written before the editable cells. Those writes raise
@@ -149,34 +151,36 @@ Public Class PoolEditor
         Dim cRes = getSelectedCR()
         If cRes IsNot Nothing Then
             Dim res = cRes.Resource
-            Dim roleSelectForm As New SelectRole
-            roleSelectForm.Text &= " """ & res.Name & """"
-            Dim rolesList As New List(Of ResProperties)
-            For Each otherRes In normStore.GetResources()
-                ' Candidate roles exclude the resource itself and anything of another category.
-                If otherRes.Name <> res.Name And otherRes.Category = res.Category Then rolesList.Add(otherRes)
-            Next
-            roleSelectForm.CodedResList.LoadResources(rolesList)
-            If roleSelectForm.ShowDialog = DialogResult.OK Then
-                Dim role As ResProperties = roleSelectForm.CodedResList.SelectedItems(0).Value
-                cRes.SetCode(role.Code)
-                ' A full refill is needed because the role column shows the changed code.
-                fillResGrid()
-            End If
+            Using roleSelectForm As New SelectRole
+                roleSelectForm.Text &= " """ & res.Name & """"
+                Dim rolesList As New List(Of ResProperties)
+                For Each otherRes In normStore.GetResources()
+                    ' Candidate roles exclude the resource itself and anything of another category.
+                    If otherRes.Name <> res.Name And otherRes.Category = res.Category Then rolesList.Add(otherRes)
+                Next
+                roleSelectForm.CodedResList.LoadResources(rolesList)
+                If roleSelectForm.ShowDialog = DialogResult.OK Then
+                    Dim role As ResProperties = roleSelectForm.CodedResList.SelectedItems(0).Value
+                    cRes.SetCode(role.Code)
+                    ' A full refill is needed because the role column shows the changed code.
+                    fillResGrid()
+                End If
+            End Using
         End If
     End Sub
 
     Private Sub replaceNormButton_Click(sender As Object, e As EventArgs) Handles replaceNormButton.Click
-        Dim form As New ReplaceNorm(normStore)
-        If form.ShowDialog = DialogResult.OK Then
-            Dim res As String
-            res = normStore.ReplaceNorm(form.SearchCode, form.ReplaceCode)
-            ' An empty result means no norm used the code, so no message is shown. The resource
-            ' grid is not refilled.
-            If res <> "" Then
-                MsgBox("Код " & form.SearchCode & " заменен на " & form.ReplaceCode & " в следующих нормативах:" & res)
+        Using form As New ReplaceNorm(normStore)
+            If form.ShowDialog = DialogResult.OK Then
+                Dim res As String
+                res = normStore.ReplaceNorm(form.SearchCode, form.ReplaceCode)
+                ' An empty result means no norm used the code, so no message is shown. The resource
+                ' grid is not refilled.
+                If res <> "" Then
+                    MsgBox("Код " & form.SearchCode & " заменен на " & form.ReplaceCode & " в следующих нормативах:" & res)
+                End If
             End If
-        End If
+        End Using
     End Sub
 
     Private Sub createTeamButton_Click(sender As Object, e As EventArgs) Handles createTeamButton.Click
@@ -191,8 +195,10 @@ Public Class PoolEditor
     Private Sub editSelectedTeam()
         Dim teamCRes = getSelectedTeam()
         If teamCRes IsNot Nothing Then
-            Dim dlg As New EditTeam(teamCRes, normStore.GetResources(), normStore)
-            dlg.ShowDialog()
+            Using dlg As New EditTeam(teamCRes, normStore.GetResources(), normStore)
+                dlg.ShowDialog()
+            End Using
+            fillTeamGrid()
         End If
     End Sub
     Private Sub editTeamButton_Click(sender As Object, e As EventArgs) Handles editTeamButton.Click
