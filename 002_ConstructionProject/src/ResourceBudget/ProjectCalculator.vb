@@ -28,7 +28,7 @@ Partial Class ProjectCalculator
     Private vcAdapter As VCAdapter = Modules.VisualColumns.CreateAdapter()
     ''' <summary>
     ''' Period is read from the application's active project, not from pProj. PoolFileNames is read
-    ''' only here, so later changes to the stored pool names are not seen by this instance.
+    ''' here and again when CheckPoolSelected binds a new pool.
     ''' </summary>
     Public Sub New(ByVal pProj As Microsoft.Office.Interop.MSProject.Project)
         MyBase.New(pProj)
@@ -324,7 +324,7 @@ Partial Class ProjectCalculator
         Dim localNormList As LocalNormReaders = calc.GetLocalNorms(task)
         If localNormList.Count > 0 Then
             For Each localNorm As LocalNormReader In localNormList
-                task.Assignments(localNorm.UniqueID).Delete()
+                task.Assignments.UniqueID(localNorm.UniqueID).Delete()
             Next
             ' Reset only when something was deleted. Duration is in minutes, so 8 * 60 = 480
             ' minutes, one 8-hour day.
@@ -444,6 +444,7 @@ Partial Class ProjectCalculator
                             SetPoolSource(ProjectCalculator.EPoolSource.XML, name)
                             XMLNormPool.Save(pool, path)
                         End If
+                        PoolFileNames = PoolFileNamesVal
                         Prepare()
                     End If
                     ' Reached also when the save dialog is cancelled.
