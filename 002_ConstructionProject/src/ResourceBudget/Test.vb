@@ -597,7 +597,7 @@ Friend Class Test
       If res = "" Then
         logger.Log("План в интерфейсе - тест пройден", -1, GlobalLogger.Messages.LogLevel.Warning, 0, Nothing)
       Else
-        logger.Log("План в интерфейсе - тест не пройден:" & vbNewLine & res, 3, GlobalLogger.Messages.LogLevel.Info, 0, Nothing)
+        logger.Log("План в интерфейсе - тест не пройден:" & vbNewLine & res, 3, GlobalLogger.Messages.LogLevel.Err, 0, Nothing)
       End If
     End Sub
 
