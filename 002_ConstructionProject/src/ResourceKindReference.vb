@@ -27,9 +27,9 @@ Public Class ResourceKindReference
                 code = Ugc.GetFocusedCode()
             End If
 
-            Dim resKindEditor As New ResourceKindEditor(code)
-
-            resKindEditor.ShowDialog()
+            Using resKindEditor As New ResourceKindEditor(code)
+                resKindEditor.ShowDialog()
+            End Using
 
             ' Puts focus back on the row that was opened; for a new entry the code is Nothing. The
             ' grid refreshes whatever the dialog result was.
