@@ -141,7 +141,7 @@ Public Class ResourceList
         For Each res As Resource In resources
             ' Duplicates are found by exact string equality, so names differing only in case are
             ' listed separately.
-            If Not groups.Contains(res.Group) And res.Group <> String.Empty Then
+            If Not res Is Nothing AndAlso (Not groups.Contains(res.Group) And res.Group <> String.Empty) Then
                 groups.Add(res.Group)
                 dataList.Add(New DictionaryEntry(res.Group, res.Group))
             End If
@@ -280,7 +280,7 @@ Public Class ResourceList
     Public Shared Function CheckGroupByName(ByVal groupName As String) As Boolean
         For Each item As Resource In PPInterop.application.ActiveProject.Resources
             ' An empty groupName always gives False, since empty groups never match.
-            If item.Group <> String.Empty And item.Group = groupName Then
+            If Not item Is Nothing AndAlso (item.Group <> String.Empty And item.Group = groupName) Then
                 Return True
             End If
         Next
