@@ -74,13 +74,13 @@ Public Class ResourceManager
         ugfenbeNiaGrid = ugfenbeNia.dgv
 
         ProjectCode = New ProjectProperties(PPInterop.application.ActiveProject).Code
-        ' The type list depends on PoolType, so it is rebuilt whenever the pool kind changes.
-        cbResourceType.DataSource = ResTypeConverter.GetTypesList(PoolType)
-
         ' These replace the Id/Name members set in the designer and must match the fields of the
         ' list GetTypesList returns.
         cbResourceType.ValueMember = "TypeId"
         cbResourceType.DisplayMember = "TypeName"
+
+        ' The type list depends on PoolType, so it is rebuilt whenever the pool kind changes.
+        cbResourceType.DataSource = ResTypeConverter.GetTypesList(PoolType)
 
         spAdapter.Connection = UltraXLS.CommonMisc.db
     End Sub
@@ -164,12 +164,13 @@ Public Class ResourceManager
         ' The button toggles between choosing a project and clearing it. An empty code means all
         ' projects. The grid is refreshed even when the project dialog is cancelled.
         If String.IsNullOrEmpty(PoolProjectCode) Then
-            Dim prf = New ProjectRef
-            If prf.ShowDialog = Windows.Forms.DialogResult.OK Then
-                PoolProjectCode = prf.SelectedCode
-                btnSelectProject.Text = "x"
-                tbProject.Text = "[" + PoolProjectCode + "]"
-            End If
+            Using prf As New ProjectRef
+                If prf.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    PoolProjectCode = prf.SelectedCode
+                    btnSelectProject.Text = "x"
+                    tbProject.Text = "[" + PoolProjectCode + "]"
+                End If
+            End Using
         Else
             btnSelectProject.Text = "..."
             PoolProjectCode = String.Empty
