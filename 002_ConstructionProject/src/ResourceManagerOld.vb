@@ -64,7 +64,7 @@ Public Class ResourceManagerOld
             If dFirst Then
                 If _resourceSelectedList.Where(Function(q) q.Name = row.Name And q.TypeId = row.TypeId).Count > 0 Then
                     MessageBox.Show("Выбраный ресурс уже добавлен.", My.Resources.strings.Ultra, MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    Continue For
+                    Exit For
                 Else
                     _resourceSelectedList.Add(row)
                     dFirst = False
