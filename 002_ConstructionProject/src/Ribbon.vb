@@ -325,6 +325,7 @@ Public Class Ribbon
 			Dim strPath As String = DALREBEX_Help.GetHelpPath(String.Format("Help\{0}.mpt", My.Resources.DALREBEXLoc_strings.tmpl_RealProjectTemplate))
 			PPInterop.Application.FileNew(False, strPath)
 		Catch ex As Exception
+			Misc.ShowExtError("", ex.ToString)
 		End Try
 	End Sub
 
