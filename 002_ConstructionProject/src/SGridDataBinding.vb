@@ -62,7 +62,7 @@ Public MustInherit Class SGridDataBinding
         Dim dcTask As DataColumn = table.Columns(cn_Id)
         ' Before CreateColumns strips the "$" suffix, the key column may still be named "Id$-1".
         If dcTask Is Nothing Then dcTask = table.Columns("Id$-1")
-        If table.PrimaryKey Is Nothing Then
+        If table.PrimaryKey Is Nothing OrElse table.PrimaryKey.Length = 0 Then
             table.PrimaryKey = New DataColumn() {dcTask}
         End If
         ' Each key type gets its own "no parent" value: -1, Guid.Empty or "".
@@ -99,7 +99,7 @@ Public MustInherit Class SGridDataBinding
     ''' </summary>
     Public Sub MarkFiltered()
         For Each dr As DataRow In table.Rows
-            dr(SGridBindingRow.cn_Mark) = False
+            If dr.RowState <> DataRowState.Deleted Then dr(SGridBindingRow.cn_Mark) = False
         Next
         If view.Count <= 10 Then
             For Each drv As DataRowView In view
@@ -114,9 +114,8 @@ Public MustInherit Class SGridDataBinding
 
     Private Sub GoToRow(ByVal sgr As SGridBindingRow)
         Dim gp As GridRow = sgr.ParentRow
-        ' Expansion stops at the first ancestor that is already expanded; ancestors above it are
-        ' left as they are.
-        While gp IsNot Nothing AndAlso Not gp.Expanded
+        ' Every ancestor up to the top level is expanded.
+        While gp IsNot Nothing
             gp.Expanded = True
             gp = gp.ParentRow
         End While
@@ -299,7 +298,11 @@ Public Class TSGridDataBinding(Of T)
         dr.Delete()
         ' Children are still in br.NestedRows after br.Remove(), so they are deleted recursively
         ' from the data and the key map.
+        Dim children As New Generic.List(Of SGridBindingRow)
         For Each br1 As SGridBindingRow In br.NestedRows
+            children.Add(br1)
+        Next
+        For Each br1 As SGridBindingRow In children
             DeleteRow(br1)
         Next
     End Sub
@@ -309,6 +312,7 @@ Public Class TSGridDataBinding(Of T)
         ' Dropping a row on itself or on nothing moves it to top level.
         If pr Is br Or pr Is Nothing Then
             sgrid.Rows.Add(br)
+            br.Row(cn_ParentId) = TEmptyValue
         Else
             pr.NestedRows.Add(br)
             ' Keeps ParentId in step with the new grid parent.
