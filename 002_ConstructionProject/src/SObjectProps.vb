@@ -22,8 +22,9 @@ Public Class SObjectProps
                                                _ParentId,
                                                TObjectID,
                                                PjCode,
-                                               PjCode
+                                               PjPath
                                                )
+            _ProjectCode = PjCode
         End If
 
     End Sub
