@@ -190,7 +190,11 @@ Friend Class SaveAsExcelXML
                 Next 'docFromList
 
                 ' Excel is made visible only if at least one workbook opened.
-                If xlApp.Workbooks.Count > 0 Then xlApp.Visible = True
+                If xlApp.Workbooks.Count > 0 Then
+                    xlApp.Visible = True
+                Else
+                    xlApp.Quit()
+                End If
                 xlApp = Nothing
             End If
 
@@ -423,13 +427,17 @@ Friend Class SaveAsExcelXML
                                 Catch excXlAppOpen As Exception
                                     MessageBox.Show(String.Format(messages.SaveAsExcelXML_NotOpen, IO.Path.GetFileName(docFromList.Name)),
                                                     strings.TurboPlanner, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                                    ' The first workbook that fails to open ends the method, and
-                                    ' later documents stay unopened.
-                                    Exit Sub
+                                    ' A workbook that fails to open is reported, and later
+                                    ' documents are still opened.
+                                    Continue For
                                 End Try
                             Next
 
-                            If xlApp.Workbooks.Count > 0 Then xlApp.Visible = True
+                            If xlApp.Workbooks.Count > 0 Then
+                                xlApp.Visible = True
+                            Else
+                                xlApp.Quit()
+                            End If
                             xlApp = Nothing
                         End If
 
@@ -1689,11 +1697,11 @@ Friend Class SaveAsExcelXML
             If taskForm.Generate(doc, Nothing, "", Nothing) Then
                 Dim docFilePath As String = getFilePath(exportSchema, _filePath, Nothing)
                 ' Example: Form_Plan.xlsx and value 7 give Form_Plan_7.xlsx. The folder part of
-                ' the path is dropped.
-                Dim newfilePath As String = IO.Path.GetFileNameWithoutExtension(docFilePath) + "_" + detField + IO.Path.GetExtension(docFilePath)
+                ' the path is kept.
+                Dim newfilePath As String = IO.Path.Combine(IO.Path.GetDirectoryName(docFilePath), IO.Path.GetFileNameWithoutExtension(docFilePath) + "_" + detField + IO.Path.GetExtension(docFilePath))
                 ' This constructor stores the field value as EmailToSend, so an email export sends
                 ' the document to that value.
-                ListOfExported.Add(New ExportedDocInfo(taskForm, newfilePath, detField))
+                ListOfExported.Add(New ExportedDocInfo(taskForm, newfilePath, detField) With {.InfoFields = New DocumentTrackingInfoFields(taskForm.FormResUid, exportSchema)})
             End If
         Else
             _logger.Log(New ErrorEntry(messages.SaveAsExcelXML_sup_report_det, messages.SaveAsExcelXML_sup_none_Task), _modName)
@@ -1817,7 +1825,7 @@ Friend Class SaveAsExcelXML
         Friend InfoFields As DocumentTrackingInfoFields
         ''' <summary>
         ''' Used by detail requests. The one value is both the email address and the first
-        ''' tracking-key part, and InfoFields stays Nothing.
+        ''' tracking-key part; the caller sets InfoFields.
         ''' </summary>
         Friend Sub New(_excelDoc As TaskForm, _name As String, _email As String)
             Me.ExcelDoc = _excelDoc
