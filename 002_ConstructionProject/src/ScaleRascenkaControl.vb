@@ -38,8 +38,9 @@ Public Class ScaleRascenkaControl
             If (e.ColumnIndex = colStart.Index) Then
                 Try
                     Dim newStart = Date.Parse(e.FormattedValue)
-                    ' A date already held by any row, the edited row included, is rejected.
-                    Dim rowCount = _scaleRascenkaList.Where(Function(q) q.Start = newStart).Count
+                    ' A date already held by any other row is rejected.
+                    Dim editedItem = dgv.Rows(e.RowIndex).DataBoundItem
+                    Dim rowCount = _scaleRascenkaList.Where(Function(q) q.Start = newStart AndAlso Not Object.ReferenceEquals(q, editedItem)).Count
                     If (rowCount >= 1) Then
                         Misc.WarningMsg(My.Resources.messages.PmScaleRascenka_DublicateStart)
                         e.Cancel = True
@@ -59,8 +60,8 @@ Public Class ScaleRascenkaControl
                 End Try
             End If
 
-            ' One check per edit. The next CellBeginEdit re-arms it.
-            _isCellEdit = False
+            ' One check per accepted edit. A rejected value is checked again. The next CellBeginEdit re-arms it.
+            If Not e.Cancel Then _isCellEdit = False
         End If
     End Sub
 
