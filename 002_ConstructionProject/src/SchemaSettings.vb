@@ -13,9 +13,11 @@ Friend Class DatasetSaver
   Friend Shared encoding As System.Text.Encoding = System.Text.Encoding.UTF8
   Friend Shared Function SaveXMLDocument(ByVal xdoc As System.Xml.XmlDocument, ByVal location As String, Optional ByVal onErrorMsg As String = "") As Boolean
     Try
-      Dim w As New StreamWriter(location, False, encoding)
-      xdoc.Save(w)
-      w.Close()
+      Using w As New StreamWriter(location, False, encoding)
+        xdoc.Save(w)
+        w.Close()
+      End Using
+      Return True
     Catch ex2 As System.UnauthorizedAccessException
       Misc.ShowExtError(onErrorMsg & IIf(onErrorMsg = "", "", vbCrLf & vbCrLf).ToString() & ex2.Message, ex2.ToString)
     Catch ex As Exception
@@ -31,12 +33,13 @@ Friend Class DatasetSaver
       If Not System.IO.Directory.Exists(directory) Then
         System.IO.Directory.CreateDirectory(directory)
       End If
-      Dim w As New StreamWriter(location, False, encoding)
-      ' Clears pending row changes before writing, so the dataset reports no unsaved edits after a
-      ' save.
-      ds.AcceptChanges()
-      ds.WriteXml(w)
-      w.Close()
+      Using w As New StreamWriter(location, False, encoding)
+        ' Clears pending row changes before writing, so the dataset reports no unsaved edits after a
+        ' save.
+        ds.AcceptChanges()
+        ds.WriteXml(w)
+        w.Close()
+      End Using
     Catch ex As System.UnauthorizedAccessException
       ' Only access-denied errors get this message and are rethrown as a SilentException; other
       ' exceptions reach the caller unchanged.
@@ -54,9 +57,10 @@ Friend Class DatasetSaver
     Dim bread As Boolean = False
     If System.IO.File.Exists(location) Then
       Try
-        Dim r As New StreamReader(location, encoding)
-        ds.ReadXml(r)
-        r.Close()
+        Using r As New StreamReader(location, encoding)
+          ds.ReadXml(r)
+          r.Close()
+        End Using
         ' Loaded rows are marked unchanged so they do not count as edits.
         ds.AcceptChanges()
         bread = True
@@ -80,6 +84,7 @@ Friend Class DatasetSaver
       sw.Close()
 
       WebServiceManager.SaveConfig(configName, sw.ToString, "")
+      Return True
     Catch ex As System.UnauthorizedAccessException
       MsgBox(My.Resources.messages.Cannt_save_settings)
       Throw New Misc.SilentException(ex, Nothing)
@@ -122,9 +127,9 @@ Friend Class DatasetSaver
 
   Friend Shared Function Save(ByVal ds As System.Data.DataSet, ByVal location As String, ByVal configName As String, Optional ByVal onErrorMsg As String = "") As Boolean
     If SM.IsSettingsInWeb Then
-      SaveToWS(ds, configName, onErrorMsg)
+      Return SaveToWS(ds, configName, onErrorMsg)
     Else
-      SaveToXML(ds, location, onErrorMsg)
+      Return SaveToXML(ds, location, onErrorMsg)
     End If
   End Function
 
@@ -138,7 +143,7 @@ Friend Class DatasetSaver
     Dim _file As New System.IO.FileStream(location, IO.FileMode.Create)
     Dim _writer As System.IO.BinaryWriter = New System.IO.BinaryWriter(_file, System.Text.Encoding.UTF8)
     For i As Integer = 0 To lines.Length - 1
-      Dim encodedBytes As Byte() = utf8WithoutBom.GetBytes(lines(i))
+      Dim encodedBytes As Byte() = utf8WithoutBom.GetBytes(lines(i) & vbCrLf)
       _writer.Write(encodedBytes)
     Next
     _writer.Flush()
@@ -174,7 +179,7 @@ Public Class DBVersion
     Dim mjAddin As String = AddIn.Split(".")(0)
 
     Return String.Format("Версия базы: {0} - {2} с версией надстройки ({1}). {3}", DB, AddIn, IIf(mj = mjAddin, "совместима", "не совместима"),
-                         "" & vbCrLf & IIf(mj < mjAddin, "Обновите базу", "Обновите надстройку"))
+                         "" & vbCrLf & IIf(Val(mj) < Val(mjAddin), "Обновите базу", "Обновите надстройку"))
   End Function
   Public Shared Function IsDBCompatible() As Boolean
     Try
