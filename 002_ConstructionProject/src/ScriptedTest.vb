@@ -299,7 +299,7 @@ Class ScriptedTest
     End Class
     Public Class LoadForm : Inherits ef
         Public Overrides Sub exec(argv() As String)
-            Dim file As String = argv(1)
+            Dim file As String = interpreter.Path(argv(1))
 
             Dim t As LoadFromExcelXML = New LoadFromExcelXML() With {.ShowPreview = False}
             t.TryLoad(file, True, "")
