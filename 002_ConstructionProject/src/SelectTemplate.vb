@@ -22,7 +22,8 @@ Public Class SelectTemplate
         If tplList.Count = 0 Then
             MessageBox.Show(my.Resources.strings.Template_listBlank, My.Resources.strings.TurboPlanner,
                             MessageBoxButtons.OK, MessageBoxIcon.Information)
-            Me.Close()
+            Me.DialogResult = DialogResult.Cancel
+            Me.bApplay.Enabled = False
             Return
         End If
 
@@ -61,7 +62,7 @@ Public Class SelectTemplate
         End If
 
         'Get file name
-        Dim wc = New System.Net.WebClient
+        Using wc = New System.Net.WebClient
         If wp IsNot Nothing Then wc.Proxy = wp
         Dim fileTemplateg As String = String.Empty
         For Each tpl As TPExchange.Template In tplList
@@ -73,7 +74,14 @@ Public Class SelectTemplate
 
         If Not String.IsNullOrEmpty(fileTemplateg) Then
             Dim zipfileName = $"{SM.SharedLocalSettingsPath}\{fileTemplateg}.zip"
-            wc.DownloadFile($"{Misc.MirrorLink}/{fileTemplateg}.zip", zipfileName)
+            Try
+                wc.DownloadFile($"{Misc.MirrorLink}/{fileTemplateg}.zip", zipfileName)
+            Catch ex As System.Net.WebException
+                If System.IO.File.Exists(zipfileName) Then System.IO.File.Delete(zipfileName)
+                MessageBox.Show(ex.Message, My.Resources.strings.TurboPlanner,
+                                MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return
+            End Try
 
             Using zip As Ionic.Zip.ZipFile = ZipFile.Read(zipfileName)
                 zip.ExtractAll(SM.SharedLocalSettingsPath, ExtractExistingFileAction.OverwriteSilently)
@@ -84,5 +92,6 @@ Public Class SelectTemplate
             Me.DialogResult = DialogResult.OK
             Me.Close()
         End If
+        End Using
     End Sub
 End Class
