@@ -83,9 +83,9 @@ Public Class SetResourceMaterialLabel
                     curTsk.Text28 = SelResource.MaterialLabel
                 End If
             Next
-        Catch
+        Finally
+            If mySrcAllow Then AsgBeforeChangeEventAllow = True
         End Try
-        If mySrcAllow Then AsgBeforeChangeEventAllow = True
     End Sub
 
     Private Sub Button2_AddNew_Click(sender As Object, e As EventArgs) Handles Button2_AddNew.Click
@@ -103,6 +103,7 @@ Public Class SetResourceMaterialLabel
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, 48)
         End Try
     End Sub
 End Class
