@@ -171,4 +171,15 @@ Public Class SettingsMain
         tv.Nodes("FlowDocuments").Nodes("ComponentMail").Remove()
         tv.Nodes("FlowDocuments").Nodes("GeneralFlowDocuments").Remove()
     End Sub
+
+    ''' <summary>
+    ''' Panels not currently hosted in tlpControl are not children of the form, so they are released here.
+    ''' </summary>
+    Private Sub SettingsMain_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+        For Each panel In _controlList.Values
+            If panel IsNot Nothing Then
+                panel.Dispose()
+            End If
+        Next
+    End Sub
 End Class
