@@ -140,14 +140,15 @@ Friend Class SettingsSaver
     End Function
 
     Private Sub CreateSettingsLT()
-        CreateLookupTable(location)
+        ' A local table is made anew with its file; a server table once a session.
+        If ltSettingsGuid = Guid.Empty OrElse PSI.PROJECT_SERVER_URI = String.Empty Then ltSettingsGuid = CreateLookupTable(location)
         LoadLT()
     End Sub
 
     Friend Sub ClearLT()
         If Not ltSettingsDS Is Nothing Then
             ' Delete marks loaded rows as deleted, so a later save or update carries the removals.
-            For iRow = 0 To ltSettingsDS.LookupTableTrees.Count - 1
+            For iRow = ltSettingsDS.LookupTableTrees.Count - 1 To 0 Step -1
                 ltSettingsDS.LookupTableTrees(iRow).Delete()
             Next
         End If
@@ -176,10 +177,11 @@ Friend Class SettingsSaver
                 If ltSettingsGuid <> Guid.Empty Then
                     Try
                         ' The table is checked out before the update. A SOAP fault ends the save
-                        ' without a message.
+                        ' and is shown to the user.
                         PSI.LookupTableSvc.CheckOutLookupTables(New Guid() {ltSettingsGuid})
                         PSI.LookupTableSvc.UpdateLookupTables(ltSettingsDS, False, True, ltSettingsLCID)
                     Catch ex As System.Web.Services.Protocols.SoapException
+                        ShowException(ex)
                     End Try
                 End If
             End If
