@@ -74,7 +74,7 @@ Public Class SettingsTable
 
         For Each f As KeyValuePair(Of String, String) In SettingsStruct
             Dim c As DataColumn = Me.Columns.Add(f.Key)
-            If f.Key = Const_Reserved_Null Then c.DefaultValue = Const_Reserved_Null
+            If f.Key = Const_ReservedBy Then c.DefaultValue = Const_Reserved_Null
         Next
 
         ' FieldName is the primary key, so adding a second row with the same field name throws.
