@@ -18,6 +18,7 @@ Public Class ShowProgress
     Dim _per As Integer
     Public Ctkn As CancellationTokenSource
     Dim _workdesc$
+    Dim _hdr$
     Dim _exportFolderPath$
     Dim _prc2 As Object, _curPjIndex%, _TotalPJArrayItems%
     Dim _PercentComplete As SByte
@@ -29,6 +30,7 @@ Public Class ShowProgress
         _ShowTotalProgress = ShowTotalProgress
         _pj = pj
         _prc2 = prc
+        _hdr = hdr
         Header = String.Format("{0}  {1}{2}{3}  ", hdr, "▌"c, String.Format(My.Resources.messages.SqlSyn_ShowProgress_MsgTasks, IIf(_ShowTotalProgress, _TotalPJArrayItems, _pj.Tasks.Count)), "▐"c)
     End Sub
     Sub New(pj As MSProject.Project, prc As AsyncProcessingReports, per As Integer, hdr As String, Optional ShowTotalProgress As Boolean = False)
@@ -73,6 +75,9 @@ Public Class ShowProgress
                 _TotalPJArrayItems += pr.Value
             Next
             ProgressBar1_Total.Value = 0
+            If TypeOf _prc2 Is AsyncProcessing Then
+                Header = String.Format("{0}  {1}{2}{3}  ", _hdr, "▌"c, String.Format(My.Resources.messages.SqlSyn_ShowProgress_MsgTasks, _TotalPJArrayItems), "▐"c)
+            End If
         End If
         ' This replaces the source made in the constructor. Load runs before Shown, so the task
         ' and the Cancel button both use this one.
@@ -110,11 +115,14 @@ Public Class ShowProgress
                 Dim tskGui As New Task(CType(Sub() RfrGUI(), Action))
                 tskGui.Start()
                 _Tsk.Wait()
-                tskGui.Dispose()
+                If tskGui.IsCompleted Then tskGui.Dispose()
             End If
         Catch ex As OperationCanceledException
             MsgBox("Canceled by user")
+        Catch ex As AggregateException When TypeOf ex.InnerException Is OperationCanceledException
+            MsgBox("Canceled by user")
         Catch ex As Exception
+            MsgBox(ex.GetBaseException().Message)
         Finally
             _Tsk.Dispose()
             Ctkn.Dispose()
