@@ -43,7 +43,7 @@ Public Class Simple3Des
             Return System.Text.Encoding.Unicode.GetString(ms.ToArray)
         Catch ex As Exception
             My.Application.Log.WriteException(ex)
-            Return ""
+            Throw
         End Try
     End Function
 
