@@ -49,17 +49,31 @@ Namespace SkyDriveIntegration
             End If
 
             For i As Integer = 0 To keyParts.Length - 1
-                If keyParts(i) <> obj.keyParts(i) Then Return False
+                If IsDBNull(keyParts(i)) OrElse IsDBNull(obj.keyParts(i)) Then
+                    If Not IsDBNull(keyParts(i)) OrElse Not IsDBNull(obj.keyParts(i)) Then Return False
+                ElseIf keyParts(i) <> obj.keyParts(i) Then
+                    Return False
+                End If
             Next
             Return True
         End Function
 
+        Public Overrides Function GetHashCode() As Integer
+            If keyParts Is Nothing Then Return 0
+            Dim hash As Integer = keyParts.Length
+            For i As Integer = 0 To keyParts.Length - 1
+                hash = (hash * 31) Xor StringComparer.OrdinalIgnoreCase.GetHashCode(Convert.ToString(keyParts(i)))
+            Next
+            Return hash
+        End Function
+
         Public Shared Operator =(k1 As DocumentTrackingKey, k2 As DocumentTrackingKey) As Boolean
+            If k1 Is Nothing Then Return k2 Is Nothing
             Return k1.Equals(k2)
         End Operator
 
         Public Shared Operator <>(k1 As DocumentTrackingKey, k2 As DocumentTrackingKey) As Boolean
-            Return Not k1.Equals(k2)
+            Return Not (k1 = k2)
         End Operator
 
     End Class
