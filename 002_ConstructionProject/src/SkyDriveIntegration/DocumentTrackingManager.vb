@@ -63,9 +63,13 @@ Namespace SkyDriveIntegration
         End Sub
 
         Public Sub Register(ByVal file As WebItemInfo, hash As String, ByVal key As DocumentTrackingKey, ByVal infoFields As DocumentTrackingInfoFields, priority As Integer, moveToArchive As Boolean, Optional ByVal status As WebDocStatus = WebDocStatus.Sent, Optional ByVal loadType As ExcelLoadType = ExcelLoadType.Base)
-            ' Looks the row up by its key parts. A new row stores each part converted to a
-            ' relative path.
-            Dim row As DataRow = docsTable.Rows.Find(key.keyParts)
+            ' Looks the row up by its key parts, each converted to a relative path, which is the
+            ' form a new row stores.
+            Dim keyValues(key.keyPartsNames.Length - 1) As Object
+            For i As Integer = 0 To key.keyPartsNames.Length - 1
+                keyValues(i) = PPInterop.GetRelativePath(key.keyParts(i))
+            Next
+            Dim row As DataRow = docsTable.Rows.Find(keyValues)
 
             If row Is Nothing Then
                 row = docsTable.NewRow
@@ -75,6 +79,9 @@ Namespace SkyDriveIntegration
                 Try
                     docsTable.Rows.Add(row)
                 Catch ex As Exception
+                    row = docsTable.Rows.Find(keyValues)
+                    If row Is Nothing Then Throw
+                    If status = WebDocStatus.Received Then Exit Sub
                 End Try
             ElseIf status = WebDocStatus.Received Then
                 Exit Sub
