@@ -100,6 +100,7 @@ Namespace SkyDriveIntegration
             ' file with that name makes the copy throw.
             DownLoadFile(docInfo, tmpPath)
 
+            Try
             'checking ready flag in downloaded file
             If checkReadyFlag(tmpPath) Then
                 'deleting downloaded file
@@ -110,6 +111,11 @@ Namespace SkyDriveIntegration
                 File.Delete(tmpPath)
                 Return WebDocStatus.Processing
             End If
+            Catch
+                'deleting downloaded file
+                File.Delete(tmpPath)
+                Throw
+            End Try
         End Function
 
         ''' <summary>
