@@ -196,7 +196,7 @@ Namespace SkyDriveIntegration
 
         Public Sub DownloadFile(doc As WebFileInfo, filePath As String)
             Using st As Stream = client.DownloadWebFile(doc)
-                Dim fs As New FileStream(filePath, FileMode.OpenOrCreate)
+                Using fs As New FileStream(filePath, FileMode.Create)
                 ' New Byte(65536) allocates 65537 bytes, since the bound is the upper index.
                 Dim buffer As Byte() = New Byte(65536) {}
                 Dim len As Integer = 0
@@ -213,6 +213,7 @@ Namespace SkyDriveIntegration
                 Loop While Not len = 0
 
                 fs.Close()
+                End Using
 
             End Using
         End Sub
@@ -344,12 +345,15 @@ Namespace SkyDriveIntegration
             Dim tempFilename As String = SM.TempFolder + "\" + docInfo.Name
             DownLoadFile(docInfo, tempFilename)
             Dim retVal As WebDocStatus
-            If checkReadyFlag(tempFilename) Then
-                retVal = WebDocStatus.Ready
-            Else
-                retVal = WebDocStatus.Processing
-            End If
-            File.Delete(tempFilename)
+            Try
+                If checkReadyFlag(tempFilename) Then
+                    retVal = WebDocStatus.Ready
+                Else
+                    retVal = WebDocStatus.Processing
+                End If
+            Finally
+                File.Delete(tempFilename)
+            End Try
             Return retVal
         End Function
 
