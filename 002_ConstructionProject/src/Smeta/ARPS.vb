@@ -62,8 +62,8 @@ Namespace Smeta
 
             Me.path = path
 
-            ' The reader uses whatever _CodePage holds when the object is built, and it stays open
-            ' until Close is called.
+            ' The reader uses whatever _CodePage holds when the object is built, is reopened if
+            ' format detection picks another code page, and stays open until Close is called.
             sr = New IO.StreamReader(path, System.Text.Encoding.GetEncoding(_CodePage))
             initializers(1) = AddressOf StdID.Init
             initializers(3) = AddressOf DocumentID.Init
@@ -250,7 +250,7 @@ Namespace Smeta
             ' trimmed. Example: a name "бетон B25" gives the code "БЕТ". If the result is blank,
             ' the code becomes "None".
             If code = String.Empty Then
-                code = name.Substring(0, 3).ToUpper.Trim
+                code = name.Substring(0, Math.Min(3, name.Length)).ToUpper.Trim
                 If code = String.Empty Then code = "None"
             End If
         End Sub
@@ -476,6 +476,10 @@ Namespace Smeta
                         MsgBox("Файл '" & path & "' не является файлом формата АРПС")
                     End If
                 End If
+                If result AndAlso sr IsNot Nothing AndAlso sr.CurrentEncoding.CodePage <> _CodePage Then
+                    sr.Close()
+                    sr = New IO.StreamReader(path, System.Text.Encoding.GetEncoding(_CodePage))
+                End If
             Catch ex As Exception
                 MsgBox(ex.Message)
                 result = False
@@ -574,9 +578,13 @@ Namespace Smeta
 
 
                     ' Field 16 is read as a six-character YYYYMM value and becomes the first day
-                    ' of that month. Any other length leaves Period unset.
+                    ' of that month. Any other length, or an invalid year and month, leaves Period
+                    ' unset.
                     If fields(16).Length = 6 Then
-                        r.Period = New DateTime(fields(16).Substring(0, 4), fields(16).Substring(4, 2), 1)
+                        Dim period As DateTime
+                        If DateTime.TryParseExact(fields(16), "yyyyMM", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, period) Then
+                            r.Period = period
+                        End If
                     End If
 
                     r.BuildCode = fields(17)
