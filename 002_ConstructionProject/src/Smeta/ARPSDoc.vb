@@ -898,7 +898,7 @@ Namespace Smeta
                         oMachinistSalary = CorrectedMachinistSalary - favMSalaryCost
                         oMachinistWork = CorrectedMachinistWork - favMSalaryWork
                     Else
-                        oSalary = CorrectedBasicSalary - favSalaryCost - favMSalaryCost
+                        oSalary = CorrectedBasicSalary + CorrectedMachinistSalary - favSalaryCost - favMSalaryCost
                         oWork = CorrectedBaseWork + CorrectedMachinistWork - favSalaryWork - favMSalaryWork
                     End If
                     oEquipment = CorrectedEquipment - favEquipmentCost
