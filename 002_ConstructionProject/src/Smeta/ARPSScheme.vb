@@ -43,7 +43,7 @@ Namespace Smeta
 
         Private Shared Sub checkCode(ByRef code As String, ByVal name As String)
             If code = String.Empty Then
-                code = name.Substring(0, 3).ToUpper().Trim()
+                code = If(name, String.Empty).Substring(0, Math.Min(3, If(name, String.Empty).Length)).ToUpper().Trim()
                 If code = String.Empty Then code = "None"
             End If
         End Sub
