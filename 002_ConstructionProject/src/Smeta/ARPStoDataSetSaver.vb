@@ -171,9 +171,9 @@ Friend Class ARPStoDataSetSaver
         Try
 
             'Ресурсы
-            Try
-                For Each resource As dsARPS.ResourceRow In ds.Resource.Rows
-                    If arpsDocument.Resources.ContainsKey(resource.Code) Then
+            For Each resource As dsARPS.ResourceRow In ds.Resource.Rows
+                Try
+                    If resource.RowState <> System.Data.DataRowState.Deleted AndAlso arpsDocument.Resources.ContainsKey(resource.Code) Then
                         With arpsDocument.Resources(resource.Code)
                             .Code = resource.Code
                             .Name = resource.Name
@@ -187,24 +187,24 @@ Friend Class ARPStoDataSetSaver
                             .isFavoriteResource = resource.isFavoriteResource
                         End With
                     End If
-                Next
-            Catch ex As Exception
-
-            End Try
+                Catch ex As Exception
+                    Misc.ShowExtError(ex.Message, ex.ToString)
+                End Try
+            Next
 
             'Работы по позиции
-            Try
-                For Each positionRow As dsARPS.PositionRow In ds.Position.Rows
-                    If arpsDocument.PositionsByNo.ContainsKey(positionRow.SN) Then
+            For Each positionRow As dsARPS.PositionRow In ds.Position.Rows
+                Try
+                    If positionRow.RowState <> System.Data.DataRowState.Deleted AndAlso arpsDocument.PositionsByNo.ContainsKey(positionRow.SN) Then
                         With arpsDocument.PositionsByNo(positionRow.SN)
                             .MeasureCoeff = CDbl(positionRow.MeasureCoeff)
                             .NewMeasure = positionRow.NewMeasure
                         End With
                     End If
-                Next
-            Catch ex As Exception
-
-            End Try
+                Catch ex As Exception
+                    Misc.ShowExtError(ex.Message, ex.ToString)
+                End Try
+            Next
         Catch ex As Exception
             Misc.ShowExtError(ex.Message, ex.ToString)
         End Try
