@@ -149,10 +149,10 @@ Namespace Smeta
         End If
 
         ' Drops assignments whose resource is not among the position's resources. Flag20 marks the
-        ' subcontractor's main assignment, which is kept. This runs before the cost assignments
-        ' below are saved, so those are created after the cleanup.
+        ' subcontractor's main assignment, which is kept, as is the other-work assignment. This runs
+        ' before the cost assignments below are saved, so those are created after the cleanup.
         For Each ass As MSP.Assignment In t.Assignments
-          If resAssignments.ContainsKey(ass.Resource.Code) = False AndAlso Not ass.Flag20 Then
+          If resAssignments.ContainsKey(ass.Resource.Code) = False AndAlso Not ass.Flag20 AndAlso ass.Resource.Code <> r2.Code Then
             project.DeleteAssignment(t, ass.Resource.Code)
           End If
         Next
