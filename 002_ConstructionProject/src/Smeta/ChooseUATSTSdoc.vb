@@ -98,7 +98,8 @@ Friend Class ChooseUATSTSdoc
                     DataGridView1_TaskList.Rows.Add(Doc.DocDescr.DocName, Doc.DocNo, Doc.docTotals.Cost, Doc.UASTS_DOCUMS_ID)
                 End If
             Next
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "!")
             Return False
         End Try
         Return True
@@ -189,8 +190,8 @@ Friend Class ChooseUATSTSdoc
                     End If
                 End Using
             Next
-        Catch
-
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "!")
         End Try
     End Sub
 End Class
