@@ -66,12 +66,13 @@ Class DALREBEXTaskFields
                     ' stores the corrected text only when a project is given; otherwise it stores
                     ' the raw value.
                     AutoCorrVal = LookupTable.ReplaceForbiddenSymbolsAndCorrectLTvalue(value)
-                    ' Registration runs before the write, so if Add throws, the empty Catch skips
-                    ' the field write without any notice.
+                    ' Registration runs before the write, so if Add throws, the field write is
+                    ' skipped and the error is passed on to the caller.
                     project.LT.Measure.Add(AutoCorrVal, value)
                 End If
                 tf.Text30 = AutoCorrVal
             Catch ex As Exception
+                Throw
             End Try
         End Set
     End Property
@@ -89,6 +90,7 @@ Class DALREBEXTaskFields
                 End If
                 tf.OutlineCode7 = value
             Catch ex As Exception
+                Throw
             End Try
         End Set
     End Property
@@ -153,7 +155,7 @@ Class DALREBEXTaskFields
             Return coeff
         End Get
         Set(value As Double)
-            ' A value of exactly 1 is never written, so the field keeps its previous text. An
+            ' A value of exactly 1 is not written as text; the field is cleared instead. An
             ' empty field reads back as 0, not 1.
             If Not value.Equals(1) Then
                 Dim ciUkr = CultureInfo.CreateSpecificCulture("uk")
@@ -162,6 +164,8 @@ Class DALREBEXTaskFields
                 ' parses with the same culture, so the value survives a round trip, but only to
                 ' two decimals.
                 tf.Text21 = value.ToString("N", ciUkr)
+            Else
+                tf.Text21 = String.Empty
             End If
         End Set
     End Property
