@@ -75,14 +75,18 @@ Public Class FavoriteResources
             'стоимость текущего ресурса
             Dim cost As Double = 0.0#
 
+            Try
             While True
                 'читаем имеющиеся ресурсы/работы в исходном пзу
                 Dim rec As ARPSScheme.Record
                 rec = ar.ReadNext
 
                 'подсчет общей стоимости по смете
-                If rec Is Nothing OrElse rec.Type = ARPSScheme.RecordType.Task Or rec.Type = ARPSScheme.RecordType.Chapter Then
-                    If chapterMaterial = 0.0# Then allSmetaCost += work
+                If rec Is Nothing OrElse rec.Type = ARPSScheme.RecordType.Task OrElse rec.Type = ARPSScheme.RecordType.Chapter Then
+                    If chapterMaterial = 0.0# Then
+                        allSmetaCost += work
+                        work = 0.0#
+                    End If
                 End If
 
                 If rec Is Nothing Then
@@ -148,7 +152,9 @@ Public Class FavoriteResources
 
                 End If 'res IsNot Nothing
             End While
-            ar.Close()
+            Finally
+                ar.Close()
+            End Try
 
             ' This is the fallback number format when no project is open to supply a currency
             ' format.
