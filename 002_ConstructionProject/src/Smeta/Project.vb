@@ -262,7 +262,7 @@ Namespace Smeta
                         Catch ex As Exception
                         End Try
                 End Select
-                Assignments.Add(r.Code, AddAssignment)
+                If AddAssignment IsNot Nothing Then Assignments.Add(r.Code, AddAssignment)
             End If
         End Function
 
