@@ -192,8 +192,8 @@ Class ResManager
             If existingAssns.ContainsKey(res.UniqueID) Then
                 'ресурс уже назначен
                 asnmt = existingAssns(res.UniqueID)
-                ' A repeated work resource is only reported, and the existing assignment is
-                ' returned unchanged.
+                ' A repeated work resource is only reported, a repeated material is merged, and
+                ' Nothing is returned, so the caller writes no second local norm over the first.
                 If res.Type = MSP.PjResourceTypes.pjResourceTypeWork Then
                     Dim errMes = "Ресурс '" & resname & "' (код '" & resInfo.Code & "') уже назначен на позицию '" & task.Name & "'"
                     Log.WriteError(errMes, "Ресурс уже назначен на позицию", "", "Resource")
@@ -235,7 +235,7 @@ Class ResManager
                             ' Above 176, they scale up: at 100% availability, cnt = 352 gives 1 ×
                             ' 352 / 176 = 2.
                             If cnt > 176 Then a *= cnt / 176
-                            asnmt.Units = a
+                            If asnmt IsNot Nothing Then asnmt.Units = a
                         End If
                     Next
 
