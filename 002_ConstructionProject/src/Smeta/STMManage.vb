@@ -94,6 +94,10 @@ Namespace Smeta
                 Dim SmetaId As Integer = -1
                 Dim errorText As String = String.Empty
                 spAdapter.SObjectsTree_ProjecByTreeId(TreeId, SmetaId, errorText)
+                If Not String.IsNullOrEmpty(errorText) Then
+                    MsgBox(errorText)
+                    Exit Sub
+                End If
                 OpenSmeta(SmetaId, Date.Now, Date.Now)
             End If
         End Sub
@@ -260,7 +264,7 @@ Namespace Smeta
             For Each Task As MSProject.Task In project.Tasks
                 ' Summary tasks are skipped; the first matching task wins, and Nothing is returned
                 ' when none matches.
-                If Not Task.Summary AndAlso Task.Name = TaskName Then
+                If Task IsNot Nothing AndAlso Not Task.Summary AndAlso Task.Name = TaskName Then
                     Return Task
                 End If
             Next
