@@ -112,6 +112,7 @@ Friend Class SmetaPM
         Dim sptask As Microsoft.Office.Interop.MSProject.Tasks
         Dim sprec As Microsoft.Office.Interop.MSProject.Task
         Try
+            If [application].ActiveProject Is Nothing Then Exit Try
             sptask = [application].ActiveProject.Tasks
             For Each sprec In sptask
                 If sprec IsNot Nothing AndAlso sprec.Active AndAlso Not sprec.ExternalTask Then
@@ -135,8 +136,9 @@ Friend Class SmetaPM
         End Try
 
         Try
-            Dim NormReference1 As New NormReference(False)
-            NormReference1.ShowDialog()
+            Using NormReference1 As New NormReference(False)
+                NormReference1.ShowDialog()
+            End Using
         Catch ex As Exception
             ShowExtError("", ex.ToString())
         End Try
@@ -146,8 +148,9 @@ Friend Class SmetaPM
     Private Sub ResourceKindReferenceButtonClick(ByVal cbDescr As CallbackRegistrator.CallbackDescr)
         If GetCurrUserSrvData() Is Nothing Then Exit Sub
         Try
-            Dim aForm = New ResourceKindReference()
-            aForm.ShowDialog()
+            Using aForm = New ResourceKindReference()
+                aForm.ShowDialog()
+            End Using
         Catch ex As Exception
             ShowExtError("", ex.ToString())
         End Try
@@ -156,8 +159,9 @@ Friend Class SmetaPM
     Private Sub ScaleReferenceButtonClick(ByVal cbDescr As CallbackRegistrator.CallbackDescr)
         If GetCurrUserSrvData() Is Nothing Then Exit Sub
         Try
-            Dim aForm = New ScaleReference()
-            aForm.ShowDialog()
+            Using aForm = New ScaleReference()
+                aForm.ShowDialog()
+            End Using
         Catch ex As Exception
             ShowExtError("", ex.ToString())
         End Try
@@ -166,8 +170,9 @@ Friend Class SmetaPM
     Private Sub LocationReferenceButtonClick(ByVal cbDescr As CallbackRegistrator.CallbackDescr)
         If GetCurrUserSrvData() Is Nothing Then Exit Sub
         Try
-            Dim aForm = New LocationReference()
-            aForm.ShowDialog()
+            Using aForm = New LocationReference()
+                aForm.ShowDialog()
+            End Using
         Catch ex As Exception
             ShowExtError("", ex.ToString())
         End Try
@@ -179,8 +184,9 @@ Friend Class SmetaPM
                 MsgBox(My.Resources.messages.ULTRA_NoDBConnection)
                 Exit Sub
             End If
-            Dim aForm = New ProjectReference()
-            aForm.ShowDialog()
+            Using aForm = New ProjectReference()
+                aForm.ShowDialog()
+            End Using
         Catch ex As Exception
             ShowExtError("", ex.ToString())
         End Try
@@ -201,11 +207,12 @@ Friend Class SmetaPM
                     Exit Sub
                 End If
             End If
-            Dim aForm1 = New ProjectEditor(New ProjectProperties([application].ActiveProject).Code)
-            ' When the editor reports it failed to save, the dialog is not shown.
-            If aForm1.failedtoSave = True Then Return
-            aForm1.openFrom = ProjectEditor.OpenedFrom.Project
-            aForm1.ShowDialog()
+            Using aForm1 = New ProjectEditor(New ProjectProperties([application].ActiveProject).Code)
+                ' When the editor reports it failed to save, the dialog is not shown.
+                If aForm1.failedtoSave = True Then Return
+                aForm1.openFrom = ProjectEditor.OpenedFrom.Project
+                aForm1.ShowDialog()
+            End Using
         Catch ex As Exception
             ShowExtError("", ex.ToString())
         End Try
@@ -274,6 +281,7 @@ Friend Class SmetaPM
         ' The scale list is filled before the dialog opens, so the user can choose a scale.
         LoadScaleRef(spm.cbScale)
         If spm.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
+        d = spm.dStart.Value
 
         ' SelectedValue is the scale Code because LoadScaleRef sets ValueMember to "Code".
         Dim cb As String = spm.cbScale.SelectedValue
@@ -307,7 +315,7 @@ Friend Class SmetaPM
         For Each t1 As Microsoft.Office.Interop.MSProject.Task In project.Tasks
             ' Tasks starting before the chosen date keep their current rates. Every assignment of
             ' a later task is updated.
-            If t1.Start < d Then Continue For
+            If t1 Is Nothing OrElse t1.Start < d Then Continue For
             For Each t As Microsoft.Office.Interop.MSProject.Assignment In t1.Assignments
                 UpdateRascForAssn(rascTable, sp, t, NeedUpdateRascOut)
             Next
