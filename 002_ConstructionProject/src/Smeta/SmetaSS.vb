@@ -90,10 +90,13 @@ Friend Class SmetaSS
                         Exit Sub
                     End If
                     STMForm.STMUsage_Open(STMUsageAction.LoadData)
-                    Dim cmd As New SqlCommand("apros.Load", db) With {.CommandType = CommandType.StoredProcedure}
-                    cmd.Parameters.AddWithValue("@VersionId", .SelectedVersionId)
-                    cmd.ExecuteNonQuery()
-                    STMForm.STMUsage_Close()
+                    Try
+                        Dim cmd As New SqlCommand("apros.Load", db) With {.CommandType = CommandType.StoredProcedure}
+                        cmd.Parameters.AddWithValue("@VersionId", .SelectedVersionId)
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        STMForm.STMUsage_Close()
+                    End Try
                     MsgBox("Данные получены")
                 End If
             End With
@@ -225,6 +228,7 @@ Friend Class SmetaSS
                         projProps.ProjType = "СТМ"
                         projProps.SubprojectsBehavior = "Синхронизация"
                     Else
+                        AppState.Revert(saveState)
                         Exit Sub
                     End If
                 End If
@@ -237,7 +241,7 @@ Friend Class SmetaSS
                 Dim stm_in_project As Dictionary(Of Integer, Task) = GetStmInProject(p)
                 Dim task_to_load_smeta = SM.TaskToLoadSmeta
 
-                Dim outline_level As Integer = 0
+                Dim outline_level As Integer = 1
                 Dim pos As Integer = p.Tasks.Count + 1
                 Dim current_task As Task = Nothing
 
@@ -326,6 +330,7 @@ Friend Class SmetaSS
             Dim task_obj As Task = Nothing
             Dim tfields As TaskFields = Nothing
             AddSTreeObject(row.SmetaId, row.Name, row.Justification, outline_level, pos, task_obj, tfields, stm)
+            If tfields Is Nothing Then Continue For
             If subcon IsNot Nothing Then
                 ' The estimate cost is used as the volume in "руб". Math.Abs makes a cost of -1200
                 ' give a volume of 1200.
@@ -451,7 +456,9 @@ Friend Class SmetaSS
                 .SqlDbType = SqlDbType.NVarChar
                 .Direction = ParameterDirection.Output
                 .Value = String.Empty
+                .Size = -1
             End With
+            cmd.Parameters.Add(par)
             cmd.ExecuteNonQuery()
 
             Dim TDBStatus As String = par.Value
@@ -887,6 +894,7 @@ Friend Class SmetaSS
             ' Two such tasks with the same Code make Dictionary.Add throw, which aborts the
             ' repair.
             For Each task As Task In project.Tasks
+                If task Is Nothing Then Continue For
                 Dim tf As New TaskFields(task)
                 If tf.Smeta = prjId Then
                     tasks.Add(tf.Code, task)
