@@ -94,7 +94,7 @@ Friend Class SmetaToDB
                         saver.AddLimit(arpsRow)
                 End Select
             Catch ex As Exception
-
+                Throw
             End Try
         Loop
         'Сохраняем в БД
