@@ -159,6 +159,7 @@ Namespace Smeta
                     _choosedDoc.CalcFavoritesCounters()
                     Dim savetoMSP As New ARPStoMSPsaver(_choosedDoc, _MsPj, UASTS.GetUPlevelTask(_pj, _choosedDoc))
                     savetoMSP.SaveAssignmentsToMSP()
+                    ChooseRes = True
 
                 End If
 
