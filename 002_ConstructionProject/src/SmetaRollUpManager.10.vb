@@ -62,9 +62,9 @@ Partial Friend Class SmetaRollUpManager
                 parentRow = selCell.ParentRow
             End If
             If parentRow IsNot Nothing Then
-                ' The TaskID cell holds the Project task ID, used as an index into CurPj.Tasks. A
-                ' drop only has a target when a cell is selected.
-                Dim seltask As Microsoft.Office.Interop.MSProject.Task = CurPj.Tasks(CLng(parentRow.GetCellValue(TaskID)))
+                ' The TaskID cell holds the Project task's UniqueID. A drop only has a target when
+                ' a cell is selected.
+                Dim seltask As Microsoft.Office.Interop.MSProject.Task = CurPj.Tasks.UniqueID(CInt(parentRow.GetCellValue(TaskID)))
                 If seltask IsNot Nothing Then
                     If Not isInsideFullSet(seltask) Then
                         Dim UndoSmetaAddedTasks As Boolean = False
@@ -165,13 +165,12 @@ Partial Friend Class SmetaRollUpManager
         If checked Then
             ' Checked rows are shown bold maroon. The Return skips the loop that restores the
             ' grid's default font and colour.
-            Using myFont As New Font(wgSmeta.Font.FontFamily, wgSmeta.Font.Size, FontStyle.Bold)
+            Dim myFont As New Font(wgSmeta.Font.FontFamily, wgSmeta.Font.Size, FontStyle.Bold)
                 For Each c As GridCell In cRow.Cells
                     c.Font = myFont
                     c.ForeColor = Color.Maroon
                 Next
                 Return
-            End Using
         End If
         For Each c As GridCell In cRow.Cells
             c.ForeColor = wgSmeta.ForeColor
@@ -191,7 +190,7 @@ Partial Friend Class SmetaRollUpManager
             End If
             If chRow.HasRows Then
                 Dim c As Boolean = UncheckPartiallySelected(chRow)
-                cRow.Checked = Not c
+                If c Then cRow.Checked = False
                 If c Then result = True
             End If
         Next
@@ -229,12 +228,11 @@ Partial Friend Class SmetaRollUpManager
             Else : row.Checked = False
             End If
             If row.Checked Then
-                Using myFont As New Font(wgSmeta.Font.FontFamily, wgSmeta.Font.Size, FontStyle.Bold)
+                Dim myFont As New Font(wgSmeta.Font.FontFamily, wgSmeta.Font.Size, FontStyle.Bold)
                     For Each c As GridCell In row.Cells
                         c.Font = myFont
                         c.ForeColor = Color.Maroon
                     Next
-                End Using
             Else
                 For Each c As GridCell In row.Cells
                     c.ForeColor = wgSmeta.ForeColor
