@@ -55,8 +55,11 @@ Partial Class SmetaRollUpManager
                         ' existing assignments do not have their work redistributed. The previous
                         ' setting is put back right after.
                         pjTask.EffortDriven = False
-                        newAsn = pjTask.Assignments.Add(pjTask.ID, pjres.ID)
-                        pjTask.EffortDriven = prevEffDrivSval
+                        Try
+                            newAsn = pjTask.Assignments.Add(pjTask.ID, pjres.ID)
+                        Finally
+                            pjTask.EffortDriven = prevEffDrivSval
+                        End Try
                     Case Else
                         newAsn = pjTask.Assignments.Add(pjTask.ID, pjres.ID, TotalResValue)
                 End Select
@@ -199,7 +202,7 @@ Partial Class SmetaRollUpManager
             Next
         Else
             For Each TaskUID In selTasksUID
-                Dim pjTask As Microsoft.Office.Interop.MSProject.Task = CurPj.Tasks(TaskUID)
+                Dim pjTask As Microsoft.Office.Interop.MSProject.Task = CurPj.Tasks.UniqueID(TaskUID)
                 Dim gSmID As Guid
                 If pjTask IsNot Nothing AndAlso Not pjTask.Summary AndAlso Guid.TryParse(pjTask.Text18, gSmID) AndAlso gSmID <> Guid.Empty AndAlso Not SmetaIDs.Contains(gSmID) Then
                     SmetaIDs.Add(gSmID)
@@ -254,11 +257,12 @@ Partial Class SmetaRollUpManager
         End If
 
         If CurRow IsNot Nothing Then
-            Dim pjTask As Microsoft.Office.Interop.MSProject.Task = CurPj.Tasks(CType(CurRow.GetCellValue(TaskID), Long))
+            Dim pjTask As Microsoft.Office.Interop.MSProject.Task = CurPj.Tasks.UniqueID(CInt(CurRow.GetCellValue(TaskID)))
 
             If pjTask IsNot Nothing Then
                 Dim undoRec = Guid.NewGuid
                 CurPj.Application.OpenUndoTransaction(My.Resources.DALREBEXLoc_strings.undo_SmetaAddedTasks, undoRec)
+                Try
 
                 Dim newtask As Microsoft.Office.Interop.MSProject.Task = CurPj.Tasks.Add(Smeta.UASTS.STS_ProjectName, pjTask.ID + 1)
                 newtask.Text19 = Smeta.UASTS.STS_ProjectID.ToUpper
@@ -313,6 +317,9 @@ Partial Class SmetaRollUpManager
                 For Each row As WinFrame.WinGrid.GridRow In wgSmeta.Rows
                     MarkPosAndChild(row, Color.PaleGoldenrod)
                 Next
+                Finally
+                    CurPj.Application.CloseUndoTransaction()
+                End Try
             End If
         End If
         ' The project grid is reloaded even when no row was selected.
