@@ -25,7 +25,7 @@ Partial Friend Class SmetaRollUpManager
 
         If RollUpTasksDS IsNot Nothing Then
             For Each r In RollUpTasksDS.RollUpTaskInfo
-                Dim T = CurPj.Tasks(r.pjTaskUID)
+                Dim T = CurPj.Tasks.UniqueID(r.pjTaskUID)
                 ' Only tasks whose Text29 passes CheckInStr against these codes are updated.
                 If CheckInStr("CON,СМР,БМР", T.Text29) Then
                     Dim SmetaAsg = From a As MSP.Assignment In T.Assignments Where a.Flag20
@@ -79,7 +79,7 @@ Partial Friend Class SmetaRollUpManager
                     'Если задача обновлена, будем обновлять поля свойств
                     If Not (r.RolledUP) Then
                         'ЗП по нормам не обновляем. Обновляем Фактические объемы
-                        If (SmetaAssignment IsNot Nothing) AndAlso (Math.Abs(SmetaAssignment.Work - r.FV) > 0.00001) AndAlso (r.FV > SmetaAssignment.ActualWork) Then 'ЗП по результатам
+                        If (SmetaAssignment IsNot Nothing) AndAlso (Math.Abs(SmetaAssignment.Work - 60 * r.FV) > 0.00001) AndAlso (60 * r.FV > SmetaAssignment.ActualWork) Then 'ЗП по результатам
                             'Обновляем объемы
                             SmetaAssignment.Work = 60 * r.FV
                             ' Work was set to 60 × FV minutes, so one volume unit counts as one
@@ -196,9 +196,9 @@ Partial Friend Class SmetaRollUpManager
                             End If
                         End If
                     Else
-                        ' Only documents with a strictly smaller DocName are listed, so the
-                        ' current document and any with the same name are excluded.
-                        Dim preds = _docs.Where(Function(nso) nso.DocDescr.DocName < _docs(i).DocDescr.DocName).OrderBy(Function(nso) nso.DocDescr.DocName)
+                        ' Documents with a smaller or equal DocName are listed, so the
+                        ' current document is included.
+                        Dim preds = _docs.Where(Function(nso) nso.DocDescr.DocName <= _docs(i).DocDescr.DocName).OrderBy(Function(nso) nso.DocDescr.DocName)
                         For ii As Integer = 0 To preds.Count - 1
                             If preds(ii).UASTS_DOCUMS_ID = _docs(i).UASTS_DOCUMS_ID Then
                                 If ii = 0 Then
@@ -220,12 +220,15 @@ Partial Friend Class SmetaRollUpManager
                             End If
                         Next
                     End If
-                    NewSmetaPjTask.Text19 = _docs(i).UASTS_DOCUMS_ID.ToString().ToUpper()
-                    NewSmetaPjTask.Text18 = _docs(i).UASTS_DOCUMS_TIP
-                    NewSmetaPjTask.Text23 = "DOCUMS"
+                    If NewSmetaPjTask IsNot Nothing Then
+                        NewSmetaPjTask.Text19 = _docs(i).UASTS_DOCUMS_ID.ToString().ToUpper()
+                        NewSmetaPjTask.Text18 = _docs(i).UASTS_DOCUMS_TIP
+                        NewSmetaPjTask.Text23 = "DOCUMS"
+                    End If
                 End If
 
-                ' The saver runs for every document, whether its task was found or created.
+                ' The saver runs for every document, whether its task was found or created; with
+                ' none, it adds the estimate at the end of the project.
                 Dim saver = New Smeta.ARPStoMSPsaver(_docs(i), CurPj, NewSmetaPjTask)
                 saver.SaveToMSP()
             Next
@@ -258,7 +261,7 @@ Partial Friend Class SmetaRollUpManager
 
             If gr IsNot Nothing Then
                 Dim tid As Long = gr.GetCellValue(TaskID)
-                Dim t = CurPj.Tasks(tid)
+                Dim t = CurPj.Tasks.UniqueID(tid)
                 If t IsNot Nothing Then
                     ' The insert items appear only over the TaskName column; other columns
                     ' suppress the menu.
@@ -278,6 +281,7 @@ Partial Friend Class SmetaRollUpManager
     End Sub
 
     Private Sub AboveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboveToolStripMenuItem.Click
+        Dim _pmhLocal As Boolean = DALREBEX_Handlers.AsgBeforeChangeEventAllow
         Try
             Dim gr As GridRow = Nothing
             Dim gc As GridCell = Nothing
@@ -290,9 +294,8 @@ Partial Friend Class SmetaRollUpManager
 
             If gr IsNot Nothing Then
                 Dim tid As Long = gr.GetCellValue(TaskID)
-                Dim t = CurPj.Tasks(tid)
+                Dim t = CurPj.Tasks.UniqueID(tid)
                 If t IsNot Nothing Then
-                    Dim _pmhLocal As Boolean = DALREBEX_Handlers.AsgBeforeChangeEventAllow
                     If _pmhLocal Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = False
 
                     ' The second argument of Tasks.Add is the position to insert before, so t.ID
@@ -323,12 +326,14 @@ Partial Friend Class SmetaRollUpManager
                 End If
             End If
         Catch ex As Exception
-
+            If _pmhLocal Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = True
+            MsgBox(String.Format(My.Resources.DALREBEXLoc_strings.cm_SMR_ex, vbCrLf, ex.Message, ex.StackTrace))
         End Try
 
     End Sub
 
     Private Sub BelowToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BelowToolStripMenuItem.Click
+        Dim _pmhLocal As Boolean = DALREBEX_Handlers.AsgBeforeChangeEventAllow
         Try
             Dim gr As GridRow = Nothing
             Dim gc As GridCell = Nothing
@@ -342,9 +347,8 @@ Partial Friend Class SmetaRollUpManager
             ' Insertion below is offered only for rows that sit under a parent row.
             If (gr IsNot Nothing) AndAlso (gc.ParentRow.ParentRow IsNot Nothing) Then
                 Dim tid As Long = gr.GetCellValue(TaskID)
-                Dim t = CurPj.Tasks(tid)
+                Dim t = CurPj.Tasks.UniqueID(tid)
                 If t IsNot Nothing Then
-                    Dim _pmhLocal As Boolean = DALREBEX_Handlers.AsgBeforeChangeEventAllow
                     If _pmhLocal Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = False
 
                     ' Inserting before t.ID + 1 places the new task directly below t.
@@ -369,7 +373,8 @@ Partial Friend Class SmetaRollUpManager
                 End If
             End If
         Catch ex As Exception
-
+            If _pmhLocal Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = True
+            MsgBox(String.Format(My.Resources.DALREBEXLoc_strings.cm_SMR_ex, vbCrLf, ex.Message, ex.StackTrace))
         End Try
 
     End Sub
