@@ -10,6 +10,7 @@ Partial Class SmetaRollUpManager
     Inherits System.Windows.Forms.Form
 
     Private Sub AddSummaryToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddSummaryToolStripMenuItem.Click
+        Dim TrcAllow As Boolean = False
         Try
             Dim row As GridRow = Nothing
             Dim cell As GridCell = Nothing
@@ -22,11 +23,11 @@ Partial Class SmetaRollUpManager
                 End If
             End If
             If row IsNot Nothing Then
-                Dim tsk As MSP.Task = CurPj.Tasks(CLng(row.GetCellValue(TaskID)))
+                Dim tsk As MSP.Task = CurPj.Tasks.UniqueID(CInt(row.GetCellValue(TaskID)))
                 If tsk IsNot Nothing Then
                     'здесь нужно запретить выполнение обработчиков измеенения на задании
                     'так как задание будет подчинениным, trace нужно запретить, а потом разрешить
-                    Dim TrcAllow As Boolean = DALREBEX_Handlers.AsgBeforeChangeEventAllow
+                    TrcAllow = DALREBEX_Handlers.AsgBeforeChangeEventAllow
                     ' The trace flag is turned off only if it was on. Below, it is turned back on
                     ' only in that same case, so a flag that was already off stays off.
                     If TrcAllow Then
@@ -67,7 +68,7 @@ Partial Class SmetaRollUpManager
                     Dim resgrrw As GridRow = wgProject.NewRow
                     resgrrw.SetCellValue(TaskName, My.Resources.DALREBEXLoc_strings.NewSMRTask)
                     resgrrw.SetCellValue(TaskID, ResTsk.UniqueID)
-                    resgrrw.SetCellValue(FValue, SumTsk.Number20)
+                    resgrrw.SetCellValue(FValue, ResTsk.Number20)
                     If cell.ParentRow.ParentRow IsNot Nothing Then
                         ' Inserting at the selected row's index moves that row down by one, so
                         ' Index - 1 on the next line points at sumgrrw.
@@ -83,7 +84,12 @@ Partial Class SmetaRollUpManager
                     DALREBEX_Handlers.OpenedFormsGridUpdate(CurPj)
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            If TrcAllow Then
+                DALREBEX_Handlers.AsgBeforeChangeEventAllow = True
+            End If
         End Try
     End Sub
 
@@ -98,7 +104,7 @@ Partial Class SmetaRollUpManager
                 End If
             End If
             If row IsNot Nothing Then
-                Dim tsk As MSP.Task = CurPj.Tasks(CLng(row.GetCellValue(TaskID)))
+                Dim tsk As MSP.Task = CurPj.Tasks.UniqueID(CInt(row.GetCellValue(TaskID)))
                 If tsk IsNot Nothing Then
                     ' Summary tasks get their own confirmation text, because deleting a summary in
                     ' Project also deletes its subtasks.
@@ -125,6 +131,7 @@ Partial Class SmetaRollUpManager
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
