@@ -225,7 +225,7 @@ Partial Class SmetaRollUpManager
                 tmpRes.Text25 = Tst_IDDC
                 tmpRes.EMailAddress = Tst_MAILI
             End If
-            Dim UAsubcon As ARPSDoc = Smeta.UASTS.STS_doc.First(Function(s) s.DocDescr.UASTS_NAMEI = Name)
+            Dim UAsubcon As ARPSDoc = Smeta.UASTS.STS_doc.FirstOrDefault(Function(s) s.DocDescr.UASTS_NAMEI = Name)
 
             tmpRes.Type = Microsoft.Office.Interop.MSProject.PjResourceTypes.pjResourceTypeMaterial
             tmpRes.MaterialLabel = String.Empty
