@@ -99,6 +99,7 @@ Partial Class SmetaRollUpManager
                     newRow.SetCellValue(Me.gcItemCost, String.Format("{0}/{1}", Format(rpos.Rascenka, PPInterop.FormatCurrency), rpos.NewMeasure))
                     newRow.SetCellValue(Me.gcCost, rpos.Cost)
                     newRow.SetCellValue(Me.gcEquipCost, rpos.UASTS_OBORUDOVANIE)
+                    newRow.SetCellValue(Me.gcOtherCosts, rpos.UASTS_OPRandOTHR)
 
                     chapterLinkedPositionsCost += rpos.Cost
                     chapterLinkedPositionsEquipCost += rpos.UASTS_OBORUDOVANIE
@@ -140,7 +141,8 @@ Partial Class SmetaRollUpManager
         End If
         lcRow.Expanded = False
     End Sub
-    Private Sub AddDOCUMSObjects(ByVal docID_DOCUMS_Objects As IEnumerable(Of UASTSds.DOCUMSRow), Optional parentRow As WinFrame.WinGrid.GridRow = Nothing)
+    Private Sub AddDOCUMSObjects(ByVal docID_DOCUMS_Objects As IEnumerable(Of UASTSds.DOCUMSRow), Optional parentRow As WinFrame.WinGrid.GridRow = Nothing, Optional allObjects As IEnumerable(Of UASTSds.DOCUMSRow) = Nothing)
+        If allObjects Is Nothing Then allObjects = docID_DOCUMS_Objects
         For Each objDoc In docID_DOCUMS_Objects
 
             Dim lcRow = wgSmeta.NewRow ''добавляем строку второго уровня
@@ -153,14 +155,14 @@ Partial Class SmetaRollUpManager
             lcRow.SetCellValue(gcSmetaID, objDoc.ID.ToUpper)
 
             ' Children are matched by upper-cased IDPARENT against the upper-cased ID, and only
-            ' within the collection passed to this call.
+            ' within the collection passed to the top-level call.
             Dim childrenChapters As IEnumerable(Of UASTSds.DOCUMSRow) = _
-                From docTB As UASTSds.DOCUMSRow In docID_DOCUMS_Objects _
+                From docTB As UASTSds.DOCUMSRow In allObjects _
                 Where _
                     docTB.IDPARENT.ToUpper.Equals(objDoc.ID.ToUpper)
 
             If childrenChapters.Any Then
-                AddDOCUMSObjects(childrenChapters, lcRow)
+                AddDOCUMSObjects(childrenChapters, lcRow, allObjects)
             End If
 
             If parentRow Is Nothing Then
@@ -298,7 +300,7 @@ Partial Class SmetaRollUpManager
             For Each uastsTaskUIDinfoRow As UASTSdsRollUp.RollUpTaskInfoRow In uastsTaskUIDinfoRowsToDelete
                 ' The project task is deactivated before Delete, because fields of a deleted
                 ' DataRow can no longer be read and pjTaskUID would throw afterwards.
-                CurPj.Tasks.Item(uastsTaskUIDinfoRow.pjTaskUID).Active = False
+                CurPj.Tasks.UniqueID(uastsTaskUIDinfoRow.pjTaskUID).Active = False
 
                 uastsTaskUIDinfoRow.Delete()
             Next
