@@ -75,10 +75,10 @@ Partial Class SmetaRollUpManager
 
 
                         ntask_.SetCellValue(TaskGrid.Columns(NameOf(CostIN)), Format(.Cost5, PPInterop.FormatCurrency()))
-                        ntask_.SetCellValue(TaskGrid.Columns(NameOf(CostOUT)), Format(.Cost8, PPInterop.FormatCurrency()))
+                        If Not (.Cost8 = 0 AndAlso .Number20 <> 0 AndAlso Not (.Cost3 = 0)) Then ntask_.SetCellValue(TaskGrid.Columns(NameOf(CostOUT)), Format(.Cost8, PPInterop.FormatCurrency()))
                         ' Margin is 1 − (Cost5 + Number15) / Cost8, rounded to 4 places and shown
                         ' to 2. For example, 800 + 100 against 1000 gives 0.1, shown as 10.00%.
-                        ntask_.SetCellValue(TaskGrid.Columns(NameOf(MarginAdd)), FormatPercent(Math.Round(1 - ((.Cost5 + .Number15) / .Cost8), 4), 2))
+                        If Not .Cost8 = 0 Then ntask_.SetCellValue(TaskGrid.Columns(NameOf(MarginAdd)), FormatPercent(Math.Round(1 - ((.Cost5 + .Number15) / .Cost8), 4), 2))
 
 
                         ' PhysicalPercentComplete is 0–100 and the column takes a fraction, so 45
@@ -283,8 +283,8 @@ Partial Class SmetaRollUpManager
 
 
                         ntask_.SetCellValue(TaskGrid.Columns(NameOf(CostIN)), Format(.Cost5, PPInterop.FormatCurrency()))
-                        ntask_.SetCellValue(TaskGrid.Columns(NameOf(CostOUT)), Format(.Cost8, PPInterop.FormatCurrency()))
-                        ntask_.SetCellValue(TaskGrid.Columns(NameOf(MarginAdd)), FormatPercent(Math.Round(1 - ((.Cost5 + .Number15) / .Cost8), 4), 2))
+                        If Not (.Cost8 = 0 AndAlso .Number20 <> 0 AndAlso Not (.Cost3 = 0)) Then ntask_.SetCellValue(TaskGrid.Columns(NameOf(CostOUT)), Format(.Cost8, PPInterop.FormatCurrency()))
+                        If Not .Cost8 = 0 Then ntask_.SetCellValue(TaskGrid.Columns(NameOf(MarginAdd)), FormatPercent(Math.Round(1 - ((.Cost5 + .Number15) / .Cost8), 4), 2))
 
 
                         If Not .PhysicalPercentComplete = 0 Then ntask_.SetCellValue(TaskGrid.Columns(NameOf(Progress)), CDbl(.PhysicalPercentComplete / 100))
