@@ -58,7 +58,7 @@ Partial Friend Class SmetaRollUpManager
                     newRow.SetCellValue(TaskGrid.Columns("ItemCostIN"), $"{Format(assg.Cost2, PPInterop.FormatCurrency())}/{task_.Text30}")
                     ' Margin is 1 - (Cost5 + task Number15) / Cost8. For example, (800 + 100)
                     ' / 1000 gives 10%.
-                    newRow.SetCellValue(TaskGrid.Columns("MarginAdd"), FormatPercent(Math.Round(1 - ((assg.Cost5 + assg.Task.Number15) / assg.Cost8), 4), 2))
+                    If Not assg.Cost8 = 0 Then newRow.SetCellValue(TaskGrid.Columns("MarginAdd"), FormatPercent(Math.Round(1 - ((assg.Cost5 + assg.Task.Number15) / assg.Cost8), 4), 2))
                     newRow.SetCellValue(TaskGrid.Columns("ItemCostOUT"), $"{Format(assg.Cost3, PPInterop.FormatCurrency())}/{task_.Text30}")
                     newRow.SetCellValue(TaskGrid.Columns("CostIN"), Format(assg.Cost5, PPInterop.FormatCurrency()))
                     newRow.SetCellValue(TaskGrid.Columns("CostOUT"), Format(assg.Cost8, PPInterop.FormatCurrency()))
