@@ -157,11 +157,12 @@ Partial Friend Class SmetaRollUpManager
 
         End If
 
-        ' The margin fields stay blank only when both Cost3 and Number20 are zero. VA is 1 −
+        ' The margin fields stay blank when both Cost3 and Number20 are zero, and VA stays blank
+        ' whenever Cost3 is zero. VA is 1 −
         ' Cost2/Cost3. Example: Cost2 = 80 and Cost3 = 100 give 20.00%. VAvalue is Number20 ×
         ' (Cost3 − Cost2), so Number20 = 10 gives 200.
         If Not Assg_.Cost3.Equals(0#) OrElse Not Assg_.Number20.Equals(0#) Then
-            NGridRow_.SetCellValue(NGridRow.NestedGrid.Columns("VA_Res"), FormatPercent(System.Math.Round(1 - Assg_.Cost2 / Assg_.Cost3, 4), 2))
+            NGridRow_.SetCellValue(NGridRow.NestedGrid.Columns("VA_Res"), If(Assg_.Cost3.Equals(0#), String.Empty, FormatPercent(System.Math.Round(1 - Assg_.Cost2 / Assg_.Cost3, 4), 2)))
             NGridRow_.SetCellValue(NGridRow.NestedGrid.Columns("VAvalue_Res"), VB.Format(Assg_.Number20 * (Assg_.Cost3 - Assg_.Cost2), PPInterop.FormatCurrency()))
 
         Else
