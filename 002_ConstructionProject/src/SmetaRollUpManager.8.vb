@@ -30,12 +30,13 @@ Partial Class SmetaRollUpManager
         Try
             Dim undoID As Guid = Guid.NewGuid
             DALREBEX_Main.CurPj.Application.OpenUndoTransaction(DALREBEX_Constants.undo_smr_prfx + e.Column.DataPropertyName, undoID)
+            Try
             If e.Column.DataPropertyName = TaskName.DataPropertyName Then
 
                 'rename task
                 Dim newTskNameTrimmed As String = Misc.ReplaceForbiddenSymbolsForTaskname(e.Value.ToString, " ")
                 If Not String.IsNullOrEmpty(newTskNameTrimmed) Then
-                    Dim oTask As MSProject.Task = DALREBEX_Main.CurPj.Tasks(CInt(e.Row.GetCellValue(TaskID)))
+                    Dim oTask As MSProject.Task = DALREBEX_Main.CurPj.Tasks.UniqueID(CInt(e.Row.GetCellValue(TaskID)))
                     ' The grid takes the cleaned name, so it shows exactly what the task stores.
                     e.Value = newTskNameTrimmed
                     oTask.Name = newTskNameTrimmed
@@ -45,7 +46,9 @@ Partial Class SmetaRollUpManager
                     e.Cancel = True
                 End If
             End If
-            DALREBEX_Main.CurPj.Application.CloseUndoTransaction()
+            Finally
+                DALREBEX_Main.CurPj.Application.CloseUndoTransaction()
+            End Try
         Catch ex As Exception
             GlobalLogger.Log(String.Format("ERROR pjWinGrid editing in SmetaRollUpManager, editing property '{0}' , --> '{1}'", e.Column.DataPropertyName, ex.Message), $"{System.Reflection.MethodBase.GetCurrentMethod().DeclaringType.ToString}.{System.Reflection.MethodBase.GetCurrentMethod().Name}", GlobalLogger.Messages.LogLevel.Err)
         End Try
@@ -82,7 +85,7 @@ Partial Class SmetaRollUpManager
 
         Try
             For Each SummaryRow As GridRow In TaskGrid.Rows
-                Dim oTask As MSProject.Task = pj.Tasks(CInt(SummaryRow.GetCellValue(TaskGrid.Columns("TaskID"))))
+                Dim oTask As MSProject.Task = pj.Tasks.UniqueID(CInt(SummaryRow.GetCellValue(TaskGrid.Columns("TaskID"))))
                 If oTask.Summary Then
                     SGridRowResfresh(TaskGrid, SummaryRow, pj)
                 End If
@@ -107,7 +110,7 @@ Partial Class SmetaRollUpManager
                 Continue For
             End If
 
-            Dim oTask As MSProject.Task = pj.Tasks(taskId)
+            Dim oTask As MSProject.Task = pj.Tasks.UniqueID(taskId)
             RowRefresh1(TaskGrid, Row, oTask, pj)
 
             If oTask.Summary Then
