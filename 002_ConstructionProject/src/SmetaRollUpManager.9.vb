@@ -165,13 +165,15 @@ Partial Friend Class SmetaRollUpManager
         End If
 
         '##################    НАКРУТКА
-        If Row.GetCellValue(TaskGrid.Columns("MarginAdd")) <> FormatPercent(Math.Round(1 - ((task_.Cost5 + task_.Number15) / task_.Cost8), 4), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault) Then
+        ' With no planned output cost there is no margin, so the cell is shown empty.
+        Dim MarginText As String = If(task_.Cost8 = 0, String.Empty, FormatPercent(Math.Round(1 - ((task_.Cost5 + task_.Number15) / task_.Cost8), 4), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
+        If Row.GetCellValue(TaskGrid.Columns("MarginAdd")) <> MarginText Then
             Row.Cells(TaskGrid.Columns("MarginAdd").Index).BackColor = Color.LavenderBlush
         Else
             Row.Cells(TaskGrid.Columns("MarginAdd").Index).BackColor = TaskGrid.BackColor
         End If
         ' Written every time, after the highlight is decided from the old text.
-        Row.SetCellValue(TaskGrid.Columns("MarginAdd"), FormatPercent(Math.Round(1 - ((task_.Cost5 + task_.Number15) / task_.Cost8), 4), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault))
+        Row.SetCellValue(TaskGrid.Columns("MarginAdd"), MarginText)
         '##################    ПРОЦЕНТ ГОТОВНОСТИ
         Dim fProgress As Double = Row.GetCellValue(TaskGrid.Columns("Progress"))
         ' Zero in the cell and zero in the task both mean no progress, so that pair is never
