@@ -428,7 +428,8 @@ Partial Class SmetaRollUpManager
                                 ' Variance share is 1 - Cost2 / Cost3, rounded to 4 places and
                                 ' shown with 2 decimals: Cost2 90 and Cost3 100 give 0.1, shown as
                                 ' 10.00%.
-                                If Not resRow.GetCellValue(resRow.Grid.Columns("VA_Res")) = FormatPercent(Math.Round(1 - asgmnt_.Cost2 / asgmnt_.Cost3, 4), 2) Then
+                                Dim vaText As String = If(asgmnt_.Cost3 = 0, String.Empty, FormatPercent(Math.Round(1 - asgmnt_.Cost2 / asgmnt_.Cost3, 4), 2))
+                                If Not resRow.GetCellValue(resRow.Grid.Columns("VA_Res")) = vaText Then
                                     resRow.Cells(resRow.Grid.Columns("VA_Res").Index).BackColor = Color.LavenderBlush
                                 Else
                                     If asgmnt_.Task.Flag15 Then
@@ -438,7 +439,7 @@ Partial Class SmetaRollUpManager
                                     End If
                                 End If
 
-                                resRow.SetCellValue(resRow.Grid.Columns("VA_Res"), FormatPercent(Math.Round(1 - asgmnt_.Cost2 / asgmnt_.Cost3, 4), 2))
+                                resRow.SetCellValue(resRow.Grid.Columns("VA_Res"), vaText)
 
                                 ' Variance value is volume times the rate difference: Number20
                                 ' 12.5 with Cost3 100 and Cost2 90 gives 125 in the currency
@@ -461,9 +462,12 @@ Partial Class SmetaRollUpManager
                                 resRow.Cells(resRow.Grid.Columns("VAvalue_Res").Index).ForeColor = TaskGrid.ForeColor
                                 ' Both branches leave the row loop, so only the first nested row
                                 ' whose AssgID_Nested matches is refreshed. The VA foreground is
-                                ' reset only when the task's Flag15 is set; otherwise it is left
-                                ' as it was.
+                                ' reset when the task's Flag15 is set; otherwise it turns
+                                ' DimGray like the other OUT cells.
                                 Exit For
+                            Else
+                                resRow.Cells(resRow.Grid.Columns("VA_Res").Index).ForeColor = Color.DimGray
+                                resRow.Cells(resRow.Grid.Columns("VAvalue_Res").Index).ForeColor = Color.DimGray
                             End If
                             Exit For
 
