@@ -81,7 +81,11 @@ Partial Class SmetaRollUpManager
                             task_.Number20 = Math.Round(Assg.Work, 4)
                             ParentRow.SetCellValue(TaskGrid.Columns("FValue"), task_.Number20)
 
-                            task_.Number17 = Math.Round((DALREBEX_Main.CurPj.HoursPerDay * 60 * Assg.Work) / task_.Duration, 4)
+                            If Not task_.Duration = 0 Then
+                                task_.Number17 = Math.Round((DALREBEX_Main.CurPj.HoursPerDay * 60 * Assg.Work) / task_.Duration, 4)
+                            Else
+                                task_.Number17 = 0
+                            End If
                             task_.Text30 = subtask.Text30
                             ParentRow.SetCellValue(TaskGrid.Columns("Performance"), $"{task_.Number17} {task_.Text30}/{DALREBEX_Constants.d}")
 
@@ -98,7 +102,9 @@ Partial Class SmetaRollUpManager
                         ' Margin is 1 - (Cost5 + Number15) / Cost8. For example, 800, 100 and 1000
                         ' give 1 - 0.9 = 10%. It is rounded to 4 places, then shown with 2
                         ' decimals.
-                        WorkRow.SetCellValue(TaskGrid.Columns("MarginAdd"), FormatPercent(Math.Round(1 - ((Assg.Cost5 + Assg.Task.Number15) / Assg.Cost8), 4), 2))
+                        If Not Assg.Cost8 = 0 Then
+                            WorkRow.SetCellValue(TaskGrid.Columns("MarginAdd"), FormatPercent(Math.Round(1 - ((Assg.Cost5 + Assg.Task.Number15) / Assg.Cost8), 4), 2))
+                        End If
                         WorkRow.SetCellValue(TaskGrid.Columns("ItemCostOUT"), $"{Format(Assg.Cost3, PPInterop.FormatCurrency)}/{subtask.Text30}")
                         WorkRow.SetCellValue(TaskGrid.Columns("CostIN"), Format(Assg.Cost5, PPInterop.FormatCurrency))
                         WorkRow.SetCellValue(TaskGrid.Columns("CostOUT"), Format(Assg.Cost8, PPInterop.FormatCurrency))
@@ -157,7 +163,9 @@ Partial Class SmetaRollUpManager
         ParentRow.SetCellValue(TaskGrid.Columns("Start"), task_.Start)
         ParentRow.SetCellValue(TaskGrid.Columns("Finish"), task_.Finish)
         ParentRow.SetCellValue(TaskGrid.Columns("ItemCostIN"), $"{Format(task_.Cost2, PPInterop.FormatCurrency)}/{task_.Text30}")
-        ParentRow.SetCellValue(TaskGrid.Columns("MarginAdd"), FormatPercent(Math.Round(1 - ((task_.Cost5 + task_.Number15) / task_.Cost8), 4), 2))
+        If Not task_.Cost8 = 0 Then
+            ParentRow.SetCellValue(TaskGrid.Columns("MarginAdd"), FormatPercent(Math.Round(1 - ((task_.Cost5 + task_.Number15) / task_.Cost8), 4), 2))
+        End If
 
         ParentRow.SetCellValue(TaskGrid.Columns("ItemCostOUT"), $"{Format(task_.Cost3, PPInterop.FormatCurrency)}/{task_.Text30}")
         ParentRow.SetCellValue(TaskGrid.Columns("CostIN"), Format(task_.Cost5, PPInterop.FormatCurrency))
