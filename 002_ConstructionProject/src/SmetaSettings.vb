@@ -214,6 +214,8 @@ Friend Class SmetaSettings
         negativeVolums = _negativeVolums
         If negativeVolums = "" Then negativeVolums = "Notify"
         silentMode = _silentMode
+        resLoadMode = _resLoadMode
+        If resLoadMode = "" Then resLoadMode = "NotLoad"
         assignWorkVolumResource = _assignWorkVolumResource
         createOthersNorm = _createOthersNorm
         createUnaccountedNorm = _createUnaccountedNorm
