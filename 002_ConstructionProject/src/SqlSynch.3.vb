@@ -254,7 +254,7 @@ Partial Public Class SqlSynch
         Dim pattern = "^[0-9]+(\" & decimalSeparator & "[0-9]+)?"
         Dim d = System.Text.RegularExpressions.Regex.Match(value, pattern, System.Text.RegularExpressions.RegexOptions.IgnoreCase)
         If d.Value <> "" Then
-            d1 = CDec(d.Value)
+            d1 = Decimal.Parse(d.Value, PpCulture)
         Else
             d1 = 0
         End If
