@@ -60,6 +60,8 @@ Partial Public Class SqlSynch
                         result = False
                         Exit Try
                     End If
+                    ProjectProperties = New ProjectProperties(project)
+                    PmPjCode = ProjectProperties.Code
                 End If
 
                 ' Looked up again because FillPjCard may have changed the card. From here on,
@@ -76,6 +78,8 @@ Partial Public Class SqlSynch
                     MsgBoxStyle.Information, CPSprojectName)
 
                     If FillPjCard(project) Then
+                        ProjectProperties = New ProjectProperties(project)
+                        PmPjCode = ProjectProperties.Code
                         pmPrj = PmProject.GetByCode(PmPjCode)
                         PmPjCode = pmPrj.SObjectId
                         CPSprojectName = pmPrj.Name
@@ -105,6 +109,9 @@ Partial Public Class SqlSynch
                 ' MSPXNamesDictionary and both of those read it.
                 If Not PublishOultineCode(project, MSPXNamesDictionary) Then
                     result = False
+                    project.ShowTaskWarnings = True
+                    project.Application.Calculation = PjCalc
+                    System.Windows.Forms.Application.UseWaitCursor = False
                     Exit Function
                 End If
 
@@ -277,7 +284,7 @@ Partial Public Class SqlSynch
                     ' Progress is updated on every 10th task ID, and the bar runs from 5 toward
                     ' 90. For example, task 50 of 100 gives 5 + CInt(42.5) = 47, because CInt
                     ' rounds halves to even.
-                    If CBool(tsk.ID Mod 10 = 0) Then
+                    If tsk IsNot Nothing AndAlso CBool(tsk.ID Mod 10 = 0) Then
                         DALREBEX_Main.ShowProgress(msg & " -> " & tsk.ID)
                         If ShPrg IsNot Nothing Then ShPrg.ProgressChanged(My.Resources.messages.SqlSyn_TaskPreprocessing,
                         5 + CInt(85 * tsk.ID / project.Tasks.Count))
@@ -294,6 +301,9 @@ Partial Public Class SqlSynch
                     ' write returns False, the later tables are not sent.
                     If Not (BulkPublishToServer(CPSresTableName,
                                        mspResources, _connTrs, PjID)) Then
+                        project.ShowTaskWarnings = True
+                        project.Application.Calculation = PjCalc
+                        System.Windows.Forms.Application.UseWaitCursor = False
 
                         result = False
                         Exit Function
@@ -306,6 +316,9 @@ Partial Public Class SqlSynch
                     If TypeOf (ex) Is SqlClient.SqlException AndAlso DirectCast(ex, SqlClient.SqlException).Number = 2627 Then
                         PublishErrorCode = 2627
                         result = False
+                        project.ShowTaskWarnings = True
+                        project.Application.Calculation = PjCalc
+                        System.Windows.Forms.Application.UseWaitCursor = False
                         Exit Function
                     Else
                         DALREBEX_Main.ShowProgress(String.Format(My.Resources.messages.SqlSyn_ShowProgress_21, strTrsProj))
@@ -326,6 +339,9 @@ Partial Public Class SqlSynch
                     If Not BulkPublishToServer(CPStaskTableName,
                                                 mspTasks,
                                                 _connTrs, PjID) Then
+                        project.ShowTaskWarnings = True
+                        project.Application.Calculation = PjCalc
+                        System.Windows.Forms.Application.UseWaitCursor = False
 
                         result = False
                         Exit Function
@@ -335,6 +351,9 @@ Partial Public Class SqlSynch
                     If TypeOf (ex) Is SqlClient.SqlException AndAlso DirectCast(ex, SqlClient.SqlException).Number = 2627 Then
                         PublishErrorCode = 2627
                         result = False
+                        project.ShowTaskWarnings = True
+                        project.Application.Calculation = PjCalc
+                        System.Windows.Forms.Application.UseWaitCursor = False
                         Exit Function
                     Else
                         DALREBEX_Main.ShowProgress(String.Format(My.Resources.messages.SqlSyn_ShowProgress_31, strTrsProj))
@@ -356,6 +375,9 @@ Partial Public Class SqlSynch
                     If Not BulkPublishToServer(CPSasnTableName,
                                                 mspAssignments,
                                                 _connTrs, PjID) Then
+                        project.ShowTaskWarnings = True
+                        project.Application.Calculation = PjCalc
+                        System.Windows.Forms.Application.UseWaitCursor = False
 
                         result = False
                         Exit Function
@@ -365,6 +387,9 @@ Partial Public Class SqlSynch
                     If TypeOf (ex) Is SqlClient.SqlException AndAlso DirectCast(ex, SqlClient.SqlException).Number = 2627 Then
                         PublishErrorCode = 2627
                         result = False
+                        project.ShowTaskWarnings = True
+                        project.Application.Calculation = PjCalc
+                        System.Windows.Forms.Application.UseWaitCursor = False
                         Exit Function
                     Else
                         DALREBEX_Main.ShowProgress(String.Format(My.Resources.messages.SqlSyn_ShowProgress_41, strTrsProj))
@@ -386,6 +411,9 @@ Partial Public Class SqlSynch
                     If Not BulkPublishToServer(CPStphTableName,
                                                 mspTimes,
                                                 _connTrs, PjID) Then
+                        project.ShowTaskWarnings = True
+                        project.Application.Calculation = PjCalc
+                        System.Windows.Forms.Application.UseWaitCursor = False
 
                         result = False
                         Exit Function
@@ -395,6 +423,9 @@ Partial Public Class SqlSynch
                     If TypeOf (ex) Is SqlClient.SqlException AndAlso DirectCast(ex, SqlClient.SqlException).Number = 2627 Then
                         PublishErrorCode = 2627
                         result = False
+                        project.ShowTaskWarnings = True
+                        project.Application.Calculation = PjCalc
+                        System.Windows.Forms.Application.UseWaitCursor = False
                         Exit Function
                     Else
                         DALREBEX_Main.ShowProgress(String.Format(My.Resources.messages.SqlSyn_ShowProgress_51, strTrsProj))
