@@ -41,7 +41,7 @@ Partial Public Class SqlSynch
                 If Not AllRes.ContainsKey(resRow.RES_UID) Then
                     Dim r As MSProject.Resource = pj.Resources.Add(resRow.RES_NAME)
                     r.Type = resRow.RES_RTYPE
-                    AllRes.Add(r.UniqueID, r)
+                    AllRes.Add(resRow.RES_UID, r)
                 End If
             Next
 
@@ -71,7 +71,7 @@ Partial Public Class SqlSynch
                 Next
                 'добавляем назначения
                 For Each assn As MSP_ASSN.MSP_ASSIGNMENTS_SQLRow In sqlAssn.Rows
-                    If assn.TASK_UID = t.UniqueID Then
+                    If assn.TASK_UID = t.UniqueID AndAlso assn.PROJ_ID = projID Then
                         If Not doneAssn.Contains(assn.RES_UID) Then
                             Dim t_assn As MSProject.Assignment = t.Assignments.Add(t.ID, AllRes(assn.RES_UID).ID, assn.ASSN_UNITS)
                             Select Case t_assn.ResourceType
@@ -148,13 +148,12 @@ Partial Public Class SqlSynch
 
             Dim factData As dsMSP.MSP_TIMEPHASED_DATADataTable = tdAdapter.GetDataByChange(prjId)
             'изменения проставлены, грузим их в проект
-            storedProcAdapter.Clear_Change(prjId)
 
             Dim timeScaleData As MSProject.TimeScaleValues
             Dim perhourOrDay As Integer
             For Each r As dsMSP.MSP_TIMEPHASED_DATARow In factData.Rows
                 'Находим задачу
-                Dim t As MSProject.Task = pj.Tasks(r.TASK_UID)
+                Dim t As MSProject.Task = pj.Tasks.UniqueID(r.TASK_UID)
                 'на всякий случай относительно итогов не трогаем
                 If t IsNot Nothing AndAlso Not CBool(t.Summary) Then
                     hasChanges = True
@@ -181,6 +180,7 @@ Partial Public Class SqlSynch
                     Next
                 End If
             Next
+            storedProcAdapter.Clear_Change(prjId)
 
             If hasChanges Then MsgBox("План обновлен")
         Catch ex As Exception
@@ -197,10 +197,11 @@ Partial Public Class SqlSynch
         Public Shared ReadOnly Property Current As SqlUser
             Get
                 If _current Is Nothing Then
-                    _current = New SqlUser
+                    Dim u As New SqlUser
                     Dim adp As New dsSmetaPMTableAdapters.SPAdapter()
                     adp.Connection = UltraXLS.CommonMisc.db
-                    adp.User_GetCurrent(_current.Id, _current.Name)
+                    adp.User_GetCurrent(u.Id, u.Name)
+                    _current = u
                 End If
 
                 Return _current
