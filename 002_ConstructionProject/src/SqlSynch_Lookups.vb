@@ -126,7 +126,7 @@ Partial Public Class SqlSynch
             Case PjField.pjTaskOutlineCode3 'string
                 lk.OUTLINE_NUMBER = 3
                 lk.OUTLINE_TYPE = 0
-            Case PjField.pjTaskOutlineCode7 'string
+            Case PjField.pjTaskOutlineCode4 'string
                 lk.OUTLINE_NUMBER = 4
                 lk.OUTLINE_TYPE = 0
             Case PjField.pjTaskOutlineCode5 'string
@@ -134,6 +134,9 @@ Partial Public Class SqlSynch
                 lk.OUTLINE_TYPE = 0
             Case PjField.pjTaskOutlineCode6 'string
                 lk.OUTLINE_NUMBER = 6
+                lk.OUTLINE_TYPE = 0
+            Case PjField.pjTaskOutlineCode7 'string
+                lk.OUTLINE_NUMBER = 7
                 lk.OUTLINE_TYPE = 0
 
             Case PjField.pjTaskOutlineCode8 'string
@@ -346,11 +349,12 @@ Partial Public Class SqlSynch
             Throw New OperationCanceledException(ct)
 
         Catch ex As Exception
-            ' Errors other than cancellation are logged and not rethrown, so the caller sees no
-            ' failure.
+            ' Errors other than cancellation are logged and reported to the user, and not
+            ' rethrown.
             Call GlobalLogger.Log(String.Format("ERROR publish to server, project '{0}', --> '{1}'", pj.Name, ex.Message),
                                   String.Format("{0}.{1}", Reflection.MethodBase.GetCurrentMethod().DeclaringType.ToString(), Reflection.MethodBase.GetCurrentMethod().Name),
                                   GlobalLogger.Messages.LogLevel.Err, Nothing)
+            MsgBox(String.Format(messages.SqlSyn_FailedPublish, pj.Name), MsgBoxStyle.Exclamation, pj.Name)
 
         End Try
 

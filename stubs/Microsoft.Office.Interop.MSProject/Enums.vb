@@ -316,6 +316,7 @@ Namespace Microsoft.Office.Interop.MSProject
         pjTaskOutlineCode10 = 188745810
         pjTaskOutlineCode2 = 188745802
         pjTaskOutlineCode3 = 188745803
+        pjTaskOutlineCode4 = 188745804
         pjTaskOutlineCode5 = 188745805
         pjTaskOutlineCode6 = 188745806
         pjTaskOutlineCode7 = 188745807
