@@ -27,13 +27,13 @@ Public Structure PropSpec
 End Structure
 
 Public Structure STATPROPSETSTG
-  Public atime As ComTypes.FILETIME
-  Public clsid As Guid
-  Public ctime As ComTypes.FILETIME
-  Public dwOSVersion As UInteger
   Public fmtid As Guid
+  Public clsid As Guid
   Public grfFlags As UInteger
   Public mtime As ComTypes.FILETIME
+  Public ctime As ComTypes.FILETIME
+  Public atime As ComTypes.FILETIME
+  Public dwOSVersion As UInteger
 End Structure
 
 Public Enum STGC As Integer
