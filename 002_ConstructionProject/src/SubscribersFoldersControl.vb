@@ -74,7 +74,7 @@ Public Class SubscribersFoldersControl
             Dim syncPaths = ""
 
             ' The list is rebuilt from the grid, so rows the user deleted drop out.
-            SM.SyncFolders.Clear()
+            Dim folders As New List(Of SyncFolder)
             ' Указываем только для sync_forms пути
             For Each row As DataGridViewRow In SubscriptionFoldersDataGridView.Rows
                 ' Rows with an empty name, including the grid's blank new row, are skipped.
@@ -83,8 +83,6 @@ Public Class SubscribersFoldersControl
                     syncPaths += $"{row.Cells("Owner").Value};"
                     syncPaths += $"{row.Cells("Subscribers").Value};"
                     syncPaths += $"{row.Cells("BySubj").Value};"
-                    syncPaths = syncPaths & row.Cells("Priority").Value & vbCrLf
-
                     Dim priority As Integer
                     ' An unparsable priority is reset to 500 in the grid too; a number above 32767
                     ' makes CShort throw, and the Catch below then skips storing the list.
@@ -92,8 +90,9 @@ Public Class SubscribersFoldersControl
                         row.Cells("Priority").Value = 500
                         priority = row.Cells("Priority").Value
                     End If
+                    syncPaths = syncPaths & row.Cells("Priority").Value & vbCrLf
 
-                    SM.SyncFolders.AddFolder(
+                    folders.Add(
                         New SyncFolder(row.Cells("FolderName").Value,
                                        row.Cells("Owner").Value,
                                        row.Cells("Subscribers").Value,
@@ -102,6 +101,11 @@ Public Class SubscribersFoldersControl
                         ))
 
                 End If
+            Next
+
+            SM.SyncFolders.Clear()
+            For Each folder In folders
+                SM.SyncFolders.AddFolder(folder)
             Next
 
             SM.settingsStoreManager.SetItem("SyncFolders", syncPaths)
