@@ -142,7 +142,17 @@ Public Class TPPath
                                 ' Copying before deleting means that if the delete fails part-way,
                                 ' for example on a locked file, the settings already exist in the
                                 ' new folder.
-                                CopyDirectory(_OldLocalSettingsPath, _LocalSettingsPath)
+                                Try
+                                    CopyDirectory(_OldLocalSettingsPath, _LocalSettingsPath)
+                                Catch
+                                    ' A partial copy is removed so the folder is created and the
+                                    ' migration runs again on a later call; until then the old
+                                    ' folder, still complete, is used.
+                                    Dim _PartialPath As String = _LocalSettingsPath
+                                    _LocalSettingsPath = _OldLocalSettingsPath
+                                    DeleteDirectory(_PartialPath)
+                                    Throw
+                                End Try
                                 DeleteDirectory(_OldLocalSettingsPath)
                             Catch ex As Exception
                                 Misc.ShowExtError("", ex.ToString)
