@@ -58,8 +58,9 @@ Public Class TPRegistry
             ' silently.
             If InStr(sFilename, """") > 0 OrElse InStr(sKey, """") > 0 Then Exit Sub
             ' /e exports the key to the file, and /s suppresses regedit's prompts.
-            Shell("regedit.exe /s /e """ & sFilename & """ """ & sKey & """", AppWinStyle.Hide)
+            Shell("regedit.exe /s /e """ & sFilename & """ """ & sKey & """", AppWinStyle.Hide, True)
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
