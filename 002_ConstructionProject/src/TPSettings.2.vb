@@ -54,6 +54,7 @@ Partial Friend Class TPSettings
         Dim ok, check As Boolean
         Try
             ok = TPSettingsSave()
+            check = Not checkFails
         Catch ex As Exception
             ShowException(ex, Nothing)
             Exit Sub
