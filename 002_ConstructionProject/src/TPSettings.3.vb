@@ -143,7 +143,7 @@ Partial Class TPSettings
         Dim leLine As DataGridViewRow
 
         ' Чтение соответствий пользовательских полей предприятия
-        Connect.localCopyesOfEnterpriseFieldsManager.ClearLT()
+        Dim validRows As New List(Of DataGridViewRow)
         For Each leLine In LocalCopyesOfEnterpriseFields.Rows
             ecName = leLine.Cells("EnterpriseCustomField").Value
             lcfName = leLine.Cells("LocalField").Value
@@ -180,10 +180,14 @@ Partial Class TPSettings
 
             ' Stores the Order cell with the pair. On load the row order comes from the key's part
             ' before "#".
-            Connect.localCopyesOfEnterpriseFieldsManager.SetItemCF(ecName, lcfName, leLine.Cells("Order").Value)
+            validRows.Add(leLine)
+        Next
+        Connect.localCopyesOfEnterpriseFieldsManager.ClearLT()
+        For Each leLine In validRows
+            Connect.localCopyesOfEnterpriseFieldsManager.SetItemCF(leLine.Cells("EnterpriseCustomField").Value, leLine.Cells("LocalField").Value, leLine.Cells("Order").Value)
         Next
         ' Чтение соответствий пользовательских полей ресурсов предприятия
-        Connect.localCopyesOfEnterpriseResFieldsManager.ClearLT()
+        validRows.Clear()
         For Each leLine In Me.LocalCopyesOfEnterpriseResFields.Rows
             ecName = leLine.Cells("EnterpriseCustomResField").Value
             lcfName = leLine.Cells("LocalResField").Value
@@ -214,7 +218,11 @@ Partial Class TPSettings
                 End Try
             End If
 
-            Connect.localCopyesOfEnterpriseResFieldsManager.SetItemCF(ecName, lcfName, leLine.Cells("ROrder").Value)
+            validRows.Add(leLine)
+        Next
+        Connect.localCopyesOfEnterpriseResFieldsManager.ClearLT()
+        For Each leLine In validRows
+            Connect.localCopyesOfEnterpriseResFieldsManager.SetItemCF(leLine.Cells("EnterpriseCustomResField").Value, leLine.Cells("LocalResField").Value, leLine.Cells("ROrder").Value)
         Next
 
         Return True
