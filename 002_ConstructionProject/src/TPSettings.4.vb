@@ -221,9 +221,9 @@ Partial Friend Class TPSettings
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Office\MS Project\Addins\ConstructionProject.Connect", SM.RegIsSettingsInWeb, _IsSettingsInWeb)
         SM.IsSettingsInWeb = _IsSettingsInWeb
 
-        ' The org choice is saved only when the web service is on, and then select_org must have a
+        ' The org choice is saved only when the web service is on and select_org has a
         ' selection.
-        If (_IsSettingsInWeb) Then
+        If (_IsSettingsInWeb) AndAlso select_org.SelectedItem IsNot Nothing Then
             Dim chosen_SelectedValue = select_org.SelectedItem.Value
             SM.CurrentUser.CompanyId = chosen_SelectedValue
             User.SaveCurrentUser(SM.CurrentUser)
