@@ -92,7 +92,7 @@ Friend Class TP_Events
 
             For Each assn As Assignment In tsk.Assignments
                 If assn IsNot Nothing Then
-                    group = application.ActiveProject.Resources(assn.ResourceUniqueID).Group
+                    group = assn.Resource.Group
                     ' производим расчет по НЕ групповым ресурсам
                     If group <> My.Resources.ObjectDependentStrings.TP_RESGROUP_MULTIRES And group <> My.Resources.ObjectDependentStrings.TP_RESGROUP_CORRCOEFF Then
                         ' Material work gets an extra factor of 60, e.g. work 120 and k 1.5 give
