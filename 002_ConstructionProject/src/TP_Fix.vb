@@ -138,6 +138,7 @@ Friend Class TP_Fix
                 If _mPrjTsk.Project = PPInterop.application.ActiveProject.Name Then
                     Dim _psPrjTsk As psiinterop.ProjectWS.ProjectDataSet.TaskRow = _dsProject.Task.FindByTASK_UIDPROJ_UID(
                                                 New Guid(_mPrjTsk.Guid), _projId)
+                    If _psPrjTsk Is Nothing Then Continue For
 
                     ' A task with no external project on the server but a local subproject path is
                     ' only reported, never added to the fixes.
