@@ -241,6 +241,7 @@ Partial Class TP_ResourceBudget
             If normStoreFiles.Count = 0 Then
                 MsgBox("Для текущего проекта не выбран справочник нормативов")
             Else
+                logger.Init()
                 normStore = New NormPool
                 For Each poolFile In normStoreFiles
                     normStore.AddPool(XMLNormPool.Load(poolFile, logger))
@@ -271,6 +272,10 @@ Partial Class TP_ResourceBudget
                 MsgBox(msgNoSelection)
                 Exit Sub
             End Try
+            If task Is Nothing Then
+                MsgBox(msgNoSelection)
+                Exit Sub
+            End If
             ' Summary tasks are refused before the library is loaded or the dialog is shown.
             If task.Summary Then
                 MsgBox("Назначение на суммарную задачу невозможно")
@@ -396,7 +401,7 @@ Partial Class TP_ResourceBudget
         End If
         '------------------------------------
 
-        If ppApp.ActiveProject.Path = "" Then
+        If ppApp.ActiveProject IsNot Nothing AndAlso ppApp.ActiveProject.Path = "" Then
             ' The method exits whether or not the user saves, so the calculation has to be started
             ' again after saving.
             If MsgBox("Для продолжения нужно сохранить проект. Сохранить?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
@@ -433,6 +438,7 @@ Partial Class TP_ResourceBudget
                     calc.ProcessAllTasks(useActual, normStore, logger, useClosedPeriods, useWithoutPeriods)
                 End If
             Catch
+                Throw
             Finally
                 ' The flag is cleared in Finally, so a failed calculation does not leave later
                 ' calls on this calculator.
