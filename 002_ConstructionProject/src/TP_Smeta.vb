@@ -823,6 +823,10 @@ Friend Class TP_Smeta
                 End If
             Next
 
+            If actualProjectArrowsRow Is Nothing Then
+                MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.SMETA_FIleIsNotAct, path), MsgBoxStyle.OkOnly, prj.Name)
+                Exit Try
+            End If
             Dim actFinishDate = CDate(actualProjectArrowsRow.First.DATEO)
 
             If smetaTaskList.Any Then
@@ -999,6 +1003,7 @@ addActuals:
                     ' Reports the value from the last CheckActDate call in the loops above.
                     If taskToWarn.HasValue Then
                         MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.SMETA_LaterActExists, taskToWarn.Value.ToShortDateString, vbNewLine, actFinishDate.ToShortDateString), MsgBoxStyle.OkOnly)
+                        anyWarning = True
                     End If
                 End If
 exitCalculation:
@@ -1219,6 +1224,7 @@ exitInfLoop:
                 End If
 
                 If Math.Abs(posActualWork - asgn.ActualWork) > 0.00001 Then asgn.ActualWork = posActualWork * DALREBEX_Constants.WorkScaler
+                If tIsFixedWD <> Microsoft.Office.Interop.MSProject.PjTaskFixedType.pjFixedWork Then asgn.Task.Type = tIsFixedWD
             Else
                 Dim tIsFixedWD As Microsoft.Office.Interop.MSProject.PjTaskFixedType = asgn.Task.Type
                 asgn.Task.Type = Microsoft.Office.Interop.MSProject.PjTaskFixedType.pjFixedWork
@@ -1626,9 +1632,9 @@ exitInfLoop:
             Catch ex As Exception : MsgBox(MsgFileOpenErr & vbNewLine & path.ToString)
             End Try
             If mdl Is Nothing Then Exit Sub
-            If Not RBImport.CheckLoadingSettings() Then Exit Sub
+            If Not RBImport.CheckLoadingSettings() Then mdl.Close() : Exit Sub
             Dim xmlFile As String = path + ".xml"
-            If Not RB.XMLNormPool.ChooseSavePath(xmlFile) Then Exit Sub
+            If Not RB.XMLNormPool.ChooseSavePath(xmlFile) Then mdl.Close() : Exit Sub
             Dim errors As New ErrorLog
             ixlemex.Log.Start(ixlemex.Log.Current, "Smeta_LoadRBNorms")
             ixlemex.Log.WriteEntry(DateTime.Now.ToString + ": Loading started", "Entry", "msg", "")
@@ -1668,9 +1674,9 @@ exitInfLoop:
             Catch ex As Exception : MsgBox(MsgFileOpenErr & vbNewLine & path.ToString)
             End Try
             If mdl Is Nothing Then Exit Sub
-            If Not RBImport.CheckLoadingSettings() Then Exit Sub
+            If Not RBImport.CheckLoadingSettings() Then mdl.Close() : Exit Sub
             Dim xmlFile As String = path & ".xml"
-            If Not RB.XMLNormPool.ChooseSavePath(xmlFile) Then Exit Sub
+            If Not RB.XMLNormPool.ChooseSavePath(xmlFile) Then mdl.Close() : Exit Sub
             Dim errors As New ErrorLog
             ixlemex.Log.Start(ixlemex.Log.Current, "Smeta_LoadRBM")
             ixlemex.Log.WriteEntry(Date.Now.ToString + ": Loading started", "Entry", "msg", "")
@@ -2056,8 +2062,8 @@ exitInfLoop:
                         ' whose kind is "0.ОБЪЕМЫ".
                         If SM.Smeta.assignWorkVolumResource AndAlso Not volume = 0 Then
                             Dim asgrWV As Microsoft.Office.Interop.MSProject.Resource = rmLoadSmeta.AddResource(SM.workVolGroupName, SM.workVolGroupName, Microsoft.Office.Interop.MSProject.PjResourceTypes.pjResourceTypeMaterial, 0, "", "", False)
-                            asgrWV.SetField(RB.ResProperties.ResKindFieldId, "0.ОБЪЕМЫ")
                             If Not asgrWV Is Nothing Then
+                                asgrWV.SetField(RB.ResProperties.ResKindFieldId, "0.ОБЪЕМЫ")
                                 Try
                                     Dim asgWV As Microsoft.Office.Interop.MSProject.Assignment = boz.Assignments.Add(boz.ID, asgrWV.ID, volume)
                                     asgWV.Units = volume
