@@ -207,6 +207,7 @@ Friend Class TP_Transfer
                                             localCopyesOfEnterpriseFieldsManager.fieldsToDisplay.Remove(SM.cfTaskEPS)
                                         End If
                                         fieldTitles += IIf(success, 1, 0)
+                                        success = False
                                         If successImport And SM.cfWeightKoeff <> String.Empty Then
                                             success = application.TableEdit(SM.TableEntry, True, , , "", "", SM.cfWeightKoeff, My.Resources.strings.TP_FIELDTITLE_WEIGHTKOEFF, _
                                                                             10, 2, True, True, _
@@ -331,9 +332,9 @@ Friend Class TP_Transfer
                                     ' The transfer project is reopened so resource field values
                                     ' are backed up before the final save.
                                     CopyResTemplFields()
+                                    application.FileSave()
+                                    application.FileCloseEx(Microsoft.Office.Interop.MSProject.PjSaveType.pjDoNotSave, , True)
                                 End If
-                                application.FileSave()
-                                application.FileCloseEx(Microsoft.Office.Interop.MSProject.PjSaveType.pjDoNotSave, , True)
                             End If
                         End If
                     End If
