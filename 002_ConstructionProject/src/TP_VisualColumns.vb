@@ -116,7 +116,7 @@ Friend Class TP_VisualColumns
                     Next
                 Catch
                 Finally
-                    SM.RBMKeepProjCalc = True
+                    SM.RBMKeepProjCalc = False
                 End Try
 
                 AppState.Revert(curState)
