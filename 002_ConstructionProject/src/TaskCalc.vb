@@ -266,6 +266,7 @@ Partial Public NotInheritable Class DALREBEX_Main
 
                             ' Unlike the construction branches, this cost is not rounded.
                             Assg_Cost4_Value = assg_.Cost2 * Assg_ActualWork_Value
+                            If assg_.ResourceType = 0 Then Assg_Cost4_Value = Assg_Cost4_Value / WorkScaler
                             CheckOverFlow("4", assg_, Assg_Cost4_Value)
 
                             If Not tsk.PhysicalPercentComplete.Equals(assg_.PercentWorkComplete) Then tsk.PhysicalPercentComplete = assg_.PercentWorkComplete
