@@ -459,13 +459,14 @@ Public Class TaskForm : Inherits ExchangeForm
                 selectedResourcesPart.InsertInto(reportSheet, _coors)
             End If
             Me.ShowProgress()
-            If Not resUsage Is Nothing And Schema.FinancePart.Show Then
+            If Not resUsage Is Nothing AndAlso Not Schema.FinancePart Is Nothing AndAlso Schema.FinancePart.Show Then
                 Dim finCalcGanttPart As New FinCalcGanttPart({resUsage}, gp)
                 ' The finance Gantt goes below the table, starting in the Gantt column.
-                _coors = New ExcelDocument.Coordinates(columnCoorX, _coors.y + 1)
+                Dim finGanttCoorX = columnCoorX + If(gantTotPart Is Nothing, 0, gantTotPart.ColumnsCount)
+                _coors = New ExcelDocument.Coordinates(finGanttCoorX, _coors.y + 1)
                 finCalcGanttPart.InsertHeaderInto(reportSheet, _coors)
 
-                _coors = New ExcelDocument.Coordinates(columnCoorX, _coors.y + 1)
+                _coors = New ExcelDocument.Coordinates(finGanttCoorX, _coors.y + 1)
                 finCalcGanttPart.InsertInto(reportSheet, _coors, tsdBeginCoorY + 1, isMultiResource)
             End If
 
