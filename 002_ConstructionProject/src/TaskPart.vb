@@ -105,6 +105,7 @@ Partial Public Class TaskPart
                 taskCell.Row.outlineLevel = level
                 ' Blank entry rows go right after the detailed task and are indented one level
                 ' deeper. InsertDet advances y past them before the usual row step.
+                Dim taskRowY As Integer = coors.y
                 If _fixedDet And itemTask.UniqueID = _detTaskUid Then
                     _detOutlineLevel = level + 1
                     InsertDet(sheet, coors)
@@ -114,18 +115,21 @@ Partial Public Class TaskPart
                 ' Summary tasks never get resource rows.
                 If IsMultiResource And Not itemTask.Summary Then
                     coors.x += 1
+                    Dim taskRowUsed As Boolean = False
                     For Each taskValue In partValueList.Where(Function(q) q.TaskUid = itemTask.UniqueID)
 
 
                         Dim isEmptyRes As Boolean = String.IsNullOrEmpty(taskValue.ResGroupName) AndAlso Not taskValue.isSubcontractor
-                        If Not isEmptyRes Then
-                            ' A resource with a group name, or a subcontractor, is written on the
-                            ' task's own row, which is one row up because y was already advanced.
-                            ' Only resources that have neither get a row of their own beneath the
+                        Dim resY As Integer = coors.y
+                        If Not isEmptyRes AndAlso Not taskRowUsed Then
+                            ' The first resource with a group name, or a subcontractor, is written
+                            ' on the task's own row, saved before y was advanced.
+                            ' Other resources get a row of their own beneath the
                             ' task.
-                            coors.y -= 1
+                            resY = taskRowY
+                            taskRowUsed = True
                         End If
-                        Dim resCell As XCell = WriteCell(sheet, coors, taskValue.ResName, "String", IIf(isEmptyRes, "sTASKdRES", "sTASK"), resourceNR(CInt(resultPart)))
+                        Dim resCell As XCell = WriteCell(sheet, New Coordinates(coors.x, resY), taskValue.ResName, "String", IIf(isEmptyRes, "sTASKdRES", "sTASK"), resourceNR(CInt(resultPart)))
 
 
                         If isEmptyRes Then
@@ -133,9 +137,11 @@ Partial Public Class TaskPart
                         End If
                         ' With the resource column at base x + 3, x - 2 is the resource UID column
                         ' and x - 3 is the sync-code column, matching the header order.
-                        WriteCell(sheet, New Coordinates(coors.x - 2, coors.y), taskValue.ResUid, _syncCodeField.DataType, "sROWHDR", Nothing)
-                        WriteCell(sheet, New Coordinates(coors.x - 3, coors.y), _syncCodeField(itemTask), _syncCodeField.DataType, "sROWHDR" & str, Nothing)
-                        coors.y += 1
+                        WriteCell(sheet, New Coordinates(coors.x - 2, resY), taskValue.ResUid, _syncCodeField.DataType, "sROWHDR", Nothing)
+                        WriteCell(sheet, New Coordinates(coors.x - 3, resY), _syncCodeField(itemTask), _syncCodeField.DataType, "sROWHDR" & str, Nothing)
+                        If resY <> taskRowY Then
+                            coors.y += 1
+                        End If
                     Next
                     ' This returns x to the task-name column for the next task.
                     coors.x -= 1
@@ -231,7 +237,7 @@ Partial Public Class TaskPart
                     pastLevel = level
                 End If
             Next
-            Dim numberApproach As Integer = level + 1
+            Dim numberApproach As Integer = If(pastLevel >= 0, pastLevel, level) + 1
             WriteCell(sheet, New Coordinates(coorsStart.x + levelHierarchy + 1, coors.y), numberApproach, "Number", "sROWHDR", nrDep)
             If pastTaskCount > 1 Then
                 InsertDublicateTask(pastTaskCount, levelHierarchy, sheet, coors, coorsStart, taskNamedRanges)
@@ -276,7 +282,7 @@ Partial Public Class TaskPart
             Next
 
             coors.x += 1
-            For i As Integer = 1 To levelHierarchy
+            For i As Integer = 1 To taskNamedRanges.Count
                 sheet.NamedRanges.Add(taskNamedRanges(i))
                 taskNamedRanges(i).SolidRange()
             Next
