@@ -208,11 +208,12 @@ Public Class TaskUsagePart
                         devValue.Start = d.Key
                         devValue.Finish = d.Value
                         devValue.Task = t
-                        If IsNumeric(planValue.Value) Then
+                        If factValue IsNot Nothing AndAlso IsNumeric(planValue.Value) Then
                             ' The relative formula subtracts the cell two columns left from the
                             ' cell directly left. Those are the fact and plan cells only when both
-                            ' Fact and Plan are enabled. The formula is set only when the plan
-                            ' value is numeric; otherwise the deviation cell gets no formula.
+                            ' Fact and Plan are enabled. The formula is set only when Fact is
+                            ' enabled and the plan value is numeric; otherwise the deviation cell
+                            ' gets no formula.
                             devValue.Value = "=R[0]C[-1]-R[0]C[-2]"
                         End If
                     End If
