@@ -56,7 +56,7 @@ Public Class TemplateCompanyControl
             tplHeight = Me.flpTemplateList.Controls(0).Height + 10
         End If
 
-        Me.Height = (tplNames.Length \ tplLineCount + IIf(tplNames.Length Mod tplLineCount > 0, 1, 0)) * tplHeight +
+        Me.Height = (Me.flpTemplateList.Controls.Count \ tplLineCount + IIf(Me.flpTemplateList.Controls.Count Mod tplLineCount > 0, 1, 0)) * tplHeight +
                     Me.lCompanyName.Height
     End Sub
 
