@@ -55,6 +55,7 @@ Public Class TemplateCreate
                 If result(0) = 0 Then
                     MessageBox.Show(WebServiceManager.ShowError(result(1), False), My.Resources.strings.NorveRio,
                                   MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Return
                 End If
             End Using
             DialogResult = Windows.Forms.DialogResult.OK
