@@ -87,7 +87,12 @@ Public Class TemplateManager
     End Sub
     Private Sub LoadTemplateList()
         Try
+            Dim oldControls(flpCompanyList.Controls.Count - 1) As Control
+            flpCompanyList.Controls.CopyTo(oldControls, 0)
             flpCompanyList.Controls.Clear()
+            For Each oc As Control In oldControls
+                oc.Dispose()
+            Next
             Using WS As New CnfdataControllerPortTypeClient
                 For Each o In companyList
                     Dim sa() As String = WS.TemplateSelectList1(SM.CurrentUser.SID, SM.ComputerID, 0, 16, o.Value, currentType)
@@ -134,7 +139,7 @@ Public Class TemplateManager
                 End If
 
             End Using
-            Dim frm As New TemplateSelectedControl(ctrl, typeList)
+            Using frm As New TemplateSelectedControl(ctrl, typeList)
             Dim result = frm.ShowDialog
             If result = DialogResult.OK Then
                 Me.DialogResult = Windows.Forms.DialogResult.OK
@@ -145,6 +150,7 @@ Public Class TemplateManager
             If result = DialogResult.No Then
                 LoadTemplateList()
             End If
+            End Using
         End If
     End Sub
 
