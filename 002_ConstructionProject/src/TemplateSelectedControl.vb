@@ -53,12 +53,13 @@ Public Class TemplateSelectedControl
 
     Private Sub tsbChange_Click(sender As Object, e As EventArgs) Handles tsbChange.Click
         Try
-            Dim tplEdit = New TemplateEdit
-            tplEdit.Init(Me.tplControl.tpl, typeList)
-            If tplEdit.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-                Me.DialogResult = Windows.Forms.DialogResult.No
-                Me.Close()
-            End If
+            Using tplEdit As New TemplateEdit
+                tplEdit.Init(Me.tplControl.tpl, typeList)
+                If tplEdit.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+                    Me.DialogResult = Windows.Forms.DialogResult.No
+                    Me.Close()
+                End If
+            End Using
         Catch ex As Exception
             Misc.ShowExtError(ex.Message, ex.ToString)
 
