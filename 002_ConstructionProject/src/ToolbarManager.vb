@@ -55,7 +55,8 @@ Friend Class ToolbarManager
 
         ' Every existing control is removed, so buttons left from an earlier load are not added a
         ' second time.
-        For Each ctrl In commandBar.Controls
+        For i As Integer = commandBar.Controls.Count To 1 Step -1
+            ctrl = commandBar.Controls(i)
             ctrl.Delete()
         Next
     End Sub
