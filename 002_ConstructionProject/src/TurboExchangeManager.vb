@@ -30,7 +30,7 @@ Public Class TurboExchangeManager
     Private Shared _conn As New SqlConnection()
     ''' <summary>
     ''' One connection is shared by all instances and reopened only when it is not Open; if opening
-    ''' fails, Connect leaves _conn as Nothing and that is what is returned.
+    ''' fails, Connect leaves _conn as Nothing and the open error is passed to the caller.
     ''' </summary>
     Public Shared ReadOnly Property Connection() As SqlConnection
         Get
@@ -68,6 +68,7 @@ Public Class TurboExchangeManager
         Catch ex As Exception
             If _conn IsNot Nothing Then _conn.Dispose()
             _conn = Nothing
+            Throw
         End Try
     End Sub
 
