@@ -186,7 +186,7 @@ Class MonteCarlo
                 Exit Sub
             End If
             setMonteCarloTasks()
-            If Not validateAllTasks() Then
+            If Not myCancel AndAlso Not validateAllTasks() Then
                 applicationObject.ScreenUpdating = True
                 applicationObject.CalculateProject()
                 applicationObject.Calculation = CalcMode
@@ -462,7 +462,7 @@ Class MonteCarlo
             'assigning calculated reserve lenghts to tasks
             For Each t In allTasks
                 CurrTask = t
-                If Not CurrTask.Summary Then
+                If CurrTask IsNot Nothing AndAlso Not CurrTask.Summary Then
                     ' Reserve-adjusted value is mean plus spread times reserve: mean 4800, spread
                     ' 960 and reserve 1.28 give 6028.8.
                     CurrTask.Duration = TaskHelper.FieldValue(CurrTask, SM.cfTRMPreciseDuration) + TaskHelper.FieldValue(CurrTask, SM.cfTRMDurationDisp) * SM.reserve
@@ -493,18 +493,18 @@ Class MonteCarlo
                     Dim ONEDAY As Integer = 480
                     resDur = CInt(resDur / ONEDAY) * ONEDAY
                     If resDur = 0 And TaskHelper.FieldValue(tmp_pmc, SM.cfTRMEstDuration) <> 0 Then
-                        CurrTask.Duration = 480
+                        resDur = 480
                     End If
                 End If
                 resDur = resDur - tmp_pmc.Duration
                 If SM.estimateBudg Then
-                    resCost = TaskHelper.FieldValue(tmp_pmc, SM.cfTRMCostDisp) + TaskHelper.FieldValue(tmp_pmc, SM.cfTRMCostDisp) * SM.reserve
+                    resCost = TaskHelper.FieldValue(tmp_pmc, SM.cfTRMPreciseCost) + TaskHelper.FieldValue(tmp_pmc, SM.cfTRMCostDisp) * SM.reserve
                 End If
                 Dim tmp_pmcReserve = applicationObject.ActiveProject.Tasks.Add(My.Resources.strings.TRM_RESERVETASKNAME)
                 tmp_pmcReserve.OutlineLevel = 1
                 tmp_pmcReserve.Start = applicationObject.ActiveProject.ProjectFinish
                 tmp_pmcReserve.Duration = IIf(resDur > 0, resDur, 0)
-                tmp_pmcReserve.Cost = IIf(tmp_pmc.Cost - resCost > 0, tmp_pmc.Cost - resCost, 0)
+                tmp_pmcReserve.Cost = IIf(resCost - tmp_pmc.Cost > 0, resCost - tmp_pmc.Cost, 0)
             End If
             'counting final number of iterations project is delayed
             If Not tmpDeadline Is Nothing Then
@@ -517,7 +517,7 @@ Class MonteCarlo
             If restoreOriginalState Then
                 For Each t In allTasks
                     CurrTask = t
-                    If Not CurrTask.Summary Then
+                    If CurrTask IsNot Nothing AndAlso Not CurrTask.Summary Then
                         CurrTask.Duration = tmp(CurrTask.Index).bckDuration
                         CurrTask.Cost = tmp(CurrTask.Index).bckCost
                     End If
