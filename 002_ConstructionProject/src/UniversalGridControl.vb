@@ -80,7 +80,7 @@ Public Class UniversalGridControl
         End Sub
 
         Public Sub dgv_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgv.CellClick
-            If dgv.Columns(e.ColumnIndex).DataPropertyName = UniversalGridColumn_Name Then
+            If e.RowIndex >= 0 AndAlso dgv.Columns(e.ColumnIndex).DataPropertyName = UniversalGridColumn_Name Then
                 Dim dr As DataRow = DirectCast(DirectCast(dgv.CurrentRow.DataBoundItem, DataRowView).Row, DataRow)
                 ' Toggles a summary row. The name must contain the current marker: "+" while
                 ' collapsed, "-" while expanded. For example, "+ Walls" with Collapsed=1 becomes
@@ -202,13 +202,15 @@ Public Class UniversalGridControl
     End Property
 
 #Region "Form events"
+    Private _keyForm As Form
     ''' <summary>
     ''' Unhooks the handlers so the form stops calling into the disposed control.
     ''' </summary>
     Private Sub UniversalGridControl_Disposed(sender As Object, e As System.EventArgs) Handles Me.Disposed
-        If Me.ParentForm IsNot Nothing Then
-            RemoveHandler Me.ParentForm.KeyDown, AddressOf UniversalGridControl_KeyDown
-            RemoveHandler Me.ParentForm.KeyPress, AddressOf UniversalGridControl_KeyPress
+        If _keyForm IsNot Nothing Then
+            RemoveHandler _keyForm.KeyDown, AddressOf UniversalGridControl_KeyDown
+            RemoveHandler _keyForm.KeyPress, AddressOf UniversalGridControl_KeyPress
+            _keyForm = Nothing
         End If
     End Sub
 
@@ -217,6 +219,7 @@ Public Class UniversalGridControl
         ' focused child does.
         AddHandler Me.ParentForm.KeyDown, AddressOf UniversalGridControl_KeyDown
         AddHandler Me.ParentForm.KeyPress, AddressOf UniversalGridControl_KeyPress
+        _keyForm = Me.ParentForm
 
         Me.ParentForm.KeyPreview = True
         RefreshGrid()
@@ -316,6 +319,7 @@ Public Class UniversalGridControl
         End If
         ' Bound after the captions and names have been rewritten, so the generated columns use the
         ' trimmed names.
+        Dim hadFirstVisibleColId As Boolean = FirstVisibleColId > -1
         dgv.DataSource = DataSource
         For Each column As DataGridViewColumn In dgv.Columns
             If UniversalGridSysColumn.List.Contains(column.DataPropertyName) Then
@@ -355,6 +359,9 @@ Public Class UniversalGridControl
                 End If
             End If
         Next
+        If Not hadFirstVisibleColId AndAlso FirstVisibleColId > -1 Then
+            dgv_DataBindingComplete(dgv, New DataGridViewBindingCompleteEventArgs(System.ComponentModel.ListChangedType.Reset))
+        End If
         RaiseEvent FormatGridEnd()
     End Sub
 
