@@ -9,6 +9,7 @@ Partial Public Class UniversalTreeControl
   Protected Property NameField As String = "Name"
 
   Protected utcTreeView As TreeView = Nothing
+  Private attachedForm As Form = Nothing
   Protected Sub New()
     InitializeComponent()
     Me.utcTreeView = Me.UtC_TreeControl1.utcTreeView
@@ -22,8 +23,9 @@ Partial Public Class UniversalTreeControl
     Dim tbl As New DataTable
     If Command IsNot Nothing Then
       Command.Parameters("ParentId").Value = ParentKey
-      Dim rdr = Command.ExecuteReader()
-      tbl.Load(rdr)
+      Using rdr = Command.ExecuteReader()
+        tbl.Load(rdr)
+      End Using
     End If
     DataSource = tbl
   End Sub
@@ -44,12 +46,12 @@ Partial Public Class UniversalTreeControl
 
     If tbl IsNot Nothing Then
       For Each row As DataRow In tbl.Rows
-        ' The type of the key column decides the test: integer keys keep rows whose parent is -1
-        ' or less, and other keys keep rows whose parent is an empty string.
+        ' At the root level the type of the key column decides the test: integer keys keep rows whose
+        ' parent is -1 or less, and other keys keep rows whose parent is an empty string.
         If tbl.Columns(Me.KeyField).DataType Is GetType(Integer) Then
-          If row(Me.ParentField) > -1 Then Continue For
+          If ParentNode Is Nothing AndAlso row(Me.ParentField) > -1 Then Continue For
         Else
-          If row(Me.ParentField) <> String.Empty Then Continue For
+          If ParentNode Is Nothing AndAlso row(Me.ParentField) <> String.Empty Then Continue For
         End If
 
         Dim node As TreeNode
@@ -97,9 +99,10 @@ Partial Public Class UniversalTreeControl
   End Property
 
   Private Sub UniversalTreeControl_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-    If Me.ParentForm IsNot Nothing Then
-      RemoveHandler Me.ParentForm.KeyDown, AddressOf UniversalTreeControl_KeyDown
-      RemoveHandler Me.ParentForm.KeyPress, AddressOf UniversalTreeControl_KeyPress
+    If attachedForm IsNot Nothing Then
+      RemoveHandler attachedForm.KeyDown, AddressOf UniversalTreeControl_KeyDown
+      RemoveHandler attachedForm.KeyPress, AddressOf UniversalTreeControl_KeyPress
+      attachedForm = Nothing
     End If
   End Sub
 
@@ -108,6 +111,7 @@ Partial Public Class UniversalTreeControl
   ''' again on Disposed.
   ''' </summary>
   Private Sub UniversalTreeControl_Load(sender As Object, e As EventArgs) Handles Me.Load
+    attachedForm = Me.ParentForm
     AddHandler Me.ParentForm.KeyDown, AddressOf UniversalTreeControl_KeyDown
     AddHandler Me.ParentForm.KeyPress, AddressOf UniversalTreeControl_KeyPress
     Me.ParentForm.KeyPreview = True
