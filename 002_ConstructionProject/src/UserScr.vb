@@ -29,7 +29,7 @@ Friend Class UserScr
         Dim sb As New StringBuilder
         Dim rndNumber As Integer
         For i = 1 To 100
-            rndNumber = SecureNext(0, CharSet.Length - 1)
+            rndNumber = SecureNext(0, CharSet.Length)
             salt += CharSet.Substring(rndNumber, 1)
         Next i
 
@@ -57,7 +57,7 @@ Friend Class UserScr
         Dim sb As New StringBuilder
         Dim rndNumber As Integer
         For i = 1 To 10
-            rndNumber = SecureNext(0, 60)
+            rndNumber = SecureNext(0, CharSet.Length)
             sb.Append(CharSet.Substring(rndNumber, 1))
         Next i
 
