@@ -171,10 +171,12 @@ Public Class VCAdapter
                 Try
                     workVar = t.GetField(vc.VisColumnField)
                 Catch ex As Exception
+                    workVar = 0
                 End Try
                 'Проверка на наличие уже подставленных значений
                 Dim isExist As Boolean = False
                 For Each tAssn As MSProject.Assignment In t.Assignments
+                    If tAssn.UniqueID = assn.UniqueID Then Continue For
                     If vc.IsGroup Then
                         If tAssn.Resource.Group = assn.Resource.Group Then isExist = True
                     Else
@@ -227,7 +229,7 @@ Public Class VCAdapter
                         ' Keeps only the leading numeric part of text such as "12,5 m3" when the
                         ' separator is a comma. Text without a leading number is logged and
                         ' nothing is written.
-                        Dim pattern As String = "^[0-9]+\" & decimalSeparator & "?[0-9]+"
+                        Dim pattern As String = "^[0-9]+(\" & decimalSeparator & "[0-9]+)?"
                         Dim validWorkVar As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(CStr(valueTowrite), pattern, System.Text.RegularExpressions.RegexOptions.IgnoreCase)
                         If validWorkVar.Value <> "" Then
                             valueTowrite = validWorkVar.Value
