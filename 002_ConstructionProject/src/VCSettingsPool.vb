@@ -61,8 +61,8 @@ Public Class VCSettingsPool : Inherits Dictionary(Of Microsoft.Office.Interop.MS
             End Try
         Next
         For Each vc As VisualColumn In writeableColumns
-            ' This loop has no error handling, so a duplicate field here is not caught.
-            Me.Add(vc.VisColumnField, vc)
+            ' A field that is already in the pool is skipped.
+            If Not Me.ContainsKey(vc.VisColumnField) Then Me.Add(vc.VisColumnField, vc)
         Next
     End Sub
 
