@@ -103,6 +103,7 @@ Public Class WebServiceManager
                 ' stored and gets updated, while status 0 with code 10 selects the add branch; any
                 ' other answer raises through ShowError.
                 Dim versions As String() = LoadConfig(confName, ownerId)
+                If versions Is Nothing Then Return
                 If versions(0) = 1 Then
                     resp = client.updateConfigData(SM.CurrentUser.SID, SM.ComputerID, destination, confName, content, ownerId, "", "", "")
                     If resp(0) = EnumWSResponse.WsError Then
@@ -121,9 +122,9 @@ Public Class WebServiceManager
                                 ShowError(resp(1))
                             End If
                         Case EnumConfigDestination.project.ToString
-                            ' Project configs are added under the active project's id from
-                            ' GetProjectId, not under the ownerId argument.
-                            resp = client.addProjectConfigData(SM.CurrentUser.SID, SM.ComputerID, GetProjectId(), content, confName, "", "", "")
+                            ' Project configs are added under ownerId, which defaults to the
+                            ' active project's id from GetProjectId.
+                            resp = client.addProjectConfigData(SM.CurrentUser.SID, SM.ComputerID, ownerId, content, confName, "", "", "")
                             If resp(0) = EnumWSResponse.WsError Then
                                 ShowError(resp(1))
                             End If
@@ -150,6 +151,7 @@ Public Class WebServiceManager
         ' fetched before the download.
         If cash <> ConfigManager.configsCollection(confName).version Or ConfigManager.configsCollection(confName).content Is Nothing Then
             Dim LoadResult = LoadConfig(confName, ownerId)
+            If LoadResult Is Nothing OrElse LoadResult(0) = 0 Then Return ConfigManager.configsCollection(confName).content
             ' The payload is Base64 of UTF-8 text, mirroring SaveConfig: "ab" travels as "YWI=".
             ' The reader also honours a byte order mark if one is present.
             Dim result = New StreamReader(New MemoryStream(Convert.FromBase64String(LoadResult(1))), Encoding.UTF8, True).ReadToEnd
@@ -208,6 +210,7 @@ Public Class WebServiceManager
                 If answ(0) = 0 AndAlso answ(1) <> 10 Then
                     ShowError(answ(1))
                 End If
+                If answ(0) = 0 Then Return String.Empty
                 Return answ(1)
             End Using
         Catch ex As System.Net.WebException
@@ -336,7 +339,7 @@ Public Class WebServiceManager
             ConfigManager.PulNormCollection(id) = New PulNormData(cash, result)
             Return result
         Else
-            Return ConfigManager.PulNormCollection(id).content
+            Return c
         End If
     End Function
 
@@ -424,13 +427,13 @@ Public Class WebServiceManager
             answ = ConfigManager.PulNormListCollection(pr)
         Else
             answ = GetPulNormList()
-            ConfigManager.PulNormListCollection.Add(pr, answ)
+            If answ IsNot Nothing Then ConfigManager.PulNormListCollection.Add(pr, answ)
         End If
         Dim result As New List(Of Object)
         ' answ(1) holds ids and answ(2) names, both joined by "::" and paired by position: "3::7"
         ' with "A::B" gives items (3, "A") and (7, "B"). The names list must have at least as many
         ' entries as the ids list.
-        If answ(1) <> "" Then
+        If answ IsNot Nothing AndAlso answ(1) <> "" Then
             Dim seps = New String() {"::"}
             Dim ids = answ(1).Split(seps, StringSplitOptions.None)
             Dim names = answ(2).Split(seps, StringSplitOptions.None)
