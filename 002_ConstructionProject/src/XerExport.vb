@@ -154,7 +154,7 @@ Public Class XerExport
         For Each task As Microsoft.Office.Interop.MSProject.Task In proj.Tasks
             ' Only tasks with outline children become WBS rows. Leaf tasks go to the TASK table
             ' instead.
-            If task.OutlineChildren.Count Then
+            If task IsNot Nothing AndAlso task.OutlineChildren.Count > 0 Then
                 indx += 1
                 WBSIDCorresp.Add(task.UniqueID.ToString, indx)
             End If
@@ -193,7 +193,7 @@ Public Class XerExport
         For Each tsk As Microsoft.Office.Interop.MSProject.Task In proj.Tasks
             ' Summary tasks are skipped here, so each task appears either as a WBS row or as a
             ' TASK row, never both.
-            If tsk.OutlineChildren.Count Then Continue For
+            If tsk Is Nothing OrElse tsk.OutlineChildren.Count > 0 Then Continue For
             taskData = New Dictionary(Of String, String)
             taskData("task_id") = tsk.ID.ToString
 
@@ -305,6 +305,7 @@ Public Class XerExport
             Dim udfValueWriter As New XerTableWriter(outStream, "UDFVALUE")
             'Перебор задач проекта
             For Each tsk As MSProject.Task In proj.Tasks
+                If tsk Is Nothing OrElse tsk.OutlineChildren.Count > 0 Then Continue For
                 'Перебираем пользовательские поля, добавляя для каждого поля новую строку
                 For fieldIndx As Integer = 0 To userFields.Count - 1
                     Dim udfValueRow As New Dictionary(Of String, String)
@@ -355,10 +356,12 @@ Public Class XerExport
                 ' text passes through unchanged.
                 Dim writer As New IO.StreamWriter(sf.FileName, False, System.Text.Encoding.GetEncoding(1251))
 
-                save(prj, writer)
-
-                writer.Close()
-                writer.Dispose()
+                Try
+                    save(prj, writer)
+                Finally
+                    writer.Close()
+                    writer.Dispose()
+                End Try
             End If
 
         Catch exc As Exception
