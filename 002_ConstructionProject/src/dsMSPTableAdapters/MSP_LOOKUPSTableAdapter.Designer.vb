@@ -462,10 +462,12 @@ Namespace dsMSPTableAdapters
         
         Public Property SelectCommandTimeout() As Integer
             Get
-                Return Me.Adapter.SelectCommand.CommandTimeout
+                Return Me.CommandCollection(0).CommandTimeout
             End Get
             Set
-                Me.Adapter.SelectCommand.CommandTimeout = value
+                For Each cmd As Global.System.Data.SqlClient.SqlCommand In Me.CommandCollection
+                    cmd.CommandTimeout = value
+                Next
             End Set
         End Property
         
@@ -481,8 +483,10 @@ Namespace dsMSPTableAdapters
         Public Sub SetTransaction(ByVal _transaction As Global.System.Data.SqlClient.SqlTransaction)
             Me.Adapter.UpdateCommand.Connection = _transaction.Connection
             Me.Adapter.InsertCommand.Connection = _transaction.Connection
+            Me.Adapter.DeleteCommand.Connection = _transaction.Connection
             Me.Adapter.UpdateCommand.Transaction = _transaction
             Me.Adapter.InsertCommand.Transaction = _transaction
+            Me.Adapter.DeleteCommand.Transaction = _transaction
         End Sub
     End Class
     
