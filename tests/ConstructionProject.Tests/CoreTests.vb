@@ -5,7 +5,8 @@ Imports MSP = Microsoft.Office.Interop.MSProject
 
 ''' <summary>
 ''' Core rules of the add-in that need no server: the script splitter, the report period buckets,
-''' the local settings store, the norm pool built from an ARPS estimate and the exchange form's field columns.
+''' the local settings store, the norm pool built from an ARPS estimate, the exchange form's field columns and the
+''' estimate's measure optimizer.
 ''' </summary>
 Public Class CoreTests
 
@@ -125,5 +126,13 @@ Public Class CoreTests
         Assert.True(String.IsNullOrEmpty(sheet.GetCell(2, 3).Formula))
         Assert.Equal(4, coors.x)
         Assert.Equal(6, coors.y)
+    End Sub
+
+    <Fact>
+    Public Sub SmallVolumeInUpperCaseTonnesIsShownInKilograms()
+        Dim coeff As Double = 1, measure As String = Nothing
+        PPInterop.MeasureChecker.OptimizeMeasure(MSP.PjResourceTypes.pjResourceTypeMaterial, 0.005, 0.005, "Т", coeff, measure)
+        Assert.Equal(1000, coeff)
+        Assert.Equal("кг", measure)
     End Sub
 End Class
