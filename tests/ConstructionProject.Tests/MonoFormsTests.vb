@@ -288,6 +288,34 @@ Public Class MonoFormsTests
     End Sub
 
     ''' <summary>
+    ''' A new supplier (sand) chosen in the procurement manager for the concrete footings, whose
+    ''' concrete is its supplier and whose excavator crew works on it, is its only assignment marked
+    ''' as the supplier (Flag20).
+    ''' </summary>
+    <Fact>
+    Public Sub NewSupplierOfAProcurementIsItsOnlySupplier()
+        Dim task = App.ActiveProject.Tasks(3)
+        Using New DialogAnswerer(AddressOf Answer)
+            Call New Ribbon().Btn11_ConvertExistingToCP_Click(Nothing)
+        End Using
+        task.Text29 = DALREBEX_Constants.Text29_Procurement
+        task.Assignments(1).Flag20 = True
+        Dim crew = task.Assignments.Add(ResourceID:=1)
+        App.ActiveProject.Resources.Add("Sand").Type = MSProject.PjResourceTypes.pjResourceTypeMaterial
+
+        Using manager As New ProcManager
+            manager.Show()
+            manager.Button1_Change.PerformClick()
+            manager.SGrid_ProcChoice.SelectElement(manager.SGrid_ProcChoice.Rows(0).NestedRows(0).NestedRows(0).Cells(0))
+            GetType(ProcManager).GetMethod("TSMI2_ChngSupplier_Changed", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(manager, {Nothing, New ToolStripItemClickedEventArgs(New ToolStripMenuItem("Sand"))})
+        End Using
+
+        Assert.Equal({"Excavator crew", "Sand"}, task.Assignments.Cast(Of MSProject.Assignment)().Select(Function(a) a.ResourceName))
+        Assert.False(CBool(crew.Flag20))
+        Assert.True(CBool(task.Assignments(2).Flag20))
+    End Sub
+
+    ''' <summary>
     ''' A user typed into the users grid's empty row is saved to the users list; a second row with
     ''' the same login is refused, when the list is saved, with the list's message and the dialog
     ''' left open.
