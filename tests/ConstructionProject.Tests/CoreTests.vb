@@ -5,7 +5,7 @@ Imports MSP = Microsoft.Office.Interop.MSProject
 
 ''' <summary>
 ''' Core rules of the add-in that need no server: the script splitter, the report period buckets,
-''' the local settings store, the norm pool built from an ARPS estimate, the exchange form's field columns and the
+''' the local settings store, the norm pool built from an ARPS estimate, its code page, the exchange form's field columns and the
 ''' estimate's measure optimizer.
 ''' </summary>
 Public Class CoreTests
@@ -90,6 +90,34 @@ Public Class CoreTests
         Assert.Equal(ResourceBudget.ResProperties.ResKind_Machine, pool.GetCRByName("Экскаватор").Resource.Kind)
         Assert.Equal(5, pool.Resources.Count)
         Assert.Contains("Z-1", errors.ToString())
+    End Sub
+
+    ''' <summary>
+    ''' An estimate saved in code page 1251 is read in it, also by the first reader made while the
+    ''' shared code page was still 866.
+    ''' </summary>
+    <Fact>
+    Public Sub EstimateIn1251IsReadInItsOwnCodePage()
+        Dim path = IO.Path.GetTempFileName()
+        IO.File.WriteAllLines(path, {"1#АРПС#Prog#1.10",
+            "20#1#E01-01#м3#Разработка грунта#0#10#5#0#4#0#0#0#3#1#0#0#0#0#0#0#0#0#0#0#1#2#0#0#0"}, Encoding.GetEncoding(1251))
+        Smeta.ARPS._CodePage = 866
+        Dim mdl As New Smeta.ARPS(path, Nothing)
+        Dim names As New List(Of String)
+        Try
+            Assert.True(mdl.FindSmeta())
+            Dim rec = mdl.ReadNext()
+            While rec IsNot Nothing
+                If TypeOf rec Is Smeta.ARPSScheme.Position Then names.Add(CType(rec, Smeta.ARPSScheme.Position).Name)
+                rec = mdl.ReadNext()
+            End While
+        Finally
+            mdl.Close()
+            IO.File.Delete(path)
+            Smeta.ARPS._CodePage = 866
+        End Try
+
+        Assert.Equal({"Разработка грунта"}, names)
     End Sub
 
     <Fact>
