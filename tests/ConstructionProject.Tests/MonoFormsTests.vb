@@ -134,6 +134,27 @@ Public Class MonoFormsTests
     End Sub
 
     ''' <summary>
+    ''' The key resources written to the position's task (the estimate's document and the
+    ''' position's number on it) keep the other work of the resources not chosen (the machinist)
+    ''' beside the chosen worker.
+    ''' </summary>
+    <Fact>
+    Public Sub SmetaFavouriteResKeepsTheOtherWorkOnThePositionsTask()
+        Dim t = App.ActiveProject.Tasks.Add("Разработка грунта")
+        t.Text18 = "estОбъект"
+        t.Text19 = "1"
+        Run("SmetaFavouriteRes", Sub(f)
+                                     Dim d = TryCast(f, Smeta.LoadFavoriteResources)
+                                     If d Is Nothing Then Answer(f) : Return
+                                     d.ResourcesView.Cast(Of DataRowView)().Single(Function(r) CStr(r("Code")) = "1-100")("isFavoriteResource") = True
+                                     d.OK_Button.PerformClick()
+                                 End Sub)
+
+        Assert.Equal({"Разработка грунта", "Рабочий", "Прочие трудозатраты", "Прочая зароботная плата"},
+                     t.Assignments.Cast(Of MSProject.Assignment)().Select(Function(a) CStr(a.ResourceName)))
+    End Sub
+
+    ''' <summary>
     ''' The works of a construction task (the project made one, the task typed as such) open below
     ''' the task list with the details panel at its full height, listing the task and its resource;
     ''' the user assigns the subcontractor they ask for (a volume of 1 in the task's 3 days), then
