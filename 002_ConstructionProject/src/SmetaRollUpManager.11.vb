@@ -7,7 +7,7 @@ Partial Class SmetaRollUpManager
     Private Sub SaveResourceAssignmentsRolledUp(ByVal selTasksUID As List(Of Integer), Optional updateOnly As Boolean = False)
         For Each pjTaskUID As Integer In selTasksUID
             Dim t = pjTaskUID
-            Dim pjTask = CurPj.Tasks(pjTaskUID)
+            Dim pjTask = CurPj.Tasks.UniqueID(pjTaskUID)
             'Выделенную строку СМЕТЫ во вкладке Загрузка(проекта) надо исключить из выборки, чтобы не вызывать перезапись ресурсов в этой строке
             If RollUpTasksDS IsNot Nothing AndAlso RollUpTasksDS.RollUpTaskInfo.Where(Function(tinfo) tinfo.DALREBEXTaskUID = t).Any Then
                 Dim rowsPj = RollUpTasksDS.RollUpTasks.Where(Function(tsk) tsk.DALREBEXTaskUID = t)
