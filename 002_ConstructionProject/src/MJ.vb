@@ -79,7 +79,7 @@ Partial Public NotInheritable Class MJ
         Dim pattern As String = "^[0-9]+(\" & decSeparator & "[0-9]+)?"
         Dim match As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(value, pattern, System.Text.RegularExpressions.RegexOptions.IgnoreCase)
         If match.Value <> "" Then
-            Return CDec(match.Value)
+            Return Decimal.Parse(match.Value, PPInterop.PpCulture)
         Else
             Return 0
         End If
