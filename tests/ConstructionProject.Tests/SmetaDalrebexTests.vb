@@ -192,6 +192,35 @@ Public Class SmetaDalrebexTests
         Assert.False(ribbon.IsVisibleConvert(Nothing))
     End Sub
 
+    ''' <summary>
+    ''' In the estimate roll-up window, deleting the task of a construction-works row, once a task
+    ''' inserted above it has moved its ID away from its UniqueID, deletes that row's task and no
+    ''' other.
+    ''' </summary>
+    <Fact>
+    Public Sub RollUpWindowDeletesTheTaskOfTheChosenRow()
+        OpenExample(dir)
+        App.ActiveProject.ProjectSummaryTask.Flag18 = True
+        App.SelectTaskRow(2)
+        Call New Ribbon().Btn2_SMR_TaskConvert_Click(Nothing)
+        Calculate()
+        Dim workName = CStr(App.ActiveProject.Tasks(2).Name)
+        App.ActiveProject.Tasks.Add("Inserted", 2)
+
+        Using rm As New SmetaRollUpManager(New Smeta.UASTS(estimate))
+            SmetaRollUpManager.TaskGridReLoad(rm.wgProject)
+            Dim row = rm.wgProject.Rows(0).NestedRows(0).NestedRows.Cast(Of WinFrame.WinGrid.GridRow)().Single(Function(r) CStr(r.GetCellValue(rm.wgProject.Columns("TaskName"))) = workName)
+            rm.wgProject.SelectedElements.Add(row.Cells(0))
+            Using New DialogAnswerer(Sub(f) f.DialogResult = DialogResult.Yes)
+                rm.DeleteTaskToolStripMenuItem.PerformClick()
+            End Using
+        End Using
+
+        Dim names = App.ActiveProject.Tasks.Cast(Of MSProject.Task)().Select(Function(t) CStr(t.Name)).ToList()
+        Assert.Contains("Inserted", names)
+        Assert.DoesNotContain(workName, names)
+    End Sub
+
     ''' <summary>The values of a custom field's value list.</summary>
     Private Shared Function ValueList(field As MSProject.PjCustomField) As ISet(Of String)
         Dim values As New HashSet(Of String)
