@@ -97,6 +97,33 @@ Public Class JobsBTests
     End Sub
 
     ''' <summary>
+    ''' A field marked for the Primavera export gets a UDFVALUE row for each task of the TASK table
+    ''' and none for the summary task, which goes to the WBS table.
+    ''' </summary>
+    <Fact>
+    Public Sub XerExportWritesFieldValuesOnlyForTheTasksOfTheTaskTable()
+        OpenExample(dir)
+        Dim target = Path.Combine(dir, "out.xer")
+        Dim row = SM.FieldSettings.Rows.Add("ON", "Number5", "", Nothing, "OFF", Nothing, Nothing, Nothing, Nothing, ConstructionProject.My.Resources.ApplicationDependentStrings.YES)
+        Dim empty = SM.FieldSettings.Empty
+        SM.FieldSettings.Empty = False
+        Try
+            Run("TP_BTN_EXPORTXER", target)
+        Finally
+            SM.FieldSettings.Rows.Remove(row)
+            SM.FieldSettings.Empty = empty
+        End Try
+
+        Dim tables = File.ReadAllText(target, Encoding.GetEncoding(1251)).Replace(vbCr, "").Split({"%T" & vbTab}, StringSplitOptions.None)
+        Dim column = Function(table As String, field As String)
+                         Dim lines = tables.Single(Function(t) t.StartsWith(table & vbLf)).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+                         Dim i = Array.IndexOf(lines(1).Split(vbTab), field)
+                         Return lines.Where(Function(l) l.StartsWith("%R")).Select(Function(l) l.Split(vbTab)(i)).ToArray()
+                     End Function
+        Assert.Equal(column("TASK", "task_id"), column("UDFVALUE", "fk_id"))
+    End Sub
+
+    ''' <summary>
     ''' Import by e-mail opens the list of received documents even when no mail server is set up
     ''' (the port is read when the inbox is opened); a document received earlier and not loaded
     ''' yet, kept in the list's file as "Получить" writes it, is listed again.
