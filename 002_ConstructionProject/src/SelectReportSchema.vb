@@ -180,7 +180,7 @@ Public Class SelectReportSchema
                 cbResFilterList.Text = My.Resources.strings.EXCEL_EpReport_Flag_No
             End If
             Dim description As XmlNode = Entity.SelectSingleNode("Description")
-            If description IsNot Nothing Then tb_DescriptionContent.Text = description.InnerText
+            tb_DescriptionContent.Text = If(description IsNot Nothing, description.InnerText, "")
             Dim tsData As XmlNode = Entity.SelectSingleNode("TSData")
             If tsData IsNot Nothing Then
                 Dim showTSData As XmlNode = tsData.SelectSingleNode("ShowTSData")
@@ -282,6 +282,8 @@ Public Class SelectReportSchema
 
     Private Sub FillFilterList(Optional ByVal forRes As Object = False)
         Dim prj As MSProject.Project = application.ActiveProject
+        taskFilter.Items.Clear()
+        cbResFilterList.Items.Clear()
         If prj IsNot Nothing Then
             taskFilter.Items.Add(My.Resources.strings.EXCEL_EpReport_Flag_No)
             For Each filter As String In prj.TaskFilterList
@@ -662,9 +664,6 @@ Public Class SelectReportSchema
     Private Sub cbResFilterList_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbResFilterList.SelectedIndexChanged
         Dim SchemaName As String = GetSchemaName()
         If Not String.IsNullOrEmpty(SchemaName) Then
-            If cbResFilterList.Text = My.Resources.strings.EXCEL_EpReport_Flag_No Then
-                Exit Sub
-            End If
             _schema = Xschema.DocumentElement.SelectSingleNode("Schema[@ID=" & ExchangeSchema.XPathLiteral(SchemaName) & "]")
             Dim Entity As XmlNode = _schema.SelectSingleNode("Entity[@type='Task']")
             Dim ResFilter As XmlElement = Entity.SelectSingleNode("ResFilter")
