@@ -297,13 +297,13 @@ Public Class SelectSchema
         DialogResult = DialogResult.OK
         Close()
     End Sub
-    Private Sub ReturnValueScheme(rowIndex As Integer)
+    Private Sub ReturnValueScheme(rowIndex As Integer, columnIndex As Integer)
         If _dgvSchema_IsActive Then
-            If rowIndex = Sync.Index Then
+            If columnIndex = Sync.Index Then
                 dgvShemas.Rows(rowIndex).Cells(Sync.Index).Value = Not dgvShemas.Rows(rowIndex).Cells(Sync.Index).Value
             End If
         Else
-            If rowIndex = SyncReport.Index Then
+            If columnIndex = SyncReport.Index Then
                 dgvShemasReports.Rows(rowIndex).Cells(SyncReport.Index).Value = Not dgvShemasReports.Rows(rowIndex).Cells(SyncReport.Index).Value
             End If
         End If
@@ -338,14 +338,14 @@ Public Class SelectSchema
             Catch ioex As System.IO.IOException
                 Dim msg As System.IO.IOException = ioex
                 MsgBox(msg.Message)
-                ReturnValueScheme(e.RowIndex)
+                ReturnValueScheme(e.RowIndex, e.ColumnIndex)
             Catch unauthex As UnauthorizedAccessException
                 Dim msg As UnauthorizedAccessException = unauthex
                 MsgBox(msg.Message)
-                ReturnValueScheme(e.RowIndex)
+                ReturnValueScheme(e.RowIndex, e.ColumnIndex)
             End Try
         Else
-            ReturnValueScheme(e.RowIndex)
+            ReturnValueScheme(e.RowIndex, e.ColumnIndex)
             MsgBox(String.Format(My.Resources.strings.DOCSERVICES_FILENOTFOUND, SchemaPath))
         End If
     End Sub
@@ -374,14 +374,14 @@ Public Class SelectSchema
             Catch ioex As System.IO.IOException
                 Dim msg As System.IO.IOException = ioex
                 MsgBox(msg.Message)
-                ReturnValueScheme(e.RowIndex)
+                ReturnValueScheme(e.RowIndex, e.ColumnIndex)
             Catch unauthex As UnauthorizedAccessException
                 Dim msg As UnauthorizedAccessException = unauthex
                 MsgBox(msg.Message)
-                ReturnValueScheme(e.RowIndex)
+                ReturnValueScheme(e.RowIndex, e.ColumnIndex)
             End Try
         Else
-            ReturnValueScheme(e.RowIndex)
+            ReturnValueScheme(e.RowIndex, e.ColumnIndex)
             MsgBox(String.Format(My.Resources.strings.DOCSERVICES_FILENOTFOUND, SchemaPath))
         End If
     End Sub
