@@ -24,8 +24,9 @@ Class TPOther : Inherits TPModule
         ' Every dialog handler catches all exceptions and reports the full text through
         ' ShowExtError, so a failing form does not escape the ribbon callback.
         Try
-            Dim settingsForm As New SettingsMain()
-            settingsForm.ShowDialog()
+            Using settingsForm As New SettingsMain()
+                settingsForm.ShowDialog()
+            End Using
         Catch ex As Exception : ShowExtError("", ex.ToString) : End Try
     End Sub
     ''' <summary> Обработка нажатия кнопки выбора пользователя </summary>
