@@ -143,6 +143,23 @@ Public Class AddInMendsTests
         Assert.True(File.Exists(Path.Combine(dir, crew, "EXAMPLE_Foundation_Crews.xlsx")), String.Join("; ", seen))
     End Sub
 
+    ''' <summary>
+    ''' A detail request exports the selected task's form into the folder of the chosen file, named
+    ''' with the task's value of the request field.
+    ''' </summary>
+    <Fact>
+    Public Sub DetailRequestExportWritesItsDocumentInTheChosenFolder()
+        OpenExample(dir)
+        WriteSchemas()
+        File.WriteAllText(SM.ExcelSchemasPath, File.ReadAllText(SM.ExcelSchemasPath).Replace("GroupReport>", "DetalizationRequest>"))
+        MarkCrew()
+        App.SelectTaskRow(2)
+
+        Dim seen = Run("Excel_ExportToFile", AddressOf ChooseSchemaAndFile)
+
+        Assert.True(File.Exists(Path.Combine(dir, "Crews_plan_" & crew & ".xlsx")), String.Join("; ", seen))
+    End Sub
+
     ''' <summary>Runs the WBS export with the exchange forms' folder set to the test's folder.</summary>
     Private Function ExportByWbs() As List(Of String)
         Dim saved = SM.settingsStoreManager.GetItem("LFExFormFolder")
