@@ -150,6 +150,19 @@ Public Class JobsCTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Once the visual columns window is closed and the columns read again, the resource budget's
+    ''' calculations no longer reuse the calculator made for that reading.
+    ''' </summary>
+    <Fact>
+    Public Sub EditVisualColumnsLeavesNoCalculatorForLaterCalculations()
+        OpenExample(dir)
+
+        Run("TP_BTN_EDITVISCOLS", AddressOf CloseWindow)
+
+        Assert.False(SM.RBMKeepProjCalc)
+    End Sub
+
     ''' <summary>A file that holds no field set is refused by name.</summary>
     <Fact>
     Public Sub LoadFieldSetRefusesAFileThatIsNoFieldSet()
