@@ -163,4 +163,23 @@ Public Class CoreTests
         Assert.Equal(1000, coeff)
         Assert.Equal("кг", measure)
     End Sub
+
+    ''' <summary>
+    ''' In a form with a row per resource, a task's first group resource goes on the task's row and
+    ''' the next on a row of its own, as the time-scaled columns give them.
+    ''' </summary>
+    <Fact>
+    Public Sub TaskColumnsGiveEachGroupResourceOfATaskItsOwnRow()
+        Dim app As New MSP.Application
+        app.FileNew()
+        If PPInterop.application Is Nothing Then PPInterop.application = New MSP.Application
+        Dim t = app.ActiveProject.Tasks.Add("Стены")
+        Dim part As New TaskPart(New List(Of MSP.Task) From {t}, New FieldDesc("Text2", "Код", "String", "", "")) With {.IsMultiResource = True}
+        Dim values = {"Бригада 1", "Бригада 2"}.Select(Function(n, i) New TaskUsagePartValues With {.TaskUid = t.UniqueID, .ResGroupName = "Бригады", .ResUid = i + 1, .ResName = n}).ToList()
+        Dim sheet As New XSheet("TS")
+
+        part.InsertInto(sheet, New Coordinates(1, 2), values)
+
+        Assert.Equal({"Стены", "Бригада 1", "Бригада 2"}, {sheet.GetCell(2, 3).Value, sheet.GetCell(2, 4).Value, sheet.GetCell(3, 4)?.Value})
+    End Sub
 End Class
