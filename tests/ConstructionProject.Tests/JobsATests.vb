@@ -66,6 +66,26 @@ Public Class JobsATests
     End Sub
 
     ''' <summary>
+    ''' A task that levelling linked after another keeps its note of the link when the user then
+    ''' deletes that other task; removing the links passes over the deleted one and clears the note.
+    ''' </summary>
+    <Fact>
+    Public Sub RemovingLevellingLinksPassesOverAPredecessorDeletedSince()
+        Dim tasks = App.ActiveProject.Tasks
+        Dim later = tasks(4)
+        later.Manual = True
+        later.Start = #3/4/2025 8:00:00 AM#
+        later.Assignments.Add(4, 1)
+        Run("TP_BTN_RL_ADDLINKS", "Yes")
+        Assert.Equal("2", later.Text12)
+        tasks(2).Delete()
+
+        Run("TP_BTN_RL_DELLINKS", Nothing)
+
+        Assert.Equal("", later.Text12)
+    End Sub
+
+    ''' <summary>
     ''' The resource module's jobs want all its field settings: without them a filter job only
     ''' names the missing ones. With them a kind filter is applied to the resource sheet, a new
     ''' resource takes the filtered kind's name, and the reset job clears the filter.
