@@ -1632,6 +1632,7 @@ exitInfLoop:
             Catch ex As Exception : MsgBox(MsgFileOpenErr & vbNewLine & path.ToString)
             End Try
             If mdl Is Nothing Then Exit Sub
+            If Not mdl.IsSourceFormatOk() Then mdl.Close() : Exit Sub
             If Not RBImport.CheckLoadingSettings() Then mdl.Close() : Exit Sub
             Dim xmlFile As String = path + ".xml"
             If Not RB.XMLNormPool.ChooseSavePath(xmlFile) Then mdl.Close() : Exit Sub
@@ -1674,6 +1675,7 @@ exitInfLoop:
             Catch ex As Exception : MsgBox(MsgFileOpenErr & vbNewLine & path.ToString)
             End Try
             If mdl Is Nothing Then Exit Sub
+            If Not mdl.IsSourceFormatOk() Then mdl.Close() : Exit Sub
             If Not RBImport.CheckLoadingSettings() Then mdl.Close() : Exit Sub
             Dim xmlFile As String = path & ".xml"
             If Not RB.XMLNormPool.ChooseSavePath(xmlFile) Then mdl.Close() : Exit Sub
