@@ -41,14 +41,15 @@ Public Class FieldsPart
     End Sub
 
     ''' <summary>
-    ''' As Init; the resources without a group or subcontractor mark that TaskPart writes on rows of
-    ''' their own under each detail task get empty rows here too.
+    ''' As Init; the resources that TaskPart writes on rows of their own under each detail task (all but
+    ''' the first with a group or subcontractor mark, which shares the task's row) get empty rows here too.
     ''' </summary>
     Public Sub Init(ByVal partValueList As List(Of TaskUsagePartValues))
         Init()
         For Each t In _exportedTasks
             If t.Summary Then Continue For
-            _resRows(t.UniqueID) = partValueList.Where(Function(q) q.TaskUid = t.UniqueID AndAlso String.IsNullOrEmpty(q.ResGroupName) AndAlso Not q.isSubcontractor).Count
+            Dim own = partValueList.Where(Function(q) q.TaskUid = t.UniqueID)
+            _resRows(t.UniqueID) = own.Count - If(own.Any(Function(q) Not String.IsNullOrEmpty(q.ResGroupName) OrElse q.isSubcontractor), 1, 0)
         Next
     End Sub
 

@@ -564,6 +564,7 @@ Public Class TaskForm : Inherits ExchangeForm
                 If pTask.Summary Then Continue For
                 Dim IsSMR As Boolean = DALREBEX_Main.CheckInStr("CON,СМР,БМР", pTask.Text29)
                 Dim OtherGroupValues As New List(Of TaskUsagePartValues) 'А числа для контракторов отдельно - сортировка по возрастанию
+                Dim groupedRows As Integer = 0
                 For Each assign As Assignment In pTask.Assignments
                     ' The resource passed to the constructor is left out of the per-assignment
                     ' rows.
@@ -598,7 +599,8 @@ Public Class TaskForm : Inherits ExchangeForm
                             .isSubcontractor = isSubcontractor}
 
                         ' Rows that are neither in the group nor subcontractors are held back
-                        ' and appended after the task's other rows. Only these held-back rows
+                        ' and appended after the task's other rows. These held-back rows, and
+                        ' each grouped row after the task's first (which shares the task's row),
                         ' add to outLineNumber, which starts at the task count and is passed
                         ' to GantTotalsPart.
                         If groupName = "" AndAlso isSubcontractor = False Then
@@ -606,6 +608,8 @@ Public Class TaskForm : Inherits ExchangeForm
                             outLineNumber += 1
                         Else
                             taskUsage.PartValueList.Add(pvl)
+                            If groupedRows > 0 Then outLineNumber += 1
+                            groupedRows += 1
                         End If
                     End If
                 Next
