@@ -132,7 +132,7 @@ Partial Public Class TaskPart
                         Dim resCell As XCell = WriteCell(sheet, New Coordinates(coors.x, resY), taskValue.ResName, "String", IIf(isEmptyRes, "sTASKdRES", "sTASK"), resourceNR(CInt(resultPart)))
 
 
-                        If isEmptyRes Then
+                        If resY <> taskRowY Then
                             resCell.Row.outlineLevel = level + 1
                         End If
                         ' With the resource column at base x + 3, x - 2 is the resource UID column

@@ -181,5 +181,6 @@ Public Class CoreTests
         part.InsertInto(sheet, New Coordinates(1, 2), values)
 
         Assert.Equal({"Стены", "Бригада 1", "Бригада 2"}, {sheet.GetCell(2, 3).Value, sheet.GetCell(2, 4).Value, sheet.GetCell(3, 4)?.Value})
+        Assert.Equal(1, sheet.GetCell(3, 4).Row.outlineLevel)
     End Sub
 End Class
