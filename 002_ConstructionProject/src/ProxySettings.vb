@@ -21,8 +21,7 @@ Public Class ProxyControl
 
             'определение настроек прокси сервера из системных настроек
             Dim systemProxy As IWebProxy = WebRequest.GetSystemWebProxy
-            Dim target As New Uri("https://www.vendor.example")
-            Dim proxy As WebProxy = If(systemProxy.IsBypassed(target), Nothing, New WebProxy(systemProxy.GetProxy(target)))
+            Dim proxy As WebProxy = If(systemProxy.IsBypassed(request.RequestUri), Nothing, New WebProxy(systemProxy.GetProxy(request.RequestUri)))
             ' A saved IP always wins. The system proxy's host and port are shown only while no IP
             ' is saved, and only when the system proxy is not bypassed for the service address.
             If proxy IsNot Nothing AndAlso proxy.Address IsNot Nothing And String.IsNullOrEmpty(SM.ProxySet.IP) Then
