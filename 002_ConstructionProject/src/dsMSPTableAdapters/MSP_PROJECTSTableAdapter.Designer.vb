@@ -259,10 +259,10 @@ Namespace dsMSPTableAdapters
         '''</summary>
         Public Property SelectCommandTimeout() As Integer
             Get
-                Return Me.Adapter.SelectCommand.CommandTimeout
+                Return Me.CommandCollection(0).CommandTimeout
             End Get
             Set
-                Me.Adapter.SelectCommand.CommandTimeout = value
+                Me.CommandCollection(0).CommandTimeout = value
             End Set
         End Property
         
@@ -271,10 +271,13 @@ Namespace dsMSPTableAdapters
         '''</summary>
         Public Property UpdateCommandTimeout() As Integer
             Get
-                Return Me.Adapter.SelectCommand.CommandTimeout
+                Return Me.Adapter.InsertCommand.CommandTimeout
             End Get
             Set
-                Me.Adapter.UpdateCommand.CommandTimeout = value
+                Me.Adapter.InsertCommand.CommandTimeout = value
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.CommandTimeout = value
+                End If
             End Set
         End Property
         
@@ -282,9 +285,11 @@ Namespace dsMSPTableAdapters
         '''Update the connection and transaction on a SqlDataAdapter using the SqlTransaction object
         '''</summary>
         Public Sub SetTransaction(ByVal _transaction As Global.System.Data.SqlClient.SqlTransaction)
-            Me.Adapter.UpdateCommand.Connection = _transaction.Connection
+            If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                Me.Adapter.UpdateCommand.Connection = _transaction.Connection
+                Me.Adapter.UpdateCommand.Transaction = _transaction
+            End If
             Me.Adapter.InsertCommand.Connection = _transaction.Connection
-            Me.Adapter.UpdateCommand.Transaction = _transaction
             Me.Adapter.InsertCommand.Transaction = _transaction
         End Sub
     End Class
