@@ -169,6 +169,7 @@ Friend Class LocalCopyesOfEnterpriseFieldsSettingsStore(Of entityType)
                 enterpriseCFName = CStr(entColl.Value.Key)
                 item = CStr(entColl.Value.Value)
                 validateCF(item, field_id, FieldType)
+                newValue = String.Empty
                 If item <> String.Empty Then
                     newValue = GetField(tsrc, CType(field_id, MSProject.PjField))
                     SetField(tdst, CType(field_id, MSProject.PjField), newValue)
@@ -253,6 +254,7 @@ Friend Class LocalCopyesOfEnterpriseFieldsSettingsStore(Of entityType)
             ' local mode the collection is empty, so this part is skipped.
             validateCF(local_cf, localFieldId, MSProject.PjFieldType.pjTask)
             If local_cf <> String.Empty Then
+                cfValue = String.Empty
                 Try
                     cfValue = SrcTask.GetField(CType(localFieldId, MSProject.PjField))
                 Catch ex As Exception
