@@ -122,8 +122,8 @@ Public Class PSI
     End Property
 
     ''' <summary>
-    ''' This client is built with whatever PROJECT_SERVER_URI holds on first use and never
-    ''' rechecks it. Set the base address before the first call.
+    ''' This client is built with whatever PROJECT_SERVER_URI holds on first use and is
+    ''' repointed when the base address changes.
     ''' </summary>
     Public Shared ReadOnly Property ProjectSvc() As psiinterop.ProjectWS.Project
         Get
@@ -150,6 +150,11 @@ Public Class PSI
                 'specific credentials, this line should be done in the test
                 'method after the PSInterop Class has been instantiated.
                 projectWS.Credentials = CredentialCache.DefaultCredentials
+            End If
+
+            'If the URL_SERVER_URI has changed since instantiation, make sure it's right.
+            If projectWS.Url <> PROJECT_SERVER_URI + PROJECT_WEBSERVICE Then
+                projectWS.Url = PROJECT_SERVER_URI + PROJECT_WEBSERVICE
             End If
             Return (projectWS)
         End Get
@@ -333,8 +338,8 @@ Public Class PSI
         ''' <param name="projGuid">Project GUID of interest.</param>
         ''' <param name="dataStore">Which data store to aim for.</param>
         Public Shared Function ReadProjectStatus(ByVal projGuid As System.Guid, ByVal dataStore As ProjWS.DataStoreEnum) As ProjWS.ProjectDataSet
-            'Read the status from the working store first.
-            Dim projDS As ProjWS.ProjectDataSet = PSI.ProjectSvc.ReadProjectStatus(projGuid, ProjWS.DataStoreEnum.WorkingStore, _
+            'Read the status from the requested data store first.
+            Dim projDS As ProjWS.ProjectDataSet = PSI.ProjectSvc.ReadProjectStatus(projGuid, dataStore, _
                 String.Empty, 5)
 
             'Merge the project rows read from the requested data store.
@@ -346,7 +351,7 @@ Public Class PSI
             projDS.Project.Merge(PSI.ProjectSvc.ReadProjectStatus(projGuid, dataStore, _
                 String.Empty, 6).Project)
 
-            ' The set returned is the working-store object, with the merged rows added.
+            ' The set returned is read from the requested data store, with the merged rows added.
             Return projDS
         End Function
 
@@ -374,9 +379,12 @@ Public Class PSI
                 Dim ignoreEx = False
                 Dim psError As New PSClientError(ex)
                 Dim errors = psError.GetAllErrors()
+                If errors.Length = 0 Then
+                    ignoreEx = True
+                End If
                 For Each [error] In errors
-                    ' Any error id other than 1000 marks the fault for rethrowing. Only a
-                    ' fault whose errors are all 1000, or that lists no errors at all, is
+                    ' Any error id other than 1000 marks the fault for rethrowing, as does a
+                    ' fault that lists no errors. Only a fault whose errors are all 1000 is
                     ' swallowed, and the method then returns False.
                     If CInt([error].ErrId) <> 1000 Then
                         ignoreEx = True
