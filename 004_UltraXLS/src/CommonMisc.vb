@@ -14,6 +14,7 @@ Public Class CommonMisc
     Public Shared AppRegKey As String = "HKEY_CURRENT_USER\Software\Microsoft\Office\Excel\Addins\UltraXLS_Data"
 
     Private Shared _db As SqlClient.SqlConnection
+    Private Shared _dbConnStr As String
 
     Private Const UserFolder As String = "Пользователи"
 
@@ -38,7 +39,7 @@ Public Class CommonMisc
             My.Computer.Registry.SetValue(AppRegKey, "DirectoryExchange", value)
 
             'задаем папку для обмена при первом запуске
-            If IsFistRun Or ((_processorGlobalPath <> value) And value <> "") Then
+            If IsFistRun Or ((_processorGlobalPath <> $"{value}{Path.DirectorySeparatorChar}{UserFolder}{Path.DirectorySeparatorChar}") And value <> "") Then
                 ' Any database error, including db returning Nothing, is swallowed here. The
                 ' registry value written above is kept.
                 Try
@@ -131,12 +132,18 @@ Public Class CommonMisc
             Try
                 If String.IsNullOrEmpty(ConnectServer) Then Return Nothing
 
-                If IsNothing(_db) Then _db = New SqlClient.SqlConnection(ConnectionStr)
+                Dim connStr As String = ConnectionStr
 
-                If _db.ConnectionString <> ConnectionStr Then
+                If IsNothing(_db) Then
+                    _db = New SqlClient.SqlConnection(connStr)
+                    _dbConnStr = connStr
+                End If
+
+                If _dbConnStr <> connStr Then
                     If _db.State = ConnectionState.Open Then _db.Close()
 
-                    _db.ConnectionString = ConnectionStr
+                    _db.ConnectionString = connStr
+                    _dbConnStr = connStr
 
                 End If
 
@@ -247,7 +254,7 @@ Public Class CommonMisc
     End Property
 
     ''' <summary>
-    ''' Cached after the first read. If the lookup fails or finds no row, the fallback path has no
+    ''' Cached after the first read. If the lookup fails, finds no row or a NULL path, the fallback path has no
     ''' trailing separator, unlike the one built in DirectoryExchange.
     ''' </summary>
     Public Shared ReadOnly Property ProcessorGlobalPath As String
@@ -262,7 +269,8 @@ Public Class CommonMisc
                 cmd.CommandType = CommandType.Text
                 cmd.Parameters.AddWithValue("@Name", If(ProcessorName, ""))
 
-                _processorGlobalPath = cmd.ExecuteScalar.ToString
+                Dim res As Object = cmd.ExecuteScalar
+                _processorGlobalPath = If(IsDBNull(res), $"{DirectoryExchange}{Path.DirectorySeparatorChar}{UserFolder}", res.ToString)
 
             Catch ex As Exception
                 _processorGlobalPath = $"{DirectoryExchange}{Path.DirectorySeparatorChar}{UserFolder}"
