@@ -67,9 +67,10 @@ Public Class DateSpan
     Public Function AddToDate(ByVal d As DateTime) As DateTime
         AddToDate = d.Add(ts)
 
-        ' Month spans snap the result to the first of the month. For example, 15 Jan plus 59 days
+        ' Month spans snap the result to the first of the month. For example, 15 Jan plus 2 months
         ' is 15 Mar, which becomes 1 Mar.
         If ti = TimeIntervals.Month Then
+            AddToDate = d.AddMonths(((Me.d.Year - 1) * 12) + Me.d.Month - 1)
             AddToDate = New Date(AddToDate.Year, AddToDate.Month, 1)
         End If
     End Function
