@@ -28,6 +28,7 @@ Public Class BackgroundWorkerWithProgressInfo
         gr.TransformPoints(System.Drawing.Drawing2D.CoordinateSpace.Device, System.Drawing.Drawing2D.CoordinateSpace.Page, ptArray)
         ' Restored so the temporary Point unit does not stay on this Graphics.
         gr.PageUnit = oldPageUnit
+        gr.Dispose()
         Me.tf.Left = ptArray(0).X - 1
         Me.tf.Top = ptArray(0).Y - 1
         Me.tf.Width = ptArray(1).X
