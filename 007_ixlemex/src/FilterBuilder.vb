@@ -131,6 +131,7 @@ Public Class FilterBuilder
         If andOr = "" Then andOr = "And" Else andOr = logical(andOr)
         Dim Compare As String = CStr(row.Cells(FilterBuilder_Compare).Value)
         Dim Value As String = CStr(row.Cells(FilterBuilder_Value).Value)
+        If Value IsNot Nothing Then Value = Value.Replace("'", "''")
         Dim oper As ComparationOp
         ' A blank or missing comparison means equals.
         If Compare Is Nothing Or Compare = String.Empty Then _
