@@ -22,6 +22,7 @@ Public Class IPictureDisp
         Dim g As Graphics = Graphics.FromImage(b)
         g.FillRectangle(System.Drawing.Brushes.White, 0, 0, 16, 16)
         g.DrawImage(pImg, 0, 0, 16, 16)
+        g.Dispose()
         FromImage = CType(AxHost.GetIPictureFromPicture(b), stdole.IPictureDisp)
     End Function
 
@@ -31,6 +32,7 @@ Public Class IPictureDisp
         Dim B As New System.Drawing.Bitmap(16, 16)
         Dim g As Graphics = Graphics.FromImage(B)
         g.DrawImage(pImg, 0, 0, 16, 16)
+        g.Dispose()
         Dim x, y, z As Integer
         Dim c As System.Drawing.Color
         ' Mask value is 255 minus alpha. Opaque pixels turn black, fully transparent pixels turn
