@@ -30,7 +30,7 @@ Module Master_
                     ' back (True).
                     data.loaded = False
                 Case DialogResult.Retry
-                    stepN -= 1
+                    If stepN > 0 Then stepN -= 1
                     data.loaded = True
                 Case Else
                     Exit Do
