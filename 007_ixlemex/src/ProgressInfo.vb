@@ -39,7 +39,7 @@ Public Class ProgressInfo
 
     Private WithEvents updTimer As Threading.Timer
     ''' <summary>
-    ''' Shared, so every Start call uses the same reporter; Init clears it before each run.
+    ''' Shared, so each new form reads the reporter of the current run; Start sets a new one before each run.
     ''' </summary>
     Private Shared worker As New ProgressReporter
     Private logPath As String
@@ -68,9 +68,19 @@ Public Class ProgressInfo
     End Sub
     Private Sub UpdateProgress(ByVal stateInfo As Object)
         Try
-            ' stateInfo is the shared reporter, read late-bound; the form closes once the work
+            If Not Me.IsHandleCreated Then Return
+            If Me.InvokeRequired Then
+                Me.BeginInvoke(New Threading.TimerCallback(AddressOf UpdateProgress), stateInfo)
+                Return
+            End If
+
+            ' stateInfo is the reporter of this run, read late-bound; the form closes once the work
             ' sets Finished.
-            If stateInfo.Finished Then Me.Close()
+            If stateInfo.Finished Then
+                updTimer.Dispose()
+                Me.Close()
+                Return
+            End If
 
             ' Values outside the bar's range are skipped, so the bar keeps its last value.
             If stateInfo.ProgressPercentage >= ProgressBar1.Minimum And _
@@ -102,8 +112,9 @@ Public Class ProgressInfo
         ByVal workCompleatedMethod As WorkCompleatedHandler, _
         ByVal argument As Object)
 
-        worker.Init()
-        worker.workName = workName
+        Dim reporter As New ProgressReporter
+        reporter.workName = workName
+        worker = reporter
 
         Dim formThread As New Threading.Thread(AddressOf ShowForm)
 
@@ -116,13 +127,13 @@ Public Class ProgressInfo
         Try
 
             ' Blocks the calling thread until the work returns.
-            res = doWorkMethod.Invoke(argument, worker, e)
+            res = doWorkMethod.Invoke(argument, reporter, e)
 
         Catch ex As Exception
             err = ex.ToString
         End Try
 
-        worker.Finished = True
+        reporter.Finished = True
 
         If workCompleatedMethod Is Nothing Then
             ' With no completion handler, only a non-empty error is shown.
