@@ -399,10 +399,10 @@ Namespace dsMSPTableAdapters
         
         Public Property SelectCommandTimeout() As Integer
             Get
-                Return Me.Adapter.SelectCommand.CommandTimeout
+                Return Me.CommandCollection(0).CommandTimeout
             End Get
             Set
-                Me.Adapter.SelectCommand.CommandTimeout = value
+                Me.CommandCollection(0).CommandTimeout = value
             End Set
         End Property
         
