@@ -306,20 +306,22 @@ Namespace MSP_ASSNTableAdapters
         End Function
         
         ''' <summary>
-        ''' Seconds the select command may run before it is aborted. The value lives on that one
-        ''' command object, so it stays in effect for every later fill or read through this adapter
+        ''' Seconds the select commands may run before they are aborted. The value lives on those
+        ''' command objects, so it stays in effect for every later fill or read through this adapter
         ''' until set again.
         ''' </summary>
         Public Property SelectCommandTimeout() As Integer
             Get
                 ' Reads straight from the command, so the result reflects any value set elsewhere
                 ' on the same command, not only values set through this property.
-                Return Me.Adapter.SelectCommand.CommandTimeout
+                Return Me.CommandCollection(0).CommandTimeout
             End Get
             Set
                 ' SqlCommand treats 0 as no time limit and throws ArgumentException for a negative
                 ' value, so both rules pass through to callers of this setter.
-                Me.Adapter.SelectCommand.CommandTimeout = value
+                For Each cmd As Global.System.Data.SqlClient.SqlCommand In Me.CommandCollection
+                    cmd.CommandTimeout = value
+                Next
             End Set
         End Property
         
