@@ -40,13 +40,14 @@ Public Class PSITests
     End Function
 
     <Fact>
-    Public Sub ReadProjectStatusMergesTheRequestedStoreIntoTheWorkingCopy()
-        SoapReplies.AddDataSet(ProjectNs, "ReadProjectStatus", ProjectSet("working"))
+    Public Sub ReadProjectStatusMergesEveryReadOfTheRequestedStore()
+        SoapReplies.AddDataSet(ProjectNs, "ReadProjectStatus", ProjectSet("published"))
         SoapReplies.AddDataSet(ProjectNs, "ReadProjectStatus", ProjectSet("published A"))
         SoapReplies.AddDataSet(ProjectNs, "ReadProjectStatus", ProjectSet("published B"))
         Dim ds = PSI.Project.ReadProjectStatus(Guid.NewGuid(), DataStoreEnum.PublishedStore)
-        Assert.Equal({"working", "published A", "published B"}, ds.Project.Rows.Cast(Of ProjectDataSet.ProjectRow)().Select(Function(r) r.PROJ_NAME).ToArray())
+        Assert.Equal({"published", "published A", "published B"}, ds.Project.Rows.Cast(Of ProjectDataSet.ProjectRow)().Select(Function(r) r.PROJ_NAME).ToArray())
         Assert.Equal(3, SoapReplies.Calls.Count)
+        Assert.All(SoapReplies.Requests, Sub(r) Assert.Contains("<dataStore>PublishedStore</dataStore>", r))
     End Sub
 
     <Fact>

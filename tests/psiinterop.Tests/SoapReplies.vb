@@ -4,7 +4,8 @@ Imports System.Xml
 
 ''' <summary>
 ''' A transport for the tests: requests to psitest:// addresses never leave the process. Each
-''' call takes the next reply queued for its SOAP operation and records the operation name.
+''' call takes the next reply queued for its SOAP operation and records the operation name and
+''' the request's envelope.
 ''' </summary>
 Friend Class SoapReplies
     Implements IWebRequestCreate
@@ -12,6 +13,7 @@ Friend Class SoapReplies
     Friend Const BaseUri As String = "psitest://pwa/pwa"
     Private Shared ReadOnly replies As New Dictionary(Of String, Queue(Of String))
     Friend Shared ReadOnly Calls As New List(Of String)
+    Friend Shared ReadOnly Requests As New List(Of String)
 
     Shared Sub New()
         WebRequest.RegisterPrefix("psitest", New SoapReplies())
@@ -20,6 +22,7 @@ Friend Class SoapReplies
     Friend Shared Sub Reset()
         replies.Clear()
         Calls.Clear()
+        Requests.Clear()
     End Sub
 
     ''' <summary>Queues the inner XML of soap:Body for the next call of an operation.</summary>
@@ -99,6 +102,7 @@ Friend Class SoapReplies
             Dim operation = hdrs("SOAPAction").Trim(""""c)
             operation = operation.Substring(operation.LastIndexOf("/"c) + 1)
             Calls.Add(operation)
+            Requests.Add(Encoding.UTF8.GetString(body.ToArray()))
             If Not replies.ContainsKey(operation) OrElse replies(operation).Count = 0 Then
                 Throw New InvalidOperationException("no reply queued for " & operation)
             End If
