@@ -66,5 +66,8 @@ Public Class PSITests
 
         SoapReplies.AddFault("ReadProjectEntities", 1030)
         Assert.Throws(Of Web.Services.Protocols.SoapException)(Function() PSI.Project.Published(uid))
+
+        SoapReplies.AddFault("ReadProjectEntities")
+        Assert.Throws(Of Web.Services.Protocols.SoapException)(Function() PSI.Project.Published(uid))
     End Sub
 End Class

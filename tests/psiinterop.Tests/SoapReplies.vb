@@ -52,9 +52,10 @@ Friend Class SoapReplies
         AddResult(ns, operation, xml.Substring(8, xml.Length - 17))
     End Sub
 
-    Friend Shared Sub AddFault(operation As String, errorId As Integer)
+    Friend Shared Sub AddFault(operation As String, ParamArray errorIds() As Integer)
         Add(operation, "<soap:Fault><faultcode>soap:Server</faultcode><faultstring>server fault</faultstring>" &
-            $"<detail><errinfo><general><class name=""Project""><error ID=""{errorId}"" Name=""E{errorId}""/></class></general></errinfo></detail></soap:Fault>")
+            "<detail><errinfo><general><class name=""Project"">" &
+            String.Concat(errorIds.Select(Function(id) $"<error ID=""{id}"" Name=""E{id}""/>")) & "</class></general></errinfo></detail></soap:Fault>")
     End Sub
 
     Private Function Create(uri As Uri) As WebRequest Implements IWebRequestCreate.Create
