@@ -17,6 +17,7 @@ Public Class PSITests
     Public Sub ClientsFollowAServerChange()
         Dim admin = PSI.AdminSvc
         Dim login = PSI.LoginSvc
+        Dim project = PSI.ProjectSvc
         Assert.Equal(SoapReplies.BaseUri & "/_vti_bin/psi/Admin.asmx", admin.Url)
         Assert.Equal(SoapReplies.BaseUri & "/_vti_bin/psi/queuesystem.asmx", PSI.QueueSvc.Url)
 
@@ -24,6 +25,7 @@ Public Class PSITests
         Assert.Same(admin, PSI.AdminSvc)
         Assert.Equal("psitest://other/pwa/_vti_bin/psi/Admin.asmx", PSI.AdminSvc.Url)
         Assert.Equal("psitest://other/pwa/_vti_bin/psi/resource.asmx", PSI.ResourceSvc.Url)
+        Assert.Equal("psitest://other/pwa/_vti_bin/psi/project.asmx", PSI.ProjectSvc.Url)
         Assert.NotSame(login, PSI.LoginSvc)
         Assert.Equal("psitest://other/pwa/_vti_bin/psi/LoginWindows.asmx", PSI.LoginSvc.Url)
     End Sub
