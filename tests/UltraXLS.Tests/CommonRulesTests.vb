@@ -8,6 +8,7 @@ Public Class CommonRulesTests
         Assert.Equal(59, span.TotalDays)
         Assert.Equal(2, CInt(span(TimeIntervals.Month)))
         Assert.Equal(New Date(2024, 3, 1), span.AddToDate(New Date(2024, 1, 15)))
+        Assert.Equal(New Date(2024, 3, 1), span.AddToDate(New Date(2024, 1, 1)))
     End Sub
 
     <Fact>
