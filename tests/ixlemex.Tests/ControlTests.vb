@@ -32,6 +32,12 @@ Public Class ControlTests
         Assert.Equal({"Бетон", "Кирпич облицовочный"}, t.DefaultView.Cast(Of DataRowView)().Select(Function(r) CStr(r("Name"))).OrderBy(Function(s) s))
         fb.ClearFilter()
         Assert.Equal(3, t.DefaultView.Count)
+
+        t.Rows.Add("Цемент в'яжучий", "т")
+        fb.Rows.Clear()
+        fb.Rows.Add(Nothing, "Наименование", "содержит", "в'яж")
+        t.DefaultView.RowFilter = fb.Filter
+        Assert.Equal({"Цемент в'яжучий"}, t.DefaultView.Cast(Of DataRowView)().Select(Function(r) CStr(r("Name"))))
     End Sub
 
     <Fact>
