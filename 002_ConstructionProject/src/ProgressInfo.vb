@@ -15,11 +15,13 @@ Public Class ProgressInfo
     Public Delegate Sub CancelHandler()
     Public Delegate Function DoWorkHandler(ByVal argument As Object, ByVal worker As ProgressReporter, ByVal e As DoWorkEventArgs) As Object
     ''' <summary>
-    ''' Shared: every window and every Start call use the same reporter and cancel method, so Start
-    ''' reinitialises them for each run.
+    ''' Shared, so each new window takes the reporter and cancel method of the current run; Start sets
+    ''' a new reporter for each run.
     ''' </summary>
     Private Shared WorkCancelMethod As CancelHandler
     Private Shared worker As ProgressReporter = New ProgressReporter()
+    Private reporter As ProgressReporter = worker
+    Private cancelMethod As CancelHandler = WorkCancelMethod
 
     Public Sub New()
 
@@ -45,7 +47,7 @@ Public Class ProgressInfo
     End Sub
 
     Private Sub updTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles updTimer.Tick
-        updateProgress(worker)
+        updateProgress(reporter)
     End Sub
 
     Private Sub updateProgress(ByVal stateInfo As Object)
@@ -72,9 +74,9 @@ Public Class ProgressInfo
     ''' Sets the flag the work has to poll, then calls the optional cancel method given to Start.
     ''' </summary>
     Private Sub cancelButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CancelExecButton.Click
-        worker.CancellationPending = True
-        If WorkCancelMethod IsNot Nothing Then
-            WorkCancelMethod.Invoke()
+        reporter.CancellationPending = True
+        If cancelMethod IsNot Nothing Then
+            cancelMethod.Invoke()
         End If
     End Sub
 
@@ -84,7 +86,9 @@ Public Class ProgressInfo
     ''' e.Cancel.
     ''' </summary>
     Public Shared Sub Start(ByVal workName As String, ByVal doWorkMethod As DoWorkHandler, ByVal workCompletedMethod As WorkCompletedHandler, ByVal argument As Object, Optional cancelMethod As CancelHandler = Nothing)
-        worker.Init(workName)
+        Dim reporter As New ProgressReporter()
+        reporter.Init(workName)
+        worker = reporter
         WorkCancelMethod = cancelMethod
         Dim thread As Thread = New Thread(New ThreadStart(AddressOf ShowForm))
         thread.Start()
@@ -92,11 +96,11 @@ Public Class ProgressInfo
         Dim err As String = ""
         Dim e As DoWorkEventArgs = New DoWorkEventArgs(argument)
         Try
-            result = doWorkMethod.Invoke(argument, worker, e)
+            result = doWorkMethod.Invoke(argument, reporter, e)
         Catch ex As Exception
             err = ex.ToString
         End Try
-        worker.Finished = True
+        reporter.Finished = True
 
         ' Without a completion handler, a non-empty error is shown here; with one, the handler
         ' receives the error text instead.
