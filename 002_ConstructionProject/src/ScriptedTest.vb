@@ -114,7 +114,7 @@ Class ScriptedTest
         addCommand(New ShowMsg)
         addCommand(New OpenProject)
         addCommand(New CloseProject)
-        addCommand(New RbmCalfenbeNia)
+        addCommand(New RbmCalcProject)
         addCommand(New SmetaLoad)
         addCommand(New SmetaLoadNorms)
         addCommand(New NewProject)
@@ -208,7 +208,7 @@ Class ScriptedTest
             Return "new"
         End Function
     End Class
-    Public Class RbmCalfenbeNia : Inherits ef
+    Public Class RbmCalcProject : Inherits ef
         Public Overrides Sub exec(argv() As String)
             Modules.ResourceBudget.Calculate(False, False, False)
         End Sub
