@@ -1,9 +1,9 @@
 Public Class ResourceManager
     Private ugcPool As ResourcePoolControl
-    Private ugfenbeNia As MSProjectResourcesControl
+    Private ugcProject As MSProjectResourcesControl
 
     Private WithEvents ugcPoolGrid As DataGridView
-    Private WithEvents ugfenbeNiaGrid As DataGridView
+    Private WithEvents ugcProjectGrid As DataGridView
 
     Private spAdapter As New dsResourceManagerTableAdapters.SPAdapter
 
@@ -67,11 +67,11 @@ Public Class ResourceManager
         ' Assigning the WithEvents field hooks the pool grid's DoubleClick to bAddRes_Click.
         ugcPoolGrid = ugcPool.dgv
 
-        ugfenbeNia = New MSProjectResourcesControl
-        projectPanel.Controls.Add(ugfenbeNia)
-        ugfenbeNia.Dock = DockStyle.Fill
+        ugcProject = New MSProjectResourcesControl
+        projectPanel.Controls.Add(ugcProject)
+        ugcProject.Dock = DockStyle.Fill
         ' Assigning the WithEvents field hooks the project grid's DoubleClick to bDelRes_Click.
-        ugfenbeNiaGrid = ugfenbeNia.dgv
+        ugcProjectGrid = ugcProject.dgv
 
         ProjectCode = New ProjectProperties(PPInterop.application.ActiveProject).Code
         ' These replace the Id/Name members set in the designer and must match the fields of the
@@ -144,20 +144,20 @@ Public Class ResourceManager
         Dim os As ResourcePoolControl.Resource = ugcPool.ResourcePool_Get()
         If Not os Is Nothing Then
             ' A resource is refused if either its code or its name is already in the project.
-            If ugfenbeNia.ResourceExists(os.Code, os.Name) Then
+            If ugcProject.ResourceExists(os.Code, os.Name) Then
                 MsgBox("Ресурс с таким кодом или наименованиме уже добавлен")
             Else
-                ugfenbeNia.AddResource(os.Code, os.Name, os.Type, os.Measure)
+                ugcProject.AddResource(os.Code, os.Name, os.Type, os.Measure)
             End If
         End If
     End Sub
 
-    Private Sub bDelRes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bDelRes.Click, ugfenbeNiaGrid.DoubleClick
-        ugfenbeNia.DelResource()
+    Private Sub bDelRes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bDelRes.Click, ugcProjectGrid.DoubleClick
+        ugcProject.DelResource()
     End Sub
 
     Private Sub Save()
-        ugfenbeNia.Save()
+        ugcProject.Save()
     End Sub
 
     Private Sub btnSelectProject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectProject.Click
