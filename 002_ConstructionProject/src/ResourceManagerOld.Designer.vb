@@ -43,7 +43,7 @@ Partial Class ResourceManagerOld
 		Me.colCId = New System.Windows.Forms.DataGridViewTextBoxColumn()
 		Me.colCTypeId = New System.Windows.Forms.DataGridViewTextBoxColumn()
 		Me.colCUid = New System.Windows.Forms.DataGridViewTextBoxColumn()
-		Me.colFenbeNiaId = New System.Windows.Forms.DataGridViewTextBoxColumn()
+		Me.colCProjectId = New System.Windows.Forms.DataGridViewTextBoxColumn()
 		Me.colCName = New System.Windows.Forms.DataGridViewTextBoxColumn()
 		Me.colCTypeName = New System.Windows.Forms.DataGridViewTextBoxColumn()
 		Me.Label1 = New System.Windows.Forms.Label()
@@ -265,7 +265,7 @@ Partial Class ResourceManagerOld
 		Me.dgvCurrentRes.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
 		Me.dgvCurrentRes.BackgroundColor = System.Drawing.SystemColors.Window
 		Me.dgvCurrentRes.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-		Me.dgvCurrentRes.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colCId, Me.colCTypeId, Me.colCUid, Me.colFenbeNiaId, Me.colCName, Me.colCTypeName})
+		Me.dgvCurrentRes.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colCId, Me.colCTypeId, Me.colCUid, Me.colCProjectId, Me.colCName, Me.colCTypeName})
 		Me.dgvCurrentRes.Dock = System.Windows.Forms.DockStyle.Fill
 		Me.dgvCurrentRes.Location = New System.Drawing.Point(694, 139)
 		Me.dgvCurrentRes.Margin = New System.Windows.Forms.Padding(4)
@@ -301,13 +301,13 @@ Partial Class ResourceManagerOld
 		Me.colCUid.ReadOnly = True
 		Me.colCUid.Visible = False
 		'
-		'colFenbeNiaId
+		'colCProjectId
 		'
-		Me.colFenbeNiaId.DataPropertyName = "ProjectId"
-		Me.colFenbeNiaId.HeaderText = "ProjectId"
-		Me.colFenbeNiaId.Name = "colFenbeNiaId"
-		Me.colFenbeNiaId.ReadOnly = True
-		Me.colFenbeNiaId.Visible = False
+		Me.colCProjectId.DataPropertyName = "ProjectId"
+		Me.colCProjectId.HeaderText = "ProjectId"
+		Me.colCProjectId.Name = "colCProjectId"
+		Me.colCProjectId.ReadOnly = True
+		Me.colCProjectId.Visible = False
 		'
 		'colCName
 		'
@@ -461,7 +461,7 @@ Partial Class ResourceManagerOld
 	Friend WithEvents colCId As DataGridViewTextBoxColumn
 	Friend WithEvents colCTypeId As DataGridViewTextBoxColumn
 	Friend WithEvents colCUid As DataGridViewTextBoxColumn
-	Friend WithEvents colFenbeNiaId As DataGridViewTextBoxColumn
+	Friend WithEvents colCProjectId As DataGridViewTextBoxColumn
 	Friend WithEvents colCName As DataGridViewTextBoxColumn
 	Friend WithEvents colCTypeName As DataGridViewTextBoxColumn
 	Friend WithEvents TableLayoutPanel3 As TableLayoutPanel

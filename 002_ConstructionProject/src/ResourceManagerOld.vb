@@ -83,7 +83,7 @@ Public Class ResourceManagerOld
     Private Sub DelResource(sender As Object, e As EventArgs) Handles dgvCurrentRes.DoubleClick, bDelRes.Click
         ' Rows read from the open plan in Load get no ProjectId, so a zero here marks a resource
         ' already in the plan; only rows taken from the pool can be moved back.
-        If dgvCurrentRes.CurrentCell Is Nothing OrElse dgvCurrentRes.CurrentRow.Cells(colFenbeNiaId.Name).Value = 0 Then
+        If dgvCurrentRes.CurrentCell Is Nothing OrElse dgvCurrentRes.CurrentRow.Cells(colCProjectId.Name).Value = 0 Then
             Return
         End If
 
