@@ -129,7 +129,7 @@ Partial Public Class SqlSynch
                 Try
                     dur = PPInterop.application.DateDifference(destTask.Start, finish, destTask.Calendar)
                 Catch ex As Exception
-                    dur = PPInterop.application.DateDifference(destTask.Start, finish) 'BUG #68212: RecalcPlan. Невозможно рассчитать календарную длительность
+                    dur = PPInterop.application.DateDifference(destTask.Start, finish) 'RecalcPlan. Невозможно рассчитать календарную длительность
                 End Try
                 If (dur > 0) Then destTask.Duration = dur
             End If
@@ -165,7 +165,7 @@ Partial Public Class SqlSynch
                             If CInt(assn.ResourceType) = MSProject.PjResourceTypes.pjResourceTypeWork Then perhourOrDay = 60
 
                             timeScaleData = assn.TimeScaleData(CDate(r.TD_START), CDate(r.TD_FINISH), MSProject.PjAssignmentTimescaledData.pjAssignmentTimescaledActualWork, MSProject.PjTimescaleUnit.pjTimescaleDays, 1)
-                            'BUG #76548. Изменения в
+                            'Изменения в
                             If r.ASSN_ACT_WORK = 0 Then
                                 Exit For
                             End If

@@ -670,7 +670,6 @@ FunctionExit:
                     If Not Blocks.ContainsKey(outBlockName) Then
                         row("Status") = "Не найдена группа '" + outBlockName + "'"
 
-                        ' BUG #7441
                         RevertBlockGroupName(inBlockName, connectType)
 
                         Continue For
@@ -681,7 +680,6 @@ FunctionExit:
                     If Not outBlock.OutTasks.ContainsKey(inBlockName) Then
                         row("Status") = "В группе '" + outBlockName + "' не найдена исходящая задача для '" + inBlockName + "'"
 
-                        ' BUG #7441
                         RevertBlockGroupName(inBlockName, connectType)
 
                         Continue For
@@ -691,7 +689,6 @@ FunctionExit:
                     row("TaskNoOut") = outTask.ID.ToString
                     row("TaskNameOut") = outTask.Name
 
-                    ' BUG #7441
                     RevertBlockGroupName(inBlockName, connectType)
 
                     Try
@@ -1005,7 +1002,6 @@ FunctionExit:
 		Return templ2
 	End Function
 
-    ' BUG 4004 start
     Private Sub ApplyNorms(ByVal SrcTask As MSP.Task)
         Dim SrcProdVol As Double
         Dim SrcCost As String = String.Empty
@@ -1019,7 +1015,6 @@ FunctionExit:
             ApplyWeightCoeff(SrcTask.Duration, SrcTask.Cost, PPInterop.application.ActiveProject.ProjectSummaryTask)
         End If
     End Sub
-    ' BUG 4004 end
 
 	Private Sub ApplyWeightCoeff(ByVal SummaryDuration As Double, ByVal SummaryCost As Double, ByVal SummaryTask As MSP.Task)
 		Dim newDuration As Double
@@ -1265,7 +1260,7 @@ FunctionExit:
 				Else
 					modifyAllTasksDurations = False
 				End If
-				ApplyNorms(SrcTask) ' BUG 4004 start
+				ApplyNorms(SrcTask)
 				AddAuxiliaryTasks(SrcTask)
 				Dim tskPosition As String = String.Empty
 				If SM.Position_FieldId > 0 Then
@@ -1517,12 +1512,10 @@ FunctionExit:
 								Next
 								DALREBEX_Main.FValueScaleAfterTaskGroupInsert(SrcTask, SrcDuration)
 
-								' BUG #5875 starts
 								DDeadline = SrcTask.Finish
 								DDeadline = DDeadline.AddDays(1)
 
 								SrcTask.Deadline = DDeadline
-								' BUG #5875 end
 							End If
 						End If
 					Catch ex As Exception
