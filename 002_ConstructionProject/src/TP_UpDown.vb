@@ -1090,10 +1090,8 @@ FunctionExit:
 	''' success. AutoLinkTasks and ScreenUpdating are put back on every exit path.
 	''' </summary>
 	Private Function CreateSubProject(ByVal Subproject As Boolean) As Integer
-		'#5092 start
 		Dim Enable_AutoLinkTasks = PPInterop.application.ActiveProject.AutoLinkTasks
 		PPInterop.application.ScreenUpdating = False
-		'#5092 end
 
 		Try
 			CreateSubProject = -1
@@ -1130,10 +1128,8 @@ FunctionExit:
 					PPInterop.application.Projects(projName).Activate()
 				Else
 					MsgBox("Project не может открыть файл '" & prjPath & "\" & subProjName & "'")
-					'#5092 start
 					PPInterop.application.ActiveProject.AutoLinkTasks = Enable_AutoLinkTasks
 					PPInterop.application.ScreenUpdating = True
-					'#5092 end
 					Exit Function
 				End If
 			Else
@@ -1145,10 +1141,8 @@ FunctionExit:
 			If Not Subproject Then prjPath = My.Computer.FileSystem.SpecialDirectories.Temp
 			Dim cfList As New Dictionary(Of Integer, String)
 			If Not CopyFieldsInList(SM.TaskCustomFields, SM.CustomFields, PPInterop.application.ActiveCell.Task, cfList) Then
-				'#5092 start
 				PPInterop.application.ActiveProject.AutoLinkTasks = Enable_AutoLinkTasks
 				PPInterop.application.ScreenUpdating = True
-				'#5092 end
 				Exit Function
 			End If
 
@@ -1168,10 +1162,8 @@ FunctionExit:
 				' A blank row in the task list aborts creation.
 				If tsk Is Nothing Then
 					MsgBox(My.Resources.messages.Empty_row)
-					'#5092 start
 					PPInterop.application.ActiveProject.AutoLinkTasks = Enable_AutoLinkTasks
 					PPInterop.application.ScreenUpdating = True
-					'#5092 end
 					Exit Function
 				End If
 				If tsk.Project = SrcProjName Then
@@ -1185,7 +1177,7 @@ FunctionExit:
 			srcProjSummaryTask = PPInterop.application.ActiveCell.Task.Parent.ProjectSummaryTask
 			'
 
-			'#4853 - избавляемся от Application.EnterpriseFieldGetMultiline (и вообще, от -Get-)
+			'Избавляемся от Application.EnterpriseFieldGetMultiline (и вообще, от -Get-)
 			If SM.cfProjEPS <> String.Empty Then srcProjEPS = PPInterop.application.ActiveCell.Task.Parent.ProjectSummaryTask.GetField(SM.ProjEPSFieldId)
 			If SM.cfProjResp <> String.Empty Then srcProjResp = PPInterop.application.ActiveCell.Task.Parent.ProjectSummaryTask.GetField(SM.ProjRespFieldId)
 
