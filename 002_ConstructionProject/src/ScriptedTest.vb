@@ -4,7 +4,7 @@ Imports Microsoft.Office.Interop.MSProject
 ''' <summary>Simple scripting language to test and suck stupid bugs out of your VSTO</summary>
 Class ScriptedTest
     ''' <summary>To inherit by each new command</summary>
-    Public MustInherit Class ef
+    Public MustInherit Class ScriptCommand
         ''' <summary>Access to new script-created command</summary>
         Public interpreter As ScriptedTest
         ''' <summary>Executes current command</summary>
@@ -26,7 +26,7 @@ Class ScriptedTest
             logger().Log(msgText, taskId, msgType, skipStack, interpreter.logTag)
         End Sub
     End Class
-    Private cmdList As New Generic.Dictionary(Of String, ef) ' List of all defined commands
+    Private cmdList As New Generic.Dictionary(Of String, ScriptCommand) ' List of all defined commands
     Private logger As CalcLogger ' A current calculation object
     Private silent As Boolean ' No windows
     Private workdir As String ' Starting directory
@@ -154,7 +154,7 @@ Class ScriptedTest
                 ' command is only logged and the next line still runs.
                 Exit While
             End If
-            Dim cmd As ef = cmdList(com)
+            Dim cmd As ScriptCommand = cmdList(com)
             Try
                 cmd.exec(currentCommand)
             Catch ex As Exception
@@ -169,13 +169,13 @@ Class ScriptedTest
     End Sub
     ''' <summary>Assign interpreter to command and put them to command list</summary>
     ''' <param name="cmd">an instance of inherited class used as a command</param>
-    Private Sub addCommand(cmd As ef)
+    Private Sub addCommand(cmd As ScriptCommand)
         ' This must come first, because logger() and Log read through interpreter, which is
         ' Nothing until it is set.
         cmd.setInterpreter(Me)
         cmdList.Add(cmd.Command(), cmd)
     End Sub
-    Public Class ShowMsg : Inherits ef
+    Public Class ShowMsg : Inherits ScriptCommand
         Public Overrides Sub exec(argv() As String)
             MsgBox(argv(1))
         End Sub
@@ -183,7 +183,7 @@ Class ScriptedTest
             Return "msgbox"
         End Function
     End Class
-    Public Class OpenProject : Inherits ef
+    Public Class OpenProject : Inherits ScriptCommand
         Public Overrides Sub exec(argv() As String)
             application.FileOpenEx(interpreter.Path(argv(1)))
         End Sub
@@ -191,7 +191,7 @@ Class ScriptedTest
             Return "open"
         End Function
     End Class
-    Public Class CloseProject : Inherits ef
+    Public Class CloseProject : Inherits ScriptCommand
         Public Overrides Sub exec(argv() As String)
             ' pjPromptSave asks about unsaved changes, so this command can wait on the user.
             application.FileCloseEx(PjSaveType.pjPromptSave)
@@ -200,7 +200,7 @@ Class ScriptedTest
             Return "close"
         End Function
     End Class
-    Public Class NewProject : Inherits ef
+    Public Class NewProject : Inherits ScriptCommand
         Public Overrides Sub exec(argv() As String)
             application.FileNew
         End Sub
@@ -208,7 +208,7 @@ Class ScriptedTest
             Return "new"
         End Function
     End Class
-    Public Class RbmCalcProject : Inherits ef
+    Public Class RbmCalcProject : Inherits ScriptCommand
         Public Overrides Sub exec(argv() As String)
             Modules.ResourceBudget.Calculate(False, False, False)
         End Sub
@@ -216,7 +216,7 @@ Class ScriptedTest
             Return "rbm_calc"
         End Function
     End Class
-    Public Class SmetaLoad : Inherits ef
+    Public Class SmetaLoad : Inherits ScriptCommand
         Public Overrides Sub exec(argv() As String)
             Modules.ModuleSmeta.LoadSmetaTest(argv(1))
         End Sub
@@ -224,7 +224,7 @@ Class ScriptedTest
             Return "smeta_load"
         End Function
     End Class
-    Public Class SmetaLoadNorms : Inherits ef
+    Public Class SmetaLoadNorms : Inherits ScriptCommand
         Public Overrides Sub exec(argv() As String)
             Dim arpsFile As New Smeta.ARPS(interpreter.Path(argv(1)), Nothing)
             Dim el As New TP_Smeta.ErrorLog
@@ -236,7 +236,7 @@ Class ScriptedTest
             Return "smeta_load_norms"
         End Function
     End Class
-    Public Class SetTaskField : Inherits ef
+    Public Class SetTaskField : Inherits ScriptCommand
         Public Overrides Sub exec(argv() As String)
             ' argv(1) must parse as an Integer for Tasks.Item. The value in argv(3) is passed on
             ' as text.
@@ -246,7 +246,7 @@ Class ScriptedTest
             Return "set_task_field"
         End Function
     End Class
-    Public Class CheckTaskField : Inherits ef
+    Public Class CheckTaskField : Inherits ScriptCommand
         Public Overrides Sub exec(argv() As String)
             ' The arguments are task index, field name, expected value and tolerance.
             Dim val As Double = TaskHelper.GetFieldValue(application.ActiveProject.Tasks.Item(Integer.Parse(argv(1))), argv(2))
@@ -265,7 +265,7 @@ Class ScriptedTest
             Return "check_task_field"
         End Function
     End Class
-    Public Class CheckAssnField : Inherits ef
+    Public Class CheckAssnField : Inherits ScriptCommand
         Public Overrides Sub exec(argv() As String)
             ' The arguments are task index, resource name, field name, expected value and
             ' tolerance. The first assignment whose resource name matches exactly, case included,
@@ -289,7 +289,7 @@ Class ScriptedTest
             Return "check_assn_field"
         End Function
     End Class
-    Public Class RunRBMTest : Inherits ef
+    Public Class RunRBMTest : Inherits ScriptCommand
         Public Overrides Sub exec(argv() As String)
             ConstructionProject.ResourceBudget.Test.TestModule(logger)
         End Sub
@@ -297,7 +297,7 @@ Class ScriptedTest
             Return "run_rbm_test"
         End Function
     End Class
-    Public Class LoadForm : Inherits ef
+    Public Class LoadForm : Inherits ScriptCommand
         Public Overrides Sub exec(argv() As String)
             Dim file As String = interpreter.Path(argv(1))
 
@@ -308,7 +308,7 @@ Class ScriptedTest
             Return "load_form"
         End Function
     End Class
-    Public Class ExecScript : Inherits ef
+    Public Class ExecScript : Inherits ScriptCommand
         Public Overrides Sub exec(argv() As String)
             Dim file As String = interpreter.Path(argv(1))
             ' The nested script has its own command list, workdir and logTag but shares this
@@ -321,7 +321,7 @@ Class ScriptedTest
             Return "exec"
         End Function
     End Class
-    Public Class LoadCFSettings : Inherits ef
+    Public Class LoadCFSettings : Inherits ScriptCommand
         Public Overrides Sub exec(argv() As String)
             Dim file As String = interpreter.Path(argv(1))
             If SM.FieldSettings.LoadFromXMl(file, "CustomFieldSet", False) Then Modules.VisualColumns.LoadSettings() Else SM.CustomFieldSetExeption(file)
@@ -330,7 +330,7 @@ Class ScriptedTest
             Return "load_custom_fields"
         End Function
     End Class
-    Public Class ShowLog : Inherits ef
+    Public Class ShowLog : Inherits ScriptCommand
         Public Overrides Sub exec(argv() As String)
             With logger.PrepareLogWindow
                 .showModuleSelector = True
@@ -341,7 +341,7 @@ Class ScriptedTest
             Return "show_log"
         End Function
     End Class
-    Public Class ChangeDir : Inherits ef
+    Public Class ChangeDir : Inherits ScriptCommand
         Public Overrides Sub exec(argv() As String)
             ' The value is stored as given and is not passed through Path, so a relative argument
             ' is not resolved against the current directory.
@@ -351,7 +351,7 @@ Class ScriptedTest
             Return "cd"
         End Function
     End Class
-    Public Class SetVerbosity : Inherits ef
+    Public Class SetVerbosity : Inherits ScriptCommand
         Public Overrides Sub exec(argv() As String)
             ' argv(1) must parse as a Byte, and the next line uses it as an index into lvlTitles.
             GlobalLogger.LogLevel = Byte.Parse(argv(1))
@@ -361,7 +361,7 @@ Class ScriptedTest
             Return "set_verbosity"
         End Function
     End Class
-    Public Class Echo : Inherits ef
+    Public Class Echo : Inherits ScriptCommand
         Public Overrides Sub exec(argv() As String)
             ' Only the first argument is logged, so text with spaces must be quoted. A missing
             ' argument throws, and Run logs the exception.
