@@ -110,7 +110,7 @@ Public Class DataSetTests
 
     <Fact>
     Public Sub DeletingARowRaisesBothDeleteEvents()
-        Dim ds As New SvfenbeNia.ProjectDataSet
+        Dim ds As New SvcProject.ProjectDataSet
         Dim seen As New List(Of String)
         AddHandler ds.Assignment.AssignmentRowDeleting, Sub(s, e) seen.Add("deleting " & e.Action.ToString)
         AddHandler ds.Assignment.AssignmentRowDeleted, Sub(s, e) seen.Add("deleted " & e.Action.ToString)

@@ -1,7 +1,7 @@
-namespace SvfenbeNia {
+namespace SvcProject {
     
     [System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0")]
-    [System.ServiceModel.ServiceContractAttribute(Namespace="http://schemas.microsoft.com/office/project/server/webservices/Project/", ConfigurationName="SvfenbeNia.Project")]
+    [System.ServiceModel.ServiceContractAttribute(Namespace="http://schemas.microsoft.com/office/project/server/webservices/Project/", ConfigurationName="SvcProject.Project")]
     public interface Project {
         
         [System.ServiceModel.OperationContractAttribute(Action="http://schemas.microsoft.com/office/project/server/webservices/Project/QueueUpdateProjectImpacts", ReplyAction="*")]

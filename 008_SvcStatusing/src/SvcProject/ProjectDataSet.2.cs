@@ -8,7 +8,7 @@
 // </auto-generated>
 //------------------------------------------------------------------------------
 
-namespace SvfenbeNia {
+namespace SvcProject {
     
     
     /// <summary>

@@ -1,4 +1,4 @@
-namespace SvfenbeNia {
+namespace SvcProject {
     
     
     /// <summary>

@@ -1,4 +1,4 @@
-namespace SvfenbeNia {
+namespace SvcProject {
     
     [System.CodeDom.Compiler.GeneratedCodeAttribute("svcutil", "4.0.30319.17929")]
     [System.ComponentModel.DesignerCategoryAttribute("code")]

@@ -1,4 +1,4 @@
-namespace SvfenbeNia {
+namespace SvcProject {
     
     [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0")]
     [System.Runtime.Serialization.DataContractAttribute(Name="SyncEntityUidType", Namespace="http://schemas.microsoft.com/office/project/server/webservices/Project/")]
@@ -29,7 +29,7 @@ namespace SvfenbeNia {
     public partial class QueueImportTaskListsRequest {
         
         [System.ServiceModel.MessageBodyMemberAttribute(Namespace="http://schemas.microsoft.com/office/project/server/webservices/Project/", Order=0)]
-        public SvfenbeNia.TaskListImportInfo[] taskListImportInfo;
+        public SvcProject.TaskListImportInfo[] taskListImportInfo;
         
         public QueueImportTaskListsRequest() {
         }
@@ -42,7 +42,7 @@ namespace SvfenbeNia {
     public partial class QueueImportTaskListsResponse {
         
         [System.ServiceModel.MessageBodyMemberAttribute(Namespace="http://schemas.microsoft.com/office/project/server/webservices/Project/", Order=0)]
-        public SvfenbeNia.ImportResult[] QueueImportTaskListsResult;
+        public SvcProject.ImportResult[] QueueImportTaskListsResult;
         
         public QueueImportTaskListsResponse() {
         }
@@ -69,7 +69,7 @@ namespace SvfenbeNia {
     public partial class ReadProjectListByDepartmentResponse {
         
         [System.ServiceModel.MessageBodyMemberAttribute(Namespace="http://schemas.microsoft.com/office/project/server/webservices/Project/", Order=0)]
-        public SvfenbeNia.ProjectDataSet ReadProjectListByDepartmentResult;
+        public SvcProject.ProjectDataSet ReadProjectListByDepartmentResult;
         
         public ReadProjectListByDepartmentResponse() {
         }

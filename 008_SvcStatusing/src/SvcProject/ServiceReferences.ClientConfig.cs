@@ -1,4 +1,4 @@
-namespace SvfenbeNia {
+namespace SvcProject {
     
     
     public partial class ProjectDataSet : System.Data.DataSet {
