@@ -10,8 +10,8 @@ namespace SvcProject {
         [System.ServiceModel.OperationContractAttribute(Action="http://schemas.microsoft.com/office/project/server/webservices/Project/CreateWssListSyncedProject", ReplyAction="*")]
         System.Guid CreateWssListSyncedProject(SyncDataSet syncDataSet, string projectName);
         
-        [System.ServiceModel.OperationContractAttribute(Action="http://schemas.microsoft.com/office/project/server/webservices/Project/SynfenbeNiaWithWss", ReplyAction="*")]
-        void SynfenbeNiaWithWss(System.Guid syncEntityUid, SyncEntityUidType syncEntityUidType);
+        [System.ServiceModel.OperationContractAttribute(Action="http://schemas.microsoft.com/office/project/server/webservices/Project/SyncProjectWithWss", ReplyAction="*")]
+        void SyncProjectWithWss(System.Guid syncEntityUid, SyncEntityUidType syncEntityUidType);
         
         [System.ServiceModel.OperationContractAttribute(Action="http://schemas.microsoft.com/office/project/server/webservices/Project/ReadProjectSyncSettings", ReplyAction="*")]
         SyncDataSet ReadProjectSyncSettings(System.Guid[] syncEntityUids, SyncEntityUidType syncEntityUidType, bool includeMappingData);

@@ -31,8 +31,8 @@ namespace SvcProject {
             return base.Channel.CreateWssListSyncedProject(syncDataSet, projectName);
         }
         
-        public void SynfenbeNiaWithWss(System.Guid syncEntityUid, SyncEntityUidType syncEntityUidType) {
-            base.Channel.SynfenbeNiaWithWss(syncEntityUid, syncEntityUidType);
+        public void SyncProjectWithWss(System.Guid syncEntityUid, SyncEntityUidType syncEntityUidType) {
+            base.Channel.SyncProjectWithWss(syncEntityUid, syncEntityUidType);
         }
         
         public SyncDataSet ReadProjectSyncSettings(System.Guid[] syncEntityUids, SyncEntityUidType syncEntityUidType, bool includeMappingData) {
