@@ -7,21 +7,21 @@ namespace SvcProject {
             [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")]
             public event AssignmentRowChangeEventHandler AssignmentRowDeleting {
                 add {
-                    AssignmentRowChangeEventHandler current = this.ms;
+                    AssignmentRowChangeEventHandler current = this.assignmentRowDeleting;
                     AssignmentRowChangeEventHandler previous;
                     do {
                         previous = current;
                         AssignmentRowChangeEventHandler combined = (AssignmentRowChangeEventHandler)System.Delegate.Combine(previous, value);
-                        current = System.Threading.Interlocked.CompareExchange(ref this.ms, combined, previous);
+                        current = System.Threading.Interlocked.CompareExchange(ref this.assignmentRowDeleting, combined, previous);
                     } while (current != previous);
                 }
                 remove {
-                    AssignmentRowChangeEventHandler current = this.ms;
+                    AssignmentRowChangeEventHandler current = this.assignmentRowDeleting;
                     AssignmentRowChangeEventHandler previous;
                     do {
                         previous = current;
                         AssignmentRowChangeEventHandler reduced = (AssignmentRowChangeEventHandler)System.Delegate.Remove(previous, value);
-                        current = System.Threading.Interlocked.CompareExchange(ref this.ms, reduced, previous);
+                        current = System.Threading.Interlocked.CompareExchange(ref this.assignmentRowDeleting, reduced, previous);
                     } while (current != previous);
                 }
             }
@@ -29,21 +29,21 @@ namespace SvcProject {
             [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")]
             public event AssignmentRowChangeEventHandler AssignmentRowDeleted {
                 add {
-                    AssignmentRowChangeEventHandler current = this.mt;
+                    AssignmentRowChangeEventHandler current = this.assignmentRowDeleted;
                     AssignmentRowChangeEventHandler previous;
                     do {
                         previous = current;
                         AssignmentRowChangeEventHandler combined = (AssignmentRowChangeEventHandler)System.Delegate.Combine(previous, value);
-                        current = System.Threading.Interlocked.CompareExchange(ref this.mt, combined, previous);
+                        current = System.Threading.Interlocked.CompareExchange(ref this.assignmentRowDeleted, combined, previous);
                     } while (current != previous);
                 }
                 remove {
-                    AssignmentRowChangeEventHandler current = this.mt;
+                    AssignmentRowChangeEventHandler current = this.assignmentRowDeleted;
                     AssignmentRowChangeEventHandler previous;
                     do {
                         previous = current;
                         AssignmentRowChangeEventHandler reduced = (AssignmentRowChangeEventHandler)System.Delegate.Remove(previous, value);
-                        current = System.Threading.Interlocked.CompareExchange(ref this.mt, reduced, previous);
+                        current = System.Threading.Interlocked.CompareExchange(ref this.assignmentRowDeleted, reduced, previous);
                     } while (current != previous);
                 }
             }

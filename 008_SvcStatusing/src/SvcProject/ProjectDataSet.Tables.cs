@@ -520,9 +520,9 @@ namespace SvcProject {
             private System.Data.DataColumn columnMOD_DATE;
             private System.Data.DataColumn columnCREATED_DATE;
             
-            private AssignmentRowChangeEventHandler ms;
+            private AssignmentRowChangeEventHandler assignmentRowDeleting;
             
-            private AssignmentRowChangeEventHandler mt;
+            private AssignmentRowChangeEventHandler assignmentRowDeleted;
 
             [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")]
             public AssignmentDataTable() {
@@ -715,16 +715,16 @@ namespace SvcProject {
             [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")]
             protected override void OnRowDeleting(System.Data.DataRowChangeEventArgs e) {
                 base.OnRowDeleting(e);
-                if ((this.ms != null)) {
-                    this.ms(this, new AssignmentRowChangeEvent(((AssignmentRow)(e.Row)), e.Action));
+                if ((this.assignmentRowDeleting != null)) {
+                    this.assignmentRowDeleting(this, new AssignmentRowChangeEvent(((AssignmentRow)(e.Row)), e.Action));
                 }
             }
 
             [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")]
             protected override void OnRowDeleted(System.Data.DataRowChangeEventArgs e) {
                 base.OnRowDeleted(e);
-                if ((this.mt != null)) {
-                    this.mt(this, new AssignmentRowChangeEvent(((AssignmentRow)(e.Row)), e.Action));
+                if ((this.assignmentRowDeleted != null)) {
+                    this.assignmentRowDeleted(this, new AssignmentRowChangeEvent(((AssignmentRow)(e.Row)), e.Action));
                 }
             }
         }
