@@ -219,21 +219,21 @@ namespace SvcStatusing {
             [global::System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")]
             public event AssignmentRowChangeEventHandler AssignmentRowDeleting {
                 add {
-                    AssignmentRowChangeEventHandler current = this.za;
+                    AssignmentRowChangeEventHandler current = this.assignmentRowDeleting;
                     AssignmentRowChangeEventHandler previous;
                     do {
                         previous = current;
                         AssignmentRowChangeEventHandler combined = ((AssignmentRowChangeEventHandler)(System.Delegate.Combine(previous, value)));
-                        current = System.Threading.Interlocked.CompareExchange(ref this.za, combined, previous);
+                        current = System.Threading.Interlocked.CompareExchange(ref this.assignmentRowDeleting, combined, previous);
                     } while (((object)(current)) != ((object)(previous)));
                 }
                 remove {
-                    AssignmentRowChangeEventHandler current = this.za;
+                    AssignmentRowChangeEventHandler current = this.assignmentRowDeleting;
                     AssignmentRowChangeEventHandler previous;
                     do {
                         previous = current;
                         AssignmentRowChangeEventHandler reduced = ((AssignmentRowChangeEventHandler)(System.Delegate.Remove(previous, value)));
-                        current = System.Threading.Interlocked.CompareExchange(ref this.za, reduced, previous);
+                        current = System.Threading.Interlocked.CompareExchange(ref this.assignmentRowDeleting, reduced, previous);
                     } while (((object)(current)) != ((object)(previous)));
                 }
             }
@@ -241,21 +241,21 @@ namespace SvcStatusing {
             [global::System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")]
             public event AssignmentRowChangeEventHandler AssignmentRowDeleted {
                 add {
-                    AssignmentRowChangeEventHandler current = this.zb;
+                    AssignmentRowChangeEventHandler current = this.assignmentRowDeleted;
                     AssignmentRowChangeEventHandler previous;
                     do {
                         previous = current;
                         AssignmentRowChangeEventHandler combined = ((AssignmentRowChangeEventHandler)(System.Delegate.Combine(previous, value)));
-                        current = System.Threading.Interlocked.CompareExchange(ref this.zb, combined, previous);
+                        current = System.Threading.Interlocked.CompareExchange(ref this.assignmentRowDeleted, combined, previous);
                     } while (((object)(current)) != ((object)(previous)));
                 }
                 remove {
-                    AssignmentRowChangeEventHandler current = this.zb;
+                    AssignmentRowChangeEventHandler current = this.assignmentRowDeleted;
                     AssignmentRowChangeEventHandler previous;
                     do {
                         previous = current;
                         AssignmentRowChangeEventHandler reduced = ((AssignmentRowChangeEventHandler)(System.Delegate.Remove(previous, value)));
-                        current = System.Threading.Interlocked.CompareExchange(ref this.zb, reduced, previous);
+                        current = System.Threading.Interlocked.CompareExchange(ref this.assignmentRowDeleted, reduced, previous);
                     } while (((object)(current)) != ((object)(previous)));
                 }
             }

@@ -937,9 +937,9 @@ namespace SvcStatusing {
             private System.Data.DataColumn columnMOD_DATE;
             private System.Data.DataColumn columnCREATED_DATE;
             
-            private AssignmentRowChangeEventHandler za;
+            private AssignmentRowChangeEventHandler assignmentRowDeleting;
             
-            private AssignmentRowChangeEventHandler zb;
+            private AssignmentRowChangeEventHandler assignmentRowDeleted;
 
             [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")]
             public AssignmentDataTable() {
@@ -1132,16 +1132,16 @@ namespace SvcStatusing {
             [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")]
             protected override void OnRowDeleting(System.Data.DataRowChangeEventArgs e) {
                 base.OnRowDeleting(e);
-                if ((this.za != null)) {
-                    this.za(this, new AssignmentRowChangeEvent(((AssignmentRow)(e.Row)), e.Action));
+                if ((this.assignmentRowDeleting != null)) {
+                    this.assignmentRowDeleting(this, new AssignmentRowChangeEvent(((AssignmentRow)(e.Row)), e.Action));
                 }
             }
 
             [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")]
             protected override void OnRowDeleted(System.Data.DataRowChangeEventArgs e) {
                 base.OnRowDeleted(e);
-                if ((this.zb != null)) {
-                    this.zb(this, new AssignmentRowChangeEvent(((AssignmentRow)(e.Row)), e.Action));
+                if ((this.assignmentRowDeleted != null)) {
+                    this.assignmentRowDeleted(this, new AssignmentRowChangeEvent(((AssignmentRow)(e.Row)), e.Action));
                 }
             }
         }
