@@ -162,9 +162,9 @@ namespace SvcStatusing {
             private System.Data.DataColumn columnTB_BASE_WORK;
             private System.Data.DataColumn columnWSS_LISTITEM_UID;
             
-            private TasksRowChangeEventHandler vx;
+            private TasksRowChangeEventHandler tasksRowDeleting;
             
-            private TasksRowChangeEventHandler vy;
+            private TasksRowChangeEventHandler tasksRowDeleted;
 
             [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")]
             public TasksDataTable() {
@@ -369,16 +369,16 @@ namespace SvcStatusing {
             [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")]
             protected override void OnRowDeleting(System.Data.DataRowChangeEventArgs e) {
                 base.OnRowDeleting(e);
-                if ((this.vx != null)) {
-                    this.vx(this, new TasksRowChangeEvent(((TasksRow)(e.Row)), e.Action));
+                if ((this.tasksRowDeleting != null)) {
+                    this.tasksRowDeleting(this, new TasksRowChangeEvent(((TasksRow)(e.Row)), e.Action));
                 }
             }
 
             [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")]
             protected override void OnRowDeleted(System.Data.DataRowChangeEventArgs e) {
                 base.OnRowDeleted(e);
-                if ((this.vy != null)) {
-                    this.vy(this, new TasksRowChangeEvent(((TasksRow)(e.Row)), e.Action));
+                if ((this.tasksRowDeleted != null)) {
+                    this.tasksRowDeleted(this, new TasksRowChangeEvent(((TasksRow)(e.Row)), e.Action));
                 }
             }
 

@@ -17,10 +17,10 @@ namespace SvcStatusing {
             [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")]
             public event TasksRowChangeEventHandler TasksRowDeleting {
                 add {
-                    this.vx = ((TasksRowChangeEventHandler)(System.Delegate.Combine(this.vx, value)));
+                    this.tasksRowDeleting = ((TasksRowChangeEventHandler)(System.Delegate.Combine(this.tasksRowDeleting, value)));
                 }
                 remove {
-                    this.vx = ((TasksRowChangeEventHandler)(System.Delegate.Remove(this.vx, value)));
+                    this.tasksRowDeleting = ((TasksRowChangeEventHandler)(System.Delegate.Remove(this.tasksRowDeleting, value)));
                 }
             }
             
@@ -28,10 +28,10 @@ namespace SvcStatusing {
             [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")]
             public event TasksRowChangeEventHandler TasksRowDeleted {
                 add {
-                    this.vy = ((TasksRowChangeEventHandler)(System.Delegate.Combine(this.vy, value)));
+                    this.tasksRowDeleted = ((TasksRowChangeEventHandler)(System.Delegate.Combine(this.tasksRowDeleted, value)));
                 }
                 remove {
-                    this.vy = ((TasksRowChangeEventHandler)(System.Delegate.Remove(this.vy, value)));
+                    this.tasksRowDeleted = ((TasksRowChangeEventHandler)(System.Delegate.Remove(this.tasksRowDeleted, value)));
                 }
             }
 
