@@ -16,13 +16,13 @@ namespace TPExchange
 
 
 
-        public static BindingList<Template> Load(String tplPatch)
+        public static BindingList<Template> Load(String tplPath)
         {
             BindingList<Template> tplList = new BindingList<Template>();
             try
             {
                 //Формируем путь к файлу.
-                String tplXmlFileName = string.Format("{0}\\{1}.xml", tplPatch, Misc.TemplateListName);
+                String tplXmlFileName = string.Format("{0}\\{1}.xml", tplPath, Misc.TemplateListName);
                 
                 //Смотрим, если файла нет - возвращаем пустой список.
                 if(!File.Exists(tplXmlFileName))
@@ -75,13 +75,13 @@ namespace TPExchange
             return tplList;
         }
     
-        public static void Save(BindingList<Template> tplList, String tplPatch)
+        public static void Save(BindingList<Template> tplList, String tplPath)
         {
 
             try
             {
                 //Формируем ссылку на сохранения файла.
-                String tplXmlFileName = string.Format("{0}\\{1}.xml", tplPatch, Misc.TemplateListName);
+                String tplXmlFileName = string.Format("{0}\\{1}.xml", tplPath, Misc.TemplateListName);
 
                 XmlWriter xmlWriter = new XmlTextWriter(tplXmlFileName, System.Text.Encoding.UTF8);
 
