@@ -9,7 +9,7 @@ Namespace SmartCore.Extensions
         ''' </summary>
         Public Function TaskExists(t As Microsoft.Office.Interop.MSProject.Task) As Boolean
             If t Is Nothing Then Return False
-            Return Not String.IsNullOrEmpty(CStr(t.Text19))
+            Return Not String.IsNullOrEmpty(t.Text19)
         End Function
     End Module
 End Namespace
