@@ -166,8 +166,7 @@ Namespace net.sf.mpxj
         End Function
 
         Public Function getCostVariance() As java.lang.Number
-            Dim v = NumOrNothing("CostVariance")
-            Return If(v, New java.lang.Double(getCost.doubleValue - getBaselineCost.doubleValue))
+            Return If(NumOrNothing("CostVariance"), New java.lang.Double(getCost.doubleValue - getBaselineCost.doubleValue))
         End Function
 
         Public Function getWork() As Duration
@@ -179,8 +178,7 @@ Namespace net.sf.mpxj
         End Function
 
         Public Function getRemainingWork() As Duration
-            Dim v = Dur("RemainingWork")
-            Return If(v, Duration.getInstance(getWork.getDuration - getActualWork.getDuration, TimeUnit.HOURS))
+            Return If(Dur("RemainingWork"), Duration.getInstance(getWork.getDuration - getActualWork.getDuration, TimeUnit.HOURS))
         End Function
 
         Public Function getOvertimeWork() As Duration
@@ -192,8 +190,7 @@ Namespace net.sf.mpxj
         End Function
 
         Public Function getWorkVariance() As Duration
-            Dim v = Dur("WorkVariance")
-            Return If(v, Duration.getInstance(getWork.getDuration - getBaselineWork.getDuration, TimeUnit.HOURS))
+            Return If(Dur("WorkVariance"), Duration.getInstance(getWork.getDuration - getBaselineWork.getDuration, TimeUnit.HOURS))
         End Function
 
         Public Function getBaselineCost(Optional index As Integer = 0) As java.lang.Number

@@ -173,8 +173,7 @@ Namespace net.sf.mpxj.primavera
     Public Class PrimaveraPMFileReader
 
         Public Function read(fileName As String) As ProjectFile
-            Dim doc = XDocument.Load(fileName)
-            Return read(doc, fileName)
+            Return read(XDocument.Load(fileName), fileName)
         End Function
 
         Friend Function read(doc As XDocument, fileName As String) As ProjectFile
