@@ -509,8 +509,7 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' <summary>The task and the deeper tasks that follow it.</summary>
         Private Function WithSubtasks() As List(Of Task)
             Dim all = _project.Tasks.Items
-            Dim i = all.IndexOf(Me)
-            Return all.Skip(i).TakeWhile(Function(t, k) k = 0 OrElse t.Depth > Depth).ToList()
+            Return all.Skip(all.IndexOf(Me)).TakeWhile(Function(t, k) k = 0 OrElse t.Depth > Depth).ToList()
         End Function
 
         ''' <summary>Shows the tasks under it; under an inserted project's row, the subproject's own
