@@ -65,10 +65,10 @@ Public Class FormEditorControl
         ' New forms default to splitting by resource. Stored forms map TypeUnloading 1, 2 and 3 to
         ' whole, per responsible person and per resource.
         If xlsForm IsNot Nothing Then
-            rbFullForm.Checked = _form.TypeUnloading = 1
+            rbFullForm.Checked = _form.TypeUnloading = TypeUnloadingEnum.FullForm
             tbFullFormFolder.Text = _form.FulFormFolder
-            rbResponsibleForm.Checked = _form.TypeUnloading = 2
-            rbResourceForm.Checked = _form.TypeUnloading = 3
+            rbResponsibleForm.Checked = _form.TypeUnloading = TypeUnloadingEnum.ResponsibleForm
+            rbResourceForm.Checked = _form.TypeUnloading = TypeUnloadingEnum.ResourceForm
         Else
             rbResourceForm.Checked = True
         End If
@@ -346,11 +346,11 @@ Public Class FormEditorControl
         _form.FulFormFolder = tbFullFormFolder.Text
 
         If rbFullForm.Checked Then
-            _form.TypeUnloading = 1
+            _form.TypeUnloading = TypeUnloadingEnum.FullForm
         ElseIf rbResponsibleForm.Checked Then
-            _form.TypeUnloading = 2
+            _form.TypeUnloading = TypeUnloadingEnum.ResponsibleForm
         ElseIf rbResourceForm.Checked Then
-            _form.TypeUnloading = 3
+            _form.TypeUnloading = TypeUnloadingEnum.ResourceForm
         End If
 
         ' Id 0 marks a form that has not been saved yet.
