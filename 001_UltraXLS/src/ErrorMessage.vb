@@ -11,10 +11,8 @@ Public Class ErrorMessage
         End Try
 
 
-        Dim UIThreadId As Integer = AdminMisc.UIThreadId
-
         ' Off the UI thread the error is only logged.
-        If UIThreadId = Threading.Thread.CurrentThread.ManagedThreadId Then
+        If AdminMisc.UIThreadId = Threading.Thread.CurrentThread.ManagedThreadId Then
             Dim form As New ErrorMessageForm(ex)
             form.ShowDialog()
         End If

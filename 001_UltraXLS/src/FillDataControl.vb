@@ -142,8 +142,7 @@ Public Class FillDataControl
         End If
 
         While PendingChanges.Count > 0
-            Dim dr = PendingChanges.Dequeue()
-            RowChanged(dr)
+            RowChanged(PendingChanges.Dequeue())
         End While
     End Sub
 

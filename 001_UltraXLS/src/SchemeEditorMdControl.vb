@@ -338,8 +338,7 @@ Public Class SchemeEditorMdControl
     End Sub
 
     Private Sub bCheckScript_Click(sender As Object, e As EventArgs) Handles bCheckScript.Click
-        Dim script = rtbScript.Text
-        AdminMisc.CheckSqlScript(script)
+        AdminMisc.CheckSqlScript(rtbScript.Text)
     End Sub
 
     ''' <summary>

@@ -43,8 +43,7 @@ Public Class TableEditorControl
     Public Sub New()
         InitializeComponent()
 
-        Dim tableFieldTypeList As ComponentModel.BindingList(Of FieldType) = FieldType.GetList
-        colTFType.DataSource = tableFieldTypeList
+        colTFType.DataSource = FieldType.GetList
         colTFType.ValueMember = FieldType.GetValueStr
         colTFType.DisplayMember = FieldType.GetDisplayStr
         ' Only the designer columns are shown. Any added column needs its own DataPropertyName.

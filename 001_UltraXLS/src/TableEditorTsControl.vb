@@ -19,8 +19,7 @@ Public Class TableEditorTsControl
 
         InitializeComponent()
 
-        Dim DictType As BindingList(Of FieldType) = FieldType.GetList
-        colTFType.DataSource = DictType
+        colTFType.DataSource = FieldType.GetList
         colTFType.ValueMember = FieldType.GetValueStr
         colTFType.DisplayMember = FieldType.GetDisplayStr
 
