@@ -63,7 +63,7 @@ Public Class Queue
         Dim j As QueueStatusDataSet.StatusRow
         ' Allows 15 reads with 2-second sleeps between them, about 28 seconds in all, before
         ' giving up.
-        Dim ii As Integer = 15
+        Dim readsLeft As Integer = 15
 
         While True
             ds = PSI.QueueSvc.ReadMyJobStatus(JobTypes, JobStates, qfromDate, Date.MaxValue, 0, False, SortColumn.Undefined, SortOrder.Undefined)
@@ -74,8 +74,8 @@ Public Class Queue
                 j = dr(0)
             End If
             If j Is Nothing Then
-                ii = ii - 1
-                If ii > 0 Then
+                readsLeft = readsLeft - 1
+                If readsLeft > 0 Then
                     Threading.Thread.Sleep(2000)
                 Else
                     Exit While
