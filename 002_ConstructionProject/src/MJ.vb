@@ -345,7 +345,7 @@ Partial Public NotInheritable Class MJ
                                             _tsd_row.ASSN_BASE5_COST = _workH * Aasn.getCost(5).doubleValue
                                         End If
                                         If Not Aasn.getCost(6) Is Nothing Then
-                                            _tsd_row.ASSN_BASE6_COST = SetTSValueToTD(Aasn, d, tphdBaseLine6Cost, 20016) '#168 - не выбирал значений в строительном плане из выпадающего списка, а руками вписывал цены
+                                            _tsd_row.ASSN_BASE6_COST = SetTSValueToTD(Aasn, d, tphdBaseLine6Cost, 20016) 'не выбирал значений в строительном плане из выпадающего списка, а руками вписывал цены
                                         End If
                                         If Not Aasn.getCost(7) Is Nothing Then
                                             _tsd_row.ASSN_BASE7_COST = _ActWorkH * Aasn.getCost(7).doubleValue
@@ -648,7 +648,7 @@ Partial Public NotInheritable Class MJ
         Try
             fDayofWeek = CShort(cal.get(java.util.Calendar.DAY_OF_WEEK) - 1)
 
-            '#30 Child и дочерние задачи в разных календарях...
+            'Child и дочерние задачи в разных календарях...
             Dim DayCalandarHours As net.sf.mpxj.ProjectCalendarHours = clnd.getCalendarHours(net.sf.mpxj.Day.getInstance(fDayofWeek))
             If DayCalandarHours.size = 0 Then
                 If cal.get(java.util.Calendar.HOUR_OF_DAY) = 0 AndAlso cal.get(java.util.Calendar.MINUTE) = 0 Then
@@ -2528,7 +2528,7 @@ Partial Public NotInheritable Class MJ
         Dim _assignment_field As Microsoft.Office.Interop.MSProject.PjAssignmentField
         If System.Enum.TryParse(Of Microsoft.Office.Interop.MSProject.PjAssignmentField)("pjAssignment" & fName, True, _assignment_field) Then
             Dim _ft As net.sf.mpxj.FieldType = net.sf.mpxj.common.FieldTypeHelper.getInstance(assn.getParentFile, _assignment_field)
-            '#021 fName value is not a custom field. It has been set up in the data section. 
+            'fName value is not a custom field. It has been set up in the data section. 
             If _ft Is Nothing Then
                 Dim _f = From _field As System.ComponentModel.PropertyDescriptor In System.ComponentModel.TypeDescriptor.GetProperties(assn)
                                              Where _field.Name = fName
@@ -2551,7 +2551,7 @@ Partial Public NotInheritable Class MJ
         Dim _resource_field As Microsoft.Office.Interop.MSProject.PjField
         If System.Enum.TryParse(Of Microsoft.Office.Interop.MSProject.PjField)("pjResource" & fName, True, _resource_field) Then
             Dim _ft As net.sf.mpxj.FieldType = net.sf.mpxj.common.FieldTypeHelper.getInstance(res.getParentFile, _resource_field)
-            '#021 fName value is not a custom field. It has been set up in the data section. 
+            'fName value is not a custom field. It has been set up in the data section. 
             If _ft Is Nothing Then
                 Dim _f = From _field As System.ComponentModel.PropertyDescriptor In System.ComponentModel.TypeDescriptor.GetProperties(res)
                                              Where _field.Name = fName
@@ -2573,7 +2573,7 @@ Partial Public NotInheritable Class MJ
         Dim _tsk_field As Microsoft.Office.Interop.MSProject.PjField
         If System.Enum.TryParse(Of Microsoft.Office.Interop.MSProject.PjField)("pjTask" & fName, True, _tsk_field) Then
             Dim _ft As net.sf.mpxj.FieldType = net.sf.mpxj.common.FieldTypeHelper.getInstance(tsk.getParentFile, _tsk_field)
-            '#021 fName value is not a custom field. It has been set up in the data section. 
+            'fName value is not a custom field. It has been set up in the data section. 
             If _ft Is Nothing Then
                 Dim _f = From _field As System.ComponentModel.PropertyDescriptor In System.ComponentModel.TypeDescriptor.GetProperties(tsk)
                                              Where _field.Name = fName
@@ -2624,7 +2624,7 @@ Partial Public NotInheritable Class MJ
 
                 tasksIterator = GetAllChildTasks(pj.getTasks().getByID(New java.lang.Integer(SM.SummaryTaskId)))
             End If
-            '#21 Can't convert Scala iterator into List
+            'Can't convert Scala iterator into List
             While tasksIterator.hasNext()
                 tsk = tasksIterator.next
                 If tf Is Nothing OrElse

@@ -1899,7 +1899,6 @@ Friend Class SaveAsExcelXML
     End Property
     Dim _taskForDetal As List(Of Task)
 
-    'NET-653
     'Returns all the tasks that are descendants of sumtask and are present in tasks
     Private Sub GetAllSubtasks(sumtask As Task, eTasks As List(Of Task), ByRef result As List(Of Task))
         ' Depth-first walk. The summary goes in first, then each child that is active, present in

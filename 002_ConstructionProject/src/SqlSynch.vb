@@ -299,7 +299,6 @@ Public Class Detal
                     'Если все таки найдем то 
                     For Each projTask As Task In proj.Tasks
                         If projTask.Name = t.TASK_NAME AndAlso projParentTask.Name = projTask.OutlineParent.Name Then
-                            'ICO-547
                             If spaceCount = 0 Then parentSubTask = t.TASK_NAME
                             If spaceCount > 0 And projTask.OutlineParent.Name <> parentSubTask Then
                                 Exit For

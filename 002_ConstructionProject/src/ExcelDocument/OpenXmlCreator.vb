@@ -263,7 +263,6 @@ Partial Public Class OpenXmlCreator
                     If cellInfo.Formula <> "" Then formula = toA1Formula(cellInfo.Formula, cellInfo.Coors)
                     Dim styleIndex As Integer = -1
 
-                    '#2860
                     'Если у данной ячейки уже был стиль - ОК. Иначе - пишем стандартный, пустой стиль (идентичный тому, что используется в excel по умолчанию)
                     Try
                         ' A style ID missing from styleIds falls back to index 0, the first
