@@ -248,11 +248,7 @@ Public Class DALREBEX_Grid_Payments_SpreadMode
                         ' Withholding cuts each period's payment: 250 with 10% withheld gives 225.
                         ' Number19 records the percentage.
                         If value3 IsNot Nothing Then
-                            Dim temp1 = StepIterationPaySumm
-                            Dim temp2 = value3 / 100
-                            Dim temp3 = 1 - temp2
-                            Dim temp4 = temp1 * temp3
-                            StepIterationPaySumm = temp4
+                            StepIterationPaySumm = StepIterationPaySumm * (1 - value3 / 100)
                             PayTask.Number19 = value3
                         End If
                         StepIterationPaySumm = Math.Round(StepIterationPaySumm, 5)

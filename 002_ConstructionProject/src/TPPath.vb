@@ -328,9 +328,7 @@ Public Class TPPath
     ''' </summary>
     Friend Shared ReadOnly Property GlobalFieldSettingsFile() As String
         Get
-            ' _GlobalFS
-            Dim _GlobalFS As String = SharedLocalSettingsPath() & "\" & cfSettingsXml
-            Return _GlobalFS
+            Return SharedLocalSettingsPath() & "\" & cfSettingsXml
         End Get
     End Property
 

@@ -37,8 +37,7 @@ Friend Class TaskHelper
 
     Friend Shared Function GetFieldByName(ByVal fieldName As String, ByVal task As Microsoft.Office.Interop.MSProject.Task) As String
         Dim field = DirectCast(PPInterop.application, Microsoft.Office.Interop.MSProject._MSProject).FieldNameToFieldConstant(fieldName, Microsoft.Office.Interop.MSProject.PjFieldType.pjTask)
-        Dim value = task.GetField(field)
-        Return value
+        Return task.GetField(field)
     End Function
 
     Friend Shared Sub ToAutomatic(task As Microsoft.Office.Interop.MSProject.Task)

@@ -64,8 +64,7 @@ Public Class XCellStyle
     ''' </summary>
     Private Function ColorFromCode(ByVal colorCode As String) As System.Drawing.Color
         Dim colorVal As Integer = Integer.Parse(colorCode.Replace("#", String.Empty), Globalization.NumberStyles.AllowHexSpecifier)
-        Dim abColor As Color = Color.FromArgb((colorVal And &HFF0000) / 65536, (colorVal And &HFF00) / 256, colorVal And &HFF)
-        Return abColor
+        Return Color.FromArgb((colorVal And &HFF0000) / 65536, (colorVal And &HFF00) / 256, colorVal And &HFF)
     End Function
 
 End Class

@@ -401,8 +401,7 @@ Friend Class TaskCalculator
     Private Function getDaysInMonth(ByVal dDate As Date) As Integer
         ' This equals the month length only when dDate is the first of a month, which is the only
         ' case used here. For example, 1 January to 1 February is 31 days.
-        Dim res As Integer = DateDiff("d", dDate, DateAdd("m", 1, dDate))
-        Return res
+        Return DateDiff("d", dDate, DateAdd("m", 1, dDate))
     End Function
 
     Public Enum CalcMode
