@@ -172,7 +172,7 @@ Public Class ChangeUser
         If userName IsNot Nothing Then
             Dim un As String = CType(userName, String)
             ' Find searches the userName primary key.
-            Dim row As DataRow = usersTable.Rows.Find(CStr(un))
+            Dim row As DataRow = usersTable.Rows.Find(un)
 
             If (row IsNot Nothing) Then
                 Return usersTable.Rows.IndexOf(row)

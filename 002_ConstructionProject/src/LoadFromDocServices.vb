@@ -1461,10 +1461,8 @@ NextItem:
                     ' from the tracking table. The rows are looked up in the table itself: the
                     ' filtered view no longer holds them once they are received.
                     For Each itemHash In ArchiveCashe
-
-                        Dim itemH = DirectCast(itemHash, String)
                         For Each dataView As DataRowView In New DataView(docMgr.DocumentsTable)
-                            If itemH = dataView.Row.Item("Hash") Then
+                            If itemHash = dataView.Row.Item("Hash") Then
                                 ToArchive(dataView.Row)
                             End If
 

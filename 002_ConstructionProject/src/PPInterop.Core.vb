@@ -37,7 +37,7 @@ Partial Friend Module PPInterop
     Friend ReadOnly Property Version As Double
         Get
             Dim v As Double = 0
-            Dim text As String = CStr(application.Version)
+            Dim text As String = application.Version
             Dim parts() As String = text.Split("."c)
             Dim major As Integer, minor As Integer
             If parts.Length > 0 AndAlso Integer.TryParse(parts(0), major) Then

@@ -644,10 +644,10 @@ Public Class RollUpSelector
             ' SmetaType 0 writes Cost5 and Cost2, any other type writes Cost8 and Cost3. The rate
             ' is cost / quantity rounded to 2 places, e.g. 1000 / 3 = 333.33.
             If ARPSDoc.DocSettings.SmetaType = 0 Then 'US
-                newTask.Cost5 = CDbl(chCost)
+                newTask.Cost5 = chCost
                 newTask.Cost2 = Math.Round(chCost / FV, 2)
             Else
-                newTask.Cost8 = CDbl(chCost)
+                newTask.Cost8 = chCost
                 newTask.Cost3 = Math.Round(chCost / FV, 2)
 
             End If

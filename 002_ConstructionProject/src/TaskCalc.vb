@@ -276,7 +276,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                             ' custom field SubCntField and accepts "Да", "Yes" or "Так". If
                             ' GetField fails, the flag is left unset.
                             If Not assg_.Flag20 Then
-                                If CBool(Is_pjEnterprise) Then
+                                If Is_pjEnterprise Then
                                     Try
                                         Dim subcnt_res = assg_.Resource.GetField(SubCntField)
                                         If subcnt_res = "Да" OrElse subcnt_res = "Yes" OrElse subcnt_res = "Так" Then

@@ -211,7 +211,7 @@ Partial Public Class TaskPart
                     ' The level number (level + 1) goes in the column after the task-name column,
                     ' at levelHierarchy + 1.
                     WriteCell(sheet, New Coordinates(coorsStart.x + levelHierarchy + 1, coors.y), numberTask, "Number", "sROWHDR", nrDep)
-                    Dim taskName As String = IIf(addNumberTask, String.Format("{0}. {1}", taskExporsted.ID, taskExporsted.Name), CStr(taskExporsted.Name))
+                    Dim taskName As String = IIf(addNumberTask, String.Format("{0}. {1}", taskExporsted.ID, taskExporsted.Name), taskExporsted.Name)
                     WriteCell(sheet, coors, taskName, _syncCodeField.DataType, "sROWHDR", taskNamedRanges(level + 1))
 
                     ' A row that starts below level 0 copies its ancestors' names from the row

@@ -15,10 +15,10 @@ Friend NotInheritable Class XMLCustomFieldsManage
     ''' <summary>The store of the active project, loaded on first use and created when there is none.</summary>
     Private Shared Function Current() As XMLCustomFields
         Dim pj As MSProject.Project = PPInterop.application.ActiveProject
-        Dim key As String = CStr(pj.FullName)
+        Dim key As String = pj.FullName
         If _fields Is Nothing OrElse key <> _projectKey Then
             Dim fileName As String = IO.Path.Combine(If(IO.Path.GetDirectoryName(key), String.Empty), IO.Path.GetFileNameWithoutExtension(key) & ".CustomFields.xml")
-            Dim projId As String = CStr(pj.Name)
+            Dim projId As String = pj.Name
             Try
                 _fields = XMLCustomFields.Load(fileName, projId)
             Catch ex As IO.FileNotFoundException
