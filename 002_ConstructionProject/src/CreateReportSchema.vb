@@ -818,7 +818,7 @@ Public Class CreateReportSchema
 
         For Each res As MSProject.Resource In prj.Resources
             If Not res Is Nothing AndAlso Not res.Budget Then
-                If res.Assignments.Count > 0 AndAlso res.Type = 0 Then
+                If res.Assignments.Count > 0 AndAlso res.Type = MSProject.PjResourceTypes.pjResourceTypeWork Then
                     resList.Add(New DictionaryEntry(res.UniqueID.ToString, res.Name))
                 End If
                 If res.Type <> MSProject.PjResourceTypes.pjResourceTypeCost Then

@@ -15,12 +15,12 @@ Public Class SetResourceMaterialLabel
                 SelResource.MaterialLabel = ListView1_MatLabels.SelectedItems(0).Text
                 ProcureTasksUpdate(SelResource)
             Catch ex As Exception
-                MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.SetML_ex, ListView1_MatLabels.SelectedItems(0).Text, vbCrLf, ex.Message), 48)
+                MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.SetML_ex, ListView1_MatLabels.SelectedItems(0).Text, vbCrLf, ex.Message), MsgBoxStyle.Exclamation)
             End Try
             ResBeforeChangeEventAllow = True
             ActiveForm.Close()
         Else
-            MsgBox(My.Resources.DALREBEXLoc_messages.SetML, 48)
+            MsgBox(My.Resources.DALREBEXLoc_messages.SetML, MsgBoxStyle.Exclamation)
         End If
         Exit Sub
     End Sub
@@ -40,12 +40,12 @@ Public Class SetResourceMaterialLabel
                 SelResource.MaterialLabel = ListView1_MatLabels.SelectedItems(0).Text
                 ProcureTasksUpdate(SelResource)
             Catch ex As Exception
-                MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.SetML_ex, ListView1_MatLabels.SelectedItems(0).Text, vbCrLf, ex.Message), 48)
+                MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.SetML_ex, ListView1_MatLabels.SelectedItems(0).Text, vbCrLf, ex.Message), MsgBoxStyle.Exclamation)
             End Try
             ResBeforeChangeEventAllow = True
             ActiveForm.Close()
         Else
-            MsgBox(My.Resources.DALREBEXLoc_messages.SetML, 48)
+            MsgBox(My.Resources.DALREBEXLoc_messages.SetML, MsgBoxStyle.Exclamation)
         End If
         Exit Sub
     End Sub
@@ -99,11 +99,11 @@ Public Class SetResourceMaterialLabel
                 If CheckAndAddMeasure(newML, pj) Then
                     ListView1_MatLabels.Items.Add(newML)
                 Else
-                    MsgBox(My.Resources.DALREBEXLoc_messages.WrongML, 48, "!")
+                    MsgBox(My.Resources.DALREBEXLoc_messages.WrongML, MsgBoxStyle.Exclamation, "!")
                 End If
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, 48)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 End Class

@@ -116,7 +116,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                                 Dim tmp_No20 As Double = 0D
                                 ' ResourceType 0 is pjResourceTypeWork. Cost resources were
                                 ' excluded earlier, so the Else branch handles material resources.
-                                If assg_.ResourceType = 0 Then 'Если трудовой ресурс
+                                If assg_.ResourceType = PjResourceTypes.pjResourceTypeWork Then 'Если трудовой ресурс
                                     Try
                                         If Not assg_.Text30.Equals(WorkUnits) Then assg_.Text30 = WorkUnits    'Сохраняем единицу измерения в назначении - Час
                                         If Not assg_.Text28.Equals(WorkUnits) Then assg_.Text28 = WorkUnits
@@ -266,7 +266,7 @@ Partial Public NotInheritable Class DALREBEX_Main
 
                             ' Unlike the construction branches, this cost is not rounded.
                             Assg_Cost4_Value = assg_.Cost2 * Assg_ActualWork_Value
-                            If assg_.ResourceType = 0 Then Assg_Cost4_Value = Assg_Cost4_Value / WorkScaler
+                            If assg_.ResourceType = PjResourceTypes.pjResourceTypeWork Then Assg_Cost4_Value = Assg_Cost4_Value / WorkScaler
                             CheckOverFlow("4", assg_, Assg_Cost4_Value)
 
                             If Not tsk.PhysicalPercentComplete.Equals(assg_.PercentWorkComplete) Then tsk.PhysicalPercentComplete = assg_.PercentWorkComplete
