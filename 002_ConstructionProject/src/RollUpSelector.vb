@@ -515,14 +515,14 @@ Public Class RollUpSelector
                     Dim pos = curSaver.arpsDocument.Positions(CStr(srow.GetCellValue(wgSelSmetaRows.Columns("UASTS_ID"))))
                     ' posShift advances only after a position is added. A failed position
                     ' therefore leaves no gap in the insert positions.
-                    Dim w4w = curSaver.AddPosition(pos, TaskToInsertIn.ID + posShift, SumTask.OutlineLevel + 1, ResTosetinProject, SavedNewTask)
-                    SavedNewTask = w4w
+                    Dim posTask = curSaver.AddPosition(pos, TaskToInsertIn.ID + posShift, SumTask.OutlineLevel + 1, ResTosetinProject, SavedNewTask)
+                    SavedNewTask = posTask
                     ' Set again after AddPosition, so each leaf lands one level under its group
                     ' task.
-                    w4w.OutlineLevel = SumTask.OutlineLevel + 1
+                    posTask.OutlineLevel = SumTask.OutlineLevel + 1
                     ' Must follow AddPosition, because the link reads the quantity and unit from
                     ' the task's Number20 and Text30.
-                    AddRefToUASTSRollUpDS(w4w, srow)
+                    AddRefToUASTSRollUpDS(posTask, srow)
                     posShift += 1
 
                 Catch ex As Exception

@@ -2017,15 +2017,15 @@ exitInfLoop:
 
 
                         taskName = cnt.posName
-                        Dim boz As Microsoft.Office.Interop.MSProject.Task = DALREBEX_Main.CurPj.Tasks.Add(taskName, ms)
-                        boz.OutlineLevel = CShort(currentLevel + 1)
+                        Dim posTask As Microsoft.Office.Interop.MSProject.Task = DALREBEX_Main.CurPj.Tasks.Add(taskName, ms)
+                        posTask.OutlineLevel = CShort(currentLevel + 1)
                         ms += 1
                         ' Positions within a chapter are chained finish-to-start in file order. A
                         ' chapter starts a new chain.
-                        If subTsk IsNot Nothing Then boz.LinkPredecessors(subTsk)
-                        subTsk = boz
-                        boz.EffortDriven = False
-                        boz.ConstraintType = Microsoft.Office.Interop.MSProject.PjConstraint.pjASAP
+                        If subTsk IsNot Nothing Then posTask.LinkPredecessors(subTsk)
+                        subTsk = posTask
+                        posTask.EffortDriven = False
+                        posTask.ConstraintType = Microsoft.Office.Interop.MSProject.PjConstraint.pjASAP
 
                         ' Fallback cost for the task: corrected direct costs per unit times work
                         ' volume.
@@ -2039,7 +2039,7 @@ exitInfLoop:
                             ' Zero volume has to be caught here, because the scaling loop below
                             ' never ends on 0.
                             If volume = 0 Then
-                                Dim msg As String = "Нулевой объем работ на задаче '" & boz.Name & "'"
+                                Dim msg As String = "Нулевой объем работ на задаче '" & posTask.Name & "'"
                                 ixlemex.Log.WriteError(msg, "Нулевой объем работ на задаче", "", "Task")
                                 If SM.Smeta.negativeVolums = "Notify" Then bgErrors.Write(msg)
                             Else
@@ -2059,7 +2059,7 @@ exitInfLoop:
                         End If
                         ' A negative volume is made positive after scaling, so the value assigned
                         ' and written below is never negative.
-                        checkVolume(volume, boz.Name, bgErrors)
+                        checkVolume(volume, posTask.Name, bgErrors)
                         ' The work volume is assigned as units of one shared material resource
                         ' whose kind is "0.ОБЪЕМЫ".
                         If SM.Smeta.assignWorkVolumResource AndAlso Not volume = 0 Then
@@ -2067,15 +2067,15 @@ exitInfLoop:
                             If Not asgrWV Is Nothing Then
                                 asgrWV.SetField(RB.ResProperties.ResKindFieldId, "0.ОБЪЕМЫ")
                                 Try
-                                    Dim asgWV As Microsoft.Office.Interop.MSProject.Assignment = boz.Assignments.Add(boz.ID, asgrWV.ID, volume)
+                                    Dim asgWV As Microsoft.Office.Interop.MSProject.Assignment = posTask.Assignments.Add(posTask.ID, asgrWV.ID, volume)
                                     asgWV.Units = volume
                                 Catch ex As Exception
-                                    Smeta.ResManager.AddAssignmentCommonCatch(boz, asgrWV, volume, ex)
+                                    Smeta.ResManager.AddAssignmentCommonCatch(posTask, asgrWV, volume, ex)
                                 End Try
                             End If
                         End If
-                        If SM.cfWork <> String.Empty Then boz.SetField(SM.WorkFieldId, volume.ToString)
-                        If SM.Smeta.cfWorkVolMeasure.Name <> String.Empty Then boz.SetField(SM.Smeta.cfWorkVolMeasure.Id, measure)
+                        If SM.cfWork <> String.Empty Then posTask.SetField(SM.WorkFieldId, volume.ToString)
+                        If SM.Smeta.cfWorkVolMeasure.Name <> String.Empty Then posTask.SetField(SM.Smeta.cfWorkVolMeasure.Id, measure)
 
                         If SM.Smeta.resLoadMode = "LoadAll" Or worker Is Nothing Then Exit Select
                         worker.ReportProgress((100 * cnt.tasksCnt) / cnt.tasksTotal, "Считано позиций: " & cnt.tasksCnt.ToString & " из " & cnt.tasksTotal.ToString + vbNewLine)
