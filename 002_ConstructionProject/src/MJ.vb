@@ -1935,8 +1935,7 @@ Partial Public NotInheritable Class MJ
 
     Public Shared Function DateToJavaDate(ByVal Dt As Date) As java.util.Date
         Dim msElapsed As Double = (Dt - New DateTime(1970, 1, 1, 0, 0, 0, DateTimeKind.Utc).ToLocalTime()).TotalMilliseconds
-        Dim a As Long = CLng(msElapsed)
-        Return New java.util.Date(a)
+        Return New java.util.Date(CLng(msElapsed))
     End Function
 
     Public Shared Function GetAssnByRes(ByVal t As net.sf.mpxj.Task, ByVal r As net.sf.mpxj.Resource) As net.sf.mpxj.ResourceAssignment

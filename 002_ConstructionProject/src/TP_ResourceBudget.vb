@@ -1043,8 +1043,7 @@ Partial Class TP_ResourceBudget
 
         If updateNormStore(settings) Then
             If normStore.ContainsResName(name) Then
-                Dim rf = normStore.GetCRByName(name).Resource
-                Return rf.Virtual
+                Return normStore.GetCRByName(name).Resource.Virtual
             Else
                 Return False
             End If

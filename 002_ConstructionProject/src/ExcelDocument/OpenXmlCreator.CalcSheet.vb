@@ -141,8 +141,7 @@ Partial Public Class OpenXmlCreator
     Private Function convertHorAlignment(ByVal alignment As String) As System.Windows.Forms.HorizontalAlignment
         ' Matches enum names ignoring case. An unknown name makes Enum.Parse throw
         ' ArgumentException.
-        Dim convertedAlignment As Object = [Enum].Parse(GetType(HorizontalAlignment), alignment, True)
-        Return CType(convertedAlignment, HorizontalAlignment)
+        Return CType([Enum].Parse(GetType(HorizontalAlignment), alignment, True), HorizontalAlignment)
     End Function
 
     Private Function convertVertAlignment(ByVal alignment As String) As Integer
