@@ -415,7 +415,7 @@ Public Class ManageVisualColumns
         isNeedValidate = False
         ' The grid is rebuilt from the saved table, so it shows stored values rather than what was
         ' typed.
-        UpdateFieldSettings(CType(FSTbl, SettingsTable))
+        UpdateFieldSettings(FSTbl)
 
     End Sub
 
