@@ -228,8 +228,7 @@ Public Class DALREBEX_Grid_Procure
                 Case TaskName.DataPropertyName
                     Dim Sel_Task As MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(TaskID)))
                     Try
-                        Dim ItemCostNew As String = e.Value
-                        Sel_Task.Name = ItemCostNew
+                        Sel_Task.Name = e.Value
                     Catch ex As Exception
                         ' A name that Project refuses puts the current name back into the cell.
                         e.Value = Sel_Task.Name
@@ -407,8 +406,7 @@ Public Class DALREBEX_Grid_Procure
                     Case TaskName.DataPropertyName
                         Dim Sel_Task As MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(TaskID)))
                         Try
-                            Dim ItemCostNew As String = e.Value
-                            Sel_Task.Name = ItemCostNew
+                            Sel_Task.Name = e.Value
                         Catch ex As Exception
                             e.Value = Sel_Task.Name
                         End Try

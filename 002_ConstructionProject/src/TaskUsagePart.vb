@@ -105,8 +105,6 @@ Public Class TaskUsagePart
 
         'Inserting by quarters
         With coors
-            Dim k As Integer = .x
-            .x = k
             CreateTimeScaleCells(sheet, coors, _taskValues, True, multiResource)
 
         End With
