@@ -1,2 +1,0 @@
-Partial Friend Module PPInterop
-End Module
