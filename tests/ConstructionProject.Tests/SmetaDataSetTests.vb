@@ -5,7 +5,7 @@ Imports ConstructionProject
 ''' The rules that the hand-written part of dsSmetaSS (its measure conversion tables) keeps in
 ''' memory, without a server: column limits, row removal and the schema it exports.
 ''' </summary>
-Public Class DataSetsATests
+Public Class SmetaDataSetTests
 
     <Fact>
     Public Sub ResourceCoeffTableLimitsTheCodeAndRemovesRowsOutright()

@@ -9,10 +9,10 @@ Imports MSProject = Microsoft.Office.Interop.MSProject
 ''' against the host with a project open; the user's part in their dialogs is played by a timer
 ''' that picks the file in a file dialog and closes every other window.
 ''' </summary>
-Public Class JobsBTests
+Public Class UpDownImportAndEstimateJobsTests
     Implements IDisposable
 
-    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "JobsBTests_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "UpDownImportAndEstimateJobsTests_" & Guid.NewGuid().ToString("N"))
 
     Public Sub New()
         StartAddIn()

@@ -7,10 +7,10 @@ Imports MSProject = Microsoft.Office.Interop.MSProject
 ''' Jobs of ResLeveling, TP_ResourceBudget and TP_TurboRiskManager run by their ids through CallbackRegistrator against
 ''' the host with the example project open; a timer answers the message boxes they show.
 ''' </summary>
-Public Class JobsATests
+Public Class LevellingBudgetAndRiskJobsTests
     Implements IDisposable
 
-    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "JobsATests_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "LevellingBudgetAndRiskJobsTests_" & Guid.NewGuid().ToString("N"))
 
     Public Sub New()
         StartAddIn()

@@ -10,10 +10,10 @@ Imports MSProject = Microsoft.Office.Interop.MSProject
 ''' estimate, the project cards and the DALREBEX value check; the estimate, subproject and
 ''' subtask jobs with the installer's settings.
 ''' </summary>
-Public Class AddInMendsTests
+Public Class AddInJobsTests
     Implements IDisposable
 
-    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "AddInMendsTests_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "AddInJobsTests_" & Guid.NewGuid().ToString("N"))
     Private ReadOnly savedSchemas As String
     ''' <summary>The crew that marks documents; a WBS export builds them in a folder of its name under the temporary folder.</summary>
     Private ReadOnly crew As String = "Crew " & Guid.NewGuid().ToString("N").Substring(0, 6)

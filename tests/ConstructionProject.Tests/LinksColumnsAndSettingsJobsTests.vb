@@ -8,10 +8,10 @@ Imports ObjectStrings = ConstructionProject.My.Resources.ObjectDependentStrings
 ''' Jobs of TP_UpDown, TP_VisualColumns and TPOther (links between groups, visual columns, field
 ''' sets, settings, users, feedback) and the autostart script, run as the program runs them.
 ''' </summary>
-Public Class JobsCTests
+Public Class LinksColumnsAndSettingsJobsTests
     Implements IDisposable
 
-    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "JobsCTests_" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "LinksColumnsAndSettingsJobsTests_" & Guid.NewGuid().ToString("N"))
 
     Public Sub New()
         StartAddIn()

@@ -4,7 +4,7 @@ Imports ConstructionProject
 ''' The rules the msp and transport DataSets keep in memory, without a server: keys, required
 ''' fields, typed null handling and the relations between their tables.
 ''' </summary>
-Public Class DataSetsBTests
+Public Class MspAndTransportDataSetTests
 
     <Fact>
     Public Sub AssignmentKeyRejectsARepeatedProjectTaskAndResource()
