@@ -194,7 +194,8 @@ Namespace net.sf.mpxj.mpx
                     Dim m = RegularExpressions.Regex.Match(text, "^(-?[0-9.,\s]+)\s*e?(mo|m|h|d|w)?", RegularExpressions.RegexOptions.IgnoreCase)
                     Dim units = If(TimeUnit.All.FirstOrDefault(Function(u) u.getName.Equals(m.Groups(2).Value, StringComparison.OrdinalIgnoreCase)),
                                    If(kind = Kind.Span, TimeUnit.DAYS, TimeUnit.HOURS))
-                    Return Duration.getInstance(ParseNumber(m.Groups(1).Value), units).ConvertTo(If(kind = Kind.Span, TimeUnit.DAYS, TimeUnit.HOURS), props)
+                    Dim d = Duration.getInstance(ParseNumber(m.Groups(1).Value), units)
+                    Return d.ConvertTo(If(kind = Kind.Span, TimeUnit.DAYS, TimeUnit.HOURS), props)
             End Select
         End Function
 

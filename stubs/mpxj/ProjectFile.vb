@@ -486,7 +486,8 @@ Namespace net.sf.mpxj.common
         ''' <summary>The working time between two dates on the project calendar, in the given unit.</summary>
         Public Shared Function getVariance(task As Task, start As java.util.Date, finish As java.util.Date, units As TimeUnit) As Duration
             Dim file = task.getParentFile
-            Return Duration.getInstance(file.Calendar.WorkingMinutes(start.ToLocal, finish.ToLocal), TimeUnit.MINUTES).ConvertTo(units, file.getProjectProperties)
+            Dim minutes = file.Calendar.WorkingMinutes(start.ToLocal, finish.ToLocal)
+            Return Duration.getInstance(minutes, TimeUnit.MINUTES).ConvertTo(units, file.getProjectProperties)
         End Function
     End Class
 
