@@ -145,6 +145,28 @@ Public Class SmetaDalrebexTests
     End Sub
 
     ''' <summary>
+    ''' A database coefficient row for all cost kinds ("все") gives one coefficient to each cost kind,
+    ''' salaries once each.
+    ''' </summary>
+    <Fact>
+    Public Sub DatabaseCoefficientForAllCostKindsGivesEachKindOne()
+        Dim doc As New Smeta.ARPSDoc(Smeta.ARPSDoc.SmetaLoadSettings.LoadSettings())
+        Dim loader As New Smeta.DBSmetaLoader(Nothing, doc)
+        Dim rows As New dsSmetaSS.Coeff_GetByParentDataTable()
+        Dim row = rows.AddCoeff_GetByParentRow("K1", 0, "D", 1, 1, 0, 0, 0, 1.2F, "Зима", "", CByte(Smeta.ARPSScheme.CoeffType.Winter),
+                                               CByte(Smeta.ARPSScheme.CoeffApplyesTo.All), CByte(Smeta.ARPSScheme.CoeffOperator.Multiplication), 1.2F)
+
+        GetType(Smeta.DBSmetaLoader).GetMethod("AddCoeff", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+            Invoke(loader, New Object() {Smeta.ARPSScheme.CoeffApplyesTo.All, row, doc.CorrCoeffs})
+
+        Dim kinds = doc.CorrCoeffs(Smeta.ARPSScheme.CoeffType.Winter).Select(Function(c) c.CoeffApplyesTo).ToList()
+        Assert.Equal(kinds.Distinct().Count(), kinds.Count)
+        Assert.Contains(Smeta.ARPSScheme.CoeffApplyesTo.BasicSalary, kinds)
+        Assert.Contains(Smeta.ARPSScheme.CoeffApplyesTo.MaterialCost, kinds)
+        Assert.DoesNotContain(Smeta.ARPSScheme.CoeffApplyesTo.All, kinds)
+    End Sub
+
+    ''' <summary>
     ''' Converting the open project to a construction project names the custom fields after the
     ''' template's aliases, fills the work-kind and unit lists, marks the project (its new tasks
     ''' not estimated), and, once the user agrees, applies the construction Gantt view.

@@ -237,8 +237,10 @@ Namespace Smeta
         Private Sub AddCoeff(ByVal CoeffApplyesTo As CoeffApplyesTo, ByVal cor As dsSmetaSS.Coeff_GetByParentRow, ByVal coeffs As ARPSDoc.Coeffs)
             Select Case CoeffApplyesTo
                 Case ARPSScheme.CoeffApplyesTo.All
+                    ' All itself and Salary (basic plus machinist salary) are left out, so each cost
+                    ' kind gets the coefficient once.
                     For Each coeffApplyTo As CoeffApplyesTo In [Enum].GetValues(GetType(ARPSScheme.CoeffApplyesTo))
-                        AddCoeff(coeffApplyTo, cor, coeffs)
+                        If coeffApplyTo <> ARPSScheme.CoeffApplyesTo.All AndAlso coeffApplyTo <> ARPSScheme.CoeffApplyesTo.Salary Then AddCoeff(coeffApplyTo, cor, coeffs)
                     Next
                 ' Salary expands into two coefficients, one for basic salary and one for machinist
                 ' salary, each created from the same row.
