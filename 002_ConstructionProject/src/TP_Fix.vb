@@ -148,6 +148,8 @@ Friend Class TP_Fix
                         Continue For
                     Else
                         Dim _prjIdInner As Guid = _psPrjTsk.TASK_EXT_PROJ_UID
+                        ' The link the server's external project gives: "<>\" and its name.
+                        _subprjValue = "<>\" & psiinterop.PSI.ProjectSvc.ReadProjectEntities(_prjIdInner, 1, psiinterop.ProjectWS.DataStoreEnum.WorkingStore).Project(0).PROJ_NAME
                         If _mPrjTsk.Subproject <> _subprjValue Then
                             _fixDict.Add(_mPrjTsk.Guid, _subprjValue)
                             ' Each entry is the task name, then the current and the new value on
