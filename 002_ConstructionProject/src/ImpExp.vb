@@ -17,7 +17,6 @@ Class ImpExp
     Private Shared Sub SaveAsMPX(ByVal cbDescr As CallbackRegistrator.CallbackDescr)
         Dim pj = ReadActiveProjectAsMPXJ()
         If pj IsNot Nothing Then
-            ' Any failure while choosing or writing the file is swallowed without a message.
             Try
                 Using saveDlg = New SaveFileDialog
                     saveDlg.Filter = "mpx files (*.mpx)|*.mpx|All files (*.*)|*.*"
@@ -34,7 +33,8 @@ Class ImpExp
                     End If
                 End Using
 
-            Catch
+            Catch ex As Exception
+                Misc.ShowExtError("", ex.ToString)
             End Try
         End If
     End Sub
@@ -52,7 +52,8 @@ Class ImpExp
                         WriteXMLpj(saveDlg.FileName, pj)
                     End If
                 End Using
-            Catch
+            Catch ex As Exception
+                Misc.ShowExtError("", ex.ToString)
             End Try
             ' Clears the progress text set by ShowProgress and hands the status bar back to
             ' Project.

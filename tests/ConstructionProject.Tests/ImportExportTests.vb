@@ -71,6 +71,20 @@ Public Class ImportExportTests
         Assert.Equal({#3/3/2025 8:00#, #3/10/2025 8:00#, #3/11/2025 8:00#}, {CDate(App.ActiveProject.Tasks(2).Start), CDate(App.ActiveProject.Tasks(3).Start), CDate(App.ActiveProject.Tasks(4).Start)})
     End Sub
 
+    ''' <summary>An export whose file can't be written (its folder is gone) says so, and writes nothing.</summary>
+    <Theory>
+    <InlineData("EXP_MPX", "out.mpx")>
+    <InlineData("EXP_MSPDI", "out.xml")>
+    Public Sub ExportThatCannotWriteItsFileShowsTheError(command As String, fileName As String)
+        OpenExample(dir)
+
+        Dim seen = Run(command, Sub(f) ChooseFile(f, Path.Combine(dir, "gone", fileName)))
+
+        Assert.False(Directory.Exists(Path.Combine(dir, "gone")))
+        Assert.Equal({"file:" & fileName, "FeedBack"}, seen)
+        Assert.Contains("DirectoryNotFoundException", Bugs.LastException)
+    End Sub
+
     <Fact>
     Public Sub PrimaveraFileImportOpensWbsAsSummaryTasksWithActivitiesAndAssignments()
         OpenExample(dir)
