@@ -532,7 +532,8 @@ Partial Friend Class LoadFromExcelXML
             SetToLoadMarksInHeadersList()
 
         Catch ex As Exception
-            ' CONTINUA
+            LoadedWithErrors = True
+            Misc.ShowExtError("", ex.ToString())
         End Try
 
     End Sub

@@ -75,6 +75,33 @@ Public Class ExcelImportTests
     End Sub
 
     ''' <summary>
+    ''' A weekly form whose week column is headed by a text in place of its date can't be read: the
+    ''' import says why before its preview, and the user's cancel there leaves the project as it was.
+    ''' </summary>
+    <Fact>
+    Public Sub FileImportOfAFormWithAnUnreadableWeekDateShowsTheError()
+        Keep(SM.ExcelSchemasPath, SchemaXml.Replace("<ShowTSData>False", "<ShowTSData>True"))
+        ExamplePeriod()
+        OpenExample(dir)
+        Dim seen = Run("Excel_ExportToFile", Answer(Path.Combine(dir, "out.xlsx")))
+        Dim form = Directory.GetFiles(dir, "*.xlsx").Single()
+        Edit(form, "Excavation", "Trenching", "Ground", 4)
+        Using pkg As SpreadsheetDocument = SpreadsheetDocument.Open(form, True)
+            Dim strings = pkg.WorkbookPart.SharedStringTablePart.SharedStringTable
+            strings.AppendChild(New OX.SharedStringItem(New OX.Text("week 11")))
+            Dim week = pkg.WorkbookPart.WorksheetParts.Single().Worksheet.Descendants(Of OX.Cell)().First(Function(c) c.CellValue?.Text = CStr(#3/10/2025#.ToOADate()))
+            week.DataType = OX.CellValues.SharedString
+            week.CellValue = New OX.CellValue(CStr(strings.ChildElements.Count - 1))
+        End Using
+
+        seen = Run("Excel_ImportFromFile", Sub(f) If TypeOf f Is LoadFromExcelXML Then Click(f, "Cancel_Button") Else Answer(form)(f))
+
+        Assert.Equal({"file:" & Path.GetFileName(form), "FeedBack", "LoadFromExcelXML"}, seen.Where(Function(s) Not s.StartsWith("message:")))
+        Assert.Contains("week 11", Bugs.LastException)
+        Assert.Equal("Excavation", CStr(App.ActiveProject.Tasks.Item(2).Name))
+    End Sub
+
+    ''' <summary>
     ''' A weekly export with one row per assignment writes each field value under its header, and in
     ''' each Monday-to-Sunday column the work of that week alone. A single resource's form by day
     ''' and by week gives the actual work typed in it back in hours, by day and by week; so does a
