@@ -12,7 +12,7 @@ Public Class ProjectEditor
     End Enum
 
     ''' <summary>
-    ''' Load and Save branch on this value, so the caller must set it before the form is shown.
+    ''' The constructor, Load and Save branch on this value; the constructor takes it as mode.
     ''' </summary>
     Public openFrom As OpenedFrom = OpenedFrom.Other
 
@@ -59,8 +59,9 @@ Public Class ProjectEditor
     Private spAdapter As dsSmetaSSTableAdapters.SPAdapter
 
 
-    Public Sub New(Optional ByVal projectCode As String = Nothing)
+    Public Sub New(Optional ByVal projectCode As String = Nothing, Optional ByVal mode As OpenedFrom = OpenedFrom.Other)
         InitializeComponent()
+        openFrom = mode
         Try
             ' An empty code means a new record. Save then refuses to proceed until a code is
             ' entered.
