@@ -130,6 +130,7 @@ Partial Public Class DALREBEX_Grid_SMR
     Private Function AssgFV_Changing(ByVal Assg_ As Microsoft.Office.Interop.MSProject.Assignment, ByVal FValue As Double, ByVal Perf As Double) As Boolean
         If FValue >= 60000000 Then
             MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.SMR_AssgFV_msg5, vbCrLf, Assg_.Task.Name), MsgBoxStyle.Exclamation, Assg_.TaskName)
+            Return True
         ElseIf Not Assg_ Is Nothing AndAlso Assg_.Flag20 Then
             Dim Task As Microsoft.Office.Interop.MSProject.Task = Assg_.Task
             If String.IsNullOrEmpty(Task.Text30) AndAlso Not String.IsNullOrEmpty(Assg_.Text30) Then Task.Text30 = Assg_.Text30

@@ -159,7 +159,8 @@ Public Class MonoFormsTests
     ''' the task list with the details panel at its full height, listing the task and its resource;
     ''' the user assigns the subcontractor they ask for (a volume of 1 in the task's 3 days), then
     ''' types a volume of 50 ("Отменить" puts the 1 back), again 50 at a price of 1000 and later a volume of 40: the row shows
-    ''' each volume, its cost, and the rate of 1/3 a day it keeps, over 120 days for 40. Ticking "Показывать акты"
+    ''' each volume, its cost, and the rate of 1/3 a day it keeps, over 120 days for 40; a volume of 60000000,
+    ''' typed there or in the host, is refused. Ticking "Показывать акты"
     ''' (the summary keeps no setting yet) shows the acts; the task's two acts stay through the acts
     ''' dialog's OK, and one typed into its new row is added with the totals. "Из закупок" links the procurement
     ''' row the user ticks and adds its resource; the procurement keeps its own volume.
@@ -226,6 +227,20 @@ Public Class MonoFormsTests
         Assert.Equal(Format(40000, PPInterop.FormatCurrency()), cell("CostIN"))
         Assert.StartsWith($"{0.3333} ", cell("Performance"))
         Assert.Equal(120, App.ActiveProject.Tasks(2).Duration / (8 * 60), 1)
+        ' A volume of 60000000 is refused with its message: the row and the task keep 40.
+        Using answerer As New DialogAnswerer(AddressOf Answer)
+            type("FValue", "60000000")
+            Assert.Single(answerer.Seen)
+        End Using
+        Assert.Equal({"40", "40"}, {cell("FValue"), CStr(App.ActiveProject.Tasks(2).Number20)})
+        ' So is 60000000 typed into the task's volume (Number20) in the host.
+        Dim managed = App.ActiveProject.ProjectSummaryTask.Flag18
+        App.ActiveProject.ProjectSummaryTask.Flag18 = True
+        Using New DialogAnswerer(AddressOf Answer)
+            App.ActiveProject.Tasks(2).Number20 = 60000000
+        End Using
+        App.ActiveProject.ProjectSummaryTask.Flag18 = managed
+        Assert.Equal(40.0, CDbl(App.ActiveProject.Tasks(2).Number20))
 
         form.CheckBox2_ShowActs.Checked = True
         Assert.True(grid.Columns("ActsIN").Visible)
