@@ -327,6 +327,7 @@ Partial Public Class DALREBEX_Grid_SMR
     End Sub
 
     Private Sub BeforeSelectedToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BeforeSelectedToolStripMenuItem.Click
+        Dim resumeEventHandling As Boolean
         Try
             ' Acts only when exactly one element is selected and its runtime type is exactly
             ' GridCell.
@@ -336,7 +337,7 @@ Partial Public Class DALREBEX_Grid_SMR
 
                 If selTask IsNot Nothing Then
 
-                    Dim resumeEventHandling As Boolean = DALREBEX_Handlers.AsgBeforeChangeEventAllow
+                    resumeEventHandling = DALREBEX_Handlers.AsgBeforeChangeEventAllow
                     If resumeEventHandling Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = False
 
                     ' Passing the selected task's ID as the position inserts the new task directly
@@ -365,10 +366,12 @@ Partial Public Class DALREBEX_Grid_SMR
             End If
 
         Catch
-
+            ' A failure after handling was turned off must not leave it off.
+            If resumeEventHandling Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = True
         End Try
     End Sub
     Private Sub AfterSlectedToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AfterSlectedToolStripMenuItem.Click
+        Dim resumeEventHandling As Boolean
         Try
             If Me.SGrid_SMR.ActiveGrid.SelectedElementCount = 1 AndAlso GetType(WF.GridCell).Equals(Me.SGrid_SMR.ActiveGrid.SelectedElements(0).GetType) Then
                 Dim activeCell As WF.GridCell = Me.SGrid_SMR.ActiveGrid.SelectedElements(0)
@@ -380,7 +383,7 @@ Partial Public Class DALREBEX_Grid_SMR
 
                     If selTask IsNot Nothing Then
 
-                        Dim resumeEventHandling As Boolean = DALREBEX_Handlers.AsgBeforeChangeEventAllow
+                        resumeEventHandling = DALREBEX_Handlers.AsgBeforeChangeEventAllow
                         If resumeEventHandling Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = False
 
                         ' ID + 1 puts the new task directly below the selected one.
@@ -407,10 +410,12 @@ Partial Public Class DALREBEX_Grid_SMR
             End If
 
         Catch
-
+            ' A failure after handling was turned off must not leave it off.
+            If resumeEventHandling Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = True
         End Try
     End Sub
     Private Sub AddSummaryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AddSummaryToolStripMenuItem.Click
+        Dim resumeEventHandling As Boolean
 
         Try
             If Me.SGrid_SMR.ActiveGrid.SelectedElementCount = 1 AndAlso GetType(WF.GridCell).Equals(Me.SGrid_SMR.ActiveGrid.SelectedElements(0).GetType) Then
@@ -420,7 +425,7 @@ Partial Public Class DALREBEX_Grid_SMR
 
                 If selTask IsNot Nothing Then
 
-                    Dim resumeEventHandling As Boolean = DALREBEX_Handlers.AsgBeforeChangeEventAllow
+                    resumeEventHandling = DALREBEX_Handlers.AsgBeforeChangeEventAllow
                     If resumeEventHandling Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = False
 
                     ' The group task goes above the selected task and is tagged with the SMR
@@ -479,7 +484,8 @@ Partial Public Class DALREBEX_Grid_SMR
             End If
 
         Catch
-
+            ' A failure after handling was turned off must not leave it off.
+            If resumeEventHandling Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = True
         End Try
     End Sub
 
