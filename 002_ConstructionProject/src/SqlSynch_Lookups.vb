@@ -393,7 +393,7 @@ Partial Public Class SqlSynch
 
                 ' If the editor failed to save on creation, False is returned without showing the
                 ' form.
-                Using frm As New ProjectEditor(New ProjectProperties(pj).Code) With {.openFrom = ProjectEditor.OpenedFrom.Project}
+                Using frm As New ProjectEditor(New ProjectProperties(pj).Code, ProjectEditor.OpenedFrom.Project)
                     If frm.failedtoSave Then Return False
                     frm.ShowDialog()
                 End Using

@@ -207,7 +207,7 @@ Friend Class SmetaPM
                     Exit Sub
                 End If
             End If
-            Using aForm1 = New ProjectEditor(New ProjectProperties([application].ActiveProject).Code)
+            Using aForm1 = New ProjectEditor(New ProjectProperties([application].ActiveProject).Code, ProjectEditor.OpenedFrom.Project)
                 ' When the editor reports it failed to save, the dialog is not shown.
                 If aForm1.failedtoSave = True Then Return
                 aForm1.openFrom = ProjectEditor.OpenedFrom.Project
