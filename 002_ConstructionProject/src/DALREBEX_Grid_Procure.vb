@@ -1067,7 +1067,6 @@ Public Class DALREBEX_Grid_Procure
                             Asg_.Text30 = SelectedTask.Text30
                             Asg_.Text28 = SelectedTask.Text30
                         End If
-                        Asg_.Flag20 = True
                     Next
                     ' The new assignment takes the task's unit price and total, so costs carry
                     ' over to the new supplier.

@@ -352,6 +352,32 @@ Public Class MonoFormsTests
     End Sub
 
     ''' <summary>
+    ''' The same choice made in the procurements form of the concrete footings: sand is its only
+    ''' assignment marked as the supplier, and the excavator crew stays a plain assignment.
+    ''' </summary>
+    <Fact>
+    Public Sub NewSupplierChosenInTheProcurementsFormIsItsOnlySupplier()
+        Dim task = App.ActiveProject.Tasks(3)
+        Using New DialogAnswerer(AddressOf Answer)
+            Call New Ribbon().Btn11_ConvertExistingToCP_Click(Nothing)
+        End Using
+        task.Text29 = DALREBEX_Constants.Text29_Procurement
+        task.Assignments(1).Flag20 = True
+        Dim crew = task.Assignments.Add(ResourceID:=1)
+        App.ActiveProject.Resources.Add("Sand").Type = MSProject.PjResourceTypes.pjResourceTypeMaterial
+
+        Using form As New DALREBEX_Grid_Procure(task)
+            form.Show()
+            form.SGrid_Procure.SelectElement(form.SGrid_Procure.Rows(0).Cells(0))
+            GetType(DALREBEX_Grid_Procure).GetMethod("TSMI3_ChngSupplier_Changed", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form, {Nothing, New ToolStripItemClickedEventArgs(New ToolStripMenuItem("Sand"))})
+        End Using
+
+        Assert.Equal({"Excavator crew", "Sand"}, task.Assignments.Cast(Of MSProject.Assignment)().Select(Function(a) a.ResourceName))
+        Assert.False(CBool(crew.Flag20))
+        Assert.True(CBool(task.Assignments(2).Flag20))
+    End Sub
+
+    ''' <summary>
     ''' A user typed into the users grid's empty row is saved to the users list; a second row with
     ''' the same login is refused, when the list is saved, with the list's message and the dialog
     ''' left open.
