@@ -130,9 +130,9 @@ Public Class DALREBEX_Grid_Payments_SpreadMode
 
                     Dim DGTask As Microsoft.Office.Interop.MSProject.Task = pj.Tasks.Add(Me.DG_Name, ParentTask.ID)
                     ' Tasks.Add inserts above ParentTask and may inherit a deeper level. Clamping
-                    ' the level makes DGTask a sibling of the parent, and later tasks are indented
-                    ' under it.
-                    If DGTask.OutlineLevel > ParentTask.OutlineLevel Then DGTask.OutlineLevel = ParentTask.OutlineLevel
+                    ' the level makes DGTask a sibling of the parent (a top-level task under the
+                    ' project summary task), and later tasks are indented under it.
+                    If DGTask.OutlineLevel > ParentTask.OutlineLevel Then DGTask.OutlineLevel = Math.Max(ParentTask.OutlineLevel, 1)
                     DGTask.OutlineCode10 = Me.DG_Name
                     MLsupport.SetPaymentTaskType(DGTask)
                     Dim value1 As Double? = Nothing
@@ -319,10 +319,10 @@ Public Class DALREBEX_Grid_Payments_SpreadMode
 
                         End If
                     End If
-                    ' Removes non-summary tasks named after the contract among the parent's
+                    ' Removes non-summary tasks named after the contract among DGTask's
                     ' siblings. A DGTask that received no nested tasks stays non-summary, so it is
                     ' removed too.
-                    For Each ChildTask As Microsoft.Office.Interop.MSProject.Task In ParentTask.OutlineParent.OutlineChildren
+                    For Each ChildTask As Microsoft.Office.Interop.MSProject.Task In DGTask.OutlineParent.OutlineChildren
                         Try
                             If Not ChildTask.Summary AndAlso ChildTask.Name = Me.DG_Name Then ChildTask.Delete()
                         Catch

@@ -341,6 +341,61 @@ Public Class HostModelJobsTests
     End Sub
 
     ''' <summary>
+    ''' The spread mode with no task chosen in the payments form (the project summary task): the
+    ''' contract's row is put at the top level with its monthly payments under it, and the dialog
+    ''' ends without an error.
+    ''' </summary>
+    <Fact>
+    Public Sub PaymentsSpreadModeOnTheProjectSummaryPutsTheContractAtTheTopLevel()
+        OpenExample(dir)
+        Dim pj = App.ActiveProject
+        pj.ProjectSummaryTask.Flag18 = True
+        pj.NewTasksEstimated = False
+        pj.OutlineCodes.Add(MSProject.PjCustomField.pjCustomTaskOutlineCode10, "Договор заказчика")
+        Dim firm = pj.Resources.Add("ООО Монолит")
+        firm.Type = MSProject.PjResourceTypes.pjResourceTypeMaterial
+        firm.Flag17 = True
+        Dim walls = pj.Tasks.Add("Кладка")
+        walls.Start = #3/24/2025 8:00#
+        walls.Finish = #4/4/2025 17:00#
+        Dim payments = pj.Tasks.Add("Платежи")
+        Dim pay = pj.Tasks.Add("Оплата по акту")
+        pay.OutlineIndent()
+        pay.Estimated = False
+        For Each t In {walls, pay}
+            t.Text29 = If(t Is pay, "Платеж", "СМР")
+            t.OutlineCode10 = "Д-1"
+            Dim asg = t.Assignments.Add(, firm.ID)
+            asg.Work = 600
+            asg.Cost5 = If(t Is walls, 100000, 0)
+            asg.Cost2 = asg.Cost5 / 10
+            asg.Flag20 = True
+            asg.Cost10 = If(t Is pay, 100000, 0)
+        Next
+        Using form As New DALREBEX_Grid_Payments(payments), answerer As New DialogAnswerer(Sub(f)
+                                                                                             If TypeOf f Is DALREBEX_Grid_Payments_SpreadMode Then
+                                                                                                 CType(f, DALREBEX_Grid_Payments_SpreadMode).ComboBox1_Day.SelectedItem = 5
+                                                                                                 Click(f, "Button1_OK")
+                                                                                             End If
+                                                                                             f.Close()
+                                                                                         End Sub)
+            form.Show()
+            form.SubconSelected = firm.Name
+            form.TaskID_Selected = 0
+            Dim gop As New DALREBEX_Grid_Payments_GOP
+            gop.Owner = form
+            gop.GOP_load()
+            Call New DALREBEX_Grid_Payments_SpreadMode(DALREBEX_Constants.PaymentSpreadMode.Monthly, "Д-1").ShowDialog(gop)
+            Assert.Equal({"DALREBEX_Grid_Payments_SpreadMode"}, answerer.Seen)
+        End Using
+        Dim contract = pj.Tasks.Cast(Of MSProject.Task)().Single(Function(t) t.Name = "Д-1")
+        Assert.Equal(1, CInt(contract.OutlineLevel))
+        Dim d = Function(day As Date) day.ToShortDateString
+        Assert.Equal({$"Оплата за период с {d(#3/24/2025#)} по {d(#4/1/2025#)}", $"Оплата за период с {d(#4/1/2025#)} по {d(#5/1/2025#)}"},
+                     contract.OutlineChildren.Cast(Of MSProject.Task)().Select(Function(t) t.Name))
+    End Sub
+
+    ''' <summary>
     ''' A period payment of contract Д-1 without retention (Number19 0, as the spread mode leaves it
     ''' when nothing is withheld): "Расчет проекта" pays the subcontractor's work in the period, 6 of
     ''' the walls' 10 days of 100 000.
