@@ -14,6 +14,11 @@ Public Class DALREBEX_Grid_Payments_GOP
     Public Property pj As Microsoft.Office.Interop.MSProject.Project
     Public Property SubConAssignments As List(Of Microsoft.Office.Interop.MSProject.Assignment)
     Public Property SubConPayments As List(Of Microsoft.Office.Interop.MSProject.Assignment)
+    ''' <summary>
+    ''' True means the next ValueParsing call acts. AfterEdit sets it to False for exactly one call
+    ''' once it has applied a PayFixed edit.
+    ''' </summary>
+    Dim IsPasted As Boolean = True
 #End Region
 
 #Region "Form Load"
@@ -391,6 +396,7 @@ Public Class DALREBEX_Grid_Payments_GOP
                     Try
                         ' PayFixed_changing returns True on failure, and that cancels the edit.
                         e.Cancel = PayFixed_changing(e.Row, e.Value = CheckState.Checked) 'Изменение характера Платежа
+                        IsPasted = e.Cancel
                     Catch
                         MsgBox(My.Resources.DALREBEXLoc_messages.NotFormat_Prorated, MsgBoxStyle.Exclamation)
                         e.Cancel = True
@@ -449,10 +455,15 @@ Public Class DALREBEX_Grid_Payments_GOP
     End Sub
     ''' <summary>
     ''' This handles ValueParsing and shares its name with the AfterEdit handler through a different
-    ''' argument type. Only PayFixed is acted on here, in its own undo transaction.
+    ''' argument type. Only PayFixed is acted on here, in its own undo transaction, unless AfterEdit
+    ''' has just applied it; a value that cannot be applied is refused.
     ''' </summary>
     Private Sub SGrid_GOP_AfterEdit(sender As Object, e As GridValueTransformingEventArgs) Handles SGrid_GOP.ValueParsing
         'После редактирования
+        If Not IsPasted Then
+            IsPasted = True
+            Exit Sub
+        End If
         Dim AwaitNewEvents As Boolean = DALREBEX_Handlers.AsgBeforeChangeEventAllow
         If AwaitNewEvents Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = False
         Me.Cursor = Cursors.WaitCursor
@@ -465,9 +476,10 @@ Public Class DALREBEX_Grid_Payments_GOP
             Select Case e.Column.DataPropertyName
                 Case "PayFixed"
                     Try
-                        PayFixed_changing(e.Row, e.Value = CheckState.Checked) 'Изменение характера Платежа
+                        e.Cancel = PayFixed_changing(e.Row, e.Value = CheckState.Checked) 'Изменение характера Платежа
                     Catch
                         MsgBox(My.Resources.DALREBEXLoc_messages.NotFormat_Prorated, MsgBoxStyle.Exclamation)
+                        e.Cancel = True
                     End Try
 
             End Select

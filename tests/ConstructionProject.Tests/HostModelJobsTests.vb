@@ -396,6 +396,40 @@ Public Class HostModelJobsTests
     End Sub
 
     ''' <summary>
+    ''' A contract's payment fixed in the contracts window by an edit the grid commits (AfterEdit, then
+    ''' ValueParsing) is fixed (Estimated) in one undo step: one undo makes it unfixed again.
+    ''' </summary>
+    <Fact>
+    Public Sub PaymentFixedInTheContractsWindowIsOneUndoStep()
+        OpenExample(dir)
+        Dim pj = App.ActiveProject
+        Dim firm = pj.Resources.Add("ООО Монолит")
+        firm.Type = MSProject.PjResourceTypes.pjResourceTypeMaterial
+        firm.Flag17 = True
+        Dim payments = pj.Tasks.Add("Платежи")
+        Dim pay = pj.Tasks.Add("Оплата по акту")
+        pay.OutlineIndent()
+        pay.Estimated = False
+        pay.Text29 = "Платеж"
+        pay.OutlineCode10 = "Д-1"
+        Dim asg = pay.Assignments.Add(, firm.ID)
+        asg.Flag20 = True
+        asg.Cost10 = 150000
+        Using form As New DALREBEX_Grid_Payments(payments)
+            form.Show()
+            form.SubconSelected = firm.Name
+            Dim gop As New DALREBEX_Grid_Payments_GOP
+            gop.Owner = form
+            gop.GOP_load()
+            Dim nested = CType(gop.SGrid_GOP.Rows(0).NestedRows(0), WinFrame.WinGrid.NestedGridRow).NestedGrid
+            GetType(WinFrame.WinGrid.WinGrid).GetMethod("CommitValue", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(gop.SGrid_GOP, {nested.Rows(0), nested.Columns("PayFixed"), CheckState.Checked})
+        End Using
+        Assert.True(CBool(pay.Estimated))
+        App.Undo(1)
+        Assert.False(CBool(pay.Estimated))
+    End Sub
+
+    ''' <summary>
     ''' A period payment of contract Д-1 without retention (Number19 0, as the spread mode leaves it
     ''' when nothing is withheld): "Расчет проекта" pays the subcontractor's work in the period, 6 of
     ''' the walls' 10 days of 100 000.
