@@ -232,9 +232,10 @@ Public Class EditVisualColumns
             If rowValue IsNot Nothing Then
                 rowValue.BeginEdit()
                 ' outputValue comes from sourceTable.NewRow, so its columns line up with rowValue
-                ' by index. Only the values are copied; the detached row is never added.
+                ' by index. Only the values are copied; the detached row is never added. ReservedBy,
+                ' which the form does not set, keeps the row's value.
                 For i As Integer = 0 To sourceTable.Columns.Count - 1
-                    rowValue.Item(i) = outputValue.Item(i)
+                    If sourceTable.Columns(i).ColumnName <> SettingsTable.Const_ReservedBy Then rowValue.Item(i) = outputValue.Item(i)
                 Next
                 sourceTable.ValidateRow(rowValue)
                 rowValue.EndEdit()

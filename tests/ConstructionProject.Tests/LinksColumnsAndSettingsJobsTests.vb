@@ -163,6 +163,32 @@ Public Class LinksColumnsAndSettingsJobsTests
         Assert.False(SM.RBMKeepProjCalc)
     End Sub
 
+    ''' <summary>Saving an edited column keeps the field's reservation, which the editor does not show.</summary>
+    <Fact>
+    Public Sub EditVisualColumnsKeepsTheReservationOfTheEditedField()
+        OpenExample(dir)
+        App.ActiveProject.Resources(1).Group = "Machines"
+        Dim setFile = Path.Combine(dir, "columns.xml")
+        Dim columns As New SettingsTable("VisualColumns")
+        columns.Rows.Add("OFF", "Text7", "Optimistic", "RISK.TRMOptDuration", "OFF", "Group", "Machines", "False", "Work", "No")
+        columns.AcceptChanges()
+        Dim status As String = Nothing
+        Using answerer As New DialogAnswerer(Sub(f)
+                                                 Dim editor = CType(f, EditVisualColumns)
+                                                 editor.fieldBox.SelectedValue = "Text7"
+                                                 editor.fieldAliasBox.Text = "Optimistic duration"
+                                                 Click(f, "ok_button")
+                                                 status = editor.StatusLabel.Text
+                                                 f.Close()
+                                             End Sub),
+              form As New EditVisualColumns(columns, setFile, "VisualColumns")
+            form.ShowDialog()
+        End Using
+
+        Assert.Equal(ConstructionProject.My.Resources.messages.VC_change, status)
+        Assert.Equal({"Optimistic duration", "RISK.TRMOptDuration"}, {CStr(columns.Rows(0)("FieldAlias")), CStr(columns.Rows(0)("ReservedBy"))})
+    End Sub
+
     ''' <summary>A file that holds no field set is refused by name.</summary>
     <Fact>
     Public Sub LoadFieldSetRefusesAFileThatIsNoFieldSet()
