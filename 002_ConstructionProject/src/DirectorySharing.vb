@@ -32,8 +32,8 @@ Public Class DirectorySharing
     End Sub
 
     ''' <summary>
-    ''' Returns True when the user accepts the default folder. If that folder already exists,
-    ''' nothing is saved here; the path stays in the box and is saved on close.
+    ''' Returns True when the user accepts the default folder, which is created if missing and
+    ''' saved.
     ''' </summary>
     Private Function CreateCPfolderInMyDocs() As Boolean
         Dim CPFolderInMyDocs As String = System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\CP"
@@ -41,8 +41,8 @@ Public Class DirectorySharing
         If MessageBox.Show(My.Resources.messages.DirSharing_EmptyPath, My.Resources.strings.ConstructionProject, MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.Yes Then
             If Not System.IO.Directory.Exists(CPFolderInMyDocs) Then
                 System.IO.Directory.CreateDirectory(CPFolderInMyDocs)
-                SaveDirectory(CPFolderInMyDocs)
             End If
+            SaveDirectory(CPFolderInMyDocs)
             Return True
         End If
         ' Clearing the box stops the closing handler from saving the declined default.

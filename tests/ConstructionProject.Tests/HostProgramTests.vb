@@ -143,6 +143,32 @@ Public Class HostProgramTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A shared-folder dialog closed with its box empty keeps the default folder the user accepts,
+    ''' also where that folder is there already.
+    ''' </summary>
+    <Fact>
+    Public Sub SharedFolderDialogClosedEmptyKeepsTheAcceptedDefaultFolderThatExists()
+        Dim saved = {SM.RegDirectorySharingPath, SM.DirectorySharingPath}
+        Dim folder = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\CP"
+        Dim made = Not Directory.Exists(folder)
+        Directory.CreateDirectory(folder)
+        Try
+            Using answerer As New DialogAnswerer(Sub(f)
+                                                     If TypeOf f Is DirectorySharing Then Click(f, "Button1_Cancel") Else f.DialogResult = DialogResult.Yes
+                                                 End Sub),
+                  form As New DirectorySharing()
+                form.ShowDialog()
+            End Using
+
+            Assert.Equal({folder, folder}, {SM.RegDirectorySharingPath, SM.DirectorySharingPath})
+        Finally
+            SM.RegDirectorySharingPath = saved(0)
+            SM.DirectorySharingPath = saved(1)
+            If made Then Directory.Delete(folder, True)
+        End Try
+    End Sub
+
     ''' <summary>A first start as the host runs it, in a domain of its own (a start sets the add-in's shared state).</summary>
     Public Class CancelledStart
         Inherits MarshalByRefObject
