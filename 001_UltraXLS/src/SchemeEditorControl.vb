@@ -225,8 +225,8 @@ Public Class SchemeEditorControl
             _schemeTs.SchemeClass = "TimeScale"
             _schemeTs.SettingPostfix = "TS"
 
-            ' From here on, result holds the outcome of the time-scale save.
-            result = Save(_schemeTs, sfcTS)
+            ' The child is saved only after the parent was, so result stays False if either fails.
+            result = result AndAlso Save(_schemeTs, sfcTS)
 
             If funcTableName <> String.Empty Then
                 Dim viewname = SchemeNames.GetViewName(schemeMetatable.ViewName, tbSchemeName.Text)
