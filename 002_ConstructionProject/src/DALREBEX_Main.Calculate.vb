@@ -112,6 +112,9 @@ Partial Public NotInheritable Class DALREBEX_Main
         Dim resCount As Integer
 
         ' These flags stay cleared for the whole run and are set back at the end of the method.
+        ' A nested call for an inserted subproject finds them already cleared by its parent and
+        ' leaves them to the parent, which goes on writing after it.
+        Dim outerRun As Boolean = DALREBEX_Handlers.ResBeforeChangeEventAllow OrElse Not SM.SilenceMode
         DALREBEX_Handlers.ResBeforeChangeEventAllow = False
         DALREBEX_Handlers.AsgBeforeChangeEventAllow = False
 
@@ -1164,9 +1167,11 @@ Partial Public NotInheritable Class DALREBEX_Main
                 SubPrjSumTasksList = Nothing
             End If
 
-            DALREBEX_Handlers.ResBeforeChangeEventAllow = True
-            DALREBEX_Handlers.AsgBeforeChangeEventAllow = True
-            SM.SilenceMode = False
+            If outerRun Then
+                DALREBEX_Handlers.ResBeforeChangeEventAllow = True
+                DALREBEX_Handlers.AsgBeforeChangeEventAllow = True
+                SM.SilenceMode = False
+            End If
         End Try
     End Sub
 

@@ -383,6 +383,40 @@ Public Class AddInJobsTests
     End Sub
 
     ''' <summary>
+    ''' "Расчет проекта" of a construction master whose inserted subproject is calculated in the
+    ''' run: the master's rows written after it are written with the add-in's change checks held off
+    ''' and in silence mode, as before it; both come back when the run ends.
+    ''' </summary>
+    <Fact>
+    Public Sub MasterRowsAfterItsSubprojectAreWrittenWithTheChangeChecksHeldOff()
+        Dim subproject = Path.Combine(dir, "Steel frame - example.mpp")
+        File.Copy(RepoFile("stubs", "ProjectHost", "example.xml"), subproject)
+        OpenExample(dir)
+        Dim master = App.ActiveProject
+        App.SelectTaskRow(4)
+        App.ConsolidateProjects(subproject, AttachToSources:=True, HideSubtasks:=True)
+        master.ProjectSummaryTask.Flag18 = True
+        master.Tasks(4).Flag18 = True
+        Dim checksOn As New List(Of String)
+        Dim record As MSProject._EProjectApp2_ProjectBeforeTaskChangeEventHandler =
+            Sub(t, field, value, info)
+                If t.Parent Is master AndAlso (DALREBEX_Handlers.ResBeforeChangeEventAllow OrElse DALREBEX_Handlers.AsgBeforeChangeEventAllow OrElse Not SM.SilenceMode) Then checksOn.Add(t.Name & " " & field.ToString())
+            End Sub
+        AddHandler App.ProjectBeforeTaskChange, record
+        Try
+            Using answerer As New DialogAnswerer(Sub(f) f.Close())
+                Call New DALREBEX_Ribbon().Btn1_PjCalc_Click(Nothing)
+                Assert.Contains(NameOf(ShowProgress), answerer.Seen)
+            End Using
+        Finally
+            RemoveHandler App.ProjectBeforeTaskChange, record
+        End Try
+
+        Assert.Empty(checksOn)
+        Assert.Equal({True, True, False}, {DALREBEX_Handlers.ResBeforeChangeEventAllow, DALREBEX_Handlers.AsgBeforeChangeEventAllow, SM.SilenceMode})
+    End Sub
+
+    ''' <summary>
     ''' "Расчет проекта" stopped early (the master is no construction project) after reading its
     ''' subproject; the subproject's file opened then gives what the master shows, and a task renamed
     ''' there is what the master's save writes into that file.
