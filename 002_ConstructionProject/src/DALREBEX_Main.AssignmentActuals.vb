@@ -292,9 +292,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                 ' Unlike the checks above, this limit keeps the time of day: a finish at 17:00
                 ' gives a limit of 16:59 on the next day.
                 If Assg_.Finish > tskFinish.AddDays(1).AddMinutes(-1) Then
-                    ' The loop also clears the slot at index SubCon_TimeScaleWork.Count, which is
-                    ' the subcontractor's last day.
-                    For i = Assg_TimeScaleWork.Count To SubCon_TimeScaleWork.Count Step -1
+                    For i = Assg_TimeScaleWork.Count To SubCon_TimeScaleWork.Count + 1 Step -1
                         If Not TypeOf Assg_TimeScaleWork(i).Value Is String Then Assg_TimeScaleWork(i).Clear()
                     Next
                 End If
@@ -458,7 +456,7 @@ Partial Public NotInheritable Class DALREBEX_Main
                 Next
 
                 If Assg_.Finish > tskFinish.AddDays(1).AddMinutes(-1) Then
-                    For i = Assg_TimeScaleWork.Count To SubCon_TimeScaleWork.Count Step -1
+                    For i = Assg_TimeScaleWork.Count To SubCon_TimeScaleWork.Count + 1 Step -1
                         If Not TypeOf Assg_TimeScaleWork(i).Value Is String Then Assg_TimeScaleWork(i).Clear()
 
                     Next

@@ -130,6 +130,33 @@ Public Class HostAnswersTests
     End Sub
 
     ''' <summary>
+    ''' A follower (Flag16) planned to run past its lead's (Flag20) finish is pulled back into the
+    ''' lead's days: each of them, the last one too, gets the lead's work there scaled by their
+    ''' works (80 h against 56 h), the days after it none, and its work stays 80 h.
+    ''' </summary>
+    <Fact>
+    Public Sub FollowerRunningPastItsLeadKeepsTheLeadsLastDay()
+        OpenExample(dir)
+        Dim task = App.ActiveProject.Tasks(4)
+        Dim lead = task.Assignments(1)
+        lead.Flag20 = True
+        Dim follower = task.Assignments.Add(ResourceID:=App.ActiveProject.Resources("Excavator crew").ID)
+        follower.Flag16 = True
+        follower.Work = 80 * 60
+        follower.Finish = #3/25/2025 5:00:00 PM#
+        Dim start = CDate(lead.Start), finish = CDate(lead.Finish)
+        Dim series = Function(a As Microsoft.Office.Interop.MSProject.Assignment, type As Microsoft.Office.Interop.MSProject.PjAssignmentTimescaledData, until As Date) a.TimeScaleData(start, until, type, Microsoft.Office.Interop.MSProject.PjTimescaleUnit.pjTimescaleDays, 1)
+        Dim work = Microsoft.Office.Interop.MSProject.PjAssignmentTimescaledData.pjAssignmentTimescaledWork, actual = Microsoft.Office.Interop.MSProject.PjAssignmentTimescaledData.pjAssignmentTimescaledActualWork
+
+        Assert.True(DALREBEX_Main.AssignmentStartFinishChangedAndCorrected(App.ActiveProject, follower, start, finish, lead, series(follower, work, finish), series(follower, actual, finish), series(lead, work, finish), series(lead, actual, finish)))
+
+        Dim days = series(follower, work, #3/26/2025#).Cast(Of Microsoft.Office.Interop.MSProject.TimeScaleValue)().ToDictionary(Function(d) d.StartDate, Function(d) Math.Round(DVal(d.Value) / 60, 4))
+        Dim leadDay = Math.Round(8 * 80 / 56.0, 4)
+        Assert.Equal({leadDay, leadDay, 0, 0}, {days(#3/20/2025#), days(#3/21/2025#), days(#3/24/2025#), days(#3/25/2025#)})
+        Assert.Equal(80.0, Math.Round(CDbl(follower.Work) / 60, 4))
+    End Sub
+
+    ''' <summary>
     ''' The works of a task without a volume: the user ticks a subcontractor when the form asks and
     ''' closes the list (nothing is assigned), then, asked again, ticks it and presses "Выбрать";
     ''' opened again, the form lists the task with its subcontractor.
