@@ -112,9 +112,9 @@ Partial Public NotInheritable Class DALREBEX_Main
         Dim resCount As Integer
 
         ' These flags stay cleared for the whole run and are set back at the end of the method.
-        ' A nested call for an inserted subproject finds them already cleared by its parent and
-        ' leaves them to the parent, which goes on writing after it.
-        Dim outerRun As Boolean = DALREBEX_Handlers.ResBeforeChangeEventAllow OrElse Not SM.SilenceMode
+        ' A nested call for an inserted subproject (a project other than CurPj, which the outer
+        ' call runs) leaves them to the parent, which goes on writing after it.
+        Dim outerRun As Boolean = CurPj Is Nothing OrElse pj.ID = CurPj.ID
         DALREBEX_Handlers.ResBeforeChangeEventAllow = False
         DALREBEX_Handlers.AsgBeforeChangeEventAllow = False
 
