@@ -314,10 +314,10 @@ Public Class SchemeEditorControl
     End Sub
 
     ''' <summary>
-    ''' Scripts for a time-scale scheme are always regenerated. For other schemes, a non-empty
-    ''' buffer is run as it is unless the field control asks for regeneration. The time-scale call
-    ''' overwrites both buffers, so afterwards they hold the child's scripts. Any exception is shown
-    ''' and returns False; scripts already run stay applied.
+    ''' Scripts for a time-scale scheme are always regenerated and run from locals, so the buffers
+    ''' keep the parent's scripts. For other schemes, a non-empty buffer is run as it is unless the
+    ''' field control asks for regeneration. Any exception is shown and returns False; scripts
+    ''' already run stay applied.
     ''' </summary>
     Private Function Save(scheme As XlsScheme, sfc As SchemeFieldControl) As Boolean
         Try
@@ -325,10 +325,11 @@ Public Class SchemeEditorControl
 
             Dim fromTable As XlsMetadataTable = sfc.SchemeTable
             Dim keyFieldName As String = sfc.GetKeyFieldName
+            Dim scriptView As String, scriptTrigger As String
             If scheme.SchemeClass = "TimeScale" Then
 
-                _scriptView = XlsScheme.GenerationView(fromTable, scheme.SchemeName, sfc.TableFieldList, sfc.SchemeFieldList, True)
-                _scriptTrigger = XlsScheme.GenerationTrigger(fromTable, sfc.SchemeFieldList, scheme.SchemeName, keyFieldName, True)
+                scriptView = XlsScheme.GenerationView(fromTable, scheme.SchemeName, sfc.TableFieldList, sfc.SchemeFieldList, True)
+                scriptTrigger = XlsScheme.GenerationTrigger(fromTable, sfc.SchemeFieldList, scheme.SchemeName, keyFieldName, True)
             Else
 
                 If String.IsNullOrEmpty(_scriptView) Or sfc.IsNeedRegenerationScript Then
@@ -337,10 +338,12 @@ Public Class SchemeEditorControl
                 If String.IsNullOrEmpty(_scriptTrigger) Or sfc.IsNeedRegenerationScript Then
                     _scriptTrigger = XlsScheme.GenerationTrigger(fromTable, sfc.SchemeFieldList, scheme.SchemeName, keyFieldName, False)
                 End If
+                scriptView = _scriptView
+                scriptTrigger = _scriptTrigger
             End If
             ' The view script runs before the trigger script.
-            AdminMisc.ExecSqlScript(_scriptView)
-            AdminMisc.ExecSqlScript(_scriptTrigger)
+            AdminMisc.ExecSqlScript(scriptView)
+            AdminMisc.ExecSqlScript(scriptTrigger)
 
             ' Grants are applied only after both scripts have run without an exception.
             securityControl.SaveGrant(SchemeNames.GetViewName(fromTable.ViewName, scheme.SchemeName))

@@ -70,4 +70,46 @@ Public Class ExampleTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' After a time-scale scheme's save, the view script that the next save runs for the scheme
+    ''' itself is still its own, not its time-scale part's.
+    ''' </summary>
+    <Fact>
+    Public Sub TimeScaleSchemeSaveLeavesTheSchemeItsOwnViewScript()
+        Using window As New Windows.Forms.Form, editor = SchemeEditor(window, New UltraXLS.XlsScheme With {.Id = 5, .SettingId = 7, .SchemeClass = "View", .CompositeClass = "TS"}, New List(Of String))
+            Dim find = Function(name As String) editor.Controls.Find(name, True)(0)
+            CType(find("sfcTS"), UltraXLS.SchemeFieldControl).SchemeTable = New UltraXLS.XlsMetadataTable With {.Id = 2, .ViewName = "OrderDays"}
+            CType(find("sfcTS"), UltraXLS.SchemeFieldControl).SchemeFieldList.Add(New UltraXLS.XlsSchemeFields With {.FieldName = "Work"})
+            Dim dates As New ComponentModel.BindingList(Of UltraXLS.XlsMetadataFields) From {
+                New UltraXLS.XlsMetadataFields With {.Id = 1, .Field = "Start", .Type = "DATETIME"},
+                New UltraXLS.XlsMetadataFields With {.Id = 2, .Field = "Finish", .Type = "DATETIME"}}
+            CType(find("ts"), UltraXLS.TimeScale).Init(New UltraXLS.XlsSettingsTS, dates)
+            CType(find("cbTimeScale"), Windows.Forms.CheckBox).Checked = True
+            CType(find("ToolStrip1"), Windows.Forms.ToolStrip).Items("tsbSave").PerformClick()
+
+            CType(find("rbTrigger"), Windows.Forms.RadioButton).Checked = True
+            CType(find("rbView"), Windows.Forms.RadioButton).Checked = True
+            Dim script = find("rtbScript").Text
+            Assert.Contains("Orders", script)
+            Assert.DoesNotContain("TimeScale", script)
+        End Using
+    End Sub
+
+    ''' <summary>A scheme editor in a window with the scheme Orders, a table and one field of it; the names of new schemes go to named.</summary>
+    Private Shared Function SchemeEditor(window As Windows.Forms.Form, scheme As UltraXLS.XlsScheme, named As List(Of String)) As UltraXLS.SchemeEditorControl
+        Dim editor As New UltraXLS.SchemeEditorControl
+        window.Controls.Add(editor)
+        window.Show()
+        editor.SetSchemeNewName = Sub(name) named.Add(name)
+        editor.UpdateSchemeList = Sub()
+                                  End Sub
+        scheme.SchemeName = "Orders"
+        GetType(UltraXLS.SchemeEditorControl).GetField("_scheme", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(editor, scheme)
+        editor.Controls.Find("tbSchemeName", True)(0).Text = "Orders"
+        Dim fields = CType(editor.Controls.Find("sfcScheme", True)(0), UltraXLS.SchemeFieldControl)
+        fields.SchemeTable = New UltraXLS.XlsMetadataTable With {.Id = 1, .ViewName = "Orders"}
+        fields.SchemeFieldList.Add(New UltraXLS.XlsSchemeFields With {.FieldName = "Amount"})
+        Return editor
+    End Function
+
 End Class
