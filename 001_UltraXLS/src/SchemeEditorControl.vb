@@ -179,12 +179,13 @@ Public Class SchemeEditorControl
         _scheme.SchemeClass = IIf(sfcScheme.SchemeTable.TypeId = 2, "Resource", _scheme.SchemeClass)
 
         Dim result As Boolean
-        ' A new setting id is taken only when the time-scale child has no id yet. The parent, the
-        ' child and settingsTs then share it, so it must be set before the parent is saved.
+        ' A new setting id is taken only for a new scheme. A time-scale child with no id yet and
+        ' settingsTs share the parent's, so it must be set before the parent is saved.
         Dim isScheme As Boolean = (_schemeTs.Id > 0)
+        Dim isNewScheme As Boolean = (_scheme.Id = 0)
+        If isNewScheme Then _scheme.SettingId = XlsSettings.GetNewId()
         If Not isScheme Then
-            _schemeTs.SettingId = XlsSettings.GetNewId()
-            _scheme.SettingId = _schemeTs.SettingId
+            _schemeTs.SettingId = _scheme.SettingId
 
             settingsTs.SettingId = _schemeTs.SettingId
         End If
@@ -240,9 +241,8 @@ Public Class SchemeEditorControl
         End If
 
         If result Then
-            ' The new-name callback runs only when the time-scale child had no id before this
-            ' save.
-            If Not (isScheme) Then SetSchemeNewName.Invoke(_scheme.SchemeName)
+            ' The new-name callback runs only when the scheme had no id before this save.
+            If isNewScheme Then SetSchemeNewName.Invoke(_scheme.SchemeName)
             UpdateSchemeList.Invoke()
         End If
     End Sub

@@ -70,6 +70,19 @@ Public Class ExampleTests
         End Using
     End Sub
 
+    ''' <summary>Saving a scheme opened for editing that has no time-scale part keeps its setting id and names no new scheme.</summary>
+    <Fact>
+    Public Sub SavingAnEditedSchemeWithoutTimeScaleKeepsItsSettingId()
+        Dim named As New List(Of String)
+        Using window As New Windows.Forms.Form, editor = SchemeEditor(window, New UltraXLS.XlsScheme With {.Id = 5, .SettingId = 7, .SchemeClass = "View"}, named)
+            Dim scheme = CType(GetType(UltraXLS.SchemeEditorControl).GetField("_scheme", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(editor), UltraXLS.XlsScheme)
+            CType(editor.Controls.Find("ToolStrip1", True)(0), Windows.Forms.ToolStrip).Items("tsbSave").PerformClick()
+
+            Assert.Equal(7, scheme.SettingId)
+            Assert.Empty(named)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' After a time-scale scheme's save, the view script that the next save runs for the scheme
     ''' itself is still its own, not its time-scale part's.
