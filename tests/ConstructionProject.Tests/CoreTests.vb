@@ -93,6 +93,27 @@ Public Class CoreTests
     End Sub
 
     ''' <summary>
+    ''' A worker given the code of a role that a complex resource already has a norm for beside the
+    ''' worker's own: that resource keeps the worker's norm, under its former code.
+    ''' </summary>
+    <Fact>
+    Public Sub ResourceGivenARoleCodeKeepsItsNormWhereTheRoleHasOne()
+        Dim pool As New ResourceBudget.NormPool
+        Dim worker As New ResourceBudget.ResProperties("3.ТРУД", Nothing) With {.Name = "Бетонщик", .Code = "БЕЩ"}
+        Dim role As New ResourceBudget.ResProperties("3.ТРУД", Nothing) With {.Name = "Рабочий", .Code = "РАБ"}
+        Dim works As New ResourceBudget.ComplexResource(pool, New ResourceBudget.ResProperties("0.ОБЪЕМЫ", Nothing) With {.Name = "Бетонирование", .Code = "БЕТ"})
+        works.AddNorm(worker, New ResourceBudget.SourceNorm(worker) With {.Rate = 2})
+        works.AddNorm(role, New ResourceBudget.SourceNorm(role) With {.Rate = 3})
+        pool.AddCR(works)
+
+        pool.GetCRByName("Бетонщик").SetCode("РАБ")
+
+        Assert.Equal(2, works.CountNorms())
+        Assert.Equal(2D, works.NormByCode("БЕЩ").Rate)
+        Assert.Equal(3D, works.NormByCode("РАБ").Rate)
+    End Sub
+
+    ''' <summary>
     ''' An estimate saved in code page 1251 is read in it, also by the first reader made while the
     ''' shared code page was still 866.
     ''' </summary>

@@ -500,10 +500,12 @@ Public Class ComplexResource
           ucr.Norms.Remove(norm)
           norm.Role = newCode
           Try
-            ' If another norm in this resource already uses newCode, Add throws. The exception is
-            ' swallowed, and the norm, already removed above, stays out of the list.
+            ' If another norm in this resource already uses newCode, Add throws, and the norm goes
+            ' back into the list under its old code.
             ucr.Norms.Add(norm)
           Catch ex As NormException
+            norm.Role = oldCode
+            ucr.Norms.Add(norm)
           End Try
         End If
       Next
