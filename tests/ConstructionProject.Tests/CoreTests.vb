@@ -113,6 +113,19 @@ Public Class CoreTests
         Assert.Equal(3D, works.NormByCode("РАБ").Rate)
     End Sub
 
+    ''' <summary>A team refuses a second member of one resource and keeps one member of it.</summary>
+    <Fact>
+    Public Sub TeamRefusingASecondMemberOfOneResourceKeepsOne()
+        Dim pool As New ResourceBudget.NormPool
+        Dim worker As New ResourceBudget.ResProperties("3.ТРУД", Nothing) With {.Name = "Бетонщик", .Code = "БЕЩ"}
+        Dim team As New ResourceBudget.ResourceTeam(pool, New ResourceBudget.ResProperties("5.КОМАНДЫ", Nothing) With {.Name = "Бригада", .Code = "БР"})
+        team.AddMember(worker, New ResourceBudget.TeamMember(worker))
+
+        Assert.ThrowsAny(Of Exception)(Sub() team.AddMember(worker, New ResourceBudget.TeamMember(worker)))
+
+        Assert.Single(team.Members)
+    End Sub
+
     ''' <summary>
     ''' An estimate saved in code page 1251 is read in it, also by the first reader made while the
     ''' shared code page was still 866.

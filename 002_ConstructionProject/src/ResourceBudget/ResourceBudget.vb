@@ -560,14 +560,14 @@ Public Class ResourceTeam
   End Sub
 
   Public Sub AddMember(ByRef rInfo As ResProperties, member As TeamMember)
-    Members.Add(member)
     Try
-      ' Members are indexed by ResName, so two members with the same name throw NormException.
-      ' RemoveCode, however, searches by CodeOfCR.
+      ' Members are indexed by ResName, so two members with the same name throw NormException
+      ' before Members changes. RemoveCode, however, searches by CodeOfCR.
       nameIndex.Add(member.ResName, member)
     Catch ex As Exception
       Throw New NormException(NormException.ErrorCode.DuplicateMemberInTeam, ex)
     End Try
+    Members.Add(member)
     If Not normStore.ContainsResName(rInfo.Name) Then
       Dim cr = New ComplexResource(normStore, rInfo)
       normStore.AddCR(cr)
