@@ -79,12 +79,15 @@ Public Class SchemeEditorControl
             cbTimeScale.Checked = False
         End If
 
-        ' A "TS" scheme loads its child as the time-scale part. Any other scheme hides both
+        ' A "TS" scheme loads its child as the time-scale part. Any other scheme starts with a new,
+        ' unticked time-scale part, not the one of the scheme shown before, and hides both
         ' time-scale tabs.
         If _scheme.CompositeClass = "TS" Then
             _schemeTs = _scheme.GetChild
             cbTimeScale.Checked = True
         Else
+            _schemeTs = New XlsScheme
+            cbTimeScale.Checked = False
             TabPageVisible(False)
         End If
 
