@@ -79,8 +79,8 @@ Partial Public Class DALREBEX_Grid_SMR
                         Next
 
                         ' Number17 becomes Number20 per working day. With 8 hours, Number20 100
-                        ' and Duration 2400: 480 * 100 / 2400 = 20.
-                        curTsk.Number17 = Math.Round(60 * pj.HoursPerDay * curTsk.Number20 / curTsk.Duration, 4)
+                        ' and Duration 2400: 480 * 100 / 2400 = 20. A zero duration has a rate of 0.
+                        curTsk.Number17 = If(curTsk.Duration = 0, 0, Math.Round(60 * pj.HoursPerDay * curTsk.Number20 / curTsk.Duration, 4))
 
                     Else
                         For Each stsk As Microsoft.Office.Interop.MSProject.Task In curTsk.OutlineChildren
@@ -104,7 +104,7 @@ Partial Public Class DALREBEX_Grid_SMR
                     End If
 
                     curTsk.Duration = 60 * pj.HoursPerDay * DurationNew
-                    curTsk.Number17 = Math.Round(curTsk.Number20 / DurationNew, 4)
+                    curTsk.Number17 = If(DurationNew = 0, 0, Math.Round(curTsk.Number20 / DurationNew, 4))
                 End If
             Else
                 'если длительность задачи изменяется с 0 на любое положительное число, то задача переходит в фиксированный объем работ (СЗ)

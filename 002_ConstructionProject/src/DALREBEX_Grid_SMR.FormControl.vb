@@ -97,8 +97,8 @@ Partial Public Class DALREBEX_Grid_SMR
                 End Try
 
                 ' Rate per day, with 60 * HoursPerDay minutes in a day. Example: 8 hours/day, Work
-                ' 2400, Duration 4800 gives 480 * 2400 / 4800 = 240.
-                Assg_.Number17 = Math.Round((60 * pj.HoursPerDay) * Assg_.Work / Assg_.Task.Duration, 4)  '' 1e-4
+                ' 2400, Duration 4800 gives 480 * 2400 / 4800 = 240. A zero duration has a rate of 0.
+                Assg_.Number17 = If(Assg_.Task.Duration = 0, 0, Math.Round((60 * pj.HoursPerDay) * Assg_.Work / Assg_.Task.Duration, 4))  '' 1e-4
                 Assg_.Task.Number17 = Assg_.Number17
                 DALREBEX_Main.SetdResCostAsgValuesEqualToTask(Assg_)
                 For Each Assg_2 As Assignment In Assg_.Task.Assignments
@@ -106,9 +106,9 @@ Partial Public Class DALREBEX_Grid_SMR
                     If Not Assg_2.Index = Assg_.Index Then
                         If Assg_2.ResourceType = PjResourceTypes.pjResourceTypeWork Then
                             ' Work over WorkScaler is the quantity, for work and material resources alike.
-                            Assg_2.Number17 = Math.Round((60 * pj.HoursPerDay) * Assg_2.Work / (WorkScaler * Assg_.Task.Duration), 4)  '' 1e-4
+                            Assg_2.Number17 = If(Assg_.Task.Duration = 0, 0, Math.Round((60 * pj.HoursPerDay) * Assg_2.Work / (WorkScaler * Assg_.Task.Duration), 4))  '' 1e-4
                         ElseIf Assg_2.ResourceType = PjResourceTypes.pjResourceTypeMaterial Then
-                            Assg_2.Number17 = Math.Round((60 * pj.HoursPerDay) * Assg_2.Work / (WorkScaler * Assg_.Task.Duration), 4)  '' 1e-4
+                            Assg_2.Number17 = If(Assg_.Task.Duration = 0, 0, Math.Round((60 * pj.HoursPerDay) * Assg_2.Work / (WorkScaler * Assg_.Task.Duration), 4))  '' 1e-4
                         End If
                     End If
                 Next

@@ -299,6 +299,10 @@ Public Class MonoFormsTests
         Dim concrete = App.ActiveProject.Tasks(2).Assignments.Cast(Of MSProject.Assignment)().Last()
         Assert.Equal({30.0, 1800.0}, {CDbl(concrete.Number20), CDbl(concrete.Work)})
         Assert.StartsWith($"{0.75} ", concrete.Text23)
+
+        ' A duration of 0 typed in its row: the task and its assignments have a rate of 0 a day.
+        type("Duration", "0")
+        Assert.Equal({0.0, 0.0, 0.0, 0.0, 0.0}, {CDbl(task.Duration), task.Number17}.Concat(task.Assignments.Cast(Of MSProject.Assignment)().Select(Function(a) a.Number17)))
     End Sub
 
     ''' <summary>
