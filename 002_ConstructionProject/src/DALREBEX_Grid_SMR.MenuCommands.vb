@@ -485,9 +485,10 @@ Partial Public Class DALREBEX_Grid_SMR
                 End If
             End If
 
-        Catch
-            ' A failure after handling was turned off must not leave it off.
+        Catch ex As Exception
+            ' A failure after handling was turned off must not leave it off, and is shown.
             If resumeEventHandling Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = True
+            MsgBox(ex.Message, vbExclamation)
         End Try
     End Sub
 
