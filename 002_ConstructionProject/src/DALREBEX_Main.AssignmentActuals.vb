@@ -172,10 +172,11 @@ Partial Public NotInheritable Class DALREBEX_Main
         If Not Assg_.Flag16 OrElse Assg_.Flag20 Then Exit Sub
 
         Dim task As MSP.Task = Assg_.Task
+        ' The restore below sits outside the Try, so it also runs after a logged error.
+        Dim WorkType As MSP.PjTaskFixedType = task.Type
 
         Try
 
-            Dim WorkType As MSP.PjTaskFixedType = task.Type
             Dim Work As Double = CType(Assg_.Work, Double)
             ' Scales subcontractor hours to this assignment: 80 project hours against 40
             ' subcontractor hours gives 2, so 3 subcontractor hours on a day become 6.
@@ -341,15 +342,13 @@ Partial Public NotInheritable Class DALREBEX_Main
                 End If
             End If
 
-            ' The restore is inside the Try. If any step throws, the exception is swallowed and
-            ' the task stays fixed work.
-            If Not task.Type.Equals(WorkType) Then
-                task.Type = WorkType
-            End If
-
         Catch ex As Exception
-
+            GlobalLogger.Log(String.Format("ERROR calculating assg actual and remaining, task '{0}', resource {1}, --> '{2}'", Assg_.TaskID, Assg_.ResourceName, ex.Message), String.Format("{0}.{1}", MethodBase.GetCurrentMethod().DeclaringType.ToString(), MethodBase.GetCurrentMethod().Name), GlobalLogger.Messages.LogLevel.Debug, Nothing)
         End Try
+
+        If Not task.Type.Equals(WorkType) Then
+            task.Type = WorkType
+        End If
 
     End Sub
 
@@ -376,10 +375,11 @@ Partial Public NotInheritable Class DALREBEX_Main
         AssignmentStartFinishChangedAndCorrected = False   'changeded
 
         Dim task As MSP.Task = Assg_.Task
+        ' The restore below sits outside the Try, so it also runs after a swallowed error.
+        Dim WorkType As MSP.PjTaskFixedType = task.Type
 
         Try
 
-            Dim WorkType As MSP.PjTaskFixedType = task.Type
             Dim Work As Double = CType(Assg_.Work, Double)
             Dim ProjectToActualWorkKoeff As Double = CType(Assg_.Work / SubConAssignment.Work, Double)
             Dim QqFk As Boolean = False
@@ -509,10 +509,6 @@ Partial Public NotInheritable Class DALREBEX_Main
                     End If
                 End If
 
-                If Not task.Type.Equals(WorkType) Then
-                    task.Type = WorkType
-                End If
-
                 AssignmentStartFinishChangedAndCorrected = True   'changeded
 
             End If
@@ -520,6 +516,10 @@ Partial Public NotInheritable Class DALREBEX_Main
         Catch ex As Exception
 
         End Try
+
+        If Not task.Type.Equals(WorkType) Then
+            task.Type = WorkType
+        End If
 
     End Function
 
