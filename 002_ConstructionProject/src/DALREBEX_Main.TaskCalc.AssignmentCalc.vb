@@ -40,7 +40,7 @@ Partial Public NotInheritable Class DALREBEX_Main
             Dim Assignment_TimeScalesBaseline7_Cost As TimeScaleValues = Nothing
             Dim Assignment_TimeScalesBaseline7_Work As TimeScaleValues = Nothing
 
-            ' Any exception ends processing at the current period and returns without rethrowing.
+            ' Any exception ends processing at the current period and is passed on to the caller.
             ' Cells already written keep their new values.
             Try
 
@@ -485,7 +485,7 @@ Partial Public NotInheritable Class DALREBEX_Main
 
 
             Catch ex As Exception
-
+                Throw
             End Try
         End Sub
 

@@ -133,7 +133,8 @@ Partial Public NotInheritable Class DALREBEX_Main
                     'после последнего понедельника остался "хвостик"
                     Call AssgCalc(Assg_, weekLast, pfinish, PjTimescaleUnit.pjTimescaleDays, _SumWork, _SumActualWork, AssgF20, TskF14, TskF15, AssgF14, BS5_PLAN_IN_Value, BS5_PLAN_IN_Rate, BS8_PLAN_Value, BS8_PLAN_IN_Rate, BS10_PAID_Value, BS10_PAID_Rate, BS9_ACT_Value, BS9_ACT_Rate, BS4_FACT_IN_Value, BS4_FACT_IN_Rate, BS7_FACT_Value, BS7_FACT_Rate, BS_NotUsed)
                 End If
-            Catch
+            Catch ex As Exception
+                Throw
             End Try
         End Sub
 
