@@ -376,13 +376,13 @@ Partial Friend Class LoadFromExcelXML
                                             ' other one are set back to their snapshot values.
                                             ' Non-material work is scaled by WorkScaler and
                                             ' rounded to 4 decimals.
+                                            tsValue.Value = FactValueInMinutes
                                             If existedAssnsWork.Count > 0 Then
                                                 ' The snapshot holds only assignments that existed
                                                 ' before this task was processed, so Item raises
                                                 ' KeyNotFoundException for any other resource ID.
                                                 Dim dDivAssn As Double = existedAssnsWork.Item(assn.ResourceID)
 
-                                                tsValue.Value = FactValueInMinutes
                                                 If dDivAssn <> assn.Work AndAlso dDivAssn > assn.ActualWork Then
                                                     If assn.ResourceType = PjResourceTypes.pjResourceTypeMaterial Then
                                                         assn.Work = Math.Round((dDivAssn), 4)
