@@ -373,14 +373,14 @@ Partial Friend Class LoadFromExcelXML
                                             ' Writing actual work can change the assignment's
                                             ' Work. If the saved pre-import Work differs and is
                                             ' still above actual work, this assignment and every
-                                            ' other one are set back to their snapshot values.
+                                            ' other one in the snapshot are set back to their values.
                                             ' Non-material work is scaled by WorkScaler and
                                             ' rounded to 4 decimals.
                                             tsValue.Value = FactValueInMinutes
-                                            If existedAssnsWork.Count > 0 Then
-                                                ' The snapshot holds only assignments that existed
-                                                ' before this task was processed, so Item raises
-                                                ' KeyNotFoundException for any other resource ID.
+                                            ' The snapshot holds only assignments that existed
+                                            ' before this task was processed; one made during
+                                            ' the import has no work to be set back to.
+                                            If existedAssnsWork.ContainsKey(assn.ResourceID) Then
                                                 Dim dDivAssn As Double = existedAssnsWork.Item(assn.ResourceID)
 
                                                 If dDivAssn <> assn.Work AndAlso dDivAssn > assn.ActualWork Then
@@ -390,7 +390,7 @@ Partial Friend Class LoadFromExcelXML
                                                         assn.Work = Math.Round((dDivAssn * DALREBEX_Main.WorkScaler), 4)
                                                     End If
                                                     For Each exassn1 As Assignment In t.Assignments
-                                                        If Not exassn1.Work.Equals(existedAssnsWork.Item(exassn1.ResourceID)) Then
+                                                        If existedAssnsWork.ContainsKey(exassn1.ResourceID) AndAlso Not exassn1.Work.Equals(existedAssnsWork.Item(exassn1.ResourceID)) Then
                                                             If exassn1.ResourceType = PjResourceTypes.pjResourceTypeMaterial Then
                                                                 exassn1.Work = Math.Round(existedAssnsWork.Item(exassn1.ResourceID), 4)
                                                             Else
