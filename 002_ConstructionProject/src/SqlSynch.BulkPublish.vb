@@ -56,6 +56,11 @@ Partial Public Class SqlSynch
                         'pause before retrying
                         Thread.Sleep(retryCnt * 1000)
                         GlobalLogger.Log(String.Format("RETRY publish project to CP Server, prjID '{0}', DataTable '{1}', sentRows: '{2}', rcvdRows: '{3}',  attempt:{4}", prjID, destTableName, sentRows, rcvdRows, retryCnt), String.Format("{0}.{1}", System.Reflection.MethodBase.GetCurrentMethod.DeclaringType.ToString, System.Reflection.MethodBase.GetCurrentMethod().Name), GlobalLogger.Messages.LogLevel.Warning, Nothing)
+                        'remove the rows of the failed attempt, so the retry writes the table's rows once
+                        Using delCmd As New SqlCommand(String.Format("DELETE FROM {0} WHERE [PROJ_ID] = @prjID", destTableName), connTrs)
+                            delCmd.Parameters.AddWithValue("@prjID", prjID)
+                            delCmd.ExecuteNonQuery()
+                        End Using
                     End If
 
                     'this is used for correct status line in MS Project to show progress to user
