@@ -411,7 +411,9 @@ Public Class WebServiceManager
     Private Shared Sub UpdateLocalPulNormList()
         Dim pr = GetProjectId()
         Dim answ = GetPulNormList()
-        If ConfigManager.PulNormListCollection.ContainsKey(pr) Then
+        If answ Is Nothing Then
+            ConfigManager.PulNormListCollection.Remove(pr)
+        ElseIf ConfigManager.PulNormListCollection.ContainsKey(pr) Then
             ConfigManager.PulNormListCollection(pr) = answ
         Else
             ConfigManager.PulNormListCollection.Add(pr, answ)
@@ -422,7 +424,8 @@ Public Class WebServiceManager
         Dim pr = GetProjectId()
         Dim answ
         ' The list is cached per project id. It is refreshed only by UpdateLocalPulNormList, which
-        ' runs after a new reference book is saved or one is deleted.
+        ' runs after a new reference book is saved or one is deleted; a refresh that gets no list
+        ' drops it, and the next call fetches it again.
         If ConfigManager.PulNormListCollection.ContainsKey(pr) Then
             answ = ConfigManager.PulNormListCollection(pr)
         Else
