@@ -332,9 +332,9 @@ Friend Class TP_UpDown
 			'Открываем все подпроекты
 			Dim prjIDs As New Stack(Of Guid)
 			' Subprojects are opened from the master project's folder. They are closed later
-			' without saving.
+			' without saving. On a server each opened one's id is kept for the deletion below.
 			For Each subprojName As String In subprojects
-				CType(PPInterop.application, MSP._MSProject).FileOpenEx(String.Concat(prjPath, "\", subprojName))
+				If CType(PPInterop.application, MSP._MSProject).FileOpenEx(String.Concat(prjPath, "\", subprojName)) AndAlso PSI.PROJECT_SERVER_URI <> "" Then prjIDs.Push(New Guid(PPInterop.application.ActiveProject.GetServerProjectGuid()))
 			Next subprojName
 
 			PPInterop.application.Projects(SrcProjName).Activate()
