@@ -904,6 +904,8 @@ FunctionExit:
 			If PSI.PROJECT_SERVER_URI = "" Then
 				templ2 = FindLocalTemplate(New String() {TaskCommonName})
 				If templ2 = "(Error)" Then GoTo FunctionExit
+			Else
+				templ2 = TaskCommonName
 			End If
 		End If
 		If String.IsNullOrEmpty(templ2) Then
