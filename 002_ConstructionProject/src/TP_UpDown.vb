@@ -371,7 +371,7 @@ Friend Class TP_UpDown
 				newTask.Start = SrcTask.Start
 				newTask.Duration = SrcTask.Duration
 				newTask.OutlineLevel = SrcTask.OutlineLevel
-				PPInterop.SetTaskField(newTask, SM.cfCost, SM.CostFieldId, SrcTask.GetField(SM.CostFieldId))
+				If SM.cfCost <> String.Empty Then PPInterop.SetTaskField(newTask, SM.cfCost, SM.CostFieldId, SrcTask.GetField(SM.CostFieldId))
 				newTask.Notes = note
 				SetAllTaskCF(newTask, SrcTask)
 				' Вставляем работу

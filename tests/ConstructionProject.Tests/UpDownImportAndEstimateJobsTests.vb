@@ -80,6 +80,34 @@ Public Class UpDownImportAndEstimateJobsTests
         Assert.Equal("", CStr(roof.Predecessors))
     End Sub
 
+    ''' <summary>
+    ''' Undoing an inserted subproject with no cost field set, once the user agrees, puts a task
+    ''' of the subproject's name in its place and deletes the subproject's file.
+    ''' </summary>
+    <Fact>
+    Public Sub UndoSubprojectWithNoCostFieldPutsATaskInItsPlace()
+        Dim subproject = Path.Combine(dir, "Roof - example.mpp")
+        File.Copy(RepoFile("stubs", "ProjectHost", "example.xml"), subproject)
+        OpenExample(dir)
+        App.SelectTaskRow(5)
+        App.ConsolidateProjects(subproject, AttachToSources:=True, HideSubtasks:=True)
+        App.SelectTaskRow(App.ActiveProject.Tasks(5).Index)
+
+        Dim saved = SM.settingsStoreManager.GetItem("cfCost")
+        Try
+            SM.settingsStoreManager.SetItem("cfCost", "")
+            SM.LoadSettings()
+            Dim seen = Run("TP_BTN_UNDOSUBPROJ", Nothing, "Yes")
+
+            Assert.Empty(seen)
+            Assert.Equal({"Roof", ""}, {CStr(App.ActiveProject.Tasks(5).Name), CStr(App.ActiveProject.Tasks(5).Subproject)})
+            Assert.False(File.Exists(subproject))
+        Finally
+            SM.settingsStoreManager.SetItem("cfCost", saved)
+            SM.LoadSettings()
+        End Try
+    End Sub
+
     ''' <summary>The Primavera export writes the chosen .xer file with a TASK row for each task.</summary>
     <Fact>
     Public Sub XerExportWritesEachTaskToTheChosenFile()
