@@ -1075,7 +1075,7 @@ Public Class DALREBEX_Grid_Payments_LoadRefresh
                                     ' by floating-point noise.
                                     row.Cost10 = Math.Round(GOP_Cost, 5)
                                     row.Task.Cost10 = row.Cost10
-                                    row.Resource.Assignments.Item(row.UniqueID).Cost10 = row.Cost10
+                                    row.Resource.Assignments.UniqueID(row.UniqueID).Cost10 = row.Cost10
                                 End If
                             ElseIf dRetain < 0 Then
 
@@ -1094,7 +1094,7 @@ Public Class DALREBEX_Grid_Payments_LoadRefresh
                                 If Math.Abs(row.Cost10 - GOP_Cost) > 0.00001 Then
                                     row.Cost10 = Math.Round(GOP_Cost, 5)
                                     row.Task.Cost10 = row.Cost10
-                                    row.Resource.Assignments.Item(row.UniqueID).Cost10 = row.Cost10
+                                    row.Resource.Assignments.UniqueID(row.UniqueID).Cost10 = row.Cost10
                                 End If
 
                                 ' The gap between the contract total and the sum of all payments
@@ -1109,7 +1109,7 @@ Public Class DALREBEX_Grid_Payments_LoadRefresh
                                     If Not (RetProcentDiff < 0 AndAlso Math.Abs(RetProcentDiff) > row.Cost10) Then
                                         row.Cost10 = Math.Round(row.Cost10 + RetProcentDiff, 5)
                                         row.Task.Cost10 = row.Cost10
-                                        row.Resource.Assignments.Item(row.UniqueID).Cost10 = row.Cost10
+                                        row.Resource.Assignments.UniqueID(row.UniqueID).Cost10 = row.Cost10
                                     End If
                                 End If
                             End If
@@ -1126,7 +1126,7 @@ Public Class DALREBEX_Grid_Payments_LoadRefresh
                             If Math.Abs(row.Cost10 - dProcentCost) > 0.00001 Then
                                 row.Cost10 = Math.Round(dProcentCost, 5)
                                 row.Task.Cost10 = row.Cost10
-                                row.Resource.Assignments.Item(row.UniqueID).Cost10 = row.Cost10
+                                row.Resource.Assignments.UniqueID(row.UniqueID).Cost10 = row.Cost10
                             End If
 
                             'If Last
@@ -1151,7 +1151,7 @@ Public Class DALREBEX_Grid_Payments_LoadRefresh
 
                                         tempAss.Cost10 = Math.Round(tempAss.Cost10 + dDiff, 5)
                                         tempAss.Task.Cost10 = tempAss.Cost10
-                                        tempAss.Resource.Assignments.Item(tempAss.UniqueID).Cost10 = tempAss.Cost10
+                                        tempAss.Resource.Assignments.UniqueID(tempAss.UniqueID).Cost10 = tempAss.Cost10
                                     End If
 
                                 End If
@@ -1305,7 +1305,7 @@ Public Class DALREBEX_Grid_Payments_LoadRefresh
                                     lastAsg.Cost10 = lastAsg.Task.Cost10
                                     lastAsg.Number19 = totalRetain.Value
                                     lastAsg.Number18 = 0
-                                    lastAsg = lastAsg.Resource.Assignments.Item(lastAsg.UniqueID)
+                                    lastAsg = lastAsg.Resource.Assignments.UniqueID(lastAsg.UniqueID)
                                     lastAsg.Cost10 = lastAsg.Task.Cost10
                                     lastAsg.Number19 = totalRetain.Value
                                     lastAsg.Number18 = 0
@@ -1427,7 +1427,7 @@ Public Class DALREBEX_Grid_Payments_LoadRefresh
                                         Dim dCost As Double = tasks_toDelete(0).Cost10
                                         tTask.Cost10 += dCost
                                         tTask.Assignments.Item(1).Cost10 = tTask.Cost10
-                                        tTask.Assignments.Item(1).Resource.Assignments.Item(tTask.Assignments.Item(1).UniqueID).Cost10 = tTask.Cost10
+                                        tTask.Assignments.Item(1).Resource.Assignments.UniqueID(tTask.Assignments.Item(1).UniqueID).Cost10 = tTask.Cost10
                                         tTask.Number19 = tasks_toDelete(0).Number19
                                         tTask.Number18 = tasks_toDelete(0).Number18
                                         Exit For

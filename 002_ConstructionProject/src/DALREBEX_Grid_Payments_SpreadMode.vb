@@ -293,7 +293,7 @@ Public Class DALREBEX_Grid_Payments_SpreadMode
                                 asgLatestPayTask.Number19 = -value4
                                 ' The same cost is also written through the resource's assignment
                                 ' collection, looked up by UniqueID.
-                                Dim asgLatestPayTask1 = asgLatestPayTask.Resource.Assignments.Item(asgLatestPayTask.UniqueID)
+                                Dim asgLatestPayTask1 = asgLatestPayTask.Resource.Assignments.UniqueID(asgLatestPayTask.UniqueID)
                                 asgLatestPayTask1.Cost10 = temp6
                                 asgLatestPayTask1.Number19 = -value4
                             Else
