@@ -443,6 +443,7 @@ Public Class DALREBEX_Grid_Payments_GOP
             Button2_Undo.Enabled = True 'Разрешаем отменить изменения
 
         Catch ex As Exception
+            pj.Application.CloseUndoTransaction()
             MsgBox(My.Resources.DALREBEXLoc_messages.AfterEdit_ex, MsgBoxStyle.Critical)
             e.Cancel = True
         End Try
