@@ -240,6 +240,7 @@ Public Class DALREBEX_Grid_Procure
             pj.Application.CloseUndoTransaction()
             Button2_Undo.Enabled = True
         Catch ex As Exception
+            pj.Application.CloseUndoTransaction()
             MsgBox(My.Resources.DALREBEXLoc_messages.AfterEdit_ex, MsgBoxStyle.Critical)
             e.Cancel = True
         End Try
