@@ -1090,6 +1090,7 @@ Public Class DALREBEX_Grid_Procure
             End If
             DALREBEX_Handlers.OpenedFormsGridUpdate(pj)
         Catch ex As Exception
+            pj.Application.CloseUndoTransaction()
             Misc.ShowException(ex, String.Format(My.Resources.DALREBEXLoc_messages.PROCChngSupplier_ex, vbNewLine))
         End Try
         If ExistingSwitcher Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = True
