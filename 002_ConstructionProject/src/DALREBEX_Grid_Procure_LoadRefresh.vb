@@ -296,9 +296,11 @@ Public Class DALREBEX_Grid_Procure_LoadRefresh
 
                 'Subcontractor(Assignment.ResourceName)
                 Dim proc As String = DALREBEX_Constants.NotAssigned
+                Dim procCost2 As Double = tsk.Cost2
                 For Each oAsg As Assignment In tsk.Assignments
                     If oAsg.Flag20 = True Then
                         proc = oAsg.ResourceName
+                        procCost2 = oAsg.Cost2
                         Exit For
                     End If
                 Next
@@ -348,15 +350,15 @@ Public Class DALREBEX_Grid_Procure_LoadRefresh
 
                 'CostIN(Assignment.Cost2)
                 Dim f_Cost2 As Double
-                ' Only when a number can be parsed from the "cost/measure" text is the cell
-                ' compared and rewritten.
-                If ParseNumber(newRow.GetCellValue(SGrid.Columns("ItemCostIN")), f_Cost2) Then
-                    If Not f_Cost2 = tsk.Cost2 Then
+                ' Only when a number can be parsed from the cost before the "/" of the
+                ' "cost/measure" text is the cell compared, as shown, and rewritten.
+                If ParseNumber(Split(newRow.GetCellValue(SGrid.Columns("ItemCostIN")), "/")(0), f_Cost2) Then
+                    If Not Format(f_Cost2, FormatCurrency()) = Format(procCost2, FormatCurrency()) Then
                         newRow.Cells(SGrid.Columns("ItemCostIN").Index).BackColor = Color.LavenderBlush
                     Else
                         newRow.Cells(SGrid.Columns("ItemCostIN").Index).BackColor = SGrid.BackColor
                     End If
-                    newRow.SetCellValue(SGrid.Columns("ItemCostIN"), String.Format("{0}/{1}", Format(tsk.Cost2, FormatCurrency()), tsk.Text30))
+                    newRow.SetCellValue(SGrid.Columns("ItemCostIN"), String.Format("{0}/{1}", Format(procCost2, FormatCurrency()), tsk.Text30))
                 End If
 
                 'FV Fact
@@ -676,9 +678,11 @@ Public Class DALREBEX_Grid_Procure_LoadRefresh
 
                 'Subcontractor
                 Dim proc As String = DALREBEX_Constants.NotAssigned
+                Dim procCost2 As Double = t_a_sk.Cost2
                 For Each oAsg In t_a_sk.Assignments
                     If oAsg.Flag20 Then
                         proc = oAsg.ResourceName
+                        procCost2 = oAsg.Cost2
                         Exit For
                     End If
                 Next
@@ -732,13 +736,13 @@ Public Class DALREBEX_Grid_Procure_LoadRefresh
 
                 'CostIN(Assignment.Cost2)
 
-                If ParseNumber(newRow.GetCellValue(SGrid.Columns("ItemCostIN")), f_Cost2) Then
-                    If Not f_Cost2 = t_a_sk.Cost2 Then
+                If ParseNumber(Split(newRow.GetCellValue(SGrid.Columns("ItemCostIN")), "/")(0), f_Cost2) Then
+                    If Not Format(f_Cost2, FormatCurrency()) = Format(procCost2, FormatCurrency()) Then
                         newRow.Cells(SGrid.Columns("ItemCostIN").Index).BackColor = Color.LavenderBlush
                     Else
                         newRow.Cells(SGrid.Columns("ItemCostIN").Index).BackColor = SGrid.BackColor
                     End If
-                    newRow.SetCellValue(SGrid.Columns("ItemCostIN"), String.Format("{0}/{1}", Format(t_a_sk.Cost2, FormatCurrency()), t_a_sk.Text30))
+                    newRow.SetCellValue(SGrid.Columns("ItemCostIN"), String.Format("{0}/{1}", Format(procCost2, FormatCurrency()), t_a_sk.Text30))
                 End If
 
                 'FV Fact

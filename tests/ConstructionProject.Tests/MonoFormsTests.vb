@@ -382,6 +382,37 @@ Public Class MonoFormsTests
     End Sub
 
     ''' <summary>
+    ''' The procurements form shows the supplier's price, its assignment's unit price, and shows it
+    ''' again once a change of it is undone.
+    ''' </summary>
+    <Fact>
+    Public Sub ProcurementsFormShowsTheSuppliersPriceAgainOnceItsChangeIsUndone()
+        Dim task = App.ActiveProject.Tasks(3)
+        Using New DialogAnswerer(AddressOf Answer)
+            Call New Ribbon().Btn11_ConvertExistingToCP_Click(Nothing)
+        End Using
+        task.Text29 = DALREBEX_Constants.Text29_Procurement
+        task.Cost2 = 100
+        task.Assignments(1).Flag20 = True
+        task.Assignments(1).Cost2 = 120
+
+        Using form As New DALREBEX_Grid_Procure(task), answerer As New DialogAnswerer(Sub(f) f.Close())
+            form.Show()
+            Dim price = form.SGrid_Procure.Columns("ItemCostIN")
+            Dim shown = Function() CStr(form.SGrid_Procure.Rows(0).GetCellValue(price))
+            Dim loaded = shown()
+            GetType(WinFrame.WinGrid.WinGrid).GetMethod("CommitValue", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form.SGrid_Procure, {form.SGrid_Procure.Rows(0), price, "130"})
+            Assert.StartsWith(Format(130, PPInterop.FormatCurrency()) & "/", shown())
+            ' Undone as the form's "Отменить" does it.
+            App.Undo(1)
+            DALREBEX_Handlers.OpenedFormsGridUpdate(App.ActiveProject)
+
+            Assert.StartsWith(Format(120, PPInterop.FormatCurrency()) & "/", loaded)
+            Assert.Equal(loaded, shown())
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' An edit in the procurements form of a task deleted from the project meanwhile fails with the
     ''' form's message, and the project's later changes are undone each in its own step.
     ''' </summary>
