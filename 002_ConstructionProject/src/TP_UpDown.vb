@@ -1837,7 +1837,7 @@ FunctionExit:
             Try
                 tsk = PPInterop.application.ActiveCell.Task
             Catch
-
+                tsk = Nothing
             End Try
 
             ' Stops after the last row or at the first row of another project, which ends a
