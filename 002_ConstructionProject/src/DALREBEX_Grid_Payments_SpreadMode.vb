@@ -234,7 +234,7 @@ Public Class DALREBEX_Grid_Payments_SpreadMode
                                         PayTask.Start = d1.AddDays(-(DateSerial(d2.Year, d2.Month + 2, 1).Subtract(DateSerial(d2.Year, d2.Month, 1)).Days) + ComboBox1_Day.SelectedItem)
 
                                     Case DALREBEX_Constants.PaymentSpreadMode.Quarterly
-                                        PayTask.Start = d1.AddDays(-(DateSerial(d2.Year, d2.Month + 3, 1).Subtract(DateSerial(d2.Year, d2.Month, 1)).Days) + ComboBox1_Day.SelectedItem)
+                                        PayTask.Start = d1.AddDays(-(DateSerial(d2.Year, d2.Month + 6, 1).Subtract(DateSerial(d2.Year, d2.Month, 1)).Days) + ComboBox1_Day.SelectedItem)
 
                                     Case DALREBEX_Constants.PaymentSpreadMode.Weekly
                                         PayTask.Start = d1.AddDays(-14 + ComboBox1_Day.SelectedItem)

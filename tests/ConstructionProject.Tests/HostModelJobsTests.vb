@@ -396,6 +396,59 @@ Public Class HostModelJobsTests
     End Sub
 
     ''' <summary>
+    ''' The spread mode by quarters, paid in the next period (in advance): each quarter's payment falls in the quarter
+    ''' before it, as a month's falls in the month before it, on the 5th day: the work of 22.09-03.10.2025 is paid in
+    ''' April for its first period (to 01.10) and in July for the fourth quarter.
+    ''' </summary>
+    <Fact>
+    Public Sub PaymentsSpreadModeByQuartersInTheNextPeriodPaysInTheQuarterBefore()
+        OpenExample(dir)
+        Dim pj = App.ActiveProject
+        pj.NewTasksEstimated = False
+        pj.OutlineCodes.Add(MSProject.PjCustomField.pjCustomTaskOutlineCode10, "Договор заказчика")
+        Dim firm = pj.Resources.Add("ООО Монолит")
+        firm.Type = MSProject.PjResourceTypes.pjResourceTypeMaterial
+        firm.Flag17 = True
+        Dim walls = pj.Tasks.Add("Кладка")
+        walls.Start = #9/22/2025 8:00#
+        walls.Finish = #10/3/2025 17:00#
+        Dim payments = pj.Tasks.Add("Платежи")
+        Dim pay = pj.Tasks.Add("Оплата по акту")
+        pay.OutlineIndent()
+        pay.Estimated = False
+        For Each t In {walls, pay}
+            t.Text29 = If(t Is pay, "Платеж", "СМР")
+            t.OutlineCode10 = "Д-1"
+            Dim asg = t.Assignments.Add(, firm.ID)
+            asg.Work = 600
+            asg.Cost5 = If(t Is walls, 100000, 0)
+            asg.Flag20 = True
+            asg.Cost10 = If(t Is pay, 100000, 0)
+        Next
+        Using form As New DALREBEX_Grid_Payments(payments), answerer As New DialogAnswerer(Sub(f)
+                                                                                             If TypeOf f Is DALREBEX_Grid_Payments_SpreadMode Then
+                                                                                                 With CType(f, DALREBEX_Grid_Payments_SpreadMode)
+                                                                                                     .ComboBox1_Day.SelectedItem = 5
+                                                                                                     .ComboBox2_Period.SelectedItem = DALREBEX_Constants.GetPaymentPeriod_LocName(DALREBEX_Constants.PaymentPeriod.future)
+                                                                                                 End With
+                                                                                                 Click(f, "Button1_OK")
+                                                                                             End If
+                                                                                             f.Close()
+                                                                                         End Sub)
+            form.Show()
+            form.SubconSelected = firm.Name
+            form.TaskID_Selected = payments.ID
+            Dim gop As New DALREBEX_Grid_Payments_GOP
+            gop.Owner = form
+            gop.GOP_load()
+            Call New DALREBEX_Grid_Payments_SpreadMode(DALREBEX_Constants.PaymentSpreadMode.Quarterly, "Д-1").ShowDialog(gop)
+            Assert.Equal({"DALREBEX_Grid_Payments_SpreadMode"}, answerer.Seen)
+        End Using
+        Dim contract = pj.Tasks.Cast(Of MSProject.Task)().Single(Function(t) t.Name = "Д-1")
+        Assert.Equal({#4/8/2025#, #7/8/2025#}, contract.OutlineChildren.Cast(Of MSProject.Task)().Select(Function(t) CDate(t.Start).Date))
+    End Sub
+
+    ''' <summary>
     ''' A contract's payment fixed in the contracts window by an edit the grid commits (AfterEdit, then
     ''' ValueParsing) is fixed (Estimated) in one undo step: one undo makes it unfixed again.
     ''' </summary>
