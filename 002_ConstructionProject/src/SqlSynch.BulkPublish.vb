@@ -142,7 +142,8 @@ Partial Public Class SqlSynch
     ''' Adds one row per day to timephased for each of baselines 0, 1, 2, 3 and 6 of the assignment.
     ''' All baselines for the same day share one row, matched on ASSN_GUID and TD_START. The blocks
     ''' must run in this order, because later baselines look for rows that earlier ones created.
-    ''' Only days whose start falls before a.Start or after a.Finish are taken.
+    ''' Only days before a.Start's day or after a.Finish are taken: the caller's rows hold the days
+    ''' from the assignment's first day to its last.
     ''' </summary>
     Private Sub Add_BS0_BS3_Rows(a As Assignment, timephased As DSmsp.MSP_TIMEPHASED_DATADataTable, prjId As Integer)
         Try
@@ -150,7 +151,7 @@ Partial Public Class SqlSynch
             Dim workData As TimeScaleValues
             Dim costData As TimeScaleValues
             Dim TimeScale As PjTimescaleUnit = PjTimescaleUnit.pjTimescaleDays
-            Dim parentTaskStartDate As Date = a.Start
+            Dim parentTaskStartDate As Date = CDate(a.Start).Date
             Dim parentTaskEndDate As Date = a.Finish
             Dim assn_guid As String = a.Guid
             Dim resId As Integer = a.ResourceUniqueID

@@ -425,6 +425,36 @@ Public Class HostAnswersTests
         If text Is Nothing Then IO.File.Delete(file) Else IO.File.WriteAllText(file, text)
     End Sub
 
+    ''' <summary>
+    ''' An assignment published with baselines that began a day before it: the day before gets its
+    ''' baseline and baseline 1 work beside the row that the publish made for the assignment's first day.
+    ''' </summary>
+    <Fact>
+    Public Sub PublishedBaselinesKeepTheDayBeforeTheAssignment()
+        OpenExample(dir)
+        Dim a = App.ActiveProject.Tasks(4).Assignments(1)
+        Dim before = CDate(a.Start).Date.AddDays(-1)
+        Dim rows As New dsMSP.MSP_TIMEPHASED_DATADataTable
+        Dim firstDay = rows.NewMSP_TIMEPHASED_DATARow()
+        firstDay.PROJ_ID = 1 : firstDay.TASK_UID = a.Task.UniqueID : firstDay.RES_UID = a.ResourceUniqueID
+        firstDay.ASSN_GUID = a.Guid : firstDay.TASK_GUID = a.Task.Guid : firstDay.RES_GUID = a.ResourceGuid
+        firstDay.TD_START = before.AddDays(1) : firstDay.TD_FINISH = firstDay.TD_START.AddDays(1).AddMinutes(-1)
+        rows.AddMSP_TIMEPHASED_DATARow(firstDay)
+        a.BaselineStart = before.AddHours(8) : a.BaselineFinish = a.Finish
+        a.Baseline1Start = a.BaselineStart : a.Baseline1Finish = a.Finish
+        For Each type In {Microsoft.Office.Interop.MSProject.PjAssignmentTimescaledData.pjAssignmentTimescaledBaselineWork, Microsoft.Office.Interop.MSProject.PjAssignmentTimescaledData.pjAssignmentTimescaledBaseline1Work}
+            For Each day As Microsoft.Office.Interop.MSProject.TimeScaleValue In a.TimeScaleData(a.BaselineStart, a.Finish, type, Microsoft.Office.Interop.MSProject.PjTimescaleUnit.pjTimescaleDays)
+                day.Value = 480
+            Next
+        Next
+
+        GetType(SqlSynch).GetMethod("Add_BS0_BS3_Rows", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(New SqlSynch(Nothing), {a, rows, 1})
+
+        Dim dayBefore = rows.Single(Function(r) r.TD_START = before)
+        Assert.Equal(2, rows.Count)
+        Assert.Equal(dayBefore.ASSN_BASE_WORK, dayBefore.ASSN_BASE1_WORK)
+    End Sub
+
     ''' <summary>Opens a copy of the demo construction project the installer ships.</summary>
     Private Sub OpenSample()
         Dim copy = Path.Combine(dir, "SampleProject.mpp")
