@@ -400,6 +400,7 @@ Partial Public Class SqlSynch
                 Next i
             End If
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
