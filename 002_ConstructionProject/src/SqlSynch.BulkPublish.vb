@@ -159,9 +159,9 @@ Partial Public Class SqlSynch
             Dim taskUID As Integer = a.Task.UniqueID
             Dim taskGUID As String = a.Task.Guid
             Dim durationFactor As Integer = 1
-            ' Work values of material resources are divided by 60, e.g. 120 becomes 2. Values of
-            ' other resource types are stored as returned.
-            If a.ResourceType = PjResourceTypes.pjResourceTypeMaterial Then durationFactor = 60
+            ' Work values of work resources are divided by 60, e.g. 480 minutes become 8 hours, as in
+            ' the publish's own rows. Values of other resource types are stored as returned.
+            If a.ResourceType = PjResourceTypes.pjResourceTypeWork Then durationFactor = 60
             Dim hasBaseline0 As Boolean = False
             Dim hasBaseline1 As Boolean = False
             Dim hasBaseline2 As Boolean = False

@@ -427,7 +427,8 @@ Public Class HostAnswersTests
 
     ''' <summary>
     ''' An assignment published with baselines that began a day before it: the day before gets its
-    ''' baseline and baseline 1 work beside the row that the publish made for the assignment's first day.
+    ''' baseline and baseline 1 work, in hours as the publish's own rows hold it, beside the row that
+    ''' the publish made for the assignment's first day.
     ''' </summary>
     <Fact>
     Public Sub PublishedBaselinesKeepTheDayBeforeTheAssignment()
@@ -452,7 +453,7 @@ Public Class HostAnswersTests
 
         Dim dayBefore = rows.Single(Function(r) r.TD_START = before)
         Assert.Equal(2, rows.Count)
-        Assert.Equal(dayBefore.ASSN_BASE_WORK, dayBefore.ASSN_BASE1_WORK)
+        Assert.Equal({8D, 8D}, {dayBefore.ASSN_BASE_WORK, dayBefore.ASSN_BASE1_WORK})
     End Sub
 
     ''' <summary>Opens a copy of the demo construction project the installer ships.</summary>
