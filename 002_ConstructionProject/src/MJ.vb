@@ -195,7 +195,6 @@ Partial Public NotInheritable Class MJ
             storedProcAdapter.ProjId(Pcode, ProjTaskZero.getGUID.toString.ToUpper, projSqlID)
             _pjSQLID = projSqlID
             storedProcAdapter.AllCommandsTimeout = 4800
-            storedProcAdapter.Clear(projSqlID)
 
             Dim outlineCodeDict As New Dictionary(Of String, String)
             If Not PublishOultineCode_MPXJ(project, outlineCodeDict) Then
@@ -380,7 +379,11 @@ Partial Public NotInheritable Class MJ
 
             System.Windows.Forms.Application.DoEvents()
 
-            Using s As New SqlClient.SqlBulkCopy(_connTrs)
+            ' The project's rows are cleared in one transaction with the writes below, so a failed
+            ' write (the transaction is then disposed uncommitted) leaves the rows as they were.
+            Using trans As SqlClient.SqlTransaction = _connTrs.BeginTransaction, s As New SqlClient.SqlBulkCopy(_connTrs, SqlClient.SqlBulkCopyOptions.Default, trans)
+                storedProcAdapter.SetTransaction(trans)
+                storedProcAdapter.Clear(projSqlID)
                 s.BulkCopyTimeout = 1000
 
                 Try
@@ -444,7 +447,7 @@ Partial Public NotInheritable Class MJ
                     Return False
                 End Try
 
-
+                trans.Commit()
                 s.Close()
 
             End Using

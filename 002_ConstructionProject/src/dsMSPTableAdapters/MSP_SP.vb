@@ -147,6 +147,13 @@ Namespace dsMSPTableAdapters
             End Set
         End Property
 
+        ''' <summary>Runs every command in the transaction.</summary>
+        Public Sub SetTransaction(ByVal _transaction As Global.System.Data.SqlClient.SqlTransaction)
+            For Each cmd As SqlCommand In Me.CommandCollection
+                cmd.Transaction = _transaction
+            Next
+        End Sub
+
         ''' <summary>The CommandTimeout of every command; setting it applies it to all of them.</summary>
         Friend Property AllCommandsTimeout() As Integer
             Get
