@@ -265,6 +265,7 @@ Public Class DALREBEX_Grid_Procure
     Private Sub WinGrid2_Proc_Paste(sender As Object, e As GridValueTransformingEventArgs) Handles SGrid_Procure.ValueParsing
         Dim ExistingSwitcher As Boolean = DALREBEX_Handlers.AsgBeforeChangeEventAllow
         If ExistingSwitcher Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = False
+        Dim InputedColumn As Integer
         Try
             If IsPasted = True Then
                 Dim CancelMessage As Boolean
@@ -274,7 +275,7 @@ Public Class DALREBEX_Grid_Procure
                 ' "1<Tab>2<CR><LF>3<Tab>4<CR><LF>" gives 5 pieces ("1", "2", "<LF>3", "4",
                 ' "<LF>"), so the transaction closes on the fourth cell. "7" alone gives 1 piece
                 ' and closes on the first cell.
-                Dim InputedColumn As Integer = Clipboard.GetText.Split(New Char() {ControlChars.Cr, ControlChars.Tab}).Count
+                InputedColumn = Clipboard.GetText.Split(New Char() {ControlChars.Cr, ControlChars.Tab}).Count
                 ' One undo transaction spans the whole paste. It is opened only for the first cell
                 ' and named after that cell's column, so the Undo button reverts every pasted cell
                 ' in one step.
@@ -435,9 +436,17 @@ Public Class DALREBEX_Grid_Procure
                 End If
             End If
         Catch ex As Exception
+            ' A failed piece is shown. On the last piece it closes the paste's transaction and
+            ' resets the counter, as the last piece does above.
+            If PasteItemNumber > 0 AndAlso PasteItemNumber >= InputedColumn - 1 Then
+                pj.Application.CloseUndoTransaction()
+                Button2_Undo.Enabled = True
+                PasteItemNumber = 0
+            End If
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
-        ' Runs on every path, including a swallowed exception, so the skip requested by AfterEdit
+        ' Runs on every path, including a failed piece, so the skip requested by AfterEdit
         ' lasts for exactly one ValueParsing call.
         IsPasted = True
         If ExistingSwitcher Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = True

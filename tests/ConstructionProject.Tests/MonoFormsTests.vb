@@ -442,6 +442,37 @@ Public Class MonoFormsTests
     End Sub
 
     ''' <summary>
+    ''' A paste into the procurements form of a task deleted from the project meanwhile fails with
+    ''' its message, and the project's later changes are undone each in its own step.
+    ''' </summary>
+    <Fact>
+    Public Sub FailedPasteInTheProcurementsFormKeepsLaterChangesApartInTheUndoList()
+        Dim task = App.ActiveProject.Tasks(3)
+        Using New DialogAnswerer(AddressOf Answer)
+            Call New Ribbon().Btn11_ConvertExistingToCP_Click(Nothing)
+        End Using
+        task.Text29 = DALREBEX_Constants.Text29_Procurement
+        task.Assignments(1).Flag20 = True
+        Dim other = App.ActiveProject.Tasks(2)
+
+        Using form As New DALREBEX_Grid_Procure(task), answerer As New DialogAnswerer(Sub(f) f.Close())
+            form.Show()
+            task.Delete()
+            Clipboard.SetText("Песок")
+            GetType(WinFrame.WinGrid.WinGrid).GetMethod("Paste", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form.SGrid_Procure, {form.SGrid_Procure, form.SGrid_Procure.Rows(0), form.SGrid_Procure.Columns("TaskName")})
+            Assert.Contains(answerer.Seen, Function(m) m.StartsWith("message:"))
+        End Using
+        For Each name In {"Земляные работы", "Фундамент"}
+            App.OpenUndoTransaction(name)
+            other.Name = name
+            App.CloseUndoTransaction()
+        Next
+
+        App.Undo(1)
+        Assert.Equal("Земляные работы", other.Name)
+    End Sub
+
+    ''' <summary>
     ''' A user typed into the users grid's empty row is saved to the users list; a second row with
     ''' the same login is refused, when the list is saved, with the list's message and the dialog
     ''' left open.
