@@ -966,8 +966,9 @@ Public Class DALREBEX_Grid_Procure
             For Each Res_ As MSProject.Resource In pj.Resources
                 If Res_ IsNot Nothing Then
                     If Not Res_.Budget AndAlso (Not String.IsNullOrEmpty(Res_.Name)) Then
-                        If Res_.Type = MSProject.PjResourceTypes.pjResourceTypeMaterial Then
-                            ' The first material resource with the clicked name wins.
+                        If Res_.Type <> MSProject.PjResourceTypes.pjResourceTypeCost Then
+                            ' The first material or work resource with the clicked name wins, as
+                            ' the menu lists both.
                             If Res_.Name = e.ClickedItem.Text Then
                                 NewResource = Res_
                                 Exit For

@@ -473,6 +473,28 @@ Public Class MonoFormsTests
     End Sub
 
     ''' <summary>
+    ''' A crew, which the procurements form's change-material menu lists with its hours, chosen there
+    ''' for the concrete footings becomes what they procure, in hours.
+    ''' </summary>
+    <Fact>
+    Public Sub CrewChosenAsTheMaterialInTheProcurementsFormIsProcured()
+        Dim task = App.ActiveProject.Tasks(3)
+        Using New DialogAnswerer(AddressOf Answer)
+            Call New Ribbon().Btn11_ConvertExistingToCP_Click(Nothing)
+        End Using
+        task.Text29 = DALREBEX_Constants.Text29_Procurement
+        task.Assignments(1).Flag20 = True
+
+        Using form As New DALREBEX_Grid_Procure(task)
+            form.Show()
+            form.SGrid_Procure.SelectElement(form.SGrid_Procure.Rows(0).Cells(0))
+            GetType(DALREBEX_Grid_Procure).GetMethod("TSMI2_ChngResource_Changed", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form, {Nothing, New ToolStripItemClickedEventArgs(New ToolStripMenuItem("Steel erectors"))})
+        End Using
+
+        Assert.Equal({"Steel erectors", CStr(DALREBEX_Constants.WorkUnitsHours)}, {task.Text25, task.Text30})
+    End Sub
+
+    ''' <summary>
     ''' A user typed into the users grid's empty row is saved to the users list; a second row with
     ''' the same login is refused, when the list is saved, with the list's message and the dialog
     ''' left open.
