@@ -1107,6 +1107,7 @@ Public Class DALREBEX_Grid_Procure
     End Sub
 
     Private Sub UpperSelectedToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles UpperSelectedTSM.Click
+        Dim ExistingSwitcher As Boolean
         Try
             Dim InputedTask As Microsoft.Office.Interop.MSProject.Task
             If SGrid_Procure.ActiveGrid.SelectedElementCount = 1 AndAlso SGrid_Procure.ActiveGrid.SelectedElements(0).[GetType]() Is GetType(GridCell) Then
@@ -1114,7 +1115,7 @@ Public Class DALREBEX_Grid_Procure
                 Dim ActiveTask As MSProject.Task = pj.Tasks.UniqueID(CLng(GridCell_.ParentRow.GetCellValue(TaskID)))
                 If ActiveTask IsNot Nothing Then
 
-                    Dim ExistingSwitcher As Boolean = DALREBEX_Handlers.AsgBeforeChangeEventAllow
+                    ExistingSwitcher = DALREBEX_Handlers.AsgBeforeChangeEventAllow
                     If ExistingSwitcher Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = False
                     ' Tasks.Add inserts before the given ID, so the selected task's ID puts the
                     ' new task above it.
@@ -1143,7 +1144,10 @@ Public Class DALREBEX_Grid_Procure
                     If ExistingSwitcher Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = True
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            ' A failure after handling was turned off must not leave it off, and is shown.
+            If ExistingSwitcher Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = True
+            MsgBox(ex.Message, vbExclamation)
         End Try
     End Sub
     Private Sub LowerSelectedToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles LowerSelectedTSM.Click
