@@ -1151,13 +1151,14 @@ Public Class DALREBEX_Grid_Procure
         End Try
     End Sub
     Private Sub LowerSelectedToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles LowerSelectedTSM.Click
+        Dim ExistingSwitcher As Boolean
         Try
             Dim InputedTask As Microsoft.Office.Interop.MSProject.Task
             If SGrid_Procure.ActiveGrid.SelectedElementCount = 1 AndAlso SGrid_Procure.ActiveGrid.SelectedElements(0).[GetType]() Is GetType(GridCell) Then
                 Dim GridCell_ As GridCell = SGrid_Procure.ActiveGrid.SelectedElements(0)
                 Dim ActiveTask As MSProject.Task = pj.Tasks.UniqueID(CLng(GridCell_.ParentRow.GetCellValue(TaskID)))
                 If ActiveTask IsNot Nothing Then
-                    Dim ExistingSwitcher As Boolean = DALREBEX_Handlers.AsgBeforeChangeEventAllow
+                    ExistingSwitcher = DALREBEX_Handlers.AsgBeforeChangeEventAllow
                     If ExistingSwitcher Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = False
                     ' ID + 1 places the new task directly below the selected one.
                     InputedTask = pj.Tasks.Add(My.Resources.DALREBEXLoc_strings.NewProcTask, ActiveTask.ID + 1)
@@ -1173,7 +1174,10 @@ Public Class DALREBEX_Grid_Procure
                     If ExistingSwitcher Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = True
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            ' A failure after handling was turned off must not leave it off, and is shown.
+            If ExistingSwitcher Then DALREBEX_Handlers.AsgBeforeChangeEventAllow = True
+            MsgBox(ex.Message, vbExclamation)
         End Try
     End Sub
 
