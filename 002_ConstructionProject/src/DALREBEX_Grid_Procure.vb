@@ -174,11 +174,11 @@ Public Class DALREBEX_Grid_Procure
                         Try
                             Select Case MsgBox(String.Format(My.Resources.DALREBEXLoc_messages.AfterEdit_Finish, vbNewLine), MsgBoxStyle.YesNoCancel)
                                 Case MsgBoxResult.Yes
-                                    Sel_Task.ConstraintType = 7 'pjMFO
+                                    Sel_Task.ConstraintType = 7 'pjFNLT
                                     Sel_Task.ConstraintDate = CDate(e.Value) '
                                     pj.Application.CalculateProject()
                                 Case MsgBoxResult.No
-                                    Sel_Task.ConstraintType = 3 'pjFNET
+                                    Sel_Task.ConstraintType = 3 'pjMFO
                                     Sel_Task.ConstraintDate = CDate(e.Value) '
                                     pj.Application.CalculateProject()
                                 Case MsgBoxResult.Cancel
@@ -361,7 +361,7 @@ Public Class DALREBEX_Grid_Procure
                         Dim Sel_Task As MSProject.Task = pj.Tasks.UniqueID(CLng(e.Row.GetCellValue(TaskID)))
                         If Not Sel_Task.Summary Then
                             Try
-                                Sel_Task.ConstraintType = 7 'pjMFO
+                                Sel_Task.ConstraintType = 7 'pjFNLT
                                 Sel_Task.ConstraintDate = CDate(e.Value) '
                                 pj.Application.CalculateProject()
                                 FinnalValue = Sel_Task.ConstraintDate
