@@ -570,7 +570,7 @@ Partial Friend Class LoadFromExcelXML
                                             ' first days gets one extra unit of the remainder, and
                                             ' any fraction left goes to the next day. For example,
                                             ' 10 over 4 days gives 3, 3, 2, 2.
-                                            Dim valueInDay As Double = CType(val \ divisor, Double)
+                                            Dim valueInDay As Double = CType(Fix(val / divisor), Double)
                                             Dim remainder As Double = CType(val Mod divisor, Double)
                                             For i As Integer = 0 To divisor - 1
                                                 Dim valueInCurrentDay As Double = valueInDay

@@ -152,9 +152,11 @@ Public Class ExcelImportTests
         Dim figures = {byDay(#3/13/2025#), byDay(#3/14/2025#), byDay(#3/17/2025#), byWeek(#3/10/2025#), byWeek(#3/17/2025#)}
         Assert.True(figures.SequenceEqual({8.0, 6.0, 1.2, 14.0, 6.0}.Cast(Of Object)), String.Join(" ", figures) & "; " & String.Join("; ", seen))
         Assert.Equal(20 * 60.0, CDbl(steel.ActualWork))
-        ' The week form's resource column of actual work: 40 h typed for the excavator crew come back as 40.
+        ' The week form's resource column of actual work: 40 h typed for the excavator crew come back as 40;
+        ' then 40,03 h typed in a Russian session, spread over the task's days, add up to 40,03 h.
         Keep(SM.ExcelSchemasPath, SchemaXml.Replace("<ShowTSData>False", "<ShowTSData>True").Replace("<Template", "<ResourceColumns HeaderType=""0"" AssignmentField=""2"" /><Template"))
-        For Each typed In {"40", Nothing}
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        For Each typed In {"40", Nothing, "40.03"}
             Dim folder = Directory.CreateDirectory(Path.Combine(dir, "Resources" & typed)).FullName
             seen.AddRange(Run("Excel_ExportToFile", Answer(Path.Combine(folder, "out.xlsx"))))
             Dim form = Directory.GetFiles(folder).Single(), typedCell As String
@@ -162,12 +164,18 @@ Public Class ExcelImportTests
                 Dim cells = book.Workbook.Worksheets(1).Cells, cell = cells(cells.First(Function(c) CStr(c.Value) = "Excavation").Start.Row, cells.First(Function(c) CStr(c.Value).StartsWith("Excavator crew")).Start.Column)
                 If typed Is Nothing Then Assert.True(40.0 = cell.Value, cell.Value & "; " & String.Join("; ", seen)) Else typedCell = cell.Address
             End Using
-            If typed Is Nothing Then Exit For
+            If typed Is Nothing Then Continue For
             Using pkg As SpreadsheetDocument = SpreadsheetDocument.Open(form, True)
                 pkg.WorkbookPart.WorksheetParts.First().Worksheet.Descendants(Of OX.Cell)().Single(Function(c) c.CellReference.Value = typedCell).CellValue = New OX.CellValue(typed)
             End Using
-            seen.AddRange(Run("Excel_ImportFromFile", Answer(form)))
+            If typed.Contains(".") Then Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
+            Try
+                seen.AddRange(Run("Excel_ImportFromFile", Answer(form)))
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
         Next
+        Assert.Equal(40.03 * 60, CDbl(App.ActiveProject.Tasks.Item(2).Assignments(1).ActualWork), 6)
     End Sub
 
     ''' <summary>
