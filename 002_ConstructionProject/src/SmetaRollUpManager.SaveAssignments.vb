@@ -20,7 +20,7 @@ Partial Class SmetaRollUpManager
                             Dim sDoc = sDocs.First
                             ' Favourite counters are recomputed only the first time a position is
                             ' met among the collected ones.
-                            If Not relPositions.Where(Function(pos) pos Is sDoc.Positions(r.smTaskUID)).Any Then
+                            If Not sDoc.Positions.ContainsKey(r.smTaskUID) OrElse Not relPositions.Where(Function(pos) pos Is sDoc.Positions(r.smTaskUID)).Any Then
                                 sDoc.CalcFavoritesCounters()
                             End If
                             If sDoc.Positions.ContainsKey(r.smTaskUID) Then

@@ -243,6 +243,38 @@ Public Class SmetaDalrebexTests
         Assert.DoesNotContain(workName, names)
     End Sub
 
+    ''' <summary>
+    ''' Saving the rolled-up resources of a task whose second estimate row is a position no longer
+    ''' in its estimate goes on with the first row's: the task's crew, which that position doesn't
+    ''' hold, is taken off the task.
+    ''' </summary>
+    <Fact>
+    Public Sub RollUpOfATaskWithAPositionGoneFromItsEstimateSavesTheOthers()
+        OpenExample(dir)
+        Dim task = App.ActiveProject.Tasks(2)
+        Dim sts = Path.Combine(dir, "estimate.xml"), docId = Guid.NewGuid()
+        File.WriteAllText(sts, $"<UASTSds><PROJECT><ID>P1</ID></PROJECT><DOCUMS><ID>{docId}</ID><TIP>3</TIP><NUMD>1</NUMD></DOCUMS>" &
+                          $"<RASCENKA><ID>R1</ID><IDPD>{docId}</IDPD><NAMEP>Разработка грунта</NAMEP></RASCENKA></UASTSds>")
+        Dim loader As New Smeta.UASTS(sts)
+        Try
+            Assert.True(loader.LoadARPS())
+            Using rm As New SmetaRollUpManager(loader)
+                Dim rollUp As New UASTSdsRollUp
+                Dim info = rollUp.RollUpTaskInfo.AddRollUpTaskInfoRow(task.UniqueID, "", 1, "м3", CStr(task.Name), 0, True, "", "", "", task.UniqueID, 0)
+                For Each key In {"R1", "R2"}
+                    rollUp.RollUpTasks.AddRollUpTasksRow(key, info, docId.ToString, "", key, task.UniqueID, task.UniqueID, docId)
+                Next
+                SmetaRollUpManager.RollUpTasksDS = rollUp
+                GetType(SmetaRollUpManager).GetMethod("SaveResourceAssignmentsRolledUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(rm, {New List(Of Integer)({CInt(task.UniqueID)}), False})
+            End Using
+            Assert.Equal(0, CInt(task.Assignments.Count))
+        Finally
+            SmetaRollUpManager.RollUpTasksDS = Nothing
+            Smeta.UASTS.STS_doc = {}
+            Smeta.UASTS.STS_DataSet = Nothing
+        End Try
+    End Sub
+
     ''' <summary>The values of a custom field's value list.</summary>
     Private Shared Function ValueList(field As MSProject.PjCustomField) As ISet(Of String)
         Dim values As New HashSet(Of String)
