@@ -319,69 +319,72 @@ Public Class RollUpSelector
 
     ''' <summary>
     ''' All task inserts run inside one undo transaction, so one undo in Project removes the whole
-    ''' batch. The transaction is closed on the validation-failure paths too.
+    ''' batch. The transaction is closed on the validation-failure paths and on a failure too.
     ''' </summary>
     Private Sub btOK_Click(sender As Object, e As EventArgs) Handles btOK.Click
         Dim NewTaskInserted As Boolean = True
         Dim UndoTransID As Guid = Guid.NewGuid
         CurPj.Application.OpenUndoTransaction(My.Resources.DALREBEXLoc_strings.undo_SmetaAddedTasks, UndoTransID)
-        If rbRollUp.Checked Then
-            Dim ItemsRolls As Double
-            ' Checks in order: quantity parses, quantity is not zero, unit is non-empty and
-            ' accepted. Each failure shows its own message.
-            If Double.TryParse(tbFV.Text, ItemsRolls) Then
-                If Not ItemsRolls.Equals(0) Then
-                    If Not String.IsNullOrEmpty(cbML.Text) AndAlso CheckAndAddML(cbML.Text) Then
-                        If RollUpTasksDS Is Nothing Then RollUpTasksDS = New UASTSdsRollUp
-                        ' Inserted directly below the target task.
-                        Dim inewTask = CurPj.Tasks.Add(tbTaskName.Text, TaskToInsertIn.ID + 1)
+        Try
+            If rbRollUp.Checked Then
+                Dim ItemsRolls As Double
+                ' Checks in order: quantity parses, quantity is not zero, unit is non-empty and
+                ' accepted. Each failure shows its own message.
+                If Double.TryParse(tbFV.Text, ItemsRolls) Then
+                    If Not ItemsRolls.Equals(0) Then
+                        If Not String.IsNullOrEmpty(cbML.Text) AndAlso CheckAndAddML(cbML.Text) Then
+                            If RollUpTasksDS Is Nothing Then RollUpTasksDS = New UASTSdsRollUp
+                            ' Inserted directly below the target task.
+                            Dim inewTask = CurPj.Tasks.Add(tbTaskName.Text, TaskToInsertIn.ID + 1)
 
-                        If Not SetSMRTask(inewTask) Then
-                            MsgBox(My.Resources.DALREBEXLoc_messages.SMETA_RollUp_FailedCreateSMR, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
-                            GlobalLogger.Log(String.Format("ERROR creating SMR type for task '{0}' !", inewTask.Name), $"{System.Reflection.MethodBase.GetCurrentMethod().DeclaringType.ToString()}.{System.Reflection.MethodBase.GetCurrentMethod().Name}", GlobalLogger.Messages.LogLevel.Debug, Nothing)
-                        End If
+                            If Not SetSMRTask(inewTask) Then
+                                MsgBox(My.Resources.DALREBEXLoc_messages.SMETA_RollUp_FailedCreateSMR, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+                                GlobalLogger.Log(String.Format("ERROR creating SMR type for task '{0}' !", inewTask.Name), $"{System.Reflection.MethodBase.GetCurrentMethod().DeclaringType.ToString()}.{System.Reflection.MethodBase.GetCurrentMethod().Name}", GlobalLogger.Messages.LogLevel.Debug, Nothing)
+                            End If
 
-                        Dim infoNTRow As UASTSdsRollUp.RollUpTaskInfoRow
-                        ' Task info rows are keyed by the Project task UniqueID. An existing row
-                        ' is reused, otherwise a new row is added.
-                        Dim ch = RollUpTasksDS.RollUpTaskInfo.Where(Function(r) r.pjTaskUID = inewTask.UniqueID)
-                        If Not ch.Any Then
-                            infoNTRow = RollUpTasksDS.RollUpTaskInfo.NewRollUpTaskInfoRow
-                            infoNTRow.pjTaskUID = inewTask.UniqueID
-                            RollUpTasksDS.RollUpTaskInfo.AddRollUpTaskInfoRow(infoNTRow)
+                            Dim infoNTRow As UASTSdsRollUp.RollUpTaskInfoRow
+                            ' Task info rows are keyed by the Project task UniqueID. An existing row
+                            ' is reused, otherwise a new row is added.
+                            Dim ch = RollUpTasksDS.RollUpTaskInfo.Where(Function(r) r.pjTaskUID = inewTask.UniqueID)
+                            If Not ch.Any Then
+                                infoNTRow = RollUpTasksDS.RollUpTaskInfo.NewRollUpTaskInfoRow
+                                infoNTRow.pjTaskUID = inewTask.UniqueID
+                                RollUpTasksDS.RollUpTaskInfo.AddRollUpTaskInfoRow(infoNTRow)
+                            Else
+                                infoNTRow = ch.First
+                            End If
+
+                            infoNTRow.Name = inewTask.Name
+                            infoNTRow.FV = ItemsRolls
+                            infoNTRow.ML = cbML.Text
+                            infoNTRow.Color = GetNextBackGroundColor()
+                            ' The rolled-up cost is the sum of the top-level rows computed on Load.
+                            infoNTRow.Cost = chCost
+                            infoNTRow.RolledUP = True
+                            ' Every leaf row of the dialog grid is linked to this one task.
+                            AddRollUpTasksRows(wgSelSmetaRows.Rows, infoNTRow)
+
                         Else
-                            infoNTRow = ch.First
+                            MsgBox(My.Resources.DALREBEXLoc_messages.WrongML, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+                            NewTaskInserted = False
                         End If
-
-                        infoNTRow.Name = inewTask.Name
-                        infoNTRow.FV = ItemsRolls
-                        infoNTRow.ML = cbML.Text
-                        infoNTRow.Color = GetNextBackGroundColor()
-                        ' The rolled-up cost is the sum of the top-level rows computed on Load.
-                        infoNTRow.Cost = chCost
-                        infoNTRow.RolledUP = True
-                        ' Every leaf row of the dialog grid is linked to this one task.
-                        AddRollUpTasksRows(wgSelSmetaRows.Rows, infoNTRow)
-
                     Else
-                        MsgBox(My.Resources.DALREBEXLoc_messages.WrongML, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+                        MsgBox(My.Resources.DALREBEXLoc_messages.FVcouldNotBeZero, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+                        tbFV.Select()
                         NewTaskInserted = False
                     End If
                 Else
-                    MsgBox(My.Resources.DALREBEXLoc_messages.FVcouldNotBeZero, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+                    MsgBox(My.Resources.DALREBEXLoc_messages.NotFormat_FV, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
                     tbFV.Select()
                     NewTaskInserted = False
                 End If
             Else
-                MsgBox(My.Resources.DALREBEXLoc_messages.NotFormat_FV, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
-                tbFV.Select()
-                NewTaskInserted = False
+                'rbNoRollUp.Checked
+                NoRollUpProcessing()
             End If
-        Else
-            'rbNoRollUp.Checked
-            NoRollUpProcessing()
-        End If
-        CurPj.Application.CloseUndoTransaction()
+        Finally
+            CurPj.Application.CloseUndoTransaction()
+        End Try
         ' On a validation failure the dialog stays open so the user can correct the input.
         If NewTaskInserted Then
             DialogResult = System.Windows.Forms.DialogResult.OK

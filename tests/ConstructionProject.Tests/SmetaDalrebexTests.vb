@@ -275,6 +275,51 @@ Public Class SmetaDalrebexTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The roll-up selector's OK on a checked object of the estimate whose ID is no GUID fails, and
+    ''' the project's later changes are undone each in its own step.
+    ''' </summary>
+    <Fact>
+    Public Sub FailedInsertOfTheRollUpSelectorKeepsLaterChangesApartInTheUndoList()
+        OpenExample(dir)
+        Dim task = App.ActiveProject.Tasks(2), other = App.ActiveProject.Tasks(3)
+        Dim sts = Path.Combine(dir, "estimate.xml"), docId = Guid.NewGuid()
+        File.WriteAllText(sts, $"<UASTSds><PROJECT><ID>P1</ID></PROJECT><DOCUMS><ID>OBJ1</ID><TIP>8</TIP><NAMED>Склад</NAMED><NUMD>1</NUMD></DOCUMS>" &
+                          $"<DOCUMS><ID>{docId}</ID><IDPARENT>OBJ1</IDPARENT><TIP>3</TIP><NUMD>2</NUMD></DOCUMS>" &
+                          $"<RASCENKA><ID>R1</ID><IDPD>{docId}</IDPD><NAMEP>Разработка грунта</NAMEP></RASCENKA></UASTSds>")
+        Dim loader As New Smeta.UASTS(sts)
+        Dim failure As Exception = Nothing
+        Try
+            Assert.True(loader.LoadARPS())
+            Using rm As New SmetaRollUpManager(loader), answerer As New DialogAnswerer(Sub(f) f.Close())
+                rm.Show()
+                rm.wgSmeta.Rows(0).Checked = True
+                Using selector As New RollUpSelector(task, rm.wgSmeta)
+                    selector.Show()
+                    selector.rbNoRollUp.Checked = True
+                    Try
+                        selector.btOK.PerformClick()
+                    Catch ex As Exception
+                        failure = ex
+                    End Try
+                End Using
+                Assert.IsType(Of FormatException)(failure)
+            End Using
+        Finally
+            SmetaRollUpManager.RollUpTasksDS = Nothing
+            Smeta.UASTS.STS_doc = {}
+            Smeta.UASTS.STS_DataSet = Nothing
+        End Try
+        For Each name In {"Земляные работы", "Фундамент"}
+            App.OpenUndoTransaction(name)
+            other.Name = name
+            App.CloseUndoTransaction()
+        Next
+
+        App.Undo(1)
+        Assert.True("Земляные работы" = CStr(other.Name), failure.ToString())
+    End Sub
+
     ''' <summary>The values of a custom field's value list.</summary>
     Private Shared Function ValueList(field As MSProject.PjCustomField) As ISet(Of String)
         Dim values As New HashSet(Of String)
