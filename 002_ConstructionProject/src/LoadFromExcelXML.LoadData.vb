@@ -545,9 +545,9 @@ Partial Friend Class LoadFromExcelXML
                                         If assn Is Nothing Then assn = AssignmentHelper.CreateAssnByRes(t, res, True)
 
                                         Dim val As Object = cellData.Value
-                                        ' Dots become commas before conversion, so "2.5" is read
-                                        ' as 2,5.
-                                        val = val.ToString.Replace(".", ",")
+                                        ' Dots become the culture's decimal separator before
+                                        ' conversion, so "2.5" is read as two and a half in any culture.
+                                        val = val.ToString.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
                                         AssignmentHelper.ConvertWorkDataRev(val, resColFieldTypeEnum.ToString, assn.ResourceType)
 
                                         If resColFieldTypeEnum.ToString = "ActualWork" Then

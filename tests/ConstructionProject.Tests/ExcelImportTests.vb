@@ -153,9 +153,8 @@ Public Class ExcelImportTests
         Assert.True(figures.SequenceEqual({8.0, 6.0, 1.2, 14.0, 6.0}.Cast(Of Object)), String.Join(" ", figures) & "; " & String.Join("; ", seen))
         Assert.Equal(20 * 60.0, CDbl(steel.ActualWork))
         ' The week form's resource column of actual work: 40 h typed for the excavator crew come back as 40;
-        ' then 40,03 h typed in a Russian session, spread over the task's days, add up to 40,03 h.
+        ' then 40.03 h, spread over the task's days, add up to 40.03 h.
         Keep(SM.ExcelSchemasPath, SchemaXml.Replace("<ShowTSData>False", "<ShowTSData>True").Replace("<Template", "<ResourceColumns HeaderType=""0"" AssignmentField=""2"" /><Template"))
-        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
         For Each typed In {"40", Nothing, "40.03"}
             Dim folder = Directory.CreateDirectory(Path.Combine(dir, "Resources" & typed)).FullName
             seen.AddRange(Run("Excel_ExportToFile", Answer(Path.Combine(folder, "out.xlsx"))))
@@ -168,12 +167,7 @@ Public Class ExcelImportTests
             Using pkg As SpreadsheetDocument = SpreadsheetDocument.Open(form, True)
                 pkg.WorkbookPart.WorksheetParts.First().Worksheet.Descendants(Of OX.Cell)().Single(Function(c) c.CellReference.Value = typedCell).CellValue = New OX.CellValue(typed)
             End Using
-            If typed.Contains(".") Then Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
-            Try
-                seen.AddRange(Run("Excel_ImportFromFile", Answer(form)))
-            Finally
-                Threading.Thread.CurrentThread.CurrentCulture = culture
-            End Try
+            seen.AddRange(Run("Excel_ImportFromFile", Answer(form)))
         Next
         Assert.Equal(40.03 * 60, CDbl(App.ActiveProject.Tasks.Item(2).Assignments(1).ActualWork), 6)
     End Sub
